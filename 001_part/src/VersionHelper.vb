@@ -1,0 +1,43 @@
+Module VersionHelper
+    Sub SaveVersion(ByVal configPath As String, version As Int32)
+        Dim xDoc As XDocument
+        xDoc = XDocument.Load(configPath)
+        Dim defaultNameSpace As XNamespace = ""
+        Dim allmembers = xDoc.Descendants(defaultNameSpace + "appSettings").Descendants()
+        Dim versionNode = allmembers.FirstOrDefault(Function(x) x.@key = "AfterUpdateVersion")
+
+        If versionNode Is Nothing Then
+            ' Last throws when appSettings has no child elements.
+            Dim lastNode = allmembers.Last
+            Dim newNode = New XElement(defaultNameSpace + "add")
+            newNode.Add(New XAttribute(defaultNameSpace + "key", "AfterUpdateVersion"))
+            newNode.Add(New XAttribute(defaultNameSpace + "value", "0"))
+
+            lastNode.AddAfterSelf(newNode)
+            ' allmembers is a deferred query, so running it again after AddAfterSelf finds the
+            ' newly added node.
+            versionNode = allmembers.FirstOrDefault(Function(x) x.@key = "AfterUpdateVersion")
+        End If
+        versionNode.@value = version
+        xDoc.Save(configPath)
+    End Sub
+
+    Public Function GetVersion(ByVal configPath As String) As Int32
+        Dim xDoc As XDocument
+        xDoc = XDocument.Load(configPath)
+
+        Dim defaultNameSpace As XNamespace = ""
+        Dim allmembers = xDoc.Descendants(defaultNameSpace + "appSettings").Descendants()
+        Dim versionNode = allmembers.FirstOrDefault(Function(x) x.@key = "AfterUpdateVersion")
+
+        ' A missing key reads as 0; a stored value that is not numeric throws when converted to
+        ' Int32.
+        If versionNode Is Nothing Then
+            Return 0
+        Else
+            Return versionNode.@value
+        End If
+
+    End Function
+
+End Module

@@ -1,0 +1,14 @@
+Namespace Msg
+''' <summary>
+''' Carries only the source. Receivers must reload the changed vaccine data themselves.
+''' </summary>
+Public Class AlterouDadosNasVacinasNaIdentificacao
+    Inherits InovarMais.Core.Bus.MessageBase
+
+    Public Sub New(source As String)
+        MyBase.New(source)
+    End Sub
+
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace R07
+Partial Class Relatorio
+    Inherits Telerik.Reporting.Report
+
+End Class
+End Namespace

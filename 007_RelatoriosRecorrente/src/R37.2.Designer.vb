@@ -1,0 +1,70 @@
+Imports Telerik.Reporting
+Imports Telerik.Reporting.Drawing
+
+Partial Public Class R37
+    Inherits Telerik.Reporting.Report
+    Private WithEvents pageHeaderSection1 As Telerik.Reporting.PageHeaderSection
+    Private WithEvents detail As Telerik.Reporting.DetailSection
+    Private WithEvents pageFooterSection1 As Telerik.Reporting.PageFooterSection
+Private WithEvents TextBox3 As Telerik.Reporting.TextBox
+Private WithEvents TextBox4 As Telerik.Reporting.TextBox
+Private WithEvents txt_AlunoConcNat As Telerik.Reporting.TextBox
+Private WithEvents txt_AlunoDistNat As Telerik.Reporting.TextBox
+Private WithEvents txt_AlunoFregNat As Telerik.Reporting.TextBox
+Private WithEvents txt_AlunoResidencia As Telerik.Reporting.TextBox
+Private WithEvents txt_AlunoLocalidade As Telerik.Reporting.TextBox
+Private WithEvents txt_AlunoTelefone As Telerik.Reporting.TextBox
+Private WithEvents txt_AlunoTelemovel As Telerik.Reporting.TextBox
+Private WithEvents txt_AlunoEmail As Telerik.Reporting.TextBox
+Private WithEvents txt_EE_Residencia As Telerik.Reporting.TextBox
+Private WithEvents txt_EE_Nome As Telerik.Reporting.TextBox
+Private WithEvents txt_EE_Localidade As Telerik.Reporting.TextBox
+Private WithEvents txt_EE_Telefone As Telerik.Reporting.TextBox
+Private WithEvents txt_EE_Telemovel As Telerik.Reporting.TextBox
+Private WithEvents txt_EE_EMAIL As Telerik.Reporting.TextBox
+Private WithEvents TextBox74 As Telerik.Reporting.TextBox
+Private WithEvents txtTelfEscola As Telerik.Reporting.TextBox
+Private WithEvents txtFaxEscola As Telerik.Reporting.TextBox
+Private WithEvents txtEmailEscola As Telerik.Reporting.TextBox
+Private WithEvents txtMoradaEscola As Telerik.Reporting.TextBox
+    Private WithEvents groupFooterSection1 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents groupFooterSection2 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents groupHeaderSection As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents groupHeaderSection1 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents groupHeaderSection2 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents groupHeaderSection3 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents groupFooterSection3 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents groupHeaderSection4 As Telerik.Reporting.GroupHeaderSection
+    Private WithEvents groupFooterSection4 As Telerik.Reporting.GroupFooterSection
+    Private WithEvents pbLogoCentral As Telerik.Reporting.PictureBox
+    Private WithEvents Shape4 As Telerik.Reporting.Shape
+    Private WithEvents Shape6 As Telerik.Reporting.Shape
+    Private WithEvents txtNomeEscola As Telerik.Reporting.TextBox
+    Private WithEvents TextBox2 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox6 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox7 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox10 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox11 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox15 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox16 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox21 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox22 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox23 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox24 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox56 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox57 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox58 As Telerik.Reporting.TextBox
+    Private WithEvents tbAluno As Telerik.Reporting.Table
+    Private WithEvents TextBox85 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox89 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox94 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox105 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox109 As Telerik.Reporting.TextBox
+    Private WithEvents tbEE As Telerik.Reporting.Table
+    Private WithEvents TextBox8 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox41 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox51 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox67 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox75 As Telerik.Reporting.TextBox
+    Private WithEvents TextBox103 As Telerik.Reporting.TextBox
+End Class
