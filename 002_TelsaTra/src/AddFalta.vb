@@ -1,11 +1,11 @@
 Imports TelsaTraDAL.DAL
 Imports MembershipRolesProfiles
-Imports InovarServices
+Imports GalmelioServices
 Imports RecorrenteService.Services
 Imports RecorrenteService.DALDTOs
 
 Public Class AddFalta
-  Inherits InovarMais.Core.Web.FormBase
+  Inherits GalmelioMais.Core.Web.FormBase
 
   ''' <summary>Evento lançado quando uma nova falta de aluno é adicionada</summary>
   Public Event FaltaCriada()
@@ -44,7 +44,7 @@ Public Class AddFalta
 
     ' Lesson periods come from the active school year of the current user's school.
     Dim dt As DataTable = ServicoAnoLectivo.DaListaTemposLectivosDataSet(ServicoAnoLectivo.DaPKAnoLectivoActivo(UserHelper.IDDaEscola)).Tables(0)
-    InovarMais.Core.Extensions.Data.DataTables.UnNullify(dt)
+    GalmelioMais.Core.Extensions.Data.DataTables.UnNullify(dt)
 
     Dim FilteredDT() As DataRow
 
@@ -53,11 +53,11 @@ Public Class AddFalta
     For Each dr As DataRow In FilteredDT
       ' Periods without a start time are left out. The rest are shown as "Tempo » HoraInicio -
       ' HoraTermo".
-      If InovarMais.Core.Extensions.Data.DataRows.Try(dr, "HoraInicio") <> "" Then
+      If GalmelioMais.Core.Extensions.Data.DataRows.Try(dr, "HoraInicio") <> "" Then
         table.Rows.Add(dr.Item("PK_AnoLectivoTempoLectivo"), _
-                       InovarMais.Core.Extensions.Data.DataRows.Try(dr, "Tempo") & " » " & _
-                       InovarMais.Core.Extensions.Data.DataRows.Try(dr, "HoraInicio") & " - " & _
-                       InovarMais.Core.Extensions.Data.DataRows.Try(dr, "HoraTermo"))
+                       GalmelioMais.Core.Extensions.Data.DataRows.Try(dr, "Tempo") & " » " & _
+                       GalmelioMais.Core.Extensions.Data.DataRows.Try(dr, "HoraInicio") & " - " & _
+                       GalmelioMais.Core.Extensions.Data.DataRows.Try(dr, "HoraTermo"))
       End If
     Next
 

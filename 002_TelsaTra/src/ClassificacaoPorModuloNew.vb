@@ -1,6 +1,6 @@
 Imports Gizmox.WebGUI.Forms
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Web
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Web
 Imports RecorrenteService.DALDTOs
 Imports RecorrenteService.Services
 

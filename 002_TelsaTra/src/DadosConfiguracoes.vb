@@ -1,5 +1,5 @@
 Imports Gizmox.WebGUI.Forms
-Imports InovarMais.Core.Bus
+Imports GalmelioMais.Core.Bus
 Imports TelsaTra.BusMessages
 
 Public Class DadosConfiguracoes

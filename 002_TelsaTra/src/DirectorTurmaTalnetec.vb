@@ -1,4 +1,4 @@
-Imports InovarDal
+Imports GalmelioDal
 Imports System.Windows.Forms
 Imports System.IO
 Imports ICSharpCode.SharpZipLib.Zip

@@ -1,6 +1,6 @@
 Imports System.Web
-Imports InovarMais.Core.Extensions.StringExt
-Imports InovarMais.Core.Utils
+Imports GalmelioMais.Core.Extensions.StringExt
+Imports GalmelioMais.Core.Utils
 
 Public Class EndPointsManager
 

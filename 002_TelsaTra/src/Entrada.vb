@@ -1,10 +1,10 @@
 Imports System.Web
-Imports MilaLia.Core.Bus
+Imports GalmelioMais.Core.Bus
 Imports TelsaTra.BusMessages
 
 Public Class Entrada
-    Inherits MilaLia.Core.Web.UserControlBase
-    Implements MilaLia.Core.Bus.IHandle(Of AlteraNomeFotoAluno)
+    Inherits GalmelioMais.Core.Web.UserControlBase
+    Implements GalmelioMais.Core.Bus.IHandle(Of AlteraNomeFotoAluno)
 
     Public Event MenuClicked(item As MenuProfessor.MenuItem)
     Public Event AlvoAlterado()
@@ -74,13 +74,13 @@ Public Class Entrada
     End Sub
 
 
-    Public ReadOnly Property Identity As String Implements MilaLia.Core.Bus.IInstance.Identity
+    Public ReadOnly Property Identity As String Implements GalmelioMais.Core.Bus.IInstance.Identity
         Get
             Return SessionId
         End Get
     End Property
 
-    Public Sub React(message As AlteraNomeFotoAluno) Implements MilaLia.Core.Bus.IHandle(Of AlteraNomeFotoAluno).React
+    Public Sub React(message As AlteraNomeFotoAluno) Implements GalmelioMais.Core.Bus.IHandle(Of AlteraNomeFotoAluno).React
         AlunoSeleccionado5.Visible = True
     End Sub
 

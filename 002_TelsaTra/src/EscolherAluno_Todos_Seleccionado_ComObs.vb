@@ -1,6 +1,6 @@
 Imports Agenda
 Imports Gizmox.WebGUI.Forms
-Imports InovarMais.Core.Web
+Imports GalmelioMais.Core.Web
 Public Class EscolherAluno_Todos_Seleccionado_ComObs
     Inherits FormBase
 

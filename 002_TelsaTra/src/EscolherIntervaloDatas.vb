@@ -1,5 +1,5 @@
 Public Class EscolherIntervaloDatas
-    Inherits MilaLia.Core.Web.FormBase
+    Inherits GalmelioMais.Core.Web.FormBase
 
 
     Public Event PodeImprimir(DataDe As Date, DataAte As Date)

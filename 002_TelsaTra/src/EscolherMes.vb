@@ -1,5 +1,5 @@
 Public Class EscolherMes
-    Inherits MilaLia.Core.Web.FormBase
+    Inherits GalmelioMais.Core.Web.FormBase
 
 
     Public Event PodeImprimir(ByVal IDMes As Integer, ByVal NomeMes As String)

@@ -1,16 +1,16 @@
 Imports Gizmox.WebGUI.Forms
 Imports ICSharpCode.SharpZipLib.Core
-Imports InovarMais.Core.Web.Extensions
+Imports GalmelioMais.Core.Web.Extensions
 Imports RecorrenteService.Services
 Imports RecorrenteService.UI
-Imports InovarMais.Core.Web
+Imports GalmelioMais.Core.Web
 
 Public Class Inicial
     Inherits FormBase
-    Implements InovarMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.AlteraAnoLectivoActivo)
-    Implements InovarMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.AlteraConfiguracoes)
-    Implements InovarMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.VisualizarMenuAdministrativo)
-    Implements InovarMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.VisualizarMenuDocente)
+    Implements GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.AlteraAnoLectivoActivo)
+    Implements GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.AlteraConfiguracoes)
+    Implements GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.VisualizarMenuAdministrativo)
+    Implements GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.VisualizarMenuDocente)
 
     Private M As MenuInicial
     Dim allControls As New Dictionary(Of MenuProfessor.MenuItem, UserControl)
@@ -83,7 +83,7 @@ Public Class Inicial
             Dim us As New RecorrenteService.UtilizadorService
             UserHelper.ControloAcessoPKControloAcesso = us.GravaRegistoEntradaUtilizador(UserHelper.IDUtilizadorPrograma,
                                                                                          UserHelper.TipoTipoUtilizadorPrograma,
-                                                                                         InovarMais.Core.Web.Extensions.UI.General.GetCallerIP(Me))
+                                                                                         GalmelioMais.Core.Web.Extensions.UI.General.GetCallerIP(Me))
         End If
 
         ' Missing period dates only raise a warning; loading continues.
@@ -354,23 +354,23 @@ Public Class Inicial
     ''' All four bus handlers share one identity, the session id, so messages are matched to the
     ''' form of this session.
     ''' </summary>
-    Public ReadOnly Property Identity1 As String Implements InovarMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.AlteraAnoLectivoActivo).Identity,
-                            InovarMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.AlteraConfiguracoes).Identity,
-                            InovarMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.VisualizarMenuAdministrativo).Identity,
-                            InovarMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.VisualizarMenuDocente).Identity
+    Public ReadOnly Property Identity1 As String Implements GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.AlteraAnoLectivoActivo).Identity,
+                            GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.AlteraConfiguracoes).Identity,
+                            GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.VisualizarMenuAdministrativo).Identity,
+                            GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.VisualizarMenuDocente).Identity
         Get
             Return Me.SessionId
         End Get
     End Property
 
 
-    Public Sub React(message As TelsaTra.BusMessages.AlteraAnoLectivoActivo) Implements InovarMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.AlteraAnoLectivoActivo).React
+    Public Sub React(message As TelsaTra.BusMessages.AlteraAnoLectivoActivo) Implements GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.AlteraAnoLectivoActivo).React
         ' The title is refreshed with the new year before the restart.
         PreencheVersaoAnoLectivoSite()
         ReiniciaSessao()
     End Sub
 
-    Public Sub React(message As TelsaTra.BusMessages.AlteraConfiguracoes) Implements InovarMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.AlteraConfiguracoes).React
+    Public Sub React(message As TelsaTra.BusMessages.AlteraConfiguracoes) Implements GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.AlteraConfiguracoes).React
         ReiniciaSessao()
     End Sub
 
@@ -394,13 +394,13 @@ Public Class Inicial
     ''' controls on screen, and clearing only the panel would return controls that are no longer
     ''' shown.
     ''' </summary>
-    Public Sub React1(message As TelsaTra.BusMessages.VisualizarMenuAdministrativo) Implements InovarMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.VisualizarMenuAdministrativo).React
+    Public Sub React1(message As TelsaTra.BusMessages.VisualizarMenuAdministrativo) Implements GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.VisualizarMenuAdministrativo).React
         Me.pnlContent.Controls.Clear()
         allControls.Clear()
         Me.Entrada1.EntradaProfessor5.Visible = False
     End Sub
 
-    Public Sub React2(message As TelsaTra.BusMessages.VisualizarMenuDocente) Implements InovarMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.VisualizarMenuDocente).React
+    Public Sub React2(message As TelsaTra.BusMessages.VisualizarMenuDocente) Implements GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.VisualizarMenuDocente).React
         Me.pnlContent.Controls.Clear()
         allControls.Clear()
         Me.Entrada1.EntradaProfessor5.Visible = True

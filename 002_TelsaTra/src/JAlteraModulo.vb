@@ -1,7 +1,7 @@
 Imports Gizmox.WebGUI.Forms
 Imports TelsaTra.RecorrenteService
 Imports TelsaTra.RecorrenteService.DALDTOs
-Imports InovarMais.Core.Web
+Imports GalmelioMais.Core.Web
 
 Public Class JAlteraModulo
 

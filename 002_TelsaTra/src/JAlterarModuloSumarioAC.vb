@@ -3,7 +3,7 @@
 ''' PopulateForm.
 ''' </summary>
 Public Class JAlterarModuloSumarioAC
-    Inherits InovarMais.Core.Web.FormBase
+    Inherits GalmelioMais.Core.Web.FormBase
 
 #Region "Vars"
     Private ServicoSumario As New RecorrenteService.Services.ProfessorService

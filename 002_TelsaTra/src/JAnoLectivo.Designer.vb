@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class JAnoLectivo
-    Inherits InovarMais.Core.Web.FormBase
+    Inherits GalmelioMais.Core.Web.FormBase
 
     'Form1 overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -1,8 +1,8 @@
 Imports Gizmox.WebGUI.Forms
 Imports Gizmox.WebGUI.Common
-Imports MilaLia.Core.Web
-Imports MilaLia.Core.Extensions
-Imports MilaLia.Core.Extensions.Collections
+Imports GalmelioMais.Core.Web
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Collections
 Imports System.Data
 Imports System
 Imports System.Web
@@ -169,7 +169,7 @@ Public Class JAnularMatricula
         Dim cod = CInt(cmbSituacao.SelectedValue)
         ' For 3, 10 and 11, every row gets the same date, today's if none is given, and both flags
         ' are cleared.
-        If MilaLia.Core.Extensions.Collections.Lists.IsIn(cod, 3, 10, 11) Then
+        If GalmelioMais.Core.Extensions.Collections.Lists.IsIn(cod, 3, 10, 11) Then
             If Not IsDate(mskDataSit.Text) Then mskDataSit.Text = Now.Date.To_ddmmyyyy_ZeroPadded
 
             For Each r As DataGridViewRow In DGMatriculas.Rows
@@ -177,7 +177,7 @@ Public Class JAnularMatricula
                 r.Cells(ckbAnulacao.Name).Value = False
                 r.Cells(dgtCkbEF.Name).Value = False
             Next
-        ElseIf MilaLia.Core.Extensions.Collections.Lists.IsIn(cod, 6, 7) Then
+        ElseIf GalmelioMais.Core.Extensions.Collections.Lists.IsIn(cod, 6, 7) Then
             mskDataSit.Text = ""
 
             ' Rows flagged AM or EF keep their own date. Only unflagged rows are cleared.

@@ -1,6 +1,6 @@
 Imports Gizmox.WebGUI.Forms
 Imports Galvinia
-Imports InovarMais.Core.Ext
+Imports GalmelioMais.Core.Ext
 Imports TelsaTraDAL.DAL
 Imports RecorrenteService.Services
 

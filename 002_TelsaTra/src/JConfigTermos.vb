@@ -1,6 +1,6 @@
 Imports Agenda
 Imports Gizmox.WebGUI.Forms
-Imports MilaLia.Core.Web
+Imports GalmelioMais.Core.Web
 Imports RecorrenteService
 
 Public Class JConfigTermos

@@ -1,4 +1,4 @@
-Imports MilaLia.Core.Web
+Imports GalmelioMais.Core.Web
 Imports TelsaTra.MyMsg
 Imports TelsaTraDAL.DAL
 

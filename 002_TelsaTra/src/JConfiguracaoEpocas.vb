@@ -1,5 +1,5 @@
-Imports InovarMais.Core.Ext
-Imports InovarMais.Core.Web
+Imports GalmelioMais.Core.Ext
+Imports GalmelioMais.Core.Web
 Imports RecorrenteService.DALDTOs
 
 Partial Class JConfiguracaoEpocas

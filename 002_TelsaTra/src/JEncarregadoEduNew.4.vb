@@ -1,13 +1,13 @@
 Imports Gizmox.WebGUI.Forms
-Imports InovarDestaques.JanelasAuxiliares
+Imports GalmelioDestaques.JanelasAuxiliares
 Imports RecorrenteService
 Imports TelsaTraDAL.DAL
-Imports InovarServices.Vistas.Seletores
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Auxilio
+Imports GalmelioServices.Vistas.Seletores
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Auxilio
 
 Partial Public Class JEncarregadoEduNew
-    Inherits InovarMais.Core.Web.FormBase
+    Inherits GalmelioMais.Core.Web.FormBase
 
     Public Property PK_Matricula() As Integer
         Get

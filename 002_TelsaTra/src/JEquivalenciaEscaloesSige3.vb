@@ -127,7 +127,7 @@ Public Class JEquivalenciaEscaloesSige3
             ' name from the combo list.
             If CInt(Row("ID_EscalaoSige")) <> -1 Then EscalaoSige = DaNomeEscalaoSige(CInt(Row("ID_EscalaoSige")))
 
-            Lista_Escaloes.Add(New RecorrenteService.DALDTOs.DTOEquivaEscalaoSIGE3(InovarMais.Core.Extensions.Data.DataRows.Try(Row, "PK_EscalaoSaseSige", 0), InovarMais.Core.Extensions.Data.DataRows.Try(Row, "ID_EscalaoSige", 0), EscalaoSige, InovarMais.Core.Extensions.Data.DataRows.Try(Row, "EscalaoInovar")))
+            Lista_Escaloes.Add(New RecorrenteService.DALDTOs.DTOEquivaEscalaoSIGE3(GalmelioMais.Core.Extensions.Data.DataRows.Try(Row, "PK_EscalaoSaseSige", 0), GalmelioMais.Core.Extensions.Data.DataRows.Try(Row, "ID_EscalaoSige", 0), EscalaoSige, GalmelioMais.Core.Extensions.Data.DataRows.Try(Row, "EscalaoInovar")))
         Next
 
         ConfigEscaloes.PK_EscalaoSIGENormal = CInt(Me.cmbEscalaoNormal.SelectedValue)

@@ -2,11 +2,11 @@ Imports Gizmox.WebGUI.Forms
 Imports RecorrenteService
 Imports RecorrenteService.GestorDeObservacoes
 Imports RecorrenteService.GestorDocumentos
-Imports InovarMais.Core.Shared
+Imports GalmelioMais.Core.Shared
 Imports Agenda
 
 Public Class JEscolhaRegimeEAverbamento
-    Inherits InovarMais.Core.Web.FormBase
+    Inherits GalmelioMais.Core.Web.FormBase
 #Region "CONSTRUTOR"
     Public Sub New ()
         ' This call is required by the Windows Form Designer.

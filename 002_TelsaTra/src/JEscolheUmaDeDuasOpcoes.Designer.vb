@@ -2,7 +2,7 @@ Imports System.ComponentModel
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class JEscolheUmaDeDuasOpcoes
-    Inherits InovarMais.Core.Web.FormBase
+    Inherits GalmelioMais.Core.Web.FormBase
 
     'Form overrides dispose to clean up the component list.
     <DebuggerNonUserCode()> _

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class JEscolhe_PDFouDOCComObsEMediaEmPontos
-    Inherits MilaLia.Core.Web.FormBase
+    Inherits GalmelioMais.Core.Web.FormBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -6,7 +6,7 @@ Public Class JEscolhe_PDFouDOCComObsEMediaEmPontos
 
 
 
-    Public Event SelecionouOpcoes(ByVal tipo As MilaLia.Core.Shared.DownloadContentType, ByVal extensao As String, ByVal idObs As String, ByVal comPontos As Boolean, ByVal idHablitacao As Integer)
+    Public Event SelecionouOpcoes(ByVal tipo As GalmelioMais.Core.Shared.DownloadContentType, ByVal extensao As String, ByVal idObs As String, ByVal comPontos As Boolean, ByVal idHablitacao As Integer)
 
 #End Region
 
@@ -51,7 +51,7 @@ Public Class JEscolhe_PDFouDOCComObsEMediaEmPontos
 
     Private Sub btnSave_Click(sender As System.Object, e As System.EventArgs) Handles btnSave.Click
 
-        Dim sTipo As MilaLia.Core.Shared.DownloadContentType
+        Dim sTipo As GalmelioMais.Core.Shared.DownloadContentType
         Dim sExt As String = ""
 
 
@@ -59,11 +59,11 @@ Public Class JEscolhe_PDFouDOCComObsEMediaEmPontos
         sTipo = Nothing
         Select Case True
             Case rbtPDF.Checked
-                sTipo = MilaLia.Core.Shared.DownloadContentType.PDF
+                sTipo = GalmelioMais.Core.Shared.DownloadContentType.PDF
                 sExt = ".pdf"
 
             Case rbtDoc.Checked
-                sTipo = MilaLia.Core.Shared.DownloadContentType.DOC
+                sTipo = GalmelioMais.Core.Shared.DownloadContentType.DOC
                 sExt = ".doc"
 
         End Select

@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Imports System.Data
 Imports RecorrenteService
 Imports RecorrenteService.GestorDeObservacoes
-Imports MilaLia.Core.Shared
+Imports GalmelioMais.Core.Shared
 
 Public Class JEscolhe_PDFouDOCComObsSo
 

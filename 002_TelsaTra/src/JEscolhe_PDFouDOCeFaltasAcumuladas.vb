@@ -1,8 +1,8 @@
-Imports InovarMais.Core
+Imports GalmelioMais.Core
 Imports Agenda
 
 Public Class JEscolhe_PDFouDOCeFaltasAcumuladas
-    Public Event SelecionouOpcoes(ByVal tipo As InovarMais.Core.Shared.DownloadContentType, extensao As String, acumulado As Boolean, periodo As Integer, presenciais As Boolean, nImpEquivalencias As Boolean, obs As String, comFaltas As Boolean)
+    Public Event SelecionouOpcoes(ByVal tipo As GalmelioMais.Core.Shared.DownloadContentType, extensao As String, acumulado As Boolean, periodo As Integer, presenciais As Boolean, nImpEquivalencias As Boolean, obs As String, comFaltas As Boolean)
 
     Private Sub JEscolhe_Periodo_Estatistica_PDFouDOC_Load(sender As Object, e As EventArgs) Handles Me.Load
         rbtPDF.Checked = True
@@ -45,16 +45,16 @@ Public Class JEscolhe_PDFouDOCeFaltasAcumuladas
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        Dim tipo As InovarMais.Core.Shared.DownloadContentType = Nothing
+        Dim tipo As GalmelioMais.Core.Shared.DownloadContentType = Nothing
         Dim extensao = ""
         Dim periodo As Integer
 
         Select Case True
             Case rbtPDF.Checked
-                tipo = InovarMais.Core.Shared.DownloadContentType.PDF
+                tipo = GalmelioMais.Core.Shared.DownloadContentType.PDF
                 extensao = ".pdf"
             Case rbtDoc.Checked
-                tipo = InovarMais.Core.Shared.DownloadContentType.Word
+                tipo = GalmelioMais.Core.Shared.DownloadContentType.Word
                 extensao = ".doc"
         End Select
 

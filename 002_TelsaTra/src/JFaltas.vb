@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 Imports Gizmox.WebGUI.Forms
-Imports InovarMais.Core.Web
+Imports GalmelioMais.Core.Web
 Imports RecorrenteService.Services
 
 ''' <summary>

@@ -2,12 +2,12 @@ Imports Gizmox.WebGUI.Forms
 Imports RecorrenteService.Services
 Imports RecorrenteService.DBSIGAServer
 Imports RecorrenteService.DALDTOs
-Imports InovarDal
-Imports MilaLia.Core.Extensions.Collections
-Imports MilaLia.Core.Web
+Imports GalmelioDal
+Imports GalmelioMais.Core.Extensions.Collections
+Imports GalmelioMais.Core.Web
 
 Public Class JMarcarProvaRecuperacao
-    Inherits MilaLia.Core.Web.FormBase
+    Inherits GalmelioMais.Core.Web.FormBase
 
     Public Event RefreshDTO(ByVal exame As DTOExamesRecuperacaoDisciplina)
 

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class JMatriculaNew
-    Inherits InovarMais.Core.Web.FormBase
+    Inherits GalmelioMais.Core.Web.FormBase
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

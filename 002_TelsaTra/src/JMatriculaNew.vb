@@ -1,8 +1,8 @@
 Imports Gizmox.WebGUI.Forms
-Imports InovarMais.Core.Web
+Imports GalmelioMais.Core.Web
 Imports RecorrenteService
-Imports InovarMais.Core.Extensions.Collections
-Imports InovarDal
+Imports GalmelioMais.Core.Extensions.Collections
+Imports GalmelioDal
 Public Class JMatriculaNew
     Inherits FormBase
 

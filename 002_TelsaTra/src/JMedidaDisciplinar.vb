@@ -1,6 +1,6 @@
 Imports RecorrenteService.DALDTOs
 
-Public Class JMedidaDisciplinar : Inherits MilaLia.Core.Web.FormBase
+Public Class JMedidaDisciplinar : Inherits GalmelioMais.Core.Web.FormBase
 
 #Region "Variáveis Formulário"
 

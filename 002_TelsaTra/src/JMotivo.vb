@@ -2,9 +2,9 @@ Option Strict On
 Option Explicit On
 Option Infer Off
 
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
 Imports RecorrenteService.DALDTOs
 Imports Gizmox.WebGUI.Forms
 

@@ -3,7 +3,7 @@ Imports TelsaTraDAL
 Imports TalroZo.GLOBAL_
 
 Public Class JSeleccionarProfissaoForm
-    Inherits MilaLia.Core.Web.FormBase
+    Inherits GalmelioMais.Core.Web.FormBase
 
    
     Public ProfissaoDeQuem As Integer
@@ -69,7 +69,7 @@ Public Class JSeleccionarProfissaoForm
 
             SeTem = True
 
-            Dim Cl As String = MilaLia.Core.Extensions.Data.DataRows.Try(linha, "Classe_Profissao")
+            Dim Cl As String = GalmelioMais.Core.Extensions.Data.DataRows.Try(linha, "Classe_Profissao")
 
             If Prof = "" Then
 
@@ -122,16 +122,16 @@ Public Class JSeleccionarProfissaoForm
 
             SeTem = True
 
-            Dim Pr As String = MilaLia.Core.Extensions.Data.DataRows.Try(linha, "Profissao")
+            Dim Pr As String = GalmelioMais.Core.Extensions.Data.DataRows.Try(linha, "Profissao")
             
             If Trim(txtProc.Text) = "" Then
-                lstProfissao.Items.Add(New MeuItemData(linha(LorroTix.DALMISI.Profissao_Misi.Columns.Pk_ProfissaoMISI), Pr))
+                lstProfissao.Items.Add(New MeuItemData(linha(GalmelioDal.DALMISI.Profissao_Misi.Columns.Pk_ProfissaoMISI), Pr))
             Else
 
                 If InStr(Pr, txtProc.Text, CompareMethod.Text) Then
-                    lstProfissao.Items.Add(New MeuItemData(linha(LorroTix.DALMISI.Profissao_Misi.Columns.Pk_ProfissaoMISI), "> " & Pr))
+                    lstProfissao.Items.Add(New MeuItemData(linha(GalmelioDal.DALMISI.Profissao_Misi.Columns.Pk_ProfissaoMISI), "> " & Pr))
                 Else
-                    lstProfissao.Items.Add(New MeuItemData(linha(LorroTix.DALMISI.Profissao_Misi.Columns.Pk_ProfissaoMISI), " " & Pr))
+                    lstProfissao.Items.Add(New MeuItemData(linha(GalmelioDal.DALMISI.Profissao_Misi.Columns.Pk_ProfissaoMISI), " " & Pr))
                 End If
             End If
 
@@ -163,7 +163,7 @@ Public Class JSeleccionarProfissaoForm
 
         For Each linha As DataRow In ds.Tables(0).Rows
 
-            Dim Pr As String = MilaLia.Core.Extensions.Data.DataRows.Try(linha, "Profissao")
+            Dim Pr As String = GalmelioMais.Core.Extensions.Data.DataRows.Try(linha, "Profissao")
 
             If Trim(txtProc.Text) = "" Then
                 lstExemplos.Items.Add(New MeuItemData(linha(TelsaTraDAL.DAL.ProfissoesExemplosMISI.Columns.Pk_ProfissoesExemplosMISI), Pr))

@@ -1,10 +1,10 @@
 Imports Gizmox.WebGUI.Forms
-Imports InovarMais.Core.Web
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Web
+Imports GalmelioMais.Core.Extensions.Data
 Imports RecorrenteService.Services
 
 Public Class JSumarioAC
-    Inherits InovarMais.Core.Web.FormBase
+    Inherits GalmelioMais.Core.Web.FormBase
 
     Public Event GravouDados(ByVal IDSumar As Integer)
     Public Event ActualizouDados(ByVal Texto As String)
@@ -418,7 +418,7 @@ Public Class JSumarioAC
                                                 id_TempoLectivo, FK_Disciplina, 0, 'idTempoLectivo, idDisciplina, idMotivo
                                                 If(TxtNumeroSumario.Text = "", 0, CInt(TxtNumeroSumario.Text)),
                                                 TxtSumario.Text, txtHoraInicio.Text, txtHoraFim.Text,
-                                                UserHelper.IDUtilizadorPrograma, UserHelper.NomeTipoUtilizadorPrograma & " (" & UserHelper.TipoTipoUtilizadorPrograma & ")", InovarMais.Core.Web.Extensions.UI.General.GetCallerIP(Me))
+                                                UserHelper.IDUtilizadorPrograma, UserHelper.NomeTipoUtilizadorPrograma & " (" & UserHelper.TipoTipoUtilizadorPrograma & ")", GalmelioMais.Core.Web.Extensions.UI.General.GetCallerIP(Me))
 
         Me.Cursor = Cursors.Default
         ErroAoGravar = False

@@ -1,4 +1,4 @@
-Imports InovarDal
+Imports GalmelioDal
 Imports Gizmox.WebGUI.Forms
 Imports Recorrente = RecorrenteService.Services
 

@@ -1,12 +1,12 @@
 Imports Gizmox.WebGUI.Forms
-Imports InovarMais.Core
-Imports InovarMais.Core.Bus
-Imports InovarMais.Core.Extensions
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Bus
+Imports GalmelioMais.Core.Extensions
 Imports TelsaTra.BusMessages
 Imports TelsaTra.Utils
 
 Imports TelsaTraDAL.DAL
-Imports InovarMais.Core.Web
+Imports GalmelioMais.Core.Web
 Imports RecorrenteService
 Imports RecorrenteService.DALDTOs
 Imports RecorrenteService.Services

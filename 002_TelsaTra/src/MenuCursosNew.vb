@@ -7,7 +7,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Imports Telerik.Reporting
 
 Public Class MenuCursosNew
-    Inherits MilaLia.Core.Web.UserControlBase
+    Inherits GalmelioMais.Core.Web.UserControlBase
 
     Dim sCurso As New CursoServiceNew
     Dim sg As New GestorDeDisciplinasCurso

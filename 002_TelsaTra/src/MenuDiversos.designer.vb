@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MenuDiversos
-    Inherits InovarMais.Core.Web.UserControlBase
+    Inherits GalmelioMais.Core.Web.UserControlBase
 
     'Descartar substituições de form para limpar a lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _

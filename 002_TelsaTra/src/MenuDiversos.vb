@@ -3,7 +3,7 @@ Imports Faturacao.DTOs
 
 
 Public Class MenuDiversos
-    Inherits InovarMais.Core.Web.UserControlBase
+    Inherits GalmelioMais.Core.Web.UserControlBase
 
     Private ListaAnos As List(Of Integer)
     Private DcAlunos As Dictionary(Of Integer, Faturacao.ExternalServices.Domain.DadosAluno)
@@ -119,17 +119,17 @@ Public Class MenuDiversos
                 Case TabFaturacao.Name
                     PreencheMenuFaturacao()
                 Case TabDestaques.Name
-                    Dim styler As New InovarDestaques.Destaques.Styler()
+                    Dim styler As New GalmelioDestaques.Destaques.Styler()
                     'Botões do menu lista
                     styler.BtGravar = "BtGravar_Style"
                     styler.BtNovoLogotipo = "AdicionarImagem"
                     styler.BtApagarLogotipo = "BtApagar_Style"
                     styler.BtPrevisualizar = "PreVisualizar"
 
-                    Dim _MenuDestaques = New InovarDestaques.MenuDestaques()
+                    Dim _MenuDestaques = New GalmelioDestaques.MenuDestaques()
                     _MenuDestaques.Dock = Gizmox.WebGUI.Forms.DockStyle.Top
                     Dim anoletivo = (New RecorrenteService.Services.AnoLectivoService()).AnoLetivoInteiro(1)
-                    _MenuDestaques.PopulateForm(anoletivo, "TelsaTra", Drawing.Color.FromArgb(4, 119, 146), Drawing.Color.FromArgb(2, 86, 106), styler, InovarMais.Core.SQL.GetConnectionString(InovarMais.Core.[Shared].BdItem.RecorrenteServices), InovarMais.Core.SQL.GetConnectionString(InovarMais.Core.[Shared].BdItem.InovarMain), UserHelper.NomeTipoUtilizadorPrograma, AddressOf DoNothing)
+                    _MenuDestaques.PopulateForm(anoletivo, "TelsaTra", Drawing.Color.FromArgb(4, 119, 146), Drawing.Color.FromArgb(2, 86, 106), styler, GalmelioMais.Core.SQL.GetConnectionString(GalmelioMais.Core.[Shared].BdItem.RecorrenteServices), GalmelioMais.Core.SQL.GetConnectionString(GalmelioMais.Core.[Shared].BdItem.InovarMain), UserHelper.NomeTipoUtilizadorPrograma, AddressOf DoNothing)
 
                     TabDestaques.Controls.Add(_MenuDestaques)
 
@@ -173,7 +173,7 @@ Public Class MenuDiversos
 
         MenuFaturacaoDiversos1.DcAlunos = DcAlunos
 
-        Dim strConexaoDb As String = InovarMais.Core.SQL.GetConnectionString(InovarMais.Core.[Shared].BdItem.FacturacaoService)
+        Dim strConexaoDb As String = GalmelioMais.Core.SQL.GetConnectionString(GalmelioMais.Core.[Shared].BdItem.FacturacaoService)
         Dim idUtilizadorPrograma = UserHelper.IDUtilizadorPrograma
         MenuFaturacaoDiversos1.PopulateForm(UserHelper.AnoLectivoInteiro, ListaAnos, UserHelper.EscolaNumeroNIF, UserHelper.EscolaEmailEscola, UserHelper.TipoUtilizadorProgramaInovar, strConexaoDb, idUtilizadorPrograma, UserHelper.TipoUtilizadorProgramaAdministrador, email, 0.0, New List(Of AtividadesExtraAluno)())
     End Sub

@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports Gizmox.WebGUI.Forms
-Imports MilaLia.Core.Extensions.Dates
-Imports MilaLia.Core.Web.Extensions.UI
+Imports GalmelioMais.Core.Extensions.Dates
+Imports GalmelioMais.Core.Web.Extensions.UI
 Imports RecorrenteService
 Imports RecorrenteService.DALDTOs
 Imports RecorrenteService.Services
@@ -269,6 +269,6 @@ Public Class MenuEpocaRecuperacaoAvaliacao
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        SendFile(sAvaliacao.ToExcel(), "Avaliações.xls", MilaLia.Core.Shared.DownloadContentType.Excel)
+        SendFile(sAvaliacao.ToExcel(), "Avaliações.xls", GalmelioMais.Core.Shared.DownloadContentType.Excel)
     End Sub
 End Class

@@ -4,7 +4,7 @@ Imports RecorrenteService.DALDTOs
 Imports RecorrenteService.CriterioExameExtensions
 
 Public Class MenuEpocaRecuperacaoCalendario
-    Inherits InovarMais.Core.Web.UserControlBase
+    Inherits GalmelioMais.Core.Web.UserControlBase
 
     Dim calendarioVM As CalendarioEpocaRecuperacaoVM
     Private _epoca As DTOEpocaRecuperacao
@@ -108,7 +108,7 @@ Public Class MenuEpocaRecuperacaoCalendario
         ' Double-clicking the module column lists the enrolled students. Any other column opens
         ' the scheduling dialog.
         If DGMarcacaoProvasRecuperacao.Columns(e.ColumnIndex).Name = dgtNomeModulo.Name Then
-            Dim listaAlunosInscritos As List(Of InovarDal.DALIDENT.IdentAluno) = calendarioVM.DaListaAlunosInscritosExame(dtoExameRecuperacao, oDisciplina.NomeDisciplina)
+            Dim listaAlunosInscritos As List(Of GalmelioDal.DALIDENT.IdentAluno) = calendarioVM.DaListaAlunosInscritosExame(dtoExameRecuperacao, oDisciplina.NomeDisciplina)
             Dim inscritosList As New JAlunosInscritos
             inscritosList.PopulateForm(listaAlunosInscritos)
 

@@ -1,4 +1,4 @@
-Imports MilaLia.Core.Web
+Imports GalmelioMais.Core.Web
 
 Public Class MenuEscola
     Inherits UserControlBase

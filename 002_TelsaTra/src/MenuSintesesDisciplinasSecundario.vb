@@ -1,5 +1,5 @@
 Public Class MenuSintesesDisciplinasSecundario
-    Inherits MilaLia.Core.Web.UserControlBase
+    Inherits GalmelioMais.Core.Web.UserControlBase
 
     Dim needRefresh As Boolean = True
 

@@ -1,6 +1,6 @@
 Imports Gizmox.WebGUI.Forms
 Imports System.ComponentModel
-Imports InovarMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions
 
 ''' <summary>
 ''' T is used only by the overloads that pass a parameter to the action. Callers of the other

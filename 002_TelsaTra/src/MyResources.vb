@@ -6,11 +6,11 @@ Friend Class MyResources
     ''' The resource name is the enum member's Description, looked up in this assembly.
     ''' </summary>
     Friend Shared Function GetIcon(icon As MyResourcesIcons) As Gizmox.WebGUI.Common.Resources.AssemblyResourceHandle
-        Return GetHandle(InovarMais.Core.Extensions.Enums.GetDescription(icon))
+        Return GetHandle(GalmelioMais.Core.Extensions.Enums.GetDescription(icon))
     End Function
 
     Friend Shared Function GetImage(image As MyResourcesImages) As Gizmox.WebGUI.Common.Resources.AssemblyResourceHandle
-        Return GetHandle(InovarMais.Core.Extensions.Enums.GetDescription(image))
+        Return GetHandle(GalmelioMais.Core.Extensions.Enums.GetDescription(image))
     End Function
 
     Private Shared Function GetHandle(file As String) As Gizmox.WebGUI.Common.Resources.AssemblyResourceHandle

@@ -1,5 +1,5 @@
 Imports Gizmox.WebGUI.Forms
-Imports InovarMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions
 
 Public Class MyYesOrNoMessageBox
 

@@ -3,8 +3,8 @@ Imports System.Runtime.InteropServices
 Imports RecorrenteService
 Imports RecorrenteService.Services
 Imports RecorrenteService.DALDTOs
-Imports InovarMais.Core.Extensions.Collections
-Imports InovarMais.Core.Web.Extensions.UI
+Imports GalmelioMais.Core.Extensions.Collections
+Imports GalmelioMais.Core.Web.Extensions.UI
 Imports System.Text
 
 

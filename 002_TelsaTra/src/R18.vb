@@ -1,13 +1,13 @@
-Imports InovarMais.Core.Web
-Imports InovarMais.Core.Web.Extensions
-Imports InovarMais.Core.Shared
+Imports GalmelioMais.Core.Web
+Imports GalmelioMais.Core.Web.Extensions
+Imports GalmelioMais.Core.Shared
 Imports TelsaTraDAL.DAL
 Imports RecorrenteService
 Imports RecorrenteService.DTOs
 Imports RecorrenteService.DALDTOs
 Imports System.Linq
 Imports RecorrenteService.Services
-Imports InovarDestaques
+Imports GalmelioDestaques
 Imports Reports
 
 ''' <summary>

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class R19
-    Inherits Global.MilaLia.Core.Web.UserControlBase
+    Inherits Global.GalmelioMais.Core.Web.UserControlBase
 
     'UserControl1 overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

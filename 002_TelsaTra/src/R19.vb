@@ -5,9 +5,9 @@ Imports i9.NovidadesClientesViewer
 Imports GalmelioDal
 Imports GalmelioDal.DALIDENT
 Imports GalmelioDal.DALMISI
-Imports MilaLia.Core.Extensions
-Imports MilaLia.Core.Shared
-Imports MilaLia.Core.Web.Extensions
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Shared
+Imports GalmelioMais.Core.Web.Extensions
 Imports TelsaTraDAL.DAL
 Imports RecorrenteService.DALDTOs
 Imports RecorrenteService.Services
@@ -18,7 +18,7 @@ Imports Reports
 ''' offers it as a PDF download.
 ''' </summary>
 Public Class R19
-    Inherits MilaLia.Core.Web.UserControlBase
+    Inherits GalmelioMais.Core.Web.UserControlBase
     Implements IAmReportButton
 
     Private _send As Boolean = True

@@ -2,7 +2,7 @@ Imports System.CodeDom
 Imports RecorrenteService.Services
 Imports RecorrenteService
 Imports RecorrenteService.DALDTOs
-Imports InovarMais.Core.Web.Extensions
+Imports GalmelioMais.Core.Web.Extensions
 
 
 ''' <summary>
@@ -10,7 +10,7 @@ Imports InovarMais.Core.Web.Extensions
 ''' before anything is built.
 ''' </summary>
 Public Class R27
-    Inherits InovarMais.Core.Web.UserControlBase
+    Inherits GalmelioMais.Core.Web.UserControlBase
     Implements IAmReportButton  
    
     <System.ComponentModel.Browsable(False)>
@@ -50,7 +50,7 @@ Public Class R27
         j.ShowDialog()
     End Sub
 
-    Private Sub Print(regime As String, tipo As InovarMais.Core.Shared.DownloadContentType, extensao As String, idObs As String)
+    Private Sub Print(regime As String, tipo As GalmelioMais.Core.Shared.DownloadContentType, extensao As String, idObs As String)
         Dim e = Reporting_ExameRecuperacaoParaImpressao
 
         Dim obs = ""
@@ -89,7 +89,7 @@ Public Class R27
         Print(dt, Reporting_NomeDisciplinaExame, ep.Ano, e.Modulos, tipo, extensao, obs)
     End Sub
 
-    Private Sub Print(dt As DataTable, disciplina As String, ano As Integer, modulos As String, tipo As InovarMais.Core.Shared.DownloadContentType, extensao As String, obs As String)
+    Private Sub Print(dt As DataTable, disciplina As String, ano As Integer, modulos As String, tipo As GalmelioMais.Core.Shared.DownloadContentType, extensao As String, obs As String)
         Using report As New Reports.R27_PautaExames
             ' Subreport 0 holds the logo and school name, and subreport 1 the contact footer.
             ' These indexes follow the report layout.
@@ -109,9 +109,9 @@ Public Class R27
 
             ' Any format other than Word or Excel is exported as PDF, whatever extension was
             ' passed.
-            If tipo = InovarMais.Core.Shared.DownloadContentType.WordForWindows Then
+            If tipo = GalmelioMais.Core.Shared.DownloadContentType.WordForWindows Then
                 _pdf = report.ExportToStream(CrystalDecisions.Shared.ExportFormatType.WordForWindows).AsByteArray()
-            ElseIf tipo = InovarMais.Core.Shared.DownloadContentType.ExcelWorkbook Then
+            ElseIf tipo = GalmelioMais.Core.Shared.DownloadContentType.ExcelWorkbook Then
                 _pdf = report.ExportToStream(CrystalDecisions.Shared.ExportFormatType.Excel).AsByteArray()
             Else
                 _pdf = report.ExportToStream(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat).AsByteArray()

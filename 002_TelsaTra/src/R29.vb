@@ -1,5 +1,5 @@
-Imports InovarMais.Core.Web
-Imports InovarMais.Core.Web.Extensions
+Imports GalmelioMais.Core.Web
+Imports GalmelioMais.Core.Web.Extensions
 Imports RecorrenteService.Services
 
 
@@ -7,7 +7,7 @@ Imports RecorrenteService.Services
 ''' Report button that prints the filtered student list as PDF under a title chosen in a dialog.
 ''' </summary>
 Public Class R29
-    Inherits InovarMais.Core.Web.UserControlBase
+    Inherits GalmelioMais.Core.Web.UserControlBase
     Implements IAmReportButton
 
 
@@ -60,7 +60,7 @@ Public Class R29
             report.Subreports(1).SetFormula("FaxEscola", UserHelper.EscolaFaxEscola)
             report.Subreports(1).SetFormula("EmailEscola", UserHelper.EscolaEmailEscola)
 
-            SendFile(report.ExportToStream(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat), "RelatorioFiltros.pdf", InovarMais.Core.Shared.DownloadContentType.PortableDocumentFormat)
+            SendFile(report.ExportToStream(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat), "RelatorioFiltros.pdf", GalmelioMais.Core.Shared.DownloadContentType.PortableDocumentFormat)
         End Using
 
 

@@ -10,9 +10,9 @@ Imports Reports
 Imports System.IO
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
-Imports MilaLia.Core.Web
-Imports MilaLia.Core.Web.Extensions
-Imports MilaLia.Core.Extensions
+Imports GalmelioMais.Core.Web
+Imports GalmelioMais.Core.Web.Extensions
+Imports GalmelioMais.Core.Extensions
 ''' <summary>
 ''' Report button that prints the oral exam call sheet for the active recovery exam period, as PDF
 ''' or Excel.

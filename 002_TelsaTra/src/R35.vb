@@ -2,18 +2,18 @@ Imports System.Web
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
 Imports Gizmox.WebGUI.Forms
-Imports LorroTix
-Imports LorroTix.DALIDENT
-Imports MilaLia.Core.Extensions
-Imports MilaLia.Core.Shared
-Imports MilaLia.Core.Web
+Imports GalmelioDal
+Imports GalmelioDal.DALIDENT
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Shared
+Imports GalmelioMais.Core.Web
 Imports TelsaTraDAL
 Imports TelsaTraDAL.DAL
 Imports Reports
 Imports RecorrenteService
 Imports RecorrenteService.DALDTOs
 Imports RecorrenteService.Services
-Imports MilaLia.Core.Web.Extensions
+Imports GalmelioMais.Core.Web.Extensions
 ''' <summary>
 ''' Report button that prints the course diploma for the student in
 ''' ReportingHelper.Reporting_FK_Aluno, as PDF or Word.
@@ -49,7 +49,7 @@ Public Class R35
     ''' Every text field starts as an empty string, so data the student lacks prints as blank text
     ''' in the diploma instead of failing.
     ''' </summary>
-    Private Sub GeraMapa(tipo As MilaLia.Core.Shared.DownloadContentType, extensao As String, idHabilitacao As Integer)
+    Private Sub GeraMapa(tipo As GalmelioMais.Core.Shared.DownloadContentType, extensao As String, idHabilitacao As Integer)
         Dim aluno As String = ""
         Dim bi As String = ""
         Dim arquivoBI As String = ""

@@ -1,11 +1,11 @@
 Imports TelsaTraDAL.DAL
-Imports LorroTix.DALIDENT
-Imports LorroTix.DALMISI
-Imports MilaLia.Core.Web.Extensions
+Imports GalmelioDal.DALIDENT
+Imports GalmelioDal.DALMISI
+Imports GalmelioMais.Core.Web.Extensions
 Imports RecorrenteService.Services
 
 Public Class R36
-    Inherits MilaLia.Core.Web.UserControlBase
+    Inherits GalmelioMais.Core.Web.UserControlBase
     Implements IAmReportButton
 
 #Region "ReportInfo"
@@ -140,7 +140,7 @@ Public Class R36
             rpt.Subreports(1).SetFormula(Of String)("NomeMod", btPrint.Text)
 
             ' The download is named after the button text, for example "R36.pdf".
-            SendFile(rpt.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.PortableDocFormat), NomeReduzidoRelatorio & ".pdf", MilaLia.Core.Shared.DownloadContentType.PDF)
+            SendFile(rpt.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.PortableDocFormat), NomeReduzidoRelatorio & ".pdf", GalmelioMais.Core.Shared.DownloadContentType.PDF)
         End Using
 
         Me.Cursor = Gizmox.WebGUI.Forms.Cursors.Default

@@ -3,13 +3,13 @@ Imports TelsaTraDAL.DAL
 Imports Gizmox.WebGUI.Forms
 Imports System.IO
 Imports Gizmox.WebGUI.Common.Resources
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Data
-Imports InovarMais.Core.Extensions.Collections
-Imports InovarMais.Core.Web.Extensions
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Collections
+Imports GalmelioMais.Core.Web.Extensions
 
 Public Class R38
-    Inherits InovarMais.Core.Web.UserControlBase
+    Inherits GalmelioMais.Core.Web.UserControlBase
     Implements IAmReportButton
 
     ''' <summary>
@@ -98,14 +98,14 @@ Public Class R38
         frm.ShowDialog()
     End Sub
 
-    Private _tipo As InovarMais.Core.Shared.DownloadContentType
+    Private _tipo As GalmelioMais.Core.Shared.DownloadContentType
     Private _extensao As String
 
     ''' <summary>
     ''' Format and extension are kept in fields because GetDtSource and the export read them from
     ''' there rather than from parameters.
     ''' </summary>
-    Private Sub GeraMapa(tipo As InovarMais.Core.Shared.DownloadContentType, extensao As String, idObs As String, incluirNegativas As Boolean)
+    Private Sub GeraMapa(tipo As GalmelioMais.Core.Shared.DownloadContentType, extensao As String, idObs As String, incluirNegativas As Boolean)
         _tipo = tipo
         _extensao = extensao
 
@@ -240,7 +240,7 @@ Public Class R38
         Dim Matricula As New DAL.Matricula(idMatricula)
         Dim idTurma As Integer = (New RecorrenteService.Services.TurmaService).DaIDTurmaPelaMatricula(idMatricula)
         Dim Turma As New DAL.Turma(idTurma)
-        Dim aluno As New InovarDal.DALIDENT.IdentAluno(Matricula.Fk_Aluno)
+        Dim aluno As New GalmelioDal.DALIDENT.IdentAluno(Matricula.Fk_Aluno)
 
         Dim habRec As New HabilitacoesRecorrente(HabilitacoesRecorrente.Columns.Fk_Aluno, Matricula.Fk_Aluno)
 
@@ -254,7 +254,7 @@ Public Class R38
                " AND (" & MatrizCurricular.Columns.Fk_Curso & " IS NULL OR (  " & MatrizCurricular.Columns.Fk_Curso & " = " & habRec.Fk_Curso &
                "   AND (" & HabilitacoesRecorrenteDisciplina.Columns.Fk_GrupoOpcaoDisciplina & " = 0 OR " & MatrizCurricular.Columns.Fk_GrupoOpcaoDisciplinar & " = " & HabilitacoesRecorrenteDisciplina.Columns.Fk_GrupoOpcaoDisciplina & "))) ORDER BY " & MatrizCurricular.OrdemColumn.QualifiedName
 
-        Dim todas = InovarMais.Core.SQL.Q(InovarMais.Core.Shared.BdItem.Escola, sql, InovarMais.Core.SQL.EmptyParam).ToTypedList(Of HabilitacoesRecorrenteDisciplina)()
+        Dim todas = GalmelioMais.Core.SQL.Q(GalmelioMais.Core.Shared.BdItem.Escola, sql, GalmelioMais.Core.SQL.EmptyParam).ToTypedList(Of HabilitacoesRecorrenteDisciplina)()
 
         ' Modules for all disciplines are loaded in one query and split per discipline in memory
         ' below.
@@ -444,24 +444,24 @@ Public Class R38
                 dadosPag.Columns.Add("Foto", GetType(Byte()))
                 dadosPag.AcceptChanges()
 
-                dadosPag.Rows.Add(New InovarDal.DALIMAGENS.Imagem(InovarDal.DALIMAGENS.Imagem.Columns.Fk_Aluno, Matricula.Fk_Aluno).ImagemX)
+                dadosPag.Rows.Add(New GalmelioDal.DALIMAGENS.Imagem(GalmelioDal.DALIMAGENS.Imagem.Columns.Fk_Aluno, Matricula.Fk_Aluno).ImagemX)
 
                 ' Table indexes follow the report's own table order: 0 takes the grade grid, 1 the
                 ' photo.
                 rpt.Database.Tables(0).SetDataSource(dados)
                 rpt.Database.Tables(1).SetDataSource(dadosPag)
 
-                Dim cp As New InovarDal.DALMISI.T_Codigos_Postai(aluno.Id_Codigo_Postal)
+                Dim cp As New GalmelioDal.DALMISI.T_Codigos_Postai(aluno.Id_Codigo_Postal)
                 Dim cpLocalidade As String = cp.Codigo & "-" & cp.CP3 & " " & cp.Localidade
                 Dim Concelho As String = ""
                 Dim Distrito As String = ""
-                Dim fm As New InovarDal.DALMISI.Freguesias_Misi(aluno.Id_Naturalidade)
+                Dim fm As New GalmelioDal.DALMISI.Freguesias_Misi(aluno.Id_Naturalidade)
                 If fm.IsNew = False Then
                     'NATURALIDADE
                     Dim codconc As String = fm.CodFreg.Substring(0, 4)
-                    Concelho = New InovarDal.DALMISI.Concelhos_Misi(InovarDal.DALMISI.Concelhos_Misi.Columns.CodConc, codconc).Concelho
+                    Concelho = New GalmelioDal.DALMISI.Concelhos_Misi(GalmelioDal.DALMISI.Concelhos_Misi.Columns.CodConc, codconc).Concelho
                     Dim coddist As String = codconc.Substring(0, 2)
-                    Distrito = New InovarDal.DALMISI.Distritos_Misi(InovarDal.DALMISI.Distritos_Misi.Columns.CodDist, coddist).Distrito
+                    Distrito = New GalmelioDal.DALMISI.Distritos_Misi(GalmelioDal.DALMISI.Distritos_Misi.Columns.CodDist, coddist).Distrito
                 End If
                 'REPORT
                 rpt.SetFormula("Escola", UserHelper.EscolaNomeEscolaImpressao.ScopeToCrystal)
@@ -483,7 +483,7 @@ Public Class R38
                 rpt.SetFormula("TelefTrabalho", "".ScopeToCrystal)
                 rpt.SetFormula("Telemovel", aluno.Telemovel.ScopeToCrystal)
                 rpt.SetFormula("TipoIdentificacao", RecorrenteService.Services.UtilService.DaTipoIdentificacao(aluno.Id_TipoDocIdent, False).ScopeToCrystal)
-                If _tipo = InovarMais.Core.Shared.DownloadContentType.PDF Then
+                If _tipo = GalmelioMais.Core.Shared.DownloadContentType.PDF Then
                     toZip.Add(rpt.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.PortableDocFormat))
                 Else
                     toZip.Add(rpt.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.WordForWindows))
@@ -630,7 +630,7 @@ Public Class R38
                     End If
                     rpt.SetFormula("Observacoes", Observacoes)
 
-                    If _tipo = InovarMais.Core.Shared.DownloadContentType.PDF Then
+                    If _tipo = GalmelioMais.Core.Shared.DownloadContentType.PDF Then
                         toZip.Add(rpt.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.PortableDocFormat))
                     Else
                         toZip.Add(rpt.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.WordForWindows))
@@ -650,7 +650,7 @@ Public Class R38
         Dim buff() As Byte
         ' PDF pages are merged into one file; Word pages are instead zipped, each as a .doc, and
         ' the extension switches to .zip.
-        If _tipo = InovarMais.Core.Shared.DownloadContentType.PDF Then
+        If _tipo = GalmelioMais.Core.Shared.DownloadContentType.PDF Then
             buff = Utils.JuntarVariosPDFsNumSo(Me, toZip)
         Else
             ' The field change lasts until the next GeraMapa call, which sets it again from the

@@ -1,15 +1,15 @@
 Imports MembershipRolesProfiles
-Imports InovarMais.Core.Web.Extensions
+Imports GalmelioMais.Core.Web.Extensions
 Imports System.Security.AccessControl
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Collections
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Collections
 Imports System.Security.Cryptography
 Imports TelsaTra.Msg
 Imports Gizmox.WebGUI.Common
 Imports Gizmox.WebGUI.Forms
 
 Public Class RegistoDadosAluno
-    Inherits InovarMais.Core.Web.UserControlBase
+    Inherits GalmelioMais.Core.Web.UserControlBase
 
     ''' <summary>
     ''' Set while a combo is being refilled, so the SelectedValueChanged handlers skip any event
@@ -23,7 +23,7 @@ Public Class RegistoDadosAluno
     Private _rgpdService As RGPD_UI.ControlsHidder
 
 #Region "Dados dos Aluno"
-    Public Sub Populate(dados As InovarDal.DALIDENT.IdentAluno)
+    Public Sub Populate(dados As GalmelioDal.DALIDENT.IdentAluno)
         ' A new record only resets the hidden state. An existing one goes through SetRGPD,
         ' which needs _rgpdService, so this must run after the Load handler has created it.
         If dados.IsNew Then
@@ -34,12 +34,12 @@ Public Class RegistoDadosAluno
         End If
     End Sub
 
-    Private Sub SetRGPD(dados As InovarDal.DALIDENT.IdentAluno)
+    Private Sub SetRGPD(dados As GalmelioDal.DALIDENT.IdentAluno)
         Dim visivel = Not UserHelper.TipoUtilizadorProgramaInovar
 
         ' One log stub is built here, and each section gets a clone of it under its own label,
         ' so reveals are logged per section.
-        Dim stub = RGPD_Helper.BuildLog_Aluno(UserHelper.NomeTipoUtilizadorPrograma, UserHelper.NomeTipoUtilizadorPrograma, UserHelper.UtilizadorProgramaPKProfessor, UserHelper.UtilizadorProgramaPKProfessor, InovarMais.Core.Web.Extensions.UI.General.GetCallerIP(Me), "Aluno-Identificação", dados)
+        Dim stub = RGPD_Helper.BuildLog_Aluno(UserHelper.NomeTipoUtilizadorPrograma, UserHelper.NomeTipoUtilizadorPrograma, UserHelper.UtilizadorProgramaPKProfessor, UserHelper.UtilizadorProgramaPKProfessor, GalmelioMais.Core.Web.Extensions.UI.General.GetCallerIP(Me), "Aluno-Identificação", dados)
         Dim actions As New List(Of Label) From {msktxtDataNascimento, msktxtValidadeBI}
 
         _rgpdService.HideContent(visivel, PADadosPessoais, grpAlunos, 90, RGPD_UI.LogConfig.ComDetalhesAutomaticos(stub, actions), RGPD_UI.ButtonConfig.LargeRightAligned(40, 6))
@@ -65,7 +65,7 @@ Public Class RegistoDadosAluno
         Inicio = True
 
         Dim dictionary As Dictionary(Of Integer, String)
-        Dim Servico As New InovarServices.GLOBAL_.UtilService
+        Dim Servico As New GalmelioServices.GLOBAL_.UtilService
 
         ' CInt throws OverflowException for an id beyond the Integer range.
         dictionary = Servico.Get_Concelhos(CInt(IDDistrito))
@@ -92,7 +92,7 @@ Public Class RegistoDadosAluno
         Inicio = True
 
         Dim dictionary As Dictionary(Of Integer, String)
-        Dim Servico As New InovarServices.GLOBAL_.UtilService
+        Dim Servico As New GalmelioServices.GLOBAL_.UtilService
 
         dictionary = Servico.Get_Freguesias(CInt(IDConcelho))
 
@@ -356,7 +356,7 @@ Public Class RegistoDadosAluno
         txtNumeroIdentificativoAbonoFamilia.Validator = Utils.PositiveInteger()
 
         ' Disposed in RegistoDadosAluno_Disposed.
-        _rgpdService = New RGPD_UI.ControlsHidder(InovarMais.Core.SQL.GetConnectionString(InovarMais.Core.[Shared].BdItem.InovarDesenv))
+        _rgpdService = New RGPD_UI.ControlsHidder(GalmelioMais.Core.SQL.GetConnectionString(GalmelioMais.Core.[Shared].BdItem.InovarDesenv))
 
     End Sub
 
@@ -431,7 +431,7 @@ Public Class RegistoDadosAluno
 
         If Not Utils.BIValido(txtIdentificacao.Text, 0, False) Then Return False
 
-        Dim DigitoControlo As Integer = New InovarServices.GLOBAL_.UtilService().DaDigitoBI(txtIdentificacao.Text)
+        Dim DigitoControlo As Integer = New GalmelioServices.GLOBAL_.UtilService().DaDigitoBI(txtIdentificacao.Text)
 
         txtBIDigitoControlo.Text = DigitoControlo.ToString
 

@@ -1,7 +1,7 @@
 Imports Gizmox.WebGUI.Forms
-Imports InovarDal
+Imports GalmelioDal
 
-Imports InovarMais.Core
+Imports GalmelioMais.Core
 
 Public Class RegistoFiliacaoAluno
     Private JProcProf As JSeleccionarProfissaoForm
@@ -13,7 +13,7 @@ Public Class RegistoFiliacaoAluno
 
     Private _rgpdService As RGPD_UI.ControlsHidder
 
-    Public Sub Populate(dados As InovarDal.DALIDENT.IdentAluno)
+    Public Sub Populate(dados As GalmelioDal.DALIDENT.IdentAluno)
         ' A new record only clears any previous hiding. An existing record gets its father and
         ' mother data hidden behind a logged reveal.
         If dados.IsNew Then
@@ -26,14 +26,14 @@ Public Class RegistoFiliacaoAluno
     ''' <summary>
     ''' Needs Load to have run first, because _rgpdService is created there.
     ''' </summary>
-    Private Sub SetRGPD(dados As InovarDal.DALIDENT.IdentAluno)
+    Private Sub SetRGPD(dados As GalmelioDal.DALIDENT.IdentAluno)
         ' Users who are not TipoUtilizadorProgramaInovar get the revealed data as read-only.
         Dim [ReadOnly] = Not UserHelper.TipoUtilizadorProgramaInovar
         ' Each group builds its own log, tagged "Aluno-Pai" or "Aluno-Mãe", so revealing one
         ' parent is recorded apart from the other.
-        Dim LOGPai = RGPD_Helper.BuildLog_Aluno(UserHelper.NomeTipoUtilizadorPrograma, UserHelper.NomeTipoUtilizadorPrograma, UserHelper.UtilizadorProgramaPKProfessor, UserHelper.UtilizadorProgramaPKProfessor, InovarMais.Core.Web.Extensions.UI.General.GetCallerIP(Me), "Aluno-Pai", dados)
+        Dim LOGPai = RGPD_Helper.BuildLog_Aluno(UserHelper.NomeTipoUtilizadorPrograma, UserHelper.NomeTipoUtilizadorPrograma, UserHelper.UtilizadorProgramaPKProfessor, UserHelper.UtilizadorProgramaPKProfessor, GalmelioMais.Core.Web.Extensions.UI.General.GetCallerIP(Me), "Aluno-Pai", dados)
         _rgpdService.HideContent([ReadOnly], pnlPai, grpPai, 60, RGPD_UI.LogConfig.ComDetalhesAutomaticos(LOGPai), RGPD_UI.ButtonConfig.LargeRightAligned(40, 6))
-        Dim LOGMae = RGPD_Helper.BuildLog_Aluno(UserHelper.NomeTipoUtilizadorPrograma, UserHelper.NomeTipoUtilizadorPrograma, UserHelper.UtilizadorProgramaPKProfessor, UserHelper.UtilizadorProgramaPKProfessor, InovarMais.Core.Web.Extensions.UI.General.GetCallerIP(Me), "Aluno-Mãe", dados)
+        Dim LOGMae = RGPD_Helper.BuildLog_Aluno(UserHelper.NomeTipoUtilizadorPrograma, UserHelper.NomeTipoUtilizadorPrograma, UserHelper.UtilizadorProgramaPKProfessor, UserHelper.UtilizadorProgramaPKProfessor, GalmelioMais.Core.Web.Extensions.UI.General.GetCallerIP(Me), "Aluno-Mãe", dados)
         _rgpdService.HideContent([ReadOnly], pnlMae, grpMae, 60, RGPD_UI.LogConfig.ComDetalhesAutomaticos(LOGMae), RGPD_UI.ButtonConfig.LargeRightAligned(40, 6))
     End Sub
 
@@ -105,7 +105,7 @@ Public Class RegistoFiliacaoAluno
     Private Sub RegistoFiliacaoAluno_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         txtNIFPai.Validator = Utils.PositiveInteger
         txtNIFMae.Validator = Utils.PositiveInteger
-        _rgpdService = New RGPD_UI.ControlsHidder(InovarMais.Core.SQL.GetConnectionString(InovarMais.Core.Shared.BdItem.dbSOCIO))
+        _rgpdService = New RGPD_UI.ControlsHidder(GalmelioMais.Core.SQL.GetConnectionString(GalmelioMais.Core.Shared.BdItem.dbSOCIO))
     End Sub
 
     Private Sub msktxtNasciPai_Click(sender As Object, e As System.EventArgs) Handles msktxtNasciPai.Click

@@ -1,11 +1,11 @@
 Imports Gizmox.WebGUI.Forms
-Imports MilaLia.Core.Extensions.Collections
+Imports GalmelioMais.Core.Extensions.Collections
 Imports RecorrenteService
 Imports RecorrenteService.DALDTOs
 Imports RecorrenteService.Services
 
 Public Class SeleccionarAlunoSintesesSecundario
-    Inherits MilaLia.Core.Web.UserControlBase
+    Inherits GalmelioMais.Core.Web.UserControlBase
 
     Public Event AlunoSintesesSelecionadoChanged(pkMatricula As Integer, soLeitura As Boolean, pkTurma As Integer, nomeAluno As String, pkAluno As Integer)
     Public Event SemAlunoSeleccionado()
@@ -95,7 +95,7 @@ Public Class SeleccionarAlunoSintesesSecundario
         Dim soLeitura As Boolean = Not al.Fk_Situacao.IsIn(6, 7)
         RaiseEvent AlunoSintesesSelecionadoChanged(al.Pk_Matricula, soLeitura, _pkTurma, al.Nome, al.Fk_Aluno)
 
-        MilaLia.Core.Bus.Publish(Of TelsaTra.BusMessages.AlteraNomeFotoAluno)(New BusMessages.AlteraNomeFotoAluno(Me.SessionId, al.Fk_Aluno, ""))
+        GalmelioMais.Core.Bus.Publish(Of TelsaTra.BusMessages.AlteraNomeFotoAluno)(New BusMessages.AlteraNomeFotoAluno(Me.SessionId, al.Fk_Aluno, ""))
     End Sub
 
 

@@ -1,4 +1,4 @@
-Imports InovarDal.DALIMAGENS
+Imports GalmelioDal.DALIMAGENS
 Imports SubSonic
 
 ''' <summary>

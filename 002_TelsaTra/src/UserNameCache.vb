@@ -1,11 +1,11 @@
 Imports System.Configuration
 Imports Gizmox.WebGUI.Forms
-Imports InovarServices.GLOBAL_
-Imports InovarDal.DALIDENT
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Data
-Imports InovarMais.Core.Extensions.Collections
+Imports GalmelioServices.GLOBAL_
+Imports GalmelioDal.DALIDENT
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Collections
 
 Public Class UserNameCache
     Public Shared ReadOnly Property GetUserFullName(id As Object) As String

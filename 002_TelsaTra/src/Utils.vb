@@ -5,7 +5,7 @@ Imports System.Web
 Imports RecorrenteService.Services
 Imports System.Drawing
 Imports System.Management
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Data
 
 Public Class Utils
     Public Shared Function GetBaseURL() As String
@@ -823,7 +823,7 @@ Public Class Utils
     End Class
 
     Public Shared Function BIValido(bi As String, digito As Integer, validarDigito As Boolean) As Boolean
-        Dim NIFutilizador As InovarServices.GLOBAL_.UtilService = New InovarServices.GLOBAL_.UtilService
+        Dim NIFutilizador As GalmelioServices.GLOBAL_.UtilService = New GalmelioServices.GLOBAL_.UtilService
 
         Dim biTrimado = Trim(bi)
 

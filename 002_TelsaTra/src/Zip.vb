@@ -1,6 +1,6 @@
 Imports System.IO
 Imports ICSharpCode.SharpZipLib.Zip
-Imports InovarMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions
 
 Public Class Zip
 

@@ -20,8 +20,8 @@ Partial Class frmLogin
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.pnl_dadosInovar = New Gizmox.WebGUI.Forms.Panel()
-        Me.PnlDefault = New InovarDestaques.VisualizarLoginDefault()
-        Me.PnlDestaques = New InovarDestaques.VisualizarDestaqueLogin()
+        Me.PnlDefault = New GalmelioDestaques.VisualizarLoginDefault()
+        Me.PnlDestaques = New GalmelioDestaques.VisualizarDestaqueLogin()
         Me.TableLayoutPanel1 = New Gizmox.WebGUI.Forms.TableLayoutPanel()
         Me.Panel2 = New Gizmox.WebGUI.Forms.Panel()
         Me.txtSenha = New Gizmox.WebGUI.Forms.WatermarkTextBox()
@@ -257,8 +257,8 @@ Partial Class frmLogin
     Friend WithEvents pb_tituloaplicacao As Gizmox.WebGUI.Forms.PictureBox
     Friend WithEvents LblDestaques As Gizmox.WebGUI.Forms.Label
     Private WithEvents cmdOK As Gizmox.WebGUI.Forms.Button
-    Friend WithEvents PnlDefault As InovarDestaques.VisualizarLoginDefault
-    Friend WithEvents PnlDestaques As InovarDestaques.VisualizarDestaqueLogin
+    Friend WithEvents PnlDefault As GalmelioDestaques.VisualizarLoginDefault
+    Friend WithEvents PnlDestaques As GalmelioDestaques.VisualizarDestaqueLogin
     Friend WithEvents PbLogoEscola As Gizmox.WebGUI.Forms.PictureBox
     Friend WithEvents lbl_fundoMaiorBotttom As Gizmox.WebGUI.Forms.Label
     Friend WithEvents LblVersao As Gizmox.WebGUI.Forms.Label

@@ -13,13 +13,13 @@ Imports System.Web
 
 Imports TelsaTra.Vars.Variaveis
 Imports RecorrenteService.Services
-Imports InovarDestaques
-Imports MilaLia.Core.Ext
+Imports GalmelioDestaques
+Imports GalmelioMais.Core.Ext
 Imports i9.NovidadesClientesViewer
-Imports MilaLia.Recaptcha.WebGui
-Imports MilaLia.Recaptcha.Validation
-Imports MilaLia.Core
-Imports MilaLia.Core.[Shared]
+Imports GalmelioMais.Recaptcha.WebGui
+Imports GalmelioMais.Recaptcha.Validation
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.[Shared]
 Imports PdfSharp.Drawing
 
 Public Class frmLogin
@@ -241,7 +241,7 @@ Public Class frmLogin
 
             ' The attempt is handed over as a delegate tied to this session id. LogInManager
             ' decides when TryLogin runs.
-            Dim gestorLogin = New MilaLia.Recaptcha.WebGui.LogInManager(sessionId, Sub() TryLogin(txtLogin.Text, txtSenha.Text))
+            Dim gestorLogin = New GalmelioMais.Recaptcha.WebGui.LogInManager(sessionId, Sub() TryLogin(txtLogin.Text, txtSenha.Text))
 
 
         End If
@@ -263,7 +263,7 @@ Public Class frmLogin
             UserHelper.TipoUtilizadorProgramaInovar = True
             UserHelper.TipoUtilizadorProgramaAdministrador = True
             UserHelper.NomeTipoUtilizadorPrograma = status.UserName
-            MilaLia.Recaptcha.Validation.LogInManager.RegisterLoginSuccess(sessionId)
+            GalmelioMais.Recaptcha.Validation.LogInManager.RegisterLoginSuccess(sessionId)
 
 
             Call CarregaVariaveisGlobais()
@@ -295,7 +295,7 @@ Public Class frmLogin
 
             Dim rolesUtilizador() As String = Roles.Providers("InovarMiretecRolesProvider").GetRolesForUser(userName)
 
-            MilaLia.Recaptcha.Validation.LogInManager.RegisterLoginSuccess(sessionId)
+            GalmelioMais.Recaptcha.Validation.LogInManager.RegisterLoginSuccess(sessionId)
 
             ' A valid member with no roles is refused. The auth cookie is removed, the session is
             ' abandoned and MyUserLoggedOff is set.
@@ -330,7 +330,7 @@ Public Class frmLogin
             txtSenha.Text = ""
 
             ' Failures are counted per session id for attempt tracking.
-            MilaLia.Recaptcha.Validation.LogInManager.RegisterLoginFailure(sessionId)
+            GalmelioMais.Recaptcha.Validation.LogInManager.RegisterLoginFailure(sessionId)
 
             Resultado = False
         End If

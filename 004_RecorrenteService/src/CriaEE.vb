@@ -1,6 +1,6 @@
 Imports RecorrenteService.Services
-Imports DataLayer = InovarMais.Core
-Imports Base = InovarMais.Core.[Shared].BdItem
+Imports DataLayer = GalmelioMais.Core
+Imports Base = GalmelioMais.Core.[Shared].BdItem
 
 Public Class CriaEE
     Dim ServicoAluno As AlunoService = new AlunoService
@@ -47,7 +47,7 @@ Public Class CriaEE
     End Sub
 
     Private Sub CriaEEProprio(IDMatricula As Integer, IDAluno As Integer)
-        Dim Aluno As InovarDal.DALIDENT.IdentAluno = ServicoAluno.LerIdentificacao(IDAluno)
+        Dim Aluno As GalmelioDal.DALIDENT.IdentAluno = ServicoAluno.LerIdentificacao(IDAluno)
 
         Dim EE As New TelsaTraDAL.DAL.EncarregadoEducacao()
 

@@ -1,4 +1,4 @@
-Imports InovarDal.DALIDENT
+Imports GalmelioDal.DALIDENT
 Imports SubSonic
 Imports RecorrenteService.Services
 

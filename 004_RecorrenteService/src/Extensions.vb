@@ -32,7 +32,7 @@ Public Module Extensions
     ''' </summary>
     <System.Runtime.CompilerServices.Extension()>
     Public Function IsValidImage(ByVal image As Byte()) As Boolean
-        If MilaLia.Core.Extensions.Images.GetImageFormat(image) = MilaLia.Core.Extensions.Images.MyImageFormat.NotValid Then Return False
+        If GalmelioMais.Core.Extensions.Images.GetImageFormat(image) = GalmelioMais.Core.Extensions.Images.MyImageFormat.NotValid Then Return False
         Try
             Using ms As New MemoryStream(image)
                 Drawing.Image.FromStream(ms)

@@ -1,5 +1,5 @@
-Imports InovarDal.DALIDENT
-Imports InovarMais.Core.Extensions
+Imports GalmelioDal.DALIDENT
+Imports GalmelioMais.Core.Extensions
 Imports SubSonic
 Imports TelsaTraDAL.DAL
 Imports RecorrenteService.DALDTOs
@@ -28,7 +28,7 @@ Public Class GestorAvaliacoes
         Where(LinhaMatricula.Columns.Fk_OfertaTurno).IsEqualTo(idOfertaTurno).ExecuteDataSet.Tables(0)
 
     Dim lAlunos As List(Of Integer) = Data.DataTables.Distinct(dt, Matricula.Columns.Fk_Aluno)
-    Dim lID As List(Of IdentAluno) = InovarDal.DALIDENT.DB.Select().From(IdentAluno.Schema).
+    Dim lID As List(Of IdentAluno) = GalmelioDal.DALIDENT.DB.Select().From(IdentAluno.Schema).
                                       Where(IdentAluno.Columns.Pk_IdentAluno).In(lAlunos).ExecuteAsCollection(Of IdentAlunoCollection)().GetList
 
     For Each dr As DataRow In dt.Rows

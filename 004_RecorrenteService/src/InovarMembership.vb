@@ -1,7 +1,7 @@
 Imports System.Web.Configuration
 Imports System.Web.Security
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions.Data
 
 Public Class InovarMembership
 

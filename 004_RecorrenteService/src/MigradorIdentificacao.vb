@@ -1,9 +1,9 @@
-Imports InovarDal.DALMISI
-Imports InovarDal.DALIDENT
+Imports GalmelioDal.DALMISI
+Imports GalmelioDal.DALIDENT
 Imports TelsaTraDAL.DAL
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
 Imports System.Data
 Public Class MigradorIdentificacao
     Private Shared _semaforo As New Object
@@ -22,14 +22,14 @@ Public Class MigradorIdentificacao
     Function JaCorreuMigracao() As Boolean
         ' Without Recorrente there is nothing to migrate, so the migration is reported as done and
         ' Run returns at once.
-        If Not InovarServices.SubSistema.TemRecorrente Then
+        If Not GalmelioServices.SubSistema.TemRecorrente Then
             Return True
         End If
         Try
             ' The existence of tmp_D_Escola marks the migration as done, because BackupData
             ' creates it first. Any exception here counts as "not run", including errors other
             ' than a missing table.
-            Inovarmais.Core.Sql.Q(BdItem.Recorrente, "select top(1) * from tmp_D_Escola")
+            GalmelioMais.Core.Sql.Q(BdItem.Recorrente, "select top(1) * from tmp_D_Escola")
             Return True
         Catch ex As Exception
             Return False
@@ -47,7 +47,7 @@ Public Class MigradorIdentificacao
             End If
 
 
-            If InovarServices.SubSistema.TemRecorrente Then
+            If GalmelioServices.SubSistema.TemRecorrente Then
                 BackupData()
             End If
 
@@ -56,22 +56,22 @@ Public Class MigradorIdentificacao
             RunPostais()
             RunVacinas()
 
-            If InovarServices.SubSistema.TemRecorrente Then
+            If GalmelioServices.SubSistema.TemRecorrente Then
                 ' The renames must come after RunProfissoes, RunPostais and RunVacinas. Those
                 ' methods read D_ProfissaoMISI, T_CODIGOS_POSTAIS and D_TipoVacina from Recorrente
                 ' under their current names.
-                Inovarmais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_ProfissaoMISI, D_ProfissaoMISI_unused;")
-                Inovarmais.Core.Sql.X(bditem.Recorrente, "exec sp_rename T_CODIGOS_POSTAIS, T_CODIGOS_POSTAIS_unused;")
-                Inovarmais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_NacionalidadeMISI, D_NacionalidadeMISI_unused;")
-                Inovarmais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_FreguesiasMISI, D_FreguesiasMISI_unused;")
-                Inovarmais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_DistritosMISI, D_DistritosMISI_unused;")
-                Inovarmais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_ConcelhosMISI, D_ConcelhosMISI_unused;")
-                Inovarmais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_SituacaoEmpregoMISI, D_SituacaoEmpregoMISI_unused;")
-                Inovarmais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_TipoTransporte, D_TipoTransporte_unused;")
-                Inovarmais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_SistemaSaude, D_SistemaSaude_unused;")
-                Inovarmais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_FormacaoAcademicaMISI, D_FormacaoAcademicaMISI_unused;")
-                Inovarmais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_TipoAbonoFamilia, D_TipoAbonoFamilia_unused;")
-                Inovarmais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_TipoVacina, D_TipoVacina_unused;")
+                GalmelioMais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_ProfissaoMISI, D_ProfissaoMISI_unused;")
+                GalmelioMais.Core.Sql.X(bditem.Recorrente, "exec sp_rename T_CODIGOS_POSTAIS, T_CODIGOS_POSTAIS_unused;")
+                GalmelioMais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_NacionalidadeMISI, D_NacionalidadeMISI_unused;")
+                GalmelioMais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_FreguesiasMISI, D_FreguesiasMISI_unused;")
+                GalmelioMais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_DistritosMISI, D_DistritosMISI_unused;")
+                GalmelioMais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_ConcelhosMISI, D_ConcelhosMISI_unused;")
+                GalmelioMais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_SituacaoEmpregoMISI, D_SituacaoEmpregoMISI_unused;")
+                GalmelioMais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_TipoTransporte, D_TipoTransporte_unused;")
+                GalmelioMais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_SistemaSaude, D_SistemaSaude_unused;")
+                GalmelioMais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_FormacaoAcademicaMISI, D_FormacaoAcademicaMISI_unused;")
+                GalmelioMais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_TipoAbonoFamilia, D_TipoAbonoFamilia_unused;")
+                GalmelioMais.Core.Sql.X(bditem.Recorrente, "exec sp_rename D_TipoVacina, D_TipoVacina_unused;")
             End If
 
 
@@ -106,12 +106,12 @@ Public Class MigradorIdentificacao
         dbCodigos = (New Profissao_MisiCollection).Load.GetList
 
         Dim dbRecCodigos As New List(Of ProfissaoMISI)
-        If InovarServices.SubSistema.TemRecorrente Then
+        If GalmelioServices.SubSistema.TemRecorrente Then
             dbRecCodigos = (New ProfissaoMISICollection).Load.GetList
         End If
 
         Dim ult_mat As New DataTable
-        If InovarServices.SubSistema.TemRecorrente Then
+        If GalmelioServices.SubSistema.TemRecorrente Then
             ult_mat.Merge(
                 Sql.Q(
                     BdItem.Recorrente,
@@ -210,12 +210,12 @@ Public Class MigradorIdentificacao
         Dim dbCP = Data.DataTables.ToTypedList(Of CP)(Sql.Q(BdItem.MISI, "select * from t_codigos_postais"))
 
         Dim dbRecCP As New List(Of CP)
-        If InovarServices.SubSistema.TemRecorrente Then
+        If GalmelioServices.SubSistema.TemRecorrente Then
             dbRecCP = Data.DataTables.ToTypedList(Of CP)(Sql.Q(BdItem.Recorrente, "select * from t_codigos_postais"))
         End If
 
         Dim ult_mat As New DataTable
-        If InovarServices.SubSistema.TemRecorrente Then
+        If GalmelioServices.SubSistema.TemRecorrente Then
             ult_mat.Merge(
                 Sql.Q(
                     BdItem.Recorrente,
@@ -292,11 +292,11 @@ Public Class MigradorIdentificacao
     Sub RunVacinas()
         Dim dictVacina As New Dictionary(Of Integer, Integer)
 
-        Dim dbVacina As List(Of InovarDal.DALIDENT.TipoVacina)
-        dbVacina = (New InovarDal.DALIDENT.TipoVacinaCollection).Load.GetList
+        Dim dbVacina As List(Of GalmelioDal.DALIDENT.TipoVacina)
+        dbVacina = (New GalmelioDal.DALIDENT.TipoVacinaCollection).Load.GetList
 
         Dim dbRecVacina As New List(Of TelsaTraDAL.DAL.TipoVacina)
-        If InovarServices.SubSistema.TemRecorrente Then
+        If GalmelioServices.SubSistema.TemRecorrente Then
             dbRecVacina = (New TelsaTraDAL.DAL.TipoVacinaCollection).Load.GetList
         End If
 
@@ -308,7 +308,7 @@ Public Class MigradorIdentificacao
         ' When there are no vaccination records, no enrolment query is made.
         If alunos.Any Then
             ult_mat = New DataTable
-            If InovarServices.SubSistema.TemRecorrente Then
+            If GalmelioServices.SubSistema.TemRecorrente Then
                 ult_mat.Merge(
                     Sql.Q(
                         BdItem.Recorrente,

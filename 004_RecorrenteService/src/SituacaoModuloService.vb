@@ -3,11 +3,11 @@ Option Explicit On
 
 Imports System.ServiceModel
 Imports ServiceStack.Text
-Imports InovarServices
+Imports GalmelioServices
 Imports TelsaTraDAL.DAL
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Data
 Imports SubSonic
-Imports InovarDal
+Imports GalmelioDal
 ''' <summary>
 ''' Reads and writes per-module statuses of a student's recurrent-education record, mapping the
 ''' three modules of the current year onto the subject's module rows.

@@ -5,13 +5,13 @@ using System.Drawing.Drawing2D;
 using System.Drawing.Imaging;
 using System.Xml;
 
-using MilaLia.Reporting;
+using GalmelioMais.Reporting;
 using Telerik.Reporting;
 using Telerik.Reporting.Drawing;
 using Telerik.Reporting.XmlSerialization;
 using Telerik.Reporting.Processing;
-using MilaLia.Core;
-using MilaLia.Core.Extensions;
+using GalmelioMais.Core;
+using GalmelioMais.Core.Extensions;
 
 namespace FuncoesTelerik {
     /// <summary>

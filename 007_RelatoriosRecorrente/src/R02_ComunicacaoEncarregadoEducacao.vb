@@ -1,8 +1,8 @@
 Imports Telerik.Reporting
 Imports Telerik.Reporting.Drawing
-Imports MilaLia.Core
-Imports MilaLia.Core.Extensions
-Imports MilaLia.Core.Extensions.Data
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
 Imports Telerik.Reporting.Processing
 
 Partial Public Class R02_ComunicacaoEncarregadoEducacao

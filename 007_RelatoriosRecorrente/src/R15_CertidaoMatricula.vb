@@ -1,5 +1,5 @@
 Imports System.Drawing
-Imports MilaLia.Core.Extensions
+Imports GalmelioMais.Core.Extensions
 
 Partial Public Class R15_CertidaoMatricula
     ''' <summary>

@@ -1,8 +1,8 @@
 Imports System.Drawing.Printing
 Imports Telerik.Reporting
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Data
-Imports InovarMais.Core
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
+Imports GalmelioMais.Core
 Imports Telerik.Reporting.Drawing
 
 Partial Public Class R17_PautaAvaliacaoFinal

@@ -1,4 +1,4 @@
-Imports MilaLia.Core
+Imports GalmelioMais.Core
 
 Partial Class R18_PautaFrequencia
     Inherits Telerik.Reporting.Report

@@ -1,5 +1,5 @@
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions
 
 Partial Public Class R18_PautaFrequencia
     Inherits Telerik.Reporting.Report
@@ -69,7 +69,7 @@ Partial Public Class R18_PautaFrequencia
     Public Sub AddSource(source As DataTable)
         ' The table is converted to Formula rows and passed to the typed overload, so both
         ' overloads set DataSource the same way.
-        AddSource(InovarMais.Core.Extensions.Data.DataTables.ToTypedList(Of Formula)(source))
+        AddSource(GalmelioMais.Core.Extensions.Data.DataTables.ToTypedList(Of Formula)(source))
     End Sub
 
 

@@ -1,7 +1,7 @@
 Imports Telerik.Reporting
 Imports Telerik.Reporting.Drawing
-Imports MilaLia.Core.Extensions
-Imports MilaLia.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
 Public Class R22_Acta
     Inherits Telerik.Reporting.Report
     Public Class Construtor

@@ -1,6 +1,6 @@
 Imports Relatorios
-Imports MilaLia.Core.Extensions
-Imports MilaLia.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
 Imports Telerik.Reporting.Drawing
 
 ''' <summary>

@@ -1,5 +1,5 @@
-Imports MilaLia.Core.Extensions
-Imports MilaLia.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
 
 Partial Class R33
     Inherits Telerik.Reporting.Report

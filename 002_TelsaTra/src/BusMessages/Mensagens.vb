@@ -4,7 +4,7 @@ Namespace BusMessages
 ''' control sent it.
 ''' </summary>
 Public Class AlteraNomeFotoAluno
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Private _IDAluno As Integer
     Private _ControloQueEnviouPedido As String
@@ -33,7 +33,7 @@ End Class
 ''' Carries only the source, so receivers must reload whatever course data they need.
 ''' </summary>
 Public Class CursoApagado
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Public Sub New(Source As String)
         MyBase.New(Source)
@@ -46,7 +46,7 @@ End Class
 ''' Carries the id of the course just created.
 ''' </summary>
 Public Class NovoCursoCriado
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Private _idNovoCurso As Integer
 
@@ -67,7 +67,7 @@ End Class
 ''' These messages carry only the source. Receivers have to re-read the changed state themselves.
 ''' </summary>
 Public Class AlteraCalendarioProvas
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Public Sub New(source As String)
         MyBase.New(source)
@@ -78,7 +78,7 @@ End Class
 
 
 Public Class AlteraDisciplinasModulosEpocaRecup
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Public Sub New(source As String)
         MyBase.New(source)
@@ -87,7 +87,7 @@ Public Class AlteraDisciplinasModulosEpocaRecup
 End Class
 
 Public Class AlteraEpocaRecuperacaoActiva
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Public Sub New(source As String)
         MyBase.New(source)
@@ -99,7 +99,7 @@ End Class
 ''' Novo tells receivers whether the attendance record was inserted rather than updated.
 ''' </summary>
 Public Class DadosAssiduidadeAlterados
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Private _IDAssiduidadeFCT As Integer
     Private _Novo As Boolean
@@ -124,7 +124,7 @@ Public Class DadosAssiduidadeAlterados
 End Class
 
 Public Class DadosAvaliacaoFCTAlterados
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     ''' <summary>
     ''' The id arrives as Integer and is widened to Double. Every Integer converts to Double
@@ -169,7 +169,7 @@ Public Class DadosAvaliacaoFCTAlterados
 End Class
 
 Public Class DadosEmpresaAlterados
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     ''' <summary>
     ''' Holds the Empresa object itself, so receivers see any later changes the sender makes to it.
@@ -188,7 +188,7 @@ Public Class DadosEmpresaAlterados
 End Class
 
 Public Class DadosEstagioAlunoFCTAlterados
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Private _IDMatriculaFCT As Integer
 
@@ -207,7 +207,7 @@ End Class
 
 
 Public Class NovaEmpresaCriada
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Public Sub New(ByVal Source As String)
         MyBase.New(Source)
@@ -216,7 +216,7 @@ Public Class NovaEmpresaCriada
 End Class
 
 Public Class AlteraAnoLectivoActivo
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Public Sub New(source As String)
         MyBase.New(source)
@@ -225,7 +225,7 @@ Public Class AlteraAnoLectivoActivo
 End Class
 
 Public Class AlteraConfiguracoes
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Public Sub New(source As String)
         MyBase.New(source)
@@ -234,7 +234,7 @@ Public Class AlteraConfiguracoes
 End Class
 
 Public Class InseriuNovoDocente
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Public Sub New(source As String)
         MyBase.New(source)
@@ -244,7 +244,7 @@ End Class
 
 
 Public Class VisualizarMenuAdministrativo
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Public Sub New(source As String)
         MyBase.New(source)
@@ -253,7 +253,7 @@ Public Class VisualizarMenuAdministrativo
 End Class
 
 Public Class VisualizarMenuDocente
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Public Sub New(source As String)
         MyBase.New(source)
@@ -262,7 +262,7 @@ Public Class VisualizarMenuDocente
 End Class
 
 Public Class AlterouNotaModulo
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Private _IDDisciplina As Integer
     Private _IDLinhaMatriculaModulo As Integer
@@ -302,7 +302,7 @@ End Class
 ''' Carries the id of the enrolment that was deleted. Receivers cannot read it back from storage.
 ''' </summary>
 Public Class ApagaMatricula
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Private _IDMatricula As Integer
 
@@ -320,7 +320,7 @@ Public Class ApagaMatricula
 End Class
 
 Public Class DadosRegistoPAPAlterados
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Private _IDMatriculaPAP As Integer
     Private _NotaPAP As Double

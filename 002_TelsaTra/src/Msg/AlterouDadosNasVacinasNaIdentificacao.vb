@@ -3,7 +3,7 @@ Namespace Msg
 ''' Carries only the source. Receivers must reload the changed vaccine data themselves.
 ''' </summary>
 Public Class AlterouDadosNasVacinasNaIdentificacao
-    Inherits InovarMais.Core.Bus.MessageBase
+    Inherits GalmelioMais.Core.Bus.MessageBase
 
     Public Sub New(source As String)
         MyBase.New(source)

@@ -1,6 +1,6 @@
-Imports InovarMais.Core.Auth
-Imports InovarMais.Core.Extensions.StringExt
-Imports InovarMais.Core.Utils
+Imports GalmelioMais.Core.Auth
+Imports GalmelioMais.Core.Extensions.StringExt
+Imports GalmelioMais.Core.Utils
 Imports Nancy
 Imports Nancy.Authentication.Stateless
 Imports Nancy.Bootstrapper

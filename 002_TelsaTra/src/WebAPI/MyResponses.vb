@@ -1,6 +1,6 @@
 Imports System.IO
 Imports System.Linq.Expressions
-Imports InovarDestaques
+Imports GalmelioDestaques
 Imports Nancy
 Imports Nancy.Responses.Negotiation
 Imports System.Text

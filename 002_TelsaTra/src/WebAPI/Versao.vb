@@ -3,7 +3,7 @@ Imports Nancy
 Imports Nancy.Security
 
 Imports TelsaTraDAL
-Imports InovarMais.Core.Shared
+Imports GalmelioMais.Core.Shared
 Imports TelsaTraDAL.Actualizacao
 
 Namespace WebAPI

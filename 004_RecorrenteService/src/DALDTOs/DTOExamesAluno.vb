@@ -1,4 +1,4 @@
-Imports InovarDAL
+Imports GalmelioDal
 
 Namespace DALDTOs
 ''' <summary>

@@ -1,11 +1,11 @@
 Imports System.Net.Mail
-Imports InovarDal.DALIDENT
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioDal.DALIDENT
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
 Imports TelsaTraDAL.DAL
-Imports InovarServices
-Imports InovarServices.DALDTOs
+Imports GalmelioServices
+Imports GalmelioServices.DALDTOs
 
 Namespace EMAIL
     Public Class EmailService
@@ -154,16 +154,16 @@ Namespace EMAIL
         End Function
 
         Public Function DaEmailsEnviados(ByVal IDProfessor As Integer, ByVal TipoPrograma As String, ByVal anoletivo As Integer) As List(Of DTOEmailEnviado)
-            Return InovarServices.EMAIL.EmailEnviadoService.DaEmailsEnviados(IDProfessor, TipoPrograma, anoletivo)
+            Return GalmelioServices.EMAIL.EmailEnviadoService.DaEmailsEnviados(IDProfessor, TipoPrograma, anoletivo)
         End Function
         Public Function DaListaAnexosEmailEnviado(ByVal IDEmailEnviado As Integer) As List(Of DTOAnexoEmail)
-            Return InovarServices.EMAIL.EmailEnviadoService.DaListaAnexosEmailEnviado(IDEmailEnviado)
+            Return GalmelioServices.EMAIL.EmailEnviadoService.DaListaAnexosEmailEnviado(IDEmailEnviado)
         End Function
         Public Sub ApagarEmail(ByVal IDEmailEnviado As Integer, ByVal IDUtilizador As Integer, ByVal TipoUtilizador As String, ByVal EnderecoIP As String)
-            InovarServices.EMAIL.EmailEnviadoService.ApagarEmail(IDEmailEnviado, IDUtilizador, TipoUtilizador, EnderecoIP)
+            GalmelioServices.EMAIL.EmailEnviadoService.ApagarEmail(IDEmailEnviado, IDUtilizador, TipoUtilizador, EnderecoIP)
         End Sub
         Public Function GravaEmailEnviado(ByVal Email As DTOEmailEnviado, ByVal IDUtilizador As Integer, ByVal TipoUtilizador As String, ByVal EnderecoIP As String) As Integer
-            Return InovarServices.EMAIL.EmailEnviadoService.GravaEmailEnviado(Email, IDUtilizador, TipoUtilizador, EnderecoIP, TipoUtilizador)
+            Return GalmelioServices.EMAIL.EmailEnviadoService.GravaEmailEnviado(Email, IDUtilizador, TipoUtilizador, EnderecoIP, TipoUtilizador)
         End Function
 
         Public Function EnviaConvocatoriaAosProfsDaTurma(pkacta As Integer, smtp As String, login As String, pass As String, ssl As Boolean, porta As String) As String

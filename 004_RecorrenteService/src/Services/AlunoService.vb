@@ -2,10 +2,10 @@ Imports System.ServiceModel
 Imports RecorrenteService.DALDTOs
 Imports System.Data.SqlClient
 Imports RecorrenteService.Services.UtilService
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions.Data
-Imports InovarMais.Core.Extensions.Collections
-Imports InovarDal
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Collections
+Imports GalmelioDal
 Imports TelsaTraDAL
 Imports SubSonic
 Imports System.Drawing

@@ -1,7 +1,7 @@
 Imports RecorrenteService.DALDTOs
 Imports TelsaTraDAL.DAL
 Imports TelsaTraDAL.SubSonicHelper
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Data
 Imports SubSonic
 Imports System.Linq
 Imports System.Collections.Generic

@@ -1,8 +1,8 @@
 Imports TelsaTraDAL.DAL
-Imports InovarDal
+Imports GalmelioDal
 Imports SubSonic
-Imports InovarMais.Core.Extensions.Data
-Imports InovarMais.Core.Extensions.Collections
+Imports GalmelioMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Collections
 Imports System.Data.SqlClient
 
 Namespace Services
@@ -58,7 +58,7 @@ Public Class AuxilioService
         Dim lIdents As List(Of Integer) = dt.Distinct(Of Integer)(Matricula.Columns.Fk_Aluno)
 
         ' Names are fetched in one query and matched in memory instead of one query per row.
-        Dim lAlunos As List(Of InovarDal.DALIDENT.IdentAluno) = DALIDENT.DB.Select.From(DALIDENT.IdentAluno.Schema).Where(DALIDENT.IdentAluno.Columns.Pk_IdentAluno).In(lIdents).ExecuteAsCollection(Of DALIDENT.IdentAlunoCollection).GetList
+        Dim lAlunos As List(Of GalmelioDal.DALIDENT.IdentAluno) = DALIDENT.DB.Select.From(DALIDENT.IdentAluno.Schema).Where(DALIDENT.IdentAluno.Columns.Pk_IdentAluno).In(lIdents).ExecuteAsCollection(Of DALIDENT.IdentAlunoCollection).GetList
         For Each dr As DataRow In dt.Rows
             Dim _iden As Integer = dr(Matricula.Columns.Fk_Aluno)
             Dim ia As DALIDENT.IdentAluno = lAlunos.Find(Function(x) x.Pk_IdentAluno = _iden)

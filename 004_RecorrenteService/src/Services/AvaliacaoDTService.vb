@@ -1,5 +1,5 @@
-Imports InovarMais.Core.Extensions.Data
-Imports InovarMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions
 Imports TelsaTraDAL.DAL
 Namespace Services
 Public Class AvaliacaoDTService
@@ -85,7 +85,7 @@ Public Class AvaliacaoDTService
         ' Matrices for every course involved are loaded once and then searched in memory for each
         ' subject.
         Dim matrizesCurriculares = New MatrizCurricularCollection().Where(MatrizCurricular.Columns.Fk_Curso, SubSonic.Comparison.In, cursos).Load.GetList
-        Dim alunos2 = New InovarDal.DALIDENT.IdentAlunoCollection().Where(InovarDal.DALIDENT.IdentAluno.Columns.Pk_IdentAluno, SubSonic.Comparison.In, alunos).Load
+        Dim alunos2 = New GalmelioDal.DALIDENT.IdentAlunoCollection().Where(GalmelioDal.DALIDENT.IdentAluno.Columns.Pk_IdentAluno, SubSonic.Comparison.In, alunos).Load
 
         For Each alunoIdent In alunos2
 

@@ -1,15 +1,15 @@
 Imports RecorrenteService.DALDTOs
 Imports TelsaTraDAL.DAL
 Imports SubSonic
-Imports InovarDal.DALIDENT
+Imports GalmelioDal.DALIDENT
 Imports System.ServiceModel.Activation
 Imports System.ServiceModel
 Imports System.ServiceModel.Description
-Imports InovarServices.CheckSession
-Imports InovarMais.Core.Enumerations
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Data
-Imports InovarMais.Core.Extensions.Collections
+Imports GalmelioServices.CheckSession
+Imports GalmelioMais.Core.Enumerations
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Collections
 
 
 Namespace Services
@@ -61,7 +61,7 @@ Namespace Services
 
             Dim lAlunosDaEpoca As List(Of Integer) = dtInscricoes.Distinct(InscricaoExame.Columns.Fk_Aluno)
 
-            Dim lAlunos As List(Of IdentAluno) = InovarDal.DALIDENT.DB.Select().From(IdentAluno.Schema) _
+            Dim lAlunos As List(Of IdentAluno) = GalmelioDal.DALIDENT.DB.Select().From(IdentAluno.Schema) _
                                                       .Where(IdentAluno.Columns.Pk_IdentAluno).In(lAlunosDaEpoca) _
                                                       .ExecuteAsCollection(Of IdentAlunoCollection)().GetList()
 
@@ -473,7 +473,7 @@ Namespace Services
 
             Dim lAlunosDaEpoca As List(Of Integer) = Inscricoes.Distinct(InscricaoExame.Columns.Fk_Aluno)
 
-            Dim lAlunos As List(Of IdentAluno) = InovarDal.DALIDENT.DB.Select().From(IdentAluno.Schema) _
+            Dim lAlunos As List(Of IdentAluno) = GalmelioDal.DALIDENT.DB.Select().From(IdentAluno.Schema) _
                                                       .Where(IdentAluno.Columns.Pk_IdentAluno).In(lAlunosDaEpoca) _
                                                       .ExecuteAsCollection(Of IdentAlunoCollection)().GetList()
 

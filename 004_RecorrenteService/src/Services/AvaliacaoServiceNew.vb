@@ -1,7 +1,7 @@
 Imports TelsaTraDAL.DAL
-Imports InovarDal.DALIDENT
-Imports InovarMais.Core.Extensions.Collections
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioDal.DALIDENT
+Imports GalmelioMais.Core.Extensions.Collections
+Imports GalmelioMais.Core.Extensions.Data
 Imports RecorrenteService.PortalService
 
 Namespace Services
@@ -74,7 +74,7 @@ Public Class AvaliacaoServiceNew
         And(HabilitacoesRecorrente.Columns.Fk_Aluno).In(colAlunos).
         ExecuteDataSet.Tables(0)
 
-        Dim listaAlunos = InovarDal.DALIDENT.DB.Select().From(IdentAluno.Schema).Where(IdentAluno.Columns.Pk_IdentAluno).In(colAlunos).
+        Dim listaAlunos = GalmelioDal.DALIDENT.DB.Select().From(IdentAluno.Schema).Where(IdentAluno.Columns.Pk_IdentAluno).In(colAlunos).
         ExecuteAsCollection(Of IdentAlunoCollection).GetList()
 
         For Each lin In listaLinhasAtivos

@@ -1,5 +1,5 @@
-Imports InovarDal
-Imports InovarMais.Core.Extensions.Collections
+Imports GalmelioDal
+Imports GalmelioMais.Core.Extensions.Collections
 Imports TelsaTraDAL.DAL
 Imports RecorrenteService.DALDTOs
 

@@ -1,6 +1,6 @@
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions.Data
-Imports InovarMais.Core.Extensions.Collections
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Collections
 Imports TelsaTraDAL
 Imports RecorrenteService.DALDTOs
 Imports System.ServiceModel

@@ -1,7 +1,7 @@
 Imports TelsaTraDAL
 Imports TelsaTraDAL.DAL
-Imports DALIDENT = InovarDal.DALIDENT
-Imports InovarMais.Core.Extensions.Data
+Imports DALIDENT = GalmelioDal.DALIDENT
+Imports GalmelioMais.Core.Extensions.Data
 
 Namespace Services
 Public Class CursoService

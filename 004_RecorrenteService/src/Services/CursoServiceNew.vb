@@ -1,9 +1,9 @@
 Imports System.Web.ApplicationServices
-Imports InovarDAL
-Imports InovarDAL.Dap
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Collections
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioDal
+Imports GalmelioDal.Dap
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Collections
+Imports GalmelioMais.Core.Extensions.Data
 Imports RecorrenteService.DALDTOs
 Imports TelsaTraDAL
 

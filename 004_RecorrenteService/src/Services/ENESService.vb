@@ -1,8 +1,8 @@
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Data
-Imports InovarMais.Core
-Imports InovarMais.Core.SQL
-Imports InovarMais.Core.[Shared]
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.SQL
+Imports GalmelioMais.Core.[Shared]
 Imports TelsaTraDAL.DAL
 Imports SubSonic
 Imports RecorrenteService.DALDTOs

@@ -1,12 +1,12 @@
 Imports System.ServiceModel
-Imports InovarDal
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Collections.ExtensionFunctions
-Imports InovarMais.Core.Extensions.Collections.Lists
-Imports InovarMais.Core.Extensions.Reflection
+Imports GalmelioDal
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Collections.ExtensionFunctions
+Imports GalmelioMais.Core.Extensions.Collections.Lists
+Imports GalmelioMais.Core.Extensions.Reflection
 Imports TelsaTraDAL.DAL
-Imports InovarServices
+Imports GalmelioServices
 Imports RecorrenteService.DALDTOs
 Imports SubSonic
 

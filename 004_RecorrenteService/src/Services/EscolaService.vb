@@ -1,4 +1,4 @@
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Data
 Imports TelsaTraDAL.DAL
 Namespace Services
 Public Class EscolaService

@@ -1,4 +1,4 @@
-Imports InovarMais.Core
+Imports GalmelioMais.Core
 Imports TelsaTraDAL.DAL
 Imports RecorrenteService.DALDTOs
 Imports System.Data.SqlClient

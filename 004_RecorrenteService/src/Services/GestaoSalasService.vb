@@ -1,11 +1,11 @@
 Imports System.ServiceModel
 Imports TelsaTraDAL.DAL
-Imports InovarMais.Core.Extensions.Collections.Lists
-Imports InovarMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Collections.Lists
+Imports GalmelioMais.Core.Extensions
 Imports SubSonic
 Imports System.Web
-Imports Inovardal
-Imports InovarServices
+Imports GalmelioDal
+Imports GalmelioServices
 Imports RecorrenteService.DALDTOs
 
 Namespace Services

@@ -1,10 +1,10 @@
 Imports DTO = TelsaTraDAL
 Imports TelsaTraDAL
 Imports TelsaTraDAL.DAL
-Imports InovarMais
+Imports GalmelioMais
 Imports SubSonic
 Imports RecorrenteService.DALDTOs
-Imports InovarMais.Core.Extensions.Collections
+Imports GalmelioMais.Core.Extensions.Collections
 
 Namespace Services
 ''' <summary>
@@ -18,11 +18,11 @@ Public Class HabilitacoesServiceNew
     ''' </summary>
     Function DaListaHabilitacoesDoAluno(idAluno As Integer) As List(Of DTOHabilitacaoDoAluno)
         Dim lHabs As HabilitacoesRecorrenteCollection = New HabilitacoesRecorrenteCollection().Where(HabilitacoesRecorrente.Columns.Fk_Aluno, idAluno).Load()
-        Dim lIdHabs As IEnumerable(Of Integer) = InovarMais.Core.Extensions.Collections.Lists.Distinct(lHabs, HabilitacoesRecorrente.Columns.Pk_HabilitacoesRecorrente)
+        Dim lIdHabs As IEnumerable(Of Integer) = GalmelioMais.Core.Extensions.Collections.Lists.Distinct(lHabs, HabilitacoesRecorrente.Columns.Pk_HabilitacoesRecorrente)
         ' Subjects and modules are each loaded in one IN query for all records and split in memory
         ' below, instead of one query per record.
         Dim lHabDisciplinas As List(Of HabilitacoesRecorrenteDisciplina) = DB.Select().From(HabilitacoesRecorrenteDisciplina.Schema).Where(HabilitacoesRecorrenteDisciplina.Columns.Fk_HabilitacoesRecorrente).In(lIdHabs).ExecuteAsCollection(Of HabilitacoesRecorrenteDisciplinaCollection)().GetList()
-        Dim lIdHabDisciplinas As IEnumerable(Of Integer) = InovarMais.Core.Extensions.Collections.Lists.Distinct(lHabDisciplinas, HabilitacoesRecorrenteDisciplina.Columns.Pk_HabilitacoesRecorrenteDisciplinas)
+        Dim lIdHabDisciplinas As IEnumerable(Of Integer) = GalmelioMais.Core.Extensions.Collections.Lists.Distinct(lHabDisciplinas, HabilitacoesRecorrenteDisciplina.Columns.Pk_HabilitacoesRecorrenteDisciplinas)
         Dim lHabDisciplinasModulos As List(Of HabilitacoesRecorrenteDisciplinasModulo) = DB.Select().From(HabilitacoesRecorrenteDisciplinasModulo.Schema).Where(HabilitacoesRecorrenteDisciplinasModulo.Columns.Fk_HabilitacoesRecorrenteDisciplinas).In(lIdHabDisciplinas).ExecuteAsCollection(Of HabilitacoesRecorrenteDisciplinasModuloCollection)().GetList()
         Dim lModulos As List(Of ModuloCurricular) = New ModuloCurricularCollection().Load().GetList()
         Dim lHabsAluno As New List(Of DTOHabilitacaoDoAluno)
@@ -88,9 +88,9 @@ Public Class HabilitacoesServiceNew
         Dim curso = New Curso(idCurso)
         Dim lMatriz As MatrizCurricularCollection = New MatrizCurricularCollection().Where(MatrizCurricular.Columns.Fk_Curso, curso.Pk_Curso).Load
         Dim lModulos As List(Of ModuloCurricular) = New ModuloCurricularCollection().Load().GetList
-        Dim lIdMatriz = InovarMais.Core.Extensions.Collections.Lists.Distinct(Of MatrizCurricular)(lMatriz, MatrizCurricular.Columns.Pk_MatrizCurricular)
+        Dim lIdMatriz = GalmelioMais.Core.Extensions.Collections.Lists.Distinct(Of MatrizCurricular)(lMatriz, MatrizCurricular.Columns.Pk_MatrizCurricular)
         Dim lDisMat As List(Of DistribuicaoCurricular) = DB.Select().From(DistribuicaoCurricular.Schema).Where(DistribuicaoCurricular.Columns.Fk_MatrizCurricular).In(lIdMatriz).ExecuteAsCollection(Of DistribuicaoCurricularCollection).GetList
-        Dim lIdD = InovarMais.Core.Extensions.Collections.Lists.Distinct(Of MatrizCurricular, Integer)(lMatriz, MatrizCurricular.Columns.Fk_Disciplina)
+        Dim lIdD = GalmelioMais.Core.Extensions.Collections.Lists.Distinct(Of MatrizCurricular, Integer)(lMatriz, MatrizCurricular.Columns.Fk_Disciplina)
         Dim lDis As List(Of Disciplina) = DB.Select().From(Disciplina.Schema).Where(Disciplina.Columns.Pk_Disciplina).In(lIdD).ExecuteAsCollection(Of DisciplinaCollection).GetList
         'gravar a habilitação com o nome do curso e id do aluno e curso
         Dim hab As New HabilitacoesRecorrente
@@ -122,14 +122,14 @@ Public Class HabilitacoesServiceNew
             Select Case ndiv
                 'semestral
                 Case 1
-                    For Each m As ModuloCurricular In lModulos.FindAll(Function(x) InovarMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3}))
+                    For Each m As ModuloCurricular In lModulos.FindAll(Function(x) GalmelioMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3}))
                         Dim habM As New HabilitacoesRecorrenteDisciplinasModulo
                         habM.Fk_HabilitacoesRecorrenteDisciplinas = habD.Pk_HabilitacoesRecorrenteDisciplinas
                         habM.Fk_Modulo = m.Pk_ModuloCurricular
                         habM.Save()
                     Next
                 Case 2
-                    For Each m As ModuloCurricular In lModulos.FindAll(Function(x) InovarMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3, 4, 5, 6}))
+                    For Each m As ModuloCurricular In lModulos.FindAll(Function(x) GalmelioMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3, 4, 5, 6}))
                         Dim habM As New HabilitacoesRecorrenteDisciplinasModulo
                         habM.Fk_HabilitacoesRecorrenteDisciplinas = habD.Pk_HabilitacoesRecorrenteDisciplinas
                         habM.Fk_Modulo = m.Pk_ModuloCurricular
@@ -137,7 +137,7 @@ Public Class HabilitacoesServiceNew
                     Next
 
                 Case 3
-                    For Each m As ModuloCurricular In lModulos.FindAll(Function(x) InovarMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3, 4, 5, 6, 7, 8, 9}))
+                    For Each m As ModuloCurricular In lModulos.FindAll(Function(x) GalmelioMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3, 4, 5, 6, 7, 8, 9}))
                         Dim habM As New HabilitacoesRecorrenteDisciplinasModulo
                         habM.Fk_HabilitacoesRecorrenteDisciplinas = habD.Pk_HabilitacoesRecorrenteDisciplinas
                         habM.Fk_Modulo = m.Pk_ModuloCurricular
@@ -157,9 +157,9 @@ Public Class HabilitacoesServiceNew
         Dim curso = New Curso(idCurso)
         Dim lMatriz As MatrizCurricularCollection = New MatrizCurricularCollection().Where(MatrizCurricular.Columns.Fk_Curso, curso.Pk_Curso).Load
         Dim lModulos As List(Of ModuloCurricular) = New ModuloCurricularCollection().Load().GetList
-        Dim lIdMatriz = InovarMais.Core.Extensions.Collections.Lists.Distinct(Of MatrizCurricular)(lMatriz, MatrizCurricular.Columns.Pk_MatrizCurricular)
+        Dim lIdMatriz = GalmelioMais.Core.Extensions.Collections.Lists.Distinct(Of MatrizCurricular)(lMatriz, MatrizCurricular.Columns.Pk_MatrizCurricular)
         Dim lDisMat As List(Of DistribuicaoCurricular) = DB.Select().From(DistribuicaoCurricular.Schema).Where(DistribuicaoCurricular.Columns.Fk_MatrizCurricular).In(lIdMatriz).ExecuteAsCollection(Of DistribuicaoCurricularCollection).GetList
-        Dim lIdD = InovarMais.Core.Extensions.Collections.Lists.Distinct(Of MatrizCurricular, Integer)(lMatriz, MatrizCurricular.Columns.Fk_Disciplina)
+        Dim lIdD = GalmelioMais.Core.Extensions.Collections.Lists.Distinct(Of MatrizCurricular, Integer)(lMatriz, MatrizCurricular.Columns.Fk_Disciplina)
         Dim lDis As List(Of Disciplina) = DB.Select().From(Disciplina.Schema).Where(Disciplina.Columns.Pk_Disciplina).In(lIdD).ExecuteAsCollection(Of DisciplinaCollection).GetList
         'gravar a habilitação com o nome do curso e id do aluno e curso
         Dim hab As New HabilitacoesRecorrente
@@ -187,14 +187,14 @@ Public Class HabilitacoesServiceNew
                 Select Case ndiv
                     'semestral
                     Case 1
-                        For Each m As ModuloCurricular In lModulos.FindAll(Function(x) InovarMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3}))
+                        For Each m As ModuloCurricular In lModulos.FindAll(Function(x) GalmelioMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3}))
                             Dim habM As New HabilitacoesRecorrenteDisciplinasModulo
                             habM.Fk_HabilitacoesRecorrenteDisciplinas = habD.Pk_HabilitacoesRecorrenteDisciplinas
                             habM.Fk_Modulo = m.Pk_ModuloCurricular
                             habM.Save()
                         Next
                     Case 2
-                        For Each m As ModuloCurricular In lModulos.FindAll(Function(x) InovarMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3, 4, 5, 6}))
+                        For Each m As ModuloCurricular In lModulos.FindAll(Function(x) GalmelioMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3, 4, 5, 6}))
                             Dim habM As New HabilitacoesRecorrenteDisciplinasModulo
                             habM.Fk_HabilitacoesRecorrenteDisciplinas = habD.Pk_HabilitacoesRecorrenteDisciplinas
                             habM.Fk_Modulo = m.Pk_ModuloCurricular
@@ -202,7 +202,7 @@ Public Class HabilitacoesServiceNew
                         Next
 
                     Case 3
-                        For Each m As ModuloCurricular In lModulos.FindAll(Function(x) InovarMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3, 4, 5, 6, 7, 8, 9}))
+                        For Each m As ModuloCurricular In lModulos.FindAll(Function(x) GalmelioMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3, 4, 5, 6, 7, 8, 9}))
                             Dim habM As New HabilitacoesRecorrenteDisciplinasModulo
                             habM.Fk_HabilitacoesRecorrenteDisciplinas = habD.Pk_HabilitacoesRecorrenteDisciplinas
                             habM.Fk_Modulo = m.Pk_ModuloCurricular
@@ -334,14 +334,14 @@ Public Class HabilitacoesServiceNew
                 Select Case ndiv
                     'semestral
                     Case 1
-                        For Each m As ModuloCurricular In lModulos.FindAll(Function(x) InovarMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3}))
+                        For Each m As ModuloCurricular In lModulos.FindAll(Function(x) GalmelioMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3}))
                             ' Zero keys, grade 0 and date 1/1/1900 mark modules not yet stored;
                             ' GuardaEDevolveDisciplinasAdicionadas writes them and fills in the
                             ' keys.
                             lhm.Add(New DTOHabilitacaoDisciplinaModulo(0, 0, m.Pk_ModuloCurricular, 0, #1/1/1900#, False, False, m.Designacao, m.Codigo, 0, False))
                         Next
                     Case 2
-                        For Each m As ModuloCurricular In lModulos.FindAll(Function(x) InovarMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3, 4, 5, 6}))
+                        For Each m As ModuloCurricular In lModulos.FindAll(Function(x) GalmelioMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3, 4, 5, 6}))
                             lhm.Add(New DTOHabilitacaoDisciplinaModulo(0, 0, m.Pk_ModuloCurricular, 0, #1/1/1900#, False, False, m.Designacao, m.Codigo, 0, False))
 
                         Next

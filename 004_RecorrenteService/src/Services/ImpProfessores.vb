@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions.Data
 Imports TelsaTraDAL
 Imports TelsaTraDAL.DAL
 
@@ -150,7 +150,7 @@ Public Class ImpProfessores
     End Sub
 
     Private Function verificaSeLogInExiste(login As String) As Boolean
-        Dim dt As DataTable = InovarMais.Core.SQL.Q(SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, "select * from rm_utilizador where login = @login", SQL.Parameter("login", login))
+        Dim dt As DataTable = GalmelioMais.Core.SQL.Q(SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, "select * from rm_utilizador where login = @login", SQL.Parameter("login", login))
         Return dt.Rows.Count > 0
     End Function
     Private Sub CriaUtilizador(login As String, pw As String, email As String, idPerfil As Integer)

@@ -1,6 +1,6 @@
 Imports TelsaTraDAL
 Imports TelsaTraDAL.DAL
-Imports InovarMais.Core
+Imports GalmelioMais.Core
 
 Namespace Services
 Partial Public Class ImpressoesServicesNew
@@ -18,7 +18,7 @@ Partial Public Class ImpressoesServicesNew
 
         dt.AcceptChanges()
 
-        Dim imagemAluno As New InovarDal.DALIMAGENS.Imagem(InovarDal.DALIMAGENS.Imagem.Columns.Fk_Aluno, IDAluno)
+        Dim imagemAluno As New GalmelioDal.DALIMAGENS.Imagem(GalmelioDal.DALIMAGENS.Imagem.Columns.Fk_Aluno, IDAluno)
 
         ' IsNew stays true when no image row matched the student key.
         If Not imagemAluno.IsNew Then
@@ -69,7 +69,7 @@ Partial Public Class ImpressoesServicesNew
     Public Function FichaInformacao(idAluno As Integer, anoLectivo As Integer, inicio As DateTime, fim As DateTime, idTurma As Integer) As DataTable
 
         Dim serv As New UtilService
-        Dim aluno As InovarDal.DALIDENT.IdentAluno = New InovarDal.DALIDENT.IdentAluno(idAluno)
+        Dim aluno As GalmelioDal.DALIDENT.IdentAluno = New GalmelioDal.DALIDENT.IdentAluno(idAluno)
         Dim dt As New DataTable
         dt.Columns.Add("Nome", GetType(String))
         dt.Columns.Add("NumProcesso", GetType(String))

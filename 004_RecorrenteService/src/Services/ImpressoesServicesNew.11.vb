@@ -1,7 +1,7 @@
-Imports InovarDal
-Imports InovarDal.DALIDENT
-Imports InovarMais.Core.Extensions.Collections
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioDal
+Imports GalmelioDal.DALIDENT
+Imports GalmelioMais.Core.Extensions.Collections
+Imports GalmelioMais.Core.Extensions.Data
 Imports TelsaTraDAL
 Imports TelsaTraDAL.DAL
 Imports RecorrenteService.DALDTOs

@@ -1,15 +1,15 @@
 Imports System.Web
 Imports System.Web.Security
-Imports InovarDLL.li_DAL
-Imports InovarDLL.Reporting
-Imports InovarDLL.Reporting.InovarWAReportViewer
+Imports GalmelioDLL.li_DAL
+Imports GalmelioDLL.Reporting
+Imports GalmelioDLL.Reporting.InovarWAReportViewer
 Imports iTextSharp
 Imports iTextSharp.text
 Imports iTextSharp.text.pdf
 Imports System.Data.SqlClient
-Imports InovarDal.DALIDENT
+Imports GalmelioDal.DALIDENT
 
-Imports InovarMais.Core
+Imports GalmelioMais.Core
 Imports InovarWebServiceBase
 
 Imports RecorrenteService.DALDTOs

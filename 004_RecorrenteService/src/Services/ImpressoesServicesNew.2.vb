@@ -2,14 +2,14 @@ Imports RecorrenteService.Services.BaseService
 Imports Recorrente
 Imports TelsaTraDAL.Entities
 Imports System.Web
-Imports InovarServices.Entities
-Imports InovarServices
+Imports GalmelioServices.Entities
+Imports GalmelioServices
 Imports TelsaTraDAL.SubSonicHelper
 Imports TelsaTraDAL.DAL
 Imports System.ServiceModel
-Imports InovarDal.DALIDENT
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioDal.DALIDENT
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions.Data
 
 Namespace Services
 Partial Public Class ImpressoesServicesNew

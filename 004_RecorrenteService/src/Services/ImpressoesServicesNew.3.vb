@@ -1,10 +1,10 @@
 Imports System.Drawing.Printing
 Imports System.Web.Hosting
 Imports System.Web.UI.WebControls
-Imports InovarDal.DALIDENT
-Imports InovarDal.DALRecorrente
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioDal.DALIDENT
+Imports GalmelioDal.DALRecorrente
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
 Imports TelsaTraDAL.DAL
 Imports RecorrenteService.DALDTOs
 Imports SubSonic

@@ -1,11 +1,11 @@
 Imports RecorrenteService.DALDTOs
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions.Data
 Imports System.Linq.Dynamic
 Imports TelsaTraDAL
 Imports TelsaTraDAL.DAL
 Imports SubSonic
-Imports InovarDal
+Imports GalmelioDal
 
 Namespace Services
     Partial Public Class ImpressoesServicesNew

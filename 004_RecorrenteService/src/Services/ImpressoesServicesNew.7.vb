@@ -1,10 +1,10 @@
 Imports System.Data.SqlClient
 Imports ServiceStack.Text
 Imports System.Text.RegularExpressions
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Data
-Imports InovarMais.Core.Extensions.Collections
-Imports InovarServices
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Collections
+Imports GalmelioServices
 Imports RecorrenteService.DALDTOsNEW
 Imports TelsaTraDAL
 Imports TelsaTraDAL.SubSonicHelper
@@ -101,11 +101,11 @@ Partial Public Class ImpressoesServicesNew
         Next
 
 
-        Dim lAlunos As New List(Of InovarDal.DALIDENT.IdentAluno)
+        Dim lAlunos As New List(Of GalmelioDal.DALIDENT.IdentAluno)
         For Each splitListalunos In idsAlunosAll
-            lAlunos.AddRange(InovarDal.DALIDENT.DB.Select().From(InovarDal.DALIDENT.IdentAluno.Schema) _
-            .Where(InovarDal.DALIDENT.IdentAluno.Columns.Pk_IdentAluno).In(splitListalunos) _
-            .ExecuteAsCollection(Of InovarDal.DALIDENT.IdentAlunoCollection).GetList())
+            lAlunos.AddRange(GalmelioDal.DALIDENT.DB.Select().From(GalmelioDal.DALIDENT.IdentAluno.Schema) _
+            .Where(GalmelioDal.DALIDENT.IdentAluno.Columns.Pk_IdentAluno).In(splitListalunos) _
+            .ExecuteAsCollection(Of GalmelioDal.DALIDENT.IdentAlunoCollection).GetList())
         Next
 
         ' Loaded in full once, so codes are looked up in memory by PkAlinea.
@@ -128,7 +128,7 @@ Partial Public Class ImpressoesServicesNew
             If a_au.situacao = 10 AndAlso a_au.dataSituacao.Date <= fim.Date Then Continue For
             ' Every student in dtTurma is expected to have an IdentAluno row. aluno is read for
             ' its name without a Nothing check.
-            Dim aluno As InovarDal.DALIDENT.IdentAluno = lAlunos.Find(Function(x) x.PkIdentAluno = fk_aluno)
+            Dim aluno As GalmelioDal.DALIDENT.IdentAluno = lAlunos.Find(Function(x) x.PkIdentAluno = fk_aluno)
             ' Only the first habilitation found for the student is used, and the next lookup
             ' likewise takes its first discipline row. Neither list is filtered by disc.
             Dim hAluno As DAL.HabilitacoesRecorrente = lHabilitacoes.Find(Function(x) x.FkAluno = fk_aluno)

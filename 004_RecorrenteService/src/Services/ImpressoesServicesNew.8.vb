@@ -1,6 +1,6 @@
-Imports InovarDal
-Imports InovarMais.Core.Extensions.Data
-Imports InovarMais.Core.Extensions.Collections
+Imports GalmelioDal
+Imports GalmelioMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Collections
 
 Imports RecorrenteService.DALDTOs
 Imports RecorrenteService.Serializers
@@ -125,13 +125,13 @@ Partial Public Class ImpressoesServicesNew
 
         ' Names come from the separate DALIDENT store, keyed by the same student id as
         ' Matricula.Fk_Aluno.
-        Dim lA As New List(Of InovarDal.DALIDENT.IdentAluno)
+        Dim lA As New List(Of GalmelioDal.DALIDENT.IdentAluno)
 
         For Each lI As List(Of Integer) In lAlunosSplit
-            lA.AddRange(InovarDal.DALIDENT.DB.Select().
-                                                 From(InovarDal.DALIDENT.IdentAluno.Schema).
-                                                 Where(InovarDal.DALIDENT.IdentAluno.Columns.Pk_IdentAluno).In(lI).
-                                                 ExecuteAsCollection(Of InovarDal.DALIDENT.IdentAlunoCollection).GetList)
+            lA.AddRange(GalmelioDal.DALIDENT.DB.Select().
+                                                 From(GalmelioDal.DALIDENT.IdentAluno.Schema).
+                                                 Where(GalmelioDal.DALIDENT.IdentAluno.Columns.Pk_IdentAluno).In(lI).
+                                                 ExecuteAsCollection(Of GalmelioDal.DALIDENT.IdentAlunoCollection).GetList)
         Next
 
         ' The whole Alinea table is loaded. lAlineasInUse collects each code shown, repeats
@@ -160,7 +160,7 @@ Partial Public Class ImpressoesServicesNew
             If pSit <> 10 OrElse dtSit.Date > fim.Date Then
 
 
-                Dim dAl As InovarDal.DALIDENT.IdentAluno = lA.Find(Function(dl As DALIDENT.IdentAluno) dl.Pk_IdentAluno = pIdAluno)
+                Dim dAl As GalmelioDal.DALIDENT.IdentAluno = lA.Find(Function(dl As DALIDENT.IdentAluno) dl.Pk_IdentAluno = pIdAluno)
                 ' Only the first HabilitacoesRecorrente found for the student is used. A student
                 ' without one is left out of the report.
                 Dim Hr As HabilitacoesRecorrente = lHrs.Find(Function(f As HabilitacoesRecorrente) f.Fk_Aluno = pIdAluno)

@@ -1,5 +1,5 @@
-Imports InovarMais.Core.Extensions.Collections
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Collections
+Imports GalmelioMais.Core.Extensions.Data
 Imports TelsaTraDAL
 Imports TelsaTraDAL.DAL
 Imports TelsaTraDAL.SubSonicHelper
@@ -81,12 +81,12 @@ Partial Public Class ImpressoesServicesNew
         Dim recorrentesDM As List(Of HabilitacoesRecorrenteDisciplinasModulo) = New InlineQuery("SubSonicProviderTelsaTra").ExecuteAsCollection(Of HabilitacoesRecorrenteDisciplinasModuloCollection)(sqlrecDM).GetList()
 
         '------------------------------------------IIIUC Lista com a matricula dos alunos e os seus numeros de processo, NUOT --------
-        Dim sqlAluno As String = InovarDal.DALIDENT.DB.Select().From(InovarDal.DALIDENT.IdentAluno.Schema).BuildSqlStatement()
-        sqlAluno &= " Where (" & InovarDal.DALIDENT.IdentAluno.Columns.Pk_IdentAluno & " IN " & UtilService.BuildIN(alunos, "") & ") "
+        Dim sqlAluno As String = GalmelioDal.DALIDENT.DB.Select().From(GalmelioDal.DALIDENT.IdentAluno.Schema).BuildSqlStatement()
+        sqlAluno &= " Where (" & GalmelioDal.DALIDENT.IdentAluno.Columns.Pk_IdentAluno & " IN " & UtilService.BuildIN(alunos, "") & ") "
 
         ' Student identities come from a separate provider, so they are matched in memory by id
         ' rather than joined.
-        Dim lalunos As List(Of InovarDal.DALIDENT.IdentAluno) = New InlineQuery("SubSonicProviderIdentificacao").ExecuteAsCollection(Of InovarDal.DALIDENT.IdentAlunoCollection)(sqlAluno).GetList()
+        Dim lalunos As List(Of GalmelioDal.DALIDENT.IdentAluno) = New InlineQuery("SubSonicProviderIdentificacao").ExecuteAsCollection(Of GalmelioDal.DALIDENT.IdentAlunoCollection)(sqlAluno).GetList()
         '----------------------------------
         Dim situacoes As String = DB.Select(OfertaCurricular.Columns.Fk_MatrizCurricular, _
                                              LinhaMatricula.Columns.Fk_Matricula, _
@@ -125,7 +125,7 @@ Partial Public Class ImpressoesServicesNew
             If recorrente Is Nothing And Not podeLancarNegativas Then
                 Continue For
             End If
-            Dim aluno As InovarDal.DALIDENT.IdentAluno = lalunos.Find(Function(x) x.Pk_IdentAluno = FKAluno)
+            Dim aluno As GalmelioDal.DALIDENT.IdentAluno = lalunos.Find(Function(x) x.Pk_IdentAluno = FKAluno)
             ' NumOrdem, not the enrolment id, goes into Num_Matricula, so sorting by
             ' "Num_Matricula" orders rows by class order number.
             linha.Add(NumOrdem)

@@ -1,8 +1,8 @@
 Imports RecorrenteService.DALDTOs
-Imports InovarDal.DALIDENT
+Imports GalmelioDal.DALIDENT
 Imports TelsaTraDAL.DAL
-Imports InovarMais.Core.Extensions.Collections
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Collections
+Imports GalmelioMais.Core.Extensions.Data
 Imports SubSonic
 Imports System.ServiceModel
 
@@ -28,7 +28,7 @@ Public Class InscricaoEpocaRecuperacaoService
         Dim lIdsExames = lExames.Distinct(ExameRecuperacao.Columns.Pk_ExameRecuperacao)
         Dim lInscricoesExames = TelsaTraDAL.DAL.DB.Select.From(InscricaoExame.Schema).Where(InscricaoExame.Columns.Fk_ExameRecuperacao).In(lIdsExames).ExecuteAsCollection(Of InscricaoExameCollection).GetList
         Dim lIdsAlunos = lInscricoesExames.Distinct(InscricaoExame.Columns.Fk_Aluno)
-        Dim lAluno = InovarDal.DALIDENT.DB.Select.From(IdentAluno.Schema).Where(IdentAluno.Columns.Pk_IdentAluno).In(lIdsAlunos).ExecuteAsCollection(Of IdentAlunoCollection).GetList
+        Dim lAluno = GalmelioDal.DALIDENT.DB.Select.From(IdentAluno.Schema).Where(IdentAluno.Columns.Pk_IdentAluno).In(lIdsAlunos).ExecuteAsCollection(Of IdentAlunoCollection).GetList
 
         'Nota: enquanto não há um Exame marcado para os alunos do 10, ano 11 ou 12, nunca traz habilitações, logo não aparecem no DataGrid != Escolher Inscição -> Depois de fixado o exame aparece.
         ' Situação Temporária.

@@ -1,16 +1,16 @@
 Imports RecorrenteService.DALDTOs
 Imports TelsaTraDAL
 Imports TelsaTraDAL.DAL
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Data
-Imports InovarMais.Core.Extensions.Collections
-Imports InovarMais.Core.Extensions.Collections.Lists
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Collections
+Imports GalmelioMais.Core.Extensions.Collections.Lists
 Imports Aggregate = SubSonic.Aggregate
 Imports AggregateFunction = SubSonic.AggregateFunction
-Imports IdentAluno = InovarDal.DALIDENT.IdentAluno
-Imports IdentAlunoCollection = InovarDal.DALIDENT.IdentAlunoCollection
-Imports T_Codigos_Postai = InovarDal.DALMISI.T_Codigos_Postai
+Imports IdentAluno = GalmelioDal.DALIDENT.IdentAluno
+Imports IdentAlunoCollection = GalmelioDal.DALIDENT.IdentAlunoCollection
+Imports T_Codigos_Postai = GalmelioDal.DALMISI.T_Codigos_Postai
 
 Namespace Services
 ''' <summary>
@@ -87,7 +87,7 @@ Public Class MatriculaService
         ' numeros de encedus
         Dim lEncarEdus = DataTables.Distinct(ds, Matricula.Columns.EncarregadoEducacao)
 
-        Dim QAlunos = InovarDal.DALIDENT.DB.Select().From(IdentAluno.Schema) _
+        Dim QAlunos = GalmelioDal.DALIDENT.DB.Select().From(IdentAluno.Schema) _
                            .Where(IdentAluno.Columns.Pk_IdentAluno).In(lAlunos)
         Dim lAlunosDados = QAlunos.ExecuteAsCollection(Of IdentAlunoCollection).GetList
 
@@ -1145,7 +1145,7 @@ Public Class MatriculaService
         Dim lAlunos = DataTables.Distinct(Of Integer)(dSet, Matricula.Columns.Fk_Aluno)
 
         ' obter eles todo
-        Dim RAlunos = InovarDal.DALIDENT.DB.Select().From(IdentAluno.Schema) _
+        Dim RAlunos = GalmelioDal.DALIDENT.DB.Select().From(IdentAluno.Schema) _
                                            .Where(IdentAluno.Columns.Pk_IdentAluno).In(lAlunos) _
                                            .ExecuteAsCollection(Of IdentAlunoCollection)().GetList()
 
@@ -1782,7 +1782,7 @@ Public Class MatriculaService
         ' obter cada aluno e ir atribuindo ordem
         Dim lAlunos = DataTables.Distinct(ds, Matricula.Columns.Fk_Aluno)
 
-        Dim colAlunos = InovarDal.DALIDENT.DB.Select().From(IdentAluno.Schema) _
+        Dim colAlunos = GalmelioDal.DALIDENT.DB.Select().From(IdentAluno.Schema) _
                             .Where(IdentAluno.Columns.Pk_IdentAluno).In(lAlunos) _
                             .OrderAsc(IdentAluno.Columns.Nome) _
                             .ExecuteAsCollection(Of IdentAlunoCollection)()

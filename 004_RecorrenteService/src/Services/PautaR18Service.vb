@@ -1,8 +1,8 @@
-Imports InovarDal
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Collections
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioDal
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Collections
+Imports GalmelioMais.Core.Extensions.Data
 Imports TelsaTraDAL
 Imports TelsaTraDAL.DAL
 Imports SubSonic.SqlQuery
@@ -345,7 +345,7 @@ Public Class PautaR18Service
         End If
         sql += " AND " & TempoTipoFaltum.Columns.Fk_TipoFalta & " IN (1, 4) GROUP BY " & LinhaMatricula.Columns.Pk_LinhaMatricula & ", " & TempoTipoFaltum.Columns.Fk_TipoFalta
 
-        Return InovarMais.Core.SQL.Q(SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, sql, InovarMais.Core.SQL.EmptyParam)
+        Return GalmelioMais.Core.SQL.Q(SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, sql, GalmelioMais.Core.SQL.EmptyParam)
     End Function
 
     ''' <summary>
@@ -364,7 +364,7 @@ Public Class PautaR18Service
         Dim Select_Sql_Hab = sql_Hab.BuildSqlStatement
         ' The -1 keeps the IN list valid when lIdAlunos is empty.
         Select_Sql_Hab += " Where Fk_Aluno In (-1," & lIdAlunos.ToCsv & ") "
-        habilitacoesDT = InovarMais.Core.SQL.Q(SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, Select_Sql_Hab, InovarMais.Core.SQL.EmptyParam)
+        habilitacoesDT = GalmelioMais.Core.SQL.Q(SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, Select_Sql_Hab, GalmelioMais.Core.SQL.EmptyParam)
         Return habilitacoesDT
     End Function
 

@@ -4,7 +4,7 @@ Imports TelsaTraDAL.DAL
 Imports System.Data.SqlClient
 Imports SubSonic
 Imports System.Data
-Imports InovarMais.Core
+Imports GalmelioMais.Core
 Imports System.Web.Script.Serialization
 Imports RecorrenteService.JsonObjects
 Imports System.Transactions
@@ -17,9 +17,9 @@ Imports ServiceStack.Text
 Imports System.Web
 Imports System.IdentityModel.Tokens
 Imports System.Web.UI.WebControls
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Data
-Imports InovarMais.Core.Enumeracoes
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Enumeracoes
 Imports RecorrenteService.ModuloAvaliacao
 
 Namespace Services

@@ -1,8 +1,8 @@
 Imports System.Data.SqlClient
 Imports SubSonic
-Imports InovarDal.DALIMAGENS
-Imports InovarMais.Core
-Imports InovarMais.Core.[Shared]
+Imports GalmelioDal.DALIMAGENS
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.[Shared]
 Imports TelsaTraDAL
 Imports TelsaTraDAL.DAL
 Imports RecorrenteService.DALDTOs

@@ -1,10 +1,10 @@
-Imports InovarDal
+Imports GalmelioDal
 Imports TelsaTraDAL.DAL
 Imports System.Web
 Imports System.ServiceModel
 Imports System.ServiceModel.Web
 Imports System.Collections.Generic
-Imports InovarMais.Core
+Imports GalmelioMais.Core
 Imports SubSonic
 
 Namespace Services
@@ -62,9 +62,9 @@ Namespace Services
             Sql &= TelsaTraDAL.DAL.HorarioData.Columns.Fk_OfertaCurricular & " = " & IDOfertaCurricular & ") "
             Sql &= "GROUP BY " & TelsaTraDAL.DAL.HorarioData.Columns.Pk_HorarioDatas
 
-            ' This query gets its connection string from InovarMais.Core, while the other queries
+            ' This query gets its connection string from GalmelioMais.Core, while the other queries
             ' here use the SubSonic provider helper.
-            Dim ds As DataSet = (New UtilService).GetDataSet(InovarMais.Core.SQL.GetConnectionString(InovarMais.Core.[Shared].BdItem.TelsaTra), Sql)
+            Dim ds As DataSet = (New UtilService).GetDataSet(GalmelioMais.Core.SQL.GetConnectionString(GalmelioMais.Core.[Shared].BdItem.TelsaTra), Sql)
 
             If ds.Tables(0).Rows.Count = 0 Then
                 Return False
@@ -282,17 +282,17 @@ Namespace Services
 
             ' This is an exact string match with no trimming or format changes. Professors marked
             ' as deleted are included, unlike DaListaProfessores.
-            Return InovarDal.DALIDENT.DB.Select(InovarDal.DALIDENT.Professor.Columns.Pk_Professor) _
-                .From(InovarDal.DALIDENT.Professor.Schema) _
-                .Where(InovarDal.DALIDENT.Professor.Columns.NumeroContribuinte).IsEqualTo(NIF) _
+            Return GalmelioDal.DALIDENT.DB.Select(GalmelioDal.DALIDENT.Professor.Columns.Pk_Professor) _
+                .From(GalmelioDal.DALIDENT.Professor.Schema) _
+                .Where(GalmelioDal.DALIDENT.Professor.Columns.NumeroContribuinte).IsEqualTo(NIF) _
                 .ExecuteDataSet.Tables(0).Rows.Count > 0
 
         End Function
 
-        Public Function DaListaProfessores() As List(Of InovarDal.DALIDENT.Professor)
-            Dim col As New InovarDal.DALIDENT.ProfessorCollection
+        Public Function DaListaProfessores() As List(Of GalmelioDal.DALIDENT.Professor)
+            Dim col As New GalmelioDal.DALIDENT.ProfessorCollection
             ' Leaves out professors flagged as deleted.
-            col = col.Where(InovarDal.DALIDENT.Professor.Columns.Apagado, False)
+            col = col.Where(GalmelioDal.DALIDENT.Professor.Columns.Apagado, False)
             col.Load()
             Return col.GetList
         End Function

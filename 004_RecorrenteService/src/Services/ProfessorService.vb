@@ -1,10 +1,10 @@
-Imports InovarDal.DALIDENT
+Imports GalmelioDal.DALIDENT
 Imports TelsaTraDAL.DAL
-Imports InovarServices
-Imports InovarMais.Core
-Imports InovarMais.Core.Extensions
-Imports InovarMais.Core.Extensions.Data
-Imports InovarMais.Core.Extensions.Collections
+Imports GalmelioServices
+Imports GalmelioMais.Core
+Imports GalmelioMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Collections
 Imports System.Data.SqlClient
 Imports System.Web.Security
 
@@ -30,7 +30,7 @@ Partial Public Class ProfessorService
     ''' </summary>
     Public Function VerificaPodeGravarAgendaProfessor(pkProfAgenda As Integer, pkTurma As Integer, dia As Date, horaInicio As String, todoDia As Boolean) As Boolean
 
-        Dim sqlVerifica As String = InovarDal.DALIDENT.DB.Select(TelsaTraDAL.DAL.ProfessorAgenda.Columns.Pk_ProfessorAgenda).From(TelsaTraDAL.DAL.ProfessorAgenda.Schema).BuildSqlStatement() & " WHERE " & TelsaTraDAL.DAL.ProfessorAgenda.Columns.Fk_Turma & " = @turma AND " & TelsaTraDAL.DAL.ProfessorAgenda.Columns.Data & " = @data  AND " & TelsaTraDAL.DAL.ProfessorAgenda.Columns.Pk_ProfessorAgenda & " <> " & pkProfAgenda
+        Dim sqlVerifica As String = GalmelioDal.DALIDENT.DB.Select(TelsaTraDAL.DAL.ProfessorAgenda.Columns.Pk_ProfessorAgenda).From(TelsaTraDAL.DAL.ProfessorAgenda.Schema).BuildSqlStatement() & " WHERE " & TelsaTraDAL.DAL.ProfessorAgenda.Columns.Fk_Turma & " = @turma AND " & TelsaTraDAL.DAL.ProfessorAgenda.Columns.Data & " = @data  AND " & TelsaTraDAL.DAL.ProfessorAgenda.Columns.Pk_ProfessorAgenda & " <> " & pkProfAgenda
         ' For a whole-day booking, any booking of the class on that date blocks it. Otherwise only
         ' a booking with exactly the same HoraInicio counts as a clash.
         If todoDia = False Then
@@ -63,7 +63,7 @@ Partial Public Class ProfessorService
         Dim rt As New DataTable()
         rt.Columns.Add("ID", GetType(String))
         rt.Columns.Add("Dia", GetType(String))
-        Dim consulta As String = InovarDal.DALIDENT.DB.Select(TelsaTraDAL.DAL.ProfessorAgenda.Columns.Data).From(TelsaTraDAL.DAL.ProfessorAgenda.Schema).BuildSqlStatement()
+        Dim consulta As String = GalmelioDal.DALIDENT.DB.Select(TelsaTraDAL.DAL.ProfessorAgenda.Columns.Data).From(TelsaTraDAL.DAL.ProfessorAgenda.Schema).BuildSqlStatement()
         consulta += "WHERE (" & TelsaTraDAL.DAL.ProfessorAgenda.Columns.Fk_Turma & " = @idturma) AND (MONTH(" & TelsaTraDAL.DAL.ProfessorAgenda.Columns.Data & ") = @mes) AND (YEAR(" & TelsaTraDAL.DAL.ProfessorAgenda.Columns.Data & ") = @ano) "
         ' Grouping by Data collapses several bookings on the same day into one row.
         consulta += "GROUP BY " & TelsaTraDAL.DAL.ProfessorAgenda.Columns.Data & " "
@@ -171,13 +171,13 @@ Partial Public Class ProfessorService
         Dim rt As New List(Of RecorrenteService.DALDTOs.DTOProfessores)
 
         Dim util As UtilService = New UtilService
-        Dim l As List(Of InovarDal.DALIDENT.Professor) = _
+        Dim l As List(Of GalmelioDal.DALIDENT.Professor) = _
             New ProfessorCollection() _
                 .Where(Professor.Columns.Apagado, False) _
                 .Load() _
                 .GetList()
 
-        For Each f As InovarDal.DALIDENT.Professor In l
+        For Each f As GalmelioDal.DALIDENT.Professor In l
             rt.Add(New RecorrenteService.DALDTOs.DTOProfessores(If(f.Nome Is Nothing, "", f.Nome),
                                                                 If(f.NomeReduzido Is Nothing, "", f.NomeReduzido),
                                                                 f.NumeroContribuinte,
@@ -199,7 +199,7 @@ Partial Public Class ProfessorService
     ''' True.
     ''' </summary>
     Public Function ApagaProfessor(ByVal IDProfessor As Integer) As Boolean
-        Dim prof As New InovarDal.DALIDENT.Professor(IDProfessor)
+        Dim prof As New GalmelioDal.DALIDENT.Professor(IDProfessor)
         prof.Apagado = True
         prof.Save()
         Return True
@@ -218,7 +218,7 @@ Partial Public Class ProfessorService
                 novoProf = False
             End If
 
-            Dim g As New InovarDal.DALIDENT.Professor(f.PK_Professor)
+            Dim g As New GalmelioDal.DALIDENT.Professor(f.PK_Professor)
             g.Nome = f.Nome
             g.NomeReduzido = f.NomeReduzido
             g.NumeroContribuinte = f.NumeroContribuinte
@@ -264,7 +264,7 @@ Partial Public Class ProfessorService
     ''' </summary>
     Public Function GravaProfessor(r As RecorrenteService.DALDTOs.DTOProfessores, idUtilizador As Integer, loginUtilizador As String) As String
 
-        Dim g As New InovarDal.DALIDENT.Professor(r.PK_Professor)
+        Dim g As New GalmelioDal.DALIDENT.Professor(r.PK_Professor)
         g.Nome = r.Nome
         g.NomeReduzido = r.NomeReduzido
         g.NumeroContribuinte = r.NumeroContribuinte
@@ -276,7 +276,7 @@ Partial Public Class ProfessorService
         g.ProfessorExternoEscola = r.Professor_Externo
         g.Save()
 
-        Dim svc As New InovarServices.EnsinoBasico.DocenteService
+        Dim svc As New GalmelioServices.EnsinoBasico.DocenteService
 
         'Se o professor já tiver utilizador, cria apenas a ligação
         If idUtilizador > 0 Then
@@ -332,13 +332,13 @@ Partial Public Class ProfessorService
 
         ' All needed teachers are loaded in one query and then matched in memory for each row.
         Dim IDsProfessores As List(Of Integer) = ds.Tables(0).Distinct(ProfessorTurno.Columns.Fk_Professor)
-        Dim ProfessoresDaDisciplina As List(Of InovarDal.DALIDENT.Professor) = New ProfessorCollection() _
+        Dim ProfessoresDaDisciplina As List(Of GalmelioDal.DALIDENT.Professor) = New ProfessorCollection() _
             .Where(Professor.Columns.Pk_Professor, SubSonic.Comparison.In, IDsProfessores) _
             .Load.GetList()
 
         For Each r As DataRow In ds.Tables(0).Rows
             Dim IDProfessor As Integer = r.[Try](ProfessorTurno.Columns.Fk_Professor, 0)
-            Dim DadosProfessor As InovarDal.DALIDENT.Professor = ProfessoresDaDisciplina.Find(Function(x) x.Pk_Professor = IDProfessor)
+            Dim DadosProfessor As GalmelioDal.DALIDENT.Professor = ProfessoresDaDisciplina.Find(Function(x) x.Pk_Professor = IDProfessor)
             ' A turno whose teacher is not in the loaded list is shown as "Professor
             ' desconhecido".
             Dim NomeProfessor As String = If(DadosProfessor Is Nothing, "Professor desconhecido", DadosProfessor.Nome)
@@ -363,7 +363,7 @@ Partial Public Class ProfessorService
         & "FROM " & TelsaTraDAL.DAL.Tables.ProfessorTurno & " " _
         & "INNER JOIN " & TelsaTraDAL.DAL.Tables.OfertaTurno & " ON " & ProfessorTurno.Columns.Fk_OfertaTurno & " = " & OfertaTurno.Columns.Pk_OfertaTurno & " " _
         & "INNER JOIN " & TelsaTraDAL.DAL.Tables.OfertaCurricular & " ON " & OfertaTurno.Columns.Fk_OfertaCurricular & " = " & OfertaCurricular.Columns.Pk_OfertaCurricular & " " _
-        & "INNER JOIN " & TelsaTraDAL.SubSonicHelper.DataBaseName.SubsonicProviderHelpers.Ident & ".dbo." & InovarDal.DALIDENT.Tables.Professor & " ON " & ProfessorTurno.Columns.Fk_Professor & " = " & Professor.Columns.Pk_Professor & " " _
+        & "INNER JOIN " & TelsaTraDAL.SubSonicHelper.DataBaseName.SubsonicProviderHelpers.Ident & ".dbo." & GalmelioDal.DALIDENT.Tables.Professor & " ON " & ProfessorTurno.Columns.Fk_Professor & " = " & Professor.Columns.Pk_Professor & " " _
         & "Where " & OfertaCurricular.Columns.Fk_Turma & " = @idturma"
 
         Return SQL.Q(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, s, SQL.Parameter(Of Integer)("idturma", IDTurma))
@@ -378,7 +378,7 @@ Partial Public Class ProfessorService
                 & "INNER JOIN " & TelsaTraDAL.DAL.Tables.OfertaTurno & " ON " & ProfessorTurno.Columns.Fk_OfertaTurno & " = " & OfertaTurno.Columns.Pk_OfertaTurno & " " _
                 & "INNER JOIN " & TelsaTraDAL.DAL.Tables.OfertaCurricular & " ON " & OfertaTurno.Columns.Fk_OfertaCurricular & " = " & OfertaCurricular.Columns.Pk_OfertaCurricular & " " _
                 & "INNER JOIN " & TelsaTraDAL.DAL.Tables.Turma & " ON " & OfertaCurricular.Columns.Fk_Turma & " = " & Turma.Columns.Pk_Turma & " " _
-                & "INNER JOIN " & TelsaTraDAL.SubSonicHelper.DataBaseName.SubsonicProviderHelpers.Ident & ".dbo." & InovarDal.DALIDENT.Tables.Professor & " ON " & ProfessorTurno.Columns.Fk_Professor & " = " & Professor.Columns.Pk_Professor & " " _
+                & "INNER JOIN " & TelsaTraDAL.SubSonicHelper.DataBaseName.SubsonicProviderHelpers.Ident & ".dbo." & GalmelioDal.DALIDENT.Tables.Professor & " ON " & ProfessorTurno.Columns.Fk_Professor & " = " & Professor.Columns.Pk_Professor & " " _
                 & "Where " & Turma.Columns.AnoLectivo & " = @anoletivo AND " & TelsaTraDAL.SubSonicHelper.DataBaseName.SubsonicProviderHelpers.Ident & "." & Professor.Fk_EscolaColumn.QualifiedName & " = " & IDEscola & " ORDER BY " & Professor.Columns.Nome & " ASC"
 
         Return SQL.Q(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, s, SQL.Parameter(Of Integer)("anoletivo", AnoLectivo))

@@ -1,10 +1,10 @@
 Imports System.Data
 Imports ServiceStack.Text
-Imports InovarDal
+Imports GalmelioDal
 Imports TelsaTraDAL
 Imports TelsaTraDAL.SubSonicHelper.ConnString
-Imports InovarMais.Core.Extensions.Collections
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Collections
+Imports GalmelioMais.Core.Extensions.Data
 Imports RecorrenteService.DALDTOs
 Imports deb = System.Diagnostics.Debug
 

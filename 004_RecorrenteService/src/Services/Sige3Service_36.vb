@@ -1,4 +1,4 @@
-Imports InovarDal.DALIDENT
+Imports GalmelioDal.DALIDENT
 Imports TelsaTraDAL.DAL
 Imports RecorrenteService.SIGE3WebServiceConn
 Imports RecorrenteService.Sige3ws36
@@ -170,7 +170,7 @@ Public Class Sige3Service_36
 
     Private Function DaListaIdentificacoes(LIDAluno As List(Of Integer)) As List(Of IdentAluno)
         ' One query for all IDs in the class, ordered by name.
-        Return InovarDal.DALIDENT.DB.Select().From(IdentAluno.Schema).Where(IdentAluno.Columns.Pk_IdentAluno).In(LIDAluno).OrderAsc(IdentAluno.Columns.Nome).ExecuteAsCollection(Of IdentAlunoCollection)().GetList()
+        Return GalmelioDal.DALIDENT.DB.Select().From(IdentAluno.Schema).Where(IdentAluno.Columns.Pk_IdentAluno).In(LIDAluno).OrderAsc(IdentAluno.Columns.Nome).ExecuteAsCollection(Of IdentAlunoCollection)().GetList()
     End Function
 
     Private Function DaAnoSige(ws As SIGE3WebServiceSoap, ListaAnosSige As List(Of WSAno), Ano As String) As WSAno
@@ -517,7 +517,7 @@ Public Class Sige3Service_36
             End If
         Next
 
-        Dim Dt = InovarDal.DALIDENT.DB.Select(EquivEscalaoSIGE3.Columns.Pk_EquivEscalaoSIGE3, EquivEscalaoSIGE3.Columns.IDEscalaoNormalSIGE3_Recorrente, EquivEscalaoSIGE3.Columns.EscalaoNormalSIGE3_Recorrente).From(EquivEscalaoSIGE3.Schema).
+        Dim Dt = GalmelioDal.DALIDENT.DB.Select(EquivEscalaoSIGE3.Columns.Pk_EquivEscalaoSIGE3, EquivEscalaoSIGE3.Columns.IDEscalaoNormalSIGE3_Recorrente, EquivEscalaoSIGE3.Columns.EscalaoNormalSIGE3_Recorrente).From(EquivEscalaoSIGE3.Schema).
                  Where(EquivEscalaoSIGE3.Columns.Fk_Escola).IsEqualTo(IDEscola).
                  And(EquivEscalaoSIGE3.Columns.AnoLectivo).IsEqualTo(AnoLectivo).ExecuteDataSet
 
@@ -526,10 +526,10 @@ Public Class Sige3Service_36
         For Each Rw As DataRow In Dt.Tables(0).Rows
             PK_ConfigSige = Rw(EquivEscalaoSIGE3.Columns.Pk_EquivEscalaoSIGE3)
             PKEscalaoSigeNormal = Rw(EquivEscalaoSIGE3.Columns.IDEscalaoNormalSIGE3_Recorrente)
-            EscalaoNormal = InovarMais.Core.Extensions.Data.DataRows.Try(Rw, EquivEscalaoSIGE3.Columns.EscalaoNormalSIGE3_Recorrente)
+            EscalaoNormal = GalmelioMais.Core.Extensions.Data.DataRows.Try(Rw, EquivEscalaoSIGE3.Columns.EscalaoNormalSIGE3_Recorrente)
         Next
 
-        Dt = InovarDal.DALIDENT.DB.Select(EquivEscalaoSIGE3Escalo.Columns.Pk_EquivEscalaoSIGE3Escaloes, EquivEscalaoSIGE3Escalo.Columns.EscalaoInovar, EquivEscalaoSIGE3Escalo.Columns.IDEscalaoSIGE3, EquivEscalaoSIGE3Escalo.Columns.EscalaoSIGE3).From(EquivEscalaoSIGE3Escalo.Schema).
+        Dt = GalmelioDal.DALIDENT.DB.Select(EquivEscalaoSIGE3Escalo.Columns.Pk_EquivEscalaoSIGE3Escaloes, EquivEscalaoSIGE3Escalo.Columns.EscalaoInovar, EquivEscalaoSIGE3Escalo.Columns.IDEscalaoSIGE3, EquivEscalaoSIGE3Escalo.Columns.EscalaoSIGE3).From(EquivEscalaoSIGE3Escalo.Schema).
                     Where(EquivEscalaoSIGE3Escalo.Columns.Fk_EquivEscalaoSIGE3).IsEqualTo(PK_ConfigSige).ExecuteDataSet
 
 

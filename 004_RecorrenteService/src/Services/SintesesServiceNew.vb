@@ -1,9 +1,9 @@
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Data
 Imports TelsaTraDAL
 Imports TelsaTraDAL.DAL
 Imports RecorrenteService.DALDTOs
 Imports SubSonic
-Imports InovarDal
+Imports GalmelioDal
 Namespace Services
 Public Class SintesesServiceNew
 

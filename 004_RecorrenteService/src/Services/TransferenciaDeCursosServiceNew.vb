@@ -1,6 +1,6 @@
 Imports TelsaTraDAL
 Imports TelsaTraDAL.DAL
-Imports InovarMais.Core.Extensions.Data
+Imports GalmelioMais.Core.Extensions.Data
 
 Namespace Services
 Public Class TransferenciaDeCursosServiceNew

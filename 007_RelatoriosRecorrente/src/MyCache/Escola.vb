@@ -1,5 +1,5 @@
 Imports System.Drawing
-Imports InovarMais.Core.Extensions
+Imports GalmelioMais.Core.Extensions
 
 Namespace MyCache
     ''' <summary>

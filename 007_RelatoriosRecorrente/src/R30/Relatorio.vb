@@ -1,4 +1,4 @@
-Imports MilaLia.Core
+Imports GalmelioMais.Core
 Imports Telerik.Reporting
 Imports Telerik.Reporting.Drawing
 
