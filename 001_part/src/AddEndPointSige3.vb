@@ -18,7 +18,7 @@ Public Class AddEndPointSige3
             ' a default namespace.
             Dim client = x.Descendants(XName.Get("system.serviceModel", "")).Elements(XName.Get("client", ""))
 
-            If (client.Descendants().FirstOrDefault(Function(x1) x1.@address = SIGE3WEBSERVICE36) = "") Then
+            If (client.Descendants().FirstOrDefault(Function(x1) x1.@address = SIGE3WEBSERVICE36) IsNot Nothing) Then
                 VersionHelper.SaveVersion(path, Version())
 
                 Exit Sub

@@ -17,7 +17,7 @@ Public Class AddHttpRunTime
 
             Dim sysWebHttpRuntime = x.Descendants(XName.Get("system.web", "")).Elements(XName.Get("httpRuntime", ""))
 
-            If (sysWebHttpRuntime.FirstOrDefault = "") Then
+            If (sysWebHttpRuntime.FirstOrDefault IsNot Nothing) Then
                 VersionHelper.SaveVersion(path, Version())
 
                 Exit Sub

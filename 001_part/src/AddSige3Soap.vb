@@ -15,7 +15,7 @@ Public Class AddSige3Soap
 
             Dim client = x.Descendants(XName.Get("system.serviceModel", "")).Elements(XName.Get("bindings", "")).Elements(XName.Get("basicHttpBinding", ""))
 
-            If (client.Descendants().FirstOrDefault(Function(x1) x1.@name = SIGE3WEBSERVICESOAP) = "") Then
+            If (client.Descendants().FirstOrDefault(Function(x1) x1.@name = SIGE3WEBSERVICESOAP) IsNot Nothing) Then
                 VersionHelper.SaveVersion(path, Version())
 
                 Exit Sub
