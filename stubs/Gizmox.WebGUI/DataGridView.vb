@@ -1,0 +1,274 @@
+' Stands in for Visual WebGui (Gizmox.WebGUI.Forms DataGridView, its columns, cells and events) over the
+' Windows Forms grid. The grid raises its cell events with the VWG argument types the screens handle.
+Imports WF = System.Windows.Forms
+
+Namespace Gizmox.WebGUI.Forms
+
+    Public Delegate Sub DataGridViewCellEventHandler(sender As Object, e As DataGridViewCellEventArgs)
+    Public Delegate Sub DataGridViewCellCancelEventHandler(sender As Object, e As DataGridViewCellCancelEventArgs)
+    Public Delegate Sub DataGridViewDataErrorEventHandler(sender As Object, e As DataGridViewDataErrorEventArgs)
+    Public Delegate Sub DataGridViewCellValidatingEventHandler(sender As Object, e As DataGridViewCellValidatingEventArgs)
+
+    Public Class DataGridViewCellEventArgs
+        Inherits WF.DataGridViewCellEventArgs
+        Public Sub New(columnIndex As Integer, rowIndex As Integer)
+            MyBase.New(columnIndex, rowIndex)
+        End Sub
+    End Class
+
+    Public Class DataGridViewCellCancelEventArgs
+        Inherits WF.DataGridViewCellCancelEventArgs
+        Public Sub New(columnIndex As Integer, rowIndex As Integer)
+            MyBase.New(columnIndex, rowIndex)
+        End Sub
+    End Class
+
+    Public Class DataGridViewDataErrorEventArgs
+        Inherits WF.DataGridViewDataErrorEventArgs
+        Public Sub New(exception As Exception, columnIndex As Integer, rowIndex As Integer, context As WF.DataGridViewDataErrorContexts)
+            MyBase.New(exception, columnIndex, rowIndex, context)
+        End Sub
+    End Class
+
+    Public Class DataGridViewCellValidatingEventArgs
+        Inherits System.ComponentModel.CancelEventArgs
+        Public ReadOnly Property ColumnIndex As Integer
+        Public ReadOnly Property RowIndex As Integer
+        Public ReadOnly Property FormattedValue As Object
+        Public Sub New(columnIndex As Integer, rowIndex As Integer, formattedValue As Object)
+            Me.ColumnIndex = columnIndex : Me.RowIndex = rowIndex : Me.FormattedValue = formattedValue
+        End Sub
+    End Class
+
+    Public Class DataGridViewCellStyle
+        Inherits WF.DataGridViewCellStyle
+    End Class
+
+    Public Class DataGridViewColumnHeaderCell
+        Inherits WF.DataGridViewColumnHeaderCell
+    End Class
+
+    Public Class DataGridViewRow
+        Inherits WF.DataGridViewRow
+    End Class
+
+    ''' <summary>VWG's common column type; the typed columns derive from it and differ by their cell template.</summary>
+    Public Class DataGridViewColumn
+        Inherits WF.DataGridViewColumn
+        Public Sub New()
+            MyBase.New(New WF.DataGridViewTextBoxCell())
+        End Sub
+        Public Sub New(cellTemplate As WF.DataGridViewCell)
+            MyBase.New(cellTemplate)
+        End Sub
+    End Class
+
+    Public Class DataGridViewTextBoxColumn
+        Inherits DataGridViewColumn
+        Public Sub New()
+            MyBase.New(New WF.DataGridViewTextBoxCell())
+            SortMode = WF.DataGridViewColumnSortMode.Automatic
+        End Sub
+        Public Property MaxInputLength As Integer
+            Get
+                Return CType(CellTemplate, WF.DataGridViewTextBoxCell).MaxInputLength
+            End Get
+            Set(value As Integer)
+                CType(CellTemplate, WF.DataGridViewTextBoxCell).MaxInputLength = value
+            End Set
+        End Property
+    End Class
+
+    Public Class DataGridViewCheckBoxColumn
+        Inherits DataGridViewColumn
+        Public Sub New()
+            MyBase.New(New WF.DataGridViewCheckBoxCell())
+        End Sub
+        Private ReadOnly Property Template As WF.DataGridViewCheckBoxCell
+            Get
+                Return CType(CellTemplate, WF.DataGridViewCheckBoxCell)
+            End Get
+        End Property
+        Public Property ThreeState As Boolean
+            Get
+                Return Template.ThreeState
+            End Get
+            Set(value As Boolean)
+                Template.ThreeState = value
+            End Set
+        End Property
+        Public Property TrueValue As Object
+            Get
+                Return Template.TrueValue
+            End Get
+            Set(value As Object)
+                Template.TrueValue = value
+            End Set
+        End Property
+        Public Property FalseValue As Object
+            Get
+                Return Template.FalseValue
+            End Get
+            Set(value As Object)
+                Template.FalseValue = value
+            End Set
+        End Property
+    End Class
+
+    Public Class DataGridViewComboBoxColumn
+        Inherits DataGridViewColumn
+        Public Sub New()
+            MyBase.New(New WF.DataGridViewComboBoxCell())
+        End Sub
+        Private ReadOnly Property Template As WF.DataGridViewComboBoxCell
+            Get
+                Return CType(CellTemplate, WF.DataGridViewComboBoxCell)
+            End Get
+        End Property
+        Public Property AutoComplete As Boolean
+            Get
+                Return Template.AutoComplete
+            End Get
+            Set(value As Boolean)
+                Template.AutoComplete = value
+            End Set
+        End Property
+        Public Property DisplayStyleForCurrentCellOnly As Boolean
+            Get
+                Return Template.DisplayStyleForCurrentCellOnly
+            End Get
+            Set(value As Boolean)
+                Template.DisplayStyleForCurrentCellOnly = value
+            End Set
+        End Property
+        Public Property DataSource As Object
+            Get
+                Return Template.DataSource
+            End Get
+            Set(value As Object)
+                Template.DataSource = value
+            End Set
+        End Property
+        Public Property DisplayMember As String
+            Get
+                Return Template.DisplayMember
+            End Get
+            Set(value As String)
+                Template.DisplayMember = value
+            End Set
+        End Property
+        Public Property ValueMember As String
+            Get
+                Return Template.ValueMember
+            End Get
+            Set(value As String)
+                Template.ValueMember = value
+            End Set
+        End Property
+        Public ReadOnly Property Items As WF.DataGridViewComboBoxCell.ObjectCollection
+            Get
+                Return Template.Items
+            End Get
+        End Property
+    End Class
+
+    Public Class DataGridViewImageColumn
+        Inherits DataGridViewColumn
+        Public Sub New()
+            MyBase.New(New WF.DataGridViewImageCell())
+        End Sub
+    End Class
+
+    Public Class DataGridViewButtonColumn
+        Inherits DataGridViewColumn
+        Public Sub New()
+            MyBase.New(New WF.DataGridViewButtonCell())
+        End Sub
+    End Class
+
+    ''' <summary>VWG grid: the Windows Forms grid, raising its cell events with the VWG argument types.</summary>
+    Partial Public Class DataGridView
+        Inherits WF.DataGridView
+        Implements Component
+
+        Public Shadows Event CellClick As DataGridViewCellEventHandler
+        Public Shadows Event CellDoubleClick As DataGridViewCellEventHandler
+        Public Shadows Event CellEndEdit As DataGridViewCellEventHandler
+        Public Shadows Event CellValueChanged As DataGridViewCellEventHandler
+        Public Shadows Event CellValidated As DataGridViewCellEventHandler
+        Public Shadows Event CellBeginEdit As DataGridViewCellCancelEventHandler
+        Public Shadows Event DataError As DataGridViewDataErrorEventHandler
+        Public Shadows Event CellValidating As DataGridViewCellValidatingEventHandler
+
+        Private _borderStyle As BorderStyle
+        Public Shadows Property BorderStyle As BorderStyle
+            Get
+                Return _borderStyle
+            End Get
+            Set(value As BorderStyle)
+                _borderStyle = value
+                MyBase.BorderStyle = VwgStyles.ToWinForms(value)
+            End Set
+        End Property
+        Public Property BorderColor As BorderColor
+        Public Property BorderWidth As BorderWidth
+        Public Property CustomStyle As String
+        Public Property CustomTemplate As String
+        Public ReadOnly Property Context As IContext Implements Control.Context
+            Get
+                Return VWGContext.Current
+            End Get
+        End Property
+        Public Property AllowDrag As Boolean Implements Component.AllowDrag
+        Public Property AllowDragTargetsPropagation As Boolean
+        ''' <summary>VWG paging: the desktop grid shows every row, so these are kept only as set.</summary>
+        Public Property UseInternalPaging As Boolean
+        Public Property ItemsPerPage As Integer
+        Public Property DisableNavigation As Boolean
+        Public Property CurrentPage As Integer = 1
+
+        Public Sub New()
+            RowTemplate = New DataGridViewRow()
+        End Sub
+
+        Protected Overrides Sub OnCellClick(e As WF.DataGridViewCellEventArgs)
+            MyBase.OnCellClick(e)
+            RaiseEvent CellClick(Me, New DataGridViewCellEventArgs(e.ColumnIndex, e.RowIndex))
+        End Sub
+        Protected Overrides Sub OnCellDoubleClick(e As WF.DataGridViewCellEventArgs)
+            MyBase.OnCellDoubleClick(e)
+            RaiseEvent CellDoubleClick(Me, New DataGridViewCellEventArgs(e.ColumnIndex, e.RowIndex))
+        End Sub
+        Protected Overrides Sub OnCellEndEdit(e As WF.DataGridViewCellEventArgs)
+            MyBase.OnCellEndEdit(e)
+            RaiseEvent CellEndEdit(Me, New DataGridViewCellEventArgs(e.ColumnIndex, e.RowIndex))
+        End Sub
+        Protected Overrides Sub OnCellValueChanged(e As WF.DataGridViewCellEventArgs)
+            MyBase.OnCellValueChanged(e)
+            RaiseEvent CellValueChanged(Me, New DataGridViewCellEventArgs(e.ColumnIndex, e.RowIndex))
+        End Sub
+        Protected Overrides Sub OnCellValidated(e As WF.DataGridViewCellEventArgs)
+            MyBase.OnCellValidated(e)
+            RaiseEvent CellValidated(Me, New DataGridViewCellEventArgs(e.ColumnIndex, e.RowIndex))
+        End Sub
+        Protected Overrides Sub OnCellBeginEdit(e As WF.DataGridViewCellCancelEventArgs)
+            MyBase.OnCellBeginEdit(e)
+            Dim args As New DataGridViewCellCancelEventArgs(e.ColumnIndex, e.RowIndex) With {.Cancel = e.Cancel}
+            RaiseEvent CellBeginEdit(Me, args)
+            e.Cancel = args.Cancel
+        End Sub
+        Protected Overrides Sub OnDataError(displayErrorDialogIfNoHandler As Boolean, e As WF.DataGridViewDataErrorEventArgs)
+            Dim args As New DataGridViewDataErrorEventArgs(e.Exception, e.ColumnIndex, e.RowIndex, e.Context)
+            RaiseEvent DataError(Me, args)
+            e.ThrowException = args.ThrowException
+            e.Cancel = args.Cancel
+        End Sub
+        Protected Overrides Sub OnCellValidating(e As WF.DataGridViewCellValidatingEventArgs)
+            MyBase.OnCellValidating(e)
+            Dim args As New DataGridViewCellValidatingEventArgs(e.ColumnIndex, e.RowIndex, e.FormattedValue) With {.Cancel = e.Cancel}
+            RaiseEvent CellValidating(Me, args)
+            e.Cancel = args.Cancel
+        End Sub
+    End Class
+
+End Namespace
