@@ -52,11 +52,4 @@ Partial Public Class R101
     Friend WithEvents TextBox118 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox119 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox3 As Telerik.Reporting.TextBox
-
-    ''' <summary>
-    ''' Source is auto-implemented, so it holds Nothing until something assigns it, and code that
-    ''' reads it must allow for that. An assigned but empty list is a different case: it is not
-    ''' Nothing, but it has no items to enumerate.
-    ''' </summary>
-    Public Property Source() As List(Of R101.Formula)
 End Class

@@ -17,9 +17,6 @@ Partial Public Class R37
     Private WithEvents TextBox208 As Telerik.Reporting.TextBox
     Private WithEvents txtRubricaProfessor As Telerik.Reporting.TextBox
 
-    Private Property tbAluno As Telerik.Reporting.Table
-    Private Property tbEE As Telerik.Reporting.Table
-
     Public Sub New()
         InitializeComponent()
     End Sub

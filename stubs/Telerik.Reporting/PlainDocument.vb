@@ -48,7 +48,8 @@ Friend Module PlainDocument
                         Continue For ' a property that can't be read for this row is left out
                     End Try
                     If TypeOf v Is Byte() OrElse TypeOf v Is Global.System.Drawing.Image Then Continue For
-                    If v IsNot Nothing AndAlso IsList(v) Then lists.Add(v) Else cells.Add(p.Name & ": " & Convert.ToString(v))
+                    ' a list, or an object of the program's own (not a framework value), is listed under the row
+                    If v IsNot Nothing AndAlso (IsList(v) OrElse (v.GetType().IsClass AndAlso Not If(v.GetType().Namespace, "").StartsWith("System"))) Then lists.Add(v) Else cells.Add(p.Name & ": " & Convert.ToString(v))
                 Next
             End If
             res.Add(indent & String.Join(" | ", cells))

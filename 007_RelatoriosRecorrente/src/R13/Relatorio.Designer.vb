@@ -1,0 +1,63 @@
+Namespace R13
+Partial Public Class Relatorio
+    Inherits Telerik.Reporting.Report
+    Friend WithEvents ObjectDataSource1 As Telerik.Reporting.ObjectDataSource
+    Friend WithEvents ReportFooterSection1 As Telerik.Reporting.ReportFooterSection
+    Friend WithEvents ReportHeaderSection1 As Telerik.Reporting.ReportHeaderSection
+    Friend WithEvents Shape1 As Telerik.Reporting.Shape
+    Friend WithEvents Shape2 As Telerik.Reporting.Shape
+    Friend WithEvents Table1 As Telerik.Reporting.Table
+    Friend WithEvents TextBox1 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox10 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox11 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox12 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox13 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox14 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox15 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox16 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox160 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox17 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox18 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox19 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox2 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox20 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox21 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox22 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox23 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox24 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox25 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox26 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox27 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox28 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox29 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox3 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox30 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox31 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox32 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox33 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox34 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox35 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox36 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox37 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox38 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox39 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox4 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox40 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox41 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox42 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox44 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox46 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox48 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox5 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox50 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox6 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox7 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox8 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox9 As Telerik.Reporting.TextBox
+    Friend WithEvents detail As Telerik.Reporting.DetailSection
+    Friend WithEvents pageFooterSection1 As Telerik.Reporting.PageFooterSection
+    Friend WithEvents pageHeaderSection1 As Telerik.Reporting.PageHeaderSection
+    Friend WithEvents pbLogoCentral As Telerik.Reporting.PictureBox
+    Friend WithEvents txtAnoLetivo As Telerik.Reporting.TextBox
+End Class
+End Namespace

@@ -1,0 +1,41 @@
+' Table Imagem of the Imagens database (ActiveRecord over the SubSonic stand-in).
+Imports SubSonic
+
+Namespace GalmelioDal.DALIMAGENS
+
+    Public Class Imagem
+        Inherits ActiveRecord(Of Imagem)
+
+        Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(Imagem), "Imagem", "SubSonicProviderImagens", "Pk_Imagem")
+
+        Public Shared ReadOnly Property Pk_ImagemColumn As TableSchema.TableColumn = Col("Pk_Imagem")
+        Public Shared ReadOnly Property Fk_AlunoColumn As TableSchema.TableColumn = Col("Fk_Aluno")
+        Public Shared ReadOnly Property ImagemXColumn As TableSchema.TableColumn = Col("ImagemX")
+
+        Public Class Columns
+            Public Const Pk_Imagem As String = "Pk_Imagem"
+            Public Const Fk_Aluno As String = "Fk_Aluno"
+            Public Const ImagemX As String = "ImagemX"
+        End Class
+
+        Public Property Pk_Imagem As Integer
+        Public Property Fk_Aluno As Integer
+        Public Property ImagemX As Byte()
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(keyID As Object)
+            MyBase.New(keyID)
+        End Sub
+
+        Public Sub New(columnName As String, columnValue As Object)
+            MyBase.New(columnName, columnValue)
+        End Sub
+    End Class
+
+    Public Class ImagemCollection
+        Inherits ActiveList(Of Imagem, ImagemCollection)
+    End Class
+
+End Namespace

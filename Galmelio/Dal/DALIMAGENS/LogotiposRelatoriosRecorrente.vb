@@ -1,0 +1,62 @@
+' Table LogotiposRelatoriosRecorrente of the Imagens database (ActiveRecord over the SubSonic stand-in).
+Imports SubSonic
+
+Namespace GalmelioDal.DALIMAGENS
+
+    Public Class LogotiposRelatoriosRecorrente
+        Inherits ActiveRecord(Of LogotiposRelatoriosRecorrente)
+
+        Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(LogotiposRelatoriosRecorrente), "LogotiposRelatoriosRecorrente", "SubSonicProviderImagens", "Pk_LogotiposRelatoriosRecorrente")
+
+        Public Shared ReadOnly Property Pk_LogotiposRelatoriosRecorrenteColumn As TableSchema.TableColumn = Col("Pk_LogotiposRelatoriosRecorrente")
+        Public Shared ReadOnly Property Fk_EscolaColumn As TableSchema.TableColumn = Col("Fk_Escola")
+        Public Shared ReadOnly Property LogotipoEscolaColumn As TableSchema.TableColumn = Col("LogotipoEscola")
+        Public Shared ReadOnly Property LogotipoEscolaDireitaColumn As TableSchema.TableColumn = Col("LogotipoEscolaDireita")
+        Public Shared ReadOnly Property LogotipoFundoSocialEuropeuColumn As TableSchema.TableColumn = Col("LogotipoFundoSocialEuropeu")
+        Public Shared ReadOnly Property LogotipoMinisterioColumn As TableSchema.TableColumn = Col("LogotipoMinisterio")
+        Public Shared ReadOnly Property LogotipoMinisterioTrabalhoColumn As TableSchema.TableColumn = Col("LogotipoMinisterioTrabalho")
+
+        Public Class Columns
+            Public Const Pk_LogotiposRelatoriosRecorrente As String = "Pk_LogotiposRelatoriosRecorrente"
+            Public Const Fk_Escola As String = "Fk_Escola"
+            Public Const LogotipoEscola As String = "LogotipoEscola"
+            Public Const LogotipoEscolaDireita As String = "LogotipoEscolaDireita"
+            Public Const LogotipoFundoSocialEuropeu As String = "LogotipoFundoSocialEuropeu"
+            Public Const LogotipoMinisterio As String = "LogotipoMinisterio"
+            Public Const LogotipoMinisterioTrabalho As String = "LogotipoMinisterioTrabalho"
+        End Class
+
+        Public Property Pk_LogotiposRelatoriosRecorrente As Integer
+        Public Property Fk_Escola As Integer
+        Public Property LogotipoEscola As Byte()
+        Public Property LogotipoEscolaDireita As Boolean
+        Public Property LogotipoFundoSocialEuropeu As Byte()
+        Public Property LogotipoMinisterio As Byte()
+        Public Property LogotipoMinisterioTrabalho As Byte()
+
+        Public Property LogotipoEscolaDireitaHasValue As Boolean
+            Get
+                Return HasValue("LogotipoEscolaDireita")
+            End Get
+            Set(value As Boolean)
+                SetHasValue("LogotipoEscolaDireita", value)
+            End Set
+        End Property
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(keyID As Object)
+            MyBase.New(keyID)
+        End Sub
+
+        Public Sub New(columnName As String, columnValue As Object)
+            MyBase.New(columnName, columnValue)
+        End Sub
+    End Class
+
+    Public Class LogotiposRelatoriosRecorrenteCollection
+        Inherits ActiveList(Of LogotiposRelatoriosRecorrente, LogotiposRelatoriosRecorrenteCollection)
+    End Class
+
+End Namespace

@@ -1,0 +1,41 @@
+' Table Nacionalidade_Misi of the Misi database (ActiveRecord over the SubSonic stand-in).
+Imports SubSonic
+
+Namespace GalmelioDal.DALMISI
+
+    Public Class Nacionalidade_Misi
+        Inherits ActiveRecord(Of Nacionalidade_Misi)
+
+        Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(Nacionalidade_Misi), "Nacionalidade_Misi", "SubSonicProviderMISI", "Pk_Nacionalidade_Misi")
+
+        Public Shared ReadOnly Property Pk_Nacionalidade_MisiColumn As TableSchema.TableColumn = Col("Pk_Nacionalidade_Misi")
+        Public Shared ReadOnly Property NacionalidadeColumn As TableSchema.TableColumn = Col("Nacionalidade")
+        Public Shared ReadOnly Property SiglaColumn As TableSchema.TableColumn = Col("Sigla")
+
+        Public Class Columns
+            Public Const Pk_Nacionalidade_Misi As String = "Pk_Nacionalidade_Misi"
+            Public Const Nacionalidade As String = "Nacionalidade"
+            Public Const Sigla As String = "Sigla"
+        End Class
+
+        Public Property Pk_Nacionalidade_Misi As Integer
+        Public Property Nacionalidade As String
+        Public Property Sigla As String
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(keyID As Object)
+            MyBase.New(keyID)
+        End Sub
+
+        Public Sub New(columnName As String, columnValue As Object)
+            MyBase.New(columnName, columnValue)
+        End Sub
+    End Class
+
+    Public Class Nacionalidade_MisiCollection
+        Inherits ActiveList(Of Nacionalidade_Misi, Nacionalidade_MisiCollection)
+    End Class
+
+End Namespace

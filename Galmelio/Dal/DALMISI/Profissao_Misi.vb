@@ -1,0 +1,44 @@
+' Table Profissao_Misi of the Misi database (ActiveRecord over the SubSonic stand-in).
+Imports SubSonic
+
+Namespace GalmelioDal.DALMISI
+
+    Public Class Profissao_Misi
+        Inherits ActiveRecord(Of Profissao_Misi)
+
+        Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(Profissao_Misi), "Profissao_Misi", "SubSonicProviderMISI", "Pk_ProfissaoMISI")
+
+        Public Shared ReadOnly Property Pk_ProfissaoMISIColumn As TableSchema.TableColumn = Col("Pk_ProfissaoMISI")
+        Public Shared ReadOnly Property Classe_IdColumn As TableSchema.TableColumn = Col("Classe_Id")
+        Public Shared ReadOnly Property CodProfColumn As TableSchema.TableColumn = Col("CodProf")
+        Public Shared ReadOnly Property ProfissaoColumn As TableSchema.TableColumn = Col("Profissao")
+
+        Public Class Columns
+            Public Const Pk_ProfissaoMISI As String = "Pk_ProfissaoMISI"
+            Public Const Classe_Id As String = "Classe_Id"
+            Public Const CodProf As String = "CodProf"
+            Public Const Profissao As String = "Profissao"
+        End Class
+
+        Public Property Pk_ProfissaoMISI As Integer
+        Public Property Classe_Id As Integer
+        Public Property CodProf As String
+        Public Property Profissao As String
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(keyID As Object)
+            MyBase.New(keyID)
+        End Sub
+
+        Public Sub New(columnName As String, columnValue As Object)
+            MyBase.New(columnName, columnValue)
+        End Sub
+    End Class
+
+    Public Class Profissao_MisiCollection
+        Inherits ActiveList(Of Profissao_Misi, Profissao_MisiCollection)
+    End Class
+
+End Namespace
