@@ -46,6 +46,15 @@ Namespace GalmelioMais.Core.Extensions.Data
             If dr Is Nothing OrElse Not dr.Table.Columns.Contains(coluna) Then Return valorDefault
             Return Conv.To(dr(coluna), valorDefault)
         End Function
+
+        ''' <summary>The distinct non-null values of a column of the rows, as integers.</summary>
+        <Extension> Public Function Distinct(rows As IEnumerable(Of DataRow), coluna As String) As List(Of Integer)
+            Return Collections.Lists.Distinct(Of DataRow, Integer)(rows, coluna)
+        End Function
+
+        <Extension> Public Function Distinct(Of K)(rows As IEnumerable(Of DataRow), coluna As String) As List(Of K)
+            Return Collections.Lists.Distinct(Of DataRow, K)(rows, coluna)
+        End Function
     End Module
 
     Public Module DataTables
@@ -135,6 +144,11 @@ Namespace GalmelioMais.Core.Extensions.Data
             Return lista
         End Function
 
+        ''' <summary>Id column to text column (the usual id → name look-up).</summary>
+        <Extension> Public Function ToDictionary(dt As DataTable, colunaChave As String, colunaValor As String) As Dictionary(Of Integer, String)
+            Return dt.ToDictionary(Of Integer, String)(colunaChave, colunaValor)
+        End Function
+
         ''' <summary>Key column to value column; a repeated key keeps its first value.</summary>
         <Extension> Public Function ToDictionary(Of K, V)(dt As DataTable, colunaChave As String, colunaValor As String) As Dictionary(Of K, V)
             Dim d As New Dictionary(Of K, V)
@@ -198,8 +212,17 @@ Namespace GalmelioMais.Core.Extensions.Collections
 
 
     Public Module Lists
-        ''' <summary>True when value is one of the list.</summary>
-        <Extension> Public Function IsIn(Of T)(value As T, ParamArray lista As T()) As Boolean
+        ''' <summary>True when value is one of the list. x.IsIn(…) is there for numbers and texts only, so that a
+        ''' plain IsIn(value, …) inside a class is not taken as an extension of the class itself.</summary>
+        Public Function IsIn(Of T)(value As T, ParamArray lista As T()) As Boolean
+            Return lista.Contains(value)
+        End Function
+
+        <Extension> Public Function IsIn(value As Integer, ParamArray lista As Integer()) As Boolean
+            Return lista.Contains(value)
+        End Function
+
+        <Extension> Public Function IsIn(value As String, ParamArray lista As String()) As Boolean
             Return lista.Contains(value)
         End Function
 

@@ -56,6 +56,12 @@ Namespace GalmelioMais.Core.Extensions
             Tiff
         End Enum
 
+        ''' <summary>The picture in the bytes; Nothing when there are none.</summary>
+        Public Function ToImage(bytes As Byte()) As Image
+            If bytes Is Nothing OrElse bytes.Length = 0 Then Return Nothing
+            Return Image.FromStream(New MemoryStream(bytes))
+        End Function
+
         ''' <summary>The picture format told by the first bytes; NotValid when none matches.</summary>
         Public Function GetImageFormat(bytes As Byte()) As MyImageFormat
             If bytes Is Nothing OrElse bytes.Length < 4 Then Return MyImageFormat.NotValid
@@ -121,7 +127,8 @@ Namespace GalmelioMais.Core.Extensions
 
         ''' <summary>The picture in the bytes, or a blank white picture when there are none.</summary>
         <Extension> Public Function ToWhiteImageIfEmpty(bytes As Byte()) As Image
-            If bytes IsNot Nothing AndAlso bytes.Length > 0 Then Return Image.FromStream(New MemoryStream(bytes))
+            Dim img = Images.ToImage(bytes)
+            If img IsNot Nothing Then Return img
             Dim bmp As New Bitmap(1, 1)
             bmp.SetPixel(0, 0, Color.White)
             Return bmp

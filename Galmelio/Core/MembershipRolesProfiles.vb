@@ -25,6 +25,32 @@ Namespace MembershipRolesProfiles
         End Function
     End Class
 
+    Public Class PasswordValidationResult
+        Public Property ErrorList As New List(Of String)
+
+        Public Function GetErrorsToString() As String
+            Return String.Join(Environment.NewLine, ErrorList)
+        End Function
+    End Class
+
+    ''' <summary>Checks a new password against the rules of the configured membership provider.</summary>
+    Public NotInheritable Class PasswordService
+        ''' <summary>An empty password passes: it means the password is left as it is.</summary>
+        Public Shared Function ValidatePassword(password As String) As PasswordValidationResult
+            Dim r As New PasswordValidationResult
+            If String.IsNullOrEmpty(password) Then Return r
+            Dim p = System.Web.Security.Membership.Provider
+            If password.Length < p.MinRequiredPasswordLength Then r.ErrorList.Add("A password deve ter pelo menos {0} caracteres.".FormatWith(p.MinRequiredPasswordLength))
+            If password.Count(Function(c) Not Char.IsLetterOrDigit(c)) < p.MinRequiredNonAlphanumericCharacters Then
+                r.ErrorList.Add("A password deve ter pelo menos {0} caracteres que não sejam letras nem algarismos.".FormatWith(p.MinRequiredNonAlphanumericCharacters))
+            End If
+            If p.PasswordStrengthRegularExpression <> "" AndAlso Not Text.RegularExpressions.Regex.IsMatch(password, p.PasswordStrengthRegularExpression) Then
+                r.ErrorList.Add("A password não cumpre as regras de segurança definidas.")
+            End If
+            Return r
+        End Function
+    End Class
+
 End Namespace
 
 Namespace MembershipRolesProfiles.RGPD

@@ -125,11 +125,7 @@ Namespace SubSonic
             LoadByParam(columnName, columnValue)
         End Sub
 
-        Public Sub LoadByKey(keyID As Object)
-            LoadByParam(Schema.PrimaryKey.ColumnName, keyID)
-        End Sub
-
-        Public Sub LoadByParam(columnName As String, value As Object)
+        Private Sub LoadByParam(columnName As String, value As Object)
             Using rd = New [Select]().From(Schema).Where(columnName).IsEqualTo(value).Top(1).ExecuteReader()
                 If rd.Read() Then Load(rd)
             End Using
@@ -146,33 +142,20 @@ Namespace SubSonic
             MarkOld()
         End Sub
 
-        Public Sub Load(row As DataRow)
-            RecordMapper.Fill(Me, row.Table.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToList(), row.ItemArray)
-            MarkOld()
-        End Sub
-
         Public Sub MarkOld() Implements IActiveRecord.MarkOld
             IsNew = False : _loaded = True
-        End Sub
-
-        Public Sub MarkNew()
-            IsNew = True
         End Sub
 
         Public Function IsLoaded() As Boolean
             Return _loaded
         End Function
 
-        Public Function GetColumnValue(Of TValue)(columnName As String) As TValue
-            Return RecordMapper.ConvertTo(Of TValue)(GetType(T).GetProperty(Schema.GetColumn(columnName).PropertyName).GetValue(Me))
-        End Function
-
-        Public Sub SetColumnValue(columnName As String, value As Object)
+        Private Sub SetColumnValue(columnName As String, value As Object)
             Dim p = GetType(T).GetProperty(Schema.GetColumn(columnName).PropertyName)
             p.SetValue(Me, RecordMapper.ConvertValue(value, p.PropertyType))
         End Sub
 
-        Public Function GetPrimaryKeyValue() As Object
+        Private Function GetPrimaryKeyValue() As Object
             Return GetType(T).GetProperty(Schema.PrimaryKey.PropertyName).GetValue(Me)
         End Function
 
@@ -208,31 +191,12 @@ Namespace SubSonic
             MarkOld()
         End Sub
 
-        Public Sub Save(userID As Integer)
-            Save(userID.ToString())
-        End Sub
-
-        ''' <summary>Deletes this record's row.</summary>
-        Public Sub Delete()
-            Delete(GetPrimaryKeyValue())
-        End Sub
-
         Public Shared Function Delete(keyID As Object) As Integer
             Return Delete(Schema.PrimaryKey.ColumnName, keyID)
         End Function
 
         Public Shared Function Delete(columnName As String, value As Object) As Integer
             Return New Delete().From(Schema).Where(columnName).IsEqualTo(value).Execute()
-        End Function
-
-        Public Shared Function Destroy(keyID As Object) As Integer
-            Return Delete(keyID)
-        End Function
-
-        Public Shared Function FetchByID(keyID As Object) As T
-            Dim r As New T()
-            r.LoadByKey(keyID)
-            Return If(r.IsLoaded(), r, Nothing)
         End Function
 
         ''' <summary>The table's query (Query.Where(column, value) … ExecuteAsCollection).</summary>
@@ -250,13 +214,6 @@ Namespace SubSonic
             Return New XElement(GetType(T).Name, Schema.Columns.Select(Function(c) New XElement(c.ColumnName, GetType(T).GetProperty(c.PropertyName).GetValue(Me)))).ToString()
         End Function
 
-        Public Shared Function FetchAll() As IDataReader
-            Return New [Select]().From(Schema).ExecuteReader()
-        End Function
-
-        Public Shared Function FetchByParameter(columnName As String, value As Object) As IDataReader
-            Return New [Select]().From(Schema).Where(columnName).IsEqualTo(value).ExecuteReader()
-        End Function
     End Class
 
     ''' <summary>A list of records loaded with the conditions and order given before Load.</summary>
@@ -285,19 +242,8 @@ Namespace SubSonic
                 Case Comparison.In : c.In(value)
                 Case Comparison.NotIn : c.NotIn(value)
                 Case Comparison.Is : c.IsNull()
-                Case Comparison.IsNot : c.IsNotNull()
                 Case Else : c.Values.Add(value) : c.Comparison = comparison : _query.Constraints.Add(c)
             End Select
-            Return CType(Me, ListType)
-        End Function
-
-        Public Function BetweenAnd(columnName As String, low As Date, high As Date) As ListType
-            Cond(columnName).IsBetweenAnd(low, high)
-            Return CType(Me, ListType)
-        End Function
-
-        Public Function OrderByAsc(columnName As String) As ListType
-            _query.OrderAsc(columnName)
             Return CType(Me, ListType)
         End Function
 
@@ -321,32 +267,14 @@ Namespace SubSonic
             End Using
         End Sub
 
-        Public Sub Load(rd As IDataReader)
-            LoadAndCloseReader(rd)
-        End Sub
-
         Public Function GetList() As List(Of ItemType)
             Return New List(Of ItemType)(Me)
         End Function
 
-        Public Sub SaveAll(userName As String)
+        Public Sub BatchSave(Optional userName As String = Nothing)
             For Each x In Me : x.Save(userName) : Next
         End Sub
 
-        Public Sub BatchSave(Optional userName As String = Nothing)
-            SaveAll(userName)
-        End Sub
-
-        ''' <summary>The rows as a table whose columns are the record's columns.</summary>
-        Public Function ToDataTable() As DataTable
-            Dim s = ActiveRecord(Of ItemType).Schema
-            Dim t As New DataTable(s.TableName)
-            For Each c In s.Columns : t.Columns.Add(c.ColumnName, c.SystemType) : Next
-            For Each x In Me
-                t.Rows.Add(s.Columns.Select(Function(c) If(GetType(ItemType).GetProperty(c.PropertyName).GetValue(x), DBNull.Value)).ToArray())
-            Next
-            Return t
-        End Function
     End Class
 
 End Namespace

@@ -69,14 +69,9 @@ Namespace SubSonic
             End SyncLock
         End Function
 
-        ''' <summary>Replaces a provider's connection string (the program sets them at start).</summary>
-        Public Shared Sub SetConnectionString(providerName As String, connectionString As String)
-            SyncLock _providers
-                _providers(providerName) = New DataProvider With {.Name = providerName, .ConnectionString = connectionString}
-            End SyncLock
-        End Sub
-
+        ''' <summary>The command of a statement (its text goes to the trace listeners, category SubSonic).</summary>
         Friend Shared Function CreateCommand(cn As MySqlConnection, sql As String, params As IList(Of Object)) As MySqlCommand
+            Trace.WriteLine(sql & If(params.Count > 0, "  -- " & String.Join(", ", params.Select(Function(p, i) "@p" & i & "=" & Convert.ToString(p))), ""), "SubSonic")
             Dim cmd As New MySqlCommand(sql, cn)
             For i = 0 To params.Count - 1
                 cmd.Parameters.AddWithValue("@p" & i, If(params(i), DBNull.Value))

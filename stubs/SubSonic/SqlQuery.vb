@@ -1,7 +1,6 @@
 ' Stand-in for SubSonic 2: the query builder (Select/Delete … From, joins, Where/And/Or constraints, ordering,
 ' aggregates). The SQL is written for MariaDB in sql_mode MSSQL ([brackets]) and run with parameters.
 Imports System.Globalization
-Imports System.Reflection
 
 Namespace SubSonic
 
@@ -49,21 +48,6 @@ Namespace SubSonic
         Public Shared Function GroupBy(column As Object, Optional [alias] As String = Nothing) As Aggregate
             Return Make(column, [alias], AggregateFunction.GroupBy)
         End Function
-        Public Shared Function Count(column As Object, Optional [alias] As String = Nothing) As Aggregate
-            Return Make(column, [alias], AggregateFunction.Count)
-        End Function
-        Public Shared Function Sum(column As Object, Optional [alias] As String = Nothing) As Aggregate
-            Return Make(column, [alias], AggregateFunction.Sum)
-        End Function
-        Public Shared Function Max(column As Object, Optional [alias] As String = Nothing) As Aggregate
-            Return Make(column, [alias], AggregateFunction.Max)
-        End Function
-        Public Shared Function Min(column As Object, Optional [alias] As String = Nothing) As Aggregate
-            Return Make(column, [alias], AggregateFunction.Min)
-        End Function
-        Public Shared Function Avg(column As Object, Optional [alias] As String = Nothing) As Aggregate
-            Return Make(column, [alias], AggregateFunction.Avg)
-        End Function
 
         Private Shared Function Make(column As Object, [alias] As String, fn As AggregateFunction) As Aggregate
             Return If([alias] Is Nothing, New Aggregate(column, fn), New Aggregate(column, [alias], fn))
@@ -105,9 +89,6 @@ Namespace SubSonic
         Public Function IsGreaterThanOrEqualTo(value As Object) As SqlQuery
             Return Done(Comparison.GreaterOrEquals, value)
         End Function
-        Public Function IsLessThan(value As Object) As SqlQuery
-            Return Done(Comparison.LessThan, value)
-        End Function
         Public Function IsLessThanOrEqualTo(value As Object) As SqlQuery
             Return Done(Comparison.LessOrEquals, value)
         End Function
@@ -119,9 +100,6 @@ Namespace SubSonic
         End Function
         Public Function IsNull() As SqlQuery
             Return Done(Comparison.Is)
-        End Function
-        Public Function IsNotNull() As SqlQuery
-            Return Done(Comparison.IsNot)
         End Function
         Public Function IsBetweenAnd(low As Object, high As Object) As SqlQuery
             Return Done(Comparison.BetweenAnd, low, high)
@@ -144,6 +122,8 @@ Namespace SubSonic
                 Case Comparison.IsNot : Return col & " IS NOT NULL"
                 Case Comparison.BetweenAnd : Return col & " BETWEEN " & p(Values(0)) & " AND " & p(Values(1))
                 Case Comparison.In, Comparison.NotIn
+                    Dim subQuery = If(Values.Count = 1, TryCast(Values(0), SqlQuery), Nothing)
+                    If subQuery IsNot Nothing Then Return col & If(Comparison = Comparison.In, " IN (", " NOT IN (") & subQuery.BuildSql(params) & ")"
                     Dim items = If(Values.Count = 0, "NULL", String.Join(", ", Values.Select(Function(v) p(v))))
                     Return col & If(Comparison = Comparison.In, " IN (", " NOT IN (") & items & ")"
                 Case Else
@@ -152,26 +132,20 @@ Namespace SubSonic
         End Function
     End Class
 
-    ''' <summary>A query: SELECT, DELETE or UPDATE over the From table and its joins.</summary>
+    ''' <summary>A query: SELECT or DELETE over the From table and its joins.</summary>
     Public Class SqlQuery
         Friend SelectColumns As New List(Of Object)
         Friend FromTables As New List(Of TableSchema.Table)
         Friend Joins As New List(Of Tuple(Of String, TableSchema.TableColumn, TableSchema.TableColumn))
         Friend Constraints As New List(Of Constraint)
         Friend Orders As New List(Of String)
-        Friend Sets As New List(Of Tuple(Of Object, Object))
         Friend Kind As String = "SELECT"
-        Friend TopCount As String
-        Friend IsDistinct As Boolean
+        Friend TopCount As Integer
         Friend PageIndex, PageSize As Integer
 
         Public Function From(ParamArray tables As TableSchema.Table()) As SqlQuery
             FromTables.AddRange(tables)
             Return Me
-        End Function
-
-        Public Function From(Of T As {New})() As SqlQuery
-            Return From(TableSchema.Table.ForType(GetType(T)))
         End Function
 
         Public Function InnerJoin(fromColumn As TableSchema.TableColumn, toColumn As TableSchema.TableColumn) As SqlQuery
@@ -184,21 +158,12 @@ Namespace SubSonic
             Return Me
         End Function
 
-        Public Function RightOuterJoin(fromColumn As TableSchema.TableColumn, toColumn As TableSchema.TableColumn) As SqlQuery
-            Joins.Add(Tuple.Create("RIGHT OUTER JOIN", fromColumn, toColumn))
-            Return Me
-        End Function
-
         Public Function Where(column As Object) As Constraint
             Return New Constraint(Me, "WHERE", column)
         End Function
 
         Public Function [And](column As Object) As Constraint
             Return New Constraint(Me, "AND", column)
-        End Function
-
-        Public Function [Or](column As Object) As Constraint
-            Return New Constraint(Me, "OR", column)
         End Function
 
         Public Function OrderAsc(ParamArray columns As Object()) As SqlQuery
@@ -211,24 +176,14 @@ Namespace SubSonic
             Return Me
         End Function
 
-        Public Function Top(count As Object) As SqlQuery
-            TopCount = CStr(count)
-            Return Me
-        End Function
-
-        Public Function Distinct() As SqlQuery
-            IsDistinct = True
-            Return Me
-        End Function
-
+        ''' <summary>One page of the rows (pages count from 1).</summary>
         Public Function Paged(currentPage As Integer, pageSize As Integer) As SqlQuery
             PageIndex = currentPage : Me.PageSize = pageSize
             Return Me
         End Function
 
-        ''' <summary>UPDATE … SET column = value (Update queries).</summary>
-        Public Function [Set](column As Object, value As Object) As SqlQuery
-            Sets.Add(Tuple.Create(column, value))
+        Friend Function Top(count As Integer) As SqlQuery
+            TopCount = count
             Return Me
         End Function
 
@@ -252,8 +207,9 @@ Namespace SubSonic
             Return l
         End Function
 
+        ''' <summary>A value as a parameter: Nothing and an unset date (Date.MinValue) are NULL, enums their number.</summary>
         Friend Shared Function DbValue(v As Object) As Object
-            If v Is Nothing Then Return DBNull.Value
+            If v Is Nothing OrElse (TypeOf v Is Date AndAlso CDate(v) = Date.MinValue) Then Return DBNull.Value
             If TypeOf v Is [Enum] Then Return Convert.ToInt32(v)
             Return v
         End Function
@@ -273,7 +229,7 @@ Namespace SubSonic
 
         Private Iterator Function AllTables() As IEnumerable(Of TableSchema.Table)
             For Each t In FromTables : Yield t : Next
-            For Each j In Joins : Yield j.Item2.Table : Next
+            For Each j In Joins : Yield j.Item2.Table : Yield j.Item3.Table : Next
         End Function
 
         ''' <summary>A column as SQL: a TableColumn or a plain name found in the From table or a joined one gets its table.</summary>
@@ -306,19 +262,17 @@ Namespace SubSonic
         Friend Function BuildSql(params As List(Of Object)) As String
             Dim sb As New Text.StringBuilder()
             Dim fromPart = " FROM " & String.Join(", ", FromTables.Select(Function(t) TableSql(t)))
+            ' The join brings in the first column's table (the second one's when the first is already there).
+            Dim present = FromTables.ToList()
             For Each j In Joins
-                fromPart &= " " & j.Item1 & " " & TableSql(j.Item2.Table) & " ON " & j.Item2.QualifiedName & " = " & j.Item3.QualifiedName
+                Dim t = If(present.Contains(j.Item2.Table) AndAlso Not present.Contains(j.Item3.Table), j.Item3.Table, j.Item2.Table)
+                present.Add(t)
+                fromPart &= " " & j.Item1 & " " & TableSql(t) & " ON " & j.Item2.QualifiedName & " = " & j.Item3.QualifiedName
             Next
             Select Case Kind
                 Case "DELETE" : sb.Append("DELETE " & If(Joins.Count > 0, FromTables(0).QualifiedName, "") & fromPart)
-                Case "UPDATE"
-                    sb.Append("UPDATE " & TableSql(FromTables(0)) & " SET ")
-                    sb.Append(String.Join(", ", Sets.Select(Function(s)
-                                                                params.Add(DbValue(s.Item2))
-                                                                Return ColumnSql(s.Item1) & " = @p" & (params.Count - 1)
-                                                            End Function)))
                 Case Else
-                    sb.Append("SELECT " & If(IsDistinct, "DISTINCT ", "") & SelectList() & fromPart)
+                    sb.Append("SELECT " & SelectList() & fromPart)
             End Select
             For Each c In Constraints
                 sb.Append(" " & c.Conjunction & " " & c.ToSql(params))
@@ -328,8 +282,8 @@ Namespace SubSonic
             If Orders.Count > 0 Then sb.Append(" ORDER BY " & String.Join(", ", Orders))
             If PageSize > 0 Then
                 sb.Append(" LIMIT " & PageSize & " OFFSET " & (Math.Max(PageIndex, 1) - 1) * PageSize)
-            ElseIf Not String.IsNullOrEmpty(TopCount) Then
-                sb.Append(" LIMIT " & TopCount.Trim())
+            ElseIf TopCount > 0 Then
+                sb.Append(" LIMIT " & TopCount)
             End If
             Return sb.ToString()
         End Function
@@ -352,10 +306,6 @@ Namespace SubSonic
             Return Convert.ToString(v, CultureInfo.InvariantCulture)
         End Function
 
-        Public Overrides Function ToString() As String
-            Return BuildSqlStatement()
-        End Function
-
         ' ---- execution ----
 
         Public Function ExecuteDataSet() As DataSet
@@ -368,7 +318,7 @@ Namespace SubSonic
             Return DataService.GetReader(Provider, BuildSql(params), params)
         End Function
 
-        Public Function ExecuteScalar() As Object
+        Private Function ExecuteScalar() As Object
             Dim params As New List(Of Object)
             Return DataService.ExecuteScalar(Provider, BuildSql(params), params)
         End Function
@@ -382,10 +332,6 @@ Namespace SubSonic
         Public Function Execute() As Integer
             Dim params As New List(Of Object)
             Return DataService.ExecuteQuery(Provider, BuildSql(params), params)
-        End Function
-
-        Public Function GetRecordCount() As Integer
-            Return ExecuteDataSet().Tables(0).Rows.Count
         End Function
 
         Public Function ExecuteAsCollection(Of ListType As {IActiveList, New})() As ListType
@@ -411,9 +357,6 @@ Namespace SubSonic
             SelectColumns.AddRange(Flatten(columns))
         End Sub
 
-        Public Shared Function AllColumnsFrom(Of T As {New})() As SqlQuery
-            Return New [Select]().From(Of T)()
-        End Function
     End Class
 
     Public Class Delete
@@ -421,15 +364,6 @@ Namespace SubSonic
 
         Public Sub New()
             Kind = "DELETE"
-        End Sub
-    End Class
-
-    Public Class Update
-        Inherits SqlQuery
-
-        Public Sub New(table As TableSchema.Table)
-            Kind = "UPDATE"
-            FromTables.Add(table)
         End Sub
     End Class
 
@@ -444,9 +378,6 @@ Namespace SubSonic
             Return New Delete()
         End Function
 
-        Public Shared Function Update(table As TableSchema.Table) As SqlQuery
-            Return New Update(table)
-        End Function
     End Class
 
     ''' <summary>A query of one table with Where(column, value) conditions (SubSonic's older Query form).</summary>
@@ -473,7 +404,7 @@ Namespace SubSonic
         End Sub
     End Class
 
-    ''' <summary>Plain SQL text run on a provider (values as @parameters in order).</summary>
+    ''' <summary>Plain SQL text run on a provider.</summary>
     Public Class InlineQuery
         Private ReadOnly _provider As DataProvider
 
@@ -481,40 +412,9 @@ Namespace SubSonic
             _provider = DataService.GetInstance(providerName)
         End Sub
 
-        Private Shared Function Prepare(sql As String, values As Object()) As Tuple(Of String, List(Of Object))
-            Dim ps As New List(Of Object)
-            Dim i = 0
-            Dim body = Text.RegularExpressions.Regex.Replace(sql, "@\w+", Function(m)
-                                                                          If i >= values.Length Then Return m.Value
-                                                                          ps.Add(SqlQuery.DbValue(values(i))) : i += 1
-                                                                          Return "@p" & (ps.Count - 1)
-                                                                      End Function)
-            Return Tuple.Create(body, ps)
-        End Function
-
-        Public Function Execute(sql As String, ParamArray values As Object()) As Integer
-            Dim p = Prepare(sql, values)
-            Return DataService.ExecuteQuery(_provider, p.Item1, p.Item2)
-        End Function
-
-        Public Function ExecuteScalar(Of T)(sql As String, ParamArray values As Object()) As T
-            Dim p = Prepare(sql, values)
-            Return RecordMapper.ConvertTo(Of T)(DataService.ExecuteScalar(_provider, p.Item1, p.Item2))
-        End Function
-
-        Public Function ExecuteReader(sql As String, ParamArray values As Object()) As IDataReader
-            Dim p = Prepare(sql, values)
-            Return DataService.GetReader(_provider, p.Item1, p.Item2)
-        End Function
-
-        Public Function ExecuteTypedList(Of T As {New})(sql As String, ParamArray values As Object()) As List(Of T)
-            Dim p = Prepare(sql, values)
-            Return RecordMapper.ToList(Of T)(DataService.GetDataSet(_provider, p.Item1, p.Item2).Tables(0))
-        End Function
-
-        Public Function ExecuteAsCollection(Of ListType As {IActiveList, New})(sql As String, ParamArray values As Object()) As ListType
+        Public Function ExecuteAsCollection(Of ListType As {IActiveList, New})(sql As String) As ListType
             Dim l As New ListType()
-            l.LoadAndCloseReader(ExecuteReader(sql, values))
+            l.LoadAndCloseReader(DataService.GetReader(_provider, sql, New List(Of Object)))
             Return l
         End Function
     End Class

@@ -88,7 +88,8 @@ Namespace SubSonic
             Inherits List(Of TableColumn)
 
             Public Function GetColumn(columnName As String) As TableColumn
-                Return Me.FirstOrDefault(Function(c) String.Equals(c.ColumnName, columnName, StringComparison.OrdinalIgnoreCase))
+                Return Me.FirstOrDefault(Function(c) String.Equals(c.ColumnName, columnName, StringComparison.OrdinalIgnoreCase) OrElse
+                                             String.Equals(c.PropertyName, columnName, StringComparison.OrdinalIgnoreCase))
             End Function
 
             Public Function Contains(columnName As String) As Boolean

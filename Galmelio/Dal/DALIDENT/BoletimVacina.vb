@@ -1,4 +1,5 @@
-' Table I_BoletimVacinas of the Ident database (ActiveRecord over the SubSonic stand-in).
+' Table I_BoletimVacinas of the Ident database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALIDENT
@@ -8,11 +9,6 @@ Namespace GalmelioDal.DALIDENT
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(BoletimVacina), "I_BoletimVacinas", "SubSonicProviderIdentificacao", "Pk_BoletimVacina")
 
-        Public Shared ReadOnly Property Pk_BoletimVacinaColumn As TableSchema.TableColumn = Col("Pk_BoletimVacina")
-        Public Shared ReadOnly Property Id_AlunoColumn As TableSchema.TableColumn = Col("Id_Aluno")
-        Public Shared ReadOnly Property Id_VacinaColumn As TableSchema.TableColumn = Col("Id_Vacina")
-        Public Shared ReadOnly Property Proxima_DoseColumn As TableSchema.TableColumn = Col("Proxima_Dose")
-        Public Shared ReadOnly Property Ultima_DoseColumn As TableSchema.TableColumn = Col("Ultima_Dose")
 
         Public Class Columns
             Public Const Pk_BoletimVacina As String = "Pk_BoletimVacina"

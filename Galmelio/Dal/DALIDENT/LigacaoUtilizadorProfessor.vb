@@ -1,4 +1,5 @@
-' Table D_LigacaoUtilizadorProfessor of the Ident database (ActiveRecord over the SubSonic stand-in).
+' Table D_LigacaoUtilizadorProfessor of the Ident database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALIDENT
@@ -8,9 +9,7 @@ Namespace GalmelioDal.DALIDENT
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(LigacaoUtilizadorProfessor), "D_LigacaoUtilizadorProfessor", "SubSonicProviderIdentificacao", "Pk_LigacaoUtilizadorProfessor")
 
-        Public Shared ReadOnly Property Pk_LigacaoUtilizadorProfessorColumn As TableSchema.TableColumn = Col("Pk_LigacaoUtilizadorProfessor")
         Public Shared ReadOnly Property Fk_ProfessorColumn As TableSchema.TableColumn = Col("Fk_Professor")
-        Public Shared ReadOnly Property Fk_UtilizadorColumn As TableSchema.TableColumn = Col("Fk_Utilizador")
 
         Public Class Columns
             Public Const Pk_LigacaoUtilizadorProfessor As String = "Pk_LigacaoUtilizadorProfessor"

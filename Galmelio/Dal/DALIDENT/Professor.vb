@@ -1,4 +1,5 @@
-' Table D_Professor of the Ident database (ActiveRecord over the SubSonic stand-in).
+' Table D_Professor of the Ident database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALIDENT
@@ -9,15 +10,7 @@ Namespace GalmelioDal.DALIDENT
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(Professor), "D_Professor", "SubSonicProviderIdentificacao", "Pk_Professor")
 
         Public Shared ReadOnly Property Pk_ProfessorColumn As TableSchema.TableColumn = Col("Pk_Professor")
-        Public Shared ReadOnly Property ApagadoColumn As TableSchema.TableColumn = Col("Apagado")
-        Public Shared ReadOnly Property EmailColumn As TableSchema.TableColumn = Col("Email")
         Public Shared ReadOnly Property Fk_EscolaColumn As TableSchema.TableColumn = Col("Fk_Escola")
-        Public Shared ReadOnly Property NomeColumn As TableSchema.TableColumn = Col("Nome")
-        Public Shared ReadOnly Property NomeReduzidoColumn As TableSchema.TableColumn = Col("NomeReduzido")
-        Public Shared ReadOnly Property NumIDColumn As TableSchema.TableColumn = Col("NumID")
-        Public Shared ReadOnly Property NumeroContribuinteColumn As TableSchema.TableColumn = Col("NumeroContribuinte")
-        Public Shared ReadOnly Property ProfessorExternoEscolaColumn As TableSchema.TableColumn = Col("ProfessorExternoEscola")
-        Public Shared ReadOnly Property TelefoneColumn As TableSchema.TableColumn = Col("Telefone")
 
         Public Class Columns
             Public Const Pk_Professor As String = "Pk_Professor"

@@ -1,4 +1,5 @@
-' Table Sala of the Ident database (ActiveRecord over the SubSonic stand-in).
+' Table Sala of the Ident database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALIDENT
@@ -9,13 +10,11 @@ Namespace GalmelioDal.DALIDENT
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(Sala), "Sala", "SubSonicProviderIdentificacao", "Pk_Sala")
 
         Public Shared ReadOnly Property Pk_SalaColumn As TableSchema.TableColumn = Col("Pk_Sala")
-        Public Shared ReadOnly Property AbreviaturaColumn As TableSchema.TableColumn = Col("Abreviatura")
-        Public Shared ReadOnly Property SalaXColumn As TableSchema.TableColumn = Col("SalaX")
 
         Public Class Columns
             Public Const Pk_Sala As String = "Pk_Sala"
             Public Const Abreviatura As String = "Abreviatura"
-            Public Const SalaX As String = "SalaX"
+            Public Const SalaX As String = "Sala"
         End Class
 
         Public Property Pk_Sala As Integer

@@ -4,6 +4,7 @@
 Namespace GalmelioDal.DALIDENT.Tables
 
     Public Module TableNames
+        Public Const ArquivoIdentificacao As String = "D_ArquivoIdentificacao"
         Public Const BoletimVacina As String = "I_BoletimVacinas"
         Public Const IdentAluno As String = "I_IdentAluno"
         Public Const LigacaoUtilizadorProfessor As String = "D_LigacaoUtilizadorProfessor"

@@ -1,4 +1,5 @@
-' Table D_TipoVacina of the Ident database (ActiveRecord over the SubSonic stand-in).
+' Table D_TipoVacina of the Ident database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALIDENT
@@ -8,9 +9,6 @@ Namespace GalmelioDal.DALIDENT
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(TipoVacina), "D_TipoVacina", "SubSonicProviderIdentificacao", "Pk_TipoVacina")
 
-        Public Shared ReadOnly Property Pk_TipoVacinaColumn As TableSchema.TableColumn = Col("Pk_TipoVacina")
-        Public Shared ReadOnly Property ObrigatoriaColumn As TableSchema.TableColumn = Col("Obrigatoria")
-        Public Shared ReadOnly Property VacinaColumn As TableSchema.TableColumn = Col("Vacina")
 
         Public Class Columns
             Public Const Pk_TipoVacina As String = "Pk_TipoVacina"

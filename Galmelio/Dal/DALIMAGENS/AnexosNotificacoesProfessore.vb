@@ -1,4 +1,5 @@
-' Table AnexosNotificacoesProfessores of the Imagens database (ActiveRecord over the SubSonic stand-in).
+' Table AnexosNotificacoesProfessores of the Imagens database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALIMAGENS
@@ -8,10 +9,6 @@ Namespace GalmelioDal.DALIMAGENS
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(AnexosNotificacoesProfessore), "AnexosNotificacoesProfessores", "SubSonicProviderImagens", "Pk_AnexosNotificacoesProfessores")
 
-        Public Shared ReadOnly Property Pk_AnexosNotificacoesProfessoresColumn As TableSchema.TableColumn = Col("Pk_AnexosNotificacoesProfessores")
-        Public Shared ReadOnly Property FicheiroAnexoColumn As TableSchema.TableColumn = Col("FicheiroAnexo")
-        Public Shared ReadOnly Property Fk_NotificacaoProfessorColumn As TableSchema.TableColumn = Col("Fk_NotificacaoProfessor")
-        Public Shared ReadOnly Property NomeAnexoColumn As TableSchema.TableColumn = Col("NomeAnexo")
 
         Public Class Columns
             Public Const Pk_AnexosNotificacoesProfessores As String = "Pk_AnexosNotificacoesProfessores"

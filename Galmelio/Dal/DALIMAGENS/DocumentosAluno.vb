@@ -1,4 +1,5 @@
-' Table DocumentosAluno of the Imagens database (ActiveRecord over the SubSonic stand-in).
+' Table DocumentosAluno of the Imagens database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALIMAGENS
@@ -8,13 +9,6 @@ Namespace GalmelioDal.DALIMAGENS
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(DocumentosAluno), "DocumentosAluno", "SubSonicProviderImagens", "Pk_DocumentoAluno")
 
-        Public Shared ReadOnly Property Pk_DocumentoAlunoColumn As TableSchema.TableColumn = Col("Pk_DocumentoAluno")
-        Public Shared ReadOnly Property AssuntoColumn As TableSchema.TableColumn = Col("Assunto")
-        Public Shared ReadOnly Property DataDocumentoColumn As TableSchema.TableColumn = Col("DataDocumento")
-        Public Shared ReadOnly Property DocumentoColumn As TableSchema.TableColumn = Col("Documento")
-        Public Shared ReadOnly Property EntidadeColumn As TableSchema.TableColumn = Col("Entidade")
-        Public Shared ReadOnly Property Fk_AlunoColumn As TableSchema.TableColumn = Col("Fk_Aluno")
-        Public Shared ReadOnly Property NomeFicheiroColumn As TableSchema.TableColumn = Col("NomeFicheiro")
 
         Public Class Columns
             Public Const Pk_DocumentoAluno As String = "Pk_DocumentoAluno"

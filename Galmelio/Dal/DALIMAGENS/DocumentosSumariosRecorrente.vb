@@ -1,4 +1,5 @@
-' Table DocumentosSumariosRecorrente of the Imagens database (ActiveRecord over the SubSonic stand-in).
+' Table DocumentosSumariosRecorrente of the Imagens database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALIMAGENS
@@ -8,11 +9,6 @@ Namespace GalmelioDal.DALIMAGENS
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(DocumentosSumariosRecorrente), "DocumentosSumariosRecorrente", "SubSonicProviderImagens", "Pk_DocumentoSumarioProfissional")
 
-        Public Shared ReadOnly Property Pk_DocumentoSumarioProfissionalColumn As TableSchema.TableColumn = Col("Pk_DocumentoSumarioProfissional")
-        Public Shared ReadOnly Property DescricaoColumn As TableSchema.TableColumn = Col("Descricao")
-        Public Shared ReadOnly Property DocumentoColumn As TableSchema.TableColumn = Col("Documento")
-        Public Shared ReadOnly Property Fk_SumarioColumn As TableSchema.TableColumn = Col("Fk_Sumario")
-        Public Shared ReadOnly Property NomeFicheiroColumn As TableSchema.TableColumn = Col("NomeFicheiro")
 
         Public Class Columns
             Public Const Pk_DocumentoSumarioProfissional As String = "Pk_DocumentoSumarioProfissional"

@@ -1,4 +1,5 @@
-' Table Imagem of the Imagens database (ActiveRecord over the SubSonic stand-in).
+' Table Imagem of the Imagens database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALIMAGENS
@@ -8,14 +9,12 @@ Namespace GalmelioDal.DALIMAGENS
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(Imagem), "Imagem", "SubSonicProviderImagens", "Pk_Imagem")
 
-        Public Shared ReadOnly Property Pk_ImagemColumn As TableSchema.TableColumn = Col("Pk_Imagem")
         Public Shared ReadOnly Property Fk_AlunoColumn As TableSchema.TableColumn = Col("Fk_Aluno")
-        Public Shared ReadOnly Property ImagemXColumn As TableSchema.TableColumn = Col("ImagemX")
 
         Public Class Columns
             Public Const Pk_Imagem As String = "Pk_Imagem"
             Public Const Fk_Aluno As String = "Fk_Aluno"
-            Public Const ImagemX As String = "ImagemX"
+            Public Const ImagemX As String = "Imagem"
         End Class
 
         Public Property Pk_Imagem As Integer

@@ -1,4 +1,5 @@
-' Table LogotiposRelatoriosRecorrente of the Imagens database (ActiveRecord over the SubSonic stand-in).
+' Table LogotiposRelatoriosRecorrente of the Imagens database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALIMAGENS
@@ -8,13 +9,6 @@ Namespace GalmelioDal.DALIMAGENS
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(LogotiposRelatoriosRecorrente), "LogotiposRelatoriosRecorrente", "SubSonicProviderImagens", "Pk_LogotiposRelatoriosRecorrente")
 
-        Public Shared ReadOnly Property Pk_LogotiposRelatoriosRecorrenteColumn As TableSchema.TableColumn = Col("Pk_LogotiposRelatoriosRecorrente")
-        Public Shared ReadOnly Property Fk_EscolaColumn As TableSchema.TableColumn = Col("Fk_Escola")
-        Public Shared ReadOnly Property LogotipoEscolaColumn As TableSchema.TableColumn = Col("LogotipoEscola")
-        Public Shared ReadOnly Property LogotipoEscolaDireitaColumn As TableSchema.TableColumn = Col("LogotipoEscolaDireita")
-        Public Shared ReadOnly Property LogotipoFundoSocialEuropeuColumn As TableSchema.TableColumn = Col("LogotipoFundoSocialEuropeu")
-        Public Shared ReadOnly Property LogotipoMinisterioColumn As TableSchema.TableColumn = Col("LogotipoMinisterio")
-        Public Shared ReadOnly Property LogotipoMinisterioTrabalhoColumn As TableSchema.TableColumn = Col("LogotipoMinisterioTrabalho")
 
         Public Class Columns
             Public Const Pk_LogotiposRelatoriosRecorrente As String = "Pk_LogotiposRelatoriosRecorrente"

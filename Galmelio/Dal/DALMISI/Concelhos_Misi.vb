@@ -1,4 +1,5 @@
-' Table Concelhos_Misi of the Misi database (ActiveRecord over the SubSonic stand-in).
+' Table Concelhos_Misi of the Misi database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALMISI
@@ -8,7 +9,6 @@ Namespace GalmelioDal.DALMISI
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(Concelhos_Misi), "Concelhos_Misi", "SubSonicProviderMISI", "Pk_ConcelhosMISI")
 
-        Public Shared ReadOnly Property Pk_ConcelhosMISIColumn As TableSchema.TableColumn = Col("Pk_ConcelhosMISI")
         Public Shared ReadOnly Property CodConcColumn As TableSchema.TableColumn = Col("CodConc")
         Public Shared ReadOnly Property ConcelhoColumn As TableSchema.TableColumn = Col("Concelho")
 

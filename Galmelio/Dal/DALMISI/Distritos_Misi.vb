@@ -1,4 +1,5 @@
-' Table Distritos_Misi of the Misi database (ActiveRecord over the SubSonic stand-in).
+' Table Distritos_Misi of the Misi database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALMISI
@@ -8,9 +9,6 @@ Namespace GalmelioDal.DALMISI
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(Distritos_Misi), "Distritos_Misi", "SubSonicProviderMISI", "Pk_Distritos_Misi")
 
-        Public Shared ReadOnly Property Pk_Distritos_MisiColumn As TableSchema.TableColumn = Col("Pk_Distritos_Misi")
-        Public Shared ReadOnly Property CodDistColumn As TableSchema.TableColumn = Col("CodDist")
-        Public Shared ReadOnly Property DistritoColumn As TableSchema.TableColumn = Col("Distrito")
 
         Public Class Columns
             Public Const Pk_Distritos_Misi As String = "Pk_Distritos_Misi"

@@ -1,4 +1,5 @@
-' Table FormacaoAcademica_Misi of the Misi database (ActiveRecord over the SubSonic stand-in).
+' Table FormacaoAcademica_Misi of the Misi database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALMISI
@@ -8,9 +9,6 @@ Namespace GalmelioDal.DALMISI
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(FormacaoAcademica_Misi), "FormacaoAcademica_Misi", "SubSonicProviderMISI", "Pk_FormacaoAcademica_Misi")
 
-        Public Shared ReadOnly Property Pk_FormacaoAcademica_MisiColumn As TableSchema.TableColumn = Col("Pk_FormacaoAcademica_Misi")
-        Public Shared ReadOnly Property CodFormacaoColumn As TableSchema.TableColumn = Col("CodFormacao")
-        Public Shared ReadOnly Property FormacaoAcademicaColumn As TableSchema.TableColumn = Col("FormacaoAcademica")
 
         Public Class Columns
             Public Const Pk_FormacaoAcademica_Misi As String = "Pk_FormacaoAcademica_Misi"

@@ -1,4 +1,5 @@
-' Table Freguesias_Misi of the Misi database (ActiveRecord over the SubSonic stand-in).
+' Table Freguesias_Misi of the Misi database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALMISI

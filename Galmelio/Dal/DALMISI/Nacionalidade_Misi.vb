@@ -1,4 +1,5 @@
-' Table Nacionalidade_Misi of the Misi database (ActiveRecord over the SubSonic stand-in).
+' Table Nacionalidade_Misi of the Misi database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALMISI
@@ -8,9 +9,6 @@ Namespace GalmelioDal.DALMISI
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(Nacionalidade_Misi), "Nacionalidade_Misi", "SubSonicProviderMISI", "Pk_Nacionalidade_Misi")
 
-        Public Shared ReadOnly Property Pk_Nacionalidade_MisiColumn As TableSchema.TableColumn = Col("Pk_Nacionalidade_Misi")
-        Public Shared ReadOnly Property NacionalidadeColumn As TableSchema.TableColumn = Col("Nacionalidade")
-        Public Shared ReadOnly Property SiglaColumn As TableSchema.TableColumn = Col("Sigla")
 
         Public Class Columns
             Public Const Pk_Nacionalidade_Misi As String = "Pk_Nacionalidade_Misi"

@@ -1,4 +1,5 @@
-' Table Parentesco_Misi of the Misi database (ActiveRecord over the SubSonic stand-in).
+' Table Parentesco_Misi of the Misi database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALMISI
@@ -8,8 +9,6 @@ Namespace GalmelioDal.DALMISI
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(Parentesco_Misi), "Parentesco_Misi", "SubSonicProviderMISI", "Pk_Parentesco_Misi")
 
-        Public Shared ReadOnly Property Pk_Parentesco_MisiColumn As TableSchema.TableColumn = Col("Pk_Parentesco_Misi")
-        Public Shared ReadOnly Property ParentescoColumn As TableSchema.TableColumn = Col("Parentesco")
 
         Public Class Columns
             Public Const Pk_Parentesco_Misi As String = "Pk_Parentesco_Misi"

@@ -1,4 +1,5 @@
-' Table Profissao_Misi of the Misi database (ActiveRecord over the SubSonic stand-in).
+' Table Profissao_Misi of the Misi database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALMISI
@@ -8,10 +9,6 @@ Namespace GalmelioDal.DALMISI
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(Profissao_Misi), "Profissao_Misi", "SubSonicProviderMISI", "Pk_ProfissaoMISI")
 
-        Public Shared ReadOnly Property Pk_ProfissaoMISIColumn As TableSchema.TableColumn = Col("Pk_ProfissaoMISI")
-        Public Shared ReadOnly Property Classe_IdColumn As TableSchema.TableColumn = Col("Classe_Id")
-        Public Shared ReadOnly Property CodProfColumn As TableSchema.TableColumn = Col("CodProf")
-        Public Shared ReadOnly Property ProfissaoColumn As TableSchema.TableColumn = Col("Profissao")
 
         Public Class Columns
             Public Const Pk_ProfissaoMISI As String = "Pk_ProfissaoMISI"

@@ -1,4 +1,5 @@
-' Table SistemaSaude of the Misi database (ActiveRecord over the SubSonic stand-in).
+' Table SistemaSaude of the Misi database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALMISI
@@ -8,8 +9,6 @@ Namespace GalmelioDal.DALMISI
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(SistemaSaude), "SistemaSaude", "SubSonicProviderMISI", "Pk_SistemaSaude")
 
-        Public Shared ReadOnly Property Pk_SistemaSaudeColumn As TableSchema.TableColumn = Col("Pk_SistemaSaude")
-        Public Shared ReadOnly Property NomeColumn As TableSchema.TableColumn = Col("Nome")
 
         Public Class Columns
             Public Const Pk_SistemaSaude As String = "Pk_SistemaSaude"

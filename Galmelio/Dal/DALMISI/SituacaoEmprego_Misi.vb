@@ -1,4 +1,5 @@
-' Table SituacaoEmprego_Misi of the Misi database (ActiveRecord over the SubSonic stand-in).
+' Table SituacaoEmprego_Misi of the Misi database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
 Namespace GalmelioDal.DALMISI
@@ -8,9 +9,6 @@ Namespace GalmelioDal.DALMISI
 
         Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(SituacaoEmprego_Misi), "SituacaoEmprego_Misi", "SubSonicProviderMISI", "Pk_SituacaoEmprego_Misi")
 
-        Public Shared ReadOnly Property Pk_SituacaoEmprego_MisiColumn As TableSchema.TableColumn = Col("Pk_SituacaoEmprego_Misi")
-        Public Shared ReadOnly Property CodSitEmpColumn As TableSchema.TableColumn = Col("CodSitEmp")
-        Public Shared ReadOnly Property SituacaoEmpColumn As TableSchema.TableColumn = Col("SituacaoEmp")
 
         Public Class Columns
             Public Const Pk_SituacaoEmprego_Misi As String = "Pk_SituacaoEmprego_Misi"

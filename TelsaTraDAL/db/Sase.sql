@@ -1,0 +1,1 @@
+-- The Sase database: no table of it is named by the program's data classes or SQL; created empty.
