@@ -1,15 +1,9 @@
-' DB.Select … for files that import TelsaTraDAL but not TelsaTraDAL.DAL. A namespace holding a module, so
-' that where TelsaTraDAL.DAL is imported its DB class is the one found.
-Namespace DB
+' DB.Select … for files that import TelsaTraDAL but not TelsaTraDAL.DAL. The class sits in a module, so that
+' it is found only when no import gives a DB of its own (TelsaTraDAL.DAL.DB, GalmelioDal.DALIDENT.DB …).
+Public Module Consultas
 
-    Public Module Queries
-        Public Function [Select](ParamArray columns As Object()) As SubSonic.SqlQuery
-            Return SubSonic.DBBase.Select(columns)
-        End Function
+    Public Class DB
+        Inherits SubSonic.DBBase
+    End Class
 
-        Public Function Delete() As SubSonic.SqlQuery
-            Return SubSonic.DBBase.Delete()
-        End Function
-    End Module
-
-End Namespace
+End Module

@@ -26,7 +26,7 @@ Public Class UtilizadorService
     End Sub
 
     Private Function CheckProfessorJaTemPerfilDocente(pkProfessor As Integer) As Boolean
-        Dim user As MembershipUser = GalmelioMembership.GetUser(New LigacaoUtilizadorProfessor(LigacaoUtilizadorProfessor.Columns.Fk_Professor, pkProfessor).Fk_Utilizador)
+        Dim user As MembershipUser = InovarMembership.GetUser(New LigacaoUtilizadorProfessor(LigacaoUtilizadorProfessor.Columns.Fk_Professor, pkProfessor).Fk_Utilizador)
         If user Is Nothing Then Return False
         Return Roles.GetRolesForUser(user.UserName).Contains("Pessoal Docente")
     End Function
@@ -43,7 +43,7 @@ Public Class UtilizadorService
             End If
             If Not service.VerificaSeLoginExistente(numID) Then
                 Dim email As String = If(p.Email <> "", p.Email, "no.email@nowhere.com")
-                user = GalmelioMembership.CreateUser(numID, numID, email)
+                user = InovarMembership.CreateUser(numID, numID, email)
                 Dim ligUP As New LigacaoUtilizadorProfessor()
                 Roles.AddUserToRole(user.UserName, PERFIL_DOCENTE)
                 ligUP.Fk_Professor = p.Pk_Professor
@@ -57,9 +57,9 @@ Public Class UtilizadorService
     End Sub
 
     Private Sub SetNameUser(login As String, pass As String, name As String, email As String)
-        Dim user = GalmelioMembership.GetUser(login)
+        Dim user = InovarMembership.GetUser(login)
         If user Is Nothing OrElse CInt(user.ProviderUserKey) = 0 Then
-            user = GalmelioMembership.CreateUser(login, pass, If(email <> "", email, "no.email@nowhere.com"))
+            user = InovarMembership.CreateUser(login, pass, If(email <> "", email, "no.email@nowhere.com"))
         End If
         SetNameUser(CInt(user.ProviderUserKey), name)
     End Sub

@@ -57,7 +57,7 @@ Namespace GalmelioMais.Core.Extensions
         End Enum
 
         ''' <summary>The picture in the bytes; Nothing when there are none.</summary>
-        Public Function ToImage(bytes As Byte()) As Image
+        <Extension> Public Function ToImage(bytes As Byte()) As Image
             If bytes Is Nothing OrElse bytes.Length = 0 Then Return Nothing
             Return Image.FromStream(New MemoryStream(bytes))
         End Function

@@ -66,6 +66,39 @@ Namespace GalmelioServices.EnsinoBasico
                   SQL.Parameter("p", idProfessor), SQL.Parameter("u", idUtilizador))
         End Sub
 
+        ''' <summary>The sign-in user (id, login) linked to the teacher; key 0 when there is none.</summary>
+        Public Function GetUserByPKProfessor(idProfessor As Integer) As KeyValuePair(Of Integer, String)
+            Dim id = SQL.Q(BdItem.Ident, "SELECT Fk_Utilizador FROM D_LigacaoUtilizadorProfessor WHERE Fk_Professor = @p ORDER BY Pk_LigacaoUtilizadorProfessor",
+                           SQL.Parameter("p", idProfessor)).FirstCell(0)
+            If id = 0 Then Return New KeyValuePair(Of Integer, String)(0, "")
+            Return New KeyValuePair(Of Integer, String)(id, SQL.Q(BdItem.Utilizadores, "SELECT Login FROM Utilizador WHERE PK_Utilizador = @u", SQL.Parameter("u", id)).FirstCell(""))
+        End Function
+
+        ''' <summary>The sign-in users (id, login) that have no profile, by login.</summary>
+        Public Function GetAllUsersWithNoRoles() As List(Of KeyValuePair(Of Integer, String))
+            Return SQL.Q(BdItem.Utilizadores, "SELECT u.PK_Utilizador, u.Login FROM Utilizador u WHERE NOT EXISTS (SELECT 1 FROM UtilizadorNoPerfil p WHERE p.FK_Utilizador = u.PK_Utilizador) ORDER BY u.Login").
+                Rows.Cast(Of DataRow).Select(Function(r) New KeyValuePair(Of Integer, String)(r.Try("PK_Utilizador", 0), r.Try("Login"))).ToList()
+        End Function
+
+        ''' <summary>
+        ''' The names of the other teachers (not idProfessor) with this tax number; none when it is the
+        ''' tax number of a school, which teachers without their own are given.
+        ''' </summary>
+        Public Function VerificaQuemTemMesmoNumeroContribuinteDocenteIgnorandoNIFDaEscola(nif As Integer, idProfessor As Integer) As List(Of String)
+            If SQL.Q(BdItem.Recorrente, "SELECT COUNT(*) FROM D_Escola WHERE TRIM(Nif) = @nif", SQL.Parameter("nif", CStr(nif))).FirstCell(0) > 0 Then Return New List(Of String)
+            Return OutrosDocentes("NumeroContribuinte = @v", nif, idProfessor)
+        End Function
+
+        ''' <summary>The names of the other teachers (not idProfessor) with this identity number.</summary>
+        Public Function VerificaQuemTemMesmoBI(numID As String, idProfessor As Integer) As List(Of String)
+            Return OutrosDocentes("TRIM(NumID) = @v", Trim(numID), idProfessor)
+        End Function
+
+        Private Shared Function OutrosDocentes(condicao As String, valor As Object, idProfessor As Integer) As List(Of String)
+            Return SQL.Q(BdItem.Ident, "SELECT Nome FROM D_Professor WHERE Pk_Professor <> @p AND " & condicao & " ORDER BY Nome",
+                         SQL.Parameter("p", idProfessor), SQL.Parameter("v", valor)).ColumnAsList(Of String)("Nome")
+        End Function
+
         ''' <summary>Sets the e-mail of the teachers linked to the user.</summary>
         Public Sub UpdateEmail(idUtilizador As Integer, email As String, quem As String)
             SQL.X(BdItem.Ident, "UPDATE D_Professor SET Email = @e WHERE PK_Professor IN (SELECT FK_Professor FROM D_LigacaoUtilizadorProfessor WHERE FK_Utilizador = @u)",

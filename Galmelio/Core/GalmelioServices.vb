@@ -233,6 +233,41 @@ Namespace GalmelioServices.GLOBAL_
             Return Dicionario(BdItem.Misi, "SELECT Pk_ProfissaoMISI Id, Profissao Descricao FROM Profissao_Misi ORDER BY Profissao")
         End Function
 
+        ''' <summary>
+        ''' The profession classes (Pk_ClasseProfissaoMISI, Classe_Profissao) in the database of the SubSonic provider;
+        ''' with a text, those whose name or one of whose professions holds it.
+        ''' </summary>
+        Public Function DaListaClasseProfissoes(procura As String, provider As String) As DataSet
+            Return ComoDataSet(SQL.Q(SubSonic.DataService.GetInstance(provider).ConnectionString,
+                "SELECT c.Pk_ClasseProfissaoMISI, c.Classe_Profissao FROM ClasseProfissaoMISI c WHERE @t = '' OR c.Classe_Profissao LIKE @l " &
+                "OR EXISTS (SELECT 1 FROM Profissao_Misi p WHERE p.Classe_Id = c.Pk_ClasseProfissaoMISI AND p.Profissao LIKE @l) ORDER BY c.Classe_Profissao",
+                SQL.Parameter("t", If(procura, "")), SQL.Parameter("l", "%" & procura & "%")))
+        End Function
+
+        ''' <summary>The professions (Pk_ProfissaoMISI, Profissao) of a class; class 0 gives all.</summary>
+        Public Function DaListaProfissoesSemProcura(idClasse As Integer) As DataSet
+            Return DaListaProfissoesComProcura(idClasse, "")
+        End Function
+
+        ''' <summary>The professions of a class (0 = all) whose name, or one of whose examples, holds the text.</summary>
+        Public Function DaListaProfissoesComProcura(idClasse As Integer, procura As String) As DataSet
+            Return ComoDataSet(SQL.Q(BdItem.Misi, "SELECT p.Pk_ProfissaoMISI, p.Profissao FROM Profissao_Misi p WHERE (@c = 0 OR p.Classe_Id = @c) AND (p.Profissao LIKE @l " &
+                "OR EXISTS (SELECT 1 FROM ProfissoesExemplosMISI e WHERE e.Fk_ProfissaoMISI = p.Pk_ProfissaoMISI AND e.Profissao LIKE @l)) ORDER BY p.Profissao",
+                SQL.Parameter("c", idClasse), SQL.Parameter("l", "%" & procura & "%")))
+        End Function
+
+        ''' <summary>The example job titles (Pk_ProfissoesExemplosMISI, Profissao) of a profession.</summary>
+        Public Function DaListaProfissoesExemplos(idProfissao As Integer) As DataSet
+            Return ComoDataSet(SQL.Q(BdItem.Misi, "SELECT Pk_ProfissoesExemplosMISI, Profissao FROM ProfissoesExemplosMISI WHERE Fk_ProfissaoMISI = @p ORDER BY Profissao",
+                                     SQL.Parameter("p", idProfissao)))
+        End Function
+
+        Private Shared Function ComoDataSet(dt As DataTable) As DataSet
+            Dim ds As New DataSet()
+            ds.Tables.Add(dt)
+            Return ds
+        End Function
+
         Public Function Get_FormacaoAcademica() As Dictionary(Of Integer, String)
             Return Dicionario(BdItem.Misi, "SELECT Pk_FormacaoAcademica_Misi Id, FormacaoAcademica Descricao FROM FormacaoAcademica_Misi ORDER BY Pk_FormacaoAcademica_Misi")
         End Function
@@ -287,6 +322,24 @@ Namespace GalmelioServices.GLOBAL_
             Next
             Return soma Mod 10 = 0
         End Function
+    End Class
+
+    ''' <summary>The users' full names (table NomesUtilizadores of the users database) and the clean-up of unused users.</summary>
+    Public Class UtilizadorService
+
+        ''' <summary>Sets the full name of the sign-in user (replacing the one kept).</summary>
+        Public Sub SetNameUser(idUtilizador As Integer, nome As String, quem As String, ip As String)
+            SQL.X(BdItem.Utilizadores, "DELETE FROM NomesUtilizadores WHERE FK_Utilizador = @u", SQL.Parameter("u", idUtilizador))
+            SQL.X(BdItem.Utilizadores, "INSERT INTO NomesUtilizadores (FK_Utilizador, Nome, CreatedOn) VALUES (@u, @n, NOW())", SQL.Parameter("u", idUtilizador), SQL.Parameter("n", nome))
+        End Sub
+
+        ''' <summary>Deletes the users that have no profile, no name and no link to a teacher.</summary>
+        Public Sub DeleteOrphanUsers(quem As String, ip As String)
+            Dim ligados = SQL.Q(BdItem.Ident, "SELECT DISTINCT Fk_Utilizador FROM D_LigacaoUtilizadorProfessor WHERE Fk_Utilizador IS NOT NULL").Distinct("Fk_Utilizador")
+            Dim orfaos = SQL.Q(BdItem.Utilizadores, "SELECT u.PK_Utilizador FROM Utilizador u WHERE NOT EXISTS (SELECT 1 FROM UtilizadorNoPerfil p WHERE p.FK_Utilizador = u.PK_Utilizador) " &
+                               "AND NOT EXISTS (SELECT 1 FROM NomesUtilizadores n WHERE n.FK_Utilizador = u.PK_Utilizador)").Distinct("PK_Utilizador").Except(ligados).ToList()
+            If orfaos.Count > 0 Then SQL.X(BdItem.Utilizadores, "DELETE FROM Utilizador WHERE PK_Utilizador IN (@ids)", SQL.Parameter("ids", orfaos))
+        End Sub
     End Class
 
     ''' <summary>Pupil records of the identification database shared by the maker's programs.</summary>

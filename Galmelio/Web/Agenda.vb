@@ -159,9 +159,25 @@ Namespace TelsaTra.Agenda
         End Sub
     End Class
 
+    ''' <summary>The combo helpers, also called by this namespace's name from the program.</summary>
+    Public Module UiExtensions
+        Public Sub SetDataSource(combo As ComboBox, source As Object, displayMember As String, valueMember As String)
+            Global.Agenda.UiExtensions.SetDataSource(combo, source, displayMember, valueMember)
+        End Sub
+
+        Public Function SkipSelectedValueChanged(Of T)(combo As ComboBox, Optional skipWhenEmpty As Boolean = True) As Boolean
+            Return Global.Agenda.UiExtensions.SkipSelectedValueChanged(Of T)(combo, skipWhenEmpty)
+        End Function
+    End Module
+
+End Namespace
+
+' The screens import the agenda's combo helpers as "Agenda" (extension methods of the combos).
+Namespace Agenda
     ''' <summary>Combo helpers the screens share with the agenda.</summary>
     Public Module UiExtensions
         ''' <summary>Binds a combo to a data source with its display and value members.</summary>
+        <Runtime.CompilerServices.Extension>
         Public Sub SetDataSource(combo As ComboBox, source As Object, displayMember As String, valueMember As String)
             combo.DataSource = Nothing
             combo.DisplayMember = displayMember
@@ -169,12 +185,12 @@ Namespace TelsaTra.Agenda
             combo.DataSource = source
         End Sub
 
-        ''' <summary>True when a SelectedValueChanged should be ignored: no value of type T is selected (e.g. while binding).</summary>
+        ''' <summary>True when a SelectedValueChanged should be ignored: no value of type T is selected (e.g. while binding), or with skipWhenEmpty the value is T's empty value.</summary>
+        <Runtime.CompilerServices.Extension>
         Public Function SkipSelectedValueChanged(Of T)(combo As ComboBox, Optional skipWhenEmpty As Boolean = True) As Boolean
             If combo.SelectedValue Is Nothing Then Return True
             If Not TypeOf combo.SelectedValue Is T Then Return True
-            Return skipWhenEmpty AndAlso CType(combo.SelectedValue, Object).Equals(Nothing)
+            Return skipWhenEmpty AndAlso combo.SelectedValue.Equals(CType(Nothing, T))
         End Function
     End Module
-
 End Namespace

@@ -1,5 +1,6 @@
 Imports System.Configuration
 Imports System.Reflection
+Imports System.Runtime.CompilerServices
 Imports Gizmox.WebGUI.Forms
 Imports GalmelioMais.Core.Shared
 
@@ -46,11 +47,74 @@ Namespace GalmelioMais.Core.Web
                 Return SendFile(m.ToArray(), fileName, tipo)
             End Using
         End Function
+
+        ''' <summary>Sends a Crystal report: exported in the format of the download kind (PDF unless Word or Excel).</summary>
+        Public Function SendFile(report As CrystalDecisions.CrystalReports.Engine.ReportDocument, fileName As String, Optional tipo As DownloadContentType = DownloadContentType.Attachment) As String
+            Dim formato = CrystalDecisions.Shared.ExportFormatType.PortableDocFormat
+            If tipo = DownloadContentType.Word Then formato = CrystalDecisions.Shared.ExportFormatType.WordForWindows
+            If tipo = DownloadContentType.Excel Then formato = CrystalDecisions.Shared.ExportFormatType.Excel
+            Using stream = report.ExportToStream(formato)
+                Return SendFile(stream, fileName, tipo)
+            End Using
+        End Function
+
+        ''' <summary>The web application's physical folder (no trailing separator).</summary>
+        <Extension>
+        Public Function GetPhysicalWebPath(c As System.Windows.Forms.Control) As String
+            Dim path = If(System.Web.HttpRuntime.AppDomainAppPath, AppDomain.CurrentDomain.BaseDirectory)
+            Return path.TrimEnd("\"c, "/"c)
+        End Function
+
+        ''' <summary>The maker's shared constants.</summary>
+        Public Class Constantes
+            ''' <summary>Subject option groups (foreign language: general 10/11, specific 10/11, specific 12).</summary>
+            Public Enum GRUPOS
+                L_E_Geral_10_11 = 21
+                L_E_Espec_10_11 = 24
+                L_E_Espec_12 = 43
+            End Enum
+        End Class
     End Module
+
+    ''' <summary>A screen whose access can be configured per user group: its group and descriptive name.</summary>
+    Public Interface IConfigureAccess
+        ReadOnly Property Grupo As String
+        ReadOnly Property NomeDescritivo As String
+    End Interface
+
+    ''' <summary>
+    ''' The long-task calls of the base form and control: the completion runs once the work has marked the
+    ''' task finished (SetAsyncTaskAsFinished), as VWG's task timer does.
+    ''' </summary>
+    Public Class AsyncTaskHost
+        Private _finished As Boolean
+        Public Sub Start(work As Action, completed As Action, timeoutSeconds As Integer, message As String, owner As Object)
+            _finished = False
+            Call New ASyncTask(timeoutSeconds, message, owner).Run(work, Sub() If _finished AndAlso completed IsNot Nothing Then completed())
+        End Sub
+        Public Sub SetFinished()
+            _finished = True
+        End Sub
+    End Class
 
     ''' <summary>Base of the program's forms: the VWG form, styled on load, able to send files.</summary>
     Public Class FormBase
         Inherits Form
+        Private ReadOnly _task As New AsyncTaskHost
+
+        Public ReadOnly Property SessionId As String
+            Get
+                Return Session.SessionID
+            End Get
+        End Property
+
+        Protected Sub StartAsyncTask(work As Action, completed As Action, timeoutSeconds As Integer, message As String, owner As Object)
+            _task.Start(work, completed, timeoutSeconds, message, owner)
+        End Sub
+
+        Protected Sub SetAsyncTaskAsFinished()
+            _task.SetFinished()
+        End Sub
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
@@ -67,12 +131,31 @@ Namespace GalmelioMais.Core.Web
 
         Public Function SendFile(path As String, fileName As String, Optional tipo As DownloadContentType = DownloadContentType.Attachment) As String
             Return WebGui.SendFile(path, fileName, tipo)
+        End Function
+
+        Public Function SendFile(report As CrystalDecisions.CrystalReports.Engine.ReportDocument, fileName As String, Optional tipo As DownloadContentType = DownloadContentType.Attachment) As String
+            Return WebGui.SendFile(report, fileName, tipo)
         End Function
     End Class
 
     ''' <summary>Base of the program's user controls: the VWG user control, styled on load, able to send files.</summary>
     Public Class UserControlBase
         Inherits UserControl
+        Private ReadOnly _task As New AsyncTaskHost
+
+        Public ReadOnly Property SessionId As String
+            Get
+                Return Session.SessionID
+            End Get
+        End Property
+
+        Protected Sub StartAsyncTask(work As Action, completed As Action, timeoutSeconds As Integer, message As String, owner As Object)
+            _task.Start(work, completed, timeoutSeconds, message, owner)
+        End Sub
+
+        Protected Sub SetAsyncTaskAsFinished()
+            _task.SetFinished()
+        End Sub
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
@@ -89,6 +172,10 @@ Namespace GalmelioMais.Core.Web
 
         Public Function SendFile(path As String, fileName As String, Optional tipo As DownloadContentType = DownloadContentType.Attachment) As String
             Return WebGui.SendFile(path, fileName, tipo)
+        End Function
+
+        Public Function SendFile(report As CrystalDecisions.CrystalReports.Engine.ReportDocument, fileName As String, Optional tipo As DownloadContentType = DownloadContentType.Attachment) As String
+            Return WebGui.SendFile(report, fileName, tipo)
         End Function
     End Class
 
@@ -122,7 +209,8 @@ Namespace GalmelioMais.Core.Web
     Namespace Extensions.UI
         Public Module General
             ''' <summary>The caller's IP address: the request's, or the local machine's when there is no request.</summary>
-            Public Function GetCallerIP(Optional source As Object = Nothing) As String
+            <Extension>
+            Public Function GetCallerIP(source As Object) As String
                 Dim request As System.Web.HttpRequest = TryCast(source, System.Web.HttpRequest)
                 If request Is Nothing AndAlso System.Web.HttpContext.Current IsNot Nothing Then
                     Try
@@ -132,6 +220,14 @@ Namespace GalmelioMais.Core.Web
                 End If
                 Dim ip = If(request Is Nothing, Nothing, request.UserHostAddress)
                 Return If(String.IsNullOrEmpty(ip), "127.0.0.1", ip)
+            End Function
+        End Module
+
+        Public Module DataGrids
+            ''' <summary>True when a cell click is not on a data cell (a header, or no such row) and must be ignored.</summary>
+            <Extension>
+            Public Function SkipCellClick(grid As System.Windows.Forms.DataGridView, e As System.Windows.Forms.DataGridViewCellEventArgs) As Boolean
+                Return e Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.RowIndex >= grid.Rows.Count
             End Function
         End Module
     End Namespace
@@ -171,6 +267,18 @@ Namespace GalmelioMais.Core.Web
                 If m IsNot Nothing Then m.Invoke(Me, {target})
             End Sub
         End Class
+
+        Public Module StyleExtensions
+            ''' <summary>Applies the styles again to a control and every VWG control inside it (e.g. after adding controls).</summary>
+            <Extension>
+            Public Sub ForceApply(root As System.Windows.Forms.Control)
+                Dim vwg = TryCast(root, Control)
+                If vwg IsNot Nothing Then Styler.ForceApply(vwg)
+                For Each child As System.Windows.Forms.Control In root.Controls
+                    ForceApply(child)
+                Next
+            End Sub
+        End Module
 
         ''' <summary>Finds the program's stylers (IStyle classes) and applies them to the controls of the forms.</summary>
         Public NotInheritable Class Styler

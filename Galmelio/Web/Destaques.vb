@@ -139,6 +139,19 @@ Namespace GalmelioDestaques
         End Sub
     End Class
 
+    ''' <summary>The logon form's splash of a program: its title picture and the school's logo (blank placeholders).</summary>
+    Public Class SplashLoader
+        Public ReadOnly Property Aplicacao As GalmelioMais.Core.Shared.AppItem
+        Public Sub New(aplicacao As GalmelioMais.Core.Shared.AppItem)
+            Me.Aplicacao = aplicacao
+        End Sub
+        Public Sub SetSplash(titulo As PictureBox, logotipo As PictureBox)
+            For Each pb In {titulo, logotipo}
+                If pb IsNot Nothing Then pb.Image = New Bitmap(Math.Max(1, pb.Width), Math.Max(1, pb.Height))
+            Next
+        End Sub
+    End Class
+
     ''' <summary>A file of the Ficheiros table (column Ficheiro, by Nome) as a resource, e.g. the school's logo.</summary>
     Public Class DBFileResourceHandler
         Inherits Gizmox.WebGUI.Common.Resources.ResourceHandle

@@ -86,7 +86,7 @@ Namespace GalmelioMais.Recaptcha.WebGui
             Dim resposta = Microsoft.VisualBasic.InputBox($"Verificação: quanto é {a} + {b}?", "Validação")
             Dim ok = resposta.Trim() = (a + b).ToString()
             If ok Then
-                Core.Bus.WeakReferenceBus.Instance().Publish(Of Validation.RecaptchaResponse)(New Validation.RecaptchaResponse(sessionId, resposta, Core.Web.Extensions.UI.General.GetCallerIP()))
+                Core.Bus.WeakReferenceBus.Instance().Publish(Of Validation.RecaptchaResponse)(New Validation.RecaptchaResponse(sessionId, resposta, Core.Web.Extensions.UI.General.GetCallerIP(Nothing)))
             Else
                 MessageBox.Show("Resposta errada.", "Validação")
             End If

@@ -34,6 +34,7 @@ Namespace RGPD_UI
 
     ''' <summary>Hides sections of personal data until the user asks to see them; each reveal is logged.</summary>
     Public Class ControlsHidder
+        Implements IDisposable
         Private ReadOnly _cnnStr As String
         Private ReadOnly _escondidos As New List(Of Tuple(Of System.Windows.Forms.Control, System.Windows.Forms.Control))
 
@@ -68,6 +69,11 @@ Namespace RGPD_UI
                 t.Item1.Visible = True
                 If t.Item2.Parent IsNot Nothing Then t.Item2.Parent.Controls.Remove(t.Item2)
             Next
+            _escondidos.Clear()
+        End Sub
+
+        ''' <summary>Lets go of the hidden sections (their screen is closing).</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
             _escondidos.Clear()
         End Sub
 

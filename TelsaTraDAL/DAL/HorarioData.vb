@@ -33,7 +33,7 @@ Namespace DAL
         Public Property Fk_Sala As Integer
         Public Property Fk_Turma As Integer
         Public Property ModifiedOn As Date
-        Public Property TempoLectivo As Boolean
+        Public Property TempoLectivo As Integer
 
         Public Sub New()
         End Sub

@@ -68,3 +68,16 @@ CREATE TABLE IF NOT EXISTS [NivelEnsino] (
   [Pk_NivelEnsino] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   [Designacao] VARCHAR(255) NULL
 );
+
+-- The classes of the professions and their example job titles, which GalmelioServices.GLOBAL_.UtilService reads
+-- with Profissao_Misi (profession search of JSeleccionarProfissaoForm).
+CREATE TABLE IF NOT EXISTS [ClasseProfissaoMISI] (
+  [Pk_ClasseProfissaoMISI] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  [Classe_Profissao] VARCHAR(255) NULL
+);
+
+CREATE TABLE IF NOT EXISTS [ProfissoesExemplosMISI] (
+  [Pk_ProfissoesExemplosMISI] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  [Fk_ProfissaoMISI] INT NULL,
+  [Profissao] VARCHAR(255) NULL
+);

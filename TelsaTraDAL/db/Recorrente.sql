@@ -434,7 +434,7 @@ CREATE TABLE IF NOT EXISTS [HorarioData] (
   [Fk_Sala] INT NULL,
   [Fk_Turma] INT NULL,
   [ModifiedOn] DATETIME NULL,
-  [TempoLectivo] TINYINT(1) NULL
+  [TempoLectivo] INT NULL
 );
 
 CREATE TABLE IF NOT EXISTS [InscricaoExame] (

@@ -10,8 +10,11 @@ CREATE TABLE IF NOT EXISTS [PerfilDaAplicacao] ([PK_PerfilDaAplicacao] INT NOT N
   [Nome] VARCHAR(100) NOT NULL, [Descricao] VARCHAR(255) NULL);
 CREATE TABLE IF NOT EXISTS [UtilizadorNoPerfil] ([PK_UtilizadorNoPerfil] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [FK_Utilizador] INT NOT NULL,
   [FK_PerfilDaAplicacao] INT NOT NULL);
-CREATE TABLE IF NOT EXISTS [NomesUtilizadores] ([PK_NomesUtilizadores] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [FK_Utilizador] INT NOT NULL,
-  [Nome] VARCHAR(255) NULL);
+CREATE TABLE IF NOT EXISTS [NomesUtilizadores] ([PK_NomeUtilizador] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [FK_Utilizador] INT NOT NULL,
+  [Nome] VARCHAR(255) NULL, [CreatedOn] DATETIME NULL);
+-- Key and CreatedOn as UtilizadorService's SQL names them (databases made before take the change).
+ALTER TABLE [NomesUtilizadores] CHANGE COLUMN IF EXISTS [PK_NomesUtilizadores] [PK_NomeUtilizador] INT NOT NULL AUTO_INCREMENT,
+  ADD COLUMN IF NOT EXISTS [CreatedOn] DATETIME NULL;
 CREATE TABLE IF NOT EXISTS [PerfisManuais] ([PK_PerfisManuais] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [FK_PerfilDaAplicacao] INT NOT NULL);
 CREATE TABLE IF NOT EXISTS [Tag] ([PK_Tag] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [Nome] VARCHAR(100) NULL);
 
@@ -21,4 +24,4 @@ INSERT IGNORE INTO PerfilDaAplicacao (PK_PerfilDaAplicacao, FK_Aplicacao, Nome) 
 -- The administrator: login "admin", password "admin", profile Supervisor.
 INSERT IGNORE INTO Utilizador (PK_Utilizador, Login, Password, Email) VALUES (1, 'admin', 'admin', 'admin@example.org');
 INSERT IGNORE INTO UtilizadorNoPerfil (PK_UtilizadorNoPerfil, FK_Utilizador, FK_PerfilDaAplicacao) VALUES (1, 1, 1);
-INSERT IGNORE INTO NomesUtilizadores (PK_NomesUtilizadores, FK_Utilizador, Nome) VALUES (1, 1, 'Administrador');
+INSERT IGNORE INTO NomesUtilizadores (PK_NomeUtilizador, FK_Utilizador, Nome) VALUES (1, 1, 'Administrador');

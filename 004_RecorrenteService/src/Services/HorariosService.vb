@@ -581,7 +581,7 @@ Public Class HorariosService
     End Sub
 
     Public Sub GravaSalas(L As List(Of DALDTOs.DTOHorarioSala))
-        For Each x In L
+        For Each x As DALDTOs.DTOHorarioSala In L
             Dim sal As New DAL.Sala(x.PK_Sala)
             sal.Abreviatura = x.Abreviatura
             sal.SalaX = x.Sala

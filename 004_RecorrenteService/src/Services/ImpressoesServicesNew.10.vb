@@ -115,10 +115,10 @@ Partial Public Class ImpressoesServicesNew
             .And(Turma.Columns.Pk_Turma).IsEqualTo(idTurma).ExecuteDataSet().Tables(0)
 
         ' The distinct ids feed the IN filters of the queries below.
-        Dim listIdsMatricula = Extensions.Data.DataTables.Distinct(dataDisciplinasMatriculadas,
+        Dim listIdsMatricula = GalmelioMais.Core.Extensions.Data.DataTables.Distinct(dataDisciplinasMatriculadas,
                                                                    Matricula.Columns.Pk_Matricula)
 
-        Dim listIdsDisciplinas = Extensions.Data.DataTables.Distinct(dataDisciplinasMatriculadas,
+        Dim listIdsDisciplinas = GalmelioMais.Core.Extensions.Data.DataTables.Distinct(dataDisciplinasMatriculadas,
                                                                    MatrizCurricular.Columns.Fk_Disciplina)
 
         Dim lstDisciplinas As List(Of Disciplina) = DB.Select().From(Disciplina.Schema) _
@@ -149,7 +149,7 @@ Partial Public Class ImpressoesServicesNew
 
         ' Modules for every subject in the record are loaded in one query. The loop then filters
         ' them in memory per subject.
-        Dim lstModulos As List(Of HabilitacoesRecorrenteDisciplinasModulo) = DB.Select().From(HabilitacoesRecorrenteDisciplinasModulo.Schema).Where(HabilitacoesRecorrenteDisciplinasModulo.Columns.Fk_HabilitacoesRecorrenteDisciplinas).In(Extensions.Collections.Lists.Distinct(listDisciplinas, HabilitacoesRecorrenteDisciplina.Columns.Pk_HabilitacoesRecorrenteDisciplinas)).ExecuteAsCollection(Of HabilitacoesRecorrenteDisciplinasModuloCollection)().GetList()
+        Dim lstModulos As List(Of HabilitacoesRecorrenteDisciplinasModulo) = DB.Select().From(HabilitacoesRecorrenteDisciplinasModulo.Schema).Where(HabilitacoesRecorrenteDisciplinasModulo.Columns.Fk_HabilitacoesRecorrenteDisciplinas).In(GalmelioMais.Core.Extensions.Collections.Lists.Distinct(listDisciplinas, HabilitacoesRecorrenteDisciplina.Columns.Pk_HabilitacoesRecorrenteDisciplinas)).ExecuteAsCollection(Of HabilitacoesRecorrenteDisciplinasModuloCollection)().GetList()
 
         For Each row As DataRow In dataDisciplinasMatriculadas.Rows
 

@@ -1,5 +1,4 @@
 Imports RecorrenteService.DALDTOs
-Imports RecorrenteService.DALDTOs.DTOEquivalenciaDisciplinasMISI
 Imports TelsaTraDAL
 Imports TelsaTraDAL.DAL
 Imports SubSonic

@@ -404,14 +404,14 @@ Partial Public Class ProfessorService
             Dim linhasMatricula As List(Of DAL.LinhaMatricula) = DAL.LinhaMatricula.Query.Where(DAL.LinhaMatricula.Columns.Fk_Matricula, CInt(row("IDMatricula"))).ExecuteAsCollection(Of DAL.LinhaMatriculaCollection).GetList
 
             'se o aluno está com as disciplinas anuladas, aguarda confirmação, então não é considerado aluno da turma.
-            If linhasMatricula.FindAll(Function(x) x.Fk_SituacaoMatricula = SituacaoMatricula.Anulada).Count > 0 Then
+            If linhasMatricula.FindAll(Function(x) x.Fk_SituacaoMatricula = DAL.SituacaoMatricula.Anulada).Count > 0 Then
                 'Como encontrou disciplinas anuladas, então não deve ser colocado na lista.
                 Continue For
             End If
 
             ' The whole matricula is checked, not only this subject's lines. A single annulled
             ' line, or a single line awaiting confirmation, removes the student from the list.
-            If linhasMatricula.FindAll(Function(x) x.Fk_SituacaoMatricula = SituacaoMatricula.AguardaConfirmacao).Count > 0 Then
+            If linhasMatricula.FindAll(Function(x) x.Fk_SituacaoMatricula = DAL.SituacaoMatricula.AguardaConfirmacao).Count > 0 Then
                 'Como encontrou disciplinas aguarda confirmação, então não deve ser colocado na lista.
                 Continue For
             End If
@@ -423,9 +423,9 @@ Partial Public Class ProfessorService
 
             ' Provisoria takes precedence over NaoProseguimentoEstudos when both are present. With
             ' neither, Frequencia stays empty.
-            If linhasMatricula.FindAll(Function(x) x.Fk_SituacaoMatricula = SituacaoMatricula.Provisoria).Count > 0 Then
+            If linhasMatricula.FindAll(Function(x) x.Fk_SituacaoMatricula = DAL.SituacaoMatricula.Provisoria).Count > 0 Then
                 Frequencia = "P"
-            ElseIf linhasMatricula.FindAll(Function(x) x.Fk_SituacaoMatricula = SituacaoMatricula.NaoProseguimentoEstudos).Count > 0 Then
+            ElseIf linhasMatricula.FindAll(Function(x) x.Fk_SituacaoMatricula = DAL.SituacaoMatricula.NaoProseguimentoEstudos).Count > 0 Then
                 Frequencia = "NP"
             End If
 
