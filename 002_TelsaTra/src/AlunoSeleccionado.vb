@@ -45,7 +45,7 @@ Public Class AlunoSeleccionado
         End If
         Me.Foto1.Update()
     End Sub
-    Public ReadOnly Property Identity As String
+    Public ReadOnly Property Identity As String Implements IHandle(Of TelsaTra.BusMessages.AlteraNomeFotoAluno).Identity
         Get
             Return Me.SessionId
         End Get

@@ -35,7 +35,7 @@ Public Class BarraImpressoes
 #Region "Btns"
 
     Private Sub btListagemReports_Click(sender As Object, e As EventArgs) Handles btListagemReports.Click
-        ListagemRelatorios(Me.Controls)
+        PrintHelper.ListagemRelatorios(Me.Controls)
     End Sub
 
 #End Region

@@ -13,13 +13,13 @@ Public Class DadosConfiguracoes
     Public Sub PopulateForm()
         ' Loading runs between the two SetWarningsToEnableTo calls so values filled in by code are
         ' kept apart from later user edits.
-        dirtyWarning.SetWarningsToEnableTo(disable:=False)
+        dirtyWarning.SetWarningsToEnableTo(False)
         dirtyWarning.SetOriginalWarningControlTemplate()
 
         txtDiasSumarioMaximo.Validator = Utils.PositiveInteger()
 
         FillGroupBoxes()
-        dirtyWarning.SetWarningsToEnableTo(disable:=True)
+        dirtyWarning.SetWarningsToEnableTo(True)
     End Sub
 
     ''' <summary>

@@ -106,7 +106,7 @@ Public Class EscolherProfessor
 
         End If
 
-        Gui.FillCombo(Of Object)(Me.cmbProfessor, Lista, "Professor", "IDProfessor")
+        Gui.FillCombo(Me.cmbProfessor, Lista, "Professor", "IDProfessor")
 
         ' A single entry is preselected. Otherwise nothing is selected, so the click check forces
         ' a choice, and an empty list always ends in "Docente inválido."

@@ -5,6 +5,7 @@ Module Extensions
     ''' <summary>
     ''' Shallow copy: the new list holds the same element references. A Nothing list throws.
     ''' </summary>
+    <System.Runtime.CompilerServices.Extension()>
     Public Function Clone(Of T)(list As List(Of T)) As List(Of T)
         Return New List(Of T)(list.ToArray())
     End Function

@@ -305,7 +305,7 @@ Public Class Inicial
                         Return Nothing
                     End If
 
-                    Dim control As New MenuComunicacoes
+                    Dim control As New MenuEmails
                     control.Dock = DockStyle.Top
                     control.idDisciplina = Me.Entrada1.Filtro_Alterado.IDDisciplina
                     control.idProfessor = Me.Entrada1.Filtro_Alterado.IDProfessor
@@ -354,10 +354,7 @@ Public Class Inicial
     ''' All four bus handlers share one identity, the session id, so messages are matched to the
     ''' form of this session.
     ''' </summary>
-    Public ReadOnly Property Identity1 As String Implements GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.AlteraAnoLectivoActivo).Identity,
-                            GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.AlteraConfiguracoes).Identity,
-                            GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.VisualizarMenuAdministrativo).Identity,
-                            GalmelioMais.Core.Bus.IHandle(Of TelsaTra.BusMessages.VisualizarMenuDocente).Identity
+    Public ReadOnly Property Identity1 As String Implements GalmelioMais.Core.Bus.IInstance.Identity
         Get
             Return Me.SessionId
         End Get

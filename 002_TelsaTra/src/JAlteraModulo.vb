@@ -1,6 +1,6 @@
 Imports Gizmox.WebGUI.Forms
-Imports TelsaTra.RecorrenteService
-Imports TelsaTra.RecorrenteService.DALDTOs
+Imports RecorrenteService
+Imports RecorrenteService.DALDTOs
 Imports GalmelioMais.Core.Web
 
 Public Class JAlteraModulo

@@ -150,7 +150,7 @@ Public Class JAnularMatricula
     End Sub
 
     Private Sub DGMatriculas_CellDoubleClick(ByVal sender As Object, ByVal e As Gizmox.WebGUI.Forms.DataGridViewCellEventArgs) Handles DGMatriculas.CellDoubleClick
-        Dim Form As New JInsereData
+        Dim Form As New JData
         Form.PopulateForm("", DGMatriculas.Rows(e.RowIndex).Cells(Me.dgtDataSituacao.Name).Value, False)
         AddHandler Form.NovaData, AddressOf RecebeData
         Form.ShowDialog()

@@ -17,7 +17,7 @@ Public Class JConfigR23
         dt.AcceptChanges()
 
         'Nao permitir que o diretor de turma aceda a funçao
-        If Not UserHelper.IsUtilizadorDirector Then
+        If Not UserHelper.TipoUtilizadorProgramaDirectorTurma Then
             ' The empty key is the "no observation" choice and is listed first. Directors get no
             ' rows at all, so the list stays empty for them.
             dt.Rows.Add("", "<Vazio>")

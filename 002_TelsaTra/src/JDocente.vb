@@ -81,7 +81,7 @@ Public Class JDocente
         table.Columns.Add("Key", GetType(Integer))
         table.Columns.Add("Value", GetType(String))
         table.AcceptChanges()
-        Dim docenteService = New DocenteService()
+        Dim docenteService = New GalmelioServices.EnsinoBasico.DocenteService()
         Dim user As KeyValuePair(Of Integer, String)
         ' The first row is either the linked user or key 0, the "create new user" option, and that
         ' key reaches GravaProfessor through SelectedValue.
@@ -105,7 +105,7 @@ Public Class JDocente
         If String.IsNullOrEmpty(txtNome.Text) Then
             erros.Add("Nome inválido")
         End If
-        Dim oDocenteService = New DocenteService()
+        Dim oDocenteService = New GalmelioServices.EnsinoBasico.DocenteService()
         ' An empty or non-numeric NIF fails here, so the NIF is required.
         If IsNumeric(txtNIF.Text) Then
             If Not ValidaNIF(CInt(txtNIF.Text)) Then
@@ -141,7 +141,7 @@ Public Class JDocente
         myDocente.NumBI = txtCC.Text
         myDocente.NumeroContribuinte = txtNIF.Text
         myDocente.Telefone = txtTelefone.Text
-        Dim oProfessorService = New ProfessorService()
+        Dim oProfessorService = New RecorrenteService.Services.ProfessorService()
         oProfessorService.GravaProfessor(myDocente, CInt(cmbUtilizador.SelectedValue), cmbUtilizador.GetItemText(cmbUtilizador.SelectedItem))
         If myDocente.PK_Professor = 0 Then
             Bus.Publish(New TelsaTra.BusMessages.InseriuNovoDocente(SessionId))

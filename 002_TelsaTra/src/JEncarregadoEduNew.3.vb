@@ -417,7 +417,6 @@ Partial Public Class JEncarregadoEduNew
     ''' </summary>
     <Browsable(False)>
     Public Property PK_Aluno As Integer
-    Public Property PK_Matricula As Integer
 #End Region
 #End Region
 #Region "Controls"

@@ -285,7 +285,7 @@ Partial Public Class JEncarregadoEduNew
     Private Sub msktxtNasc_Click(sender As Object, e As EventArgs) Handles msktxtNasc.Click
 
 
-        Dim Datainst As New JInsereData
+        Dim Datainst As New JData
         Datainst.PopulateForm("Data de Nascimento", msktxtNasc.Text, True)
         ' The new date comes back through the NovaData event, handled by NovaDataNascimento.
         AddHandler Datainst.NovaData, AddressOf NovaDataNascimento

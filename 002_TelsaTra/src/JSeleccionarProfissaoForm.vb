@@ -1,6 +1,6 @@
 Imports Gizmox.WebGUI.Forms
 Imports TelsaTraDAL
-Imports TalroZo.GLOBAL_
+Imports GalmelioServices.GLOBAL_
 
 Public Class JSeleccionarProfissaoForm
     Inherits GalmelioMais.Core.Web.FormBase

@@ -12,7 +12,7 @@ Imports RecorrenteService.DALDTOs
 ''' PopulateForm, because it reads idCargo and PK_SumarioCargo.
 ''' </summary>
 Public Class JSumarioPorCargo
-    Inherits FormBase
+    Inherits GalmelioMais.Core.Web.FormBase
 
     Dim ServicoProfessor As ProfessorService = New ProfessorService 'Camada de serviço de dados
     Dim dirtyWarning As WarningOnDirty = New WarningOnDirty

@@ -140,7 +140,7 @@ Public Class JVacinasForm
     Private Function BadDataOn() As Boolean
         Dim MSG As String = ""
 
-        ' The date is only checked for being set; its format comes from JInsereData.
+        ' The date is only checked for being set; its format comes from JData.
         If msktxtDataVacina.Text = "__-__-____" Then
             MSG = MSG & "Não indicou a Data da Vacina." & vbCrLf
         End If
@@ -158,7 +158,7 @@ Public Class JVacinasForm
     End Function
 
     Private Sub msktxtDataVacina_Click(sender As Object, e As EventArgs) Handles msktxtDataVacina.Click
-        Dim frm As New JInsereData
+        Dim frm As New JData
 
         frm.PopulateForm("Data", msktxtDataVacina.Text, True)
         AddHandler frm.NovaData, AddressOf AtribuiDataVacina
@@ -167,7 +167,7 @@ Public Class JVacinasForm
     End Sub
 
     Private Sub msktxtProxima_Click(sender As Object, e As EventArgs) Handles msktxtProxima.Click
-        Dim frm As New JInsereData
+        Dim frm As New JData
 
         frm.PopulateForm("Próxima Dose", msktxtProxima.Text, False)
         AddHandler frm.NovaData, AddressOf AtribuiDataProximaDoce

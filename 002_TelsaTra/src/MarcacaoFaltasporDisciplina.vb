@@ -4,7 +4,7 @@ Imports Recorrente = RecorrenteService.Services
 
 Public Class MarcacaoFaltasporDisciplina
 
-    Dim ServicoFaltas As New Recorrente.FaltasService
+    Dim ServicoFaltas As New RecorrenteService.Services.FaltasService
     Dim loaderInicial As New List(Of MarcacaoFaltasDisciplinas)
     Dim Inicio As Boolean
     Dim _ID_Matricula As Integer

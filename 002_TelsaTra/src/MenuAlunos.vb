@@ -157,8 +157,8 @@ Public Class MenuAlunos
 
         Me.MenuIdentificacao1.NovoAluno = False
 
-        Me.ReportingHelper.Reporting_FK_Aluno = IDAluno
-        Me.ReportingHelper.Reporting_FK_Turma = IDTurma
+        ReportingHelper.Reporting_FK_Aluno = IDAluno
+        ReportingHelper.Reporting_FK_Turma = IDTurma
 
         ' An id of 0 together with an empty name means a new student.
         If IDAluno = 0 And NomeAluno = "" Then Me.MenuIdentificacao1.NovoAluno = True

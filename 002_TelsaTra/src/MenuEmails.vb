@@ -246,7 +246,7 @@ Public Class MenuEmails
             'GUARDAR O EMAIL ENVIADO
             ' os emails devem ser guardados um a um, pois têm diferentes destinatários.
             '----------------------------------------------------------------------
-            ServicoEmail.GravaEmailEnviado(dtoEmail, UserHelper.IDUtilizadorPrograma, UserHelper.NomeTipoUtilizadorPrograma & " (" & UserHelper.TipoTipoUtilizadorPrograma & ")", Extensions.UI.General.GetCallerIP(Me))
+            ServicoEmail.GravaEmailEnviado(dtoEmail, UserHelper.IDUtilizadorPrograma, UserHelper.NomeTipoUtilizadorPrograma & " (" & UserHelper.TipoTipoUtilizadorPrograma & ")", GalmelioMais.Core.Web.Extensions.UI.General.GetCallerIP(Me))
         Next
         ' Runs after every recipient, including failed ones, and also empties the attachment list
         ' and the name dictionary.
@@ -654,7 +654,7 @@ Public Class MenuEmails
         'GUARDAR O EMAIL ENVIADO
         ' os emails devem ser guardados um a um, pois têm diferentes destinatários.
         '----------------------------------------------------------------------
-        ServicoEmail.GravaEmailEnviado(dtoEmail, UserHelper.IDUtilizadorPrograma, UserHelper.NomeTipoUtilizadorPrograma & " (" & UserHelper.TipoTipoUtilizadorPrograma & ")", Extensions.UI.General.GetCallerIP(Me))
+        ServicoEmail.GravaEmailEnviado(dtoEmail, UserHelper.IDUtilizadorPrograma, UserHelper.NomeTipoUtilizadorPrograma & " (" & UserHelper.TipoTipoUtilizadorPrograma & ")", GalmelioMais.Core.Web.Extensions.UI.General.GetCallerIP(Me))
     End Sub
 
     Private Sub DGAlunos_CellBeginEdit(ByVal sender As Object, ByVal e As Gizmox.WebGUI.Forms.DataGridViewCellCancelEventArgs) Handles DGAlunos.CellBeginEdit

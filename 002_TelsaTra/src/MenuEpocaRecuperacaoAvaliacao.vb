@@ -42,7 +42,7 @@ Public Class MenuEpocaRecuperacaoAvaliacao
     End Sub
 
     Private Sub AddRptBtns()
-        BarraImpressoes1.PopulateForm(New R26, New R27, New R28, New R39)
+        BarraImpressoes1.PopulateForm({New R26, New R27, New R28, New R39})
     End Sub
 
     Private Sub PreencheDisciplinasEModulos()

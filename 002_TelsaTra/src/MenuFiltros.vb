@@ -41,7 +41,7 @@ Public Class MenuFiltros
     ''' Grupos de campos do Cubo, por tipo de entidade para RGPD.
     ''' </summary>
     ''' <remarks></remarks>
-    Private _camposRGPD As New Dictionary(Of RGPD_Helper.TipoEntidadeRGPD, List(Of String))
+    Private _camposRGPD As New Dictionary(Of GalmelioServices.RGPD_Helper.TipoEntidadeRGPD, List(Of String))
 
     ''' <summary>
     ''' Campos fixos (não carregam com a informação de apelido_nome short), e que não fazem parte do grupo RGPD.
@@ -129,12 +129,12 @@ Public Class MenuFiltros
             "Doc. Ident. da Mãe"
         }.ToList
 
-        _camposRGPD = New Dictionary(Of RGPD_Helper.TipoEntidadeRGPD, List(Of String)) From {
-            {RGPD_Helper.TipoEntidadeRGPD.Aluno, camposAluno},
-            {RGPD_Helper.TipoEntidadeRGPD.Matricula, camposWorkflow},
-            {RGPD_Helper.TipoEntidadeRGPD.Pai, camposPai},
-            {RGPD_Helper.TipoEntidadeRGPD.Mae, camposMae},
-            {RGPD_Helper.TipoEntidadeRGPD.EncEducacao, camposEE}
+        _camposRGPD = New Dictionary(Of GalmelioServices.RGPD_Helper.TipoEntidadeRGPD, List(Of String)) From {
+            {GalmelioServices.RGPD_Helper.TipoEntidadeRGPD.Aluno, camposAluno},
+            {GalmelioServices.RGPD_Helper.TipoEntidadeRGPD.Matricula, camposWorkflow},
+            {GalmelioServices.RGPD_Helper.TipoEntidadeRGPD.Pai, camposPai},
+            {GalmelioServices.RGPD_Helper.TipoEntidadeRGPD.Mae, camposMae},
+            {GalmelioServices.RGPD_Helper.TipoEntidadeRGPD.EncEducacao, camposEE}
         }
     End Sub
 
@@ -180,16 +180,16 @@ Public Class MenuFiltros
             Dim ipCaller As String = UI.General.GetCallerIP(Me)
             ' Each flag tells GetEntidadesAlunos to load an entity type only when at least one of
             ' its fields is selected.
-            Dim aluno As Boolean = EntidadeTemCamposRGPD(RGPD_Helper.TipoEntidadeRGPD.Aluno, camposRGPD)
-            Dim workflow As Boolean = EntidadeTemCamposRGPD(RGPD_Helper.TipoEntidadeRGPD.Matricula, camposRGPD)
-            Dim ee As Boolean = EntidadeTemCamposRGPD(RGPD_Helper.TipoEntidadeRGPD.EncEducacao, camposRGPD)
-            Dim pai As Boolean = EntidadeTemCamposRGPD(RGPD_Helper.TipoEntidadeRGPD.Pai, camposRGPD)
-            Dim mae As Boolean = EntidadeTemCamposRGPD(RGPD_Helper.TipoEntidadeRGPD.Mae, camposRGPD)
-            Dim entidadesAlunos As Dictionary(Of RGPD_Helper.TipoEntidadeRGPD, List(Of RGPD_LOG_Entidade)) = RGPD_Helper.GetEntidadesAlunos(dadosAlunosMatricula, aluno, workflow, pai, mae, ee, True)
+            Dim aluno As Boolean = EntidadeTemCamposRGPD(GalmelioServices.RGPD_Helper.TipoEntidadeRGPD.Aluno, camposRGPD)
+            Dim workflow As Boolean = EntidadeTemCamposRGPD(GalmelioServices.RGPD_Helper.TipoEntidadeRGPD.Matricula, camposRGPD)
+            Dim ee As Boolean = EntidadeTemCamposRGPD(GalmelioServices.RGPD_Helper.TipoEntidadeRGPD.EncEducacao, camposRGPD)
+            Dim pai As Boolean = EntidadeTemCamposRGPD(GalmelioServices.RGPD_Helper.TipoEntidadeRGPD.Pai, camposRGPD)
+            Dim mae As Boolean = EntidadeTemCamposRGPD(GalmelioServices.RGPD_Helper.TipoEntidadeRGPD.Mae, camposRGPD)
+            Dim entidadesAlunos As Dictionary(Of GalmelioServices.RGPD_Helper.TipoEntidadeRGPD, List(Of RGPD_LOG_Entidade)) = GalmelioServices.RGPD_Helper.GetEntidadesAlunos(dadosAlunosMatricula, aluno, workflow, pai, mae, ee, True)
             Dim logs As List(Of RGPD_Log) = BuildLogsByTipoEntidade(entidades:=entidadesAlunos, allCampos:=camposRGPD, ip:=ipCaller)
 
             'guardar Logs de RGPD
-            If logs.Any Then RGPD_Helper.SaveRGPDLogsAsParallel(logs)
+            If logs.Any Then GalmelioServices.RGPD_Helper.SaveRGPDLogsAsParallel(logs)
         End If
 
         'DGPR-Consentimentos Ficheiros - Fim
@@ -199,12 +199,12 @@ Public Class MenuFiltros
     ''' Constrói as instâncias de log para as <paramref name="entidades"/>.
     ''' </summary>
     ''' <param name="allCampos"><see cref="List(Of String)"/>, lista de campos.</param>
-    Private Function BuildLogsByTipoEntidade(ByVal entidades As Dictionary(Of RGPD_Helper.TipoEntidadeRGPD, List(Of RGPD_LOG_Entidade)), ByVal allCampos As List(Of String), ByVal ip As String) As List(Of RGPD_Log)
+    Private Function BuildLogsByTipoEntidade(ByVal entidades As Dictionary(Of GalmelioServices.RGPD_Helper.TipoEntidadeRGPD, List(Of RGPD_LOG_Entidade)), ByVal allCampos As List(Of String), ByVal ip As String) As List(Of RGPD_Log)
         Dim logs As New List(Of RGPD_Log)
         Dim modulo As String = "Área Gestão-Filtros"
 
-        For Each kvp As KeyValuePair(Of RGPD_Helper.TipoEntidadeRGPD, List(Of RGPD_LOG_Entidade)) In entidades
-            Dim tipoEnt As RGPD_Helper.TipoEntidadeRGPD = kvp.Key
+        For Each kvp As KeyValuePair(Of GalmelioServices.RGPD_Helper.TipoEntidadeRGPD, List(Of RGPD_LOG_Entidade)) In entidades
+            Dim tipoEnt As GalmelioServices.RGPD_Helper.TipoEntidadeRGPD = kvp.Key
             Dim entList As List(Of RGPD_LOG_Entidade) = kvp.Value
 
             ' Each entity type is logged only with its own selected fields. A type with none of
@@ -227,13 +227,13 @@ Public Class MenuFiltros
         Return logs
     End Function
 
-    Private Function EntidadeTemCamposRGPD(ByVal tipoEnt As RGPD_Helper.TipoEntidadeRGPD, ByVal campos As List(Of String)) As Boolean
+    Private Function EntidadeTemCamposRGPD(ByVal tipoEnt As GalmelioServices.RGPD_Helper.TipoEntidadeRGPD, ByVal campos As List(Of String)) As Boolean
         If Not _camposRGPD.ContainsKey(tipoEnt) Then Return False
         ' Exact, case-sensitive match, unlike IsCampoRGPD, which ignores case.
         Return _camposRGPD(tipoEnt).Any(Function(x) campos.Contains(x))
     End Function
 
-    Private Function FiltrarCamposRGPD(ByVal tipoEnt As RGPD_Helper.TipoEntidadeRGPD, ByVal campos As List(Of String)) As List(Of String)
+    Private Function FiltrarCamposRGPD(ByVal tipoEnt As GalmelioServices.RGPD_Helper.TipoEntidadeRGPD, ByVal campos As List(Of String)) As List(Of String)
         If Not _camposRGPD.ContainsKey(tipoEnt) Then Return New List(Of String)
         ' Intersect also drops duplicates and keeps the order of the _camposRGPD list.
         Return _camposRGPD(tipoEnt).Intersect(campos).ToList

@@ -246,7 +246,7 @@ Public Class MenuHorariosNew
     End Sub
 
     Private Sub lblDataTermoHorario_Click(sender As Object, e As EventArgs) Handles lblDataTermoHorario.Click
-        Dim JanelaInsereData As New JInsereData
+        Dim JanelaInsereData As New JData
         JanelaInsereData.PopulateForm("Data", lblDataTermoHorario.Text, True)
         AddHandler JanelaInsereData.NovaData, AddressOf RefreshDataTermo
         JanelaInsereData.ShowDialog()

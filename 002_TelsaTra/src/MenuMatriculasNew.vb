@@ -20,7 +20,7 @@ Public Class MenuMatriculasNew
 
     Private Sub AddReportBt()
 
-        BarraImpressoes1.PopulateForm(
+        BarraImpressoes1.PopulateForm({
             New R01(),
             New R08(),
             New R11(),
@@ -38,7 +38,7 @@ Public Class MenuMatriculasNew
             New R37a(),
             New R38(),
             New R41()
-            )
+            })
 
     End Sub
 

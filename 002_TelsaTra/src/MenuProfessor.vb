@@ -147,7 +147,7 @@ Public Class MenuProfessor
                     LblCursos.Visible = False
                     LblTurmas.Visible = False
 
-                    Dim lEhEpoca As Boolean = (New EpocasRecuperacaoService()).VerificaSeEDocenteDeExames(UserHelper.UtilizadorProgramaPKProfessor).DOCENTE_DE_EPOCA
+                    Dim lEhEpoca As Boolean = (New EpocasRecuperacaoService()).VerificaSeEDocenteDeExames(UserHelper.UtilizadorProgramaPKProfessor)
                     lblExameRecup.Visible = lEhEpoca
                 End If
 

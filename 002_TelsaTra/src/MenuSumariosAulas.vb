@@ -1,4 +1,4 @@
-Imports TelsaTra.RecorrenteService
+Imports RecorrenteService
 Imports Gizmox.WebGUI.Forms
 
 

@@ -1,5 +1,5 @@
-Imports TelsaTra.RecorrenteService.DALDTOs
-Imports TelsaTra.RecorrenteService
+Imports RecorrenteService.DALDTOs
+Imports RecorrenteService
 Imports Gizmox.WebGUI.Forms
 Imports GalmelioMais.Core.Web.Extensions
 Imports GalmelioMais.Core.Web.Extensions.UI

@@ -75,10 +75,10 @@ Public Class MenuUtilizadores
     Private Sub FillListaUsers()
         lUsers.Clear()
         If UserHelper.TipoUtilizadorProgramaAdministrador Then
-            lUsers = GalmelioMembership.GetAllUsers
+            lUsers = (New GalmelioMembership).GetAllUsers
         Else
             ' A non-administrator's list holds only their own account.
-            lUsers.Add(GalmelioMembership.GetUser(UserHelper.IDUtilizadorPrograma))
+            lUsers.Add((New GalmelioMembership).GetUser(UserHelper.IDUtilizadorPrograma))
         End If
     End Sub
 
@@ -206,14 +206,14 @@ Public Class MenuUtilizadores
             Exit Sub
         End If
 
-        Dim conexa = Configuration.ConfigurationManager.AppSettings("ConexaoUtilizadores")
+        Dim conexa = System.Configuration.ConfigurationManager.AppSettings("ConexaoUtilizadores")
         Dim users As MembershipUserCollection = Membership.GetAllUsers
         For Each user As MembershipUser In users
             Dim comment As String = user.Comment
             If comment <> "" Then
-                Dim novo As MembershipUser = GalmelioMembership.GetUser(user.UserName)
+                Dim novo As MembershipUser = (New GalmelioMembership).GetUser(user.UserName)
                 If novo Is Nothing Then
-                    novo = GalmelioMembership.CreateUser(user.UserName, "", user.Email)
+                    novo = (New GalmelioMembership).CreateUser(user.UserName, "", user.Email)
                     SQL.X(conexa, "insert into NomesUtilizadores (FK_Utilizador, Nome) values (@i9User, @displayName)", SQL.Parameter("i9User", novo.ProviderUserKey), SQL.Parameter("displayName", comment))
                     UserNameCache.AddItem(novo.ProviderUserKey, comment)
                 End If
@@ -258,13 +258,13 @@ Public Class MenuUtilizadores
         'LOG END
 
         UserNameCache.RemoveItem(pkU)
-        GalmelioMembership.DeleteUser(pkU)
+        Call New GalmelioMembership().DeleteUser(pkU)
 
         Dim serviceDoc As New EnsinoBasico.DocenteService()
 
         serviceDoc.ApagaLigacaoPeloUtilizadorOuProfessor(0, pkU)
 
-        SQL.X(Configuration.ConfigurationManager.AppSettings("ConexaoUtilizadores"), "delete NomesUtilizadores where FK_Utilizador = @pkU", SQL.Parameter("pkU", pkU))
+        SQL.X(System.Configuration.ConfigurationManager.AppSettings("ConexaoUtilizadores"), "delete NomesUtilizadores where FK_Utilizador = @pkU", SQL.Parameter("pkU", pkU))
 
     End Sub
 

@@ -3,8 +3,8 @@ Imports System.ComponentModel
 Imports GalmelioMais.Core.Extensions
 
 ''' <summary>
-''' T is used only by the overloads that pass a parameter to the action. Callers of the other
-''' overloads must still name a type, e.g. MyMsg(Of Object).W("...").
+''' T is used only by the overloads that pass a parameter to the action. The other overloads are
+''' called through MyMsg (MyMsgObject.vb), which is MyMsg(Of Object).
 ''' </summary>
 Class MyMsg(Of T)
 

@@ -89,7 +89,7 @@ Public Class NotasPorModulo
         Next itm
 
 
-        If GalmelioMais.Core.Web.UserHelper.NumPautaTurmaProcesso Then
+        If UserHelper.NumPautaTurmaProcesso Then
             DGNotasPorModulo.Columns(dgtProcesso.Name).Visible = True
             DGNotasPorModulo.Columns(dgtProcesso.Name).Width = 67
             DGNotasPorModulo.Columns(dgtOrdem.Name).Visible = False
@@ -218,7 +218,7 @@ Public Class NotasPorModulo
             lstAvaliacoes.Add(dto)
         Next
 
-        sAval.GuardaAvaliacoes(lstAvaliacoes, GalmelioMais.Core.Web.UserHelper.NomeTipoUtilizadorPrograma)
+        sAval.GuardaAvaliacoes(lstAvaliacoes, UserHelper.NomeTipoUtilizadorPrograma)
     End Sub
 
     Private Sub NotasPorModulo_Load(sender As Object, e As EventArgs) Handles Me.Load

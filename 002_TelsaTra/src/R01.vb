@@ -95,7 +95,7 @@ Partial Public Class R01
             rpt.Subreports(1).DataDefinition.FormulaFields("NomeMod").Text = "'Mod. " & btRpt.Text & "'"
             rpt.Subreports(1).DataDefinition.FormulaFields("EscolaLicenciada").Text = "'" & UserHelper.LicenciadoNosRelatorios & "'"
             rpt.Subreports(1).DataDefinition.FormulaFields("Empresa").Text = "'" & UserHelper.NomeEmpresaNosRelatorios & "'"
-            rpt.Subreports(1).DataDefinition.FormulaFields("MostraLicenciamento").Text = If(UserHelper.MostraLicencaNosRelatorios, "")
+            rpt.Subreports(1).DataDefinition.FormulaFields("MostraLicenciamento").Text = UserHelper.MostraLicencaNosRelatorios & ""
 
             ms = rpt.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.PortableDocFormat)
         End Using

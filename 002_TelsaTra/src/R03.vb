@@ -34,7 +34,7 @@ Partial Public Class R03
         Dim IDTurma As Integer = ReportingHelper.Reporting_FK_Turma
         Dim NomeTurma As String = ServicoTurma.DaNomeDaTurma(IDTurma)
 
-        Dim dt As DataTable = New RecorrenteService.Services.ImpressoesServicesNew().ImprimirSumariosDocente(IDTurma, DataDe, DataAte, 0, UserHelper.ConfigOrdemNAturalModulos, If(VeioDoMenuCursos, "TD", ""), ReportingHelper.Reporting_FK_Utilizador)
+        Dim dt As DataTable = New RecorrenteService.Services.ImpressoesServicesNew().ImprimirSumariosDocente(IDTurma, DataDe, DataAte, 0, UserHelper.ConfigOrdemNAturalModulos)
         If dt.Rows.Count = 0 Then
             MyMsg.W("Não existem sumários para imprimir.")
             Exit Sub
@@ -52,7 +52,7 @@ Partial Public Class R03
             rpt.Subreports(1).DataDefinition.FormulaFields("NomeMod").Text = "'Mod. " & btRpt.Text & "'"
             rpt.Subreports(1).DataDefinition.FormulaFields("EscolaLicenciada").Text = "'" & UserHelper.LicenciadoNosRelatorios & "'"
             rpt.Subreports(1).DataDefinition.FormulaFields("Empresa").Text = "'" & UserHelper.NomeEmpresaNosRelatorios & "'"
-            rpt.Subreports(1).DataDefinition.FormulaFields("MostraLicenciamento").Text = If(UserHelper.MostraLicencaNosRelatorios, "")
+            rpt.Subreports(1).DataDefinition.FormulaFields("MostraLicenciamento").Text = UserHelper.MostraLicencaNosRelatorios & ""
             SendFile(rpt.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.PortableDocFormat), "Sumarios_Por_Data.pdf", DownloadContentType.Pdf)
         End Using
         Me.Cursor = Cursors.Default

@@ -1,4 +1,4 @@
-Imports TelsaTra.Reports
+Imports Reports
 Imports TelsaTraDAL
 Imports GalmelioDal.DALIDENT
 Imports CrystalDecisions.CrystalReports.Engine

@@ -4,7 +4,7 @@ Imports CrystalDecisions.Shared
 Imports GalmelioMais.Core.Web
 Imports GalmelioMais.Core.Web.Extensions
 Imports GalmelioMais.Core
-Imports TelsaTra.Reports
+Imports Reports
 Imports RecorrenteService.Services
 Imports System.Linq
 Imports RecorrenteService

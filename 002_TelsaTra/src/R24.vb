@@ -1,7 +1,7 @@
 Imports GalmelioMais.Core.[Shared]
 Imports GalmelioMais.Core.Web
 Imports GalmelioMais.Core.Web.Extensions
-Imports TelsaTra.Reports
+Imports Reports
 
 
 Imports CrystalDecisions.CrystalReports.Engine

@@ -38,10 +38,10 @@ Public Class R37a
     ''' of services, the school logo, the current user and the print date are filled in.
     ''' </summary>
     Private Sub GeraMapaVazio()
-        Dim report As New R37
-        Dim frm As New R37.Formula
-        Dim da As New R37.TabelaDadosAluno
-        Dim dee As New R37.TabelaDadosEE
+        Dim report As New Relatorios.Recorrente.R37
+        Dim frm As New Relatorios.Recorrente.R37.Formula
+        Dim da As New Relatorios.Recorrente.R37.TabelaDadosAluno
+        Dim dee As New Relatorios.Recorrente.R37.TabelaDadosEE
 
         'PREENCHE PARAMETROS
         frm.AlunoCom9ano_seSimInserirApenasX = ""

@@ -295,7 +295,7 @@ Public Class RegistoDadosAluno
     End Sub
 
     Private Sub msktxtDataNascimento_Click(sender As Object, e As EventArgs) Handles msktxtDataNascimento.Click
-        Dim FormDeInsercaoDeData As New JInsereData
+        Dim FormDeInsercaoDeData As New JData
 
         FormDeInsercaoDeData.PopulateForm("Data de Nascimento", msktxtDataNascimento.Text, True)
         AddHandler FormDeInsercaoDeData.NovaData, AddressOf NovaDataNascimento
@@ -333,7 +333,7 @@ Public Class RegistoDadosAluno
     End Sub
 
     Private Sub txtProximaVacina_Click(sender As Object, e As EventArgs) Handles txtProximaVacina.Click
-        Dim FormDeInsercaoDeData As New JInsereData
+        Dim FormDeInsercaoDeData As New JData
 
         FormDeInsercaoDeData.PopulateForm("Data da Próxima Vacina", txtProximaVacina.Text, True)
         AddHandler FormDeInsercaoDeData.NovaData, AddressOf NovaDataProximaVacina
@@ -390,7 +390,7 @@ Public Class RegistoDadosAluno
     End Sub
 
     Private Sub msktxtValidadeBI_Click(sender As Object, e As EventArgs) Handles msktxtValidadeBI.Click
-        Dim FormDeInsercaoDeData As New JInsereData
+        Dim FormDeInsercaoDeData As New JData
         FormDeInsercaoDeData.PopulateForm("Validade Identificação", msktxtValidadeBI.Text, False)
         AddHandler FormDeInsercaoDeData.NovaData, AddressOf NovaDataValidadeBI
         FormDeInsercaoDeData.ShowDialog()

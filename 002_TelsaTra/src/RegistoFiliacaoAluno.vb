@@ -109,7 +109,7 @@ Public Class RegistoFiliacaoAluno
     End Sub
 
     Private Sub msktxtNasciPai_Click(sender As Object, e As System.EventArgs) Handles msktxtNasciPai.Click
-        Dim NovaData As New JInsereData
+        Dim NovaData As New JData
         ' The label's current text is passed in, which may still be the "__-__-____" placeholder.
         NovaData.PopulateForm("Data nascimento", msktxtNasciPai.Text, False)
         AddHandler NovaData.NovaData, AddressOf RecebeDataPai
@@ -124,7 +124,7 @@ Public Class RegistoFiliacaoAluno
     End Sub
 
     Private Sub msktxtNasciMae_Click(sender As Object, e As System.EventArgs) Handles msktxtNasciMae.Click
-        Dim NovaData As New JInsereData
+        Dim NovaData As New JData
         NovaData.PopulateForm("Data nascimento", msktxtNasciMae.Text, False)
         AddHandler NovaData.NovaData, AddressOf RecebeDataMae
         NovaData.ShowDialog()

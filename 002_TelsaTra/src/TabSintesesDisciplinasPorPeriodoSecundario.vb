@@ -53,7 +53,7 @@ Public Class TabSintesesDisciplinasPorPeriodoSecundario
     End Sub
 
     Private Sub PreencheAulasEFaltas()
-        Dim _ano As Integer = UserHelper.AnoLectivoFim1Periodo
+        Dim _ano As Date = UserHelper.AnoLectivoFim1Periodo
         Select Case UserHelper.AnoLectivoInteiro
             Case RecorrenteService.Enumerados.AnoLectivoInteiro.ExtensivoSegundo
                 _ano = UserHelper.AnoLectivoFim2Periodo

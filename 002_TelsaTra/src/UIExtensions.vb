@@ -219,7 +219,7 @@ Public Module UiExtensions
     Public Function DeepClone(Of T)(ByVal obj As T) As T
 
         ' The copy holds only what survives a JSON round trip through ServiceStack.Text.
-        Return ServiceStack.Text.StringExtensions.FromJson(Of T)(ServiceStack.Text.StringExtensions.ToJson(obj))
+        Return ServiceStack.StringExtensions.FromJson(Of T)(ServiceStack.StringExtensions.ToJson(obj))
 
     End Function
 

@@ -582,6 +582,18 @@ Public Class UserHelper
     End Property
 
     ''' <summary>
+    ''' The maker's own user (token log-on): the same session value as TipoUtilizadorProgramaInovar.
+    ''' </summary>
+    Public Shared Property TipoUtilizadorProgramaGalmelio() As Boolean
+        Get
+            Return TipoUtilizadorProgramaInovar
+        End Get
+        Set(value As Boolean)
+            TipoUtilizadorProgramaInovar = value
+        End Set
+    End Property
+
+    ''' <summary>
     ''' Tipo do Utilizador: Admin 
     ''' </summary>
     Public Shared Property TipoUtilizadorProgramaAdministrador() As Boolean

@@ -747,7 +747,7 @@ Public Class Utils
 
         Dim FicheiroPhy As String
 
-        Dim temp As New Control
+        Dim temp As Control = New UserControl
 
         FicheiroPhy = Utils.GetPhysicalWebPath(temp) & ficheirobase
         If IO.File.Exists(FicheiroPhy) Then

@@ -172,6 +172,7 @@ Public Class frmLogin
             FichaAluno.Subreports(1).DataDefinition.FormulaFields("Empresa").Text = "'" & UserHelper.NomeEmpresaNosRelatorios & "'"
             ' Passed without quotes, so the formula receives a value rather than text.
             FichaAluno.Subreports(1).DataDefinition.FormulaFields("MostraLicenciamento").Text = CStr(UserHelper.MostraLicencaNosRelatorios)
+            StreamFicheiro = FichaAluno.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.PortableDocFormat)
         End Using
 
         Try
@@ -268,9 +269,9 @@ Public Class frmLogin
 
             Call CarregaVariaveisGlobais()
             Me.Session.IsLoggedOn = True
-            Web.HttpContext.Current.Session("MyUserName") = user
+            System.Web.HttpContext.Current.Session("MyUserName") = user
 
-            Web.HttpContext.Current.Session("MyUserLoggedOff") = False
+            System.Web.HttpContext.Current.Session("MyUserLoggedOff") = False
             FormsAuthentication.SetAuthCookie(user, False)
         Else
             LogonWebUser(user, pass)
@@ -291,7 +292,7 @@ Public Class frmLogin
 
             Dim sessionId = Me.Context.Session.SessionID
 
-            Web.HttpContext.Current.Session("MyUserName") = userName
+            System.Web.HttpContext.Current.Session("MyUserName") = userName
 
             Dim rolesUtilizador() As String = Roles.Providers("InovarMiretecRolesProvider").GetRolesForUser(userName)
 
@@ -307,14 +308,14 @@ Public Class frmLogin
                 System.Web.HttpContext.Current.Session.Abandon()
                 ' After Abandon, the session still accepts values until the end of the current
                 ' request.
-                Web.HttpContext.Current.Session("MyUserLoggedOff") = True
+                System.Web.HttpContext.Current.Session("MyUserLoggedOff") = True
                 Resultado = False
             Else
                 Call CarregaVariaveisGlobais()
                 Me.Session.IsLoggedOn = True
-                Web.HttpContext.Current.Session("MyUserName") = userName
+                System.Web.HttpContext.Current.Session("MyUserName") = userName
 
-                Web.HttpContext.Current.Session("MyUserLoggedOff") = False
+                System.Web.HttpContext.Current.Session("MyUserLoggedOff") = False
                 FormsAuthentication.SetAuthCookie(userName, False)
 
                 Resultado = True
@@ -341,9 +342,9 @@ Public Class frmLogin
     Private Sub LogonWebUser(ByVal login As String)
 
         Me.Session.IsLoggedOn = True
-        Web.HttpContext.Current.Session("MyUserName") = login
+        System.Web.HttpContext.Current.Session("MyUserName") = login
 
-        Web.HttpContext.Current.Session("MyUserLoggedOff") = False
+        System.Web.HttpContext.Current.Session("MyUserLoggedOff") = False
         FormsAuthentication.SetAuthCookie(login, False)
 
     End Sub

@@ -180,3 +180,8 @@ End Class
 Public Class registoBio2
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
 End Class
+
+' Caller: 002 R41.vb
+Public Class P114_DeclaracaoMatriculaTransp
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

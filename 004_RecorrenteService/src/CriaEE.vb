@@ -6,7 +6,7 @@ Public Class CriaEE
     Dim ServicoAluno As AlunoService = new AlunoService
     Public Enum TipoEE
         pai
-        mae
+        Mãe
         proprio
     End Enum
     Public Sub Run(anoLetivo As Integer, tipo As TipoEE)
@@ -37,7 +37,7 @@ Public Class CriaEE
 
             Contador = Contador + 1
 
-            If tipo = TipoEE.mae Then hi(IDMatricula, IDAluno, True)
+            If tipo = TipoEE.Mãe Then hi(IDMatricula, IDAluno, True)
             If tipo = TipoEE.pai Then hi(IDMatricula, IDAluno, False)
             If tipo = TipoEE.proprio Then CriaEEProprio(IDMatricula, IDAluno)
 

@@ -452,5 +452,40 @@ Namespace Gizmox.WebGUI.Forms
             MyBase.OnKeyDown(e)
             If e.KeyCode = System.Windows.Forms.Keys.Enter Then RaiseEvent EnterKeyDown(Me, New KeyEventArgs(e.KeyData))
         End Sub
+
+        ''' <summary>The box's validation: typed characters outside its mask are refused; a text that fails its condition is flagged.</summary>
+        Public Property Validator As TextBoxValidation
+        Private _erro As System.Windows.Forms.ErrorProvider
+        Protected Overrides Sub OnKeyPress(e As System.Windows.Forms.KeyPressEventArgs)
+            If Validator IsNot Nothing AndAlso Not Char.IsControl(e.KeyChar) AndAlso Not Validator.AllowsCharacter(e.KeyChar) Then e.Handled = True
+            MyBase.OnKeyPress(e)
+        End Sub
+        Protected Overrides Sub OnValidating(e As System.ComponentModel.CancelEventArgs)
+            MyBase.OnValidating(e)
+            If Validator Is Nothing Then Return
+            If _erro Is Nothing Then _erro = New System.Windows.Forms.ErrorProvider()
+            _erro.SetError(Me, If(Text = "" OrElse Validator.IsValid(Text), "", Validator.ErrorMessage))
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' VWG's text box validation: a client-side condition (JavaScript on "value"; the form
+    ''' String(value).match(/^regex$/) is checked here with the regex), its error message and the mask of the
+    ''' characters that may be typed (a regex character-class body such as "0-9").
+    ''' </summary>
+    Public Class TextBoxValidation
+        Public ReadOnly Property Condition As String
+        Public ReadOnly Property ErrorMessage As String
+        Public ReadOnly Property CharacterValidationMask As String
+        Public Sub New(condition As String, errorMessage As String, characterValidationMask As String)
+            Me.Condition = condition : Me.ErrorMessage = errorMessage : Me.CharacterValidationMask = characterValidationMask
+        End Sub
+        Public Function AllowsCharacter(c As Char) As Boolean
+            Return String.IsNullOrEmpty(CharacterValidationMask) OrElse System.Text.RegularExpressions.Regex.IsMatch(c.ToString(), "[" & CharacterValidationMask & "]")
+        End Function
+        Public Function IsValid(value As String) As Boolean
+            Dim m = System.Text.RegularExpressions.Regex.Match(If(Condition, ""), "match\(/(.*)/\)")
+            Return Not m.Success OrElse System.Text.RegularExpressions.Regex.IsMatch(value, m.Groups(1).Value)
+        End Function
     End Class
 End Namespace

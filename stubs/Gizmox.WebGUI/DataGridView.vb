@@ -42,6 +42,45 @@ Namespace Gizmox.WebGUI.Forms
 
     Public Class DataGridViewCellStyle
         Inherits WF.DataGridViewCellStyle
+        Public Shadows Property WrapMode As DataGridViewTriState
+            Get
+                Return CType(MyBase.WrapMode, DataGridViewTriState)
+            End Get
+            Set(value As DataGridViewTriState)
+                MyBase.WrapMode = CType(value, WF.DataGridViewTriState)
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>VWG's row collection: publicly enumerable, its row states in the VWG enum.</summary>
+    Public Class DataGridViewRowCollection
+        Inherits WF.DataGridViewRowCollection
+        Public Sub New(grid As WF.DataGridView)
+            MyBase.New(grid)
+        End Sub
+        Public Function GetEnumerator() As IEnumerator
+            Return CType(Me, IEnumerable).GetEnumerator()
+        End Function
+        ''' <summary>The index of the last row in all the given states (None: the last row), or -1.</summary>
+        Public Overloads Function GetLastRow(includeFilter As DataGridViewElementStates) As Integer
+            Dim f = CType(includeFilter, WF.DataGridViewElementStates)
+            For i = Count - 1 To 0 Step -1
+                If (GetRowState(i) And f) = f Then Return i
+            Next
+            Return -1
+        End Function
+    End Class
+
+    ''' <summary>VWG's collection of the selected cells.</summary>
+    Public Class DataGridViewSelectedCellCollection
+        Implements IEnumerable
+        Private ReadOnly _cells As WF.DataGridViewSelectedCellCollection
+        Public Sub New(cells As WF.DataGridViewSelectedCellCollection)
+            _cells = cells
+        End Sub
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return CType(_cells, IEnumerable).GetEnumerator()
+        End Function
     End Class
 
     Public Class DataGridViewColumnHeaderCell
@@ -170,6 +209,14 @@ Namespace Gizmox.WebGUI.Forms
                 Return Template.Items
             End Get
         End Property
+        Public Property DropDownWidth As Integer
+            Get
+                Return Template.DropDownWidth
+            End Get
+            Set(value As Integer)
+                Template.DropDownWidth = value
+            End Set
+        End Property
     End Class
 
     Public Class DataGridViewImageColumn
@@ -177,6 +224,36 @@ Namespace Gizmox.WebGUI.Forms
         Public Sub New()
             MyBase.New(New WF.DataGridViewImageCell())
         End Sub
+        Private ReadOnly Property Template As WF.DataGridViewImageCell
+            Get
+                Return CType(CellTemplate, WF.DataGridViewImageCell)
+            End Get
+        End Property
+        ''' <summary>The image the column's cells show when they hold no value of their own.</summary>
+        Public Property Image As System.Drawing.Image
+            Get
+                Return TryCast(DefaultCellStyle.NullValue, System.Drawing.Image)
+            End Get
+            Set(value As System.Drawing.Image)
+                DefaultCellStyle.NullValue = value
+            End Set
+        End Property
+        Public Property ImageLayout As DataGridViewImageCellLayout
+            Get
+                Return CType(Template.ImageLayout, DataGridViewImageCellLayout)
+            End Get
+            Set(value As DataGridViewImageCellLayout)
+                Template.ImageLayout = CType(value, WF.DataGridViewImageCellLayout)
+            End Set
+        End Property
+        Public Property ValuesAreIcons As Boolean
+            Get
+                Return Template.ValueIsIcon
+            End Get
+            Set(value As Boolean)
+                Template.ValueIsIcon = value
+            End Set
+        End Property
     End Class
 
     Public Class DataGridViewButtonColumn
@@ -230,6 +307,34 @@ Namespace Gizmox.WebGUI.Forms
         Public Sub New()
             RowTemplate = New DataGridViewRow()
         End Sub
+
+        Protected Overrides Function CreateRowsInstance() As WF.DataGridViewRowCollection
+            Return New DataGridViewRowCollection(Me)
+        End Function
+        Public Shadows ReadOnly Property Rows As DataGridViewRowCollection
+            Get
+                Return CType(MyBase.Rows, DataGridViewRowCollection)
+            End Get
+        End Property
+        Public Shadows ReadOnly Property SelectedCells As DataGridViewSelectedCellCollection
+            Get
+                Return New DataGridViewSelectedCellCollection(MyBase.SelectedCells)
+            End Get
+        End Property
+        Public Shadows Property RowsDefaultCellStyle As DataGridViewCellStyle
+            Get
+                Dim s = TryCast(MyBase.RowsDefaultCellStyle, DataGridViewCellStyle)
+                If s Is Nothing Then
+                    s = New DataGridViewCellStyle()
+                    s.ApplyStyle(MyBase.RowsDefaultCellStyle)
+                    MyBase.RowsDefaultCellStyle = s
+                End If
+                Return s
+            End Get
+            Set(value As DataGridViewCellStyle)
+                MyBase.RowsDefaultCellStyle = value
+            End Set
+        End Property
 
         Protected Overrides Sub OnCellClick(e As WF.DataGridViewCellEventArgs)
             MyBase.OnCellClick(e)

@@ -77,7 +77,7 @@ Namespace Vars
                 Dim UserName = CStr(HttpContext.Current.Session("MyUserName"))
                 Dim Roles() As String = System.Web.Security.Roles.GetRolesForUser(UserName)
 
-                Dim currentUser As System.Web.Security.MembershipUser = GalmelioMembership.GetUser(UserName)
+                Dim currentUser As System.Web.Security.MembershipUser = (New GalmelioMembership).GetUser(UserName)
                 ' ProviderUserKey must convert to Integer for CInt to succeed.
                 PreencheDadosUtilizador(Roles, UserName, CInt(currentUser.ProviderUserKey))
             End If

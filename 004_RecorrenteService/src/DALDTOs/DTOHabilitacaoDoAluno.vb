@@ -10,7 +10,7 @@ Public Class DTOHabilitacaoDoAluno
     Private _MediaAcessoES As Double
     Private _TermoLivro As String
     Private _TermoFolha As String
-    Private _AnoLectivoConclusao As Integer
+    Private _AnoLectivoConclusao As String
     Private _NomeCurso As String
     Private _ListaDisciplinasHabilitacao As New List(Of DTOHabilitacaoDisciplina)
     Private _DataConclusao As Date
@@ -19,7 +19,7 @@ Public Class DTOHabilitacaoDoAluno
 #Region "Construtores"
     Public Sub New()
     End Sub
-    Public Sub New(ByVal PK_HabilitacoesRecorrente As Integer, ByVal FK_Curso As Integer, ByVal FK_Aluno As Integer, ByVal MediaCurso As Double, ByVal DataCartaCurso As Date, ByVal MediaAcessoES As Double, ByVal TermoLivro As String, ByVal TermoFolha As String, ByVal AnoLectivoConclusao As Integer, ByVal NomeCurso As String, ByVal ListaDisciplinasHabilitacao As List(Of DTOHabilitacaoDisciplina), ByVal DataConclusao As Date)
+    Public Sub New(ByVal PK_HabilitacoesRecorrente As Integer, ByVal FK_Curso As Integer, ByVal FK_Aluno As Integer, ByVal MediaCurso As Double, ByVal DataCartaCurso As Date, ByVal MediaAcessoES As Double, ByVal TermoLivro As String, ByVal TermoFolha As String, ByVal AnoLectivoConclusao As String, ByVal NomeCurso As String, ByVal ListaDisciplinasHabilitacao As List(Of DTOHabilitacaoDisciplina), ByVal DataConclusao As Date)
         Me._PK_HabilitacoesRecorrente = PK_HabilitacoesRecorrente
         Me._FK_Curso = FK_Curso
         Me._FK_Aluno = FK_Aluno
@@ -100,11 +100,11 @@ Public Class DTOHabilitacaoDoAluno
             Me._TermoFolha = value
         End Set
     End Property
-    Public Property AnoLectivoConclusao() As Integer
+    Public Property AnoLectivoConclusao() As String
         Get
             Return Me._AnoLectivoConclusao
         End Get
-        Set(ByVal value As Integer)
+        Set(ByVal value As String)
             Me._AnoLectivoConclusao = value
         End Set
     End Property

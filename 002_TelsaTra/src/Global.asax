@@ -1,0 +1,1 @@
+<%@ Application Inherits="TelsaTra.Global_asax" Language="C#" %>
