@@ -8,14 +8,15 @@ export MONO_IOMAP=all
 dotnet build ci.slnf -nologo -v:q -clp:ErrorsOnly || { echo "build failed"; echo "0 passed, 1 failed"; exit 1; }
 [ -f TelsaTraDAL/db/setup.sh ] && grep -q TelsaTraDAL ci.slnf && { bash TelsaTraDAL/db/setup.sh || exit 1; }
 if [ -z "${DISPLAY:-}" ] && command -v Xvfb >/dev/null; then
-  Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 & export DISPLAY=:97; sleep 1
+  Xvfb :97 -nolock -screen 0 1280x1024x24 >/dev/null 2>&1 & export DISPLAY=:97; sleep 1
 fi
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 passed=0; failed=0; rc=0
-for dll in tests/*/bin/Debug/*.Tests.dll; do
-  grep -q "$(basename "$(dirname "$(dirname "$(dirname "$dll")")")")" ci.slnf || continue
+for proj in $(grep -o 'tests/[^"]*\.vbproj' ci.slnf); do
+  name=$(basename "$proj" .vbproj)
+  dll=$(find "$(dirname "$proj")/bin" -name "$name.dll" | head -1)
   xml=$(mktemp)
-  mono "$runner" "$dll" -noshadow -xml "$xml" || rc=1
+  timeout 1200 mono "$runner" "$dll" -noshadow -xml "$xml" || rc=1
   read -r t f e < <(python3 -c "import sys,xml.etree.ElementTree as E;a=E.parse(sys.argv[1]).getroot().find('assembly');print(a.get('total'),a.get('failed'),a.get('errors'))" "$xml" 2>/dev/null || echo "0 1 0")
   passed=$((passed + t - f - e)); failed=$((failed + f + e)); rm -f "$xml"
 done

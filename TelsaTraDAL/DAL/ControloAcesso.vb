@@ -25,7 +25,7 @@ Namespace DAL
         Public Property DataSaida As Date
         Public Property EnderecoIP As String
         Public Property Fk_Utilizador As Integer
-        Public Property TipoUtilizador As Integer
+        Public Property TipoUtilizador As String
 
         Public Sub New()
         End Sub

@@ -44,7 +44,7 @@ Namespace DAL
         Public Property HoraFim As String
         Public Property HoraInicio As String
         Public Property NumeroSumario As Integer
-        Public Property TipoUtilizador As Integer
+        Public Property TipoUtilizador As String
 
         Public Sub New()
         End Sub

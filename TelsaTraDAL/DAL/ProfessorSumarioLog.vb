@@ -66,7 +66,7 @@ Namespace DAL
         Public Property HoraInicioInicial As String
         Public Property NumeroSumario As Integer
         Public Property NumeroSumarioInicial As Integer
-        Public Property TipoUtilizador As Integer
+        Public Property TipoUtilizador As String
 
         Public Property DataSumarioInicialHasValue As Boolean
             Get

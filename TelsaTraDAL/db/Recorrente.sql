@@ -171,7 +171,7 @@ CREATE TABLE IF NOT EXISTS [ControloAcesso] (
   [DataSaida] DATETIME NULL,
   [EnderecoIP] VARCHAR(255) NULL,
   [Fk_Utilizador] INT NULL,
-  [TipoUtilizador] INT NULL
+  [TipoUtilizador] VARCHAR(100) NULL
 );
 
 CREATE TABLE IF NOT EXISTS [D_EncarregadoEducacao] (
@@ -688,7 +688,7 @@ CREATE TABLE IF NOT EXISTS [ProfessorSumarioApagado] (
   [HoraFim] VARCHAR(255) NULL,
   [HoraInicio] VARCHAR(255) NULL,
   [NumeroSumario] INT NULL,
-  [TipoUtilizador] INT NULL
+  [TipoUtilizador] VARCHAR(100) NULL
 );
 
 CREATE TABLE IF NOT EXISTS [ProfessorSumarioLog] (
@@ -718,7 +718,7 @@ CREATE TABLE IF NOT EXISTS [ProfessorSumarioLog] (
   [HoraInicioInicial] VARCHAR(255) NULL,
   [NumeroSumario] INT NULL,
   [NumeroSumarioInicial] INT NULL,
-  [TipoUtilizador] INT NULL
+  [TipoUtilizador] VARCHAR(100) NULL
 );
 
 CREATE TABLE IF NOT EXISTS [ProfessorTurno] (

@@ -53,8 +53,10 @@ Namespace SubSonic
             End Function
 
             Public Shared Function ForType(recordType As Type) As Table
+                ' The class constructor declares the schema (Of); it runs outside the lock, or two threads that load
+                ' records at once can each wait for the other.
+                Runtime.CompilerServices.RuntimeHelpers.RunClassConstructor(recordType.TypeHandle)
                 SyncLock _byType
-                    If Not _byType.ContainsKey(recordType) Then Runtime.CompilerServices.RuntimeHelpers.RunClassConstructor(recordType.TypeHandle)
                     Return _byType(recordType)
                 End SyncLock
             End Function
