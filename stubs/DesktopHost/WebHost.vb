@@ -47,10 +47,30 @@ Namespace DesktopHost
             Dim session As New HttpSessionStateContainer(id, New SessionStateItemCollection, New HttpStaticObjectsCollection, 20, True,
                                                          HttpCookieMode.UseCookies, SessionStateMode.InProc, False)
             SessionStateUtility.AddHttpSessionStateToContext(HttpContext.Current, session)
+            ApplyCulture()
+        End Sub
+
+        ''' <summary>Web.config's globalization culture on the session's thread, as ASP.NET sets it for each request.</summary>
+        Public Shared Sub ApplyCulture()
+            Dim g = CType(Configuration.WebConfigurationManager.GetSection("system.web/globalization"), Configuration.GlobalizationSection)
+            If Not String.IsNullOrEmpty(g.Culture) Then Threading.Thread.CurrentThread.CurrentCulture = System.Globalization.CultureInfo.CreateSpecificCulture(g.Culture)
+            If Not String.IsNullOrEmpty(g.UICulture) Then Threading.Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(g.UICulture)
+        End Sub
+
+        ''' <summary>Raised for each exception a screen's event throws, before it is shown.</summary>
+        Public Shared Event Failed As Threading.ThreadExceptionEventHandler
+
+        ''' <summary>As the web host does, an exception in a screen's event is shown to the user as an error message and the
+        ''' program goes on.</summary>
+        Public Shared Sub ShowError(sender As Object, e As Threading.ThreadExceptionEventArgs)
+            RaiseEvent Failed(sender, e)
+            Windows.Forms.MessageBox.Show(e.Exception.Message, "Erro", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
         End Sub
 
         ''' <summary>The request and session, then Global.asax's Application_Start (its Inherits class).</summary>
         Public Sub Start()
+            Windows.Forms.Application.SetUnhandledExceptionMode(Windows.Forms.UnhandledExceptionMode.CatchException)
+            AddHandler Windows.Forms.Application.ThreadException, AddressOf ShowError
             NewSession()
             Dim asax = File.ReadAllText(Path.Combine(HttpRuntime.AppDomainAppPath, "Global.asax"))
             Dim typeName = Text.RegularExpressions.Regex.Match(asax, "Inherits=""([^""]+)""").Groups(1).Value

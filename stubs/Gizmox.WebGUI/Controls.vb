@@ -183,7 +183,12 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class TabControl
         Inherits System.Windows.Forms.TabControl
-        Implements Control
+        Implements Control, System.ComponentModel.ISupportInitialize
+        ''' <summary>The designers bracket their settings with BeginInit/EndInit; nothing waits for them here.</summary>
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Property BorderStyle As BorderStyle
         Public Property BorderColor As BorderColor
         Public Property BorderWidth As BorderWidth

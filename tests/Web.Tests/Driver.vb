@@ -1,31 +1,110 @@
 Imports System.Reflection
+Imports System.Text
+Imports System.Text.RegularExpressions
+Imports System.Threading
 Imports System.Web
 Imports DesktopHost
-Imports Gizmox.WebGUI.Forms
+Imports MySqlConnector
 Imports WF = System.Windows.Forms
 
-''' <summary>What the user sees after an action on the forms.</summary>
+''' <summary>What the user sees after a step on the forms.</summary>
 <Serializable>
 Public Class Ecra
     Public LoggedOn As Boolean
+    ''' <summary>The open forms (type names), oldest first.</summary>
     Public Forms As New List(Of String)
+    ''' <summary>The topmost open dialog or message box (type name, e.g. MyMsgObject, MessageBoxForm, JSumario), or Nothing.</summary>
+    Public Dialog As String
+    ''' <summary>The texts of the dialogs and message boxes seen in this step.</summary>
     Public Messages As New List(Of String)
+    ''' <summary>The exceptions the program raised in this step (the host shows each as an error message).</summary>
+    Public Errors As New List(Of String)
     Public MenuVisible As New List(Of String)
     Public Session As New Dictionary(Of String, String)
 End Class
 
-''' <summary>Runs in the web program's ASP.NET application domain and drives its forms as the desktop host shows them.</summary>
+''' <summary>A grid as the user reads it: the columns (names and headers) and each row's formatted cells.</summary>
+<Serializable>
+Public Class Grelha
+    Public Columns As New List(Of String)
+    Public Headers As New List(Of String)
+    Public Rows As New List(Of String())
+    Public Function Cell(row As Integer, column As String) As String
+        Return Rows(row)(Columns.IndexOf(column))
+    End Function
+End Class
+
+''' <summary>One control as the user sees it; Items are a combo's or list's item texts.</summary>
+<Serializable>
+Public Class Controlo
+    Public Type As String
+    Public Text As String
+    Public Visible As Boolean
+    Public Enabled As Boolean
+    Public Items As New List(Of String)
+End Class
+
+''' <summary>A file the program sent to the user: its name and the text it shows (a PDF's page strings).</summary>
+<Serializable>
+Public Class Ficheiro
+    Public Name As String
+    Public Text As String
+End Class
+
+''' <summary>
+''' Runs in the web program's ASP.NET application domain and drives its forms as the desktop host shows them, on one
+''' UI thread with its own message loop (the session's request, culture and error handling are the host's). Each step
+''' posts the user's action to that thread and waits until it is done or a dialog it opened is showing.
+''' </summary>
 Public Class Driver
     Inherits MarshalByRefObject
 
+    Private _ui As WF.Control
     Private _main As WF.Form
+    Private _step As Ecra
+    Private _pending As ManualResetEvent = New ManualResetEvent(True)
+    Private _http As HttpContext
+    Private _culture As System.Globalization.CultureInfo
+
+    ''' <summary>A delegate posted from the test's thread runs in that thread's execution context: the session's request
+    ''' and culture are put back first, as the host keeps them on its thread.</summary>
+    Private Sub Enter()
+        HttpContext.Current = _http
+        Thread.CurrentThread.CurrentCulture = _culture
+        Thread.CurrentThread.CurrentUICulture = _culture
+    End Sub
+
+    Private Sub Keep()
+        _http = HttpContext.Current
+        _culture = Thread.CurrentThread.CurrentCulture
+    End Sub
 
     Public Overrides Function InitializeLifetimeService() As Object
         Return Nothing
     End Function
 
+    ''' <summary>The UI thread: the host's Start (request, session, culture, Application_Start), then its message loop.</summary>
     Public Sub Start()
-        Call New WebHost().Start()
+        Dim ready As New ManualResetEvent(False)
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Try
+                                    Call New WebHost().Start()
+                                    Keep()
+                                    AddHandler WebHost.Failed, Sub(s, a) If _step IsNot Nothing Then _step.Errors.Add(a.Exception.ToString())
+                                    _ui = New WF.Control()
+                                    Dim h = _ui.Handle
+                                Catch ex As Exception
+                                    failure = ex
+                                Finally
+                                    ready.Set()
+                                End Try
+                                If failure Is Nothing Then WF.Application.Run()
+                            End Sub) With {.IsBackground = True}
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        ready.WaitOne()
+        If failure IsNot Nothing Then Throw New InvalidOperationException(failure.ToString())
     End Sub
 
     Public Function Connection(item As GalmelioMais.Core.Shared.BdItem) As String
@@ -33,36 +112,80 @@ Public Class Driver
     End Function
 
     Public Function DbVersionText() As String
-        Return New TelsaTraDAL.Actualizacao.ActualizacaoService().DaVersaoBaseDadosWebTexto(1)
+        Return OnUi(Function() New TelsaTraDAL.Actualizacao.ActualizacaoService().DaVersaoBaseDadosWebTexto(1))
     End Function
 
     Public Sub Serve(prefix As String)
-        Call New Threading.Thread(Sub() Call New WebHost().Serve(prefix)) With {.IsBackground = True}.Start()
+        Call New Thread(Sub() Call New WebHost().Serve(prefix)) With {.IsBackground = True}.Start()
     End Sub
 
-    ''' <summary>While it runs, any window other than the logon and main forms (a message, a dialog) is read into e and closed.</summary>
-    Private Shared Function Closer(e As Ecra) As WF.Timer
-        Dim t As New WF.Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f In WF.Application.OpenForms.Cast(Of WF.Form).Where(Function(x) Not {WebHost.LogonFormType, WebHost.MainFormType}.Contains(x.GetType())).ToList()
-                                   e.Messages.AddRange(Texts(f))
-                                   f.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Return t
+#Region "The UI thread"
+    ''' <summary>A step the test asked for that can't be done (no such control): the test fails with it.</summary>
+    Private Class DriverFault
+        Inherits Exception
+        Public Sub New(message As String)
+            MyBase.New(message)
+        End Sub
+    End Class
+
+    ''' <summary>Runs f on the UI thread (inside any dialog's loop) and gives its result; its exception is rethrown here.</summary>
+    Private Function OnUi(Of T)(f As Func(Of T)) As T
+        Dim result As T, failure As Exception = Nothing
+        Dim r = _ui.BeginInvoke(New WF.MethodInvoker(Sub()
+                                                          Try
+                                                              Enter()
+                                                              result = f()
+                                                          Catch ex As Exception
+                                                              failure = ex
+                                                          End Try
+                                                      End Sub))
+        If Not r.AsyncWaitHandle.WaitOne(120000) Then Throw New TimeoutException("The program's UI thread does not answer.")
+        If failure IsNot Nothing Then Throw New InvalidOperationException(failure.Message, failure)
+        Return result
     End Function
 
-    Private Shared Sub Pump(ms As Integer)
-        Dim until = Now.AddMilliseconds(ms)
-        While Now < until
-            WF.Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-    End Sub
+    ''' <summary>Posts the user's action and waits until it is done or a new dialog shows; then what the user sees.</summary>
+    Private Function Run(action As Action, Optional e As Ecra = Nothing) As Ecra
+        e = If(e, New Ecra)
+        _step = e
+        Dim before = OnUi(Function() Dialogs())
+        Dim done As New ManualResetEvent(False)
+        Dim fault As DriverFault = Nothing
+        _pending = done
+        _ui.BeginInvoke(New WF.MethodInvoker(Sub()
+                                                  Try
+                                                      Enter()
+                                                      action()
+                                                  Catch ex As DriverFault
+                                                      fault = ex
+                                                  Catch ex As Exception
+                                                      WebHost.ShowError(Me, New ThreadExceptionEventArgs(If(TypeOf ex Is TargetInvocationException, ex.InnerException, ex)))
+                                                  Finally
+                                                      done.Set()
+                                                  End Try
+                                              End Sub))
+        Dim until = Now.AddSeconds(120)
+        Do Until done.WaitOne(20)
+            If OnUi(Function() Dialogs().Except(before).Any()) Then Exit Do
+            If Now > until Then e.Errors.Add("Timeout: the step did not end nor show a dialog.") : Exit Do
+        Loop
+        If fault IsNot Nothing Then Throw New InvalidOperationException(fault.Message)
+        For i = 1 To 3
+            OnUi(Function() True)
+        Next
+        Return OnUi(Function() Snapshot(e))
+    End Function
+
+    ''' <summary>The open dialogs and message boxes (visible forms other than the logon and main forms), topmost last.</summary>
+    Private Shared Function Dialogs() As List(Of WF.Form)
+        Return WF.Application.OpenForms.Cast(Of WF.Form).Where(Function(f) f.Visible AndAlso Not f.IsDisposed AndAlso
+                                                                  Not {WebHost.LogonFormType, WebHost.MainFormType}.Contains(f.GetType())).ToList()
+    End Function
 
     Private Shared Function Texts(c As WF.Control) As IEnumerable(Of String)
-        Dim own = If(String.IsNullOrWhiteSpace(c.Text) OrElse TypeOf c Is WF.Form, New String() {}, {c.Text})
+        Dim box = c.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If box IsNot Nothing Then Return {CStr(box.GetValue(c))}
+        Dim own = If(String.IsNullOrWhiteSpace(c.Text) OrElse TypeOf c Is WF.Form OrElse TypeOf c Is WF.ButtonBase, New String() {}, {c.Text})
         Return own.Concat(c.Controls.Cast(Of WF.Control).SelectMany(AddressOf Texts))
     End Function
 
@@ -70,16 +193,48 @@ Public Class Driver
         Return c.Controls.Cast(Of WF.Control).SelectMany(Function(x) If(TypeOf x Is WF.Label, {x}, Labels(x)))
     End Function
 
-    Private Shared Function Find(parent As WF.Control, name As String) As WF.Control
-        Return parent.Controls.Find(name, True).First()
+    Private Shared Function Plain(s As String) As String
+        Return If(s, "").Replace("&", "").Trim()
     End Function
+
+    ''' <summary>A control by name, else a button, label, tab page or check box by its text, in the open forms topmost first
+    ''' (visible ones first).</summary>
+    Private Shared Function Find(name As String) As WF.Control
+        Dim forms = WF.Application.OpenForms.Cast(Of WF.Form).Where(Function(f) f.Visible AndAlso Not f.IsDisposed).Reverse().ToList()
+        For Each byText In {False, True}
+            For Each f In forms
+                Dim found = If(byText, All(f).Where(Function(x) (TypeOf x Is WF.ButtonBase OrElse TypeOf x Is WF.Label OrElse TypeOf x Is WF.TabPage) AndAlso
+                                                                  String.Equals(Plain(x.Text), name, StringComparison.OrdinalIgnoreCase)).ToArray(),
+                                          f.Controls.Find(name, True))
+                Dim c = If(found.FirstOrDefault(Function(x) x.Visible), found.FirstOrDefault())
+                If c IsNot Nothing Then Return c
+            Next
+        Next
+        Throw New DriverFault("No control '" & name & "' in " & String.Join(", ", forms.Select(Function(f) f.GetType().Name)))
+    End Function
+
+    Private Shared Function All(c As WF.Control) As IEnumerable(Of WF.Control)
+        Return c.Controls.Cast(Of WF.Control).SelectMany(Function(x) {x}.Concat(All(x)))
+    End Function
+
+    ''' <summary>Raises a control's protected On… method, as Windows Forms does for the user's mouse or keys.</summary>
+    Private Shared Sub Raise(c As Object, method As String, e As EventArgs)
+        Dim m = c.GetType().GetMethods(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).
+            First(Function(x) x.Name = method AndAlso x.GetParameters().Length = 1 AndAlso x.GetParameters()(0).ParameterType.IsInstanceOfType(e))
+        m.Invoke(c, {e})
+    End Sub
 
     Private Function Snapshot(e As Ecra) As Ecra
         e.LoggedOn = WebHost.IsLoggedOn
-        e.Forms.AddRange(WF.Application.OpenForms.Cast(Of WF.Form).Select(Function(f) f.GetType().Name))
+        e.Forms.AddRange(WF.Application.OpenForms.Cast(Of WF.Form).Where(Function(f) Not f.IsDisposed).Select(Function(f) f.GetType().Name))
+        Dim top = Dialogs().LastOrDefault()
+        If top IsNot Nothing Then
+            e.Dialog = top.GetType().Name
+            e.Messages.AddRange(Texts(top).Where(Function(t) Not e.Messages.Contains(t)))
+        End If
         If _main IsNot Nothing AndAlso Not _main.IsDisposed Then
-            Dim menu = Find(Find(_main, "Entrada1"), "MenuProfessor3")
-            If menu.Visible Then e.MenuVisible.AddRange(Labels(menu).Where(Function(c) c.Visible).Select(Function(c) c.Name))
+            Dim menu = _main.Controls.Find("MenuProfessor3", True).FirstOrDefault()
+            If menu IsNot Nothing AndAlso menu.Visible Then e.MenuVisible.AddRange(Labels(menu).Where(Function(c) c.Visible).Select(Function(c) c.Name))
         End If
         Dim s = HttpContext.Current.Session
         For Each k As String In s.Keys
@@ -88,43 +243,286 @@ Public Class Driver
         Return e
     End Function
 
-    ''' <summary>The logon form as the host shows it, typed into and confirmed; the main form follows when logged on.</summary>
+    ''' <summary>Closes every open form (dialogs topmost first) until the last step's action has ended.</summary>
+    Private Sub CloseAll()
+        For i = 1 To 20
+            OnUi(Function()
+                     For Each f In WF.Application.OpenForms.Cast(Of WF.Form).Reverse().ToList()
+                         f.Close()
+                         f.Dispose()
+                     Next
+                     Return True
+                 End Function)
+            If _pending.WaitOne(100) AndAlso OnUi(Function() WF.Application.OpenForms.Count = 0) Then Exit For
+        Next
+        _main = Nothing
+    End Sub
+#End Region
+
+#Region "Steps"
+    ''' <summary>A new session and the logon form as the host shows it, typed into and confirmed (its message boxes
+    ''' answered OK and read into Messages); the main form follows when logged on.</summary>
     Public Function LogOn(login As String, senha As String) As Ecra
-        Dim e As New Ecra
-        WebHost.NewSession()
-        Using Closer(e)
-            Dim form = CType(Activator.CreateInstance(WebHost.LogonFormType), WF.Form)
-            form.Show()
-            Pump(500)
-            Find(form, "txtLogin").Text = login
-            Find(form, "txtSenha").Text = senha
-            CType(Find(form, "cmdOK"), WF.Button).PerformClick()
-            Pump(1500)
-            If WebHost.IsLoggedOn Then
-                form.Close()
-                _main = CType(Activator.CreateInstance(WebHost.MainFormType), WF.Form)
-                _main.Show()
-                Pump(1500)
-            Else
-                e.Messages.Add("senha=" & Find(form, "txtSenha").Text)
-            End If
-            Snapshot(e)
-            form.Dispose()
-        End Using
+        CloseAll()
+        Run(Sub()
+                WebHost.NewSession()
+                Keep()
+                CType(Activator.CreateInstance(WebHost.LogonFormType), WF.Form).Show()
+            End Sub)
+        SetValue("txtLogin", login)
+        SetValue("txtSenha", senha)
+        Dim e = Click("cmdOK")
+        While e.Dialog IsNot Nothing AndAlso e.Errors.Count = 0
+            e = Answer("OK", e)
+        End While
+        If e.LoggedOn Then
+            e = Run(Sub()
+                        WF.Application.OpenForms.Cast(Of WF.Form).First(Function(f) f.GetType() Is WebHost.LogonFormType).Close()
+                        _main = CType(Activator.CreateInstance(WebHost.MainFormType), WF.Form)
+                        _main.Show()
+                    End Sub, e)
+        End If
         Return e
     End Function
 
-    ''' <summary>Clicks the menu's Sair label on the main form.</summary>
+    ''' <summary>What the user sees now.</summary>
+    Public Function Screen() As Ecra
+        Return Run(Sub()
+                   End Sub)
+    End Function
+
+    ''' <summary>Clicks a control (by name, else a button/label/tab by its text): a button's PerformClick, else its Click
+    ''' (labels, picture boxes, check boxes…); twice: its DoubleClick after the click.</summary>
+    Public Function Click(name As String, Optional twice As Boolean = False) As Ecra
+        Return Run(Sub()
+                       Dim c = Find(name)
+                       If TypeOf c Is WF.Button Then CType(c, WF.Button).PerformClick() Else Raise(c, "OnClick", EventArgs.Empty)
+                       If twice Then Raise(c, "OnDoubleClick", EventArgs.Empty)
+                   End Sub)
+    End Function
+
+    ''' <summary>Types into a control as the user does and leaves it: a text box's characters (each through KeyPress, so
+    ''' its mask applies); a combo's or list's item by its visible text (else the combo's text); a check box or radio button
+    ''' "True"/"False"; a date picker's date as dd-MM-yyyy; an up-down's number. Then Leave, Validating, Validated, LostFocus.</summary>
+    Public Function SetValue(name As String, value As String) As Ecra
+        Return Run(Sub()
+                       Dim c = Find(name)
+                       Raise(c, "OnEnter", EventArgs.Empty)
+                       Select Case True
+                           Case TypeOf c Is WF.TextBoxBase
+                               Dim sb As New StringBuilder
+                               For Each ch In value
+                                   Dim k As New WF.KeyPressEventArgs(ch)
+                                   Raise(c, "OnKeyPress", k)
+                                   If Not k.Handled Then sb.Append(ch)
+                               Next
+                               c.Text = sb.ToString()
+                           Case TypeOf c Is WF.ListControl
+                               Dim l = CType(c, WF.ListControl)
+                               Dim items As IList = If(TypeOf c Is WF.ComboBox, CType(c, WF.ComboBox).Items, CType(CType(c, WF.ListBox).Items, IList))
+                               Dim i = Enumerable.Range(0, items.Count).Where(Function(n) Plain(l.GetItemText(items(n))) = Plain(value)).DefaultIfEmpty(-1).First()
+                               If i < 0 AndAlso TypeOf c Is WF.ComboBox Then c.Text = value Else l.SelectedIndex = i
+                               If TypeOf c Is WF.ComboBox Then Raise(c, "OnSelectionChangeCommitted", EventArgs.Empty)
+                           Case TypeOf c Is WF.CheckBox
+                               CType(c, WF.CheckBox).Checked = CBool(value)
+                           Case TypeOf c Is WF.RadioButton
+                               CType(c, WF.RadioButton).Checked = CBool(value)
+                           Case TypeOf c Is WF.DateTimePicker
+                               CType(c, WF.DateTimePicker).Value = Date.ParseExact(value, {"dd-MM-yyyy", "dd-MM-yyyy HH:mm"}, System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None)
+                           Case TypeOf c Is WF.NumericUpDown
+                               CType(c, WF.NumericUpDown).Value = CDec(value)
+                           Case Else
+                               c.Text = value
+                       End Select
+                       Raise(c, "OnLeave", EventArgs.Empty)
+                       Dim v As New ComponentModel.CancelEventArgs()
+                       Raise(c, "OnValidating", v)
+                       If Not v.Cancel Then Raise(c, "OnValidated", EventArgs.Empty)
+                       Raise(c, "OnLostFocus", EventArgs.Empty)
+                   End Sub)
+    End Function
+
+    ''' <summary>Presses Enter in a control (a text box's EnterKeyDown, a form's AcceptButton through its key handling).</summary>
+    Public Function PressEnter(name As String) As Ecra
+        Return Run(Sub()
+                       Dim c = Find(name)
+                       Raise(c, "OnKeyDown", New WF.KeyEventArgs(WF.Keys.Enter))
+                       Raise(c, "OnKeyUp", New WF.KeyEventArgs(WF.Keys.Enter))
+                   End Sub)
+    End Function
+
+    ''' <summary>Selects a tab page (by name or by its text) in its tab control.</summary>
+    Public Function SelectTab(nameOrText As String) As Ecra
+        Return Run(Sub()
+                       Dim page = CType(Find(nameOrText), WF.TabPage)
+                       CType(page.Parent, WF.TabControl).SelectedTab = page
+                   End Sub)
+    End Function
+
+    ''' <summary>A control's text (a check box's Checked, a date picker's dd-MM-yyyy), state and items.</summary>
+    Public Function Value(name As String) As Controlo
+        Return OnUi(Function()
+                        Dim c = Find(name)
+                        Dim r As New Controlo With {.Type = c.GetType().Name, .Text = c.Text, .Visible = c.Visible, .Enabled = c.Enabled}
+                        If TypeOf c Is WF.CheckBox Then r.Text = CType(c, WF.CheckBox).Checked.ToString()
+                        If TypeOf c Is WF.RadioButton Then r.Text = CType(c, WF.RadioButton).Checked.ToString()
+                        If TypeOf c Is WF.DateTimePicker Then r.Text = CType(c, WF.DateTimePicker).Value.ToString("dd-MM-yyyy")
+                        If TypeOf c Is WF.ComboBox Then r.Items.AddRange(CType(c, WF.ComboBox).Items.Cast(Of Object).Select(Function(x) CType(c, WF.ComboBox).GetItemText(x)))
+                        If TypeOf c Is WF.ListBox Then r.Items.AddRange(CType(c, WF.ListBox).Items.Cast(Of Object).Select(Function(x) CType(c, WF.ListBox).GetItemText(x)))
+                        Return r
+                    End Function)
+    End Function
+
+    ''' <summary>A grid's columns and rows as the user reads them (hidden columns included; the new-row line left out).</summary>
+    Public Function Grid(name As String) As Grelha
+        Return OnUi(Function()
+                        Dim g = CType(Find(name), WF.DataGridView)
+                        Dim r As New Grelha
+                        For Each col As WF.DataGridViewColumn In g.Columns
+                            r.Columns.Add(col.Name)
+                            r.Headers.Add(col.HeaderText)
+                        Next
+                        For Each row As WF.DataGridViewRow In g.Rows
+                            If row.IsNewRow Then Continue For
+                            r.Rows.Add(row.Cells.Cast(Of WF.DataGridViewCell).Select(Function(c) CellText(c)).ToArray())
+                        Next
+                        Return r
+                    End Function)
+    End Function
+
+    Private Shared Function CellText(c As WF.DataGridViewCell) As String
+        Try
+            Return Convert.ToString(c.FormattedValue)
+        Catch ex As Exception
+            Return Convert.ToString(c.Value)
+        End Try
+    End Function
+
+    Private Shared Function Cell(g As WF.DataGridView, row As Integer, column As String) As WF.DataGridViewCell
+        Dim col = g.Columns.Cast(Of WF.DataGridViewColumn).FirstOrDefault(Function(x) x.Name = column OrElse x.HeaderText = column)
+        Return g.Rows(row).Cells(If(col Is Nothing, CInt(column), col.Index))
+    End Function
+
+    ''' <summary>Clicks a grid cell (column by name, header text or index) as the user does: it becomes the current cell, a
+    ''' check box cell toggles, then CellClick and CellContentClick; twice: then CellDoubleClick and CellContentDoubleClick.</summary>
+    Public Function ClickCell(grid As String, row As Integer, column As String, Optional twice As Boolean = False) As Ecra
+        Return Run(Sub()
+                       Dim g = CType(Find(grid), WF.DataGridView)
+                       Dim c = Cell(g, row, column)
+                       If c.Visible Then g.CurrentCell = c
+                       c.Selected = True
+                       If TypeOf c Is WF.DataGridViewCheckBoxCell AndAlso Not c.ReadOnly Then c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CBool(c.Value))
+                       Dim a As New Gizmox.WebGUI.Forms.DataGridViewCellEventArgs(c.ColumnIndex, row)
+                       Raise(g, "OnCellClick", a)
+                       Raise(g, "OnCellContentClick", a)
+                       If twice Then
+                           Raise(g, "OnCellDoubleClick", a)
+                           Raise(g, "OnCellContentDoubleClick", a)
+                       End If
+                   End Sub)
+    End Function
+
+    ''' <summary>Edits a grid cell as the user does: current cell, BeginEdit (CellBeginEdit may refuse), the value typed (a
+    ''' combo cell's item by its text), EndEdit (CellValueChanged, CellEndEdit).</summary>
+    Public Function SetCell(grid As String, row As Integer, column As String, value As String) As Ecra
+        Return Run(Sub()
+                       Dim g = CType(Find(grid), WF.DataGridView)
+                       Dim c = Cell(g, row, column)
+                       g.CurrentCell = c
+                       If Not g.BeginEdit(True) Then Return
+                       Dim combo = TryCast(c, WF.DataGridViewComboBoxCell)
+                       If combo IsNot Nothing AndAlso combo.DataSource IsNot Nothing Then
+                           Dim item = CType(combo.DataSource, IEnumerable).Cast(Of Object).First(Function(x) Plain(Convert.ToString(Prop(x, combo.DisplayMember))) = value)
+                           c.Value = Prop(item, combo.ValueMember)
+                       ElseIf TypeOf c Is WF.DataGridViewCheckBoxCell Then
+                           c.Value = CBool(value)
+                       Else
+                           c.Value = If(c.ValueType Is Nothing OrElse c.ValueType Is GetType(Object), value, Convert.ChangeType(value, c.ValueType))
+                       End If
+                       g.EndEdit()
+                   End Sub)
+    End Function
+
+    Private Shared Function Prop(item As Object, member As String) As Object
+        If String.IsNullOrEmpty(member) Then Return item
+        Return ComponentModel.TypeDescriptor.GetProperties(item)(member).GetValue(item)
+    End Function
+
+    ''' <summary>Answers the topmost dialog or message box: clicks its button by text (Sim/Não/OK/Cancelar, also Yes/No) or
+    ''' name; its texts go into Messages.</summary>
+    Public Function Answer(button As String, Optional e As Ecra = Nothing) As Ecra
+        Dim alias_ = New Dictionary(Of String, String) From {{"sim", "yes"}, {"não", "no"}, {"cancelar", "cancel"}, {"yes", "sim"}, {"no", "não"}, {"cancel", "cancelar"}}
+        Return Run(Sub()
+                       Dim box = Dialogs().LastOrDefault()
+                       If box Is Nothing Then Throw New DriverFault("No dialog to answer with " & button)
+                       _step.Messages.AddRange(Texts(box).Where(Function(s) Not _step.Messages.Contains(s)))
+                       Dim names = {button.ToLower(), If(alias_.ContainsKey(button.ToLower()), alias_(button.ToLower()), "")}
+                       Dim b = All(box).OfType(Of WF.ButtonBase).FirstOrDefault(Function(x) names.Contains(Plain(x.Text).ToLower()) OrElse x.Name = button)
+                       If b Is Nothing Then Throw New DriverFault("No button " & button & " in " & box.GetType().Name)
+                       If TypeOf b Is WF.Button Then CType(b, WF.Button).PerformClick() Else Raise(b, "OnClick", EventArgs.Empty)
+                   End Sub, e)
+    End Function
+
+    ''' <summary>Clicks the menu's Sair label on the main form, then closes it.</summary>
     Public Function Sair() As Ecra
-        Dim e As New Ecra
-        Using Closer(e)
-            Dim lbSair = Find(_main, "lbSair")
-            GetType(WF.Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lbSair, {EventArgs.Empty})
-            Pump(500)
-            Snapshot(e)
-        End Using
-        _main.Close()
-        _main = Nothing
+        Dim e = Click("lbSair")
+        CloseAll()
         Return e
     End Function
+
+    ''' <summary>The last file the program sent to the user (SendFile), or Nothing: a PDF's page strings, else its text.</summary>
+    Public Function LastDownload() As Ficheiro
+        Dim path = GalmelioMais.Core.Web.WebGui.LastDownload
+        If path Is Nothing OrElse Not IO.File.Exists(path) Then Return Nothing
+        Dim bytes = IO.File.ReadAllBytes(path)
+        Dim text = Encoding.UTF8.GetString(bytes)
+        If text.StartsWith("%PDF") Then
+            Dim sb As New StringBuilder
+            For Each m As Match In Regex.Matches(Encoding.GetEncoding(1252).GetString(bytes), "\(((?:\\.|[^\\)])*)\) Tj")
+                sb.Append(Regex.Replace(m.Groups(1).Value, "\\(.)", "$1"))
+            Next
+            text = sb.ToString()
+        End If
+        Return New Ficheiro With {.Name = IO.Path.GetFileName(path), .Text = text}
+    End Function
+#End Region
+
+#Region "Test data"
+    ''' <summary>An open connection to a connection string of Web.config (RecorrenteCnnStr, IdentCnnStr…) or an appSetting
+    ''' (ConexaoUtilizadores), in sql_mode MSSQL as the program's own.</summary>
+    Private Shared Function Abre(base As String) As MySqlConnection
+        Dim cs = System.Configuration.ConfigurationManager.ConnectionStrings(base)
+        Dim c As New MySqlConnection(If(cs Is Nothing, System.Configuration.ConfigurationManager.AppSettings(base), cs.ConnectionString))
+        c.Open()
+        Using m As New MySqlCommand("SET SESSION sql_mode='MSSQL'", c)
+            m.ExecuteNonQuery()
+        End Using
+        Return c
+    End Function
+
+    Private Shared Function Comando(c As MySqlConnection, sql As String, valores() As Object) As MySqlCommand
+        Dim cmd As New MySqlCommand(sql, c)
+        For i = 0 To valores.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, If(valores(i), DBNull.Value))
+        Next
+        Return cmd
+    End Function
+
+    ''' <summary>Runs an INSERT/UPDATE/DELETE with values @p0, @p1…; gives the new row's id.</summary>
+    Public Function Sql(base As String, text As String, ParamArray valores() As Object) As Integer
+        Using c = Abre(base), cmd = Comando(c, text, valores)
+            cmd.ExecuteNonQuery()
+            Return CInt(cmd.LastInsertedId)
+        End Using
+    End Function
+
+    ''' <summary>Runs a SELECT with values @p0, @p1…; gives its rows.</summary>
+    Public Function Query(base As String, text As String, ParamArray valores() As Object) As DataTable
+        Using c = Abre(base), cmd = Comando(c, text, valores), r = cmd.ExecuteReader()
+            Dim dt As New DataTable("Q")
+            dt.Load(r)
+            Return dt
+        End Using
+    End Function
+#End Region
 End Class

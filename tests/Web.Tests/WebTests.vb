@@ -17,6 +17,9 @@ Public Class ProgramaFixture
         For Each f In {"Web.config", "Global.asax"}
             File.Copy(Path.Combine(src, f), Path.Combine(site, f), True)
         Next
+        ' The program's downloads go to this copy's own folder.
+        Dim cfg = Path.Combine(site, "Web.config")
+        File.WriteAllText(cfg, File.ReadAllText(cfg).Replace("/tmp/TelsaTra/Downloads", Path.Combine(site, "Downloads")))
         Driver = CType(System.Web.Hosting.ApplicationHost.CreateApplicationHost(GetType(Driver), "/", site), Driver)
         Driver.Start()
     End Sub
@@ -72,7 +75,7 @@ Public Class WebTests
         Assert.False(e.LoggedOn)
         Assert.DoesNotContain("Inicial", e.Forms)
         Assert.Contains("Login/Senha inválidos.", e.Messages)
-        Assert.Contains("senha=", e.Messages)
+        Assert.Equal("", d.Value("txtSenha").Text)
     End Sub
 
     <Fact>
