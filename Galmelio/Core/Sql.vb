@@ -118,8 +118,8 @@ Namespace GalmelioMais.Core
         End Function
 
         Private Shared Function Command(c As MySqlConnection, sqlText As String, param As DbParameter, params As DbParameter()) As MySqlCommand
-            ' SQL Server's default schema: a MariaDB database has no schemas, so "Db.dbo.Table" is "Db.Table".
-            Dim cmd As New MySqlCommand(Regex.Replace(sqlText, "\.dbo\.", ".", RegexOptions.IgnoreCase), c)
+            ' The given T-SQL in MariaDB's dialect (the SubSonic stand-in's commands go through the same function).
+            Dim cmd As New MySqlCommand(Global.SubSonic.TSql.ToMariaDb(sqlText), c)
             For Each p In {param}.Concat(If(params, {})).Where(Function(x) x IsNot Nothing AndAlso x.ParameterName <> "")
                 Dim name = p.ParameterName.TrimStart("@"c)
                 Dim inList As New Regex("\bin\s*\(\s*@" & Regex.Escape(name) & "\s*\)", RegexOptions.IgnoreCase)

@@ -69,8 +69,9 @@ Namespace SubSonic
             End SyncLock
         End Function
 
-        ''' <summary>The command of a statement (its text goes to the trace listeners, category SubSonic).</summary>
+        ''' <summary>The command of a statement in MariaDB's dialect (TSql.ToMariaDb; its text goes to the trace listeners, category SubSonic).</summary>
         Friend Shared Function CreateCommand(cn As MySqlConnection, sql As String, params As IList(Of Object)) As MySqlCommand
+            sql = TSql.ToMariaDb(sql)
             Trace.WriteLine(sql & If(params.Count > 0, "  -- " & String.Join(", ", params.Select(Function(p, i) "@p" & i & "=" & Convert.ToString(p))), ""), "SubSonic")
             Dim cmd As New MySqlCommand(sql, cn)
             For i = 0 To params.Count - 1
