@@ -25,7 +25,7 @@ Public Class DBFileResourceHandle
     ''' <returns>Database connection instance.</returns>
     Protected Overrides Function GetConnection() As IDbConnection
         ' Ir buscar as fotos a outra BD
-        Return New SqlConnection(ConnString.SubsonicProviderHelpers.Imagens)
+        Return New MySqlConnector.MySqlConnection(ConnString.SubsonicProviderHelpers.Imagens)
     End Function
 
     ''' <summary>

@@ -28,7 +28,7 @@ Public Class DBFileResourceHandleLogotipoFSE
     End Sub
 
     Protected Overrides Function GetConnection() As IDbConnection
-        Return New SqlConnection(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Imagens)
+        Return New MySqlConnector.MySqlConnection(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Imagens)
     End Function
 
     Protected Overrides Function GetDataReader(ByVal connection As IDbConnection, ByVal qualifier As String) As IDataReader
@@ -62,7 +62,7 @@ Public Class DBFileResourceHandleLogotipoME
     End Sub
 
     Protected Overrides Function GetConnection() As IDbConnection
-        Return New SqlConnection(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Imagens)
+        Return New MySqlConnector.MySqlConnection(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Imagens)
     End Function
 
     Protected Overrides Function GetDataReader(ByVal connection As IDbConnection, ByVal qualifier As String) As IDataReader
@@ -95,7 +95,7 @@ Public Class DBFileResourceHandleLogotipoMinTrabalho
     End Sub
 
     Protected Overrides Function GetConnection() As IDbConnection
-        Return New SqlConnection(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Imagens)
+        Return New MySqlConnector.MySqlConnection(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Imagens)
     End Function
 
     Protected Overrides Function GetDataReader(ByVal connection As IDbConnection, ByVal qualifier As String) As IDataReader

@@ -10,8 +10,9 @@ Public Class ImpProfessores
     Public Function ImportDocentesAlunosParaProfissional(NIFEscola As String) As String
         Dim connectionStringFinal As String = GetServerName()
         Dim countProfessores As Integer = 0
-        Dim connectionStringUtilFinal As String = "Data Source=" & connectionStringFinal & "; Database=UtilizadoresMaisPermissoes; Integrated Security=true;"
-        Dim connectionStringUtilFinal2 As String = "Data Source=" & connectionStringFinal & "; Database=UtilizadoresMaisPermissoes; User ID=your_user; password=your_password; Integrated Security=false;"
+        ' The users' database is MariaDB's Utilizadores (appSetting ConexaoUtilizadores), reached with its own credentials.
+        Dim connectionStringUtilFinal As String = System.Configuration.ConfigurationManager.AppSettings("ConexaoUtilizadores")
+        Dim connectionStringUtilFinal2 As String = connectionStringUtilFinal
         Try
             UtilService.ExecuteSQL(connectionStringUtilFinal, "USE master SELECT name FROM sysdatabases WHERE name = 'UtilizadoresMaisPermissoes'")
         Catch ex As Exception
