@@ -27,9 +27,9 @@ Namespace GalmelioMais.Core
             Aluno = RecorrenteSs
             Bd_GalmelioMais = RecorrenteSs
             FacturacaoService = RecorrenteSs
+            Inovar = RecorrenteSs ' CriaEE reads the enrolments (M_ tables) through it
             ' identification (pupils, guardians, teachers)
             Ident = IdentutiliadorSs
-            Inovar = IdentutiliadorSs
             InovarMain = IdentutiliadorSs
             Identificacao = IdentutiliadorSs
             DbERPprodMatricula = IdentutiliadorSs

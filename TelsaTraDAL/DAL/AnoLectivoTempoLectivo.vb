@@ -22,9 +22,9 @@ Namespace DAL
 
         Public Property Pk_AnoLectivoTempoLectivo As Integer
         Public Property Fk_AnoLectivo As Integer
+        Public Property Tempo As Integer
         Public Property HoraInicio As String
         Public Property HoraTermo As String
-        Public Property Tempo As Integer
 
         Public Property TempoHasValue As Boolean
             Get

@@ -24,7 +24,7 @@ Namespace DAL
         Public Property Pk_EpocaRecuperacao As Integer
         Public Property Activo As Boolean
         Public Property Ano As Integer
-        Public Property AnoLectivo As Integer
+        Public Property AnoLectivo As String
         Public Property Bloqueado As Boolean
         Public Property Fk_Escola As Integer
         Public Property NomeEpoca As String

@@ -18,7 +18,7 @@ Namespace DAL
 
         Public Property Pk_EquipaPedagogicaActasOrdemTrabalhos As Integer
         Public Property Fk_EquipaPedagogicaActas As Integer
-        Public Property OrdemTrabalhos As Integer
+        Public Property OrdemTrabalhos As String
 
         Public Sub New()
         End Sub

@@ -21,7 +21,7 @@ Namespace DAL
 
         Public Property Pk_GamaIP As Integer
         Public Property Fk_Escola As Integer
-        Public Property IPFixo As String
+        Public Property IPFixo As Boolean
         Public Property IPParte_I_Ii_Iii As String
         Public Property IPParte_Iv_Fim As String
         Public Property IPParte_Iv_Inicio As String

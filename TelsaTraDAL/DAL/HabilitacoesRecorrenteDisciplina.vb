@@ -19,7 +19,6 @@ Namespace DAL
             Public Const Fk_Componente As String = "Fk_Componente"
             Public Const Fk_Disciplina As String = "Fk_Disciplina"
             Public Const Fk_GrupoOpcaoDisciplina As String = "Fk_GrupoOpcaoDisciplina"
-            Public Const Fk_GrupoOpcaoDisciplinar As String = "Fk_GrupoOpcaoDisciplinar"
             Public Const Fk_HabilitacoesRecorrente As String = "Fk_HabilitacoesRecorrente"
             Public Const NomeDisciplina As String = "NomeDisciplina"
         End Class
@@ -29,9 +28,15 @@ Namespace DAL
         Public Property Fk_Componente As Integer
         Public Property Fk_Disciplina As Integer
         Public Property Fk_GrupoOpcaoDisciplina As Integer
-        Public Property Fk_GrupoOpcaoDisciplinar As Integer
         Public Property Fk_HabilitacoesRecorrente As Integer
         Public Property NomeDisciplina As String
+
+        ''' <summary>The option group (column Fk_GrupoOpcaoDisciplina), under the name the matrix gives it.</summary>
+        Public ReadOnly Property Fk_GrupoOpcaoDisciplinar As Integer
+            Get
+                Return Fk_GrupoOpcaoDisciplina
+            End Get
+        End Property
 
         Public ReadOnly Property FkHabilitacoesRecorrente As Integer
             Get

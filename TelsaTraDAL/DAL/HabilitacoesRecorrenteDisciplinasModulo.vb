@@ -26,7 +26,7 @@ Namespace DAL
         End Class
 
         Public Property Pk_HabilitacoesRecorrenteDisciplinasModulos As Integer
-        Public Property AprovacaoAdministrativa As String
+        Public Property AprovacaoAdministrativa As Boolean
         Public Property DataNota As Date
         Public Property Fk_Alinea As Integer
         Public Property Fk_HabilitacoesRecorrenteDisciplinas As Integer

@@ -92,10 +92,10 @@ Namespace DAL
         Public Property HorasApoio As Integer
         Public Property IDRegime_Patrocinio As Integer
         Public Property Inicio_Cooperacao As Date
-        Public Property MatriculaActiva As String
+        Public Property MatriculaActiva As Boolean
         Public Property NumeroOrdemTurma As Integer
         Public Property Observacoes As String
-        Public Property Presencial As String
+        Public Property Presencial As Boolean
         Public Property ReduzTurma As Boolean
         Public Property TemComputador As Boolean
         Public Property TemInternet As Boolean

@@ -19,7 +19,7 @@ Namespace DAL
 
         Public Property Pk_TipoFalta As Integer
         Public Property Letra As String
-        Public Property TipoFalta As String
+        Public Property TipoFalta As Integer
 
         Public Sub New()
         End Sub

@@ -24,7 +24,7 @@ CREATE TABLE IF NOT EXISTS [D_Professor] (
   [NomeReduzido] VARCHAR(255) NULL,
   [NumID] VARCHAR(255) NULL,
   [NumeroContribuinte] INT NULL,
-  [ProfessorExternoEscola] VARCHAR(255) NULL,
+  [ProfessorExternoEscola] TINYINT(1) NULL,
   [Telefone] VARCHAR(255) NULL
 );
 
@@ -146,8 +146,14 @@ CREATE TABLE IF NOT EXISTS [D_PercursoEscolarAluno] (
 
 CREATE TABLE IF NOT EXISTS [D_NomeAnoEscolar] (
   [Pk_NomeAnoEscolar] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  [Designacao] VARCHAR(255) NULL
+  [Designacao] VARCHAR(255) NULL,
+  [FK_NivelEnsino] INT NULL
 );
+
+-- The teachers' notifications and the professional program's teachers are Recorrente's tables; EventosService
+-- reads them through Ident.
+CREATE OR REPLACE VIEW [P_NotificacaoProfessor] AS SELECT * FROM Recorrente.P_NotificacaoProfessor;
+CREATE OR REPLACE VIEW [P_Professor] AS SELECT * FROM Recorrente.P_Professor;
 
 CREATE OR REPLACE VIEW [ArquivoIdentificacao] AS SELECT * FROM [D_ArquivoIdentificacao];
 

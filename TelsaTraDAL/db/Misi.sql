@@ -48,13 +48,15 @@ CREATE TABLE IF NOT EXISTS [Profissao_Misi] (
 
 CREATE TABLE IF NOT EXISTS [SistemaSaude] (
   [Pk_SistemaSaude] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  [Nome] VARCHAR(255) NULL
+  [Nome] VARCHAR(255) NULL,
+  [SistemaSaude] VARCHAR(255) NULL
 );
 
 CREATE TABLE IF NOT EXISTS [SituacaoEmprego_Misi] (
   [Pk_SituacaoEmprego_Misi] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   [CodSitEmp] VARCHAR(255) NULL,
-  [SituacaoEmp] VARCHAR(255) NULL
+  [SituacaoEmp] VARCHAR(255) NULL,
+  [SituacaoEmprego] VARCHAR(255) NULL
 );
 
 CREATE TABLE IF NOT EXISTS [T_Codigos_Postais] (

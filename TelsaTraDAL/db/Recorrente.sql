@@ -6,7 +6,7 @@
 
 CREATE TABLE IF NOT EXISTS [ActasDireccaoCurso] (
   [Pk_ActaDireccaoCurso] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  [Acta] VARCHAR(255) NULL,
+  [Acta] LONGTEXT NULL,
   [ActaBloqueada] TINYINT(1) NULL,
   [Data] DATETIME NULL,
   [Fk_Curso] INT NULL,
@@ -51,9 +51,9 @@ CREATE TABLE IF NOT EXISTS [AnoLectivo] (
 CREATE TABLE IF NOT EXISTS [AnoLectivoTempoLectivo] (
   [Pk_AnoLectivoTempoLectivo] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   [Fk_AnoLectivo] INT NULL,
+  [Tempo] INT NULL,
   [HoraInicio] VARCHAR(255) NULL,
-  [HoraTermo] VARCHAR(255) NULL,
-  [Tempo] INT NULL
+  [HoraTermo] VARCHAR(255) NULL
 );
 
 CREATE TABLE IF NOT EXISTS [C_Curso] (
@@ -98,7 +98,7 @@ CREATE TABLE IF NOT EXISTS [C_DistribuicaoCurricular] (
 
 CREATE TABLE IF NOT EXISTS [C_MatrizCurricular] (
   [Pk_MatrizCurricular] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  [Ativo] TINYINT(1) NULL,
+  [Ativo] TINYINT(1) NOT NULL DEFAULT 1,
   [CargaHorariaTotal] INT NULL,
   [Fk_ComponenteFormacao] INT NULL,
   [Fk_Curso] INT NULL,
@@ -124,7 +124,8 @@ CREATE TABLE IF NOT EXISTS [Cae] (
 );
 
 CREATE TABLE IF NOT EXISTS [ClasseProfissaoMISI] (
-  [Pk_ClasseProfissaoMISI] INT NOT NULL AUTO_INCREMENT PRIMARY KEY
+  [Pk_ClasseProfissaoMISI] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  [Classe_Profissao] VARCHAR(255) NULL
 );
 
 CREATE TABLE IF NOT EXISTS [ComponenteFormacao] (
@@ -270,7 +271,7 @@ CREATE TABLE IF NOT EXISTS [EpocaRecuperacao] (
   [Pk_EpocaRecuperacao] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   [Activo] TINYINT(1) NULL,
   [Ano] INT NULL,
-  [AnoLectivo] INT NULL,
+  [AnoLectivo] VARCHAR(20) NULL,
   [Bloqueado] TINYINT(1) NULL,
   [Fk_Escola] INT NULL,
   [NomeEpoca] VARCHAR(255) NULL
@@ -278,7 +279,7 @@ CREATE TABLE IF NOT EXISTS [EpocaRecuperacao] (
 
 CREATE TABLE IF NOT EXISTS [EquipaPedagogicaActas] (
   [Pk_EquipaPedagogicaActas] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  [Acta] VARCHAR(255) NULL,
+  [Acta] LONGTEXT NULL,
   [ActaBloqueada] TINYINT(1) NULL,
   [Data] DATETIME NULL,
   [Fk_Presidente] INT NULL,
@@ -290,7 +291,7 @@ CREATE TABLE IF NOT EXISTS [EquipaPedagogicaActas] (
 CREATE TABLE IF NOT EXISTS [EquipaPedagogicaActasOrdemTrabalhos] (
   [Pk_EquipaPedagogicaActasOrdemTrabalhos] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   [Fk_EquipaPedagogicaActas] INT NULL,
-  [OrdemTrabalhos] INT NULL
+  [OrdemTrabalhos] TEXT NULL
 );
 
 CREATE TABLE IF NOT EXISTS [EquipaPedagogicaActasOutrosElementos] (
@@ -369,7 +370,7 @@ CREATE TABLE IF NOT EXISTS [ExameRecuperacao] (
 CREATE TABLE IF NOT EXISTS [GamaIP] (
   [Pk_GamaIP] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   [Fk_Escola] INT NULL,
-  [IPFixo] VARCHAR(255) NULL,
+  [IPFixo] TINYINT(1) NULL,
   [IPParte_I_Ii_Iii] VARCHAR(255) NULL,
   [IPParte_Iv_Fim] VARCHAR(255) NULL,
   [IPParte_Iv_Inicio] VARCHAR(255) NULL
@@ -407,14 +408,13 @@ CREATE TABLE IF NOT EXISTS [HabilitacoesRecorrenteDisciplina] (
   [Fk_Componente] INT NULL,
   [Fk_Disciplina] INT NULL,
   [Fk_GrupoOpcaoDisciplina] INT NULL,
-  [Fk_GrupoOpcaoDisciplinar] INT NULL,
   [Fk_HabilitacoesRecorrente] INT NULL,
   [NomeDisciplina] VARCHAR(255) NULL
 );
 
 CREATE TABLE IF NOT EXISTS [HabilitacoesRecorrenteDisciplinasModulo] (
   [Pk_HabilitacoesRecorrenteDisciplinasModulos] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  [AprovacaoAdministrativa] VARCHAR(255) NULL,
+  [AprovacaoAdministrativa] TINYINT(1) NULL,
   [DataNota] DATETIME NULL,
   [Fk_Alinea] INT NULL,
   [Fk_HabilitacoesRecorrenteDisciplinas] INT NULL,
@@ -517,20 +517,17 @@ CREATE TABLE IF NOT EXISTS [M_Matricula] (
   [HorasApoio] INT NULL,
   [IDRegime_Patrocinio] INT NULL,
   [Inicio_Cooperacao] DATETIME NULL,
-  [MatriculaActiva] VARCHAR(255) NULL,
+  [MatriculaActiva] TINYINT(1) NULL,
   [NumeroOrdemTurma] INT NULL,
   [Observacoes] TEXT NULL,
-  [Presencial] VARCHAR(255) NULL,
+  [Presencial] TINYINT(1) NULL,
   [ReduzTurma] TINYINT(1) NULL,
   [TemComputador] TINYINT(1) NULL,
   [TemInternet] TINYINT(1) NULL,
   [TrabalhadorEstudante] TINYINT(1) NULL,
   [UsaTransporte] TINYINT(1) NULL,
   [Validade_Cooperacao] DATETIME NULL,
-  [Zona] INT NULL,
-  [FK_AnoNaTurma] INT NULL,
-  [FK_Nivel] INT NULL,
-  [FK_Turma] INT NULL
+  [Zona] INT NULL
 );
 
 CREATE TABLE IF NOT EXISTS [M_OfertaCurricular] (
@@ -732,7 +729,9 @@ CREATE TABLE IF NOT EXISTS [ProfessorTurno] (
 );
 
 CREATE TABLE IF NOT EXISTS [ProfissoesExemplosMISI] (
-  [Pk_ProfissoesExemplosMISI] INT NOT NULL AUTO_INCREMENT PRIMARY KEY
+  [Pk_ProfissoesExemplosMISI] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  [Fk_ProfissaoMISI] INT NULL,
+  [Profissao] VARCHAR(255) NULL
 );
 
 CREATE TABLE IF NOT EXISTS [RegistoDisciplinar] (
@@ -801,19 +800,21 @@ CREATE TABLE IF NOT EXISTS [TempoTipoFalta] (
 CREATE TABLE IF NOT EXISTS [TipoContratoMEMISI] (
   [Pk_TipoContratoMEMISI] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   [CodME] VARCHAR(255) NULL,
-  [Designacao] VARCHAR(255) NULL
+  [Designacao] VARCHAR(255) NULL,
+  [Descricao] VARCHAR(255) NULL
 );
 
 CREATE TABLE IF NOT EXISTS [TipoFalta] (
   [Pk_TipoFalta] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   [Letra] VARCHAR(255) NULL,
-  [TipoFalta] VARCHAR(255) NULL
+  [TipoFalta] INT NULL
 );
 
 CREATE TABLE IF NOT EXISTS [TipologiaEscolaMISI] (
   [Pk_TipologiaEscolaMISI] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   [CodigoMISI] VARCHAR(255) NULL,
-  [Designacao] VARCHAR(255) NULL
+  [Designacao] VARCHAR(255) NULL,
+  [Tipologia] VARCHAR(255) NULL
 );
 
 CREATE TABLE IF NOT EXISTS [Utilizador] (
@@ -857,6 +858,40 @@ CREATE TABLE IF NOT EXISTS [Ficheiros] (
   [Pk_Ficheiros] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   [Nome] VARCHAR(255) NULL,
   [Ficheiro] LONGBLOB NULL
+);
+
+-- The professional program's teachers and users, which ImpProfessores (Diversos › Docentes › "I") fills from Ident.
+CREATE TABLE IF NOT EXISTS [P_Professor] (
+  [PK_Professor] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  [Nome] VARCHAR(255) NULL,
+  [NomeReduzido] VARCHAR(255) NULL,
+  [NumeroContribuinte] VARCHAR(20) NULL,
+  [Email] VARCHAR(255) NULL,
+  [Apagado] TINYINT(1) NOT NULL DEFAULT 0,
+  [FK_Escola] INT NULL,
+  [CreatedOn] DATETIME NULL,
+  [CreatedBy] VARCHAR(100) NULL,
+  [ModifiedOn] DATETIME NULL,
+  [ModifiedBy] VARCHAR(100) NULL,
+  [Telefone] VARCHAR(50) NULL,
+  [NumBI] VARCHAR(50) NULL,
+  [ProfessorExterno] TINYINT(1) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE IF NOT EXISTS [RM_Utilizador] (
+  [PK_Utilizador] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  [FK_Professor] INT NULL,
+  [NomeUtilizador] VARCHAR(255) NULL,
+  [Login] VARCHAR(100) NULL,
+  [Password] VARCHAR(255) NULL,
+  [Email] VARCHAR(255) NULL,
+  [Escola] INT NULL
+);
+
+CREATE TABLE IF NOT EXISTS [RM_UtilizadorEmPerfil] (
+  [PK_UtilizadorEmPerfil] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  [FK_Utilizador] INT NOT NULL,
+  [FK_Perfil] INT NOT NULL
 );
 
 CREATE OR REPLACE VIEW [Curso] AS SELECT * FROM [C_Curso];

@@ -39,6 +39,8 @@ USE Ident;
 -- GalmelioServices.GLOBAL_.UtilService look-ups (Get_TipoTransporte, Get_AbonoFamilia)
 CREATE TABLE IF NOT EXISTS D_TipoTransporte (PK_TipoTransporte int NOT NULL PRIMARY KEY, Descricao varchar(100) NULL);
 CREATE TABLE IF NOT EXISTS D_TipoAbonoFamilia (PK_TipoAbonoFamilia int NOT NULL PRIMARY KEY, Descricao varchar(100) NULL);
+INSERT IGNORE INTO D_TipoTransporte (PK_TipoTransporte, Descricao) VALUES (1, 'A pé'), (2, 'Transporte público'), (3, 'Viatura própria');
+INSERT IGNORE INTO D_TipoAbonoFamilia (PK_TipoAbonoFamilia, Descricao) VALUES (1, '1.º escalão'), (2, '2.º escalão'), (3, '3.º escalão'), (4, 'Sem abono');
 
 USE Misi;
 -- GalmelioServices.GLOBAL_.UtilService look-ups: the description column of MISI tables whose DAL classes
@@ -65,4 +67,16 @@ CREATE TABLE IF NOT EXISTS RGPD_Log (
   Autor_Id int NOT NULL DEFAULT 0,
   Titulares longtext NULL,
   Detalhes text NULL
+);
+
+USE Recorrente;
+-- GalmelioDestaques (Galmelio/Web/Destaques.vb): the logon form's two highlights per school year and program
+CREATE TABLE IF NOT EXISTS Destaques (
+  AnoLetivo int NOT NULL,
+  Aplicacao varchar(100) NOT NULL,
+  Numero int NOT NULL,
+  Titulo varchar(255) NULL,
+  Texto text NULL,
+  Ativo tinyint(1) NOT NULL DEFAULT 0,
+  PRIMARY KEY (AnoLetivo, Aplicacao, Numero)
 );

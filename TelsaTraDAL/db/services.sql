@@ -15,7 +15,7 @@ CREATE TABLE IF NOT EXISTS FaltaApagada (
 );
 -- The absence types the code counts by number (1 unjustified, 2 material, 3 disciplinary, 4 justified) and letter
 INSERT IGNORE INTO TipoFalta (Pk_TipoFalta, Letra, TipoFalta) VALUES
-  (1, 'I', 'Injustificada'), (2, 'M', 'Material'), (3, 'D', 'Disciplinar'), (4, 'J', 'Justificada');
+  (1, 'I', 1), (2, 'M', 2), (3, 'D', 3), (4, 'J', 4);
 -- UtilService: MISI school types and ME contracts (combos), profession classes and profession examples
 CREATE TABLE IF NOT EXISTS TipologiaEscolaMISI (
   Pk_TipologiaEscolaMISI int NOT NULL AUTO_INCREMENT PRIMARY KEY,

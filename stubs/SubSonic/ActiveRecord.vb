@@ -112,17 +112,27 @@ Namespace SubSonic
             Return Schema.GetColumn(name)
         End Function
 
+        ''' <summary>A new record: its columns start with the schema's default values.</summary>
         Protected Sub New()
+            SetDefaults()
         End Sub
 
-        ''' <summary>Loads the row of that key (left new when there is none).</summary>
+        ''' <summary>Loads the row of that key (left new, with the default values, when there is none).</summary>
         Protected Sub New(keyID As Object)
+            SetDefaults()
             LoadByParam(Schema.PrimaryKey.ColumnName, keyID)
         End Sub
 
         ''' <summary>Loads the first row whose column has that value.</summary>
         Protected Sub New(columnName As String, columnValue As Object)
+            SetDefaults()
             LoadByParam(columnName, columnValue)
+        End Sub
+
+        Private Sub SetDefaults()
+            For Each d In Schema.DefaultValues
+                If Schema.Columns.Contains(d.Key) Then SetColumnValue(d.Key, d.Value)
+            Next
         End Sub
 
         Private Sub LoadByParam(columnName As String, value As Object)

@@ -64,6 +64,30 @@ Namespace SubSonic
             Public Function GetColumn(columnName As String) As TableColumn
                 Return Columns.GetColumn(columnName)
             End Function
+
+            Private _defaults As Dictionary(Of String, Object)
+
+            ''' <summary>The columns' default values in the database's schema (literal ones; NULL and expressions left out), read once.</summary>
+            Public ReadOnly Property DefaultValues As Dictionary(Of String, Object)
+                Get
+                    If _defaults Is Nothing Then
+                        Dim d As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+                        Dim sql = "SELECT COLUMN_NAME, COLUMN_DEFAULT FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = @p0 AND TABLE_NAME = @p1 AND COLUMN_DEFAULT IS NOT NULL"
+                        Using rd = DataService.GetReader(Provider, sql, New List(Of Object) From {Provider.DatabaseName, TableName})
+                            While rd.Read()
+                                Dim v = rd.GetString(1), n As Decimal
+                                If v.Length >= 2 AndAlso v.StartsWith("'") AndAlso v.EndsWith("'") Then
+                                    d(rd.GetString(0)) = v.Substring(1, v.Length - 2).Replace("''", "'")
+                                ElseIf Decimal.TryParse(v, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, n) Then
+                                    d(rd.GetString(0)) = n
+                                End If
+                            End While
+                        End Using
+                        _defaults = d
+                    End If
+                    Return _defaults
+                End Get
+            End Property
         End Class
 
         Public Class TableColumn

@@ -33,7 +33,7 @@ Namespace GalmelioDal.DALIDENT
         Public Property NomeReduzido As String
         Public Property NumID As String
         Public Property NumeroContribuinte As Integer
-        Public Property ProfessorExternoEscola As String
+        Public Property ProfessorExternoEscola As Boolean
         Public Property Telefone As String
 
         Public Sub New()
