@@ -11,12 +11,14 @@ Namespace DAL
 
         Public Shared ReadOnly Property Pk_SituacaoMatriculaColumn As TableSchema.TableColumn = Col("Pk_SituacaoMatricula")
         Public Shared ReadOnly Property AbreviaturaColumn As TableSchema.TableColumn = Col("Abreviatura")
-        Public Const Ativo As Integer = 1
-        Public Const Suspenso As Integer = 2
-        Public Const Anulada As Integer = 3
-        Public Const Provisoria As Integer = 4
+        ' The situations by the numbers the program gives them (seed.sql): an enrolment line is made 6 (P,
+        ' attending) or 7 (NP, not attending); those are the ones graded; 2 is annulled (AM), 5 did not attend (NF).
+        Public Const Ativo As Integer = 6
+        Public Const Suspenso As Integer = 7
+        Public Const Anulada As Integer = 2
+        Public Const Provisoria As Integer = 6
         Public Const AguardaConfirmacao As Integer = 5
-        Public Const NaoProseguimentoEstudos As Integer = 6
+        Public Const NaoProseguimentoEstudos As Integer = 7
 
         Public Class Columns
             Public Const Pk_SituacaoMatricula As String = "Pk_SituacaoMatricula"

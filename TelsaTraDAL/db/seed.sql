@@ -11,6 +11,11 @@ INSERT IGNORE INTO Configuracao (Pk_Configuracao, Fk_Escola, Smtp, PortaSMTP, SM
   VALUES (1, 1, '127.0.0.1', '2525', 0, 0, 30, 1, 1, 0, 0, 1, 'http://127.0.0.1:8036/SIGE3WebService.asmx');
 INSERT IGNORE INTO AnoLectivo (Pk_AnoLectivo, Fk_Escola, Ano, AnoLectivo, Activo, PeriodoActivo, P1DataInicio, P1DataFim, P2DataInicio, P2DataFim, P3DataInicio, P3DataFim)
   VALUES (1, 1, 2026, '2026/2027', 1, 1, '2026-09-14', '2026-12-18', '2027-01-04', '2027-03-26', '2027-04-12', '2027-06-30');
+-- The periods of the active school year (AnoLectivoService's default grid, 1-12).
+INSERT IGNORE INTO AnoLectivoTempoLectivo (Pk_AnoLectivoTempoLectivo, Fk_AnoLectivo, Tempo, HoraInicio, HoraTermo) VALUES
+  (1, 1, 1, '08:20', '09:05'), (2, 1, 2, '09:05', '09:50'), (3, 1, 3, '10:10', '10:55'), (4, 1, 4, '10:55', '11:40'),
+  (5, 1, 5, '11:50', '12:35'), (6, 1, 6, '12:35', '13:20'), (7, 1, 7, '13:25', '14:10'), (8, 1, 8, '14:10', '14:55'),
+  (9, 1, 9, '15:05', '15:55'), (10, 1, 10, '15:50', '16:35'), (11, 1, 11, '16:50', '17:35'), (12, 1, 12, '17:35', '18:20');
 -- The situations of an enrolment line by the numbers the code gives them (Enumerados.SituacaoLinhaMatricula,
 -- JMatriculaNew, R38.GetRegime: 6 P / 7 NP, JAlteraModulo: 8 A / 9 E, JAnularMatricula: 3, 6, 7, 10, 11).
 INSERT INTO SituacaoMatricula (Pk_SituacaoMatricula, Abreviatura, Descricao) VALUES
