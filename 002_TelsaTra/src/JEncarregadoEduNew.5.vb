@@ -59,7 +59,7 @@ Partial Public Class JEncarregadoEduNew
                 TxtTelemovel.Text = IdentEncarregado.Telemovel_Pai
                 TxtEmail.Text = IdentEncarregado.Email_Pai
                 TxtEmailInstitucional.Text = IdentEncarregado.EmailInstitucionalPai
-                TxtNIF.Text = IdentEncarregado.NFiscalPAI.ToString()
+                TxtNIF.Text = CStr(IdentEncarregado.NFiscalPAI)
                 cmbNacionalidade.SelectedValue = IdentEncarregado.Id_Nacionalidade_Pai
                 cmbNaturalidade.SelectedValue = IdentEncarregado.Id_Naturalidade_Pai
 
@@ -101,7 +101,7 @@ Partial Public Class JEncarregadoEduNew
                 TxtTelemovel.Text = IdentEncarregado.Telemovel_Mae
                 TxtEmail.Text = IdentEncarregado.Email_Mae
                 TxtEmailInstitucional.Text = IdentEncarregado.EmailInstitucionalMae
-                TxtNIF.Text = IdentEncarregado.NFiscalMAE.ToString()
+                TxtNIF.Text = CStr(IdentEncarregado.NFiscalMAE)
 
                 cmbNacionalidade.SelectedValue = IdentEncarregado.Id_Nacionalidade_Mae
                 cmbNaturalidade.SelectedValue = IdentEncarregado.Id_Naturalidade_Mae

@@ -122,7 +122,7 @@ Partial Class MenuCurriculosNew
         Me.DGSeleccaoDisciplinaAdicionarProfessor.RowsDefaultCellStyle = DataGridViewUnificarTurmas_Cell_s_Style
         Me.DGSeleccaoDisciplinaAdicionarProfessor.RowTemplate.DefaultCellStyle.FormatProvider = New System.Globalization.CultureInfo("pt-PT")
         Me.DGSeleccaoDisciplinaAdicionarProfessor.ScrollBars = Gizmox.WebGUI.Forms.ScrollBars.Vertical
-        Me.DGSeleccaoDisciplinaAdicionarProfessor.SelectionMode = Gizmox.WebGUI.Forms.DataGridViewSelectionMode.FullColumnSelect
+        Me.DGSeleccaoDisciplinaAdicionarProfessor.SelectionMode = Gizmox.WebGUI.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DGSeleccaoDisciplinaAdicionarProfessor.Size = New System.Drawing.Size(874, 254)
         Me.DGSeleccaoDisciplinaAdicionarProfessor.TabIndex = 0
         Me.DGSeleccaoDisciplinaAdicionarProfessor.UseInternalPaging = False

@@ -231,7 +231,7 @@ Public Class HorariosTests
     <Fact>
     Public Sub Horario_DaTurmaPorTempoEDiaDaSemana_ComSiglaESala()
         Dim turma As New TurmaTeste("Ana Pires")
-        Dim sala = X("IdentCnnStr", "INSERT INTO " & GalmelioDal.DALIDENT.Tables.Sala & " (Sala, Abreviatura) VALUES ('Sala 1', 'S1')")
+        Dim sala = X("RecorrenteCnnStr", "INSERT INTO " & Tables.Sala & " (Sala, Abreviatura) VALUES ('Sala 1', 'S1')")
         Dim semana = UtilService.DaDatasSemana(New Date(2025, 10, 8), True)
         Dim marca = Sub(dia As Date, tempo As Integer) X("RecorrenteCnnStr", "INSERT INTO " & Tables.HorarioData & " (Fk_Turma, Data, TempoLectivo, Fk_OfertaTurno, Fk_Sala, Fk_OfertaCurricular) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
                                                         turma.IdTurma, dia, tempo, turma.IdOfertaTurno, sala, turma.IdOferta)

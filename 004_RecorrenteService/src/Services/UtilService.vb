@@ -222,10 +222,10 @@ Public Class UtilService
         Return If(Minusculas, LCase(r), r)
     End Function
 
-    ''' <summary>The dates of the week of Dia from Monday to Friday, or to Saturday with ComSabado.</summary>
+    ''' <summary>The dates of the week of Dia from Monday to Saturday, or to Sunday with ComSabado (the timetable grid's trailing column).</summary>
     Public Shared Function DaDatasSemana(ByVal Dia As Date, ByVal ComSabado As Boolean) As List(Of Date)
         Dim segunda As Date = Dia.Date.AddDays(-((CInt(Dia.DayOfWeek) + 6) Mod 7))
-        Return Enumerable.Range(0, If(ComSabado, 6, 5)).Select(Function(i) segunda.AddDays(i)).ToList
+        Return Enumerable.Range(0, If(ComSabado, 7, 6)).Select(Function(i) segunda.AddDays(i)).ToList
     End Function
 
     ''' <summary>The days of a month as "dd" texts.</summary>
@@ -271,13 +271,13 @@ Public Class UtilService
         Return 3
     End Function
 
-    ''' <summary>Hours per lesson period (e.g. 0.75 for 45 minutes) of period number Tempo of the latest year; 0.75 if none.</summary>
+    ''' <summary>Minutes per lesson period (e.g. 45), the divisor of a discipline's load in minutes, from period number Tempo of the latest year; 45 if none.</summary>
     Public Shared Function DaValorFormulaParaMinutosTempoLectivo(ByVal Tempo As Integer) As Double
         Dim dt = SQL.Q(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente,
                        "SELECT HoraInicio, HoraTermo FROM " & TelsaTraDAL.DAL.Tables.AnoLectivoTempoLectivo & " WHERE Tempo = @t ORDER BY FK_AnoLectivo DESC", SQL.Parameter("@t", Tempo))
-        If dt.Rows.Count = 0 Then Return 0.75
+        If dt.Rows.Count = 0 Then Return 45
         Dim minutos = TimeSpan.Parse(ListarHora(CStr(dt.Rows(0)(1)))).Subtract(TimeSpan.Parse(ListarHora(CStr(dt.Rows(0)(0))))).TotalMinutes
-        Return If(minutos > 0, minutos / 60, 0.75)
+        Return If(minutos > 0, minutos, 45)
     End Function
 #End Region
 
@@ -377,8 +377,8 @@ Public Class UtilService
 
     ''' <summary>Profession classes (Pk_ClasseProfissaoMISI, Classe_Profissao), filtered by a text when given.</summary>
     Public Shared Function DaListaClasseProfissoes(ByVal Procura As String) As DataSet
-        Return DS(SQL.Q(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente,
-                        "SELECT DISTINCT c.Pk_ClasseProfissaoMISI, c.Classe_Profissao FROM " & TelsaTraDAL.DAL.Tables.ClasseProfissaoMISI & " c LEFT JOIN " & TelsaTraDAL.DAL.Tables.ProfissaoMISI & " p ON p.Classe_Id = c.Pk_ClasseProfissaoMISI " &
+        Return DS(SQL.Q(Misi,
+                        "SELECT DISTINCT c.Pk_ClasseProfissaoMISI, c.Classe_Profissao FROM " & TelsaTraDAL.DAL.Tables.ClasseProfissaoMISI & " c LEFT JOIN " & GalmelioDal.DALMISI.Tables.Profissao_Misi & " p ON p.Classe_Id = c.Pk_ClasseProfissaoMISI " &
                         "WHERE @p = '' OR c.Classe_Profissao LIKE @l OR p.Profissao LIKE @l ORDER BY c.Classe_Profissao", SQL.Parameter("@p", Procura), SQL.Parameter("@l", "%" & Procura & "%")))
     End Function
 
@@ -388,14 +388,14 @@ Public Class UtilService
 
     ''' <summary>Professions of a class (0 = all classes) whose name holds the text (Pk_ProfissaoMISI, Profissao).</summary>
     Public Shared Function DaListaProfissoesComProcura(ByVal IDClasse As Integer, ByVal Procura As String) As DataSet
-        Return DS(SQL.Q(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente,
-                        "SELECT Pk_ProfissaoMISI, Profissao FROM " & TelsaTraDAL.DAL.Tables.ProfissaoMISI & " WHERE (@c = 0 OR Classe_Id = @c) AND Profissao LIKE @l ORDER BY Profissao",
+        Return DS(SQL.Q(Misi,
+                        "SELECT Pk_ProfissaoMISI, Profissao FROM " & GalmelioDal.DALMISI.Tables.Profissao_Misi & " WHERE (@c = 0 OR Classe_Id = @c) AND Profissao LIKE @l ORDER BY Profissao",
                         SQL.Parameter("@c", IDClasse), SQL.Parameter("@l", "%" & Procura & "%")))
     End Function
 
     ''' <summary>Example job titles of a profession (Pk_ProfissoesExemplosMISI, Profissao).</summary>
     Public Shared Function DaListaProfissoesExemplos(ByVal IDProfissao As Integer) As DataSet
-        Return DS(SQL.Q(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente,
+        Return DS(SQL.Q(Misi,
                         "SELECT Pk_ProfissoesExemplosMISI, Profissao FROM " & TelsaTraDAL.DAL.Tables.ProfissoesExemplosMISI & " WHERE Fk_ProfissaoMISI = @id ORDER BY Profissao", SQL.Parameter("@id", IDProfissao)))
     End Function
 

@@ -1,4 +1,4 @@
-' Table Sala of the Ident database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
+' The rooms (table Sala of the Recorrente database, which HorariosService also writes as DAL.Sala), an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
 ' its provider and its key; the table's columns are the properties below.
 Imports SubSonic
 
@@ -7,7 +7,7 @@ Namespace GalmelioDal.DALIDENT
     Public Class Sala
         Inherits ActiveRecord(Of Sala)
 
-        Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(Sala), "Sala", "SubSonicProviderIdentificacao", "Pk_Sala")
+        Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(Sala), "Sala", "SubSonicProviderTelsaTra", "Pk_Sala")
 
         Public Shared ReadOnly Property Pk_SalaColumn As TableSchema.TableColumn = Col("Pk_Sala")
 
