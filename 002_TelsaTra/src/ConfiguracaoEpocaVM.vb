@@ -43,7 +43,7 @@ Public Class ConfiguracaoEpocaVM
         Dim result As String = sBDEpocaRecuperacao.ApagaEpoca(e.NomeEpoca, _anoLectivo)
         ' An empty result means the delete succeeded. Any other text is returned to the caller,
         ' and the cached list is left unchanged.
-        If result = "" Then _listaEpocas.Remove(e)
+        If result = "" Then _listaEpocas.RemoveAll(Function(x) x.NomeEpoca = e.NomeEpoca)
         Return result
     End Function
 
