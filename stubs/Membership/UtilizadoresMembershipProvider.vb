@@ -9,10 +9,17 @@ Namespace MembershipStandIn
         Private Const COLS As String = "SELECT PK_Utilizador, Login, Email FROM Utilizador "
 
         Public Overrides Property ApplicationName As String = "TelsaTra"
+        Public Overrides ReadOnly Property MinRequiredPasswordLength As Integer
+        Public Overrides ReadOnly Property MinRequiredNonAlphanumericCharacters As Integer
+        Public Overrides ReadOnly Property PasswordStrengthRegularExpression As String
 
         Public Overrides Sub Initialize(name As String, config As Specialized.NameValueCollection)
             If Not String.IsNullOrEmpty(config("applicationName")) Then ApplicationName = config("applicationName")
             config.Remove("applicationName")
+            ' The password rules are the provider's attributes, with ASP.NET's defaults.
+            _MinRequiredPasswordLength = CInt(If(config("minRequiredPasswordLength"), "7"))
+            _MinRequiredNonAlphanumericCharacters = CInt(If(config("minRequiredNonalphanumericCharacters"), "1"))
+            _PasswordStrengthRegularExpression = If(config("passwordStrengthRegularExpression"), "")
             MyBase.Initialize(name, config)
         End Sub
 
@@ -84,9 +91,6 @@ Namespace MembershipStandIn
         Public Overrides ReadOnly Property PasswordAttemptWindow As Integer = 10
         Public Overrides ReadOnly Property RequiresUniqueEmail As Boolean = False
         Public Overrides ReadOnly Property PasswordFormat As MembershipPasswordFormat = MembershipPasswordFormat.Clear
-        Public Overrides ReadOnly Property MinRequiredPasswordLength As Integer = 0
-        Public Overrides ReadOnly Property MinRequiredNonAlphanumericCharacters As Integer = 0
-        Public Overrides ReadOnly Property PasswordStrengthRegularExpression As String = ""
         Public Overrides Function ChangePasswordQuestionAndAnswer(username As String, password As String, newPasswordQuestion As String, newPasswordAnswer As String) As Boolean
             Throw New NotSupportedException()
         End Function

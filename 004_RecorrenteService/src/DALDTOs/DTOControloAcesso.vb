@@ -7,14 +7,14 @@ Public Class DTOControloAcesso
     Private _TipoUtilizador As String
     Private _NomeUtilizador As String
     Private _IP As String
-    Private _DataEntrada As Date
-    Private _DataSaida As Date
+    Private _DataEntrada As String
+    Private _DataSaida As String
 #End Region
 
 #Region "Construtores"
     Public Sub New()
     End Sub
-    Public Sub New(ByVal PK_ControloAcesso As Integer, ByVal FK_Utilizador As Integer, ByVal TipoUtilizador As String, ByVal NomeUtilizador As String, ByVal IP As String, ByVal DataEntrada As Date, ByVal DataSaida As Date)
+    Public Sub New(ByVal PK_ControloAcesso As Integer, ByVal FK_Utilizador As Integer, ByVal TipoUtilizador As String, ByVal NomeUtilizador As String, ByVal IP As String, ByVal DataEntrada As String, ByVal DataSaida As String)
         Me._PK_ControloAcesso = PK_ControloAcesso
         Me._FK_Utilizador = FK_Utilizador
         Me._TipoUtilizador = TipoUtilizador
@@ -66,19 +66,19 @@ Public Class DTOControloAcesso
             Me._IP = value
         End Set
     End Property
-    Public Property DataEntrada() As Date
+    Public Property DataEntrada() As String
         Get
             Return Me._DataEntrada
         End Get
-        Set(ByVal value As Date)
+        Set(ByVal value As String)
             Me._DataEntrada = value
         End Set
     End Property
-    Public Property DataSaida() As Date
+    Public Property DataSaida() As String
         Get
             Return Me._DataSaida
         End Get
-        Set(ByVal value As Date)
+        Set(ByVal value As String)
             Me._DataSaida = value
         End Set
     End Property
