@@ -45,10 +45,10 @@ Namespace Itens
         Public Property NumeroOrdem As Integer
         Public Property FK_LinhaMatricula As Integer
         Public Property Aluno As String
-        Public Property FaltaInjustificada As Boolean
-        Public Property FaltamMaterial As Boolean
-        Public Property FaltaJustificada As Boolean
-        Public Property FaltaDisciplinar As Boolean
+        Public Property FaltaInjustificada As Integer
+        Public Property FaltamMaterial As Integer
+        Public Property FaltaJustificada As Integer
+        Public Property FaltaDisciplinar As Integer
     End Class
 
     ''' <summary>A student's absence totals in one discipline (FaltasPorDisciplinaLoader).</summary>

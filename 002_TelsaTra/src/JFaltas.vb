@@ -61,16 +61,13 @@ Public Class JFaltas
 
 #Region " M E T H O D S   B U T T O N S "
 
-    Private Sub BtFechar_Click(sender As Object, e As EventArgs)
+    Private Sub BtFechar_Click(sender As Object, e As EventArgs) Handles MyBase.FormClosed
 
         If GravouDados = True Then
 
             RaiseEvent JustificouFaltas()
 
         End If
-
-        Dispose()
-        Me.Close()
 
     End Sub
     ''' <summary>

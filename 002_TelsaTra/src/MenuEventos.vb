@@ -136,7 +136,7 @@ Public Class MenuEventos
         ' The value 0 is what FillMe passes to DaEventos when "<Todas>" is selected.
         dt.Rows.Add(0, "<Todas>")
 
-        For Each dis As RecorrenteService.DALDTOs.DTODisciplinasTurma In Me.servicoTurma.DaListaDisciplinasTurma(Me.idTurmaSelec, 0)
+        For Each dis As RecorrenteService.DALDTOs.DTODisciplinasTurma In Me.servicoTurma.DaListaDisciplinasTurma(Me.idTurmaSelec, UserHelper.ValorFormulaParaMinutosTempoLectivo)
             If dis.Pk_Disciplina <> 323 Then
                 dt.Rows.Add(dis.Pk_OfertaCurricular, dis.NomeExtenso)
             End If

@@ -32,6 +32,7 @@ Public Class PGenericoFicheiro
 
     Public Sub Imprimir_CaminhoFicheiro()
         Me.Cursor = Cursors.WaitCursor
+        GalmelioMais.Core.Web.SendFile(CaminhoFicheiro, TituloReport, TipoDoc)
 
         Me.Cursor = Cursors.Default
     End Sub

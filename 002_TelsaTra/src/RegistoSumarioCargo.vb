@@ -29,6 +29,7 @@ Public Class RegistoSumarioCargo
         frm.PopulateLabel()
         frm.PopulateForm()
         AddHandler frm.GravouDados, AddressOf PopulateForm
+        AddHandler frm.ActualizouDados, Sub(s) PopulateForm()
         frm.ShowDialog()
     End Sub
 
