@@ -23,11 +23,12 @@ INSERT INTO SituacaoMatricula (Pk_SituacaoMatricula, Abreviatura, Descricao) VAL
   (6, 'P', 'Presencial'), (7, 'NP', 'Não Presencial'), (8, 'AP', 'Autoproposto'), (9, 'E', 'Equivalência'),
   (10, 'MT', 'Matrícula transferida'), (11, 'AN', 'Anulação a pedido do aluno')
   ON DUPLICATE KEY UPDATE Abreviatura = VALUES(Abreviatura), Descricao = VALUES(Descricao);
--- The school years of a class: JAddTurma saves 14, 15, 16 (10º, 11º, 12º); R13 and the class lists also read 10-12.
+-- The school years of a class: JAddTurma saves 14, 15, 16 (10º, 11º, 12º); R13 and the class lists also read 10-12;
+-- the designation is the year's number (ProfessorService reads it with CInt).
 INSERT IGNORE INTO D_NomeAnoEscolar (Pk_NomeAnoEscolar, Designacao) VALUES
-  (10, '10'), (11, '11'), (12, '12'), (14, '10º'), (15, '11º'), (16, '12º');
+  (10, '10'), (11, '11'), (12, '12'), (14, '10'), (15, '11'), (16, '12');
 INSERT IGNORE INTO Ident.D_NomeAnoEscolar (Pk_NomeAnoEscolar, Designacao, FK_NivelEnsino) VALUES
-  (10, '10', 5), (11, '11', 5), (12, '12', 5), (14, '10º', 5), (15, '11º', 5), (16, '12º', 5);
+  (10, '10', 5), (11, '11', 5), (12, '12', 5), (14, '10', 5), (15, '11', 5), (16, '12', 5);
 
 -- The official course catalogue (CursoOficial = 1) that Cursos › "+" copies (CursoServiceNew.CriaCurso) and the
 -- non-attendance configuration takes disciplines and export codes from (CriaCursoNP): courses, their disciplines
