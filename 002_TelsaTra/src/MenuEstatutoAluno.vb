@@ -27,6 +27,10 @@ Public Class MenuEstatutoAluno
         SeleccaoAluno1.IDProfessor = idProfessor
         SeleccaoAluno1.IDDisciplina = idDisciplina
         SeleccaoAluno1.IDOfertaTurno = idOfertaTurno
+        SeleccaoAluno1.ListaAlunos_LimiteFaltas = Nothing
+        If UserHelper.ConfigTotalFaltasPorAnoLectivo AndAlso New RecorrenteService.Services.TurmaService().VerificaDirectorTumaDaTurma(idTurma, UserHelper.UtilizadorProgramaPKProfessor) Then
+            SeleccaoAluno1.ListaAlunos_LimiteFaltas = New RecorrenteService.Services.FaltasService().DaListaAlunosAtingiramLimiteFaltas(UserHelper.IDDaEscola, idTurma, CStr(UserHelper.AnoLectivoInicio1Periodo), CStr(UserHelper.AnoLectivoFim3Periodo))
+        End If
         SeleccaoAluno1.LoadForm_Mine()
         BarraImpressoes1.PopulateForm(New IAmReportButton() {New R10})
         PreencheListas()

@@ -94,7 +94,7 @@ Namespace GalmelioServices.DALDTOs
                        enviado As Boolean, erro As String, anexos As List(Of DTOAnexoEmail), fkUtilizador As Integer)
             PK_EmailEnviado = pkEmailEnviado : Tipo_Programa = tipoPrograma : ID_Destinatario = idDestinatario : FK_Professor = fkProfessor
             NIF_Professor = nifProfessor : Data_Envio = dataEnvio : Email_De = emailDe : Email_Para = emailPara : Assunto_Email = assunto
-            Texto_Email = texto : Nome_Destinatario = nomeDestinatario : Enviado = enviado : Erro = erro
+            Texto_Email = texto : Nome_Destinatario = nomeDestinatario : Me.Enviado = enviado : Me.Erro = erro
             Me.Anexos = If(anexos, New List(Of DTOAnexoEmail)) : FK_Utilizador = fkUtilizador
         End Sub
     End Class

@@ -114,7 +114,7 @@ Namespace TelsaTra.Agenda
                                                           SetDates(d)
                                                           RaiseEvent AlterouData(d)
                                                       End Sub
-            AddHandler btNovo.Click, Sub() RaiseEvent FazerNovaMarcacao(New Models.Agenda(0, If(ModuleContext?.Header?.IDTurma, 0), If(ModuleContext?.Header?.IDProfessor, 0),
+            AddHandler btNovo.Click, Sub() EventoCalendario(New Models.Agenda(0, If(ModuleContext?.Header?.IDTurma, 0), If(ModuleContext?.Header?.IDProfessor, 0),
                                                                                             If(ModuleContext?.Header?.IDDisciplina, 0), "", dtpDia.Value.Date, "", "", If(ModuleContext?.Header?.NomeDisciplina, ""), Now))
             AddHandler btMarcarHorario.Click, Sub() If lstHorario.SelectedItem IsNot Nothing Then RaiseEvent FazerNovaMarcacaoDeHorarios(CType(lstHorario.SelectedItem, Models.Horario))
             AddHandler btEditar.Click, Sub() If lstActividades.SelectedItem IsNot Nothing Then RaiseEvent EditaMarcacao(CType(lstActividades.SelectedItem, Models.Agenda))
@@ -145,11 +145,13 @@ Namespace TelsaTra.Agenda
             btNovo.Visible = value : btMarcarHorario.Visible = value : btEditar.Visible = value : btEliminar.Visible = value
         End Sub
 
-        ''' <summary>Shows an activity for editing and raises it back as a marking to save.</summary>
+        ''' <summary>Asks for an activity's description and hours (new or to edit) and raises it back as a marking to save.</summary>
         Public Sub EventoCalendario(a As Models.Agenda)
             Dim texto = Microsoft.VisualBasic.InputBox("Descrição", "Agenda", a.Descricao)
             If texto = "" Then Return
             a.Descricao = texto
+            a.HoraInicio = Microsoft.VisualBasic.InputBox("Hora de início", "Agenda", CStr(If(a.HoraInicio, "")))
+            a.HoraTermo = Microsoft.VisualBasic.InputBox("Hora de termo", "Agenda", CStr(If(a.HoraTermo, "")))
             RaiseEvent FazerNovaMarcacao(a)
         End Sub
 

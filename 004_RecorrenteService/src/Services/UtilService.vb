@@ -28,7 +28,7 @@ Public Class UtilService
     End Function
 
     ''' <summary>"(1,2,3)" for an IN clause; each value is wrapped in Delimitador ("'" for texts).
-    ''' An empty list gives "(NULL)", which matches nothing.</summary>
+    ''' An empty list gives "(-1)", an id that matches nothing (so NOT IN it matches all).</summary>
     Public Shared Function BuildIN(ByVal Lista As IEnumerable, ByVal Delimitador As String) As String
         Dim valores As New List(Of String)
         If Lista IsNot Nothing Then
@@ -36,7 +36,7 @@ Public Class UtilService
                 valores.Add(Delimitador & Replace(CStr(v), "'", "''") & Delimitador)
             Next
         End If
-        If valores.Count = 0 Then Return "(NULL)"
+        If valores.Count = 0 Then Return "(" & Delimitador & "-1" & Delimitador & ")"
         Return "(" & String.Join(",", valores) & ")"
     End Function
 
