@@ -319,7 +319,7 @@ Public Class RegistoDadosAluno
     End Sub
 
     ''' <summary>
-    ''' Walks the whole control tree. Only TextBox and ComboBox bindings are cleared, so label
+    ''' Walks the whole control tree. Only TextBox (masked too) and ComboBox bindings are cleared, so label
     ''' and radio button bindings stay in place.
     ''' </summary>
     Private Sub CleanData(container As Control)
@@ -329,6 +329,7 @@ Public Class RegistoDadosAluno
 
             If TypeOf c Is TextBox Then c.DataBindings.Clear()
             If TypeOf c Is ComboBox Then c.DataBindings.Clear()
+            If TypeOf c Is MaskedTextBox Then c.DataBindings.Clear()
         Next
     End Sub
 

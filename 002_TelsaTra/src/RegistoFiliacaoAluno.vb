@@ -11,7 +11,7 @@ Public Class RegistoFiliacaoAluno
 
 #Region "RGPD"
 
-    Private _rgpdService As RGPD_UI.ControlsHidder
+    Private _rgpdService As New RGPD_UI.ControlsHidder(GalmelioMais.Core.SQL.GetConnectionString(GalmelioMais.Core.Shared.BdItem.dbSOCIO))
 
     Public Sub Populate(dados As GalmelioDal.DALIDENT.IdentAluno)
         ' A new record only clears any previous hiding. An existing record gets its father and
@@ -23,9 +23,6 @@ Public Class RegistoFiliacaoAluno
         End If
     End Sub
 
-    ''' <summary>
-    ''' Needs Load to have run first, because _rgpdService is created there.
-    ''' </summary>
     Private Sub SetRGPD(dados As GalmelioDal.DALIDENT.IdentAluno)
         ' Users who are not TipoUtilizadorProgramaInovar get the revealed data as read-only.
         Dim [ReadOnly] = Not UserHelper.TipoUtilizadorProgramaInovar
@@ -98,14 +95,12 @@ Public Class RegistoFiliacaoAluno
     End Sub
 
     Private Sub RegistoFiliacaoAluno_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
-        ' The service exists only once Load has run.
         If _rgpdService IsNot Nothing Then _rgpdService.Dispose()
     End Sub
 
     Private Sub RegistoFiliacaoAluno_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         txtNIFPai.Validator = Utils.PositiveInteger
         txtNIFMae.Validator = Utils.PositiveInteger
-        _rgpdService = New RGPD_UI.ControlsHidder(GalmelioMais.Core.SQL.GetConnectionString(GalmelioMais.Core.Shared.BdItem.dbSOCIO))
     End Sub
 
     Private Sub msktxtNasciPai_Click(sender As Object, e As System.EventArgs) Handles msktxtNasciPai.Click

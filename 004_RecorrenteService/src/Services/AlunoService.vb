@@ -181,6 +181,7 @@ Public Class AlunoService
         Next
 
         Dim res As New Dictionary(Of Integer, List(Of String))
+        If result Is Nothing Then Return res
 
         For Each row As DataRow In result.Rows
             Dim FK_Aluno As Integer = DataRows.Try(row, "FK_Aluno", 0)

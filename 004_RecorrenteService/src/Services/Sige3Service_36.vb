@@ -274,12 +274,21 @@ Public Class Sige3Service_36
     End Function
 
 
+    ''' <summary>
+    ''' Sends one student, with its class and (the equivalences being given) its tier, as CreateUsers sends
+    ''' each student of a class.
+    ''' </summary>
     Public Function CreateUser(url As String, PKTurma As Integer, PKALuno As Integer, IDEscola As Integer, AnoLectivo As Integer, DTOEquivEsc As DALDTOs.DTOConfigEscalaoSIGE3, Utilizador As String, EnderecoIP As String, atualizaFoto As Boolean) As Integer Implements ISige3Service.CreateUser
-
-        Return 0
+        Dim T As New DALDTOs.DTOTurmaNew With {.PK_Turma = PKTurma, .Designacao = New Turma(PKTurma).Designacao}
+        Return CreateUsers(url, {T}.ToList, DTOEquivEsc IsNot Nothing, IDEscola, AnoLectivo, DTOEquivEsc, Utilizador, EnderecoIP, atualizaFoto, PKALuno)
     End Function
 
     Public Function CreateUsers(url As String, ListaT As List(Of DALDTOs.DTOTurmaNew), ExportarEscaloesSase As Boolean, IDEscola As Integer, AnoLectivo As Integer, DTOEquivEsc As DALDTOs.DTOConfigEscalaoSIGE3, Utilizador As String, EnderecoIP As String, atualizaFoto As Boolean) As Integer Implements ISige3Service.CreateUsers
+        Return CreateUsers(url, ListaT, ExportarEscaloesSase, IDEscola, AnoLectivo, DTOEquivEsc, Utilizador, EnderecoIP, atualizaFoto, 0)
+    End Function
+
+    ''' <summary>With a PKAluno other than 0, only that student of the classes is sent.</summary>
+    Private Function CreateUsers(url As String, ListaT As List(Of DALDTOs.DTOTurmaNew), ExportarEscaloesSase As Boolean, IDEscola As Integer, AnoLectivo As Integer, DTOEquivEsc As DALDTOs.DTOConfigEscalaoSIGE3, Utilizador As String, EnderecoIP As String, atualizaFoto As Boolean, PKAluno As Integer) As Integer
         Dim ServTurma As New TurmaService
         Dim ServUtil As New UtilService
 
@@ -348,7 +357,7 @@ Public Class Sige3Service_36
                 End If
                 ' Students with no identity record, or with a student key of 0, are skipped
                 ' entirely. They are not sent and not counted.
-                If Not IDEN Is Nothing Then
+                If Not IDEN Is Nothing AndAlso (PKAluno = 0 OrElse IDAluno = PKAluno) Then
 
                     ' Runs before the user is saved, pairing the process number with the identity
                     ' key that is also sent as ExternalID below. Any failure is swallowed so the
