@@ -55,7 +55,7 @@ Namespace Services
             Dim dtDisciplinasComAvaliacoes As DataTable = (New UtilService).GetDataSet(SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, SQL).Tables(0)
             ' Distinct pairs of subject and option group, because the same subject can appear
             ' under different groups and each pair becomes its own column.
-            Dim dtDiscs As DataTable = dtDisciplinasComAvaliacoes.AsDataView.ToTable(True, HabilitacoesRecorrenteDisciplina.Columns.Fk_Disciplina, HabilitacoesRecorrenteDisciplina.Columns.Fk_GrupoOpcaoDisciplina)
+            Dim dtDiscs As DataTable = New DataView(dtDisciplinasComAvaliacoes).ToTable(True, HabilitacoesRecorrenteDisciplina.Columns.Fk_Disciplina, HabilitacoesRecorrenteDisciplina.Columns.Fk_GrupoOpcaoDisciplina)
             Dim idDisciplinas As List(Of Integer) = DataTables.Distinct(dtDisciplinasComAvaliacoes, HabilitacoesRecorrenteDisciplina.Columns.Fk_Disciplina)
 
             'Ter as disciplinas a trabalhar
