@@ -192,11 +192,11 @@ Partial Public Class ImpressoesServicesNew
         ' view's order.
         If (ordenarAlf) Then
             'ordena por ordem alfabética do nome do aluno
-            Dim dv As DataView = tbMapa26.AsDataView()
+            Dim dv As New DataView(tbMapa26)
             dv.Sort = "Nome"
             Return dv.ToTable
         ElseIf ordenarProc Then 'Ordena por nº Processo
-            Dim dv As DataView = tbMapa26.AsDataView()
+            Dim dv As New DataView(tbMapa26)
             dv.Sort = "NumeroProcesso"
             Return dv.ToTable
 
@@ -397,12 +397,12 @@ Partial Public Class ImpressoesServicesNew
         ' When both flags are set, alphabetical order wins.
         If (ordenarAlf) Then
             'ordena por ordem alfabética do nome do aluno
-            Dim dv As DataView = tbMapa28.AsDataView()
+            Dim dv As New DataView(tbMapa28)
             dv.Sort = "Nome"
             Return dv.ToTable
 
         ElseIf ordenarProc Then 'Ordena por nº Processo
-            Dim dv As DataView = tbMapa28.AsDataView()
+            Dim dv As New DataView(tbMapa28)
             dv.Sort = "NumeroProcesso"
             Return dv.ToTable
 
