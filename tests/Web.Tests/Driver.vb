@@ -226,6 +226,8 @@ Public Class Driver
 
     Private Function Snapshot(e As Ecra) As Ecra
         e.LoggedOn = WebHost.IsLoggedOn
+        e.Dialog = Nothing
+        e.Forms.Clear() : e.MenuVisible.Clear() : e.Session.Clear()
         e.Forms.AddRange(WF.Application.OpenForms.Cast(Of WF.Form).Where(Function(f) Not f.IsDisposed).Select(Function(f) f.GetType().Name))
         Dim top = Dialogs().LastOrDefault()
         If top IsNot Nothing Then
