@@ -182,11 +182,11 @@ Public Class Driver
                                                                   Not {WebHost.LogonFormType, WebHost.MainFormType}.Contains(f.GetType())).ToList()
     End Function
 
-    Private Shared Function Texts(c As WF.Control) As IEnumerable(Of String)
+    Private Shared Function TextsOf(c As WF.Control) As IEnumerable(Of String)
         Dim box = c.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         If box IsNot Nothing Then Return {CStr(box.GetValue(c))}
         Dim own = If(String.IsNullOrWhiteSpace(c.Text) OrElse TypeOf c Is WF.Form OrElse TypeOf c Is WF.ButtonBase, New String() {}, {c.Text})
-        Return own.Concat(c.Controls.Cast(Of WF.Control).SelectMany(AddressOf Texts))
+        Return own.Concat(c.Controls.Cast(Of WF.Control).Where(Function(x) x.Visible).SelectMany(AddressOf TextsOf))
     End Function
 
     Private Shared Function Labels(c As WF.Control) As IEnumerable(Of WF.Control)
@@ -197,20 +197,35 @@ Public Class Driver
         Return If(s, "").Replace("&", "").Trim()
     End Function
 
-    ''' <summary>A control by name, else a button, label, tab page or check box by its text, in the open forms topmost first
-    ''' (visible ones first).</summary>
-    Private Shared Function Find(name As String) As WF.Control
-        Dim forms = WF.Application.OpenForms.Cast(Of WF.Form).Where(Function(f) f.Visible AndAlso Not f.IsDisposed).Reverse().ToList()
-        For Each byText In {False, True}
-            For Each f In forms
-                Dim found = If(byText, All(f).Where(Function(x) (TypeOf x Is WF.ButtonBase OrElse TypeOf x Is WF.Label OrElse TypeOf x Is WF.TabPage) AndAlso
-                                                                  String.Equals(Plain(x.Text), name, StringComparison.OrdinalIgnoreCase)).ToArray(),
-                                          f.Controls.Find(name, True))
+    ''' <summary>A control by name, else by type name, else a button, label or tab page by its text, in the open forms
+    ''' topmost first (in each, visible ones first). A dotted path "Outer.Inner" looks for Inner inside Outer.</summary>
+    Private Shared Function Find(path As String) As WF.Control
+        Dim roots = WF.Application.OpenForms.Cast(Of WF.Form).Where(Function(f) f.Visible AndAlso Not f.IsDisposed).Reverse().Cast(Of WF.Control).ToList()
+        Dim c = FindIn(roots, path)
+        If c Is Nothing AndAlso path.Contains(".") Then
+            For Each part In path.Split("."c)
+                c = FindIn(roots, part)
+                If c Is Nothing Then Exit For
+                roots = {c}.ToList()
+            Next
+        End If
+        If c Is Nothing Then Throw New DriverFault("No control '" & path & "' in " & String.Join(", ", WF.Application.OpenForms.Cast(Of WF.Form).Select(Function(f) f.GetType().Name)))
+        Return c
+    End Function
+
+    Private Shared Function FindIn(roots As List(Of WF.Control), name As String) As WF.Control
+        Dim tests As Func(Of WF.Control, Boolean)() = {
+            Function(x) x.Name = name,
+            Function(x) x.GetType().Name = name,
+            Function(x) (TypeOf x Is WF.ButtonBase OrElse TypeOf x Is WF.Label OrElse TypeOf x Is WF.TabPage) AndAlso String.Equals(Plain(x.Text), name, StringComparison.OrdinalIgnoreCase)}
+        For Each t In tests
+            For Each r In roots
+                Dim found = {r}.Concat(All(r)).Where(t).ToList()
                 Dim c = If(found.FirstOrDefault(Function(x) x.Visible), found.FirstOrDefault())
                 If c IsNot Nothing Then Return c
             Next
         Next
-        Throw New DriverFault("No control '" & name & "' in " & String.Join(", ", forms.Select(Function(f) f.GetType().Name)))
+        Return Nothing
     End Function
 
     Private Shared Function All(c As WF.Control) As IEnumerable(Of WF.Control)
@@ -232,7 +247,7 @@ Public Class Driver
         Dim top = Dialogs().LastOrDefault()
         If top IsNot Nothing Then
             e.Dialog = top.GetType().Name
-            e.Messages.AddRange(Texts(top).Where(Function(t) Not e.Messages.Contains(t)))
+            e.Messages.AddRange(TextsOf(top).Where(Function(t) Not e.Messages.Contains(t)))
         End If
         If _main IsNot Nothing AndAlso Not _main.IsDisposed Then
             Dim menu = _main.Controls.Find("MenuProfessor3", True).FirstOrDefault()
@@ -311,6 +326,8 @@ Public Class Driver
                        Dim c = Find(name)
                        Raise(c, "OnEnter", EventArgs.Empty)
                        Select Case True
+                           Case TypeOf c Is WF.MaskedTextBox
+                               c.Text = value
                            Case TypeOf c Is WF.TextBoxBase
                                Dim sb As New StringBuilder
                                For Each ch In value
@@ -433,7 +450,12 @@ Public Class Driver
                        g.CurrentCell = c
                        If Not g.BeginEdit(True) Then Return
                        Dim combo = TryCast(c, WF.DataGridViewComboBoxCell)
-                       If combo IsNot Nothing AndAlso combo.DataSource IsNot Nothing Then
+                       Dim editing = TryCast(g.EditingControl, WF.ComboBox)
+                       If editing IsNot Nothing Then
+                           editing.SelectedIndex = editing.Items.Cast(Of Object).ToList().FindIndex(Function(x) Plain(editing.GetItemText(x)) = value)
+                       ElseIf g.EditingControl IsNot Nothing Then
+                           g.EditingControl.Text = value
+                       ElseIf combo IsNot Nothing AndAlso combo.DataSource IsNot Nothing Then
                            Dim item = CType(combo.DataSource, IEnumerable).Cast(Of Object).First(Function(x) Plain(Convert.ToString(Prop(x, combo.DisplayMember))) = value)
                            c.Value = Prop(item, combo.ValueMember)
                        ElseIf TypeOf c Is WF.DataGridViewCheckBoxCell Then
@@ -457,12 +479,26 @@ Public Class Driver
         Return Run(Sub()
                        Dim box = Dialogs().LastOrDefault()
                        If box Is Nothing Then Throw New DriverFault("No dialog to answer with " & button)
-                       _step.Messages.AddRange(Texts(box).Where(Function(s) Not _step.Messages.Contains(s)))
+                       _step.Messages.AddRange(TextsOf(box).Where(Function(s) Not _step.Messages.Contains(s)))
                        Dim names = {button.ToLower(), If(alias_.ContainsKey(button.ToLower()), alias_(button.ToLower()), "")}
                        Dim b = All(box).OfType(Of WF.ButtonBase).FirstOrDefault(Function(x) names.Contains(Plain(x.Text).ToLower()) OrElse x.Name = button)
                        If b Is Nothing Then Throw New DriverFault("No button " & button & " in " & box.GetType().Name)
                        If TypeOf b Is WF.Button Then CType(b, WF.Button).PerformClick() Else Raise(b, "OnClick", EventArgs.Empty)
                    End Sub, e)
+    End Function
+
+    ''' <summary>Closes the topmost dialog as its X does.</summary>
+    Public Function CloseForm() As Ecra
+        Return Run(Sub()
+                       Dim box = Dialogs().LastOrDefault()
+                       If box Is Nothing Then Throw New DriverFault("No dialog to close")
+                       box.Close()
+                   End Sub)
+    End Function
+
+    ''' <summary>The visible texts of a control and of all its children, in order (labels, text boxes, list items are not).</summary>
+    Public Function Texts(name As String) As List(Of String)
+        Return OnUi(Function() TextsOf(Find(name)).ToList())
     End Function
 
     ''' <summary>Clicks the menu's Sair label on the main form, then closes it.</summary>
