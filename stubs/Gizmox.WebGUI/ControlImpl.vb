@@ -51,7 +51,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -127,7 +127,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -203,7 +203,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -279,7 +279,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -355,7 +355,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -431,7 +431,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -507,7 +507,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -583,7 +583,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -659,7 +659,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -735,7 +735,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -811,7 +811,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -887,7 +887,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -963,7 +963,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -1039,7 +1039,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -1115,7 +1115,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -1191,7 +1191,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -1266,7 +1266,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -1341,7 +1341,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get
@@ -1417,7 +1417,7 @@ Namespace Gizmox.WebGUI.Forms
                 ForeColor = value
             End Set
         End Property
-        Private ReadOnly Property I_Controls As System.Windows.Forms.Control.ControlCollection Implements Control.Controls
+        Private ReadOnly Property I_Controls As Gizmox.WebGUI.Forms.Control.ControlCollection Implements Control.Controls
             Get
                 Return Controls
             End Get

@@ -219,10 +219,24 @@ Namespace Gizmox.WebGUI.Forms
         End Property
     End Class
 
+    ''' <summary>VWG image cell: a value that is a resource handle shows as its image.</summary>
+    Public Class DataGridViewImageCell
+        Inherits WF.DataGridViewImageCell
+        Private Shared ReadOnly _images As New Dictionary(Of String, System.Drawing.Image)
+        Protected Overrides Function GetFormattedValue(value As Object, rowIndex As Integer, ByRef cellStyle As WF.DataGridViewCellStyle, valueTypeConverter As System.ComponentModel.TypeConverter,
+                                                       formattedValueTypeConverter As System.ComponentModel.TypeConverter, context As WF.DataGridViewDataErrorContexts) As Object
+            Dim handle = TryCast(value, Gizmox.WebGUI.Common.Resources.ResourceHandle)
+            If handle Is Nothing Then Return MyBase.GetFormattedValue(value, rowIndex, cellStyle, valueTypeConverter, formattedValueTypeConverter, context)
+            Dim key = handle.GetType().Name & ":" & handle.Name
+            If Not _images.ContainsKey(key) Then _images(key) = handle.ToImage()
+            Return _images(key)
+        End Function
+    End Class
+
     Public Class DataGridViewImageColumn
         Inherits DataGridViewColumn
         Public Sub New()
-            MyBase.New(New WF.DataGridViewImageCell())
+            MyBase.New(New DataGridViewImageCell())
         End Sub
         Private ReadOnly Property Template As WF.DataGridViewImageCell
             Get
@@ -307,6 +321,32 @@ Namespace Gizmox.WebGUI.Forms
         Public Sub New()
             RowTemplate = New DataGridViewRow()
         End Sub
+
+        ''' <summary>VWG selects whole columns while its columns sort themselves; Windows Forms refuses both at once, so the
+        ''' columns then sort only when the program asks.</summary>
+        Public Shadows Property SelectionMode As DataGridViewSelectionMode
+            Get
+                Return CType(MyBase.SelectionMode, DataGridViewSelectionMode)
+            End Get
+            Set(value As DataGridViewSelectionMode)
+                If value = DataGridViewSelectionMode.FullColumnSelect OrElse value = DataGridViewSelectionMode.ColumnHeaderSelect Then
+                    For Each c As WF.DataGridViewColumn In Columns
+                        If c.SortMode = WF.DataGridViewColumnSortMode.Automatic Then c.SortMode = WF.DataGridViewColumnSortMode.Programmatic
+                    Next
+                End If
+                MyBase.SelectionMode = CType(value, WF.DataGridViewSelectionMode)
+            End Set
+        End Property
+
+        ''' <summary>VWG's Custom border (sides styled one by one) is drawn as Windows Forms' single line.</summary>
+        Public Shadows Property CellBorderStyle As DataGridViewCellBorderStyle
+            Get
+                Return CType(MyBase.CellBorderStyle, DataGridViewCellBorderStyle)
+            End Get
+            Set(value As DataGridViewCellBorderStyle)
+                MyBase.CellBorderStyle = If(value = DataGridViewCellBorderStyle.Custom, WF.DataGridViewCellBorderStyle.Single, CType(value, WF.DataGridViewCellBorderStyle))
+            End Set
+        End Property
 
         Protected Overrides Function CreateRowsInstance() As WF.DataGridViewRowCollection
             Return New DataGridViewRowCollection(Me)

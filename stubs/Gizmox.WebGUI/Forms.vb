@@ -16,12 +16,13 @@ Namespace Gizmox.WebGUI.Forms
         Property Name As String
         Property BackColor As Color
         Property ForeColor As Color
-        ReadOnly Property Controls As WF.Control.ControlCollection
+        ReadOnly Property Controls As ControlCollection
         ReadOnly Property HasChildren As Boolean
         ReadOnly Property DataBindings As WF.ControlBindingsCollection
         Event Click As EventHandler
 
-        ''' <summary>VWG's control collection: the children of a control (converts from the Windows Forms one).</summary>
+        ''' <summary>VWG's control collection: the children of a control (converts from the Windows Forms one). It yields the
+        ''' VWG controls only, not the inner parts Windows Forms adds to some controls (a grid's scroll bars, an up-down's box).</summary>
         Class ControlCollection
             Implements IEnumerable
             Public ReadOnly Property Inner As WF.Control.ControlCollection
@@ -39,7 +40,7 @@ Namespace Gizmox.WebGUI.Forms
                 End Get
             End Property
             Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-                Return Inner.GetEnumerator()
+                Return Inner.Cast(Of WF.Control).Where(Function(c) TypeOf c Is Control).GetEnumerator()
             End Function
             Public Shared Widening Operator CType(c As WF.Control.ControlCollection) As ControlCollection
                 Return If(c Is Nothing, Nothing, New ControlCollection(c))
