@@ -293,8 +293,32 @@ Namespace Gizmox.WebGUI.Forms
         ''' <summary>VWG's callback form: the handler runs when the dialog closes.</summary>
         Public Overloads Function ShowDialog(handler As EventHandler) As WF.DialogResult
             If handler IsNot Nothing Then AddHandler Closed, handler
-            Return MyBase.ShowDialog()
+            Return ShowDialog()
         End Function
+
+        Private _inDialog, _disposeAfterDialog As Boolean
+
+        ''' <summary>The web host's dialogs outlive a Dispose from their own buttons or from a child's event; Windows Forms'
+        ''' modal loop would wait forever for a form whose handle is gone. So while the dialog is shown, Dispose closes it
+        ''' (the loop ends, the other forms are enabled again) and the form is disposed once ShowDialog returns.</summary>
+        Public Overloads Function ShowDialog() As WF.DialogResult
+            _inDialog = True
+            Try
+                Return MyBase.ShowDialog()
+            Finally
+                _inDialog = False
+                If _disposeAfterDialog Then Dispose()
+            End Try
+        End Function
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso _inDialog Then
+                _disposeAfterDialog = True
+                If Visible Then Close()
+                Return
+            End If
+            MyBase.Dispose(disposing)
+        End Sub
 
         Protected Overrides Sub OnFormClosing(e As WF.FormClosingEventArgs)
             MyBase.OnFormClosing(e)
