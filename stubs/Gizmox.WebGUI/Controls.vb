@@ -200,6 +200,20 @@ Namespace Gizmox.WebGUI.Forms
                 Return VWGContext.Current
             End Get
         End Property
+        ''' <summary>Every page in the designer's order, hidden ones included (kept when a page is first hidden).</summary>
+        Friend AllPages As List(Of System.Windows.Forms.TabPage)
+        Friend Sub KeepOrder()
+            If AllPages Is Nothing Then AllPages = TabPages.Cast(Of System.Windows.Forms.TabPage).ToList()
+        End Sub
+        ''' <summary>On the web a hidden page keeps its place: the index counts the hidden pages too.</summary>
+        Public Shadows Property SelectedIndex As Integer
+            Get
+                Return If(AllPages Is Nothing, MyBase.SelectedIndex, AllPages.IndexOf(SelectedTab))
+            End Get
+            Set(value As Integer)
+                If AllPages Is Nothing OrElse value < 0 Then MyBase.SelectedIndex = value Else SelectedTab = AllPages(value)
+            End Set
+        End Property
         Public Property SelectedItem As System.Windows.Forms.TabPage
             Get
                 Return SelectedTab
@@ -212,6 +226,30 @@ Namespace Gizmox.WebGUI.Forms
     Partial Public Class TabPage
         Inherits System.Windows.Forms.TabPage
         Implements Control
+        Private _hiddenFrom As TabControl
+        ''' <summary>As on the web, a hidden page goes away with its tab header (and comes back in its place when shown).</summary>
+        Public Shadows Property Visible As Boolean
+            Get
+                Return _hiddenFrom Is Nothing
+            End Get
+            Set(value As Boolean)
+                If Not value AndAlso _hiddenFrom Is Nothing AndAlso TypeOf Parent Is TabControl Then
+                    _hiddenFrom = CType(Parent, TabControl)
+                    _hiddenFrom.KeepOrder()
+                    _hiddenFrom.TabPages.Remove(Me)
+                ElseIf value AndAlso _hiddenFrom IsNot Nothing Then
+                    Dim before = _hiddenFrom.AllPages.TakeWhile(Function(p) p IsNot Me)
+                    _hiddenFrom.TabPages.Insert(_hiddenFrom.TabPages.Cast(Of System.Windows.Forms.TabPage).Count(Function(p) before.Contains(p)), Me)
+                    _hiddenFrom = Nothing
+                End If
+            End Set
+        End Property
+        Public Shadows Sub Hide()
+            Visible = False
+        End Sub
+        Public Shadows Sub Show()
+            Visible = True
+        End Sub
         Private _borderStyle As BorderStyle
         Public Shadows Property BorderStyle As BorderStyle
             Get

@@ -387,6 +387,7 @@ Public Class Driver
                         If TypeOf c Is WF.RadioButton Then r.Text = CType(c, WF.RadioButton).Checked.ToString()
                         If TypeOf c Is WF.DateTimePicker Then r.Text = CType(c, WF.DateTimePicker).Value.ToString("dd-MM-yyyy")
                         If TypeOf c Is WF.ComboBox Then r.Items.AddRange(CType(c, WF.ComboBox).Items.Cast(Of Object).Select(Function(x) CType(c, WF.ComboBox).GetItemText(x)))
+                        If TypeOf c Is WF.TabControl Then r.Items.AddRange(CType(c, WF.TabControl).TabPages.Cast(Of WF.TabPage).Select(Function(x) x.Text))
                         If TypeOf c Is WF.ListBox Then r.Items.AddRange(CType(c, WF.ListBox).Items.Cast(Of Object).Select(Function(x) CType(c, WF.ListBox).GetItemText(x)))
                         Return r
                     End Function)
@@ -433,6 +434,7 @@ Public Class Driver
                        If TypeOf c Is WF.DataGridViewCheckBoxCell AndAlso Not c.ReadOnly Then c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CBool(c.Value))
                        Dim a As New Gizmox.WebGUI.Forms.DataGridViewCellEventArgs(c.ColumnIndex, row)
                        Raise(g, "OnCellClick", a)
+                       If g.IsDisposed OrElse row >= g.Rows.Count Then Return
                        Raise(g, "OnCellContentClick", a)
                        If twice Then
                            Raise(g, "OnCellDoubleClick", a)
@@ -448,6 +450,15 @@ Public Class Driver
                        Dim g = CType(Find(grid), WF.DataGridView)
                        Dim c = Cell(g, row, column)
                        g.CurrentCell = c
+                       If TypeOf c Is WF.DataGridViewCheckBoxCell AndAlso Not c.ReadOnly AndAlso Not g.ReadOnly Then
+                           Dim a As New Gizmox.WebGUI.Forms.DataGridViewCellEventArgs(c.ColumnIndex, row)
+                           Dim cancel As New Gizmox.WebGUI.Forms.DataGridViewCellCancelEventArgs(c.ColumnIndex, row)
+                           Raise(g, "OnCellBeginEdit", cancel)
+                           If cancel.Cancel Then Return
+                           c.Value = CBool(value)
+                           Raise(g, "OnCellEndEdit", a)
+                           Return
+                       End If
                        If Not g.BeginEdit(True) Then Return
                        Dim combo = TryCast(c, WF.DataGridViewComboBoxCell)
                        Dim editing = TryCast(g.EditingControl, WF.ComboBox)
