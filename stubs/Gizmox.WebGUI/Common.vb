@@ -4,8 +4,63 @@ Imports System.Drawing
 Imports WF = System.Windows.Forms
 
 Namespace Gizmox.WebGUI.Forms
+    ''' <summary>VWG's grid cell as the screens name it. The grid's cells are Windows Forms cells; this one stands for any
+    ''' of them (each converts to it, and back) and passes what the screens read and set on to it.</summary>
     Public Class DataGridViewCell
-        Inherits WF.DataGridViewCell
+        Public ReadOnly Property Inner As WF.DataGridViewCell
+        Public Sub New(inner As WF.DataGridViewCell)
+            Me.Inner = inner
+        End Sub
+        Public Shared Widening Operator CType(c As WF.DataGridViewCell) As DataGridViewCell
+            Return If(c Is Nothing, Nothing, New DataGridViewCell(c))
+        End Operator
+        Public Shared Widening Operator CType(c As DataGridViewCell) As WF.DataGridViewCell
+            Return If(c Is Nothing, Nothing, c.Inner)
+        End Operator
+        Public ReadOnly Property RowIndex As Integer
+            Get
+                Return Inner.RowIndex
+            End Get
+        End Property
+        Public ReadOnly Property ColumnIndex As Integer
+            Get
+                Return Inner.ColumnIndex
+            End Get
+        End Property
+        Public ReadOnly Property OwningRow As WF.DataGridViewRow
+            Get
+                Return Inner.OwningRow
+            End Get
+        End Property
+        Public ReadOnly Property FormattedValue As Object
+            Get
+                Return Inner.FormattedValue
+            End Get
+        End Property
+        Public Property Value As Object
+            Get
+                Return Inner.Value
+            End Get
+            Set(value As Object)
+                Inner.Value = value
+            End Set
+        End Property
+        Public Property ToolTipText As String
+            Get
+                Return Inner.ToolTipText
+            End Get
+            Set(value As String)
+                Inner.ToolTipText = value
+            End Set
+        End Property
+        Public Property ErrorText As String
+            Get
+                Return Inner.ErrorText
+            End Get
+            Set(value As String)
+                Inner.ErrorText = value
+            End Set
+        End Property
     End Class
 
     Public Class DataGridViewComboBoxCell

@@ -79,7 +79,7 @@ Namespace Gizmox.WebGUI.Forms
             _cells = cells
         End Sub
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return CType(_cells, IEnumerable).GetEnumerator()
+            Return _cells.Cast(Of WF.DataGridViewCell).Select(Function(c) New DataGridViewCell(c)).GetEnumerator()
         End Function
     End Class
 
