@@ -1,8 +1,14 @@
 ' Stands in for Visual WebGui: every Gizmox control is a Gizmox.WebGUI.Forms.Control (generated: each member forwards to the control's own).
+' VWG lays controls out with no default margin (the designers' sizes add up without it), so none is given here either.
 Imports System.Windows.Forms
 Namespace Gizmox.WebGUI.Forms
     Partial Public Class Label
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -79,6 +85,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class Button
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -155,6 +166,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class CheckBox
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -231,6 +247,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class RadioButton
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -307,6 +328,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class GroupBox
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -383,6 +409,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class Panel
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -459,6 +490,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class FlowLayoutPanel
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -535,6 +571,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class TableLayoutPanel
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -611,6 +652,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class TabControl
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -687,6 +733,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class TabPage
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -763,6 +814,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class ComboBox
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -839,6 +895,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class ListBox
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -915,6 +976,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class PictureBox
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -991,6 +1057,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class MaskedTextBox
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -1067,6 +1138,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class DateTimePicker
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -1143,6 +1219,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class TextBox
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled
@@ -1369,6 +1450,11 @@ Namespace Gizmox.WebGUI.Forms
     End Class
     Partial Public Class DataGridView
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As System.Windows.Forms.Padding
+            Get
+                Return System.Windows.Forms.Padding.Empty
+            End Get
+        End Property
         Private Property I_Enabled As Boolean Implements Control.Enabled
             Get
                 Return Enabled

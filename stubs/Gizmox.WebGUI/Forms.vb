@@ -338,6 +338,11 @@ Namespace Gizmox.WebGUI.Forms
     Partial Public Class UserControl
         Inherits WF.UserControl
         Implements Control
+        Protected Overrides ReadOnly Property DefaultMargin As WF.Padding
+            Get
+                Return WF.Padding.Empty
+            End Get
+        End Property
 
         Private _borderStyle As BorderStyle
         Public Shadows Property BorderStyle As BorderStyle

@@ -41,6 +41,8 @@ Public Class Controlo
     Public Text As String
     Public Visible As Boolean
     Public Enabled As Boolean
+    ''' <summary>Where it shows on the screen (x, y, width, height) and the part of it its parents leave visible.</summary>
+    Public Bounds, VisibleBounds As Drawing.Rectangle
     Public Items As New List(Of String)
 End Class
 
@@ -383,6 +385,13 @@ Public Class Driver
         Return OnUi(Function()
                         Dim c = Find(name)
                         Dim r As New Controlo With {.Type = c.GetType().Name, .Text = c.Text, .Visible = c.Visible, .Enabled = c.Enabled}
+                        r.Bounds = c.RectangleToScreen(c.ClientRectangle)
+                        r.VisibleBounds = r.Bounds
+                        Dim p = c.Parent
+                        While p IsNot Nothing
+                            r.VisibleBounds.Intersect(p.RectangleToScreen(p.ClientRectangle))
+                            p = p.Parent
+                        End While
                         If TypeOf c Is WF.CheckBox Then r.Text = CType(c, WF.CheckBox).Checked.ToString()
                         If TypeOf c Is WF.RadioButton Then r.Text = CType(c, WF.RadioButton).Checked.ToString()
                         If TypeOf c Is WF.DateTimePicker Then r.Text = CType(c, WF.DateTimePicker).Value.ToString("dd-MM-yyyy")
