@@ -1,6 +1,6 @@
 -- Seed of a new installation (loaded by setup.sh once, when the databases are created): school 1 with
--- its name, NIF and configuration, one active school year, the enrolment situations the code names
--- (SituacaoMatricula.Ativo = 1 …), and the database version of school 1 (VersaoWeb.Versao, set to the
+-- its name, NIF and configuration, one active school year and its periods, the enrolment situations the code
+-- names, the school years of a class, the official course catalogue, the MISI look-ups, and the database version of school 1 (VersaoWeb.Versao, set to the
 -- program's version number as Utils.ConstroiVersaoDoPrograma writes it, so Application_Start starts no update).
 USE Recorrente;
 INSERT IGNORE INTO EscolasMISI (Pk_EscolaMISI, Cod_Escola, Nome) VALUES (1, '400001', 'Escola Secundária de Exemplo');
