@@ -16,12 +16,13 @@ Namespace Gizmox.WebGUI.Forms
         Property Name As String
         Property BackColor As Color
         Property ForeColor As Color
-        ReadOnly Property Controls As WF.Control.ControlCollection
+        ReadOnly Property Controls As ControlCollection
         ReadOnly Property HasChildren As Boolean
         ReadOnly Property DataBindings As WF.ControlBindingsCollection
         Event Click As EventHandler
 
-        ''' <summary>VWG's control collection: the children of a control (converts from the Windows Forms one).</summary>
+        ''' <summary>VWG's control collection: the children of a control (converts from the Windows Forms one). It yields the
+        ''' VWG controls only, not the inner parts Windows Forms adds to some controls (a grid's scroll bars, an up-down's box).</summary>
         Class ControlCollection
             Implements IEnumerable
             Public ReadOnly Property Inner As WF.Control.ControlCollection
@@ -39,7 +40,7 @@ Namespace Gizmox.WebGUI.Forms
                 End Get
             End Property
             Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-                Return Inner.GetEnumerator()
+                Return Inner.Cast(Of WF.Control).Where(Function(c) TypeOf c Is Control).GetEnumerator()
             End Function
             Public Shared Widening Operator CType(c As WF.Control.ControlCollection) As ControlCollection
                 Return If(c Is Nothing, Nothing, New ControlCollection(c))
@@ -292,8 +293,32 @@ Namespace Gizmox.WebGUI.Forms
         ''' <summary>VWG's callback form: the handler runs when the dialog closes.</summary>
         Public Overloads Function ShowDialog(handler As EventHandler) As WF.DialogResult
             If handler IsNot Nothing Then AddHandler Closed, handler
-            Return MyBase.ShowDialog()
+            Return ShowDialog()
         End Function
+
+        Private _inDialog, _disposeAfterDialog As Boolean
+
+        ''' <summary>The web host's dialogs outlive a Dispose from their own buttons or from a child's event; Windows Forms'
+        ''' modal loop would wait forever for a form whose handle is gone. So while the dialog is shown, Dispose closes it
+        ''' (the loop ends, the other forms are enabled again) and the form is disposed once ShowDialog returns.</summary>
+        Public Overloads Function ShowDialog() As WF.DialogResult
+            _inDialog = True
+            Try
+                Return MyBase.ShowDialog()
+            Finally
+                _inDialog = False
+                If _disposeAfterDialog Then Dispose()
+            End Try
+        End Function
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso _inDialog Then
+                _disposeAfterDialog = True
+                If Visible Then Close()
+                Return
+            End If
+            MyBase.Dispose(disposing)
+        End Sub
 
         Protected Overrides Sub OnFormClosing(e As WF.FormClosingEventArgs)
             MyBase.OnFormClosing(e)
