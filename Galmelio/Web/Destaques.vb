@@ -107,12 +107,13 @@ Namespace GalmelioDestaques
         Private ReadOnly _titulos As TextBox() = {New TextBox, New TextBox}
         Private ReadOnly _textos As TextBox() = {New TextBox With {.Multiline = True, .Height = 60}, New TextBox With {.Multiline = True, .Height = 60}}
         Private ReadOnly _ativos As CheckBox() = {New CheckBox With {.Text = "Ativo"}, New CheckBox With {.Text = "Ativo"}}
-        Private ReadOnly btGravar As New Button With {.Text = "Gravar"}
+        Private ReadOnly btGravar As New Button With {.Text = "Gravar", .Name = "btGravar"}
 
         Public Sub New()
             Dim p As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .FlowDirection = System.Windows.Forms.FlowDirection.TopDown}
             For i = 0 To 1
                 p.Controls.Add(New Label With {.Text = $"Destaque {i + 1}"})
+                _titulos(i).Name = $"txtTitulo{i + 1}" : _textos(i).Name = $"txtTexto{i + 1}" : _ativos(i).Name = $"ckbAtivo{i + 1}"
                 p.Controls.AddRange({_titulos(i), _textos(i), _ativos(i)})
             Next
             p.Controls.Add(btGravar)
