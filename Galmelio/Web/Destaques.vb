@@ -70,7 +70,7 @@ Namespace GalmelioDestaques
     ''' <summary>The logon form's panel with the active highlights.</summary>
     Public Class VisualizarDestaqueLogin
         Inherits UserControl
-        Private ReadOnly lbl As New Label With {.Dock = DockStyle.Fill}
+        Private ReadOnly lbl As New Label With {.Dock = DockStyle.Fill, .Name = "lblDestaques"}
         Public Sub New()
             Controls.Add(lbl)
         End Sub

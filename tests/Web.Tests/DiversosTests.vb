@@ -67,4 +67,116 @@ Public Class DiversosTests
         Assert.Equal(-1, Linha(d.Grid("DGEpocas"), "dgtNomeEpoca", u))
         Assert.Null(Um(REC, "SELECT Pk_EpocaRecuperacao FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u))
     End Sub
+
+    <Fact>
+    Public Sub ObservacoesGuardadasERecarregadas()
+        Abre("lblDiversos", "TabObs")
+        d.Click("btAdicionar")
+        Dim i = d.Grid("DG").Rows.Count - 1
+        d.SetCell("DG", i, "dgtDesignacao", u)
+        d.SetCell("DG", i, "dgtDescricao", "Texto " & u)
+        d.SetCell("DG", i, "ckbAtivo", "True")
+        Ok(d.Click("btGuardar"))
+        Dim json = CStr(Um(REC, "SELECT Model FROM _NewModelPersistence WHERE Pk_NewModelPersistence = 'OBSERVACOES_PARA_IMPRESSOS'"))
+        Assert.Contains("Texto " & u, json)
+
+        Abre("lblDiversos", "TabObs")
+        Dim g = d.Grid("DG")
+        i = Linha(g, "dgtDesignacao", u)
+        Assert.Equal("Texto " & u, g.Cell(i, "dgtDescricao"))
+        d.ClickCell("DG", i, "dgtApagar")
+        Ok(d.Answer("Sim"))
+        Ok(d.Click("btGuardar"))
+        Assert.DoesNotContain(u, CStr(Um(REC, "SELECT Model FROM _NewModelPersistence WHERE Pk_NewModelPersistence = 'OBSERVACOES_PARA_IMPRESSOS'")))
+    End Sub
+
+    <Fact>
+    Public Sub DestaquesEditadosSaoMostradosNoLogin()
+        Abre("lblDiversos", "TabDestaques")
+        d.SetValue("txtTitulo1", "Aviso " & u)
+        d.SetValue("txtTexto1", "Reunião geral")
+        d.SetValue("ckbAtivo1", "True")
+        Ok(d.Click("btGravar"))
+        d.LogOn("admin", "errada")
+        Assert.Contains("Aviso " & u, d.Value("lblDestaques").Text)
+    End Sub
+
+    <Fact>
+    Public Sub FaturacaoEscondidaSemServicoDeFaturacao()
+        Abre("lblDiversos")
+        Assert.False(d.Value("TabFaturacao").Visible)
+        Assert.True(d.Value("TabObs").Visible)
+    End Sub
+
+    <Fact>
+    Public Sub GamasDeIPAdicionarValidarApagar()
+        Dim parte = "10." & (Now.Second + 1) & "." & (Now.Millisecond Mod 250 + 1)
+        Abre("lblDiversos", "TabConfiguracoes")
+        d.Click("btGamaIPs")
+        d.Click("btNovo")
+        d.SetValue("msktxtEndereco", parte & ".50")
+        d.SetValue("msktxtAte", "20")
+        Dim e = d.Click("btGravar")
+        Assert.Contains("O intervalo de IP não é válido.", e.Messages)
+        d.Answer("OK")
+        d.SetValue("msktxtAte", "60")
+        Ok(d.Click("btGravar"))
+        Dim i = Linha(d.Grid("DGGamaIP"), "dgtEndercoIP", parte & ".50")
+        Assert.True(i >= 0)
+        Assert.Equal("60", CStr(Um(REC, "SELECT IPParte_Iv_Fim FROM GamaIP WHERE IPParte_I_Ii_Iii = @p0", parte)))
+
+        d.ClickCell("DGGamaIP", i, "dgtEndercoIP")
+        d.Click("btApagar")
+        Ok(d.Answer("Sim"))
+        Assert.Null(Um(REC, "SELECT Pk_GamaIP FROM GamaIP WHERE IPParte_I_Ii_Iii = @p0", parte))
+    End Sub
+
+    <Fact>
+    Public Sub UtilizadoresCriarEditarApagarELimpar()
+        Const UTIL As String = "ConexaoUtilizadores"
+        Abre("lblDiversos", "TabUtilizadores")
+        d.Click("btAdicionar")
+        d.SetValue("txtNomeUtilizador", "Ana " & u)
+        d.SetValue("txtLogin", u)
+        d.SetValue("txtEmail", u & "@example.org")
+        d.SetValue("txtPassword", "abc")
+        d.SetValue("txtPassword1", "abc")
+        Dim e = d.Click("btGravar")
+        Assert.Contains(e.Messages, Function(m) m.Contains("A password deve ter pelo menos 7 caracteres."))
+        d.Answer("OK")
+        d.SetValue("txtPassword", "segura#123")
+        d.SetValue("txtPassword1", "segura#123")
+        Ok(d.Click("btGravar"))
+        Assert.Equal("segura#123", CStr(Um(UTIL, "SELECT Password FROM Utilizador WHERE Login = @p0", u)))
+
+        Dim i = Linha(d.Grid("DGUtilizadores"), "dgtNomeUtilizador", "Ana " & u)
+        Assert.True(i >= 0)
+        d.ClickCell("DGUtilizadores", i, "dgtNomeUtilizador", twice:=True)
+        d.SetValue("txtEmail", "novo" & u & "@example.org")
+        Ok(d.Click("btGravar"))
+        Assert.Equal("novo" & u & "@example.org", CStr(Um(UTIL, "SELECT Email FROM Utilizador WHERE Login = @p0", u)))
+
+        i = Linha(d.Grid("DGUtilizadores"), "dgtNomeUtilizador", "Ana " & u)
+        d.ClickCell("DGUtilizadores", i, "dgtNomeUtilizador")
+        d.Click("btnRemover")
+        Ok(d.Answer("Sim"))
+        Assert.Null(Um(UTIL, "SELECT PK_Utilizador FROM Utilizador WHERE Login = @p0", u))
+
+        d.Sql(UTIL, "INSERT INTO Utilizador (Login, Password) VALUES (@p0, 'x')", "orfao" & u)
+        d.Click("lblDelOrphanUsers")
+        Ok(d.Answer("Sim"))
+        Assert.Null(Um(UTIL, "SELECT PK_Utilizador FROM Utilizador WHERE Login = @p0", "orfao" & u))
+        Assert.NotNull(Um(UTIL, "SELECT PK_Utilizador FROM Utilizador WHERE Login = 'admin'"))
+    End Sub
+
+    <Fact>
+    Public Sub AcessosListaEntradasSemSaida()
+        d.Sql(REC, "INSERT INTO ControloAcesso (DataEntrada, EnderecoIP, Fk_Utilizador, TipoUtilizador) VALUES (NOW(), @p0, 1, 'Supervisor')", u)
+        Abre("lblDiversos", "TabControloAcessos")
+        Dim g = d.Grid("DGAcessos")
+        Dim i = Linha(g, "dgtIP", u)
+        Assert.True(i >= 0)
+        Assert.Equal("--", g.Cell(i, "dgtSaida"))
+        Assert.Equal("Supervisor", g.Cell(i, "dgtTipo"))
+    End Sub
 End Class
