@@ -179,4 +179,55 @@ Public Class DiversosTests
         Assert.Equal("--", g.Cell(i, "dgtSaida"))
         Assert.Equal("Supervisor", g.Cell(i, "dgtTipo"))
     End Sub
+
+    <Fact>
+    Public Sub AnoLectivoCriarDatasTemposEAtivarLocalmente()
+        Abre("lblDiversos", "TabAnoLectivo")
+        d.Click("btNovo")
+        Dim novo = CInt(Um(REC, "SELECT MAX(Ano) FROM AnoLectivo WHERE Fk_Escola = 1")) + 1
+        Assert.StartsWith(novo & "/", d.Value("AnoLectivoNovo").Text)
+        d.Click("btSim")
+        Ok(d.Answer("Sim"))
+        Dim pk = CInt(Um(REC, "SELECT Pk_AnoLectivo FROM AnoLectivo WHERE Ano = @p0", novo))
+        Assert.Equal("08:20", CStr(Um(REC, "SELECT HoraInicio FROM AnoLectivoTempoLectivo WHERE Fk_AnoLectivo = @p0 AND Tempo = 1", pk)))
+
+        d.SetValue("cmbAnoLectivo", d.Value("cmbAnoLectivo").Items.First(Function(x) x.StartsWith(CStr(novo))))
+        d.SetValue("mktxtDataInicioPrimeiroPeriodo", "31-02-" & novo)
+        Dim e = d.Click("btGravar")
+        Assert.Contains("Data de Inicio do 1º Periodo inválida.", e.Messages)
+        d.Answer("OK")
+        d.SetValue("mktxtDataInicioPrimeiroPeriodo", "15-09-" & novo)
+        d.SetValue("mktxtDataTermoPrimeiroPeriodo", "18-12-" & novo)
+        Assert.Contains("Dados alterados com sucesso.", Ok(d.Click("btGravar")).Messages)
+        d.Answer("OK")
+        Assert.Equal(New Date(novo, 9, 15), CDate(Um(REC, "SELECT P1DataInicio FROM AnoLectivo WHERE Pk_AnoLectivo = @p0", pk)))
+
+        d.ClickCell("DGAnoLectivo", 0, "dgtInicio", twice:=True)
+        d.SetValue("msktxtHoraInicioTempo", "08:30")
+        Ok(d.Click("btGravar"))
+        Assert.Equal("08:30", CStr(Um(REC, "SELECT HoraInicio FROM AnoLectivoTempoLectivo WHERE Fk_AnoLectivo = @p0 AND Tempo = 1", pk)))
+
+        d.Click("btActivar")
+        d.Answer("Sim")
+        Dim a = Ok(d.Answer("Sim"))
+        Assert.Equal(CStr(novo), a.Session("AnoLectivoInteiro"))
+        Assert.Equal(0, CInt(Um(REC, "SELECT Activo FROM AnoLectivo WHERE Pk_AnoLectivo = @p0", pk)))
+    End Sub
+
+    <Fact>
+    Public Sub ExportacaoParaCartoesJPM()
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, 900000 + Now.Millisecond)
+        Dim turma = d.Sql(REC, "INSERT INTO M_Turma (AnoLectivo, Designacao) VALUES (2026, @p0)", u)
+        Dim oferta = d.Sql(REC, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_Escola) VALUES (@p0, 1)", turma)
+        Dim turno = d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta)
+        Dim matricula = d.Sql(REC, "INSERT INTO M_Matricula (Fk_Aluno) VALUES (@p0)", aluno)
+        d.Sql(REC, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", matricula, turno)
+        Abre("lblDiversos", "tabAuxilios")
+        Ok(d.Click("btExpJPM"))
+        Dim f = d.LastDownload()
+        Assert.Equal("Alunos.txt", f.Name)
+        Dim linhas = f.Text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal("NumeroProcesso;Nome", linhas(0))
+        Assert.Contains((900000 + 0).ToString().Substring(0, 2), linhas.First(Function(l) l.EndsWith(";Rui " & u)))
+    End Sub
 End Class

@@ -6,13 +6,13 @@ Public Class DTOGamaIP
     Private _Endereco_ParteI_II_III As String
     Private _Endereco_De As String
     Private _Endereco_Ate As String
-    Private _IP_Fixo As String
+    Private _IP_Fixo As Boolean
 #End Region
 
 #Region "Construtores"
     Public Sub New()
     End Sub
-    Public Sub New(ByVal PK_GamaIP As Integer, ByVal Endereco_ParteI_II_III As String, ByVal Endereco_De As String, ByVal Endereco_Ate As String, ByVal IP_Fixo As String)
+    Public Sub New(ByVal PK_GamaIP As Integer, ByVal Endereco_ParteI_II_III As String, ByVal Endereco_De As String, ByVal Endereco_Ate As String, ByVal IP_Fixo As Boolean)
         Me._PK_GamaIP = PK_GamaIP
         Me._Endereco_ParteI_II_III = Endereco_ParteI_II_III
         Me._Endereco_De = Endereco_De
@@ -54,11 +54,11 @@ Public Class DTOGamaIP
             Me._Endereco_Ate = value
         End Set
     End Property
-    Public Property IP_Fixo() As String
+    Public Property IP_Fixo() As Boolean
         Get
             Return Me._IP_Fixo
         End Get
-        Set(ByVal value As String)
+        Set(ByVal value As Boolean)
             Me._IP_Fixo = value
         End Set
     End Property
