@@ -181,9 +181,18 @@ Public Class DiversosTests
     End Sub
 
     <Fact>
-    Public Sub AnoLectivoCriarDatasTemposEAtivarLocalmente()
+    Public Sub AnoLectivoDatasCriarTemposEAtivarLocalmente()
         Abre("lblDiversos", "TabAnoLectivo")
-        d.Click("btNovo")
+        d.SetValue("mktxtDataInicioPrimeiroPeriodo", "31-02-2026")
+        Dim e = d.Click("MenuAnoLectivo1.btGravar")
+        Assert.Contains("Data de Inicio do 1º Periodo inválida.", e.Messages)
+        d.Answer("OK")
+        d.SetValue("mktxtDataInicioPrimeiroPeriodo", "14-09-2026")
+        Assert.Contains("Dados alterados com sucesso.", Ok(d.Click("MenuAnoLectivo1.btGravar")).Messages)
+        d.Answer("OK")
+        Assert.Equal(New Date(2026, 9, 14), CDate(Um(REC, "SELECT P1DataInicio FROM AnoLectivo WHERE Ano = 2026 AND Fk_Escola = 1")))
+
+        d.Click("MenuAnoLectivo1.btNovo")
         Dim novo = CInt(Um(REC, "SELECT MAX(Ano) FROM AnoLectivo WHERE Fk_Escola = 1")) + 1
         Assert.StartsWith(novo & "/", d.Value("AnoLectivoNovo").Text)
         d.Click("btSim")
@@ -192,16 +201,6 @@ Public Class DiversosTests
         Assert.Equal("08:20", CStr(Um(REC, "SELECT HoraInicio FROM AnoLectivoTempoLectivo WHERE Fk_AnoLectivo = @p0 AND Tempo = 1", pk)))
 
         d.SetValue("cmbAnoLectivo", d.Value("cmbAnoLectivo").Items.First(Function(x) x.StartsWith(CStr(novo))))
-        d.SetValue("mktxtDataInicioPrimeiroPeriodo", "31-02-" & novo)
-        Dim e = d.Click("btGravar")
-        Assert.Contains("Data de Inicio do 1º Periodo inválida.", e.Messages)
-        d.Answer("OK")
-        d.SetValue("mktxtDataInicioPrimeiroPeriodo", "15-09-" & novo)
-        d.SetValue("mktxtDataTermoPrimeiroPeriodo", "18-12-" & novo)
-        Assert.Contains("Dados alterados com sucesso.", Ok(d.Click("btGravar")).Messages)
-        d.Answer("OK")
-        Assert.Equal(New Date(novo, 9, 15), CDate(Um(REC, "SELECT P1DataInicio FROM AnoLectivo WHERE Pk_AnoLectivo = @p0", pk)))
-
         d.ClickCell("DGAnoLectivo", 0, "dgtInicio", twice:=True)
         d.SetValue("msktxtHoraInicioTempo", "08:30")
         Ok(d.Click("btGravar"))
