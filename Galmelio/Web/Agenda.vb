@@ -163,8 +163,8 @@ Namespace TelsaTra.Agenda
 
     ''' <summary>The combo helpers, also called by this namespace's name from the program.</summary>
     Public Module UiExtensions
-        Public Sub SetDataSource(combo As ComboBox, source As Object, displayMember As String, valueMember As String)
-            Global.Agenda.UiExtensions.SetDataSource(combo, source, displayMember, valueMember)
+        Public Sub SetDataSource(combo As ComboBox, source As Object, valueMember As String, displayMember As String)
+            Global.Agenda.UiExtensions.SetDataSource(combo, source, valueMember, displayMember)
         End Sub
 
         Public Function SkipSelectedValueChanged(Of T)(combo As ComboBox, Optional skipWhenEmpty As Boolean = True) As Boolean
@@ -180,7 +180,7 @@ Namespace Agenda
     Public Module UiExtensions
         ''' <summary>Binds a combo to a data source with its display and value members.</summary>
         <Runtime.CompilerServices.Extension>
-        Public Sub SetDataSource(combo As ComboBox, source As Object, displayMember As String, valueMember As String)
+        Public Sub SetDataSource(combo As ComboBox, source As Object, valueMember As String, displayMember As String)
             combo.DataSource = Nothing
             combo.DisplayMember = displayMember
             combo.ValueMember = valueMember

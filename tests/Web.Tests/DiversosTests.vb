@@ -229,4 +229,28 @@ Public Class DiversosTests
         Assert.Equal("NumeroProcesso;Nome", linhas(0))
         Assert.Contains((900000 + 0).ToString().Substring(0, 2), linhas.First(Function(l) l.EndsWith(";Rui " & u)))
     End Sub
+
+    <Fact>
+    Public Sub AuxiliosLimparHabilitacoesECriarEEs()
+        Dim orfa = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, NomeDisciplina) VALUES (-1, @p0)", u)
+        Dim ano = 2100 + Now.Second
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Email) VALUES (@p0, 1, 1, @p1)", "Eva " & u, u & "@example.org")
+        Dim turma = d.Sql(REC, "INSERT INTO M_Turma (AnoLectivo, Designacao) VALUES (@p0, @p1)", ano, u)
+        Dim oferta = d.Sql(REC, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_Escola) VALUES (@p0, 1)", turma)
+        Dim turno = d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta)
+        Dim matricula = d.Sql(REC, "INSERT INTO M_Matricula (Fk_Aluno) VALUES (@p0)", aluno)
+        d.Sql(REC, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", matricula, turno)
+        Abre("lblDiversos", "tabAuxilios")
+        Ok(d.Click("Button1"))
+        Assert.Null(Um(REC, "SELECT Pk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplina WHERE Pk_HabilitacoesRecorrenteDisciplinas = @p0", orfa))
+
+        d.SetValue("txtAno", "dois mil")
+        Assert.Contains("Ano inválido.", d.Click("Button2").Messages)
+        d.Answer("OK")
+        d.SetValue("txtAno", CStr(ano))
+        d.SetValue("cmbTipo", "Proprio")
+        Assert.Contains("Encarregados de educação criados com sucesso.", Ok(d.Click("Button2")).Messages)
+        Dim ee = CInt(Um(REC, "SELECT EncarregadoEducacao FROM M_Matricula WHERE Pk_Matricula = @p0", matricula))
+        Assert.Equal("Eva " & u, CStr(Um(REC, "SELECT Nome FROM D_EncarregadoEducacao WHERE Pk_EncarregadoEducacao = @p0", ee)))
+    End Sub
 End Class
