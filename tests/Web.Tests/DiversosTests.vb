@@ -253,4 +253,37 @@ Public Class DiversosTests
         Dim ee = CInt(Um(REC, "SELECT EncarregadoEducacao FROM M_Matricula WHERE Pk_Matricula = @p0", matricula))
         Assert.Equal("Eva " & u, CStr(Um(REC, "SELECT Nome FROM D_EncarregadoEducacao WHERE Pk_EncarregadoEducacao = @p0", ee)))
     End Sub
+    ''' <summary>A valid NIF (its check digit) that no other test uses.</summary>
+    Private Shared Function NovoNIF() As String
+        Dim b = "2" & Now.ToString("HHmmssf")
+        Dim soma = Enumerable.Range(0, 8).Sum(Function(i) (Asc(b(i)) - 48) * (9 - i))
+        Return b & If(soma Mod 11 < 2, 0, 11 - soma Mod 11)
+    End Function
+
+    <Fact>
+    Public Sub DocentesAdicionarEditarApagar()
+        Const IDENT As String = "IdentCnnStr"
+        Abre("lblDiversos", "TabDocentes")
+        d.Click("MenuDocentes1.btNovo")
+        d.SetValue("txtNome", "Prof " & u)
+        d.SetValue("txtCC", u)
+        d.SetValue("txtNIF", "123456780")
+        Assert.Contains(d.Click("btGuardar").Messages, Function(m) m.Contains("NIF inválido"))
+        d.Answer("OK")
+        d.SetValue("txtNIF", NovoNIF())
+        Ok(d.Click("btGuardar"))
+        Dim pk = CInt(Um(IDENT, "SELECT Pk_Professor FROM D_Professor WHERE Nome = @p0", "Prof " & u))
+
+        Dim i = Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Prof " & u)
+        d.ClickCell("DGListaDocentes", i, "dgtEdit")
+        d.SetValue("txtReduzido", "P" & u)
+        Ok(d.Click("btGuardar"))
+        Assert.Equal("P" & u, CStr(Um(IDENT, "SELECT NomeReduzido FROM D_Professor WHERE Pk_Professor = @p0", pk)))
+
+        i = Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Prof " & u)
+        d.ClickCell("DGListaDocentes", i, "dgtDelete")
+        Ok(d.Answer("Sim"))
+        Assert.True(CBool(Um(IDENT, "SELECT Apagado FROM D_Professor WHERE Pk_Professor = @p0", pk)))
+        Assert.Equal(-1, Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Prof " & u))
+    End Sub
 End Class
