@@ -311,4 +311,23 @@ Public Class DiversosTests
         Assert.Contains("Rua " & u, texto("alumora.txt"))
         zip.Close()
     End Sub
+    <Fact>
+    Public Sub ConfiguracoesGuardadas()
+        Abre("lblDiversos", "TabConfiguracoes")
+        Dim dias = d.Value("txtDiasSumarioMaximo").Text
+        Dim pauta = If(d.Value("rbtNumeroPauta_Processo").Text = "True", "rbtNumeroPauta_Processo", "rbtNumeroPauta_NumeroNaTurma")
+        d.SetValue(pauta, "False")
+        Assert.Contains("Validação de Campos", d.Click("DadosConfiguracoes8.btGravar").Messages)
+        d.Answer("OK")
+        d.SetValue(pauta, "True")
+        Try
+            d.SetValue("txtDiasSumarioMaximo", "45")
+            Ok(d.Click("DadosConfiguracoes8.btGravar"))
+            Assert.Equal(45, CInt(Um(REC, "SELECT NumeroMaximoDiasParaFazerSumario FROM Configuracao WHERE Fk_Escola = 1")))
+        Finally
+            d.SetValue("txtDiasSumarioMaximo", dias)
+            d.Click("DadosConfiguracoes8.btGravar")
+        End Try
+        Assert.Equal(dias, CStr(Um(REC, "SELECT NumeroMaximoDiasParaFazerSumario FROM Configuracao WHERE Fk_Escola = 1")))
+    End Sub
 End Class
