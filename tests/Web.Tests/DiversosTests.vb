@@ -37,6 +37,16 @@ Public Class DiversosTests
         Return If(t.Rows.Count = 0, Nothing, t.Rows(0)(0))
     End Function
 
+    ''' <summary>A student (Ident) enrolled in a class of its own (Recorrente) of the school year; gives the enrolment's key.</summary>
+    Private Function Matricula(aluno As Integer, ano As Integer, Optional fkAno As Integer = 0, Optional matriz As Integer = 0) As Integer
+        Dim turma = d.Sql(REC, "INSERT INTO M_Turma (AnoLectivo, Designacao, Fk_Ano) VALUES (@p0, @p1, @p2)", ano, u, fkAno)
+        Dim oferta = d.Sql(REC, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_Escola, Fk_MatrizCurricular) VALUES (@p0, 1, @p1)", turma, matriz)
+        Dim turno = d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta)
+        Dim m = d.Sql(REC, "INSERT INTO M_Matricula (Fk_Aluno) VALUES (@p0)", aluno)
+        d.Sql(REC, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", m, turno)
+        Return m
+    End Function
+
     <Fact>
     Public Sub EpocasAdicionarAtivarBloquearApagar()
         Abre("lblExameRecup")
@@ -216,11 +226,7 @@ Public Class DiversosTests
     <Fact>
     Public Sub ExportacaoParaCartoesJPM()
         Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, 900000 + Now.Millisecond)
-        Dim turma = d.Sql(REC, "INSERT INTO M_Turma (AnoLectivo, Designacao) VALUES (2026, @p0)", u)
-        Dim oferta = d.Sql(REC, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_Escola) VALUES (@p0, 1)", turma)
-        Dim turno = d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta)
-        Dim matricula = d.Sql(REC, "INSERT INTO M_Matricula (Fk_Aluno) VALUES (@p0)", aluno)
-        d.Sql(REC, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", matricula, turno)
+        Matricula(aluno, 2026)
         Abre("lblDiversos", "tabAuxilios")
         Ok(d.Click("btExpJPM"))
         Dim f = d.LastDownload()
@@ -235,11 +241,7 @@ Public Class DiversosTests
         Dim orfa = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, NomeDisciplina) VALUES (-1, @p0)", u)
         Dim ano = 2100 + Now.Second
         Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Email) VALUES (@p0, 1, 1, @p1)", "Eva " & u, u & "@example.org")
-        Dim turma = d.Sql(REC, "INSERT INTO M_Turma (AnoLectivo, Designacao) VALUES (@p0, @p1)", ano, u)
-        Dim oferta = d.Sql(REC, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_Escola) VALUES (@p0, 1)", turma)
-        Dim turno = d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta)
-        Dim matricula = d.Sql(REC, "INSERT INTO M_Matricula (Fk_Aluno) VALUES (@p0)", aluno)
-        d.Sql(REC, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", matricula, turno)
+        Dim mat = Matricula(aluno, ano)
         Abre("lblDiversos", "tabAuxilios")
         Ok(d.Click("Button1"))
         Assert.Null(Um(REC, "SELECT Pk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplina WHERE Pk_HabilitacoesRecorrenteDisciplinas = @p0", orfa))
@@ -250,7 +252,7 @@ Public Class DiversosTests
         d.SetValue("txtAno", CStr(ano))
         d.SetValue("cmbTipo", "Proprio")
         Assert.Contains("Encarregados de educação criados com sucesso.", Ok(d.Click("Button2")).Messages)
-        Dim ee = CInt(Um(REC, "SELECT EncarregadoEducacao FROM M_Matricula WHERE Pk_Matricula = @p0", matricula))
+        Dim ee = CInt(Um(REC, "SELECT EncarregadoEducacao FROM M_Matricula WHERE Pk_Matricula = @p0", mat))
         Assert.Equal("Eva " & u, CStr(Um(REC, "SELECT Nome FROM D_EncarregadoEducacao WHERE Pk_EncarregadoEducacao = @p0", ee)))
     End Sub
     ''' <summary>A valid NIF (its check digit) that no other test uses.</summary>
@@ -291,11 +293,7 @@ Public Class DiversosTests
         Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Sexo, Nascimento, BI, ID_TipoDocIdent, Residencia) VALUES (@p0, 4242, 1, 'F', '2000-01-02', '12345678', 1, @p1)", "Ines " & u, "Rua " & u)
         Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_SistemaEnsino, Fk_Escola) VALUES (@p0, 2, 1)", u)
         Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso) VALUES (@p0)", curso)
-        Dim turma = d.Sql(REC, "INSERT INTO M_Turma (AnoLectivo, Designacao, Fk_Ano) VALUES (2026, @p0, 16)", u)
-        Dim oferta = d.Sql(REC, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_Escola, Fk_MatrizCurricular) VALUES (@p0, 1, @p1)", turma, matriz)
-        Dim turno = d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta)
-        Dim matricula = d.Sql(REC, "INSERT INTO M_Matricula (Fk_Aluno) VALUES (@p0)", aluno)
-        d.Sql(REC, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", matricula, turno)
+        Matricula(aluno, 2026, 16, matriz)
         Abre("lblDiversos", "TabEnes")
         Assert.Contains("Gerar Ficheiro ENES", d.Click("btExportar").Messages)
         d.Answer("OK")
@@ -329,5 +327,18 @@ Public Class DiversosTests
             d.Click("DadosConfiguracoes8.btGravar")
         End Try
         Assert.Equal(dias, CStr(Um(REC, "SELECT NumeroMaximoDiasParaFazerSumario FROM Configuracao WHERE Fk_Escola = 1")))
+    End Sub
+    <Fact>
+    Public Sub FiltrosParaExcel()
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 77, 1)", "Rita " & u)
+        Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_Escola) VALUES (@p0, 1)", u)
+        Matricula(aluno, 2026, 10, d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso) VALUES (@p0)", curso))
+        Abre("lblDiversos", "tabFiltros")
+        Ok(d.Screen())
+        Assert.True(d.Grid("dgvDados").Rows.Count > 0)
+        Ok(d.Click("btExcel"))
+        Dim f = d.LastDownload()
+        Assert.Equal("DadosFiltrados.xls", f.Name)
+        Assert.Contains(u, f.Text)
     End Sub
 End Class
