@@ -341,4 +341,46 @@ Public Class DiversosTests
         Assert.Equal("DadosFiltrados.xls", f.Name)
         Assert.Contains(u, f.Text)
     End Sub
+    <Fact>
+    Public Sub FotosProcuraAluno()
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 88, 1)", "Vera " & u)
+        Matricula(aluno, 2026)
+        Abre("lblDiversos", "TabFotos")
+        Assert.Contains("Indique o processo ou o nome do aluno.", d.Click("btProcurar").Messages)
+        d.Answer("OK")
+        d.SetValue("txtProcura", u)
+        Ok(d.Click("btProcurar"))
+        Dim g = d.Grid("DGFotos")
+        Assert.Contains(g.Rows, Function(r) r.Contains("Vera " & u))
+    End Sub
+
+    <Fact>
+    Public Sub ApagaNotasNegativasDasHabilitacoes()
+        Dim disc = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, NomeDisciplina) VALUES (0, @p0)", u)
+        Dim negativa = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota) VALUES (@p0, 1, 7)", disc)
+        Dim positiva = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota) VALUES (@p0, 2, 14)", disc)
+        Abre("lblDiversos", "tabAuxilios")
+        d.Click("btApagarNotasNegativasHab")
+        Assert.Contains("módulo(s) com classificação negativa", d.Value("lblInfo").Text)
+        d.Click("btApagar")
+        Ok(d.Answer("Sim"))
+        Const FK As String = "SELECT Fk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0"
+        Assert.Equal(-disc, CInt(Um(REC, FK, negativa)))
+        Assert.Equal(disc, CInt(Um(REC, FK, positiva)))
+    End Sub
+
+    <Fact>
+    Public Sub DadosDaEscolaGuardados()
+        Abre("lblDiversos")
+        Dim nif = d.Value("MenuEscola2.txtNIF").Text
+        d.SetValue("MenuEscola2.txtNIF", "123")
+        Assert.Contains("O Número de Contribuinte é inválido.", d.Click("MenuEscola2.btGravar").Messages)
+        d.Answer("OK")
+        d.SetValue("MenuEscola2.txtNIF", nif)
+        Dim fax = Now.ToString("2HHmmssff")
+        d.SetValue("MenuEscola2.txtFax", fax)
+        Ok(d.Click("MenuEscola2.btGravar"))
+        Assert.Equal(fax, CStr(Um(REC, "SELECT Fax FROM D_Escola WHERE Pk_Escola = 1")))
+        Assert.Equal(nif, CStr(Um(REC, "SELECT Nif FROM D_Escola WHERE Pk_Escola = 1")))
+    End Sub
 End Class
