@@ -383,4 +383,27 @@ Public Class DiversosTests
         Assert.Equal(fax, CStr(Um(REC, "SELECT Fax FROM D_Escola WHERE Pk_Escola = 1")))
         Assert.Equal(nif, CStr(Um(REC, "SELECT Nif FROM D_Escola WHERE Pk_Escola = 1")))
     End Sub
+    <Fact>
+    Public Sub MudarAlunosDeTurma()
+        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+        Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Disciplina, Fk_GrupoOpcaoDisciplinar) VALUES (@p0, 0)", disc)
+        Dim turnos As New List(Of Integer)
+        For Each t In {"A", "B"}
+            Dim turma = d.Sql(REC, "INSERT INTO M_Turma (AnoLectivo, Designacao, Fk_Ano) VALUES (2026, @p0, 0)", u & t)
+            Dim oferta = d.Sql(REC, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_Escola, Fk_MatrizCurricular) VALUES (@p0, 1, @p1)", turma, matriz)
+            turnos.Add(d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta))
+            d.Sql(REC, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo) VALUES (@p0, 1, 1)", turnos.Last())
+        Next
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 99, 1)", "Luis " & u)
+        Dim m = d.Sql(REC, "INSERT INTO M_Matricula (Fk_Aluno) VALUES (@p0)", aluno)
+        Dim linha = d.Sql(REC, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", m, turnos(0))
+        Abre("lblDiversos", "tabAuxilios")
+        d.Click("btMudancaTurma")
+        d.SetValue("cmbTurma", u & "A")
+        Assert.Equal("Luis " & u, d.Grid("DGAlunos").Cell(0, "dgtAluno"))
+        d.SetValue("cmbTurmaDestino", u & "B")
+        d.Click("btMudar")
+        Ok(d.Answer("Sim"))
+        Assert.Equal(turnos(1), CInt(Um(REC, "SELECT Fk_OfertaTurno FROM M_LinhaMatricula WHERE Pk_LinhaMatricula = @p0", linha)))
+    End Sub
 End Class
