@@ -56,7 +56,7 @@ Public Class DiversosTests
         Assert.Empty(d.Click("btSave").Errors)
         Dim g = d.Grid("DGEpocas")
         Dim i = Linha(g, "dgtNomeEpoca", u)
-        Assert.True(i >= 0)
+        Assert.True(i >= 0, String.Join(";", g.Rows.Select(Function(x) String.Join(",", x))) & "|" & String.Join(";", d.Screen().Forms))
         Assert.Equal(2026, CInt(Um(REC, "SELECT Ano FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u)))
 
         d.Click("btAddEpoca")
@@ -65,10 +65,11 @@ Public Class DiversosTests
         Assert.Contains("Já existe uma época com este nome.", e.Messages)
         d.Answer("OK")
 
-        d.SetCell("DGEpocas", i, "dgtAtivo", "True")
-        d.SetCell("DGEpocas", i, "ckbBloq", "True")
+        Ok(d.SetCell("DGEpocas", i, "dgtAtivo", "True"))
+        Ok(d.SetCell("DGEpocas", i, "ckbBloq", "True"))
+        Dim dbg = String.Join(",", d.Grid("DGEpocas").Rows(i))
         Dim r = d.Query(REC, "SELECT Activo, Bloqueado FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u).Rows(0)
-        Assert.True(CBool(r(0)))
+        Assert.True(CBool(r(0)), dbg)
         Assert.True(CBool(r(1)))
 
         d.ClickCell("DGEpocas", i, "dgtNomeEpoca")
@@ -91,11 +92,13 @@ Public Class DiversosTests
         Assert.Contains("Texto " & u, json)
 
         Abre("lblDiversos", "TabObs")
-        Dim g = d.Grid("DG")
+        Dim g = d.Grid("MenuObservacoes.DG")
         i = Linha(g, "dgtDesignacao", u)
+        Assert.True(i >= 0, String.Join(";", g.Rows.Select(Function(x) String.Join(",", x))))
         Assert.Equal("Texto " & u, g.Cell(i, "dgtDescricao"))
         d.ClickCell("DG", i, "dgtApagar")
-        Ok(d.Answer("Sim"))
+        d.Answer("Sim")
+        Assert.Equal(-1, Linha(d.Grid("DG"), "dgtDesignacao", u))
         Ok(d.Click("btGuardar"))
         Assert.DoesNotContain(u, CStr(Um(REC, "SELECT Model FROM _NewModelPersistence WHERE Pk_NewModelPersistence = 'OBSERVACOES_PARA_IMPRESSOS'")))
     End Sub
@@ -153,10 +156,11 @@ Public Class DiversosTests
         d.SetValue("txtPassword1", "abc")
         Dim e = d.Click("btGravar")
         Assert.Contains(e.Messages, Function(m) m.Contains("A password deve ter pelo menos 7 caracteres."))
-        d.Answer("OK")
+        d.CloseForm()
         d.SetValue("txtPassword", "segura#123")
         d.SetValue("txtPassword1", "segura#123")
-        Ok(d.Click("btGravar"))
+        Dim gr = Ok(d.Click("btGravar"))
+        Assert.True(gr.Dialog Is Nothing, String.Join(";", gr.Messages))
         Assert.Equal("segura#123", CStr(Um(UTIL, "SELECT Password FROM Utilizador WHERE Login = @p0", u)))
 
         Dim i = Linha(d.Grid("DGUtilizadores"), "dgtNomeUtilizador", "Ana " & u)
