@@ -410,4 +410,24 @@ Public Class DiversosTests
         Ok(d.Answer("Sim"))
         Assert.Equal(turnos(1), CInt(Um(REC, "SELECT Fk_OfertaTurno FROM M_LinhaMatricula WHERE Pk_LinhaMatricula = @p0", linha)))
     End Sub
+    <Fact>
+    Public Sub SalasDeExameAdicionarAlterarApagar()
+        Abre("lblExameRecup")
+        If d.Screen().Dialog IsNot Nothing Then d.Answer("OK")
+        d.Click("btSalas")
+        d.Click("btAdicionarSala")
+        d.SetValue("txtDesignacao", "Sala " & u)
+        d.SetValue("txtLutacao", "trinta")
+        Assert.Contains("A lotação tem que ser um valor inteiro.", d.Click("BtGravar").Messages)
+        d.Answer("OK")
+        d.SetValue("txtLutacao", "30")
+        Ok(d.Click("BtGravar"))
+        Assert.Equal(30, CInt(Um(REC, "SELECT Lutacao FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u)))
+        Dim i = Linha(d.Grid("DGSalas"), "dgtNomeSala", "Sala " & u)
+        Ok(d.SetCell("DGSalas", i, "dgtLutacao", "40"))
+        Assert.Equal(40, CInt(Um(REC, "SELECT Lutacao FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u)))
+        d.ClickCell("DGSalas", i, "dgtNomeSala")
+        Ok(d.Click("btApagar"))
+        Assert.Null(Um(REC, "SELECT Pk_SalaParaExame FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u))
+    End Sub
 End Class
