@@ -430,4 +430,48 @@ Public Class DiversosTests
         Ok(d.Click("btApagar"))
         Assert.Null(Um(REC, "SELECT Pk_SalaParaExame FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u))
     End Sub
+    ''' <summary>A season of the active year, active (the others not, as GravaEpocaActiva leaves them).</summary>
+    Private Function EpocaAtiva() As Integer
+        d.Sql(REC, "UPDATE EpocaRecuperacao SET Activo = 0")
+        Return d.Sql(REC, "INSERT INTO EpocaRecuperacao (Activo, Ano, AnoLectivo, Bloqueado, Fk_Escola, NomeEpoca) VALUES (1, 2026, '2026/2027', 0, 1, @p0)", u)
+    End Function
+
+    <Fact>
+    Public Sub InscricoesRegistarExportarValidarApagar()
+        Dim epoca = EpocaAtiva()
+        Dim proc = 700000 + CInt(Now.ToString("ssfff"))
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, proc)
+        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+        Dim hab = d.Sql(REC, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno) VALUES (@p0)", aluno)
+        Dim hd = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_Disciplina, Fk_GrupoOpcaoDisciplina, Fk_HabilitacoesRecorrente) VALUES (@p0, 0, @p1)", disc, hab)
+        For m = 1 To 6
+            d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota) VALUES (@p0, @p1, @p2)", hd, m, If(m = 2, 7, 12))
+        Next
+        Abre("lblExameRecup")
+        d.SetValue("txtProcurar", "abc")
+        Assert.Contains("Numero de Processo Inválido.", d.PressEnter("txtProcurar").Messages)
+        d.Answer("OK")
+        d.SetValue("txtProcurar", CStr(proc))
+        Ok(d.PressEnter("txtProcurar"))
+        Assert.Equal("Rui " & u, d.Grid("DGListaAlunosInscritos").Rows.Last().Last())
+        Ok(d.SetCell("DGDisciplinas", 0, "dgtMod2", "True"))
+        Assert.Contains(Ok(d.Click("btGuardar")).Messages, Function(m) m.StartsWith("Registos guardados."))
+        d.Answer("OK")
+        Const INSCRITO As String = "SELECT i.Pk_InscricaoExame FROM InscricaoExame i JOIN ExameRecuperacao e ON e.Pk_ExameRecuperacao = i.Fk_ExameRecuperacao WHERE e.Fk_EpocaRecuperacao = @p0 AND i.Fk_Aluno = @p1 AND e.IDsModulos = '2'"
+        Assert.NotNull(Um(REC, INSCRITO, epoca, aluno))
+
+        Ok(d.Click("Button2"))
+        Assert.Equal("Inscricoes_" & u & ".xls", d.LastDownload().Name)
+        Assert.Contains("Rui " & u, d.LastDownload().Text)
+
+        d.Sql(REC, "UPDATE HabilitacoesRecorrenteDisciplinasModulo SET Nota = 15 WHERE Fk_HabilitacoesRecorrenteDisciplinas = @p0", hd)
+        d.Click("Button1")
+        Dim g = d.Grid("JShowErros.DG")
+        Dim i = Linha(g, "dgtAluno", "Rui " & u & " (" & proc & ")")
+        Assert.Equal("Disc " & u & " / 2", g.Cell(i, "dgtDisciplina"))
+        d.ClickCell("JShowErros.DG", i, "ckbApaga")
+        d.Click("JShowErros.Button1")
+        Ok(d.Answer("Sim"))
+        Assert.Null(Um(REC, INSCRITO, epoca, aluno))
+    End Sub
 End Class
