@@ -474,4 +474,31 @@ Public Class DiversosTests
         Ok(d.Answer("Sim"))
         Assert.Null(Um(REC, INSCRITO, epoca, aluno))
     End Sub
+    <Fact>
+    Public Sub CalendarioInscritosEMarcacaoComJuri()
+        Dim epoca = EpocaAtiva()
+        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+        Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos) VALUES (@p0, @p1, 0, '2')", disc, epoca)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 5, 1)", "Ana " & u)
+        d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame)
+        d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Juri " & u)
+        Abre("lblExameRecup", "tabCalendario")
+        d.ClickCell("DGListagemDisciplinas", Linha(d.Grid("DGListagemDisciplinas"), "dgtNomeDisciplina", "Disc " & u), "dgtNomeDisciplina")
+        d.ClickCell("DGMarcacaoProvasRecuperacao", 0, "dgtNomeModulo", twice:=True)
+        Assert.Contains(d.Grid("DGAlunos").Rows, Function(x) x.Contains("Ana " & u))
+        d.CloseForm()
+
+        d.ClickCell("DGMarcacaoProvasRecuperacao", 0, "dgtDataProvaRecuperacao", twice:=True)
+        d.SetValue("msktxtData", "20-07-2027")
+        d.SetValue("msmtxtHora", "09:30")
+        d.Click("btAdd")
+        d.SetValue("cmbProfessor", "Juri " & u)
+        Ok(d.Click("btAddProf"))
+        Assert.Equal("Juri " & u, d.Grid("DGProfessores").Rows.Last()(0))
+        Ok(d.Click("BtGravar"))
+        Dim r = d.Query(REC, "SELECT DataExEscrito, HoraExEscrito FROM ExameRecuperacao WHERE Pk_ExameRecuperacao = @p0", exame).Rows(0)
+        Assert.Equal(New Date(2027, 7, 20), CDate(r(0)))
+        Assert.Equal("09:30", CStr(r(1)))
+        Assert.NotNull(Um(REC, "SELECT Pk_ProfessorExameRecuperacao FROM ProfessorExameRecuperacao WHERE Fk_ExameRecuperacao = @p0", exame))
+    End Sub
 End Class
