@@ -1,0 +1,504 @@
+Imports Xunit
+
+''' <summary>Área Administrativa › E.Recuperação and Diversos, driven as the administrator does, on rows each test makes.</summary>
+<Collection("Programa")>
+Public Class DiversosTests
+    Private Const REC As String = "RecorrenteCnnStr"
+    Private ReadOnly d As Driver
+    ''' <summary>A name no other run or test uses.</summary>
+    Private ReadOnly u As String = "T" & Now.ToString("HHmmssfff")
+
+    Public Sub New(f As ProgramaFixture)
+        d = f.Driver
+    End Sub
+
+    ''' <summary>Logs on as admin and opens an Área Administrativa menu label (and a tab of it).</summary>
+    Private Sub Abre(menu As String, Optional tab As String = Nothing)
+        Dim l = d.LogOn("admin", "admin")
+        Assert.True(l.LoggedOn, String.Join(vbLf, l.Messages.Concat(l.Errors)))
+        d.Click("LblAreaAdministrativa")
+        Dim e = d.Click(menu)
+        If tab IsNot Nothing Then e = d.SelectTab(tab)
+        Ok(e)
+    End Sub
+
+    ''' <summary>No exception in the step (the host would show it as an error message).</summary>
+    Private Shared Function Ok(e As Ecra) As Ecra
+        Assert.True(e.Errors.Count = 0, String.Join(vbLf, e.Errors))
+        Return e
+    End Function
+
+    Private Function Linha(g As Grelha, coluna As String, texto As String) As Integer
+        Return g.Rows.FindIndex(Function(r) r(g.Columns.IndexOf(coluna)) = texto)
+    End Function
+
+    Private Function Um(base As String, sql As String, ParamArray v() As Object) As Object
+        Dim t = d.Query(base, sql, v)
+        Return If(t.Rows.Count = 0, Nothing, t.Rows(0)(0))
+    End Function
+
+    ''' <summary>A student (Ident) enrolled in a class of its own (Recorrente) of the school year; gives the enrolment's key.</summary>
+    Private Function Matricula(aluno As Integer, ano As Integer, Optional fkAno As Integer = 0, Optional matriz As Integer = 0) As Integer
+        Dim turma = d.Sql(REC, "INSERT INTO M_Turma (AnoLectivo, Designacao, Fk_Ano) VALUES (@p0, @p1, @p2)", ano, u, fkAno)
+        Dim oferta = d.Sql(REC, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_Escola, Fk_MatrizCurricular) VALUES (@p0, 1, @p1)", turma, matriz)
+        Dim turno = d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta)
+        Dim m = d.Sql(REC, "INSERT INTO M_Matricula (Fk_Aluno) VALUES (@p0)", aluno)
+        d.Sql(REC, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", m, turno)
+        Return m
+    End Function
+
+    <Fact>
+    Public Sub EpocasAdicionarAtivarBloquearApagar()
+        Abre("lblExameRecup")
+        d.Click("btConfigEpoca")
+        d.Click("btAddEpoca")
+        d.SetValue("txtNomeEpoca", u)
+        Assert.Empty(d.Click("btSave").Errors)
+        Dim g = d.Grid("DGEpocas")
+        Dim i = Linha(g, "dgtNomeEpoca", u)
+        Assert.True(i >= 0, String.Join(";", g.Rows.Select(Function(x) String.Join(",", x))) & "|" & String.Join(";", d.Screen().Forms))
+        Assert.Equal(2026, CInt(Um(REC, "SELECT Ano FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u)))
+
+        d.Click("btAddEpoca")
+        d.SetValue("txtNomeEpoca", u)
+        Dim e = d.Click("btSave")
+        Assert.Contains("Já existe uma época com este nome.", e.Messages)
+        d.Answer("OK")
+
+        Ok(d.SetCell("DGEpocas", i, "dgtAtivo", "True"))
+        Ok(d.SetCell("DGEpocas", i, "ckbBloq", "True"))
+        Dim dbg = String.Join(",", d.Grid("DGEpocas").Rows(i))
+        Dim r = d.Query(REC, "SELECT Activo, Bloqueado FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u).Rows(0)
+        Assert.True(CBool(r(0)), dbg)
+        Assert.True(CBool(r(1)))
+
+        d.ClickCell("DGEpocas", i, "dgtNomeEpoca")
+        d.Click("btApagar")
+        Assert.Empty(d.Answer("Sim").Errors)
+        Assert.Equal(-1, Linha(d.Grid("DGEpocas"), "dgtNomeEpoca", u))
+        Assert.Null(Um(REC, "SELECT Pk_EpocaRecuperacao FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u))
+    End Sub
+
+    <Fact>
+    Public Sub ObservacoesGuardadasERecarregadas()
+        Abre("lblDiversos", "TabObs")
+        d.Click("btAdicionar")
+        Dim i = d.Grid("DG").Rows.Count - 1
+        d.SetCell("DG", i, "dgtDesignacao", u)
+        d.SetCell("DG", i, "dgtDescricao", "Texto " & u)
+        d.SetCell("DG", i, "ckbAtivo", "True")
+        Ok(d.Click("btGuardar"))
+        Dim json = CStr(Um(REC, "SELECT Model FROM _NewModelPersistence WHERE Pk_NewModelPersistence = 'OBSERVACOES_PARA_IMPRESSOS'"))
+        Assert.Contains("Texto " & u, json)
+
+        Abre("lblDiversos", "TabObs")
+        Dim g = d.Grid("MenuObservacoes.DG")
+        i = Linha(g, "dgtDesignacao", u)
+        Assert.True(i >= 0, String.Join(";", g.Rows.Select(Function(x) String.Join(",", x))))
+        Assert.Equal("Texto " & u, g.Cell(i, "dgtDescricao"))
+        d.ClickCell("DG", i, "dgtApagar")
+        d.Answer("Sim")
+        Assert.Equal(-1, Linha(d.Grid("DG"), "dgtDesignacao", u))
+        Ok(d.Click("btGuardar"))
+        Assert.DoesNotContain(u, CStr(Um(REC, "SELECT Model FROM _NewModelPersistence WHERE Pk_NewModelPersistence = 'OBSERVACOES_PARA_IMPRESSOS'")))
+    End Sub
+
+    <Fact>
+    Public Sub DestaquesEditadosSaoMostradosNoLogin()
+        Abre("lblDiversos", "TabDestaques")
+        d.SetValue("txtTitulo1", "Aviso " & u)
+        d.SetValue("txtTexto1", "Reunião geral")
+        d.SetValue("ckbAtivo1", "True")
+        Ok(d.Click("btGravar"))
+        d.LogOn("admin", "errada")
+        Assert.Contains("Aviso " & u, d.Value("lblDestaques").Text)
+    End Sub
+
+    <Fact>
+    Public Sub FaturacaoEscondidaSemServicoDeFaturacao()
+        Abre("lblDiversos")
+        Assert.False(d.Value("TabFaturacao").Visible)
+        Assert.True(d.Value("TabObs").Visible)
+    End Sub
+
+    <Fact>
+    Public Sub GamasDeIPAdicionarValidarApagar()
+        Dim parte = "10." & (Now.Second + 1) & "." & (Now.Millisecond Mod 250 + 1)
+        Abre("lblDiversos", "TabConfiguracoes")
+        d.Click("btGamaIPs")
+        d.Click("btNovo")
+        d.SetValue("msktxtEndereco", parte & ".50")
+        d.SetValue("msktxtAte", "20")
+        Dim e = d.Click("btGravar")
+        Assert.Contains("O intervalo de IP não é válido.", e.Messages)
+        d.Answer("OK")
+        d.SetValue("msktxtAte", "60")
+        Ok(d.Click("btGravar"))
+        Dim i = Linha(d.Grid("DGGamaIP"), "dgtEndercoIP", parte & ".50")
+        Assert.True(i >= 0)
+        Assert.Equal("60", CStr(Um(REC, "SELECT IPParte_Iv_Fim FROM GamaIP WHERE IPParte_I_Ii_Iii = @p0", parte)))
+
+        d.ClickCell("DGGamaIP", i, "dgtEndercoIP")
+        d.Click("btApagar")
+        Ok(d.Answer("Sim"))
+        Assert.Null(Um(REC, "SELECT Pk_GamaIP FROM GamaIP WHERE IPParte_I_Ii_Iii = @p0", parte))
+    End Sub
+
+    <Fact>
+    Public Sub UtilizadoresCriarEditarApagarELimpar()
+        Const UTIL As String = "ConexaoUtilizadores"
+        Abre("lblDiversos", "TabUtilizadores")
+        d.Click("btAdicionar")
+        d.SetValue("txtNomeUtilizador", "Ana " & u)
+        d.SetValue("txtLogin", u)
+        d.SetValue("txtEmail", u & "@example.org")
+        d.SetValue("txtPassword", "abc")
+        d.SetValue("txtPassword1", "abc")
+        Dim e = d.Click("btGravar")
+        Assert.Contains(e.Messages, Function(m) m.Contains("A password deve ter pelo menos 7 caracteres."))
+        d.CloseForm()
+        d.SetValue("txtPassword", "segura#123")
+        d.SetValue("txtPassword1", "segura#123")
+        Dim gr = Ok(d.Click("btGravar"))
+        Assert.True(gr.Dialog Is Nothing, String.Join(";", gr.Messages))
+        Assert.Equal("segura#123", CStr(Um(UTIL, "SELECT Password FROM Utilizador WHERE Login = @p0", u)))
+
+        Dim i = Linha(d.Grid("DGUtilizadores"), "dgtNomeUtilizador", "Ana " & u)
+        Assert.True(i >= 0)
+        d.ClickCell("DGUtilizadores", i, "dgtNomeUtilizador", twice:=True)
+        d.SetValue("txtEmail", "novo" & u & "@example.org")
+        Ok(d.Click("btGravar"))
+        Assert.Equal("novo" & u & "@example.org", CStr(Um(UTIL, "SELECT Email FROM Utilizador WHERE Login = @p0", u)))
+
+        i = Linha(d.Grid("DGUtilizadores"), "dgtNomeUtilizador", "Ana " & u)
+        d.ClickCell("DGUtilizadores", i, "dgtNomeUtilizador")
+        d.Click("btnRemover")
+        Ok(d.Answer("Sim"))
+        Assert.Null(Um(UTIL, "SELECT PK_Utilizador FROM Utilizador WHERE Login = @p0", u))
+
+        d.Sql(UTIL, "INSERT INTO Utilizador (Login, Password) VALUES (@p0, 'x')", "orfao" & u)
+        d.Click("lblDelOrphanUsers")
+        Ok(d.Answer("Sim"))
+        Assert.Null(Um(UTIL, "SELECT PK_Utilizador FROM Utilizador WHERE Login = @p0", "orfao" & u))
+        Assert.NotNull(Um(UTIL, "SELECT PK_Utilizador FROM Utilizador WHERE Login = 'admin'"))
+    End Sub
+
+    <Fact>
+    Public Sub AcessosListaEntradasSemSaida()
+        d.Sql(REC, "INSERT INTO ControloAcesso (DataEntrada, EnderecoIP, Fk_Utilizador, TipoUtilizador) VALUES (NOW(), @p0, 1, 'Supervisor')", u)
+        Abre("lblDiversos", "TabControloAcessos")
+        Dim g = d.Grid("DGAcessos")
+        Dim i = Linha(g, "dgtIP", u)
+        Assert.True(i >= 0)
+        Assert.Equal("--", g.Cell(i, "dgtSaida"))
+        Assert.Equal("Supervisor", g.Cell(i, "dgtTipo"))
+    End Sub
+
+    <Fact>
+    Public Sub AnoLectivoDatasCriarTemposEAtivarLocalmente()
+        Abre("lblDiversos", "TabAnoLectivo")
+        d.SetValue("mktxtDataInicioPrimeiroPeriodo", "31-02-2026")
+        Dim e = d.Click("MenuAnoLectivo1.btGravar")
+        Assert.Contains("Data de Inicio do 1º Periodo inválida.", e.Messages)
+        d.Answer("OK")
+        d.SetValue("mktxtDataInicioPrimeiroPeriodo", "14-09-2026")
+        Assert.Contains("Dados alterados com sucesso.", Ok(d.Click("MenuAnoLectivo1.btGravar")).Messages)
+        d.Answer("OK")
+        Assert.Equal(New Date(2026, 9, 14), CDate(Um(REC, "SELECT P1DataInicio FROM AnoLectivo WHERE Ano = 2026 AND Fk_Escola = 1")))
+
+        d.Click("MenuAnoLectivo1.btNovo")
+        Dim novo = CInt(Um(REC, "SELECT MAX(Ano) FROM AnoLectivo WHERE Fk_Escola = 1")) + 1
+        Assert.StartsWith(novo & "/", d.Value("AnoLectivoNovo").Text)
+        d.Click("btSim")
+        Ok(d.Answer("Sim"))
+        Dim pk = CInt(Um(REC, "SELECT Pk_AnoLectivo FROM AnoLectivo WHERE Ano = @p0", novo))
+        Assert.Equal("08:20", CStr(Um(REC, "SELECT HoraInicio FROM AnoLectivoTempoLectivo WHERE Fk_AnoLectivo = @p0 AND Tempo = 1", pk)))
+
+        d.SetValue("cmbAnoLectivo", d.Value("cmbAnoLectivo").Items.First(Function(x) x.StartsWith(CStr(novo))))
+        d.ClickCell("DGAnoLectivo", 0, "dgtInicio", twice:=True)
+        d.SetValue("msktxtHoraInicioTempo", "08:30")
+        Ok(d.Click("btGravar"))
+        Assert.Equal("08:30", CStr(Um(REC, "SELECT HoraInicio FROM AnoLectivoTempoLectivo WHERE Fk_AnoLectivo = @p0 AND Tempo = 1", pk)))
+
+        d.Click("btActivar")
+        d.Answer("Sim")
+        Dim a = Ok(d.Answer("Sim"))
+        Assert.Equal(CStr(novo), a.Session("AnoLectivoInteiro"))
+        Assert.Equal(0, CInt(Um(REC, "SELECT Activo FROM AnoLectivo WHERE Pk_AnoLectivo = @p0", pk)))
+    End Sub
+
+    <Fact>
+    Public Sub ExportacaoParaCartoesJPM()
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, 900000 + Now.Millisecond)
+        Matricula(aluno, 2026)
+        Abre("lblDiversos", "tabAuxilios")
+        Ok(d.Click("btExpJPM"))
+        Dim f = d.LastDownload()
+        Assert.Equal("Alunos.txt", f.Name)
+        Dim linhas = f.Text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal("NumeroProcesso;Nome", linhas(0))
+        Assert.Contains((900000 + 0).ToString().Substring(0, 2), linhas.First(Function(l) l.EndsWith(";Rui " & u)))
+    End Sub
+
+    <Fact>
+    Public Sub AuxiliosLimparHabilitacoesECriarEEs()
+        Dim orfa = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, NomeDisciplina) VALUES (-1, @p0)", u)
+        Dim ano = 2100 + Now.Second
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Email) VALUES (@p0, 1, 1, @p1)", "Eva " & u, u & "@example.org")
+        Dim mat = Matricula(aluno, ano)
+        Abre("lblDiversos", "tabAuxilios")
+        Ok(d.Click("Button1"))
+        Assert.Null(Um(REC, "SELECT Pk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplina WHERE Pk_HabilitacoesRecorrenteDisciplinas = @p0", orfa))
+
+        d.SetValue("txtAno", "dois mil")
+        Assert.Contains("Ano inválido.", d.Click("Button2").Messages)
+        d.Answer("OK")
+        d.SetValue("txtAno", CStr(ano))
+        d.SetValue("cmbTipo", "Proprio")
+        Assert.Contains("Encarregados de educação criados com sucesso.", Ok(d.Click("Button2")).Messages)
+        Dim ee = CInt(Um(REC, "SELECT EncarregadoEducacao FROM M_Matricula WHERE Pk_Matricula = @p0", mat))
+        Assert.Equal("Eva " & u, CStr(Um(REC, "SELECT Nome FROM D_EncarregadoEducacao WHERE Pk_EncarregadoEducacao = @p0", ee)))
+    End Sub
+    ''' <summary>A valid NIF (its check digit) that no other test uses.</summary>
+    Private Shared Function NovoNIF() As String
+        Dim b = "2" & Now.ToString("HHmmssf")
+        Dim soma = Enumerable.Range(0, 8).Sum(Function(i) (Asc(b(i)) - 48) * (9 - i))
+        Return b & If(soma Mod 11 < 2, 0, 11 - soma Mod 11)
+    End Function
+
+    <Fact>
+    Public Sub DocentesAdicionarEditarApagar()
+        Const IDENT As String = "IdentCnnStr"
+        Abre("lblDiversos", "TabDocentes")
+        d.Click("MenuDocentes1.btNovo")
+        d.SetValue("txtNome", "Prof " & u)
+        d.SetValue("txtCC", u)
+        d.SetValue("txtNIF", "123456780")
+        Assert.Contains(d.Click("btGuardar").Messages, Function(m) m.Contains("NIF inválido"))
+        d.Answer("OK")
+        d.SetValue("txtNIF", NovoNIF())
+        Ok(d.Click("btGuardar"))
+        Dim pk = CInt(Um(IDENT, "SELECT Pk_Professor FROM D_Professor WHERE Nome = @p0", "Prof " & u))
+
+        Dim i = Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Prof " & u)
+        d.ClickCell("DGListaDocentes", i, "dgtEdit")
+        d.SetValue("txtReduzido", "P" & u)
+        Ok(d.Click("btGuardar"))
+        Assert.Equal("P" & u, CStr(Um(IDENT, "SELECT NomeReduzido FROM D_Professor WHERE Pk_Professor = @p0", pk)))
+
+        i = Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Prof " & u)
+        d.ClickCell("DGListaDocentes", i, "dgtDelete")
+        Ok(d.Answer("Sim"))
+        Assert.True(CBool(Um(IDENT, "SELECT Apagado FROM D_Professor WHERE Pk_Professor = @p0", pk)))
+        Assert.Equal(-1, Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Prof " & u))
+    End Sub
+    <Fact>
+    Public Sub EnesExportaOsAlunosMarcados()
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Sexo, Nascimento, BI, ID_TipoDocIdent, Residencia) VALUES (@p0, 4242, 1, 'F', '2000-01-02', '12345678', 1, @p1)", "Ines " & u, "Rua " & u)
+        Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_SistemaEnsino, Fk_Escola) VALUES (@p0, 2, 1)", u)
+        Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso) VALUES (@p0)", curso)
+        Matricula(aluno, 2026, 16, matriz)
+        Abre("lblDiversos", "TabEnes")
+        Assert.Contains("Gerar Ficheiro ENES", d.Click("btExportar").Messages)
+        d.Answer("OK")
+        Dim i = Linha(d.Grid("DGEnes"), "dgtPerfilUtilizador", "Ines " & u)
+        d.ClickCell("DGEnes", i, "dgtCheck")
+        d.Click("btExportar")
+        Ok(d.Answer("Sim"))
+        Dim f = d.LastDownload()
+        Assert.Equal("TelsaTra_ENES.zip", f.Name)
+        Dim zip = New ICSharpCode.SharpZipLib.Zip.ZipFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "Downloads", f.Name))
+        Dim texto = Function(n As String) New IO.StreamReader(zip.GetInputStream(zip.GetEntry(n)), Text.Encoding.Default).ReadToEnd()
+        Assert.Contains("Ines " & u, texto("alunos.txt"))
+        Assert.Contains("Rua " & u, texto("alumora.txt"))
+        zip.Close()
+    End Sub
+    <Fact>
+    Public Sub ConfiguracoesGuardadas()
+        Abre("lblDiversos", "TabConfiguracoes")
+        Dim dias = d.Value("txtDiasSumarioMaximo").Text
+        Dim pauta = If(d.Value("rbtNumeroPauta_Processo").Text = "True", "rbtNumeroPauta_Processo", "rbtNumeroPauta_NumeroNaTurma")
+        d.SetValue(pauta, "False")
+        Assert.Contains("Validação de Campos", d.Click("DadosConfiguracoes8.btGravar").Messages)
+        d.Answer("OK")
+        d.SetValue(pauta, "True")
+        Try
+            d.SetValue("txtDiasSumarioMaximo", "45")
+            Ok(d.Click("DadosConfiguracoes8.btGravar"))
+            Assert.Equal(45, CInt(Um(REC, "SELECT NumeroMaximoDiasParaFazerSumario FROM Configuracao WHERE Fk_Escola = 1")))
+        Finally
+            d.SetValue("txtDiasSumarioMaximo", dias)
+            d.Click("DadosConfiguracoes8.btGravar")
+        End Try
+        Assert.Equal(dias, CStr(Um(REC, "SELECT NumeroMaximoDiasParaFazerSumario FROM Configuracao WHERE Fk_Escola = 1")))
+    End Sub
+    <Fact>
+    Public Sub FiltrosParaExcel()
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 77, 1)", "Rita " & u)
+        Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_Escola) VALUES (@p0, 1)", u)
+        Matricula(aluno, 2026, 10, d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso) VALUES (@p0)", curso))
+        Abre("lblDiversos", "tabFiltros")
+        Ok(d.Screen())
+        Assert.True(d.Grid("dgvDados").Rows.Count > 0)
+        Ok(d.Click("btExcel"))
+        Dim f = d.LastDownload()
+        Assert.Equal("DadosFiltrados.xls", f.Name)
+        Assert.Contains(u, f.Text)
+    End Sub
+    <Fact>
+    Public Sub FotosProcuraAluno()
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 88, 1)", "Vera " & u)
+        Matricula(aluno, 2026)
+        Abre("lblDiversos", "TabFotos")
+        Assert.Contains("Indique o processo ou o nome do aluno.", d.Click("btProcurar").Messages)
+        d.Answer("OK")
+        d.SetValue("txtProcura", u)
+        Ok(d.Click("btProcurar"))
+        Dim g = d.Grid("DGFotos")
+        Assert.Contains(g.Rows, Function(r) r.Contains("Vera " & u))
+    End Sub
+
+    <Fact>
+    Public Sub ApagaNotasNegativasDasHabilitacoes()
+        Dim disc = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, NomeDisciplina) VALUES (0, @p0)", u)
+        Dim negativa = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota) VALUES (@p0, 1, 7)", disc)
+        Dim positiva = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota) VALUES (@p0, 2, 14)", disc)
+        Abre("lblDiversos", "tabAuxilios")
+        d.Click("btApagarNotasNegativasHab")
+        Assert.Contains("módulo(s) com classificação negativa", d.Value("lblInfo").Text)
+        d.Click("btApagar")
+        Ok(d.Answer("Sim"))
+        Const FK As String = "SELECT Fk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0"
+        Assert.Equal(-disc, CInt(Um(REC, FK, negativa)))
+        Assert.Equal(disc, CInt(Um(REC, FK, positiva)))
+    End Sub
+
+    <Fact>
+    Public Sub DadosDaEscolaGuardados()
+        Abre("lblDiversos")
+        Dim nif = d.Value("MenuEscola2.txtNIF").Text
+        d.SetValue("MenuEscola2.txtNIF", "123")
+        Assert.Contains("O Número de Contribuinte é inválido.", d.Click("MenuEscola2.btGravar").Messages)
+        d.Answer("OK")
+        d.SetValue("MenuEscola2.txtNIF", nif)
+        Dim fax = Now.ToString("2HHmmssff")
+        d.SetValue("MenuEscola2.txtFax", fax)
+        Ok(d.Click("MenuEscola2.btGravar"))
+        Assert.Equal(fax, CStr(Um(REC, "SELECT Fax FROM D_Escola WHERE Pk_Escola = 1")))
+        Assert.Equal(nif, CStr(Um(REC, "SELECT Nif FROM D_Escola WHERE Pk_Escola = 1")))
+    End Sub
+    <Fact>
+    Public Sub MudarAlunosDeTurma()
+        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+        Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Disciplina, Fk_GrupoOpcaoDisciplinar) VALUES (@p0, 0)", disc)
+        Dim turnos As New List(Of Integer)
+        For Each t In {"A", "B"}
+            Dim turma = d.Sql(REC, "INSERT INTO M_Turma (AnoLectivo, Designacao, Fk_Ano) VALUES (2026, @p0, 0)", u & t)
+            Dim oferta = d.Sql(REC, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_Escola, Fk_MatrizCurricular) VALUES (@p0, 1, @p1)", turma, matriz)
+            turnos.Add(d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta))
+            d.Sql(REC, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo) VALUES (@p0, 1, 1)", turnos.Last())
+        Next
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 99, 1)", "Luis " & u)
+        Dim m = d.Sql(REC, "INSERT INTO M_Matricula (Fk_Aluno) VALUES (@p0)", aluno)
+        Dim linha = d.Sql(REC, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", m, turnos(0))
+        Abre("lblDiversos", "tabAuxilios")
+        d.Click("btMudancaTurma")
+        d.SetValue("cmbTurma", u & "A")
+        Assert.Equal("Luis " & u, d.Grid("DGAlunos").Cell(0, "dgtAluno"))
+        d.SetValue("cmbTurmaDestino", u & "B")
+        d.Click("btMudar")
+        Ok(d.Answer("Sim"))
+        Assert.Equal(turnos(1), CInt(Um(REC, "SELECT Fk_OfertaTurno FROM M_LinhaMatricula WHERE Pk_LinhaMatricula = @p0", linha)))
+    End Sub
+    <Fact>
+    Public Sub SalasDeExameAdicionarAlterarApagar()
+        Abre("lblExameRecup")
+        If d.Screen().Dialog IsNot Nothing Then d.Answer("OK")
+        d.Click("btSalas")
+        d.Click("btAdicionarSala")
+        d.SetValue("txtDesignacao", "Sala " & u)
+        d.SetValue("txtLutacao", "trinta")
+        Assert.Contains("A lotação tem que ser um valor inteiro.", d.Click("BtGravar").Messages)
+        d.Answer("OK")
+        d.SetValue("txtLutacao", "30")
+        Ok(d.Click("BtGravar"))
+        Assert.Equal(30, CInt(Um(REC, "SELECT Lutacao FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u)))
+        Dim i = Linha(d.Grid("DGSalas"), "dgtNomeSala", "Sala " & u)
+        Ok(d.SetCell("DGSalas", i, "dgtLutacao", "40"))
+        Assert.Equal(40, CInt(Um(REC, "SELECT Lutacao FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u)))
+        d.ClickCell("DGSalas", i, "dgtNomeSala")
+        Ok(d.Click("btApagar"))
+        Assert.Null(Um(REC, "SELECT Pk_SalaParaExame FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u))
+    End Sub
+    ''' <summary>A season of the active year, active (the others not, as GravaEpocaActiva leaves them).</summary>
+    Private Function EpocaAtiva() As Integer
+        d.Sql(REC, "UPDATE EpocaRecuperacao SET Activo = 0")
+        Return d.Sql(REC, "INSERT INTO EpocaRecuperacao (Activo, Ano, AnoLectivo, Bloqueado, Fk_Escola, NomeEpoca) VALUES (1, 2026, '2026/2027', 0, 1, @p0)", u)
+    End Function
+
+    <Fact>
+    Public Sub InscricoesRegistarExportarValidarApagar()
+        Dim epoca = EpocaAtiva()
+        Dim proc = 700000 + CInt(Now.ToString("ssfff"))
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, proc)
+        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+        Dim hab = d.Sql(REC, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno) VALUES (@p0)", aluno)
+        Dim hd = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_Disciplina, Fk_GrupoOpcaoDisciplina, Fk_HabilitacoesRecorrente) VALUES (@p0, 0, @p1)", disc, hab)
+        For m = 1 To 6
+            d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota) VALUES (@p0, @p1, @p2)", hd, m, If(m = 2, 7, 12))
+        Next
+        Abre("lblExameRecup")
+        d.SetValue("txtProcurar", "abc")
+        Assert.Contains("Numero de Processo Inválido.", d.PressEnter("txtProcurar").Messages)
+        d.Answer("OK")
+        d.SetValue("txtProcurar", CStr(proc))
+        Ok(d.PressEnter("txtProcurar"))
+        Assert.Equal("Rui " & u, d.Grid("DGListaAlunosInscritos").Rows.Last().Last())
+        Ok(d.SetCell("DGDisciplinas", 0, "dgtMod2", "True"))
+        Assert.Contains(Ok(d.Click("btGuardar")).Messages, Function(m) m.StartsWith("Registos guardados."))
+        d.Answer("OK")
+        Const INSCRITO As String = "SELECT i.Pk_InscricaoExame FROM InscricaoExame i JOIN ExameRecuperacao e ON e.Pk_ExameRecuperacao = i.Fk_ExameRecuperacao WHERE e.Fk_EpocaRecuperacao = @p0 AND i.Fk_Aluno = @p1 AND e.IDsModulos = '2'"
+        Assert.NotNull(Um(REC, INSCRITO, epoca, aluno))
+
+        Ok(d.Click("Button2"))
+        Assert.Equal("Inscricoes_" & u & ".xls", d.LastDownload().Name)
+        Assert.Contains("Rui " & u, d.LastDownload().Text)
+
+        d.Sql(REC, "UPDATE HabilitacoesRecorrenteDisciplinasModulo SET Nota = 15 WHERE Fk_HabilitacoesRecorrenteDisciplinas = @p0", hd)
+        d.Click("Button1")
+        Dim g = d.Grid("JShowErros.DG")
+        Dim i = Linha(g, "dgtAluno", "Rui " & u & " (" & proc & ")")
+        Assert.Equal("Disc " & u & " / 2", g.Cell(i, "dgtDisciplina"))
+        d.ClickCell("JShowErros.DG", i, "ckbApaga")
+        d.Click("JShowErros.Button1")
+        Ok(d.Answer("Sim"))
+        Assert.Null(Um(REC, INSCRITO, epoca, aluno))
+    End Sub
+    <Fact>
+    Public Sub CalendarioInscritosEMarcacaoComJuri()
+        Dim epoca = EpocaAtiva()
+        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+        Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos) VALUES (@p0, @p1, 0, '2')", disc, epoca)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 5, 1)", "Ana " & u)
+        d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame)
+        d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Juri " & u)
+        Abre("lblExameRecup", "tabCalendario")
+        d.ClickCell("DGListagemDisciplinas", Linha(d.Grid("DGListagemDisciplinas"), "dgtNomeDisciplina", "Disc " & u), "dgtNomeDisciplina")
+        d.ClickCell("DGMarcacaoProvasRecuperacao", 0, "dgtNomeModulo", twice:=True)
+        Assert.Contains(d.Grid("DGAlunos").Rows, Function(x) x.Contains("Ana " & u))
+        d.CloseForm()
+
+        d.ClickCell("DGMarcacaoProvasRecuperacao", 0, "dgtDataProvaRecuperacao", twice:=True)
+        d.SetValue("msktxtData", "20-07-2027")
+        d.SetValue("msmtxtHora", "09:30")
+        d.Click("btAdd")
+        d.SetValue("cmbProfessor", "Juri " & u)
+        Ok(d.Click("btAddProf"))
+        Assert.Equal("Juri " & u, d.Grid("DGProfessores").Rows.Last()(0))
+        Ok(d.Click("BtGravar"))
+        Dim r = d.Query(REC, "SELECT DataExEscrito, HoraExEscrito FROM ExameRecuperacao WHERE Pk_ExameRecuperacao = @p0", exame).Rows(0)
+        Assert.Equal(New Date(2027, 7, 20), CDate(r(0)))
+        Assert.Equal("09:30", CStr(r(1)))
+        Assert.NotNull(Um(REC, "SELECT Pk_ProfessorExameRecuperacao FROM ProfessorExameRecuperacao WHERE Fk_ExameRecuperacao = @p0", exame))
+    End Sub
+End Class
