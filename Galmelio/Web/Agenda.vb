@@ -92,9 +92,9 @@ Namespace TelsaTra.Agenda
         Public Property InPopulateMode As Boolean
 
         Private ReadOnly cmbMeses As New ComboBox With {.Dock = DockStyle.Top, .DropDownStyle = ComboBoxStyle.DropDownList}
-        Private ReadOnly dtpDia As New DateTimePicker With {.Dock = DockStyle.Top}
+        Private ReadOnly dtpDia As New DateTimePicker With {.Name = "dtpDia", .Dock = DockStyle.Top}
         Private ReadOnly lstHorario As New ListBox With {.Dock = DockStyle.Top, .Height = 120}
-        Private ReadOnly lstActividades As New ListBox With {.Dock = DockStyle.Fill}
+        Private ReadOnly lstActividades As New ListBox With {.Name = "lstActividades", .Dock = DockStyle.Fill}
         Private ReadOnly lblTempos As New Label With {.Dock = DockStyle.Bottom, .Height = 40}
         Private ReadOnly pnlBotoes As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 30}
         Private ReadOnly btNovo As New Button With {.Text = "Nova"}

@@ -1,0 +1,340 @@
+Imports Xunit
+
+''' <summary>
+''' A teacher (user of profile 2, linked to Ident.D_Professor, with an e-mail) who teaches the one discipline of a 12th-year
+''' class (Fk_Ano 16, one curricular distribution: modules 1-3) and is its DT, and a colleague of the school; two students
+''' enrolled in it (active), each with an e-mail, a guardian with an e-mail and a record of the discipline's modules.
+''' Every name carries a unique suffix, so the rows are this test's alone.
+''' </summary>
+Public Class TurmaDT
+    Public ReadOnly S As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+    Public ReadOnly Login As String = "dt" & S
+    Public ReadOnly Senha As String = "senha" & S
+    Public IdProfessor, IdTurma As Integer
+    Public IdAluno(1), IdLinhaMatricula(1), IdHabModulo1(1) As Integer
+
+    Public Sub New(d As Driver)
+        Dim u = d.Sql("ConexaoUtilizadores", "INSERT INTO Utilizador (Login, Password, Email) VALUES (@p0, @p1, @p2)", Login, Senha, Login & "@example.org")
+        d.Sql("ConexaoUtilizadores", "INSERT INTO UtilizadorNoPerfil (FK_Utilizador, FK_PerfilDaAplicacao) VALUES (@p0, 2)", u)
+        d.Sql("ConexaoUtilizadores", "INSERT INTO NomesUtilizadores (FK_Utilizador, Nome) VALUES (@p0, @p1)", u, "Professor " & S)
+        IdProfessor = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NomeReduzido, Fk_Escola, Apagado, Email) VALUES (@p0, @p1, 1, 0, @p2)", "Professor " & S, "Prof " & S, Login & "@example.org")
+        d.Sql("IdentCnnStr", "INSERT INTO D_LigacaoUtilizadorProfessor (Fk_Professor, Fk_Utilizador) VALUES (@p0, @p1)", IdProfessor, u)
+        d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NomeReduzido, Fk_Escola, Apagado, Email) VALUES (@p0, @p1, 1, 0, @p2)", "Colega " & S, "Col " & S, "colega" & S & "@example.org")
+        Dim curso = d.Sql("RecorrenteCnnStr", "INSERT INTO C_Curso (Nome, Abreviatura, Fk_Escola) VALUES (@p0, @p1, 1)", "Curso " & S, "C" & S)
+        Dim disciplina = d.Sql("RecorrenteCnnStr", "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Português " & S, "PT" & S)
+        Dim matriz = d.Sql("RecorrenteCnnStr", "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, 1)", curso, disciplina)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO C_DistribuicaoCurricular (Ano, Fk_MatrizCurricular, Fk_Escola, Ordem) VALUES (16, @p0, 1, 1)", matriz)
+        IdTurma = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, Fk_ProfessorDirectorTurma, FK_Escola) VALUES (@p0, 2026, 16, @p1, 1)", "T" & S, IdProfessor)
+        Dim oferta = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, 1, 10, 5)", IdTurma, matriz)
+        Dim turno = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", oferta)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", IdProfessor, turno)
+        For i = 0 To 1
+            Dim processo = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 FROM I_IdentAluno").Rows(0)(0))
+            IdAluno(i) = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento, Email) VALUES (@p0, @p1, 1, '2000-01-01', @p2)", "Aluno" & i & " " & S, processo, "aluno" & i & S & "@example.org")
+            Dim ee = d.Sql("RecorrenteCnnStr", "INSERT INTO D_EncarregadoEducacao (Nome, Email) VALUES (@p0, @p1)", "EE" & i & " " & S, "ee" & i & S & "@example.org")
+            Dim matricula = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva, EncarregadoEducacao) VALUES (@p0, @p1, 1, '2026-09-14', 1, @p2)", IdAluno(i), i + 1, ee)
+            IdLinhaMatricula(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 6)", matricula, turno)
+            Dim h = d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrente (Fk_Aluno, Fk_Curso) VALUES (@p0, @p1)", IdAluno(i), curso)
+            Dim hd = d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, Fk_Disciplina, Fk_GrupoOpcaoDisciplina, NomeDisciplina) VALUES (@p0, @p1, 0, @p2)", h, disciplina, "Português " & S)
+            For m = 3 To 1 Step -1
+                IdHabModulo1(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota) VALUES (@p0, @p1, 0)", hd, m)
+            Next
+        Next
+    End Sub
+End Class
+
+''' <summary>Área Docente part 2 (issue 15): Avaliações, Actas, Estatuto Aluno and Emails, as the DT of a class.</summary>
+<Collection("Programa")>
+Public Class AvaliacoesTests
+    Private ReadOnly d As Driver
+
+    Public Sub New(f As ProgramaFixture)
+        d = f.Driver
+    End Sub
+
+    Private Function Entra(t As TurmaDT, menu As String) As Ecra
+        Dim e = d.LogOn(t.Login, t.Senha)
+        Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
+        Return d.Click(menu)
+    End Function
+
+    Private Function Linhas(grid As String) As List(Of String)
+        Return d.Grid(grid).Rows.Select(Function(r) String.Join("|", r)).ToList()
+    End Function
+
+    ''' <summary>The e-mails the SMTP stand-in received while f ran (its .eml files, headers and decoded body).</summary>
+    Private Shared Function Emails(f As Action) As List(Of String)
+        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "w15-smtp-" & Guid.NewGuid().ToString("N"))
+        Dim smtp As New SmtpStandIn.Servidor(2525, pasta)
+        smtp.Iniciar()
+        Try
+            f()
+        Finally
+            smtp.Parar()
+        End Try
+        If Not IO.Directory.Exists(pasta) Then Return New List(Of String)
+        Return IO.Directory.GetFiles(pasta, "*.eml").Select(Function(x) IO.File.ReadAllText(x)).ToList()
+    End Function
+
+    <Fact>
+    Public Sub NotasDoModuloGravadasComADataEVistasNasClassificacoesGlobais()
+        Dim t As New TurmaDT(d)
+        Entra(t, "LblAvaliacoes")
+        Assert.Equal({"Módulo 1", "Módulo 2", "Módulo 3"}, Linhas("DGSeleccaoModulo"))
+        d.ClickCell("DGSeleccaoModulo", 0, "dgtModulo")
+        Dim notas = d.Grid("DGNotasPorModulo")
+        Assert.Equal({"Aluno0 " & t.S, "Aluno1 " & t.S}, notas.Rows.Select(Function(r) r(notas.Columns.IndexOf("dgtNome"))))
+
+        Dim e = d.SetCell("DGNotasPorModulo", 0, "dgtNotaMatricula", "25")
+        Assert.Contains("A avaliação da disciplina tem que ser um valor entre 0 e 20.", e.Messages)
+        d.Answer("OK")
+        d.SetCell("DGNotasPorModulo", 0, "dgtNotaMatricula", "15")
+        e = d.ClickCell("DGNotasPorModulo", 0, "dgtData", twice:=True)
+        Assert.Equal("JData", e.Dialog)
+        d.SetValue("txtData", "03-10-2026")
+        d.Click("cmdOK")
+        Assert.Equal("03-10-2026", d.Grid("DGNotasPorModulo").Cell(0, "dgtData"))
+        d.Click("BtGravar")
+        Dim hab = d.Query("RecorrenteCnnStr", "SELECT Nota, DataNota FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0", t.IdHabModulo1(0)).Rows(0)
+        Assert.Equal(15D, CDec(hab("Nota")))
+        Assert.Equal(New Date(2026, 10, 3), CDate(hab("DataNota")))
+        Dim lin = d.Query("RecorrenteCnnStr", "SELECT Nota, Data FROM M_LinhaMatriculaModulo WHERE Fk_LinhaMatricula = @p0 AND Fk_Modulo = 1", t.IdLinhaMatricula(0)).Rows(0)
+        Assert.Equal(15D, CDec(lin("Nota")))
+        Assert.Equal(New Date(2026, 10, 3), CDate(lin("Data")))
+
+        ' Classificações Globais (the DT's tab): the 12th year's first module is the M7 column.
+        d.SelectTab("TabClassificacoesDT")
+        Assert.Equal(2, d.Grid("DG").Rows.Count)
+        Dim globais = d.Grid("DGDisc")
+        Assert.Equal("Português " & t.S, globais.Cell(0, "dgtDisciplina"))
+        Assert.Equal("15", globais.Cell(0, "dgt12M1"))
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub PercursoListaOPercursoAnteriorDeUmAlunoSemMatriculaNoBasico()
+        Dim t As New TurmaDT(d)
+        d.Sql("IdentCnnStr", "INSERT INTO D_PercursoEscolarAluno (Fk_Aluno, AnoLectivo, AnoLectivoTexto, NomeEscola, FK_AnoEscolar, NomeAnoEscolar) VALUES (@p0, 2019, '2019/2020', @p1, 9, '9º ano')", t.IdAluno(0), "Escola Anterior " & t.S)
+        Entra(t, "LblAvaliacoes")
+        d.SelectTab("TabPercurso")
+        Dim p = Linhas("DGPercurso")
+        Assert.Equal(2, p.Count)
+        Assert.StartsWith("2019/2020||9º ano|Escola Anterior " & t.S, p(0))
+        Assert.StartsWith("2026/27|", p(1))
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub AgendaMarcaUmaActividadeComHorasEApagaA()
+        Dim t As New TurmaDT(d)
+        Entra(t, "LblAvaliacoes")
+        d.SelectTab("TabAgenda")
+        Dim dia = d.Value("dtpDia").Text
+        Dim e = d.Click("Nova")
+        Assert.Contains("Descrição", e.Messages)
+        d.SetValue("TextBox", "Teste de Português")
+        d.Answer("OK")
+        d.SetValue("TextBox", "10:10")
+        d.Answer("OK")
+        d.SetValue("TextBox", "10:55")
+        d.Answer("OK")
+        Dim item = "10:10-10:55 Português " & t.S & ": Teste de Português"
+        Assert.Equal({item}, d.Value("lstActividades").Items)
+        Dim r = d.Query("RecorrenteCnnStr", "SELECT Descricao, Data, HoraInicio, HoraTermo, Fk_Professor FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma)
+        Assert.Equal({"Teste de Português", dia, "10:10", "10:55", CStr(t.IdProfessor)},
+                     {CStr(r.Rows(0)(0)), CDate(r.Rows(0)(1)).ToString("dd-MM-yyyy"), CStr(r.Rows(0)(2)), CStr(r.Rows(0)(3)), CStr(r.Rows(0)(4))})
+
+        ' A second entry on the same day is asked about; answering no saves nothing.
+        d.Click("Nova")
+        d.SetValue("TextBox", "Outro teste")
+        d.Answer("OK")
+        d.Answer("OK")
+        e = d.Answer("OK")
+        Assert.Contains("Já existe uma marcação para este dia. Deseja continuar?", e.Messages)
+        d.Answer("Não")
+        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT 1 FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
+
+        d.SetValue("lstActividades", item)
+        e = d.Click("Eliminar")
+        Assert.Contains("Eliminar registo?", e.Messages)
+        d.Answer("Sim")
+        Assert.Empty(d.Value("lstActividades").Items)
+        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT 1 FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
+        d.Sair()
+    End Sub
+
+    ''' <summary>Fills the open convocation (Convocatoria) with date, hour, president, secretary, one agenda item and one member, and saves it.</summary>
+    Private Sub EscreveConvocatoria(t As TurmaDT, encerrada As Boolean)
+        d.SetValue("txtData", "05-01-2027")
+        d.SetValue("txtHora", "18:00")
+        d.SetValue("cmbPresidente", "Professor " & t.S)
+        d.SetValue("cmbSecretario", "Professor " & t.S)
+        d.Click("btNovoTrabalho")
+        d.SetCell("DGOrdemTrabalhos", 0, "1", "Avaliação intercalar")
+        d.Click("Convocatoria1.BtNovo")
+        d.SetCell("DGOutrosElemtosActa", 0, "1", "Psicologia")
+        d.SetCell("DGOutrosElemtosActa", 0, "2", "Dra. Ana " & t.S)
+        d.SetValue("TxtTextoActa", "Acta da reunião")
+        d.SetValue("ckbEncerrada", encerrada.ToString())
+        d.Click("Convocatoria1.BtGravar")
+    End Sub
+
+    <Fact>
+    Public Sub ActasListaCriaEApaga()
+        Dim t As New TurmaDT(d)
+        Entra(t, "LblActas")
+        Assert.Empty(d.Grid("DGListagemActas").Rows)
+        d.Click("ListagemActas5.BtNovo")
+        Dim e = d.Click("Convocatoria1.BtGravar")
+        Assert.Contains("Data inválida.", e.Messages)
+        d.Answer("OK")
+        EscreveConvocatoria(t, False)
+        Assert.Equal({"05/01/2027|18:00"}, d.Grid("DGListagemActas").Rows.Select(Function(r) r(1) & "|" & r(2)))
+        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EquipaPedagogicaActas WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
+
+        d.ClickCell("DGListagemActas", 0, "1")
+        e = d.Click("ListagemActas5.BtApagar")
+        Assert.Contains("Apagar a Convocatória seleccionada?", e.Messages)
+        d.Answer("Sim")
+        Assert.Empty(d.Grid("DGListagemActas").Rows)
+        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EquipaPedagogicaActas WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub ConvocatoriaEscritaEncerradaEEnviadaAosProfessoresDaTurma()
+        Dim t As New TurmaDT(d)
+        Entra(t, "LblActas")
+        d.Click("ListagemActas5.BtNovo")
+        EscreveConvocatoria(t, True)
+        d.ClickCell("DGListagemActas", 0, "1")
+        Assert.Equal("05-01-2027", d.Value("txtData").Text)
+        Assert.Equal("Professor " & t.S, d.Value("cmbSecretario").Text)
+        Assert.Equal({"Avaliação intercalar"}, d.Grid("DGOrdemTrabalhos").Rows.Select(Function(r) r(1)))
+        Assert.Equal({"Psicologia|Dra. Ana " & t.S}, d.Grid("DGOutrosElemtosActa").Rows.Select(Function(r) r(1) & "|" & r(2)))
+        Assert.Equal("Acta da reunião", d.Value("TxtTextoActa").Text)
+        Assert.False(d.Value("Convocatoria1.BtGravar").Enabled)
+
+        Dim eml = Emails(Sub()
+                             Dim e = d.Click("btE")
+                             Assert.Contains("Deseja enviar a convocatória por email a todos os professores da turma?", e.Messages)
+                             d.Answer("Sim")
+                         End Sub)
+        Dim m = Assert.Single(eml)
+        Assert.Contains("To: " & t.Login & "@example.org", m)
+        Assert.Contains("Subject: =?utf-8?Q?Reuni=C3=A3o=20Conselho=20de=20Turma?=", m)
+        Dim corpo = Text.Encoding.UTF8.GetString(Convert.FromBase64String(m.Substring(m.IndexOf(vbCrLf & vbCrLf) + 4)))
+        Assert.Contains("no dia 05-01-2027, pelas 18:00 horas", corpo)
+        Assert.Contains("1 - Avaliação intercalar", corpo)
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub EstatutoAlunoMedidaCorrectivaGravadaListadaEApagada()
+        Dim t As New TurmaDT(d)
+        Entra(t, "lblEstatutoAluno")
+        d.ClickCell("DGAlunos", 1, "1")
+        Dim e = d.Click("btNovaMedida")
+        Assert.Equal("JMedidaCorrectiva", e.Dialog)
+        d.SetValue("TxtMedida", "Trabalho de casa")
+        d.SetValue("txtAvaliacao", "Satisfaz")
+        d.SetValue("txtRFJ", "2")
+        d.SetValue("txtRFI", "1")
+        d.Click("BtGravar")
+        Dim r = d.Query("RecorrenteCnnStr", "SELECT Modalidade, Avaliacao, FaltasJustificadasRecupera, FaltasInJustificadasRecupera FROM EstatutoAlunoMedidasCorrectivas m JOIN M_LinhaMatricula l ON l.Fk_Matricula = m.Fk_Matricula WHERE l.Pk_LinhaMatricula = @p0", t.IdLinhaMatricula(1))
+        Assert.Equal({"Trabalho de casa", "Satisfaz", "2", "1"}, r.Rows(0).ItemArray.Select(Function(x) CStr(x)))
+        Assert.Equal({"Trabalho de casa|Satisfaz|2|1"}, d.Grid("DGMedidas").Rows.Select(Function(x) String.Join("|", x.Skip(1))))
+
+        ' Deleting asks first: "Não" keeps it, "Sim" deletes it.
+        d.ClickCell("DGMedidas", 0, "1")
+        e = d.Click("btApagaMedida")
+        Assert.Contains("Eliminar a Medida Correctiva seleccionada?", e.Messages)
+        d.Answer("Não")
+        Assert.Single(d.Grid("DGMedidas").Rows)
+        d.Click("btApagaMedida")
+        d.Answer("Sim")
+        Assert.Empty(d.Grid("DGMedidas").Rows)
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub EstatutoAlunoProvaDeRecuperacaoGravadaEListada()
+        Dim t As New TurmaDT(d)
+        Entra(t, "lblEstatutoAluno")
+        d.ClickCell("DGAlunos", 0, "1")
+        Dim e = d.Click("btNovaProva")
+        Assert.Equal("JMedidaRecuperacao", e.Dialog)
+        d.SetValue("TxtMedida", "Prova escrita")
+        d.SetValue("txtAvaliacao", "Não satisfaz")
+        d.SetValue("txtRFI", "3")
+        d.Click("BtGravar")
+        Assert.Equal({"Prova escrita|Não satisfaz|0|3"}, d.Grid("DGProvas").Rows.Select(Function(x) String.Join("|", x.Skip(1))))
+        Dim r = d.Query("RecorrenteCnnStr", "SELECT Modalidade FROM EstatutoAlunoProvasRecuperacao p JOIN M_LinhaMatricula l ON l.Fk_Matricula = p.Fk_Matricula WHERE l.Pk_LinhaMatricula = @p0", t.IdLinhaMatricula(0))
+        Assert.Equal("Prova escrita", CStr(r.Rows(0)(0)))
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub EmailNormalComAnexoAoDocenteEscolhidoEVistoNosEnviados()
+        Dim t As New TurmaDT(d)
+        Dim anexo = IO.Path.Combine(IO.Path.GetTempPath(), "anexo" & t.S & ".txt")
+        IO.File.WriteAllText(anexo, "conteúdo do anexo")
+        Entra(t, "lblEmails")
+        Dim e = d.Click("btEnviarEmailNormal")
+        Assert.Contains("Não indicou o(s) Destinatário(s) do Email.", e.Messages)
+        d.Answer("OK")
+        d.Click("btListaDocentes")
+        Dim docentes = d.Grid("DGDocentes")
+        Dim linha = docentes.Rows.FindIndex(Function(x) x(docentes.Columns.IndexOf("dgtNome")) = "Colega " & t.S)
+        d.ClickCell("DGDocentes", linha, "dgcEscolhido")
+        d.Click("BtOK")
+        Assert.Equal("colega" & t.S & "@example.org", d.Value("txtEmailNormalDest").Text)
+        d.Click("btNovoAnexoEmailNormal")
+        d.SetValue("ComboBox", anexo)
+        d.Answer("Open")
+        Assert.Equal({IO.Path.GetFileName(anexo)}, Linhas("DGEmailNormalAnexos"))
+        d.SetValue("txtEmailNormalAssunto", "Reunião " & t.S)
+        d.SetValue("txtEmailNormalTexto", "Segue o anexo.")
+        Dim m = Assert.Single(Emails(Sub() d.Click("btEnviarEmailNormal")))
+        Assert.Contains("To: colega" & t.S & "@example.org", m)
+        Assert.Contains(IO.Path.GetFileName(anexo), m)
+
+        ' The sent e-mail, logged as sent, with its attachment.
+        Dim r = d.Query("RecorrenteCnnStr", "SELECT Enviado, Erro FROM EmailEnviado WHERE Assunto_Email = @p0", "Reunião " & t.S).Rows(0)
+        Assert.Equal({"True", ""}, {CBool(r(0)).ToString(), CStr(r(1))})
+        Assert.Equal("Colega " & t.S, d.Grid("DGEmails").Cell(0, "dgtDestinatario"))
+        d.ClickCell("DGEmails", 0, "dgtAssunto")
+        Assert.Equal("Reunião " & t.S, d.Value("txtAssunto").Text)
+        Assert.Equal(IO.Path.GetFileName(anexo), d.Value("lblNome").Text)
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub EmailAosAlunosEEncarregadosDaTurmaEApagadoDosEnviados()
+        Dim t As New TurmaDT(d)
+        Entra(t, "lblEmails")
+        d.SelectTab("TabPage2")
+        Assert.Equal(2, d.Grid("DGAlunos").Rows.Count)
+        Dim e = d.Click("btEnviarEmailTurma")
+        Assert.Contains("Não indicou o Assunto do Email.", e.Messages)
+        d.Answer("OK")
+        d.SetValue("txtAssuntoTurma", "Turma " & t.S)
+        d.SetValue("txtTextoEmailTurma", "Aviso à turma.")
+        d.SetValue("chkTodosAlunos", "True")
+        d.SetValue("chkTodosEE", "True")
+        Dim eml = Emails(Sub() d.Click("btEnviarEmailTurma"))
+        Assert.Equal(4, eml.Count)
+        For Each para In {"aluno0", "ee0", "aluno1", "ee1"}
+            Assert.Single(eml, Function(m) m.Contains("To: " & para & t.S & "@example.org"))
+        Next
+        Assert.Equal(4, d.Grid("DGEmails").Rows.Count)
+
+        d.ClickCell("DGEmails", 0, "dgtAssunto")
+        e = d.Click("btApagar")
+        Assert.Contains("Apagar o Email seleccionado?", e.Messages)
+        d.Answer("Sim")
+        Assert.Equal(3, d.Grid("DGEmails").Rows.Count)
+        Assert.Equal(3, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EmailEnviado WHERE Assunto_Email = @p0", "Turma " & t.S).Rows.Count)
+        d.Sair()
+    End Sub
+End Class
