@@ -328,6 +328,7 @@ Public Class AvaliacoesTests
             Assert.Single(eml, Function(m) m.Contains("To: " & para & t.S & "@example.org"))
         Next
         Assert.Equal(4, d.Grid("DGEmails").Rows.Count)
+        Assert.All(d.Query("RecorrenteCnnStr", "SELECT Enviado FROM EmailEnviado WHERE Assunto_Email = @p0", "Turma " & t.S).Rows.Cast(Of DataRow), Sub(r) Assert.True(CBool(r(0))))
 
         d.ClickCell("DGEmails", 0, "dgtAssunto")
         e = d.Click("btApagar")
