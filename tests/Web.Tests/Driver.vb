@@ -262,17 +262,26 @@ Public Class Driver
         Return e
     End Function
 
-    ''' <summary>Closes every open form (dialogs topmost first) until the last step's action has ended.</summary>
+    ''' <summary>Closes every open form (dialogs topmost first) until none is left and the last step's action has ended;
+    ''' a box the closing opens (unsaved changes…) is closed in the next round.</summary>
     Private Sub CloseAll()
-        For i = 1 To 20
-            OnUi(Function()
-                     For Each f In WF.Application.OpenForms.Cast(Of WF.Form).Reverse().ToList()
-                         f.Close()
-                         f.Dispose()
-                     Next
-                     Return True
-                 End Function)
-            If _pending.WaitOne(100) AndAlso OnUi(Function() WF.Application.OpenForms.Count = 0) Then Exit For
+        Dim closing = 0
+        For i = 1 To 50
+            Threading.Interlocked.Increment(closing)
+            _ui.BeginInvoke(New WF.MethodInvoker(Sub()
+                                                      Try
+                                                          Enter()
+                                                          For Each f In WF.Application.OpenForms.Cast(Of WF.Form).Reverse().ToList()
+                                                              f.Close()
+                                                              f.Dispose()
+                                                          Next
+                                                      Catch ex As Exception
+                                                      Finally
+                                                          Threading.Interlocked.Decrement(closing)
+                                                      End Try
+                                                  End Sub))
+            Thread.Sleep(50)
+            If _pending.WaitOne(0) AndAlso closing = 0 AndAlso OnUi(Function() WF.Application.OpenForms.Count = 0) Then Exit For
         Next
         _main = Nothing
     End Sub
@@ -419,7 +428,9 @@ Public Class Driver
                     End Function)
     End Function
 
+    ''' <summary>A cell's text as shown; an image cell's value (a resource handle gives its name).</summary>
     Private Shared Function CellText(c As WF.DataGridViewCell) As String
+        If TypeOf c Is WF.DataGridViewImageCell Then Return Convert.ToString(c.Value)
         Try
             Return Convert.ToString(c.FormattedValue)
         Catch ex As Exception

@@ -70,6 +70,17 @@ Public Class WebTests
     End Sub
 
     <Fact>
+    Public Sub AdministradorAbreOsEcrasDaAreaAdministrativa()
+        d.LogOn(ADMIN, SENHA)
+        d.Click("LblAreaAdministrativa")
+        For Each menu In {"lblAlunos", "LblCursos", "LblTurmas", "lblExameRecup", "lblDiversos"}
+            Dim e = d.Click(menu)
+            Assert.True(e.Errors.Count = 0 AndAlso e.Dialog Is Nothing, menu & ": " & e.Dialog & " " & String.Join(" | ", e.Messages.Concat(e.Errors)))
+        Next
+        Assert.Contains("Ano Lectivo", d.Value("TabDiversos").Items)
+    End Sub
+
+    <Fact>
     Public Sub SenhaErradaFicaNoLoginComAMensagem()
         Dim e = d.LogOn(ADMIN, "errada")
         Assert.False(e.LoggedOn)
