@@ -218,7 +218,7 @@ Public Class Driver
     Private Shared Function FindIn(roots As List(Of WF.Control), name As String) As WF.Control
         Dim tests As Func(Of WF.Control, Boolean)() = {
             Function(x) x.Name = name,
-            Function(x) x.GetType().Name = name,
+            Function(x) x.GetType().Name = name AndAlso Not (TypeOf x Is WF.ComboBox AndAlso CType(x, WF.ComboBox).DropDownStyle = WF.ComboBoxStyle.DropDownList),
             Function(x) (TypeOf x Is WF.ButtonBase OrElse TypeOf x Is WF.Label OrElse TypeOf x Is WF.TabPage) AndAlso String.Equals(Plain(x.Text), name, StringComparison.OrdinalIgnoreCase)}
         For Each t In tests
             For Each r In roots
