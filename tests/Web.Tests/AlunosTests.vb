@@ -1,0 +1,187 @@
+Imports Xunit
+
+''' <summary>Área Administrativa › Alunos (issue 16): each job as the administrator does it, on students made here.</summary>
+<Collection("Programa")>
+Public Class AlunosTests
+    Private Const R As String = "RecorrenteCnnStr"
+    Private Const I As String = "IdentCnnStr"
+    Private ReadOnly d As Driver
+    ' A suffix and process numbers of this run, so the rows are this test's own.
+    Private ReadOnly S As String = Now.ToString("HHmmssfff")
+    Private ReadOnly P As Integer = 700000 + CInt(Now.Ticks Mod 200000)
+
+    Public Sub New(f As ProgramaFixture)
+        d = f.Driver
+    End Sub
+
+    Private Function Aluno(nome As String, processo As Integer, Optional nif As String = Nothing) As Integer
+        Return d.Sql(I, "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento, Sexo, NFiscal, Id_TipoDocIdent) VALUES (@p0, @p1, 1, '2001-02-03', 'F', @p2, 9)", nome, processo, nif)
+    End Function
+
+    ' A NIF of this run: eight digits and the check digit as the program's ValidaNIF computes it.
+    Private Function Nif() As String
+        Dim b = CStr(20000000 + CInt(Now.Ticks Mod 70000000))
+        Dim soma = Enumerable.Range(0, 8).Sum(Function(k) CInt(CStr(b(k))) * (k + 2))
+        Return b & (soma Mod 11) Mod 10
+    End Function
+
+    ' A class of this school year (10th year, key 14) with one discipline, and the student enrolled in it; gives the class.
+    Private Function Matricula(idAluno As Integer) As Integer
+        Dim curso = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, Fk_Escola) VALUES (@p0, @p1, @p1, 1)", "Curso " & S, "C" & S)
+        Dim disc = d.Sql(R, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Português " & S, "P" & S)
+        Dim matriz = d.Sql(R, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, 1)", curso, disc)
+        Dim turma = d.Sql(R, "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, FK_Escola) VALUES (@p0, 2026, 14, 1)", "T" & S)
+        Dim oferta = d.Sql(R, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, 1, 10, 5)", turma, matriz)
+        Dim turno = d.Sql(R, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", oferta)
+        Dim mat = d.Sql(R, "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, 1, '1', '2026-09-14', '1')", idAluno)
+        d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", mat, turno)
+        Return turma
+    End Function
+
+    ' The SIGE3 stand-in on its port with a folder of this test (the port is shared: wait while another test holds it).
+    Private Function Sige3(pasta As String) As Diagnostics.Process
+        Dim exe = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/sige3/bin/Debug/Sige3StandIn.exe"))
+        For k = 1 To 120
+            Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 8036)
+            Try
+                l.Start() : l.Stop() : Exit For
+            Catch ex As Net.Sockets.SocketException
+                Threading.Thread.Sleep(1000)
+            End Try
+        Next
+        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", """" & exe & """ 8036 """ & pasta & """") With {.UseShellExecute = False})
+        Threading.Thread.Sleep(1500)
+        Return p
+    End Function
+
+    Private Function Alunos() As Ecra
+        Dim e = d.LogOn("admin", "admin")
+        Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
+        d.Click("LblAreaAdministrativa")
+        Return d.Click("lblAlunos")
+    End Function
+
+    Private Function Procura(texto As String) As Ecra
+        d.SetValue("txtProcurar", texto)
+        Return d.PressEnter("txtProcurar")
+    End Function
+
+    Private Function Linha(base As String, sql As String, ParamArray valores() As Object) As DataRow
+        Return d.Query(base, sql, valores).Rows.Cast(Of DataRow).Single()
+    End Function
+
+    <Fact>
+    Public Sub ProcuraPorNumeroPorNomeESemResultado()
+        Aluno("Ana " & S & " Silva", P)
+        Aluno("Ana " & S & " Sousa", P + 1)
+        Dim e = Alunos()
+        Assert.Empty(e.Errors)
+
+        Procura(CStr(P + 1))
+        Assert.Equal("Ana " & S & " Sousa", d.Value("txtNome").Text)
+
+        e = Procura("Ana " & S)
+        Assert.Equal("JResultadosDaPesquisa", e.Dialog)
+        Dim g = d.Grid("DGResultados")
+        Assert.Equal({CStr(P), CStr(P + 1)}, g.Rows.Select(Function(x) x(0)).OrderBy(Function(x) x))
+        d.ClickCell("DGResultados", g.Rows.FindIndex(Function(x) x(0) = CStr(P)), 0, twice:=True)
+        Assert.Equal("Ana " & S & " Silva", d.Value("txtNome").Text)
+        Assert.Equal(CStr(P), d.Value("txtProcesso").Text)
+
+        e = Procura("Ninguem " & S)
+        Assert.Contains("Não foi encontrado nenhum(a) aluno(a).", e.Messages)
+        Assert.Empty(e.Errors)
+    End Sub
+
+    <Fact>
+    Public Sub NovoAlunoGravaDepoisDasValidacoesEGravaDeNovo()
+        Alunos()
+        d.Click("ProcurarIdentificacao2.btNovo")
+        d.SetValue("txtNome", "Bruno " & S)
+        d.Click("msktxtDataNascimento")
+        d.SetValue("txtData", "05-06-2002")
+        d.Click("cmdOK")
+        d.SetValue("rbtSexoMasculino", "True")
+        d.SetValue("txtNIF", "123456780")
+        d.SetValue("txtNomePai", "Carlos " & S)
+        Dim e = d.Click("btGravar")
+        Assert.Contains("NIF do Aluno inválido.", String.Join(vbLf, e.Messages))
+        d.Answer("OK")
+
+        Dim n = Nif()
+        d.SetValue("txtNIF", n)
+        e = d.Click("btGravar")
+        Assert.Contains("Dados gravados com sucesso.", e.Messages)
+        d.Answer("OK")
+        Dim row = Linha(I, "SELECT NumeroProcesso, NFiscal, Pai, Sexo, Nascimento FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)
+        Assert.Equal(n, row("NFiscal"))
+        Assert.Equal("Carlos " & S, row("Pai"))
+        Assert.Equal("M", row("Sexo"))
+        Assert.Equal(New Date(2002, 6, 5), row("Nascimento"))
+
+        ' Edited and saved again: the student is still valid and the change is stored.
+        d.SetValue("txtNomePai", "Daniel " & S)
+        e = d.Click("btGravar")
+        Assert.Contains("Dados gravados com sucesso.", e.Messages)
+        Assert.Equal("Daniel " & S, Linha(I, "SELECT Pai FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)(0))
+    End Sub
+    <Fact>
+    Public Sub ExportaOAlunoParaOSige3ComESemFoto()
+        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3-" & S)
+        Dim semTurma = Aluno("Eva " & S & " Livre", P + 2)
+        Dim idAluno = Aluno("Eva " & S & " Lima", P + 3)
+        Dim turma = Matricula(idAluno)
+        Using sige = Sige3(pasta)
+            Try
+                Alunos()
+                Procura(CStr(P + 2))
+                Dim e = d.Click("MenuIdentificacao1.btSige")
+                d.Answer("Sim")
+                e = d.Answer("Não")
+                Assert.Contains("Este aluno não se encontra matriculado.", e.Messages)
+                d.Answer("OK")
+
+                Procura(CStr(P + 3))
+                d.Click("MenuIdentificacao1.btSige")
+                Assert.Contains("Deseja atualizar a foto?", d.Answer("Sim").Messages)
+                e = d.Answer("Não")
+                Assert.Contains("Aluno Exportado com sucesso!", e.Messages)
+                Assert.Empty(e.Errors)
+                d.Answer("OK")
+                d.Click("MenuIdentificacao1.btSige")
+                d.Answer("Sim")
+                Assert.Contains("Aluno Exportado com sucesso!", d.Answer("Sim").Messages)
+            Finally
+                sige.Kill()
+            End Try
+        End Using
+        Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
+        Dim dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
+        Dim t = dados.Element("Turma").Elements.Single(Function(x) CStr(x.Element(NS + "ExternalID")) = "REC_" & turma)
+        Assert.Equal("T" & S, CStr(t.Element(NS + "Nome")))
+        Dim u = dados.Element("Utilizador").Elements.Single(Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(idAluno))
+        Assert.Equal("Eva " & S & " Lima", CStr(u.Element(NS + "Nome")))
+        Assert.Equal(CStr(P + 3), CStr(u.Element(NS + "Processo")))
+        Assert.Equal(CStr(t.Element(NS + "ID")), CStr(u.Element(NS + "TurmaID")))
+        Assert.DoesNotContain(dados.Element("Utilizador").Elements, Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(semTurma))
+    End Sub
+
+    <Fact>
+    Public Sub RepoeOLoginDoAlunoNoSite()
+        Aluno("Rui " & S & " Semdoc", P + 4)
+        Dim idAluno = Aluno("Rui " & S & " Reis", P + 5)
+        d.Sql(I, "UPDATE I_IdentAluno SET Bi = @p0 WHERE Pk_IdentAluno = @p1", "8" & (P + 5), idAluno)
+        Alunos()
+        Procura(CStr(P + 4))
+        d.Click("MenuIdentificacao1.btResetPW")
+        Dim e = d.Answer("Sim")
+        Assert.Contains("O aluno não tem número de identificação.", e.Messages)
+        d.Answer("OK")
+
+        Procura(CStr(P + 5))
+        Assert.Contains("Restaurar o login original para o aluno Rui " & S & " Reis?", d.Click("MenuIdentificacao1.btResetPW").Messages)
+        e = d.Answer("Sim")
+        Assert.Contains("Login e password regeneradas, o aluno pode entrar no site com o processo e nº de identificação.", e.Messages)
+        Assert.Equal(1, d.Query("ConexaoUtilizadores", "SELECT Login FROM Utilizador WHERE Login = @p0 AND Password = @p1", CStr(P + 5), "8" & (P + 5)).Rows.Count)
+    End Sub
+End Class
