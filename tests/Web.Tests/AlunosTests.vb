@@ -27,7 +27,7 @@ Public Class AlunosTests
 
     ' A class of this school year (10th year, key 14) with one discipline, and the student enrolled in it; gives the class.
     Private Function Matricula(idAluno As Integer) As Integer
-        Dim curso = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, Fk_Escola) VALUES (@p0, @p1, @p1, 1)", "Curso " & S, "C" & S)
+        Dim curso = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, Fk_Escola, Fk_SistemaEnsino) VALUES (@p0, @p1, @p1, 1, 2)", "Curso " & S, "C" & S)
         Dim disc = d.Sql(R, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Português " & S, "P" & S)
         Dim matriz = d.Sql(R, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, 1)", curso, disc)
         Dim turma = d.Sql(R, "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, FK_Escola) VALUES (@p0, 2026, 14, 1)", "T" & S)
@@ -183,5 +183,60 @@ Public Class AlunosTests
         e = d.Answer("Sim")
         Assert.Contains("Login e password regeneradas, o aluno pode entrar no site com o processo e nº de identificação.", e.Messages)
         Assert.Equal(1, d.Query("ConexaoUtilizadores", "SELECT Login FROM Utilizador WHERE Login = @p0 AND Password = @p1", CStr(P + 5), "8" & (P + 5)).Rows.Count)
+    End Sub
+    <Fact>
+    Public Sub ListaOsMatriculadosEAbreAMatriculaSemFaturacao()
+        Dim idAluno = Aluno("Ines " & S & " Matos", P + 6)
+        Matricula(idAluno)
+        Alunos()
+        Dim e = d.Click("ckbAlunosMatriculados")
+        Assert.Equal("JResultadosDaPesquisa", e.Dialog)
+        Dim g = d.Grid("DGResultados")
+        Dim k = g.Rows.FindIndex(Function(x) x(0) = CStr(P + 6))
+        Assert.True(k >= 0)
+        d.ClickCell("DGResultados", k, 0, twice:=True)
+        Assert.Equal("Ines " & S & " Matos", d.Value("txtNome").Text)
+        Dim tabs = d.Value("TabAlunos").Items
+        Assert.Contains(tabs, Function(x) x.Contains("Matr"))
+        Assert.DoesNotContain(tabs, Function(x) x.Contains("Fatura"))
+        Assert.Single(d.Value("MenuMatriculaNew1.cmbMatriculas").Items)
+    End Sub
+
+    <Fact>
+    Public Sub ExportaTurmasParaOSige3DepoisDeConfigurarOsEscaloes()
+        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3t-" & S)
+        Dim idAluno = Aluno("Luis " & S & " Lobo", P + 7)
+        Matricula(idAluno)
+        d.Sql(R, "DELETE FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026")
+        Using sige = Sige3(pasta)
+            Try
+                Alunos()
+                d.Click("ProcurarIdentificacao2.btSige")
+                Dim g = d.Grid("DGTurmas")
+                d.SetCell("DGTurmas", g.Rows.FindIndex(Function(x) x(1) = "T" & S), "dgtSeleccionar", "True")
+                Dim e = d.Click("JActualizaTurmasSige.cmdGo")
+                Assert.Contains("Ainda não configurou os Escalões (botão 'E').", e.Messages)
+                d.Answer("OK")
+
+                d.Click("btEquivalencias")
+                d.SetValue("cmbEscalaoNormal", d.Value("cmbEscalaoNormal").Items.Last())
+                d.Click("JEquivalenciaEscaloesSige3.cmdGo")
+                Assert.NotEqual(0, d.Query(R, "SELECT IDEscalaoNormalSIGE3_Recorrente FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026").Rows(0)(0))
+                e = d.Click("JActualizaTurmasSige.cmdGo")
+                Assert.Equal("MyYesOrNoMessageBox", e.Dialog)
+                e = d.Answer("Sim")
+                For k = 1 To 50
+                    If e.Messages.Any(Function(x) x.StartsWith("Foram actualizadas")) Then Exit For
+                    Threading.Thread.Sleep(200)
+                    e = d.Screen()
+                Next
+                Assert.Contains(e.Messages, Function(x) x.StartsWith("Foram actualizadas 1 Turmas num total de"))
+            Finally
+                sige.Kill()
+            End Try
+        End Using
+        Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
+        Dim dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
+        Assert.Single(dados.Element("Utilizador").Elements, Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(idAluno))
     End Sub
 End Class
