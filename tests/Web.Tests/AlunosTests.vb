@@ -104,16 +104,38 @@ Public Class AlunosTests
         d.SetValue("rbtSexoMasculino", "True")
         d.SetValue("txtNIF", "123456780")
         d.SetValue("txtNomePai", "Carlos " & S)
+        d.SetValue("cmbTipoIdentificacao", "Cartão do Cidadão")
+        d.SetValue("txtIdentificacao", "12345678 9ZZ9")
         Dim e = d.Click("btGravar")
         Assert.Contains("NIF do Aluno inválido.", String.Join(vbLf, e.Messages))
+        Assert.Contains("Número de identificação inválido.", String.Join(vbLf, e.Messages))
         d.Answer("OK")
 
+        ' A Cartão do Cidadão number with its check digit, and a postcode looked up in its dialog.
+        Dim cc = "1" & S.Substring(0, 7) & "0ZZ"
+        Dim soma = 0
+        For k = 0 To 10
+            Dim v = If(Char.IsDigit(cc(k)), AscW(cc(k)) - 48, AscW(cc(k)) - 55)
+            If k Mod 2 = 0 Then v *= 2 : If v > 9 Then v -= 9
+            soma += v
+        Next
+        cc &= CStr((10 - soma Mod 10) Mod 10)
+        d.SetValue("txtIdentificacao", cc)
+        Dim cp = d.Sql("GalmelioMISICnnStr", "INSERT INTO T_Codigos_Postais (Codigo, CP3, Localidade) VALUES (9899, @p0, @p1)", S.Substring(6, 3), "Vila " & S)
+        d.Click("btProcurarLocalidade")
+        d.SetValue("JCodigosPostais.txtCP4", "9899")
+        d.Click("btProcurar")
+        d.ClickCell("DGCodigos", d.Grid("DGCodigos").Rows.FindIndex(Function(x) x(2) = "Vila " & S), 0, twice:=True)
+        Assert.Equal("Vila " & S, d.Value("RegistoDadosAluno1.txtLocalidade").Text)
         Dim n = Nif()
         d.SetValue("txtNIF", n)
         e = d.Click("btGravar")
         Assert.Contains("Dados gravados com sucesso.", e.Messages)
         d.Answer("OK")
-        Dim row = Linha(I, "SELECT NumeroProcesso, NFiscal, Pai, Sexo, Nascimento FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)
+        Dim row = Linha(I, "SELECT NumeroProcesso, NFiscal, Pai, Sexo, Nascimento, Id_TipoDocIdent, OutroDocIdent, Id_Codigo_Postal FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)
+        Assert.Equal(5, row("Id_TipoDocIdent"))
+        Assert.Equal(cc, row("OutroDocIdent"))
+        Assert.Equal(cp, row("Id_Codigo_Postal"))
         Assert.Equal(n, row("NFiscal"))
         Assert.Equal("Carlos " & S, row("Pai"))
         Assert.Equal("M", row("Sexo"))
