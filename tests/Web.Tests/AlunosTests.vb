@@ -26,15 +26,17 @@ Public Class AlunosTests
     End Function
 
     ' A class of this school year (10th year, key 14) with one discipline, and the student enrolled in it; gives the class.
-    Private Function Matricula(idAluno As Integer) As Integer
+    Private Function Matricula(idAluno As Integer, Optional disciplinas As Integer = 1, Optional situacao As Integer = 1) As Integer
         Dim curso = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, Fk_Escola, Fk_SistemaEnsino) VALUES (@p0, @p1, @p1, 1, 2)", "Curso " & S, "C" & S)
-        Dim disc = d.Sql(R, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Português " & S, "P" & S)
-        Dim matriz = d.Sql(R, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, 1)", curso, disc)
         Dim turma = d.Sql(R, "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, FK_Escola) VALUES (@p0, 2026, 14, 1)", "T" & S)
-        Dim oferta = d.Sql(R, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, 1, 10, 5)", turma, matriz)
-        Dim turno = d.Sql(R, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", oferta)
         Dim mat = d.Sql(R, "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, 1, '1', '2026-09-14', '1')", idAluno)
-        d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", mat, turno)
+        For k = 1 To disciplinas
+            Dim disc = d.Sql(R, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Disciplina" & k & " " & S, "D" & k & S)
+            Dim matriz = d.Sql(R, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, @p2)", curso, disc, k)
+            Dim oferta = d.Sql(R, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, @p2, 10, 5)", turma, matriz, k)
+            Dim turno = d.Sql(R, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", oferta)
+            d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, @p2)", mat, turno, situacao)
+        Next
         Return turma
     End Function
 
@@ -260,5 +262,26 @@ Public Class AlunosTests
         Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
         Dim dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
         Assert.Single(dados.Element("Utilizador").Elements, Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(idAluno))
+    End Sub
+    <Fact>
+    Public Sub AnulaUmaDisciplinaDaMatriculaEAsOutrasFicamComoEstavam()
+        Dim idAluno = Aluno("Olga " & S & " Alves", P + 8)
+        Matricula(idAluno, 2, 6)
+        Alunos()
+        Procura(CStr(P + 8))
+        d.SelectTab("TabMatricula")
+        Dim e = d.Click("btAM")
+        Assert.Equal("JAnularMatricula", e.Dialog)
+        Assert.Equal(2, d.Grid("DGMatriculas").Rows.Count)
+        d.SetCell("DGMatriculas", 0, "ckbAnulacao", "True")
+        d.ClickCell("DGMatriculas", 0, "dgtDataSituacao", twice:=True)
+        d.SetValue("txtData", "20-11-2026")
+        d.Click("cmdOK")
+        e = d.Click("JAnularMatricula.btGravar")
+        Assert.Empty(e.Errors)
+        Dim linhas = d.Query(R, "SELECT l.Fk_SituacaoMatricula, l.DataSituacao FROM M_LinhaMatricula l JOIN M_Matricula m ON m.Pk_Matricula = l.Fk_Matricula WHERE m.Fk_Aluno = @p0 ORDER BY l.Pk_LinhaMatricula", idAluno).Rows
+        Assert.Equal(2, linhas(0)(0))
+        Assert.Equal(New Date(2026, 11, 20), linhas(0)(1))
+        Assert.Equal(6, linhas(1)(0))
     End Sub
 End Class
