@@ -1,0 +1,314 @@
+Imports Xunit
+
+''' <summary>Área Administrativa › Cursos and Turmas (issue 17), driven as the administrator does, on courses, disciplines
+''' and classes each test makes with its own names.</summary>
+<Collection("Programa")>
+Public Class TurmasTests
+    Private Const R As String = "RecorrenteCnnStr"
+    Private ReadOnly d As Driver
+    Private ReadOnly t As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+
+    Public Sub New(f As ProgramaFixture)
+        d = f.Driver
+    End Sub
+
+#Region "Test data"
+    Private Function Curso(nome As String, codigo As String, oficial As Boolean, Optional codMe As Integer = 0) As Integer
+        Return d.Sql(R, "INSERT INTO Curso (Nome, Abreviatura, CodigoInterno, CursoOficial, Cod_Me, Fk_Escola, Duracao) VALUES (@p0, @p0, @p1, @p2, @p3, 1, 3)",
+                     nome, codigo, oficial, codMe)
+    End Function
+
+    ''' <summary>A discipline of the course with its weekly loads (minutes) of the 1st, 2nd and 3rd year (0 = not taught that year).</summary>
+    Private Function Disciplina(idCurso As Integer, nome As String, ordem As Integer, ParamArray cargas() As Integer) As Integer
+        Dim idDisc = d.Sql(R, "INSERT INTO Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", nome, Left(nome, 3).ToUpper())
+        Dim idMatriz = d.Sql(R, "INSERT INTO MatrizCurricular (Ativo, Fk_Curso, Fk_Disciplina, MatrizOficial, Ordem, Fk_GrupoOpcaoDisciplinar, Fk_ComponenteFormacao, Fk_TipoAvaliacao, CargaHorariaTotal) " &
+                             "VALUES (1, @p0, @p1, 1, @p2, 0, 0, 3, 0)", idCurso, idDisc, ordem)
+        For ano = 1 To cargas.Length
+            If cargas(ano - 1) > 0 Then d.Sql(R, "INSERT INTO DistribuicaoCurricular (Ano, CargaHorariaMaxima, Fk_Escola, Fk_MatrizCurricular, Ordem) VALUES (@p0, @p1, 1, @p2, @p0)", ano, cargas(ano - 1), idMatriz)
+        Next
+        Return idDisc
+    End Function
+
+    Private Function Um(sql As String, ParamArray valores() As Object) As Object
+        Return d.Query(R, sql, valores).Rows(0)(0)
+    End Function
+
+    Private Shared Function Dia(texto As String) As Date
+        Return Date.Parse(texto, Globalization.CultureInfo.GetCultureInfo("pt-PT"))
+    End Function
+
+    Private Shared Function Linha(g As Grelha, texto As String) As Integer
+        Return g.Rows.FindLastIndex(Function(r) r(0) = texto)
+    End Function
+
+    Private Sub Abre(menu As String)
+        Dim e = d.LogOn("admin", "admin")
+        Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
+        d.Click("LblAreaAdministrativa")
+        e = d.Click(menu)
+        Assert.Empty(e.Errors)
+    End Sub
+
+    ''' <summary>The message the user is shown, answered; what follows the answer.</summary>
+    Private Function Diz(e As Ecra, mensagem As String, Optional botao As String = "OK") As Ecra
+        Assert.True(e.Messages.Contains(mensagem), String.Join(" | ", e.Messages.Concat(e.Errors)))
+        Return d.Answer(botao)
+    End Function
+    ''' <summary>A class of the course made as the administrator does (Turmas › "+"), then selected in the list.</summary>
+    Private Function NovaTurma(curso As String, nome As String) As Integer
+        ' With the Tempos tab shown, "+" is the class list's (the Curriculo tab has its own).
+        d.SelectTab("tabTempos")
+        Assert.Equal("JAddTurma", d.Click("BtNovo").Dialog)
+        d.SetValue("cmbCurriculo", curso)
+        d.SetValue("cmbAno", "10º Ano")
+        d.SetValue("txtTurma", nome)
+        Assert.Empty(d.Click("BtGravar").Errors)
+        Escolhe(nome)
+        Return CInt(Um("SELECT Pk_Turma FROM Turma WHERE Designacao = @p0", nome))
+    End Function
+
+    Private Function Escolhe(turma As String) As Ecra
+        Dim g = d.Grid("DGSeleccaoTurma")
+        Dim i = Linha(g, turma)
+        Assert.True(i >= 0, String.Join(", ", g.Rows.Select(Function(r) r(0))))
+        Dim e = d.ClickCell("DGSeleccaoTurma", i, "0")
+        Assert.Empty(e.Errors)
+        Return e
+    End Function
+#End Region
+
+#Region "Cursos"
+    <Fact>
+    Public Sub Cursos_CriaOCursoOficialComAsDisciplinasEGuardaAsCargas()
+        Dim nome = "Curso " & t
+        Dim idOficial = Curso(nome, "C" & t, True)
+        Disciplina(idOficial, "Português " & t, 1, 180, 150, 0)
+        Disciplina(idOficial, "Filosofia " & t, 2, 90)
+        Abre("LblCursos")
+
+        Assert.Equal("JCursoNew", d.Click("BtNovo").Dialog)
+        Diz(d.Click("BtGravar"), "Tem que selecionar um curso!")
+        d.SetValue("CmbCurso", nome)
+        Dim e = d.Click("BtGravar")
+        Assert.Empty(e.Errors)
+        Assert.Null(e.Dialog)
+
+        Dim cursos = d.Grid("DGSeleccaoCurso")
+        Dim i = Linha(cursos, nome)
+        Assert.True(i >= 0, String.Join(", ", cursos.Rows.Select(Function(r) r(0))))
+        d.ClickCell("DGSeleccaoCurso", i, "0")
+        Dim disc = d.Grid("DGSeleccaoDisciplinaAdicionarModulo")
+        Assert.Equal({"Português " & t, "180", "150", "--"}, disc.Rows(0).Take(4))
+        Assert.Equal({"Filosofia " & t, "90", "--", "--"}, disc.Rows(1).Take(4))
+
+        d.SetCell("DGSeleccaoDisciplinaAdicionarModulo", 0, "dgt11", "120")
+        Diz(d.Click("btGuardarDisciplinas"), "Cargas horarias guardadas com sucesso!")
+        Dim novo = Um("SELECT Pk_Curso FROM Curso WHERE CodigoInterno = @p0 AND CursoOficial = 0", "C" & t)
+        Assert.Equal(120, CInt(Um("SELECT CargaHorariaMaxima FROM DistribuicaoCurricular dc JOIN MatrizCurricular m ON m.Pk_MatrizCurricular = dc.Fk_MatrizCurricular " &
+                                  "JOIN Disciplina x ON x.Pk_Disciplina = m.Fk_Disciplina WHERE m.Fk_Curso = @p0 AND dc.Ano = 2 AND x.NomeExtenso = @p1", novo, "Português " & t)))
+    End Sub
+
+    <Fact>
+    Public Sub Cursos_ApagaSoOCursoSemTurmas()
+        Dim comTurma = Curso("Com turma " & t, "A" & t, False), semTurma = Curso("Sem turma " & t, "B" & t, False)
+        Disciplina(comTurma, "Inglês " & t, 1, 90)
+        Dim idTurma = d.Sql(R, "INSERT INTO Turma (Designacao, AnoLectivo, Fk_Ano) VALUES (@p0, 2026, 14)", "T" & t)
+        d.Sql(R, "INSERT INTO OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola) SELECT @p0, Pk_MatrizCurricular, 90, 1 FROM MatrizCurricular WHERE Fk_Curso = @p1", idTurma, comTurma)
+        Abre("LblCursos")
+
+        d.ClickCell("DGSeleccaoCurso", Linha(d.Grid("DGSeleccaoCurso"), "Com turma " & t), "0")
+        Diz(Diz(d.Click("BtApagar"), "Eliminar o Curso seleccionado?", "Sim"), "Existem turmas ligadas a este curso.")
+        d.ClickCell("DGSeleccaoCurso", Linha(d.Grid("DGSeleccaoCurso"), "Sem turma " & t), "0")
+        Diz(d.Click("BtApagar"), "Eliminar o Curso seleccionado?", "Sim")
+
+        Dim nomes = d.Grid("DGSeleccaoCurso").Rows.Select(Function(r) r(0)).ToList()
+        Assert.Contains("Com turma " & t, nomes)
+        Assert.DoesNotContain("Sem turma " & t, nomes)
+        Assert.Equal(0, d.Query(R, "SELECT 1 FROM Curso WHERE Pk_Curso = @p0", semTurma).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Cursos_CriaEConfiguraOCursoNaoPresencial()
+        Dim codMe = 7000 + New Random().Next(999)
+        Dim oficial = Curso("Oficial NP " & t, "NP", True, codMe)
+        Disciplina(oficial, "Matemática " & t, 1, 45, 45, 45)
+        Disciplina(oficial, "Economia " & t, 2, 45, 45, 45)
+        Abre("LblCursos")
+
+        d.Click("BtNovo")
+        Assert.Equal("JConfigCursoNP", d.Click("btCursoNP").Dialog)
+        d.SetValue("cmbCurso", "Oficial NP " & t)
+        Assert.Equal({"Matemática " & t, "Economia " & t}, d.Grid("DGDisciplinas").Rows.Select(Function(r) r(0)))
+        d.ClickCell("DGDisciplinas", 0, "dgtBtAdd")
+        Diz(d.ClickCell("DGDisciplinas", 0, "dgtBtAdd"), "A disciplina já se encontra na lista!")
+        d.ClickCell("DGDisciplinas", 1, "dgtBtAdd")
+        d.ClickCell("DGDisciplinasUsar", 1, "dgtRemove")
+        d.SetValue("cmbCursosExp", "Oficial NP " & t)
+        Dim e = d.Click("BtGravar")
+        Assert.Empty(e.Errors)
+
+        Dim np = CInt(Um("SELECT MAX(Pk_Curso) FROM Curso WHERE Cod_Me = @p0 AND CursoOficial = 0", codMe))
+        Assert.Equal("Curso Não Presencial", Um("SELECT Nome FROM Curso WHERE Pk_Curso = @p0", np))
+        Assert.Equal("Matemática " & t, Um("SELECT x.NomeExtenso FROM MatrizCurricular m JOIN Disciplina x ON x.Pk_Disciplina = m.Fk_Disciplina WHERE m.Fk_Curso = @p0", np))
+        ' Opened again by a double click, it shows the course's disciplines.
+        Dim i = Linha(d.Grid("DGSeleccaoCurso"), "Curso Não Presencial")
+        Assert.Equal("JConfigCursoNP", d.ClickCell("DGSeleccaoCurso", i, "0", True).Dialog)
+        Assert.Equal("Matemática " & t, d.Grid("DGDisciplinasUsar").Rows.Single()(0))
+    End Sub
+
+    <Fact>
+    Public Sub Cursos_AlineasDeClassificacao()
+        Abre("LblCursos")
+        Assert.Equal("JConfigAlineas", d.Click("btAlineas").Dialog)
+        d.Click("btAdd")
+        d.Click("btGuardar")
+        Assert.Equal("Não introduziu uma sigla.", d.Value("txtSigla").Text)
+        d.SetValue("txtSigla", "A" & t)
+        d.SetValue("txtDescricao", "Alínea " & t)
+        d.Click("btGuardar")
+        Dim g = d.Grid("DG")
+        Dim i = Linha(g, "A" & t)
+        Assert.Equal("Alínea " & t, g.Rows(i)(1))
+        Assert.Equal(1, d.Query(R, "SELECT 1 FROM Alineas WHERE Sigla = @p0", "A" & t).Rows.Count)
+
+        d.ClickCell("DG", i, "0")
+        Diz(d.Click("btDelete"), "Deseja apagar esta alínea?", "Sim")
+        Assert.Equal(-1, Linha(d.Grid("DG"), "A" & t))
+        Assert.Equal(0, d.Query(R, "SELECT 1 FROM Alineas WHERE Sigla = @p0", "A" & t).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Cursos_DisciplinasActivasEEquivalenciasMISI()
+        Dim id = Curso("Curso D " & t, "D" & t, False)
+        Dim historia = Disciplina(id, "História " & t, 1, 90)
+        Disciplina(id, "Geografia " & t, 2, 90)
+        ' The MISI table lists the disciplines marked as editable that a class teaches.
+        d.Sql(R, "UPDATE Disciplina SET PodeMexerCodMISI = 1, Cod_Misi = 100 WHERE Pk_Disciplina = @p0", historia)
+        Dim idTurma = d.Sql(R, "INSERT INTO Turma (Designacao, AnoLectivo, Fk_Ano) VALUES (@p0, 2026, 14)", "T" & t)
+        d.Sql(R, "INSERT INTO OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola) SELECT @p0, Pk_MatrizCurricular, 90, 1 FROM MatrizCurricular WHERE Fk_Curso = @p1", idTurma, id)
+        Abre("LblCursos")
+
+        d.ClickCell("DGSeleccaoCurso", Linha(d.Grid("DGSeleccaoCurso"), "Curso D " & t), "0")
+        Assert.Equal("JConfigDisciplinas", d.Click("btDisciplinas").Dialog)
+        d.ClickCell("DGDisciplinas", 1, "dgcAtiva")
+        d.Click("BtGravar")
+        Assert.Equal({"História " & t}, d.Grid("DGSeleccaoDisciplinaAdicionarModulo").Rows.Select(Function(r) r(0)))
+
+        Assert.Equal("JEquivalenciasProfissional_MISI", d.Click("btDisciplinasMisi").Dialog)
+        Dim i = Linha(d.Grid("DGEquivalencias"), "História " & t)
+        Dim codigo = CStr(New Random().Next(100000, 999999))
+        d.SetCell("DGEquivalencias", i, "dgtCodigoME", codigo)
+        d.Click("BtGravar")
+        Assert.Equal(codigo, Um("SELECT Cod_Misi FROM Disciplina WHERE Pk_Disciplina = @p0", historia))
+    End Sub
+#End Region
+
+#Region "Turmas"
+    <Fact>
+    Public Sub Turmas_CriaEditaEApagaATurma()
+        Dim curso = "Curso T " & t
+        Disciplina(Me.Curso(curso, "T" & t, False), "Português " & t, 1, 180)
+        Abre("LblTurmas")
+
+        d.SelectTab("tabTempos")
+        d.Click("BtNovo")
+        Diz(d.Click("BtGravar"), "Tem que escolher um curso.")
+        Dim id = NovaTurma(curso, "10A" & t)
+        Assert.Equal("10A" & t & " - " & curso, d.Value("lblNomeTurmaCurso").Text)
+        Assert.Equal(180, CInt(Um("SELECT CargaHoraria FROM OfertaCurricular WHERE Fk_Turma = @p0", id)))
+
+        Assert.Equal("JAddTurma", d.ClickCell("DGSeleccaoTurma", Linha(d.Grid("DGSeleccaoTurma"), "10A" & t), "0", True).Dialog)
+        Assert.False(d.Value("cmbCurriculo").Enabled)
+        d.SetValue("txtTurma", "10B" & t)
+        d.Click("BtGravar")
+        Assert.Equal("10B" & t, Um("SELECT Designacao FROM Turma WHERE Pk_Turma = @p0", id))
+
+        Escolhe("10B" & t)
+        d.SelectTab("tabTempos")
+        Diz(d.Click("BtApagar"), "Quer apagar a turma selecionada?", "Sim")
+        Assert.Equal(-1, Linha(d.Grid("DGSeleccaoTurma"), "10B" & t))
+        Assert.Equal(0, d.Query(R, "SELECT 1 FROM Turma WHERE Pk_Turma = @p0", id).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Curriculo_CargaTurnosAtendimentoERemocaoDaDisciplinaEscolhida()
+        Dim curso = "Curso C " & t
+        Dim id = Me.Curso(curso, "K" & t, False)
+        Disciplina(id, "Português " & t, 1, 180)
+        Disciplina(id, "Inglês " & t, 2, 90)
+        Abre("LblTurmas")
+        Dim turma = NovaTurma(curso, "10C" & t)
+        Dim g = d.Grid("DGSeleccaoDisciplinaAdicionarProfessor")
+        Assert.Equal({"Português " & t, "Inglês " & t}, g.Rows.Select(Function(r) r(0)))
+        ' The loads are minutes; a lesson lasts as the first period of the latest school year.
+        Dim tempo = d.Query(R, "SELECT HoraInicio, HoraTermo FROM AnoLectivoTempoLectivo WHERE Tempo = 1 ORDER BY FK_AnoLectivo DESC").Rows(0)
+        Dim minutos = CInt(TimeSpan.Parse(CStr(tempo(1))).Subtract(TimeSpan.Parse(CStr(tempo(0)))).TotalMinutes)
+        Assert.Equal({CStr(Math.Ceiling(180 / minutos)), "1"}, g.Rows(0).Skip(1).Take(2))
+
+        ' 5 lessons are stored as 5 lessons' minutes, shown again as 5 lessons.
+        d.SetCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtTempos", "5")
+        Dim oferta = "SELECT o.Pk_OfertaCurricular FROM OfertaCurricular o JOIN MatrizCurricular m ON m.Pk_MatrizCurricular = o.Fk_MatrizCurricular JOIN Disciplina x ON x.Pk_Disciplina = m.Fk_Disciplina WHERE o.Fk_Turma = @p0 AND x.NomeExtenso = @p1"
+        Dim portugues = CInt(Um(oferta, turma, "Português " & t)), ingles = CInt(Um(oferta, turma, "Inglês " & t))
+        Assert.Equal(5 * minutos, CInt(Um("SELECT CargaHoraria FROM OfertaCurricular WHERE Pk_OfertaCurricular = @p0", portugues)))
+        d.SetCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtTurnos", "2")
+        Assert.Equal(2, CInt(Um("SELECT COUNT(*) FROM OfertaTurno WHERE Fk_OfertaCurricular = @p0", portugues)))
+        Escolhe("10C" & t)
+        Assert.Equal({"Português " & t, "5", "2"}, d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Rows(0).Take(3))
+
+        d.SetValue("CmbDiaAtendimento", "Terça-Feira")
+        d.SetValue("CmbTempoAtendimento", "2 » 09:05 - 09:50")
+        Diz(d.Click("BtGravar"), "Deseja guardar as alterações no atendimento?", "Sim")
+        Assert.Equal(3, CInt(Um("SELECT DTDiaSemanaAtende FROM Turma WHERE Pk_Turma = @p0", turma)))
+
+        ' A discipline with a teacher stays; the one picked next is the one removed.
+        Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Prof " & t)
+        d.Sql(R, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo, Inicio, Fim) SELECT Pk_OfertaTurno, @p0, 1, '2026-09-15', '2027-06-30' FROM OfertaTurno WHERE Fk_OfertaCurricular = @p1", prof, ingles)
+        d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 1, "dgtDisciplina")
+        Diz(Diz(d.Click("MenuCurriculosNew1.BtApagar"), "Deseja apagar a(s) disciplina(s) selecionada(s)?", "Sim"), "Enquanto houver alunos ou professores associados não é possivel apagar a disciplina!")
+        d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtDisciplina")
+        Diz(d.Click("MenuCurriculosNew1.BtApagar"), "Deseja apagar a(s) disciplina(s) selecionada(s)?", "Sim")
+        Assert.Equal({"Inglês " & t}, d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Rows.Select(Function(r) r(0)))
+        Assert.Equal(0, d.Query(R, "SELECT 1 FROM OfertaCurricular WHERE Pk_OfertaCurricular = @p0", portugues).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Horarios_SemanaDeSegundaASabadoSalasENavegacao()
+        Dim curso = "Curso H " & t
+        Disciplina(Me.Curso(curso, "H" & t, False), "Química " & t, 1, 90)
+        Abre("LblTurmas")
+        Dim turma = NovaTurma(curso, "10H" & t)
+        d.SelectTab("tabHorarios")
+        Dim g = d.Grid("DGHorarioPorTurma")
+        Dim segunda = Dia(d.Value("lblDataInicioHorario").Text)
+        Assert.Equal(DayOfWeek.Monday, segunda.DayOfWeek)
+        Assert.Equal(segunda.AddDays(5), Dia(d.Value("lblDataTermoHorario").Text))
+        Assert.Equal({"2ª, ", "3ª, ", "4ª, ", "5ª, ", "6ª, ", "Sáb, "}, g.Headers.Skip(1).Take(6).Select(Function(h) Left(h, 4)))
+        Assert.True(g.Rows.Count >= 9, g.Rows.Count.ToString())
+        d.Click("btHorarioSeguinte")
+        Assert.Equal(segunda.AddDays(7), Dia(d.Value("lblDataInicioHorario").Text))
+        d.Click("btHorarioAnterior")
+        Assert.Equal(segunda, Dia(d.Value("lblDataInicioHorario").Text))
+
+        ' A room saved in JListagemSalas is offered in the timetable's room list.
+        Assert.Equal("JListagemDisciplinas", d.ClickCell("DGHorarioPorTurma", 0, "dgtDisciplina_2F", True).Dialog)
+        Assert.Equal("JListagemSalas", d.Click("btSala").Dialog)
+        d.Click("btNovaSala")
+        Dim nova = d.Grid("DGSalas").Rows.Count - 1
+        Diz(d.Click("btnGravar"), "Existem salas sem nome.")
+        d.SetCell("DGSalas", nova, "dgtSala", "S" & t)
+        d.SetCell("DGSalas", nova, "dgtDesignacaoSala", "Sala " & t)
+        d.Click("btnGravar")
+        Assert.Equal("Sala " & t, Um("SELECT Sala FROM Sala WHERE Abreviatura = @p0", "S" & t))
+        d.Click("btSala")
+        Assert.Contains("S" & t, d.Grid("DGSalas").Rows.Select(Function(r) r(0)))
+    End Sub
+
+    <Fact>
+    Public Sub Tempos_OsTemposLectivosDoAno()
+        Abre("LblTurmas")
+        d.SelectTab("tabTempos")
+        Dim g = d.Grid("DGTempos")
+        Assert.NotEmpty(g.Rows)
+    End Sub
+#End Region
+End Class
