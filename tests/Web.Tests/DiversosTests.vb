@@ -7,6 +7,8 @@ Public Class DiversosTests
     Private ReadOnly d As Driver
     ''' <summary>A name no other run or test uses.</summary>
     Private ReadOnly u As String = "T" & Now.ToString("HHmmssfff")
+    ''' <summary>A student's process number no other run or test uses (the program finds students by it).</summary>
+    Private ReadOnly proc As Integer = CInt(Now.ToString("HHmmssff"))
 
     Public Sub New(f As ProgramaFixture)
         d = f.Driver
@@ -229,7 +231,7 @@ Public Class DiversosTests
 
     <Fact>
     Public Sub ExportacaoParaCartoesJPM()
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, 900000 + Now.Millisecond)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, proc)
         Matricula(aluno, 2026)
         Abre("lblDiversos", "tabAuxilios")
         Ok(d.Click("btExpJPM"))
@@ -237,14 +239,14 @@ Public Class DiversosTests
         Assert.Equal("Alunos.txt", f.Name)
         Dim linhas = f.Text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
         Assert.Equal("NumeroProcesso;Nome", linhas(0))
-        Assert.Contains((900000 + 0).ToString().Substring(0, 2), linhas.First(Function(l) l.EndsWith(";Rui " & u)))
+        Assert.Contains(proc & ";Rui " & u, linhas)
     End Sub
 
     <Fact>
     Public Sub AuxiliosLimparHabilitacoesECriarEEs()
         Dim orfa = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, NomeDisciplina) VALUES (-1, @p0)", u)
         Dim ano = 2100 + Now.Second
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Email) VALUES (@p0, 1, 1, @p1)", "Eva " & u, u & "@example.org")
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Email) VALUES (@p0, @p2, 1, @p1)", "Eva " & u, u & "@example.org", proc)
         Dim mat = Matricula(aluno, ano)
         Abre("lblDiversos", "tabAuxilios")
         Ok(d.Click("Button1"))
@@ -294,7 +296,7 @@ Public Class DiversosTests
     End Sub
     <Fact>
     Public Sub EnesExportaOsAlunosMarcados()
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Sexo, Nascimento, BI, ID_TipoDocIdent, Residencia) VALUES (@p0, 4242, 1, 'F', '2000-01-02', '12345678', 1, @p1)", "Ines " & u, "Rua " & u)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Sexo, Nascimento, BI, ID_TipoDocIdent, Residencia) VALUES (@p0, @p2, 1, 'F', '2000-01-02', '12345678', 1, @p1)", "Ines " & u, "Rua " & u, proc)
         Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_SistemaEnsino, Fk_Escola) VALUES (@p0, 2, 1)", u)
         Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso) VALUES (@p0)", curso)
         Matricula(aluno, 2026, 16, matriz)
@@ -334,7 +336,7 @@ Public Class DiversosTests
     End Sub
     <Fact>
     Public Sub FiltrosParaExcel()
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 77, 1)", "Rita " & u)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rita " & u, proc)
         Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_Escola) VALUES (@p0, 1)", u)
         Matricula(aluno, 2026, 10, d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso) VALUES (@p0)", curso))
         Abre("lblDiversos", "tabFiltros")
@@ -347,7 +349,7 @@ Public Class DiversosTests
     End Sub
     <Fact>
     Public Sub FotosProcuraAluno()
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 88, 1)", "Vera " & u)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Vera " & u, proc)
         Matricula(aluno, 2026)
         Abre("lblDiversos", "TabFotos")
         Assert.Contains("Indique o processo ou o nome do aluno.", d.Click("btProcurar").Messages)
@@ -398,7 +400,7 @@ Public Class DiversosTests
             turnos.Add(d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta))
             d.Sql(REC, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo) VALUES (@p0, 1, 1)", turnos.Last())
         Next
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 99, 1)", "Luis " & u)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Luis " & u, proc)
         Dim m = d.Sql(REC, "INSERT INTO M_Matricula (Fk_Aluno) VALUES (@p0)", aluno)
         Dim linha = d.Sql(REC, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", m, turnos(0))
         Abre("lblDiversos", "tabAuxilios")
@@ -439,7 +441,6 @@ Public Class DiversosTests
     <Fact>
     Public Sub InscricoesRegistarExportarValidarApagar()
         Dim epoca = EpocaAtiva()
-        Dim proc = 700000 + CInt(Now.ToString("ssfff"))
         Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, proc)
         Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
         Dim hab = d.Sql(REC, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno) VALUES (@p0)", aluno)
@@ -479,7 +480,7 @@ Public Class DiversosTests
         Dim epoca = EpocaAtiva()
         Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
         Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos) VALUES (@p0, @p1, 0, '2')", disc, epoca)
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 5, 1)", "Ana " & u)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Ana " & u, proc)
         d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame)
         d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Juri " & u)
         Abre("lblExameRecup", "tabCalendario")
@@ -500,5 +501,36 @@ Public Class DiversosTests
         Assert.Equal(New Date(2027, 7, 20), CDate(r(0)))
         Assert.Equal("09:30", CStr(r(1)))
         Assert.NotNull(Um(REC, "SELECT Pk_ProfessorExameRecuperacao FROM ProfessorExameRecuperacao WHERE Fk_ExameRecuperacao = @p0", exame))
+    End Sub
+    <Fact>
+    Public Sub AvaliacaoNotaDataHabilitacoesEExcel()
+        Dim epoca = EpocaAtiva()
+        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+        Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos, DataExEscrito) VALUES (@p0, @p1, 0, '2', '2027-07-20')", disc, epoca)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Eva " & u, proc)
+        Dim insc = d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame)
+        Dim hab = d.Sql(REC, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno) VALUES (@p0)", aluno)
+        Dim hd = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_Disciplina, Fk_GrupoOpcaoDisciplina, Fk_HabilitacoesRecorrente) VALUES (@p0, 0, @p1)", disc, hab)
+        Dim modulo = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota) VALUES (@p0, 2, 7)", hd)
+        Abre("lblExameRecup", "tabAvaliacao")
+        d.ClickCell("DGExames", Linha(d.Grid("DGExames"), "dgtNomeModulo", "Disc " & u & " - 2"), "dgtNomeModulo")
+        d.SetValue("msktxtData", "")
+        Assert.Contains("Data inválida.", d.Click("btDataAval").Messages)
+        d.Answer("OK")
+        d.SetValue("msktxtData", "21-07-2027")
+        Assert.Contains("Data guardada com sucesso!", Ok(d.Click("btDataAval")).Messages)
+        d.Answer("OK")
+        Assert.Equal(New Date(2027, 7, 21), CDate(Um(REC, "SELECT DataAvaliacao FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
+
+        Ok(d.SetCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Eva " & u), "dgtNotaProva", "14"))
+        Assert.Equal(14, CInt(Um(REC, "SELECT Nota FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
+
+        Ok(d.Click("tabAvaliacao.Button2"))
+        Assert.Equal("Avaliações.xls", d.LastDownload().Name)
+        Assert.Contains("Eva " & u, d.LastDownload().Text)
+
+        d.Click("btActualizaHab")
+        Ok(d.Answer("Sim"))
+        Assert.Equal(14, CInt(Um(REC, "SELECT Nota FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0", modulo)))
     End Sub
 End Class
