@@ -41,6 +41,8 @@ Public Class Controlo
     Public Text As String
     Public Visible As Boolean
     Public Enabled As Boolean
+    ''' <summary>Where it shows on the screen (x, y, width, height) and the part of it its parents leave visible.</summary>
+    Public Bounds, VisibleBounds As Drawing.Rectangle
     Public Items As New List(Of String)
 End Class
 
@@ -383,10 +385,18 @@ Public Class Driver
         Return OnUi(Function()
                         Dim c = Find(name)
                         Dim r As New Controlo With {.Type = c.GetType().Name, .Text = c.Text, .Visible = c.Visible, .Enabled = c.Enabled}
+                        r.Bounds = c.RectangleToScreen(c.ClientRectangle)
+                        r.VisibleBounds = r.Bounds
+                        Dim p = c.Parent
+                        While p IsNot Nothing
+                            r.VisibleBounds.Intersect(p.RectangleToScreen(p.ClientRectangle))
+                            p = p.Parent
+                        End While
                         If TypeOf c Is WF.CheckBox Then r.Text = CType(c, WF.CheckBox).Checked.ToString()
                         If TypeOf c Is WF.RadioButton Then r.Text = CType(c, WF.RadioButton).Checked.ToString()
                         If TypeOf c Is WF.DateTimePicker Then r.Text = CType(c, WF.DateTimePicker).Value.ToString("dd-MM-yyyy")
                         If TypeOf c Is WF.ComboBox Then r.Items.AddRange(CType(c, WF.ComboBox).Items.Cast(Of Object).Select(Function(x) CType(c, WF.ComboBox).GetItemText(x)))
+                        If TypeOf c Is WF.TabControl Then r.Items.AddRange(CType(c, WF.TabControl).TabPages.Cast(Of WF.TabPage).Select(Function(x) x.Text))
                         If TypeOf c Is WF.ListBox Then r.Items.AddRange(CType(c, WF.ListBox).Items.Cast(Of Object).Select(Function(x) CType(c, WF.ListBox).GetItemText(x)))
                         Return r
                     End Function)
@@ -433,6 +443,7 @@ Public Class Driver
                        If TypeOf c Is WF.DataGridViewCheckBoxCell AndAlso Not c.ReadOnly Then c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CBool(c.Value))
                        Dim a As New Gizmox.WebGUI.Forms.DataGridViewCellEventArgs(c.ColumnIndex, row)
                        Raise(g, "OnCellClick", a)
+                       If g.IsDisposed OrElse row >= g.Rows.Count Then Return
                        Raise(g, "OnCellContentClick", a)
                        If twice Then
                            Raise(g, "OnCellDoubleClick", a)
@@ -448,6 +459,15 @@ Public Class Driver
                        Dim g = CType(Find(grid), WF.DataGridView)
                        Dim c = Cell(g, row, column)
                        g.CurrentCell = c
+                       If TypeOf c Is WF.DataGridViewCheckBoxCell AndAlso Not c.ReadOnly AndAlso Not g.ReadOnly Then
+                           Dim a As New Gizmox.WebGUI.Forms.DataGridViewCellEventArgs(c.ColumnIndex, row)
+                           Dim cancel As New Gizmox.WebGUI.Forms.DataGridViewCellCancelEventArgs(c.ColumnIndex, row)
+                           Raise(g, "OnCellBeginEdit", cancel)
+                           If cancel.Cancel Then Return
+                           c.Value = CBool(value)
+                           Raise(g, "OnCellEndEdit", a)
+                           Return
+                       End If
                        If Not g.BeginEdit(True) Then Return
                        Dim combo = TryCast(c, WF.DataGridViewComboBoxCell)
                        Dim editing = TryCast(g.EditingControl, WF.ComboBox)
