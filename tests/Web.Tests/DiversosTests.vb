@@ -79,6 +79,7 @@ Public Class DiversosTests
         Assert.Empty(d.Answer("Sim").Errors)
         Assert.Equal(-1, Linha(d.Grid("DGEpocas"), "dgtNomeEpoca", u))
         Assert.Null(Um(REC, "SELECT Pk_EpocaRecuperacao FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u))
+        d.Sair()
     End Sub
 
     <Fact>
@@ -431,6 +432,7 @@ Public Class DiversosTests
         d.ClickCell("DGSalas", i, "dgtNomeSala")
         Ok(d.Click("btApagar"))
         Assert.Null(Um(REC, "SELECT Pk_SalaParaExame FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u))
+        d.Sair()
     End Sub
     ''' <summary>A season of the active year, active (the others not, as GravaEpocaActiva leaves them).</summary>
     Private Function EpocaAtiva() As Integer
@@ -474,6 +476,7 @@ Public Class DiversosTests
         d.Click("JShowErros.Button1")
         Ok(d.Answer("Sim"))
         Assert.Null(Um(REC, INSCRITO, epoca, aluno))
+        d.Sair()
     End Sub
     <Fact>
     Public Sub CalendarioInscritosEMarcacaoComJuri()
@@ -501,6 +504,7 @@ Public Class DiversosTests
         Assert.Equal(New Date(2027, 7, 20), CDate(r(0)))
         Assert.Equal("09:30", CStr(r(1)))
         Assert.NotNull(Um(REC, "SELECT Pk_ProfessorExameRecuperacao FROM ProfessorExameRecuperacao WHERE Fk_ExameRecuperacao = @p0", exame))
+        d.Sair()
     End Sub
     <Fact>
     Public Sub AvaliacaoNotaDataHabilitacoesEExcel()
@@ -531,6 +535,8 @@ Public Class DiversosTests
 
         d.Click("btActualizaHab")
         Ok(d.Answer("Sim"))
+        Assert.Contains("Atualização feita com sucesso!", d.Answer("OK").Messages)
+        d.Sair()
         Assert.Equal(14, CInt(Um(REC, "SELECT Nota FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0", modulo)))
     End Sub
 End Class
