@@ -120,8 +120,9 @@ Public Class DiversosTests
     <Fact>
     Public Sub FaturacaoEscondidaSemServicoDeFaturacao()
         Abre("lblDiversos")
-        Assert.False(d.Value("TabFaturacao").Visible)
-        Assert.True(d.Value("TabObs").Visible)
+        Dim tabs = d.Value("TabDiversos").Items
+        Assert.DoesNotContain("Faturação", tabs)
+        Assert.Contains("Observações", tabs)
     End Sub
 
     <Fact>
@@ -226,7 +227,7 @@ Public Class DiversosTests
         d.Click("btActivar")
         d.Answer("Sim")
         Dim a = Ok(d.Answer("Sim"))
-        Assert.Equal(CStr(novo), a.Session("AnoLectivoInteiro"))
+        Assert.Equal(CStr(novo), a.Session("current_Session_AnoLectivoInteiro"))
         Assert.Equal(0, CInt(Um(REC, "SELECT Activo FROM AnoLectivo WHERE Pk_AnoLectivo = @p0", pk)))
     End Sub
 
