@@ -468,6 +468,16 @@ Public Class DiversosTests
         Assert.Equal("Inscricoes_" & u & ".xls", d.LastDownload().Name)
         Assert.Contains("Rui " & u, d.LastDownload().Text)
 
+        d.ClickCell("DGListaAlunosInscritos", Linha(d.Grid("DGListaAlunosInscritos"), "dgtNomeAluno", "Rui " & u), "dgtNomeAluno")
+        d.Click("btApagar")
+        Ok(d.Answer("Sim"))
+        Assert.Null(Um(REC, INSCRITO, epoca, aluno))
+        d.SetValue("txtProcurar", CStr(proc))
+        d.PressEnter("txtProcurar")
+        d.SetCell("DGDisciplinas", 0, "dgtMod2", "True")
+        d.Click("btGuardar")
+        d.Answer("OK")
+
         d.Sql(REC, "UPDATE HabilitacoesRecorrenteDisciplinasModulo SET Nota = 15 WHERE Fk_HabilitacoesRecorrenteDisciplinas = @p0", hd)
         d.Click("Button1")
         Dim g = d.Grid("JShowErros.DG")
