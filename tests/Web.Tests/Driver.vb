@@ -142,7 +142,7 @@ Public Class Driver
                                                           End Try
                                                       End Sub))
         If Not r.AsyncWaitHandle.WaitOne(120000) Then Throw New TimeoutException("The program's UI thread does not answer.")
-        If failure IsNot Nothing Then Throw New InvalidOperationException(failure.Message, failure)
+        If failure IsNot Nothing Then Throw New InvalidOperationException(If(TypeOf failure Is DriverFault, failure.Message, failure.ToString()))
         Return result
     End Function
 
