@@ -1,4 +1,3 @@
-Imports MySqlConnector
 Imports Xunit
 
 ''' <summary>
@@ -13,49 +12,41 @@ Public Class TurmaDeTeste
     Public IdUtilizador, IdProfessor, IdCurso, IdDisciplina, IdTurma, IdOfertaCurricular, IdOfertaTurno As Integer
     Public IdAluno(1), Processo(1), IdMatricula(1), IdLinhaMatricula(1) As Integer
 
-    Public Shared Function Cnn(db As String) As String
-        Return "Server=127.0.0.1;User ID=telsatra;Password=telsatra;Database=" & db & ";SslMode=None;AllowUserVariables=True"
-    End Function
-
-    ''' <summary>Runs one statement; an INSERT gives the new row's key, anything else the first value or Nothing.</summary>
-    Public Shared Function Q(db As String, sql As String, ParamArray p As Object()) As Object
-        Using c As New MySqlConnection(Cnn(db))
-            c.Open()
-            Using cmd As New MySqlCommand(sql, c)
-                For i = 0 To p.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, p(i))
-                Next
-                If sql.StartsWith("INSERT") Then
-                    cmd.ExecuteNonQuery()
-                    Return CInt(cmd.LastInsertedId)
-                End If
-                Dim o = cmd.ExecuteScalar()
-                Return If(o Is DBNull.Value, Nothing, o)
-            End Using
-        End Using
-    End Function
-
-    Public Sub New()
-        IdUtilizador = Q("Utilizadores", "INSERT INTO Utilizador (Login, Password, Email) VALUES (@p0, @p1, @p2)", Login, Senha, Login & "@example.org")
-        Q("Utilizadores", "INSERT INTO UtilizadorNoPerfil (FK_Utilizador, FK_PerfilDaAplicacao) VALUES (@p0, 2)", IdUtilizador)
-        Q("Utilizadores", "INSERT INTO NomesUtilizadores (FK_Utilizador, Nome) VALUES (@p0, @p1)", IdUtilizador, "Professor " & S)
-        IdProfessor = Q("Ident", "INSERT INTO D_Professor (Nome, NomeReduzido, Fk_Escola, Apagado, Email) VALUES (@p0, @p1, 1, 0, @p2)", "Professor " & S, "Prof " & S, Login & "@example.org")
-        Q("Ident", "INSERT INTO D_LigacaoUtilizadorProfessor (Fk_Professor, Fk_Utilizador) VALUES (@p0, @p1)", IdProfessor, IdUtilizador)
-        Q("Recorrente", "INSERT IGNORE INTO D_NomeAnoEscolar (Pk_NomeAnoEscolar, Designacao) VALUES (10, '10')")
-        IdCurso = Q("Recorrente", "INSERT INTO C_Curso (Nome, Abreviatura, Fk_Escola) VALUES (@p0, @p1, 1)", "Curso " & S, "C" & S)
-        IdDisciplina = Q("Recorrente", "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Matemática " & S, "MAT" & S)
-        Dim matriz = Q("Recorrente", "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, 1)", IdCurso, IdDisciplina)
-        IdTurma = Q("Recorrente", "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, Fk_ProfessorDirectorTurma, FK_Escola) VALUES (@p0, 2026, 10, @p1, 1)", "T" & S, IdProfessor)
-        IdOfertaCurricular = Q("Recorrente", "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, 1, 10, 5)", IdTurma, matriz)
-        IdOfertaTurno = Q("Recorrente", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", IdOfertaCurricular)
-        Q("Recorrente", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", IdProfessor, IdOfertaTurno)
+    Public Sub New(d As Driver)
+        IdUtilizador = d.Sql("ConexaoUtilizadores", "INSERT INTO Utilizador (Login, Password, Email) VALUES (@p0, @p1, @p2)", Login, Senha, Login & "@example.org")
+        d.Sql("ConexaoUtilizadores", "INSERT INTO UtilizadorNoPerfil (FK_Utilizador, FK_PerfilDaAplicacao) VALUES (@p0, 2)", IdUtilizador)
+        d.Sql("ConexaoUtilizadores", "INSERT INTO NomesUtilizadores (FK_Utilizador, Nome) VALUES (@p0, @p1)", IdUtilizador, "Professor " & S)
+        IdProfessor = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NomeReduzido, Fk_Escola, Apagado, Email) VALUES (@p0, @p1, 1, 0, @p2)", "Professor " & S, "Prof " & S, Login & "@example.org")
+        d.Sql("IdentCnnStr", "INSERT INTO D_LigacaoUtilizadorProfessor (Fk_Professor, Fk_Utilizador) VALUES (@p0, @p1)", IdProfessor, IdUtilizador)
+        d.Sql("RecorrenteCnnStr", "INSERT IGNORE INTO D_NomeAnoEscolar (Pk_NomeAnoEscolar, Designacao) VALUES (10, '10')")
+        IdCurso = d.Sql("RecorrenteCnnStr", "INSERT INTO C_Curso (Nome, Abreviatura, Fk_Escola) VALUES (@p0, @p1, 1)", "Curso " & S, "C" & S)
+        IdDisciplina = d.Sql("RecorrenteCnnStr", "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Matemática " & S, "MAT" & S)
+        Dim matriz = d.Sql("RecorrenteCnnStr", "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, 1)", IdCurso, IdDisciplina)
+        IdTurma = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, Fk_ProfessorDirectorTurma, Fk_ProfessorDirectorCurso, FK_Escola) VALUES (@p0, 2026, 10, @p1, @p1, 1)", "T" & S, IdProfessor)
+        IdOfertaCurricular = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, 1, 10, 5)", IdTurma, matriz)
+        IdOfertaTurno = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", IdOfertaCurricular)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", IdProfessor, IdOfertaTurno)
         For i = 0 To 1
-            Processo(i) = CInt(Q("Ident", "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 FROM I_IdentAluno"))
-            IdAluno(i) = Q("Ident", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento) VALUES (@p0, @p1, 1, '2000-01-01')", "Aluno" & i & " " & S, Processo(i))
-            IdMatricula(i) = Q("Recorrente", "INSERT INTO M_Matricula (Fk_Aluno, FK_Turma, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, @p1, @p2, '1', '2026-09-14', '1')", IdAluno(i), IdTurma, i + 1)
-            IdLinhaMatricula(i) = Q("Recorrente", "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", IdMatricula(i), IdOfertaTurno)
+            Processo(i) = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 FROM I_IdentAluno").Rows(0)(0))
+            IdAluno(i) = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento) VALUES (@p0, @p1, 1, '2000-01-01')", "Aluno" & i & " " & S, Processo(i))
+            IdMatricula(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, @p2, '1', '2026-09-14', '1')", IdAluno(i), IdTurma, i + 1)
+            IdLinhaMatricula(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", IdMatricula(i), IdOfertaTurno)
         Next
+        For k = 1 To 3
+            d.Sql("RecorrenteCnnStr", "INSERT INTO AnoLectivoTempoLectivo (Fk_AnoLectivo, Tempo, HoraInicio, HoraTermo) SELECT 1, @p0, @p1, @p2 FROM DUAL " &
+                  "WHERE NOT EXISTS (SELECT 1 FROM AnoLectivoTempoLectivo WHERE Fk_AnoLectivo = 1 AND Tempo = @p0)", k, (7 + k) & ":00", (7 + k) & ":45")
+        Next
+        Me.d = d
     End Sub
+
+    Private ReadOnly d As Driver
+
+    ''' <summary>An absence of student i on a day, in one lesson time, of a type (1 I, 2 M, 3 D, 4 J).</summary>
+    Public Function Falta(i As Integer, dia As String, tempo As Integer, tipo As Integer) As Integer
+        Dim id = d.Sql("RecorrenteCnnStr", "INSERT INTO LinhaMatriculaFalta (DataFalta, Fk_LinhaMatricula) VALUES (@p0, @p1)", dia, IdLinhaMatricula(i))
+        d.Sql("RecorrenteCnnStr", "INSERT INTO TempoTipoFalta (Fk_LinhaMatriculaFalta, Fk_TipoFalta, Tempo) VALUES (@p0, @p1, @p2)", id, tipo, tempo)
+        Return id
+    End Function
 End Class
 
 ''' <summary>Área Docente part 1 (issue 14): the session, Inicial, Eventos and Sumários, as a teacher who is DT of a class.</summary>
@@ -69,13 +60,169 @@ Public Class DocenteTests
 
     <Fact>
     Public Sub ProfessorEntraNoInicialComATurmaEADisciplinaNoCabecalho()
-        Dim t As New TurmaDeTeste
+        Dim t As New TurmaDeTeste(d)
         Dim e = d.LogOn(t.Login, t.Senha)
+        SemErros(e)
         Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
         Assert.Contains("Inicial", e.Forms)
         Assert.Contains("LblInicial", e.MenuVisible)
         Assert.Equal(CStr(t.IdTurma), e.Session("current_Session_Reporting_FK_Turma"))
         Assert.Empty(e.Messages)
         d.Sair()
+    End Sub
+
+    Private Shared Function Linhas(g As Grelha) As String
+        Return String.Join(" / ", g.Rows.Select(Function(r) String.Join(";", r)))
+    End Function
+
+    Private Shared Sub SemErros(e As Ecra)
+        Assert.True(e.Errors.Count = 0, String.Join(vbLf, e.Errors))
+    End Sub
+
+    <Fact>
+    Public Sub InicialListaOsAlunosComAsFaltasPorDisciplinaEODetalhe()
+        Dim t As New TurmaDeTeste(d)
+        For k = 1 To 6
+            t.Falta(0, "2026-10-0" & k, 1, 1)
+        Next
+        t.Falta(0, "2026-10-07", 2, 4)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        Dim alunos = d.Grid("DGAlunos")
+        Assert.Equal({"Aluno0 " & t.S, "Aluno1 " & t.S}, alunos.Rows.Select(Function(r) r(1)).ToArray())
+        ' Totals of the first student in the discipline: 6 unjustified, 1 justified, maxima 5 and 10.
+        Dim disc = d.Grid("DGSeleccaoDisciplina")
+        Assert.Equal({"Matemática " & t.S, "6", "1", "0", "0"}, disc.Rows(0).Skip(1).Take(5).ToArray())
+        Assert.Equal({"5", "10"}, disc.Rows(0).Skip(8).Take(2).ToArray())
+        Dim det = d.Grid("DGMarcacaoFaltas")
+        Assert.Equal({"01/10/2026", "I", "1"}, det.Rows(0))
+        Assert.Equal({"07/10/2026", "J", "2"}, det.Rows(6))
+
+        ' The DT sets the discipline's maxima (double-click on MI): the row and the class's offer take them.
+        Dim e = d.ClickCell("DGSeleccaoDisciplina", 0, "8", True)
+        Assert.Equal("JMaximoFaltasInjustificadas_Total", e.Dialog)
+        Assert.Equal("10", d.Value("txtMaxFaltas").Text)
+        d.SetValue("txtMaxFaltas", "12")
+        d.SetValue("txtMaxFaltasInjustificadas", "7")
+        SemErros(d.Click("BtGravar"))
+        Assert.Equal({"7", "12"}, d.Grid("DGSeleccaoDisciplina").Rows(0).Skip(8).Take(2).ToArray())
+        Dim oc = d.Query("RecorrenteCnnStr", "SELECT NumMaximoFaltas, NumMaxFaltInjustificadas FROM OfertaCurricular WHERE Pk_OfertaCurricular = @p0", t.IdOfertaCurricular).Rows(0)
+        Assert.Equal({12, 7}, {CInt(oc(0)), CInt(oc(1))})
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub JustificaAcrescentaEApagaFaltasNoDetalhe()
+        Dim t As New TurmaDeTeste(d)
+        Dim f1 = t.Falta(0, "2026-10-01", 1, 1)
+        Dim f2 = t.Falta(0, "2026-10-02", 1, 1)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        Dim e = d.Click("MarcacaoFaltas10.BtNovo")
+        SemErros(e)
+        Assert.Equal("JFaltas", e.Dialog)
+        Assert.Equal(2, d.Grid("DGFaltasPorDisciplina").Rows.Count)
+
+        ' Unticking the only type of a row is refused.
+        d.ClickCell("DGFaltasPorDisciplina", 0, "3")
+        e = d.Click("BtGravar")
+        Assert.Contains("Não pode assinalar mais do que um tipo de Falta.", e.Messages)
+        d.Answer("OK")
+
+        ' Justify the first: saved, and the detail behind shows J once the dialog is closed.
+        d.ClickCell("DGFaltasPorDisciplina", 0, "4")
+        SemErros(d.Click("BtGravar"))
+        Assert.Equal(4, CInt(d.Query("RecorrenteCnnStr", "SELECT Fk_TipoFalta FROM TempoTipoFalta WHERE Fk_LinhaMatriculaFalta = @p0", f1).Rows(0)(0)))
+
+        ' Add one by hand (AddFalta): material absence on 05-10-2026, time 2.
+        Assert.Equal("AddFalta", d.Click("btAddFalta").Dialog)
+        d.SetValue("DTPData", "05-10-2026")
+        d.SetValue("cmbDisciplinas", "Matemática " & t.S)
+        d.SetValue("CmbTempo", d.Value("CmbTempo").Items.First(Function(x) x.StartsWith("2 »")))
+        d.SetValue("cmbTipo", "Material")
+        SemErros(d.Click("BtGravar"))
+        Dim linhas = d.Grid("DGFaltasPorDisciplina").Rows
+        Assert.Equal(3, linhas.Count)
+
+        ' Delete the second absence, after the question.
+        d.ClickCell("DGFaltasPorDisciplina", 1, "1")
+        e = d.Click("BtApagar")
+        Assert.Contains("Eliminar a Falta seleccionada ?", e.Messages)
+        SemErros(d.Answer("Sim"))
+        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT * FROM LinhaMatriculaFalta WHERE Pk_LinhaMatriculaFalta = @p0", f2).Rows.Count)
+        SemErros(d.CloseForm())
+        Dim det = d.Grid("DGMarcacaoFaltas")
+        Assert.Equal({"01/10/2026;J;1", "05/10/2026;M;2"}, det.Rows.Select(Function(r) String.Join(";", r)).ToArray())
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub RegistaAlteraEApagaComportamentos()
+        Dim t As New TurmaDeTeste(d)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        Dim e = d.Click("RegistoComportamento10.BtNovo")
+        SemErros(e)
+        Assert.Equal("JComportamento", e.Dialog)
+        e = d.Click("BtGravar")
+        Assert.Contains("Não indicou o Comportamento", String.Join(vbLf, e.Messages))
+        d.Answer("OK")
+        d.SetValue("txtDataComp", "05-10-2026")
+        d.SetValue("txtHoraComp", "10:30")
+        d.SetValue("CmbGrauComportamento", "3")
+        d.SetValue("TxtComportamento", "Falou alto " & t.S)
+        e = d.Click("BtGravar")
+        Assert.True(e.Dialog Is Nothing, e.Dialog & ": " & String.Join(" | ", e.Messages.Concat(e.Errors)))
+        Dim g = d.Grid("DGRegistoComportamento")
+        Assert.Equal({"Falou alto " & t.S, "3"}, g.Rows(0).Skip(1).Take(2).ToArray())
+        Dim id = CInt(g.Rows(0)(0))
+        Assert.Equal("Falou alto " & t.S, CStr(d.Query("RecorrenteCnnStr", "SELECT Comportamento FROM MatriculaComportamentoAluno WHERE Pk_MatriculaComportamentoAluno = @p0 AND Fk_Matricula = @p1", id, t.IdMatricula(0)).Rows(0)(0)))
+
+        ' Edit (double-click): the new text and grade are kept.
+        Assert.Equal("JComportamento", d.ClickCell("DGRegistoComportamento", 0, "1", True).Dialog)
+        d.SetValue("TxtComportamento", "Corrigido " & t.S)
+        d.SetValue("CmbGrauComportamento", "5")
+        SemErros(d.Click("BtGravar"))
+        Assert.Equal({"Corrigido " & t.S, "5"}, d.Grid("DGRegistoComportamento").Rows(0).Skip(1).Take(2).ToArray())
+
+        ' Delete, after the question (the teacher is also the course director).
+        d.ClickCell("DGRegistoComportamento", 0, "1")
+        Assert.Contains("Apagar o Comportamento seleccionado?", d.Click("RegistoComportamento10.btApagar").Messages)
+        SemErros(d.Answer("Sim"))
+        Assert.Empty(d.Grid("DGRegistoComportamento").Rows)
+        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT * FROM MatriculaComportamentoAluno WHERE Pk_MatriculaComportamentoAluno = @p0", id).Rows.Count)
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub EventosMostraAsFaltasDaTurmaEVerificaAsDatas()
+        Dim t As New TurmaDeTeste(d)
+        t.Falta(0, Today.AddDays(-3).ToString("yyyy-MM-dd"), 1, 1)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        Dim e = d.Click("lblEventos")
+        SemErros(e)
+        Dim textos = String.Join(vbLf, d.Texts("flowEventos"))
+        Assert.Contains("Aluno0 " & t.S, textos)
+        e = d.SetValue("dtpInicio", Today.AddDays(5).ToString("dd-MM-yyyy"))
+        Assert.Contains("Data de inicio não pode ser maior que a data de termo.", e.Messages)
+        d.Answer("OK")
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub ErrosDaActualizacaoDescarregaOFicheiro()
+        Dim v = GetType(TelsaTra.Inicial).Assembly.GetName().Version
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
+        Dim nome = "Erros_Actualizacao_" & Replace(TelsaTra.Utils.ConstroiVersaoDoPrograma(v.Major, v.Minor, True), ".", "_") & ".pdf"
+        Dim site = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, ".."))
+        IO.File.WriteAllText(IO.Path.Combine(site, nome), "Erros da actualização")
+        Try
+            Dim e = d.LogOn("admin", "admin")
+            Assert.True(d.Value("lblErrosActualizacao").Visible)
+            SemErros(d.Click("lblErrosActualizacao"))
+            Dim f = d.LastDownload()
+            Assert.EndsWith(nome, f.Name)
+            Assert.Equal("Erros da actualização", f.Text)
+            d.Sair()
+        Finally
+            IO.File.Delete(IO.Path.Combine(site, nome))
+        End Try
     End Sub
 End Class
