@@ -25,7 +25,7 @@ Public Class TurmaDeTeste
         IdTurma = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, Fk_ProfessorDirectorTurma, Fk_ProfessorDirectorCurso, FK_Escola) VALUES (@p0, 2026, 10, @p1, @p1, 1)", "T" & S, IdProfessor)
         IdOfertaCurricular = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, 1, 10, 5)", IdTurma, matriz)
         IdOfertaTurno = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", IdOfertaCurricular)
-        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", IdProfessor, IdOfertaTurno)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio, Fim) VALUES (@p0, @p1, 1, '2026-09-01', '2027-08-31')", IdProfessor, IdOfertaTurno)
         For i = 0 To 1
             Processo(i) = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 FROM I_IdentAluno").Rows(0)(0))
             IdAluno(i) = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento) VALUES (@p0, @p1, 1, '2000-01-01')", "Aluno" & i & " " & S, Processo(i))
@@ -224,5 +224,38 @@ Public Class DocenteTests
         Finally
             IO.File.Delete(IO.Path.Combine(site, nome))
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub EscreveSumarioMarcaFaltasDaAulaEApagarERecusado()
+        Dim t As New TurmaDeTeste(d)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        SemErros(d.Click("LblSumarios"))
+        Dim e = d.Click("RegistoSumarios5.BtNovo")
+        SemErros(e)
+        Assert.Equal("JSumario", e.Dialog)
+        d.SetValue("CmbTempo", d.Value("CmbTempo").Items.First(Function(x) x.StartsWith("1 »")))
+        e = d.Click("BtGravar")
+        Assert.Contains("Não escreveu o sumário.", e.Messages)
+        d.Answer("OK")
+        d.SetValue("TxtSumario", "Equações " & t.S)
+        SemErros(d.Click("BtGravar"))
+        Dim g = d.Grid("DGRegistoSumarios")
+        Assert.Equal("Equações " & t.S, g.Rows(0)(3))
+        Dim idSumario = CInt(g.Rows(0)(0))
+        Assert.Equal("Equações " & t.S, CStr(d.Query("RecorrenteCnnStr", "SELECT DescricaoSumario FROM ProfessorSumario WHERE Pk_ProfessorSumario = @p0 AND Fk_Professor = @p1", idSumario, t.IdProfessor).Rows(0)(0)))
+
+        ' Mark the first student unjustified in this lesson ("G"): the absence is saved on the summary's day.
+        Dim faltas = d.Grid("DGMarcacaoFaltasPorAluno")
+        Assert.Equal(2, faltas.Rows.Count)
+        d.ClickCell("DGMarcacaoFaltasPorAluno", 0, "2")
+        SemErros(d.Click("btGravarFaltas"))
+        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM LinhaMatriculaFalta WHERE Fk_LinhaMatricula = @p0", t.IdLinhaMatricula(0)).Rows.Count)
+
+        ' The summary can't be deleted while it has absences.
+        e = d.Click("RegistoSumarios5.btApagar")
+        Assert.Contains("Não é possível apagar o sumário porque existem faltas associadas", String.Join(vbLf, e.Messages))
+        d.Answer("OK")
+        d.Sair()
     End Sub
 End Class
