@@ -258,4 +258,29 @@ Public Class DocenteTests
         d.Answer("OK")
         d.Sair()
     End Sub
+
+    <Fact>
+    Public Sub SumarioDeCargoEscritoEAlterado()
+        Dim t As New TurmaDeTeste(d)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        SemErros(d.Click("LblSumarios"))
+        SemErros(d.SelectTab("TabCargos"))
+        SemErros(d.ClickCell("DGSeleccaoCargo", 0, "1"))
+        Dim e = d.Click("RegistoSumarioCargo2.BtNovo")
+        SemErros(e)
+        Assert.Equal("JSumarioPorCargo", e.Dialog)
+        e = d.Click("BtGravar")
+        Assert.Contains("Não escreveu o sumário.", e.Messages)
+        d.Answer("OK")
+        d.SetValue("TxtComportamento", "Reunião " & t.S)
+        SemErros(d.Click("BtGravar"))
+        Assert.Equal("Reunião " & t.S, d.Grid("DGSumarios").Rows(0)(2))
+        ' An edit (double-click) shows in the list at once.
+        Assert.Equal("JSumarioPorCargo", d.ClickCell("DGSumarios", 0, "2", True).Dialog)
+        d.SetValue("TxtComportamento", "Reunião corrigida " & t.S)
+        SemErros(d.Click("BtGravar"))
+        Assert.Equal("Reunião corrigida " & t.S, d.Grid("DGSumarios").Rows(0)(2))
+        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM SumarioDTurmaDCurso WHERE Fk_Turma = @p0 AND Sumario = @p1", t.IdTurma, "Reunião corrigida " & t.S).Rows.Count)
+        d.Sair()
+    End Sub
 End Class
