@@ -283,4 +283,32 @@ Public Class DocenteTests
         Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM SumarioDTurmaDCurso WHERE Fk_Turma = @p0 AND Sumario = @p1", t.IdTurma, "Reunião corrigida " & t.S).Rows.Count)
         d.Sair()
     End Sub
+
+    <Fact>
+    Public Sub AbreEApagaProcessoDisciplinar()
+        Dim t As New TurmaDeTeste(d)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO MotivoDisciplinar (Codigo, Descricao, Fk_Escola) VALUES (@p0, @p1, 1)", "M" & t.S, "Agressão " & t.S)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO PenaDisciplinar (Codigo, Descricao, Fk_Escola) VALUES (@p0, @p1, 1)", "P" & t.S, "Repreensão " & t.S)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        Dim e = d.Click("SeleccaoProcessoDisciplinar2.BtNovo")
+        SemErros(e)
+        Assert.Equal("RegistoProcessoDisciplinar", e.Dialog)
+        e = d.Click("Button1")
+        Assert.Contains("Motivo inválido.", e.Messages)
+        d.Answer("OK")
+        d.SetValue("CmbMotivo", "M" & t.S & " » Agressão " & t.S)
+        d.SetValue("CmbMedida", "P" & t.S & " » Repreensão " & t.S)
+        d.SetValue("TxtNumeroProcessoDisciplinar", "7")
+        SemErros(d.Click("Button1"))
+        Dim g = d.Grid("DGSeleccaoprocessoDisciplinar")
+        Assert.Equal(1, g.Rows.Count)
+        Assert.Equal("M" & t.S, g.Rows(0)(1))
+        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM RegistoDisciplinar WHERE Fk_Matricula = @p0", t.IdMatricula(0)).Rows.Count)
+        d.ClickCell("DGSeleccaoprocessoDisciplinar", 0, "1")
+        Assert.Contains("Eliminar o Registo Disciplinar seleccionado", d.Click("SeleccaoProcessoDisciplinar2.BtApagar").Messages)
+        SemErros(d.Answer("Sim"))
+        Assert.Empty(d.Grid("DGSeleccaoprocessoDisciplinar").Rows)
+        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT * FROM RegistoDisciplinar WHERE Fk_Matricula = @p0", t.IdMatricula(0)).Rows.Count)
+        d.Sair()
+    End Sub
 End Class
