@@ -68,6 +68,31 @@ Public Class DocenteTests
         Assert.Contains("LblInicial", e.MenuVisible)
         Assert.Equal(CStr(t.IdTurma), e.Session("current_Session_Reporting_FK_Turma"))
         Assert.Empty(e.Messages)
+        Assert.Equal("1(10) T" & t.S, d.Value("CmbTurma").Text)
+        Assert.Equal("Matemática " & t.S, d.Value("CmbDisciplina").Text)
+        ' The student card shows the first student and the class; the entry is logged, and Sair logs the exit.
+        Dim cartao = d.Value("txtNomeAluno").Text
+        Assert.Contains("Aluno0 " & t.S, cartao)
+        Assert.Contains("T" & t.S, cartao)
+        Assert.Equal(CStr(t.Processo(0)), d.Value("LblProcesso").Text)
+        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM ControloAcesso WHERE Fk_Utilizador = @p0 AND DataSaida IS NULL", t.IdUtilizador).Rows.Count)
+        d.Sair()
+        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM ControloAcesso WHERE Fk_Utilizador = @p0 AND DataSaida IS NOT NULL", t.IdUtilizador).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AdministradorEscolheProfessorTurmaNoCabecalho()
+        Dim t As New TurmaDeTeste(d)
+        SemErros(d.LogOn("admin", "admin"))
+        SemErros(d.Click("lblAreaDocente"))
+        ' No class chosen yet: Eventos refuses.
+        Dim e = d.Click("lblEventos")
+        Assert.Contains("Não seleccionou a Turma.", e.Messages)
+        d.Answer("OK")
+        SemErros(d.SetValue("CmbProfessor", "Professor " & t.S))
+        Assert.Contains("T" & t.S, d.Value("CmbTurma").Text)
+        Assert.Equal("Matemática " & t.S, d.Value("CmbDisciplina").Text)
+        Assert.Equal(CStr(t.IdTurma), d.Screen().Session("current_Session_Reporting_FK_Turma"))
         d.Sair()
     End Sub
 
