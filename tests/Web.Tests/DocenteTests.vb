@@ -336,4 +336,25 @@ Public Class DocenteTests
         Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT * FROM RegistoDisciplinar WHERE Fk_Matricula = @p0", t.IdMatricula(0)).Rows.Count)
         d.Sair()
     End Sub
+
+    <Fact>
+    Public Sub TokenRecusadoETresFalhasPedemASoma()
+        Dim t As New TurmaDeTeste(d)
+        ' A token typed as the login (no password) is not valid: refused as a wrong logon.
+        Dim e = d.LogOn("token-" & t.S, "")
+        Assert.False(e.LoggedOn)
+        Assert.Contains("Login/Senha inválidos.", e.Messages)
+        For i = 1 To 2
+            d.SetValue("txtSenha", "errada")
+            e = d.Click("cmdOK")
+            Assert.Contains("Login/Senha inválidos.", e.Messages)
+            d.Answer("OK")
+        Next
+        d.SetValue("txtLogin", t.Login)
+        d.SetValue("txtSenha", t.Senha)
+        e = d.Click("cmdOK")
+        Dim pergunta = e.Messages.First(Function(m) m.StartsWith("Verificação"))
+        Assert.Matches("^Verificação: quanto é \d \+ \d\?$", pergunta)
+        d.Answer("Cancel")
+    End Sub
 End Class
