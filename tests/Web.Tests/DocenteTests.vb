@@ -357,4 +357,16 @@ Public Class DocenteTests
         Assert.Matches("^Verificação: quanto é \d \+ \d\?$", pergunta)
         d.Answer("Cancel")
     End Sub
+
+    <Fact>
+    Public Sub InterrogacaoListaOsRelatoriosDaBarra()
+        Dim t As New TurmaDeTeste(d)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        Dim e = d.Click("BarraImpressoes1.btListagemReports")
+        SemErros(e)
+        Assert.Equal("JListagemRelatorios", e.Dialog)
+        Assert.True(d.Grid("DGRelatorios").Rows.Count >= 8)
+        d.CloseForm()
+        d.Sair()
+    End Sub
 End Class
