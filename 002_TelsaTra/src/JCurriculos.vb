@@ -36,6 +36,7 @@ Public Class JCurriculos
         cmbCurriculos.DataSource = ds.DefaultView
         cmbCurriculos.DisplayMember = "Value"
         cmbCurriculos.ValueMember = "ID"
+        If IsNumeric(cmbCurriculos.SelectedValue) Then PreencheDisciplinasDoCurso()
         dirtyWarning.SetWarningsToEnableTo(True)
     End Sub
 #End Region

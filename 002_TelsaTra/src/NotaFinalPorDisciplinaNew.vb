@@ -812,7 +812,9 @@ Public Class NotaFinalPorDisciplinaNew
         ' puts the stored letter back.
         If DataGrids.SkipCellClick(DGNotaFinalPorDisciplina, e) OrElse e.ColumnIndex <> dgtFormacao.Index Then Exit Sub
 
-        Dim habObj = CType(DGNotaFinalPorDisciplina.CurrentRow.Tag, DTOHabilitacaoDisciplina)
+        ' The edited row's own record; a row still being added has none yet.
+        Dim habObj = CType(DGNotaFinalPorDisciplina.Rows(e.RowIndex).Tag, DTOHabilitacaoDisciplina)
+        If habObj Is Nothing Then Exit Sub
 
         Dim cellVal = DGNotaFinalPorDisciplina.Rows(e.RowIndex).Cells(dgtFormacao.Index).Value
         If cellVal Is Nothing OrElse String.IsNullOrEmpty(cellVal.ToString) Then

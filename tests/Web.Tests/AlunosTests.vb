@@ -284,4 +284,33 @@ Public Class AlunosTests
         Assert.Equal(New Date(2026, 11, 20), linhas(0)(1))
         Assert.Equal(6, linhas(1)(0))
     End Sub
+    <Fact>
+    Public Sub AdicionaEApagaUmaHabilitacaoDoAluno()
+        Dim idAluno = Aluno("Paulo " & S & " Pires", P + 9)
+        Dim curso = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, Fk_Escola, Fk_SistemaEnsino, CursoOficial) VALUES (@p0, @p1, @p1, 1, 2, 1)", "Curso Oficial " & S, "O" & S)
+        For k = 1 To 2
+            Dim disc = d.Sql(R, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Área" & k & " " & S, "A" & k & S)
+            d.Sql(R, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem, MatrizOficial) VALUES (@p0, @p1, 1, @p2, 1)", curso, disc, k)
+        Next
+        Alunos()
+        Procura(CStr(P + 9))
+        d.SelectTab("TabHabilitacoes")
+        Dim e = d.Click("MenuHabilitacoes1.btAdicionar")
+        Assert.Equal("JCurriculos", e.Dialog)
+        ' The first course's disciplines show as the dialog opens.
+        Assert.NotEmpty(d.Grid("DGDisciplinas").Rows)
+        d.SetValue("cmbCurriculos", "Curso Oficial " & S)
+        Assert.Equal({"Área1 " & S, "Área2 " & S}, d.Grid("DGDisciplinas").Rows.Select(Function(x) x(0)))
+        d.SetCell("DGDisciplinas", 0, "ckbAdicionar", "True")
+        e = d.Click("JCurriculos.btGravar")
+        Assert.Empty(e.Errors)
+        Dim habs = d.Query(R, "SELECT h.Pk_HabilitacoesRecorrente, d.Fk_Disciplina FROM HabilitacoesRecorrente h JOIN HabilitacoesRecorrenteDisciplina d ON d.Fk_HabilitacoesRecorrente = h.Pk_HabilitacoesRecorrente WHERE h.Fk_Aluno = @p0 AND h.Fk_Curso = @p1", idAluno, curso).Rows
+        Assert.Equal(1, habs.Count)
+        Assert.Single(d.Value("cmbHabilitacoes").Items)
+
+        Assert.Contains("Tem a certeza que quer apagar este habilitação?", d.Click("MenuHabilitacoes1.btApagar").Messages)
+        e = d.Answer("Sim")
+        Assert.Empty(e.Errors)
+        Assert.Equal(0, d.Query(R, "SELECT Pk_HabilitacoesRecorrente FROM HabilitacoesRecorrente WHERE Fk_Aluno = @p0", idAluno).Rows.Count)
+    End Sub
 End Class
