@@ -313,4 +313,28 @@ Public Class AlunosTests
         Assert.Empty(e.Errors)
         Assert.Equal(0, d.Query(R, "SELECT Pk_HabilitacoesRecorrente FROM HabilitacoesRecorrente WHERE Fk_Aluno = @p0", idAluno).Rows.Count)
     End Sub
+    <Fact>
+    Public Sub JustificaUmaFaltaDaMatriculaNoSeparadorFaltas()
+        Dim idAluno = Aluno("Rita " & S & " Faria", P + 10)
+        Matricula(idAluno)
+        Dim linha = CInt(d.Query(R, "SELECT l.Pk_LinhaMatricula FROM M_LinhaMatricula l JOIN M_Matricula m ON m.Pk_Matricula = l.Fk_Matricula WHERE m.Fk_Aluno = @p0", idAluno).Rows(0)(0))
+        Dim falta = d.Sql(R, "INSERT INTO LinhaMatriculaFalta (DataFalta, Fk_LinhaMatricula) VALUES ('2026-11-10', @p0)", linha)
+        d.Sql(R, "INSERT INTO TempoTipoFalta (Fk_LinhaMatriculaFalta, Fk_TipoFalta, Tempo) VALUES (@p0, 1, 1)", falta)
+        Alunos()
+        Procura(CStr(P + 10))
+        d.SelectTab("tabFaltas")
+        Dim g = d.Grid("DGFaltasPorDisciplina")
+        Assert.Equal("Disciplina1 " & S, Assert.Single(g.Rows)(1))
+
+        ' Unticking the only type leaves the absence with none: refused.
+        d.ClickCell("DGFaltasPorDisciplina", 0, 3)
+        Dim e = d.Click("MenuAlunos.btGuardar")
+        Assert.Contains("Não pode assinalar mais do que um tipo de Falta.", e.Messages)
+        d.Answer("OK")
+
+        d.ClickCell("DGFaltasPorDisciplina", 0, 4)
+        e = d.Click("MenuAlunos.btGuardar")
+        Assert.Empty(e.Errors)
+        Assert.Equal(4, d.Query(R, "SELECT Fk_TipoFalta FROM TempoTipoFalta WHERE Fk_LinhaMatriculaFalta = @p0", falta).Rows(0)(0))
+    End Sub
 End Class
