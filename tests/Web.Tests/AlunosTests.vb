@@ -40,8 +40,12 @@ Public Class AlunosTests
         Return turma
     End Function
 
-    ' The SIGE3 stand-in on its port with a folder of this test (the port is shared: wait while another test holds it).
-    Private Function Sige3(pasta As String) As Diagnostics.Process
+    ' The SIGE3 stand-in on its port, started once for these tests with a folder of their own (the port is shared: wait
+    ' while another test holds it); it stops with the test run.
+    Private Shared _sige3 As Diagnostics.Process
+    Private Shared ReadOnly PastaSige3 As String = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3-" & Guid.NewGuid.ToString("N"))
+    Private Shared Function Sige3() As String
+        If _sige3 IsNot Nothing Then Return PastaSige3
         Dim exe = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/sige3/bin/Debug/Sige3StandIn.exe"))
         For k = 1 To 120
             Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 8036)
@@ -51,9 +55,10 @@ Public Class AlunosTests
                 Threading.Thread.Sleep(1000)
             End Try
         Next
-        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", """" & exe & """ 8036 """ & pasta & """") With {.UseShellExecute = False})
+        _sige3 = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", """" & exe & """ 8036 """ & PastaSige3 & """") With {.UseShellExecute = False})
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not _sige3.HasExited Then _sige3.Kill()
         Threading.Thread.Sleep(1500)
-        Return p
+        Return PastaSige3
     End Function
 
     Private Function Alunos() As Ecra
@@ -151,34 +156,28 @@ Public Class AlunosTests
     End Sub
     <Fact>
     Public Sub ExportaOAlunoParaOSige3ComESemFoto()
-        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3-" & S)
+        Dim pasta = Sige3()
         Dim semTurma = Aluno("Eva " & S & " Livre", P + 2)
         Dim idAluno = Aluno("Eva " & S & " Lima", P + 3)
         Dim turma = Matricula(idAluno)
-        Using sige = Sige3(pasta)
-            Try
-                Alunos()
-                Procura(CStr(P + 2))
-                Dim e = d.Click("MenuIdentificacao1.btSige")
-                d.Answer("Sim")
-                e = d.Answer("Não")
-                Assert.Contains("Este aluno não se encontra matriculado.", e.Messages)
-                d.Answer("OK")
+        Alunos()
+        Procura(CStr(P + 2))
+        Dim e = d.Click("MenuIdentificacao1.btSige")
+        d.Answer("Sim")
+        e = d.Answer("Não")
+        Assert.Contains("Este aluno não se encontra matriculado.", e.Messages)
+        d.Answer("OK")
 
-                Procura(CStr(P + 3))
-                d.Click("MenuIdentificacao1.btSige")
-                Assert.Contains("Deseja atualizar a foto?", d.Answer("Sim").Messages)
-                e = d.Answer("Não")
-                Assert.Contains("Aluno Exportado com sucesso!", e.Messages)
-                Assert.Empty(e.Errors)
-                d.Answer("OK")
-                d.Click("MenuIdentificacao1.btSige")
-                d.Answer("Sim")
-                Assert.Contains("Aluno Exportado com sucesso!", d.Answer("Sim").Messages)
-            Finally
-                sige.Kill()
-            End Try
-        End Using
+        Procura(CStr(P + 3))
+        d.Click("MenuIdentificacao1.btSige")
+        Assert.Contains("Deseja atualizar a foto?", d.Answer("Sim").Messages)
+        e = d.Answer("Não")
+        Assert.Contains("Aluno Exportado com sucesso!", e.Messages)
+        Assert.Empty(e.Errors)
+        d.Answer("OK")
+        d.Click("MenuIdentificacao1.btSige")
+        d.Answer("Sim")
+        Assert.Contains("Aluno Exportado com sucesso!", d.Answer("Sim").Messages)
         Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
         Dim dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
         Dim t = dados.Element("Turma").Elements.Single(Function(x) CStr(x.Element(NS + "ExternalID")) = "REC_" & turma)
@@ -228,37 +227,31 @@ Public Class AlunosTests
 
     <Fact>
     Public Sub ExportaTurmasParaOSige3DepoisDeConfigurarOsEscaloes()
-        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3t-" & S)
+        Dim pasta = Sige3()
         Dim idAluno = Aluno("Luis " & S & " Lobo", P + 7)
         Matricula(idAluno)
         d.Sql(R, "DELETE FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026")
-        Using sige = Sige3(pasta)
-            Try
-                Alunos()
-                d.Click("ProcurarIdentificacao2.btSige")
-                Dim g = d.Grid("DGTurmas")
-                d.SetCell("DGTurmas", g.Rows.FindIndex(Function(x) x(1) = "T" & S), "dgtSeleccionar", "True")
-                Dim e = d.Click("JActualizaTurmasSige.cmdGo")
-                Assert.Contains("Ainda não configurou os Escalões (botão 'E').", e.Messages)
-                d.Answer("OK")
+        Alunos()
+        d.Click("ProcurarIdentificacao2.btSige")
+        Dim g = d.Grid("DGTurmas")
+        d.SetCell("DGTurmas", g.Rows.FindIndex(Function(x) x(1) = "T" & S), "dgtSeleccionar", "True")
+        Dim e = d.Click("JActualizaTurmasSige.cmdGo")
+        Assert.Contains("Ainda não configurou os Escalões (botão 'E').", e.Messages)
+        d.Answer("OK")
 
-                d.Click("btEquivalencias")
-                d.SetValue("cmbEscalaoNormal", d.Value("cmbEscalaoNormal").Items.Last())
-                d.Click("JEquivalenciaEscaloesSige3.cmdGo")
-                Assert.NotEqual(0, d.Query(R, "SELECT IDEscalaoNormalSIGE3_Recorrente FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026").Rows(0)(0))
-                e = d.Click("JActualizaTurmasSige.cmdGo")
-                Assert.Equal("MyYesOrNoMessageBox", e.Dialog)
-                e = d.Answer("Sim")
-                For k = 1 To 50
-                    If e.Messages.Any(Function(x) x.StartsWith("Foram actualizadas")) Then Exit For
-                    Threading.Thread.Sleep(200)
-                    e = d.Screen()
-                Next
-                Assert.Contains(e.Messages, Function(x) x.StartsWith("Foram actualizadas 1 Turmas num total de"))
-            Finally
-                sige.Kill()
-            End Try
-        End Using
+        d.Click("btEquivalencias")
+        d.SetValue("cmbEscalaoNormal", d.Value("cmbEscalaoNormal").Items.Last())
+        d.Click("JEquivalenciaEscaloesSige3.cmdGo")
+        Assert.NotEqual(0, d.Query(R, "SELECT IDEscalaoNormalSIGE3_Recorrente FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026").Rows(0)(0))
+        e = d.Click("JActualizaTurmasSige.cmdGo")
+        Assert.Equal("MyYesOrNoMessageBox", e.Dialog)
+        e = d.Answer("Sim")
+        For k = 1 To 50
+            If e.Messages.Any(Function(x) x.StartsWith("Foram actualizadas")) Then Exit For
+            Threading.Thread.Sleep(200)
+            e = d.Screen()
+        Next
+        Assert.Contains(e.Messages, Function(x) x.StartsWith("Foram actualizadas 1 Turmas num total de"))
         Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
         Dim dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
         Assert.Single(dados.Element("Utilizador").Elements, Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(idAluno))
@@ -336,5 +329,26 @@ Public Class AlunosTests
         e = d.Click("MenuAlunos.btGuardar")
         Assert.Empty(e.Errors)
         Assert.Equal(4, d.Query(R, "SELECT Fk_TipoFalta FROM TempoTipoFalta WHERE Fk_LinhaMatriculaFalta = @p0", falta).Rows(0)(0))
+    End Sub
+    <Fact>
+    Public Sub RegistaUmaVacinaDoAluno()
+        Dim idAluno = Aluno("Sara " & S & " Vaz", P + 11)
+        Dim vacina = d.Sql(R, "INSERT INTO D_TipoVacina (Vacina, Obrigatoria) VALUES (@p0, 1)", "Tétano " & S)
+        Alunos()
+        Procura(CStr(P + 11))
+        Assert.Equal("JVacinasForm", d.Click("RegistoDadosAluno1.btNovo").Dialog)
+        Dim e = d.Click("JVacinasForm.btGravar")
+        Assert.Contains("Não indicou a Data da Vacina.", String.Join(vbLf, e.Messages))
+        d.Answer("OK")
+        d.Click("msktxtDataVacina")
+        d.SetValue("txtData", "01-10-2026")
+        d.Click("cmdOK")
+        d.SetValue("cmbNomeVacina", "Tétano " & S)
+        e = d.Click("JVacinasForm.btGravar")
+        Assert.Empty(e.Errors)
+        Assert.Contains("Tétano " & S, d.Grid("DGVacinas").Rows.SelectMany(Function(x) x))
+        Assert.Contains("Dados gravados com sucesso.", d.Click("MenuIdentificacao1.btGravar").Messages)
+        Dim v = Linha(I, "SELECT Id_Vacina, Ultima_Dose FROM I_BoletimVacinas WHERE Id_Aluno = @p0", idAluno)
+        Assert.Equal(vacina, v("Id_Vacina"))
     End Sub
 End Class
