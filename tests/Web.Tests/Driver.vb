@@ -41,6 +41,8 @@ Public Class Controlo
     Public Text As String
     Public Visible As Boolean
     Public Enabled As Boolean
+    ''' <summary>Where it shows on the screen (x, y, width, height) and the part of it its parents leave visible.</summary>
+    Public Bounds, VisibleBounds As Drawing.Rectangle
     Public Items As New List(Of String)
 End Class
 
@@ -140,7 +142,7 @@ Public Class Driver
                                                           End Try
                                                       End Sub))
         If Not r.AsyncWaitHandle.WaitOne(120000) Then Throw New TimeoutException("The program's UI thread does not answer.")
-        If failure IsNot Nothing Then Throw New InvalidOperationException(failure.Message, failure)
+        If failure IsNot Nothing Then Throw New InvalidOperationException(If(TypeOf failure Is DriverFault, failure.Message, failure.ToString()))
         Return result
     End Function
 
@@ -216,7 +218,7 @@ Public Class Driver
     Private Shared Function FindIn(roots As List(Of WF.Control), name As String) As WF.Control
         Dim tests As Func(Of WF.Control, Boolean)() = {
             Function(x) x.Name = name,
-            Function(x) x.GetType().Name = name,
+            Function(x) x.GetType().Name = name AndAlso Not (TypeOf x Is WF.ComboBox AndAlso CType(x, WF.ComboBox).DropDownStyle = WF.ComboBoxStyle.DropDownList),
             Function(x) (TypeOf x Is WF.ButtonBase OrElse TypeOf x Is WF.Label OrElse TypeOf x Is WF.TabPage) AndAlso String.Equals(Plain(x.Text), name, StringComparison.OrdinalIgnoreCase)}
         For Each t In tests
             For Each r In roots
@@ -260,17 +262,26 @@ Public Class Driver
         Return e
     End Function
 
-    ''' <summary>Closes every open form (dialogs topmost first) until the last step's action has ended.</summary>
+    ''' <summary>Closes every open form (dialogs topmost first) until none is left and the last step's action has ended;
+    ''' a box the closing opens (unsaved changes…) is closed in the next round.</summary>
     Private Sub CloseAll()
-        For i = 1 To 20
-            OnUi(Function()
-                     For Each f In WF.Application.OpenForms.Cast(Of WF.Form).Reverse().ToList()
-                         f.Close()
-                         f.Dispose()
-                     Next
-                     Return True
-                 End Function)
-            If _pending.WaitOne(100) AndAlso OnUi(Function() WF.Application.OpenForms.Count = 0) Then Exit For
+        Dim closing = 0
+        For i = 1 To 50
+            Threading.Interlocked.Increment(closing)
+            _ui.BeginInvoke(New WF.MethodInvoker(Sub()
+                                                      Try
+                                                          Enter()
+                                                          For Each f In WF.Application.OpenForms.Cast(Of WF.Form).Reverse().ToList()
+                                                              f.Close()
+                                                              f.Dispose()
+                                                          Next
+                                                      Catch ex As Exception
+                                                      Finally
+                                                          Threading.Interlocked.Decrement(closing)
+                                                      End Try
+                                                  End Sub))
+            Thread.Sleep(50)
+            If _pending.WaitOne(0) AndAlso closing = 0 AndAlso OnUi(Function() WF.Application.OpenForms.Count = 0) Then Exit For
         Next
         _main = Nothing
     End Sub
@@ -383,6 +394,13 @@ Public Class Driver
         Return OnUi(Function()
                         Dim c = Find(name)
                         Dim r As New Controlo With {.Type = c.GetType().Name, .Text = c.Text, .Visible = c.Visible, .Enabled = c.Enabled}
+                        r.Bounds = c.RectangleToScreen(c.ClientRectangle)
+                        r.VisibleBounds = r.Bounds
+                        Dim p = c.Parent
+                        While p IsNot Nothing
+                            r.VisibleBounds.Intersect(p.RectangleToScreen(p.ClientRectangle))
+                            p = p.Parent
+                        End While
                         If TypeOf c Is WF.CheckBox Then r.Text = CType(c, WF.CheckBox).Checked.ToString()
                         If TypeOf c Is WF.RadioButton Then r.Text = CType(c, WF.RadioButton).Checked.ToString()
                         If TypeOf c Is WF.DateTimePicker Then r.Text = CType(c, WF.DateTimePicker).Value.ToString("dd-MM-yyyy")
@@ -410,7 +428,9 @@ Public Class Driver
                     End Function)
     End Function
 
+    ''' <summary>A cell's text as shown; an image cell's value (a resource handle gives its name).</summary>
     Private Shared Function CellText(c As WF.DataGridViewCell) As String
+        If TypeOf c Is WF.DataGridViewImageCell Then Return Convert.ToString(c.Value)
         Try
             Return Convert.ToString(c.FormattedValue)
         Catch ex As Exception
