@@ -550,4 +550,20 @@ Public Class DiversosTests
         d.Sair()
         Assert.Equal(14, CInt(Um(REC, "SELECT Nota FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0", modulo)))
     End Sub
+    <Fact>
+    Public Sub LogotipoCarregadoEApagado()
+        Const MT As String = "SELECT LENGTH(LogotipoMinisterioTrabalho) FROM LogotiposRelatoriosRecorrente WHERE Fk_Escola = 1"
+        Dim png = IO.Path.Combine(IO.Path.GetTempPath(), u & ".jpg")
+        Using b As New Drawing.Bitmap(2, 2)
+            b.Save(png, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Abre("lblDiversos", "TabConfiguracoes")
+        d.Click("pictLogotipoMT", twice:=True)
+        d.SetValue("ComboBox", png)
+        Dim ab = Ok(d.Answer("Open"))
+        Assert.True(New IO.FileInfo(png).Length = CLng(Um("ImagensCnnStr", MT)), ab.Dialog & "|" & String.Join(";", ab.Messages) & "|" & String.Join(";", ab.Forms))
+        d.Click("cmdApagarLogotipoMT")
+        Ok(d.Answer("Sim"))
+        Assert.IsType(Of DBNull)(Um("ImagensCnnStr", MT))
+    End Sub
 End Class
