@@ -359,7 +359,17 @@ Public Class DiversosTests
         d.SetValue("txtProcura", u)
         Ok(d.Click("btProcurar"))
         Dim g = d.Grid("DGFotos")
-        Assert.Contains(g.Rows, Function(r) r.Contains("Vera " & u))
+        Dim i = g.Rows.FindIndex(Function(r) r.Contains("Vera " & u))
+        Assert.True(i >= 0)
+        Dim jpg = IO.Path.Combine(IO.Path.GetTempPath(), u & ".jpg")
+        Using b As New Drawing.Bitmap(3, 4)
+            b.Save(jpg, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        d.ClickCell("DGFotos", i, 0)
+        d.Click("btFoto")
+        d.SetValue("ComboBox", jpg)
+        Ok(d.Answer("Open"))
+        Assert.Equal(New IO.FileInfo(jpg).Length, CLng(Um("ImagensCnnStr", "SELECT LENGTH(Imagem) FROM Imagem WHERE Fk_Aluno = @p0", aluno)))
     End Sub
 
     <Fact>
