@@ -369,6 +369,7 @@ Public Class DiversosTests
         d.Click("btFoto")
         d.SetValue("ComboBox", jpg)
         Ok(d.Answer("Open"))
+        Ok(d.Screen())
         Assert.Equal(New IO.FileInfo(jpg).Length, CLng(Um("ImagensCnnStr", "SELECT LENGTH(Imagem) FROM Imagem WHERE Fk_Aluno = @p0", aluno)))
     End Sub
 
@@ -570,8 +571,9 @@ Public Class DiversosTests
         Abre("lblDiversos", "TabConfiguracoes")
         d.Click("pictLogotipoMT", twice:=True)
         d.SetValue("ComboBox", png)
-        Dim ab = Ok(d.Answer("Open"))
-        Assert.True(New IO.FileInfo(png).Length = CLng(Um("ImagensCnnStr", MT)), ab.Dialog & "|" & String.Join(";", ab.Messages) & "|" & String.Join(";", ab.Forms))
+        Ok(d.Answer("Open"))
+        Ok(d.Screen())
+        Assert.Equal(New IO.FileInfo(png).Length, CLng(Um("ImagensCnnStr", MT)))
         d.Click("cmdApagarLogotipoMT")
         Ok(d.Answer("Sim"))
         Assert.IsType(Of DBNull)(Um("ImagensCnnStr", MT))
