@@ -578,4 +578,31 @@ Public Class DiversosTests
         Ok(d.Answer("Sim"))
         Assert.IsType(Of DBNull)(Um("ImagensCnnStr", MT))
     End Sub
+    <Fact>
+    Public Sub ConvocatoriaDaProvaOralPorEmail()
+        Dim epoca = EpocaAtiva()
+        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+        Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos, SujeitoExameOral, DataExEscrito, DataExOral, HoraExOral) VALUES (@p0, @p1, 0, '3', 1, '2027-07-20', '2027-07-25', '10:00')", disc, epoca)
+        For Each nome In {"Ana", "Bia"}
+            Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Email) VALUES (@p0, @p1, 1, @p2)", nome & " " & u, proc + If(nome = "Ana", 0, 1), If(nome = "Ana", u & "@example.org", ""))
+            d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao, NotaEscrita) VALUES (@p0, @p1, 9)", aluno, exame)
+        Next
+        Abre("lblExameRecup", "tabAvaliacao")
+        d.ClickCell("DGExames", Linha(d.Grid("DGExames"), "dgtNomeModulo", "Disc " & u & " - 3"), "dgtNomeModulo")
+        Ok(d.ClickCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Bia " & u), "dgtEmail"))
+        Assert.Contains("O aluno não tem o email configurado.", d.Answer("Sim").Messages)
+        d.Answer("OK")
+        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "w18-smtp-" & u)
+        Dim smtp As New SmtpStandIn.Servidor(2525, pasta)
+        smtp.Iniciar()
+        Try
+            d.ClickCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Ana " & u), "dgtEmail")
+            Ok(d.Answer("Sim"))
+        Finally
+            smtp.Parar()
+        End Try
+        Dim eml = IO.File.ReadAllText(IO.Directory.GetFiles(pasta, "*.eml").Single())
+        Assert.Contains(u & "@example.org", eml)
+        d.Sair()
+    End Sub
 End Class
