@@ -611,4 +611,22 @@ Public Class DiversosTests
         Assert.Contains(u & "@example.org", eml)
         d.Sair()
     End Sub
+    <Fact>
+    Public Sub GrupoDaComponenteDeLinguaEstrangeira()
+        Const INGLES As String = "Inglês (continuação)"
+        Dim epoca = EpocaAtiva()
+        If Um(REC, "SELECT Pk_Disciplina FROM C_Disciplina WHERE NomeExtenso = @p0", INGLES) Is Nothing Then d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", INGLES)
+        Dim disc = CInt(Um(REC, "SELECT MIN(Pk_Disciplina) FROM C_Disciplina WHERE NomeExtenso = @p0", INGLES))
+        Const EXAME As String = "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos, DataExEscrito) VALUES (@p0, @p1, @p2, '1', '2027-07-20')"
+        Dim exame0 = d.Sql(REC, EXAME, disc, epoca, 0)
+        Dim exame21 = d.Sql(REC, EXAME, disc, epoca, 21)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, proc)
+        Dim insc = d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame0)
+        Abre("lblExameRecup", "tabAvaliacao")
+        d.ClickCell("DGExames", Linha(d.Grid("DGExames"), "dgtNomeModulo", INGLES & " - 1"), "dgtNomeModulo")
+        d.ClickCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Rui " & u), "dgtNomeAluno", twice:=True)
+        d.SetValue("rbtLEGeral1011", "True")
+        Assert.Equal(exame21, CInt(Um(REC, "SELECT Fk_ExameRecuperacao FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
+        d.Sair()
+    End Sub
 End Class
