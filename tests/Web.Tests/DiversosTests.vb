@@ -49,6 +49,17 @@ Public Class DiversosTests
         Return m
     End Function
 
+    ''' <summary>The first cell of sql once the program has written it (a file dialog's FileOk runs after its step).</summary>
+    Private Function Escrito(base As String, sql As String, ParamArray v() As Object) As Object
+        For k = 1 To 40
+            Dim r = Um(base, sql, v)
+            If r IsNot Nothing AndAlso Not IsDBNull(r) Then Return r
+            d.Screen()
+            Threading.Thread.Sleep(100)
+        Next
+        Return Nothing
+    End Function
+
     <Fact>
     Public Sub EpocasAdicionarAtivarBloquearApagar()
         Abre("lblExameRecup")
@@ -369,8 +380,7 @@ Public Class DiversosTests
         d.Click("btFoto")
         d.SetValue("ComboBox", jpg)
         Ok(d.Answer("Open"))
-        Ok(d.Screen())
-        Assert.Equal(New IO.FileInfo(jpg).Length, CLng(Um("ImagensCnnStr", "SELECT LENGTH(Imagem) FROM Imagem WHERE Fk_Aluno = @p0", aluno)))
+        Assert.Equal(New IO.FileInfo(jpg).Length, CLng(Escrito("ImagensCnnStr", "SELECT LENGTH(Imagem) FROM Imagem WHERE Fk_Aluno = @p0", aluno)))
     End Sub
 
     <Fact>
@@ -578,8 +588,7 @@ Public Class DiversosTests
         d.Click("pictLogotipoMT", twice:=True)
         d.SetValue("ComboBox", png)
         Ok(d.Answer("Open"))
-        Ok(d.Screen())
-        Assert.Equal(New IO.FileInfo(png).Length, CLng(Um("ImagensCnnStr", MT)))
+        Assert.Equal(New IO.FileInfo(png).Length, CLng(Escrito("ImagensCnnStr", MT)))
         d.Click("cmdApagarLogotipoMT")
         Ok(d.Answer("Sim"))
         Assert.IsType(Of DBNull)(Um("ImagensCnnStr", MT))
