@@ -40,8 +40,12 @@ Public Class AlunosTests
         Return turma
     End Function
 
-    ' The SIGE3 stand-in on its port with a folder of this test (the port is shared: wait while another test holds it).
-    Private Function Sige3(pasta As String) As Diagnostics.Process
+    ' The SIGE3 stand-in on its port, started once for these tests with a folder of their own (the port is shared: wait
+    ' while another test holds it); it stops with the test run.
+    Private Shared _sige3 As Diagnostics.Process
+    Private Shared ReadOnly PastaSige3 As String = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3-" & Guid.NewGuid.ToString("N"))
+    Private Shared Function Sige3() As String
+        If _sige3 IsNot Nothing Then Return PastaSige3
         Dim exe = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/sige3/bin/Debug/Sige3StandIn.exe"))
         For k = 1 To 120
             Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 8036)
@@ -51,9 +55,10 @@ Public Class AlunosTests
                 Threading.Thread.Sleep(1000)
             End Try
         Next
-        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", """" & exe & """ 8036 """ & pasta & """") With {.UseShellExecute = False})
+        _sige3 = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", """" & exe & """ 8036 """ & PastaSige3 & """") With {.UseShellExecute = False})
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not _sige3.HasExited Then _sige3.Kill()
         Threading.Thread.Sleep(1500)
-        Return p
+        Return PastaSige3
     End Function
 
     Private Function Alunos() As Ecra
@@ -151,34 +156,28 @@ Public Class AlunosTests
     End Sub
     <Fact>
     Public Sub ExportaOAlunoParaOSige3ComESemFoto()
-        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3-" & S)
+        Dim pasta = Sige3()
         Dim semTurma = Aluno("Eva " & S & " Livre", P + 2)
         Dim idAluno = Aluno("Eva " & S & " Lima", P + 3)
         Dim turma = Matricula(idAluno)
-        Using sige = Sige3(pasta)
-            Try
-                Alunos()
-                Procura(CStr(P + 2))
-                Dim e = d.Click("MenuIdentificacao1.btSige")
-                d.Answer("Sim")
-                e = d.Answer("Não")
-                Assert.Contains("Este aluno não se encontra matriculado.", e.Messages)
-                d.Answer("OK")
+        Alunos()
+        Procura(CStr(P + 2))
+        Dim e = d.Click("MenuIdentificacao1.btSige")
+        d.Answer("Sim")
+        e = d.Answer("Não")
+        Assert.Contains("Este aluno não se encontra matriculado.", e.Messages)
+        d.Answer("OK")
 
-                Procura(CStr(P + 3))
-                d.Click("MenuIdentificacao1.btSige")
-                Assert.Contains("Deseja atualizar a foto?", d.Answer("Sim").Messages)
-                e = d.Answer("Não")
-                Assert.Contains("Aluno Exportado com sucesso!", e.Messages)
-                Assert.Empty(e.Errors)
-                d.Answer("OK")
-                d.Click("MenuIdentificacao1.btSige")
-                d.Answer("Sim")
-                Assert.Contains("Aluno Exportado com sucesso!", d.Answer("Sim").Messages)
-            Finally
-                sige.Kill()
-            End Try
-        End Using
+        Procura(CStr(P + 3))
+        d.Click("MenuIdentificacao1.btSige")
+        Assert.Contains("Deseja atualizar a foto?", d.Answer("Sim").Messages)
+        e = d.Answer("Não")
+        Assert.Contains("Aluno Exportado com sucesso!", e.Messages)
+        Assert.Empty(e.Errors)
+        d.Answer("OK")
+        d.Click("MenuIdentificacao1.btSige")
+        d.Answer("Sim")
+        Assert.Contains("Aluno Exportado com sucesso!", d.Answer("Sim").Messages)
         Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
         Dim dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
         Dim t = dados.Element("Turma").Elements.Single(Function(x) CStr(x.Element(NS + "ExternalID")) = "REC_" & turma)
@@ -228,37 +227,31 @@ Public Class AlunosTests
 
     <Fact>
     Public Sub ExportaTurmasParaOSige3DepoisDeConfigurarOsEscaloes()
-        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3t-" & S)
+        Dim pasta = Sige3()
         Dim idAluno = Aluno("Luis " & S & " Lobo", P + 7)
         Matricula(idAluno)
         d.Sql(R, "DELETE FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026")
-        Using sige = Sige3(pasta)
-            Try
-                Alunos()
-                d.Click("ProcurarIdentificacao2.btSige")
-                Dim g = d.Grid("DGTurmas")
-                d.SetCell("DGTurmas", g.Rows.FindIndex(Function(x) x(1) = "T" & S), "dgtSeleccionar", "True")
-                Dim e = d.Click("JActualizaTurmasSige.cmdGo")
-                Assert.Contains("Ainda não configurou os Escalões (botão 'E').", e.Messages)
-                d.Answer("OK")
+        Alunos()
+        d.Click("ProcurarIdentificacao2.btSige")
+        Dim g = d.Grid("DGTurmas")
+        d.SetCell("DGTurmas", g.Rows.FindIndex(Function(x) x(1) = "T" & S), "dgtSeleccionar", "True")
+        Dim e = d.Click("JActualizaTurmasSige.cmdGo")
+        Assert.Contains("Ainda não configurou os Escalões (botão 'E').", e.Messages)
+        d.Answer("OK")
 
-                d.Click("btEquivalencias")
-                d.SetValue("cmbEscalaoNormal", d.Value("cmbEscalaoNormal").Items.Last())
-                d.Click("JEquivalenciaEscaloesSige3.cmdGo")
-                Assert.NotEqual(0, d.Query(R, "SELECT IDEscalaoNormalSIGE3_Recorrente FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026").Rows(0)(0))
-                e = d.Click("JActualizaTurmasSige.cmdGo")
-                Assert.Equal("MyYesOrNoMessageBox", e.Dialog)
-                e = d.Answer("Sim")
-                For k = 1 To 50
-                    If e.Messages.Any(Function(x) x.StartsWith("Foram actualizadas")) Then Exit For
-                    Threading.Thread.Sleep(200)
-                    e = d.Screen()
-                Next
-                Assert.Contains(e.Messages, Function(x) x.StartsWith("Foram actualizadas 1 Turmas num total de"))
-            Finally
-                sige.Kill()
-            End Try
-        End Using
+        d.Click("btEquivalencias")
+        d.SetValue("cmbEscalaoNormal", d.Value("cmbEscalaoNormal").Items.Last())
+        d.Click("JEquivalenciaEscaloesSige3.cmdGo")
+        Assert.NotEqual(0, d.Query(R, "SELECT IDEscalaoNormalSIGE3_Recorrente FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026").Rows(0)(0))
+        e = d.Click("JActualizaTurmasSige.cmdGo")
+        Assert.Equal("MyYesOrNoMessageBox", e.Dialog)
+        e = d.Answer("Sim")
+        For k = 1 To 50
+            If e.Messages.Any(Function(x) x.StartsWith("Foram actualizadas")) Then Exit For
+            Threading.Thread.Sleep(200)
+            e = d.Screen()
+        Next
+        Assert.Contains(e.Messages, Function(x) x.StartsWith("Foram actualizadas 1 Turmas num total de"))
         Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
         Dim dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
         Assert.Single(dados.Element("Utilizador").Elements, Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(idAluno))
@@ -283,5 +276,79 @@ Public Class AlunosTests
         Assert.Equal(2, linhas(0)(0))
         Assert.Equal(New Date(2026, 11, 20), linhas(0)(1))
         Assert.Equal(6, linhas(1)(0))
+    End Sub
+    <Fact>
+    Public Sub AdicionaEApagaUmaHabilitacaoDoAluno()
+        Dim idAluno = Aluno("Paulo " & S & " Pires", P + 9)
+        Dim curso = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, Fk_Escola, Fk_SistemaEnsino, CursoOficial) VALUES (@p0, @p1, @p1, 1, 2, 1)", "Curso Oficial " & S, "O" & S)
+        For k = 1 To 2
+            Dim disc = d.Sql(R, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Área" & k & " " & S, "A" & k & S)
+            d.Sql(R, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem, MatrizOficial) VALUES (@p0, @p1, 1, @p2, 1)", curso, disc, k)
+        Next
+        Alunos()
+        Procura(CStr(P + 9))
+        d.SelectTab("TabHabilitacoes")
+        Dim e = d.Click("MenuHabilitacoes1.btAdicionar")
+        Assert.Equal("JCurriculos", e.Dialog)
+        ' The first course's disciplines show as the dialog opens.
+        Assert.NotEmpty(d.Grid("DGDisciplinas").Rows)
+        d.SetValue("cmbCurriculos", "Curso Oficial " & S)
+        Assert.Equal({"Área1 " & S, "Área2 " & S}, d.Grid("DGDisciplinas").Rows.Select(Function(x) x(0)))
+        d.SetCell("DGDisciplinas", 0, "ckbAdicionar", "True")
+        e = d.Click("JCurriculos.btGravar")
+        Assert.Empty(e.Errors)
+        Dim habs = d.Query(R, "SELECT h.Pk_HabilitacoesRecorrente, d.Fk_Disciplina FROM HabilitacoesRecorrente h JOIN HabilitacoesRecorrenteDisciplina d ON d.Fk_HabilitacoesRecorrente = h.Pk_HabilitacoesRecorrente WHERE h.Fk_Aluno = @p0 AND h.Fk_Curso = @p1", idAluno, curso).Rows
+        Assert.Equal(1, habs.Count)
+        Assert.Single(d.Value("cmbHabilitacoes").Items)
+
+        Assert.Contains("Tem a certeza que quer apagar este habilitação?", d.Click("MenuHabilitacoes1.btApagar").Messages)
+        e = d.Answer("Sim")
+        Assert.Empty(e.Errors)
+        Assert.Equal(0, d.Query(R, "SELECT Pk_HabilitacoesRecorrente FROM HabilitacoesRecorrente WHERE Fk_Aluno = @p0", idAluno).Rows.Count)
+    End Sub
+    <Fact>
+    Public Sub JustificaUmaFaltaDaMatriculaNoSeparadorFaltas()
+        Dim idAluno = Aluno("Rita " & S & " Faria", P + 10)
+        Matricula(idAluno)
+        Dim linha = CInt(d.Query(R, "SELECT l.Pk_LinhaMatricula FROM M_LinhaMatricula l JOIN M_Matricula m ON m.Pk_Matricula = l.Fk_Matricula WHERE m.Fk_Aluno = @p0", idAluno).Rows(0)(0))
+        Dim falta = d.Sql(R, "INSERT INTO LinhaMatriculaFalta (DataFalta, Fk_LinhaMatricula) VALUES ('2026-11-10', @p0)", linha)
+        d.Sql(R, "INSERT INTO TempoTipoFalta (Fk_LinhaMatriculaFalta, Fk_TipoFalta, Tempo) VALUES (@p0, 1, 1)", falta)
+        Alunos()
+        Procura(CStr(P + 10))
+        d.SelectTab("tabFaltas")
+        Dim g = d.Grid("DGFaltasPorDisciplina")
+        Assert.Equal("Disciplina1 " & S, Assert.Single(g.Rows)(1))
+
+        ' Unticking the only type leaves the absence with none: refused.
+        d.ClickCell("DGFaltasPorDisciplina", 0, 3)
+        Dim e = d.Click("MenuAlunos.btGuardar")
+        Assert.Contains("Não pode assinalar mais do que um tipo de Falta.", e.Messages)
+        d.Answer("OK")
+
+        d.ClickCell("DGFaltasPorDisciplina", 0, 4)
+        e = d.Click("MenuAlunos.btGuardar")
+        Assert.Empty(e.Errors)
+        Assert.Equal(4, d.Query(R, "SELECT Fk_TipoFalta FROM TempoTipoFalta WHERE Fk_LinhaMatriculaFalta = @p0", falta).Rows(0)(0))
+    End Sub
+    <Fact>
+    Public Sub RegistaUmaVacinaDoAluno()
+        Dim idAluno = Aluno("Sara " & S & " Vaz", P + 11)
+        Dim vacina = d.Sql(R, "INSERT INTO D_TipoVacina (Vacina, Obrigatoria) VALUES (@p0, 1)", "Tétano " & S)
+        Alunos()
+        Procura(CStr(P + 11))
+        Assert.Equal("JVacinasForm", d.Click("RegistoDadosAluno1.btNovo").Dialog)
+        Dim e = d.Click("JVacinasForm.btGravar")
+        Assert.Contains("Não indicou a Data da Vacina.", String.Join(vbLf, e.Messages))
+        d.Answer("OK")
+        d.Click("msktxtDataVacina")
+        d.SetValue("txtData", "01-10-2026")
+        d.Click("cmdOK")
+        d.SetValue("cmbNomeVacina", "Tétano " & S)
+        e = d.Click("JVacinasForm.btGravar")
+        Assert.Empty(e.Errors)
+        Assert.Contains("Tétano " & S, d.Grid("DGVacinas").Rows.SelectMany(Function(x) x))
+        Assert.Contains("Dados gravados com sucesso.", d.Click("MenuIdentificacao1.btGravar").Messages)
+        Dim v = Linha(I, "SELECT Id_Vacina, Ultima_Dose FROM I_BoletimVacinas WHERE Id_Aluno = @p0", idAluno)
+        Assert.Equal(vacina, v("Id_Vacina"))
     End Sub
 End Class

@@ -49,6 +49,17 @@ Public Class DiversosTests
         Return m
     End Function
 
+    ''' <summary>The first cell of sql once the program has written it (a file dialog's FileOk runs after its step).</summary>
+    Private Function Escrito(base As String, sql As String, ParamArray v() As Object) As Object
+        For k = 1 To 40
+            Dim r = Um(base, sql, v)
+            If r IsNot Nothing AndAlso Not IsDBNull(r) Then Return r
+            d.Screen()
+            Threading.Thread.Sleep(100)
+        Next
+        Return Nothing
+    End Function
+
     <Fact>
     Public Sub EpocasAdicionarAtivarBloquearApagar()
         Abre("lblExameRecup")
@@ -359,7 +370,17 @@ Public Class DiversosTests
         d.SetValue("txtProcura", u)
         Ok(d.Click("btProcurar"))
         Dim g = d.Grid("DGFotos")
-        Assert.Contains(g.Rows, Function(r) r.Contains("Vera " & u))
+        Dim i = g.Rows.FindIndex(Function(r) r.Contains("Vera " & u))
+        Assert.True(i >= 0)
+        Dim jpg = IO.Path.Combine(IO.Path.GetTempPath(), u & ".jpg")
+        Using b As New Drawing.Bitmap(3, 4)
+            b.Save(jpg, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        d.ClickCell("DGFotos", i, 0)
+        d.Click("btFoto")
+        d.SetValue("ComboBox", jpg)
+        Ok(d.Answer("Open"))
+        Assert.Equal(New IO.FileInfo(jpg).Length, CLng(Escrito("ImagensCnnStr", "SELECT LENGTH(Imagem) FROM Imagem WHERE Fk_Aluno = @p0", aluno)))
     End Sub
 
     <Fact>
@@ -510,6 +531,12 @@ Public Class DiversosTests
         d.SetValue("cmbProfessor", "Juri " & u)
         Ok(d.Click("btAddProf"))
         Assert.Equal("Juri " & u, d.Grid("DGProfessores").Rows.Last()(0))
+        Dim sala = d.Sql(REC, "INSERT INTO SalaParaExame (Designacao, Lutacao, Disponivel) VALUES (@p0, 25, 1)", "Sala " & u)
+        d.Click("btSalas")
+        d.Click("btAddSala")
+        Ok(d.SetCell("JConfigSalasPorExame.DGSalas", 0, "dgtSala", "Sala " & u))
+        Ok(d.Click("JConfigSalasPorExame.BtGravar"))
+        Assert.NotNull(Um(REC, "SELECT Pk_SalaNoExame FROM SalaNoExame WHERE Fk_ExameRecuperacao = @p0 AND Fk_SalaParaExame = @p1", exame, sala))
         Ok(d.Click("BtGravar"))
         Dim r = d.Query(REC, "SELECT DataExEscrito, HoraExEscrito FROM ExameRecuperacao WHERE Pk_ExameRecuperacao = @p0", exame).Rows(0)
         Assert.Equal(New Date(2027, 7, 20), CDate(r(0)))
@@ -549,5 +576,66 @@ Public Class DiversosTests
         Assert.Contains("Atualização feita com sucesso!", d.Answer("OK").Messages)
         d.Sair()
         Assert.Equal(14, CInt(Um(REC, "SELECT Nota FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0", modulo)))
+    End Sub
+    <Fact>
+    Public Sub LogotipoCarregadoEApagado()
+        Const MT As String = "SELECT LENGTH(LogotipoMinisterioTrabalho) FROM LogotiposRelatoriosRecorrente WHERE Fk_Escola = 1"
+        Dim png = IO.Path.Combine(IO.Path.GetTempPath(), u & ".jpg")
+        Using b As New Drawing.Bitmap(2, 2)
+            b.Save(png, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Abre("lblDiversos", "TabConfiguracoes")
+        d.Click("pictLogotipoMT", twice:=True)
+        d.SetValue("ComboBox", png)
+        Ok(d.Answer("Open"))
+        Assert.Equal(New IO.FileInfo(png).Length, CLng(Escrito("ImagensCnnStr", MT)))
+        d.Click("cmdApagarLogotipoMT")
+        Ok(d.Answer("Sim"))
+        Assert.IsType(Of DBNull)(Um("ImagensCnnStr", MT))
+    End Sub
+    <Fact>
+    Public Sub ConvocatoriaDaProvaOralPorEmail()
+        Dim epoca = EpocaAtiva()
+        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+        Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos, SujeitoExameOral, DataExEscrito, DataExOral, HoraExOral) VALUES (@p0, @p1, 0, '3', 1, '2027-07-20', '2027-07-25', '10:00')", disc, epoca)
+        For Each nome In {"Ana", "Bia"}
+            Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Email) VALUES (@p0, @p1, 1, @p2)", nome & " " & u, proc + If(nome = "Ana", 0, 1), If(nome = "Ana", u & "@example.org", ""))
+            d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao, NotaEscrita) VALUES (@p0, @p1, 9)", aluno, exame)
+        Next
+        Abre("lblExameRecup", "tabAvaliacao")
+        d.ClickCell("DGExames", Linha(d.Grid("DGExames"), "dgtNomeModulo", "Disc " & u & " - 3"), "dgtNomeModulo")
+        Ok(d.ClickCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Bia " & u), "dgtEmail"))
+        Assert.Contains("O aluno não tem o email configurado.", d.Answer("Sim").Messages)
+        d.Answer("OK")
+        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "w18-smtp-" & u)
+        Dim smtp As New SmtpStandIn.Servidor(2525, pasta)
+        smtp.Iniciar()
+        Try
+            d.ClickCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Ana " & u), "dgtEmail")
+            Ok(d.Answer("Sim"))
+        Finally
+            smtp.Parar()
+        End Try
+        Dim eml = IO.File.ReadAllText(IO.Directory.GetFiles(pasta, "*.eml").Single())
+        Assert.Contains(u & "@example.org", eml)
+        d.Sair()
+    End Sub
+    <Fact>
+    Public Sub GrupoDaComponenteDeLinguaEstrangeira()
+        Const INGLES As String = "Inglês (continuação)"
+        Dim epoca = EpocaAtiva()
+        If Um(REC, "SELECT Pk_Disciplina FROM C_Disciplina WHERE NomeExtenso = @p0", INGLES) Is Nothing Then d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", INGLES)
+        Dim disc = CInt(Um(REC, "SELECT MIN(Pk_Disciplina) FROM C_Disciplina WHERE NomeExtenso = @p0", INGLES))
+        Const EXAME As String = "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos, DataExEscrito) VALUES (@p0, @p1, @p2, '1', '2027-07-20')"
+        Dim exame0 = d.Sql(REC, EXAME, disc, epoca, 0)
+        Dim exame21 = d.Sql(REC, EXAME, disc, epoca, 21)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, proc)
+        Dim insc = d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame0)
+        Abre("lblExameRecup", "tabAvaliacao")
+        d.ClickCell("DGExames", Linha(d.Grid("DGExames"), "dgtNomeModulo", INGLES & " - 1"), "dgtNomeModulo")
+        d.ClickCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Rui " & u), "dgtNomeAluno", twice:=True)
+        d.SetValue("rbtLEGeral1011", "True")
+        Assert.Equal(exame21, CInt(Um(REC, "SELECT Fk_ExameRecuperacao FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
+        d.Sair()
     End Sub
 End Class
