@@ -43,6 +43,9 @@ Namespace Gizmox.WebGUI.Forms
     Partial Public Class CheckBox
         Inherits System.Windows.Forms.CheckBox
         Implements Control
+        Public Sub New()
+            BindingPush.Hook(Me)
+        End Sub
         Public Property BorderStyle As BorderStyle
         Public Property BorderColor As BorderColor
         Public Property BorderWidth As BorderWidth
@@ -274,6 +277,9 @@ Namespace Gizmox.WebGUI.Forms
     Partial Public Class ComboBox
         Inherits System.Windows.Forms.ComboBox
         Implements Control
+        Public Sub New()
+            BindingPush.Hook(Me)
+        End Sub
         Public Property BorderStyle As BorderStyle
         Public Property BorderColor As BorderColor
         Public Property BorderWidth As BorderWidth
@@ -429,6 +435,9 @@ Namespace Gizmox.WebGUI.Forms
     Partial Public Class MaskedTextBox
         Inherits System.Windows.Forms.MaskedTextBox
         Implements Control
+        Public Sub New()
+            BindingPush.Hook(Me)
+        End Sub
         Private _borderStyle As BorderStyle
         Public Shadows Property BorderStyle As BorderStyle
             Get
@@ -469,6 +478,9 @@ Namespace Gizmox.WebGUI.Forms
     Partial Public Class TextBox
         Inherits System.Windows.Forms.TextBox
         Implements Control
+        Public Sub New()
+            BindingPush.Hook(Me)
+        End Sub
         Private _borderStyle As BorderStyle
         Public Shadows Property BorderStyle As BorderStyle
             Get

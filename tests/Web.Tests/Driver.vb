@@ -470,17 +470,26 @@ Public Class Driver
                        Dim g = CType(Find(grid), WF.DataGridView)
                        Dim c = Cell(g, row, column)
                        g.CurrentCell = c
-                       If TypeOf c Is WF.DataGridViewCheckBoxCell AndAlso Not c.ReadOnly AndAlso Not g.ReadOnly Then
+                       Dim combo = TryCast(c, WF.DataGridViewComboBoxCell)
+                       If (TypeOf c Is WF.DataGridViewCheckBoxCell OrElse combo IsNot Nothing) AndAlso Not c.ReadOnly AndAlso Not g.ReadOnly Then
                            Dim a As New Gizmox.WebGUI.Forms.DataGridViewCellEventArgs(c.ColumnIndex, row)
                            Dim cancel As New Gizmox.WebGUI.Forms.DataGridViewCellCancelEventArgs(c.ColumnIndex, row)
                            Raise(g, "OnCellBeginEdit", cancel)
                            If cancel.Cancel Then Return
-                           c.Value = CBool(value)
+                           If combo Is Nothing Then
+                               c.Value = CBool(value)
+                           Else
+                               Dim src = If(TypeOf combo.DataSource Is ComponentModel.IListSource, CType(combo.DataSource, ComponentModel.IListSource).GetList(), combo.DataSource)
+                               Dim items = If(src IsNot Nothing, CType(src, IEnumerable), combo.Items).Cast(Of Object)
+                               Dim item = items.FirstOrDefault(Function(x) Plain(Convert.ToString(Prop(x, combo.DisplayMember))) = value)
+                               If item Is Nothing Then item = items.FirstOrDefault(Function(x) Convert.ToString(Prop(x, combo.ValueMember)) = value)
+                               If item Is Nothing Then Throw New DriverFault("No item " & value & " in the cell's list")
+                               c.Value = Prop(item, combo.ValueMember)
+                           End If
                            Raise(g, "OnCellEndEdit", a)
                            Return
                        End If
                        If Not g.BeginEdit(True) Then Return
-                       Dim combo = TryCast(c, WF.DataGridViewComboBoxCell)
                        Dim editing = TryCast(g.EditingControl, WF.ComboBox)
                        If editing IsNot Nothing Then
                            editing.SelectedIndex = editing.Items.Cast(Of Object).ToList().FindIndex(Function(x) Plain(editing.GetItemText(x)) = value)
