@@ -65,6 +65,7 @@ Public Class Driver
     Private _main As WF.Form
     Private _step As Ecra
     Private _pending As ManualResetEvent = New ManualResetEvent(True)
+    Private _running As Integer
     Private _http As HttpContext
     Private _culture As System.Globalization.CultureInfo
 
@@ -154,6 +155,7 @@ Public Class Driver
         Dim done As New ManualResetEvent(False)
         Dim fault As DriverFault = Nothing
         _pending = done
+        Interlocked.Increment(_running)
         _ui.BeginInvoke(New WF.MethodInvoker(Sub()
                                                   Try
                                                       Enter()
@@ -163,6 +165,7 @@ Public Class Driver
                                                   Catch ex As Exception
                                                       WebHost.ShowError(Me, New ThreadExceptionEventArgs(If(TypeOf ex Is TargetInvocationException, ex.InnerException, ex)))
                                                   Finally
+                                                      Interlocked.Decrement(_running)
                                                       done.Set()
                                                   End Try
                                               End Sub))
@@ -170,6 +173,10 @@ Public Class Driver
         Do Until done.WaitOne(20)
             If OnUi(Function() Dialogs().Except(before).Any()) Then Exit Do
             If Now > until Then e.Errors.Add("Timeout: the step did not end nor show a dialog.") : Exit Do
+        Loop
+        ' An earlier step's action that waited on the dialog this step closed goes on now: wait for it too, unless a dialog shows.
+        Do While Volatile.Read(_running) > 0 AndAlso Now < until AndAlso Not OnUi(Function() Dialogs().Any())
+            Thread.Sleep(20)
         Loop
         If fault IsNot Nothing Then Throw New InvalidOperationException(fault.Message)
         For i = 1 To 3
