@@ -465,6 +465,7 @@ Public Class Driver
                        Raise(g, "OnCellContentClick", a)
                        If twice Then
                            Raise(g, "OnCellDoubleClick", a)
+                           If g.IsDisposed OrElse row >= g.Rows.Count Then Return
                            Raise(g, "OnCellContentDoubleClick", a)
                        End If
                    End Sub)
