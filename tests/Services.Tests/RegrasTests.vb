@@ -231,7 +231,8 @@ Public Class HorariosTests
     <Fact>
     Public Sub Horario_DaTurmaPorTempoEDiaDaSemana_ComSiglaESala()
         Dim turma As New TurmaTeste("Ana Pires")
-        Dim sala = X("RecorrenteCnnStr", "INSERT INTO " & Tables.Sala & " (Sala, Abreviatura) VALUES ('Sala 1', 'S1')")
+        Dim sigla = "S" & turma.IdTurma
+        Dim sala = X("RecorrenteCnnStr", "INSERT INTO " & Tables.Sala & " (Sala, Abreviatura) VALUES ('Sala 1', @p0)", sigla)
         Dim semana = UtilService.DaDatasSemana(New Date(2025, 10, 8), True)
         Dim marca = Sub(dia As Date, tempo As Integer) X("RecorrenteCnnStr", "INSERT INTO " & Tables.HorarioData & " (Fk_Turma, Data, TempoLectivo, Fk_OfertaTurno, Fk_Sala, Fk_OfertaCurricular) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
                                                         turma.IdTurma, dia, tempo, turma.IdOfertaTurno, sala, turma.IdOferta)
@@ -242,7 +243,7 @@ Public Class HorariosTests
 
         Dim t1 = horario.Single(Function(h) h.Tempo = 1)
         Dim d = Assert.Single(t1.Segunda.DetalhesHorario)
-        Assert.Equal({"PT", "S1"}, {d.SiglaDisciplina, d.AbreviaturaSala})
+        Assert.Equal({"PT", sigla}, {d.SiglaDisciplina, d.AbreviaturaSala})
         Assert.Empty(t1.Terca.DetalhesHorario)
         Assert.Empty(t1.Quarta.DetalhesHorario)
         Assert.Equal("PT", Assert.Single(horario.Single(Function(h) h.Tempo = 2).Quarta.DetalhesHorario).SiglaDisciplina)

@@ -238,6 +238,7 @@ Public Class TurmasTests
         Disciplina(id, "Inglês " & t, 2, 90)
         Abre("LblTurmas")
         Dim turma = NovaTurma(curso, "10C" & t)
+        d.SelectTab("tabCurriculo")
         Dim g = d.Grid("DGSeleccaoDisciplinaAdicionarProfessor")
         Assert.Equal({"Português " & t, "Inglês " & t}, g.Rows.Select(Function(r) r(0)))
         ' The loads are minutes; a lesson lasts as the first period of the latest school year.
@@ -257,7 +258,7 @@ Public Class TurmasTests
 
         d.SetValue("CmbDiaAtendimento", "Terça-Feira")
         d.SetValue("CmbTempoAtendimento", "2 » 09:05 - 09:50")
-        Diz(d.Click("BtGravar"), "Deseja guardar as alterações no atendimento?", "Sim")
+        Diz(d.Click("MenuCurriculosNew1.BtGravar"), "Deseja guardar as alterações no atendimento?", "Sim")
         Assert.Equal(3, CInt(Um("SELECT DTDiaSemanaAtende FROM Turma WHERE Pk_Turma = @p0", turma)))
 
         ' A discipline with a teacher stays; the one picked next is the one removed.
@@ -282,7 +283,7 @@ Public Class TurmasTests
         Dim segunda = Dia(d.Value("lblDataInicioHorario").Text)
         Assert.Equal(DayOfWeek.Monday, segunda.DayOfWeek)
         Assert.Equal(segunda.AddDays(5), Dia(d.Value("lblDataTermoHorario").Text))
-        Assert.Equal({"2ª, ", "3ª, ", "4ª, ", "5ª, ", "6ª, ", "Sáb, "}, g.Headers.Skip(1).Take(6).Select(Function(h) Left(h, 4)))
+        Assert.Equal({"2ª", "3ª", "4ª", "5ª", "6ª", "Sáb"}, g.Headers.Skip(1).Take(6).Select(Function(h) h.Split(","c)(0)))
         Assert.True(g.Rows.Count >= 9, g.Rows.Count.ToString())
         d.Click("btHorarioSeguinte")
         Assert.Equal(segunda.AddDays(7), Dia(d.Value("lblDataInicioHorario").Text))
