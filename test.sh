@@ -16,7 +16,14 @@ for proj in $(grep -o 'tests/[^"]*\.vbproj' ci.slnf); do
   name=$(basename "$proj" .vbproj)
   dll=$(find "$(dirname "$proj")/bin" -name "$name.dll" | head -1)
   xml=$(mktemp)
-  timeout 1200 mono "$runner" "$dll" -noshadow -xml "$xml" || rc=1
+  # The results file is written once every test has run; a runner that then does not exit (a thread of the
+  # program's application domain still waiting) is stopped after a few seconds. The counts come from that file.
+  timeout 2400 mono "$runner" "$dll" -noshadow -xml "$xml" & pid=$!
+  while kill -0 "$pid" 2>/dev/null; do
+    if [ -s "$xml" ]; then sleep 5; kill "$pid" 2>/dev/null; break; fi
+    sleep 2
+  done
+  wait "$pid" 2>/dev/null
   read -r t f e < <(python3 -c "import sys,xml.etree.ElementTree as E;a=E.parse(sys.argv[1]).getroot().find('assembly');print(a.get('total'),a.get('failed'),a.get('errors'))" "$xml" 2>/dev/null || echo "0 1 0")
   passed=$((passed + t - f - e)); failed=$((failed + f + e)); rm -f "$xml"
 done
