@@ -1,8 +1,30 @@
 Imports Xunit
 
 ''' <summary>Área Administrativa › Alunos (issue 16): each job as the administrator does it, on students made here.</summary>
+''' <summary>The SIGE3 stand-in on its port with a folder of these tests, from the class's first test to its end (the port
+''' is shared: it starts again while another run holds it).</summary>
+Public Class Sige3StandIn
+    Implements IDisposable
+    Public ReadOnly Pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3-" & Guid.NewGuid.ToString("N"))
+    Private ReadOnly _p As Diagnostics.Process
+
+    Public Sub New()
+        Dim exe = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/sige3/bin/Debug/Sige3StandIn.exe"))
+        For k = 1 To 120
+            _p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", """" & exe & """ 8036 """ & Pasta & """") With {.UseShellExecute = False})
+            Threading.Thread.Sleep(1500)
+            If Not _p.HasExited Then Exit For
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not _p.HasExited Then _p.Kill()
+    End Sub
+End Class
+
 <Collection("Programa")>
 Public Class AlunosTests
+    Implements IClassFixture(Of Sige3StandIn)
     Private Const R As String = "RecorrenteCnnStr"
     Private Const I As String = "IdentCnnStr"
     Private ReadOnly d As Driver
@@ -10,8 +32,11 @@ Public Class AlunosTests
     Private ReadOnly S As String = Now.ToString("HHmmssfff")
     Private ReadOnly P As Integer = 700000 + CInt(Now.Ticks Mod 200000)
 
-    Public Sub New(f As ProgramaFixture)
+    Private ReadOnly _sige3 As Sige3StandIn
+
+    Public Sub New(f As ProgramaFixture, sige3 As Sige3StandIn)
         d = f.Driver
+        _sige3 = sige3
     End Sub
 
     Private Function Aluno(nome As String, processo As Integer, Optional nif As String = Nothing) As Integer
@@ -40,25 +65,9 @@ Public Class AlunosTests
         Return turma
     End Function
 
-    ' The SIGE3 stand-in on its port, started once for these tests with a folder of their own (the port is shared: wait
-    ' while another test holds it); it stops with the test run.
-    Private Shared _sige3 As Diagnostics.Process
-    Private Shared ReadOnly PastaSige3 As String = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3-" & Guid.NewGuid.ToString("N"))
-    Private Shared Function Sige3() As String
-        If _sige3 IsNot Nothing Then Return PastaSige3
-        Dim exe = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/sige3/bin/Debug/Sige3StandIn.exe"))
-        For k = 1 To 120
-            Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 8036)
-            Try
-                l.Start() : l.Stop() : Exit For
-            Catch ex As Net.Sockets.SocketException
-                Threading.Thread.Sleep(1000)
-            End Try
-        Next
-        _sige3 = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", """" & exe & """ 8036 """ & PastaSige3 & """") With {.UseShellExecute = False})
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not _sige3.HasExited Then _sige3.Kill()
-        Threading.Thread.Sleep(1500)
-        Return PastaSige3
+    ' The SIGE3 stand-in of these tests' exports.
+    Private Function Sige3() As String
+        Return _sige3.Pasta
     End Function
 
     Private Function Alunos() As Ecra
