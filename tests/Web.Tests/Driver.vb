@@ -65,6 +65,7 @@ Public Class Driver
     Private _main As WF.Form
     Private _step As Ecra
     Private _pending As ManualResetEvent = New ManualResetEvent(True)
+    Private _running As Integer
     Private _http As HttpContext
     Private _culture As System.Globalization.CultureInfo
 
@@ -142,7 +143,7 @@ Public Class Driver
                                                           End Try
                                                       End Sub))
         If Not r.AsyncWaitHandle.WaitOne(120000) Then Throw New TimeoutException("The program's UI thread does not answer.")
-        If failure IsNot Nothing Then Throw New InvalidOperationException(failure.Message, failure)
+        If failure IsNot Nothing Then Throw New InvalidOperationException(If(TypeOf failure Is DriverFault, failure.Message, failure.ToString()))
         Return result
     End Function
 
@@ -154,6 +155,7 @@ Public Class Driver
         Dim done As New ManualResetEvent(False)
         Dim fault As DriverFault = Nothing
         _pending = done
+        Interlocked.Increment(_running)
         _ui.BeginInvoke(New WF.MethodInvoker(Sub()
                                                   Try
                                                       Enter()
@@ -163,6 +165,7 @@ Public Class Driver
                                                   Catch ex As Exception
                                                       WebHost.ShowError(Me, New ThreadExceptionEventArgs(If(TypeOf ex Is TargetInvocationException, ex.InnerException, ex)))
                                                   Finally
+                                                      Interlocked.Decrement(_running)
                                                       done.Set()
                                                   End Try
                                               End Sub))
@@ -170,6 +173,10 @@ Public Class Driver
         Do Until done.WaitOne(20)
             If OnUi(Function() Dialogs().Except(before).Any()) Then Exit Do
             If Now > until Then e.Errors.Add("Timeout: the step did not end nor show a dialog.") : Exit Do
+        Loop
+        ' An earlier step's action that waited on the dialog this step closed goes on now: wait for it too, unless a dialog shows.
+        Do While Volatile.Read(_running) > 0 AndAlso Now < until AndAlso Not OnUi(Function() Dialogs().Any())
+            Thread.Sleep(20)
         Loop
         If fault IsNot Nothing Then Throw New InvalidOperationException(fault.Message)
         For i = 1 To 3
@@ -218,7 +225,7 @@ Public Class Driver
     Private Shared Function FindIn(roots As List(Of WF.Control), name As String) As WF.Control
         Dim tests As Func(Of WF.Control, Boolean)() = {
             Function(x) x.Name = name,
-            Function(x) x.GetType().Name = name,
+            Function(x) x.GetType().Name = name AndAlso Not (TypeOf x Is WF.ComboBox AndAlso CType(x, WF.ComboBox).DropDownStyle = WF.ComboBoxStyle.DropDownList),
             Function(x) (TypeOf x Is WF.ButtonBase OrElse TypeOf x Is WF.Label OrElse TypeOf x Is WF.TabPage) AndAlso String.Equals(Plain(x.Text), name, StringComparison.OrdinalIgnoreCase)}
         For Each t In tests
             For Each r In roots
@@ -262,17 +269,26 @@ Public Class Driver
         Return e
     End Function
 
-    ''' <summary>Closes every open form (dialogs topmost first) until the last step's action has ended.</summary>
+    ''' <summary>Closes every open form (dialogs topmost first) until none is left and the last step's action has ended;
+    ''' a box the closing opens (unsaved changes…) is closed in the next round.</summary>
     Private Sub CloseAll()
-        For i = 1 To 20
-            OnUi(Function()
-                     For Each f In WF.Application.OpenForms.Cast(Of WF.Form).Reverse().ToList()
-                         f.Close()
-                         f.Dispose()
-                     Next
-                     Return True
-                 End Function)
-            If _pending.WaitOne(100) AndAlso OnUi(Function() WF.Application.OpenForms.Count = 0) Then Exit For
+        Dim closing = 0
+        For i = 1 To 50
+            Threading.Interlocked.Increment(closing)
+            _ui.BeginInvoke(New WF.MethodInvoker(Sub()
+                                                      Try
+                                                          Enter()
+                                                          For Each f In WF.Application.OpenForms.Cast(Of WF.Form).Reverse().ToList()
+                                                              f.Close()
+                                                              f.Dispose()
+                                                          Next
+                                                      Catch ex As Exception
+                                                      Finally
+                                                          Threading.Interlocked.Decrement(closing)
+                                                      End Try
+                                                  End Sub))
+            Thread.Sleep(50)
+            If _pending.WaitOne(0) AndAlso closing = 0 AndAlso OnUi(Function() WF.Application.OpenForms.Count = 0) Then Exit For
         Next
         _main = Nothing
     End Sub
@@ -419,7 +435,9 @@ Public Class Driver
                     End Function)
     End Function
 
+    ''' <summary>A cell's text as shown; an image cell's value (a resource handle gives its name).</summary>
     Private Shared Function CellText(c As WF.DataGridViewCell) As String
+        If TypeOf c Is WF.DataGridViewImageCell Then Return Convert.ToString(c.Value)
         Try
             Return Convert.ToString(c.FormattedValue)
         Catch ex As Exception
@@ -447,6 +465,7 @@ Public Class Driver
                        Raise(g, "OnCellContentClick", a)
                        If twice Then
                            Raise(g, "OnCellDoubleClick", a)
+                           If g.IsDisposed OrElse row >= g.Rows.Count Then Return
                            Raise(g, "OnCellContentDoubleClick", a)
                        End If
                    End Sub)
@@ -459,17 +478,26 @@ Public Class Driver
                        Dim g = CType(Find(grid), WF.DataGridView)
                        Dim c = Cell(g, row, column)
                        g.CurrentCell = c
-                       If TypeOf c Is WF.DataGridViewCheckBoxCell AndAlso Not c.ReadOnly AndAlso Not g.ReadOnly Then
+                       Dim combo = TryCast(c, WF.DataGridViewComboBoxCell)
+                       If (TypeOf c Is WF.DataGridViewCheckBoxCell OrElse combo IsNot Nothing) AndAlso Not c.ReadOnly AndAlso Not g.ReadOnly Then
                            Dim a As New Gizmox.WebGUI.Forms.DataGridViewCellEventArgs(c.ColumnIndex, row)
                            Dim cancel As New Gizmox.WebGUI.Forms.DataGridViewCellCancelEventArgs(c.ColumnIndex, row)
                            Raise(g, "OnCellBeginEdit", cancel)
                            If cancel.Cancel Then Return
-                           c.Value = CBool(value)
+                           If combo Is Nothing Then
+                               c.Value = CBool(value)
+                           Else
+                               Dim src = If(TypeOf combo.DataSource Is ComponentModel.IListSource, CType(combo.DataSource, ComponentModel.IListSource).GetList(), combo.DataSource)
+                               Dim items = If(src IsNot Nothing, CType(src, IEnumerable), combo.Items).Cast(Of Object)
+                               Dim item = items.FirstOrDefault(Function(x) Plain(Convert.ToString(Prop(x, combo.DisplayMember))) = value)
+                               If item Is Nothing Then item = items.FirstOrDefault(Function(x) Convert.ToString(Prop(x, combo.ValueMember)) = value)
+                               If item Is Nothing Then Throw New DriverFault("No item " & value & " in the cell's list")
+                               c.Value = Prop(item, combo.ValueMember)
+                           End If
                            Raise(g, "OnCellEndEdit", a)
                            Return
                        End If
                        If Not g.BeginEdit(True) Then Return
-                       Dim combo = TryCast(c, WF.DataGridViewComboBoxCell)
                        Dim editing = TryCast(g.EditingControl, WF.ComboBox)
                        If editing IsNot Nothing Then
                            editing.SelectedIndex = editing.Items.Cast(Of Object).ToList().FindIndex(Function(x) Plain(editing.GetItemText(x)) = value)
