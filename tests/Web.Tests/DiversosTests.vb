@@ -7,6 +7,8 @@ Public Class DiversosTests
     Private ReadOnly d As Driver
     ''' <summary>A name no other run or test uses.</summary>
     Private ReadOnly u As String = "T" & Now.ToString("HHmmssfff")
+    ''' <summary>A student's process number no other run or test uses (the program finds students by it).</summary>
+    Private ReadOnly proc As Integer = CInt(Now.ToString("HHmmssff"))
 
     Public Sub New(f As ProgramaFixture)
         d = f.Driver
@@ -47,6 +49,17 @@ Public Class DiversosTests
         Return m
     End Function
 
+    ''' <summary>The first cell of sql once the program has written it (a file dialog's FileOk runs after its step).</summary>
+    Private Function Escrito(base As String, sql As String, ParamArray v() As Object) As Object
+        For k = 1 To 40
+            Dim r = Um(base, sql, v)
+            If r IsNot Nothing AndAlso Not IsDBNull(r) Then Return r
+            d.Screen()
+            Threading.Thread.Sleep(100)
+        Next
+        Return Nothing
+    End Function
+
     <Fact>
     Public Sub EpocasAdicionarAtivarBloquearApagar()
         Abre("lblExameRecup")
@@ -77,6 +90,7 @@ Public Class DiversosTests
         Assert.Empty(d.Answer("Sim").Errors)
         Assert.Equal(-1, Linha(d.Grid("DGEpocas"), "dgtNomeEpoca", u))
         Assert.Null(Um(REC, "SELECT Pk_EpocaRecuperacao FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u))
+        d.Sair()
     End Sub
 
     <Fact>
@@ -117,8 +131,9 @@ Public Class DiversosTests
     <Fact>
     Public Sub FaturacaoEscondidaSemServicoDeFaturacao()
         Abre("lblDiversos")
-        Assert.False(d.Value("TabFaturacao").Visible)
-        Assert.True(d.Value("TabObs").Visible)
+        Dim tabs = d.Value("TabDiversos").Items
+        Assert.DoesNotContain("Faturação", tabs)
+        Assert.Contains("Observações", tabs)
     End Sub
 
     <Fact>
@@ -223,13 +238,13 @@ Public Class DiversosTests
         d.Click("btActivar")
         d.Answer("Sim")
         Dim a = Ok(d.Answer("Sim"))
-        Assert.Equal(CStr(novo), a.Session("AnoLectivoInteiro"))
+        Assert.Equal(CStr(novo), a.Session("current_Session_AnoLectivoInteiro"))
         Assert.Equal(0, CInt(Um(REC, "SELECT Activo FROM AnoLectivo WHERE Pk_AnoLectivo = @p0", pk)))
     End Sub
 
     <Fact>
     Public Sub ExportacaoParaCartoesJPM()
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, 900000 + Now.Millisecond)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, proc)
         Matricula(aluno, 2026)
         Abre("lblDiversos", "tabAuxilios")
         Ok(d.Click("btExpJPM"))
@@ -237,14 +252,14 @@ Public Class DiversosTests
         Assert.Equal("Alunos.txt", f.Name)
         Dim linhas = f.Text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
         Assert.Equal("NumeroProcesso;Nome", linhas(0))
-        Assert.Contains((900000 + 0).ToString().Substring(0, 2), linhas.First(Function(l) l.EndsWith(";Rui " & u)))
+        Assert.Contains(proc & ";Rui " & u, linhas)
     End Sub
 
     <Fact>
     Public Sub AuxiliosLimparHabilitacoesECriarEEs()
         Dim orfa = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, NomeDisciplina) VALUES (-1, @p0)", u)
         Dim ano = 2100 + Now.Second
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Email) VALUES (@p0, 1, 1, @p1)", "Eva " & u, u & "@example.org")
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Email) VALUES (@p0, @p2, 1, @p1)", "Eva " & u, u & "@example.org", proc)
         Dim mat = Matricula(aluno, ano)
         Abre("lblDiversos", "tabAuxilios")
         Ok(d.Click("Button1"))
@@ -294,7 +309,7 @@ Public Class DiversosTests
     End Sub
     <Fact>
     Public Sub EnesExportaOsAlunosMarcados()
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Sexo, Nascimento, BI, ID_TipoDocIdent, Residencia) VALUES (@p0, 4242, 1, 'F', '2000-01-02', '12345678', 1, @p1)", "Ines " & u, "Rua " & u)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Sexo, Nascimento, BI, ID_TipoDocIdent, Residencia) VALUES (@p0, @p2, 1, 'F', '2000-01-02', '12345678', 1, @p1)", "Ines " & u, "Rua " & u, proc)
         Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_SistemaEnsino, Fk_Escola) VALUES (@p0, 2, 1)", u)
         Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso) VALUES (@p0)", curso)
         Matricula(aluno, 2026, 16, matriz)
@@ -334,7 +349,7 @@ Public Class DiversosTests
     End Sub
     <Fact>
     Public Sub FiltrosParaExcel()
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 77, 1)", "Rita " & u)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rita " & u, proc)
         Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_Escola) VALUES (@p0, 1)", u)
         Matricula(aluno, 2026, 10, d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso) VALUES (@p0)", curso))
         Abre("lblDiversos", "tabFiltros")
@@ -347,7 +362,7 @@ Public Class DiversosTests
     End Sub
     <Fact>
     Public Sub FotosProcuraAluno()
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 88, 1)", "Vera " & u)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Vera " & u, proc)
         Matricula(aluno, 2026)
         Abre("lblDiversos", "TabFotos")
         Assert.Contains("Indique o processo ou o nome do aluno.", d.Click("btProcurar").Messages)
@@ -355,7 +370,17 @@ Public Class DiversosTests
         d.SetValue("txtProcura", u)
         Ok(d.Click("btProcurar"))
         Dim g = d.Grid("DGFotos")
-        Assert.Contains(g.Rows, Function(r) r.Contains("Vera " & u))
+        Dim i = g.Rows.FindIndex(Function(r) r.Contains("Vera " & u))
+        Assert.True(i >= 0)
+        Dim jpg = IO.Path.Combine(IO.Path.GetTempPath(), u & ".jpg")
+        Using b As New Drawing.Bitmap(3, 4)
+            b.Save(jpg, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        d.ClickCell("DGFotos", i, 0)
+        d.Click("btFoto")
+        d.SetValue("ComboBox", jpg)
+        Ok(d.Answer("Open"))
+        Assert.Equal(New IO.FileInfo(jpg).Length, CLng(Escrito("ImagensCnnStr", "SELECT LENGTH(Imagem) FROM Imagem WHERE Fk_Aluno = @p0", aluno)))
     End Sub
 
     <Fact>
@@ -398,7 +423,7 @@ Public Class DiversosTests
             turnos.Add(d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta))
             d.Sql(REC, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo) VALUES (@p0, 1, 1)", turnos.Last())
         Next
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 99, 1)", "Luis " & u)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Luis " & u, proc)
         Dim m = d.Sql(REC, "INSERT INTO M_Matricula (Fk_Aluno) VALUES (@p0)", aluno)
         Dim linha = d.Sql(REC, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", m, turnos(0))
         Abre("lblDiversos", "tabAuxilios")
@@ -429,6 +454,7 @@ Public Class DiversosTests
         d.ClickCell("DGSalas", i, "dgtNomeSala")
         Ok(d.Click("btApagar"))
         Assert.Null(Um(REC, "SELECT Pk_SalaParaExame FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u))
+        d.Sair()
     End Sub
     ''' <summary>A season of the active year, active (the others not, as GravaEpocaActiva leaves them).</summary>
     Private Function EpocaAtiva() As Integer
@@ -439,7 +465,6 @@ Public Class DiversosTests
     <Fact>
     Public Sub InscricoesRegistarExportarValidarApagar()
         Dim epoca = EpocaAtiva()
-        Dim proc = 700000 + CInt(Now.ToString("ssfff"))
         Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, proc)
         Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
         Dim hab = d.Sql(REC, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno) VALUES (@p0)", aluno)
@@ -464,6 +489,16 @@ Public Class DiversosTests
         Assert.Equal("Inscricoes_" & u & ".xls", d.LastDownload().Name)
         Assert.Contains("Rui " & u, d.LastDownload().Text)
 
+        d.ClickCell("DGListaAlunosInscritos", Linha(d.Grid("DGListaAlunosInscritos"), "dgtNomeAluno", "Rui " & u), "dgtNomeAluno")
+        d.Click("btApagar")
+        Ok(d.Answer("Sim"))
+        Assert.Null(Um(REC, INSCRITO, epoca, aluno))
+        d.SetValue("txtProcurar", CStr(proc))
+        d.PressEnter("txtProcurar")
+        d.SetCell("DGDisciplinas", 0, "dgtMod2", "True")
+        d.Click("btGuardar")
+        d.Answer("OK")
+
         d.Sql(REC, "UPDATE HabilitacoesRecorrenteDisciplinasModulo SET Nota = 15 WHERE Fk_HabilitacoesRecorrenteDisciplinas = @p0", hd)
         d.Click("Button1")
         Dim g = d.Grid("JShowErros.DG")
@@ -473,13 +508,14 @@ Public Class DiversosTests
         d.Click("JShowErros.Button1")
         Ok(d.Answer("Sim"))
         Assert.Null(Um(REC, INSCRITO, epoca, aluno))
+        d.Sair()
     End Sub
     <Fact>
     Public Sub CalendarioInscritosEMarcacaoComJuri()
         Dim epoca = EpocaAtiva()
         Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
         Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos) VALUES (@p0, @p1, 0, '2')", disc, epoca)
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, 5, 1)", "Ana " & u)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Ana " & u, proc)
         d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame)
         d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Juri " & u)
         Abre("lblExameRecup", "tabCalendario")
@@ -495,10 +531,111 @@ Public Class DiversosTests
         d.SetValue("cmbProfessor", "Juri " & u)
         Ok(d.Click("btAddProf"))
         Assert.Equal("Juri " & u, d.Grid("DGProfessores").Rows.Last()(0))
+        Dim sala = d.Sql(REC, "INSERT INTO SalaParaExame (Designacao, Lutacao, Disponivel) VALUES (@p0, 25, 1)", "Sala " & u)
+        d.Click("btSalas")
+        d.Click("btAddSala")
+        Ok(d.SetCell("JConfigSalasPorExame.DGSalas", 0, "dgtSala", "Sala " & u))
+        Ok(d.Click("JConfigSalasPorExame.BtGravar"))
+        Assert.NotNull(Um(REC, "SELECT Pk_SalaNoExame FROM SalaNoExame WHERE Fk_ExameRecuperacao = @p0 AND Fk_SalaParaExame = @p1", exame, sala))
         Ok(d.Click("BtGravar"))
         Dim r = d.Query(REC, "SELECT DataExEscrito, HoraExEscrito FROM ExameRecuperacao WHERE Pk_ExameRecuperacao = @p0", exame).Rows(0)
         Assert.Equal(New Date(2027, 7, 20), CDate(r(0)))
         Assert.Equal("09:30", CStr(r(1)))
         Assert.NotNull(Um(REC, "SELECT Pk_ProfessorExameRecuperacao FROM ProfessorExameRecuperacao WHERE Fk_ExameRecuperacao = @p0", exame))
+        d.Sair()
+    End Sub
+    <Fact>
+    Public Sub AvaliacaoNotaDataHabilitacoesEExcel()
+        Dim epoca = EpocaAtiva()
+        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+        Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos, DataExEscrito) VALUES (@p0, @p1, 0, '2', '2027-07-20')", disc, epoca)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Eva " & u, proc)
+        Dim insc = d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame)
+        Dim hab = d.Sql(REC, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno) VALUES (@p0)", aluno)
+        Dim hd = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_Disciplina, Fk_GrupoOpcaoDisciplina, Fk_HabilitacoesRecorrente) VALUES (@p0, 0, @p1)", disc, hab)
+        Dim modulo = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota) VALUES (@p0, 2, 7)", hd)
+        Abre("lblExameRecup", "tabAvaliacao")
+        d.ClickCell("DGExames", Linha(d.Grid("DGExames"), "dgtNomeModulo", "Disc " & u & " - 2"), "dgtNomeModulo")
+        d.SetValue("msktxtData", "")
+        Assert.Contains("Data inválida.", d.Click("btDataAval").Messages)
+        d.Answer("OK")
+        d.SetValue("msktxtData", "21-07-2027")
+        Assert.Contains("Data guardada com sucesso!", Ok(d.Click("btDataAval")).Messages)
+        d.Answer("OK")
+        Assert.Equal(New Date(2027, 7, 21), CDate(Um(REC, "SELECT DataAvaliacao FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
+
+        Ok(d.SetCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Eva " & u), "dgtNotaProva", "14"))
+        Assert.Equal(14, CInt(Um(REC, "SELECT Nota FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
+
+        Ok(d.Click("tabAvaliacao.Button2"))
+        Assert.Equal("Avaliações.xls", d.LastDownload().Name)
+        Assert.Contains("Eva " & u, d.LastDownload().Text)
+
+        d.Click("btActualizaHab")
+        Ok(d.Answer("Sim"))
+        Assert.Contains("Atualização feita com sucesso!", d.Answer("OK").Messages)
+        d.Sair()
+        Assert.Equal(14, CInt(Um(REC, "SELECT Nota FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0", modulo)))
+    End Sub
+    <Fact>
+    Public Sub LogotipoCarregadoEApagado()
+        Const MT As String = "SELECT LENGTH(LogotipoMinisterioTrabalho) FROM LogotiposRelatoriosRecorrente WHERE Fk_Escola = 1"
+        Dim png = IO.Path.Combine(IO.Path.GetTempPath(), u & ".jpg")
+        Using b As New Drawing.Bitmap(2, 2)
+            b.Save(png, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Abre("lblDiversos", "TabConfiguracoes")
+        d.Click("pictLogotipoMT", twice:=True)
+        d.SetValue("ComboBox", png)
+        Ok(d.Answer("Open"))
+        Assert.Equal(New IO.FileInfo(png).Length, CLng(Escrito("ImagensCnnStr", MT)))
+        d.Click("cmdApagarLogotipoMT")
+        Ok(d.Answer("Sim"))
+        Assert.IsType(Of DBNull)(Um("ImagensCnnStr", MT))
+    End Sub
+    <Fact>
+    Public Sub ConvocatoriaDaProvaOralPorEmail()
+        Dim epoca = EpocaAtiva()
+        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+        Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos, SujeitoExameOral, DataExEscrito, DataExOral, HoraExOral) VALUES (@p0, @p1, 0, '3', 1, '2027-07-20', '2027-07-25', '10:00')", disc, epoca)
+        For Each nome In {"Ana", "Bia"}
+            Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Email) VALUES (@p0, @p1, 1, @p2)", nome & " " & u, proc + If(nome = "Ana", 0, 1), If(nome = "Ana", u & "@example.org", ""))
+            d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao, NotaEscrita) VALUES (@p0, @p1, 9)", aluno, exame)
+        Next
+        Abre("lblExameRecup", "tabAvaliacao")
+        d.ClickCell("DGExames", Linha(d.Grid("DGExames"), "dgtNomeModulo", "Disc " & u & " - 3"), "dgtNomeModulo")
+        Ok(d.ClickCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Bia " & u), "dgtEmail"))
+        Assert.Contains("O aluno não tem o email configurado.", d.Answer("Sim").Messages)
+        d.Answer("OK")
+        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "w18-smtp-" & u)
+        Dim smtp As New SmtpStandIn.Servidor(2525, pasta)
+        smtp.Iniciar()
+        Try
+            d.ClickCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Ana " & u), "dgtEmail")
+            Ok(d.Answer("Sim"))
+        Finally
+            smtp.Parar()
+        End Try
+        Dim eml = IO.File.ReadAllText(IO.Directory.GetFiles(pasta, "*.eml").Single())
+        Assert.Contains(u & "@example.org", eml)
+        d.Sair()
+    End Sub
+    <Fact>
+    Public Sub GrupoDaComponenteDeLinguaEstrangeira()
+        Const INGLES As String = "Inglês (continuação)"
+        Dim epoca = EpocaAtiva()
+        If Um(REC, "SELECT Pk_Disciplina FROM C_Disciplina WHERE NomeExtenso = @p0", INGLES) Is Nothing Then d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", INGLES)
+        Dim disc = CInt(Um(REC, "SELECT MIN(Pk_Disciplina) FROM C_Disciplina WHERE NomeExtenso = @p0", INGLES))
+        Const EXAME As String = "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos, DataExEscrito) VALUES (@p0, @p1, @p2, '1', '2027-07-20')"
+        Dim exame0 = d.Sql(REC, EXAME, disc, epoca, 0)
+        Dim exame21 = d.Sql(REC, EXAME, disc, epoca, 21)
+        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, proc)
+        Dim insc = d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame0)
+        Abre("lblExameRecup", "tabAvaliacao")
+        d.ClickCell("DGExames", Linha(d.Grid("DGExames"), "dgtNomeModulo", INGLES & " - 1"), "dgtNomeModulo")
+        d.ClickCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Rui " & u), "dgtNomeAluno", twice:=True)
+        d.SetValue("rbtLEGeral1011", "True")
+        Assert.Equal(exame21, CInt(Um(REC, "SELECT Fk_ExameRecuperacao FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
+        d.Sair()
     End Sub
 End Class

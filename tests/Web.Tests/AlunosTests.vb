@@ -1,0 +1,354 @@
+Imports Xunit
+
+''' <summary>Área Administrativa › Alunos (issue 16): each job as the administrator does it, on students made here.</summary>
+<Collection("Programa")>
+Public Class AlunosTests
+    Private Const R As String = "RecorrenteCnnStr"
+    Private Const I As String = "IdentCnnStr"
+    Private ReadOnly d As Driver
+    ' A suffix and process numbers of this run, so the rows are this test's own.
+    Private ReadOnly S As String = Now.ToString("HHmmssfff")
+    Private ReadOnly P As Integer = 700000 + CInt(Now.Ticks Mod 200000)
+
+    Public Sub New(f As ProgramaFixture)
+        d = f.Driver
+    End Sub
+
+    Private Function Aluno(nome As String, processo As Integer, Optional nif As String = Nothing) As Integer
+        Return d.Sql(I, "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento, Sexo, NFiscal, Id_TipoDocIdent) VALUES (@p0, @p1, 1, '2001-02-03', 'F', @p2, 9)", nome, processo, nif)
+    End Function
+
+    ' A NIF of this run: eight digits and the check digit as the program's ValidaNIF computes it.
+    Private Function Nif() As String
+        Dim b = CStr(20000000 + CInt(Now.Ticks Mod 70000000))
+        Dim soma = Enumerable.Range(0, 8).Sum(Function(k) CInt(CStr(b(k))) * (k + 2))
+        Return b & (soma Mod 11) Mod 10
+    End Function
+
+    ' A class of this school year (10th year, key 14) with one discipline, and the student enrolled in it; gives the class.
+    Private Function Matricula(idAluno As Integer, Optional disciplinas As Integer = 1, Optional situacao As Integer = 1) As Integer
+        Dim curso = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, Fk_Escola, Fk_SistemaEnsino) VALUES (@p0, @p1, @p1, 1, 2)", "Curso " & S, "C" & S)
+        Dim turma = d.Sql(R, "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, FK_Escola) VALUES (@p0, 2026, 14, 1)", "T" & S)
+        Dim mat = d.Sql(R, "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, 1, '1', '2026-09-14', '1')", idAluno)
+        For k = 1 To disciplinas
+            Dim disc = d.Sql(R, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Disciplina" & k & " " & S, "D" & k & S)
+            Dim matriz = d.Sql(R, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, @p2)", curso, disc, k)
+            Dim oferta = d.Sql(R, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, @p2, 10, 5)", turma, matriz, k)
+            Dim turno = d.Sql(R, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", oferta)
+            d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, @p2)", mat, turno, situacao)
+        Next
+        Return turma
+    End Function
+
+    ' The SIGE3 stand-in on its port, started once for these tests with a folder of their own (the port is shared: wait
+    ' while another test holds it); it stops with the test run.
+    Private Shared _sige3 As Diagnostics.Process
+    Private Shared ReadOnly PastaSige3 As String = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3-" & Guid.NewGuid.ToString("N"))
+    Private Shared Function Sige3() As String
+        If _sige3 IsNot Nothing Then Return PastaSige3
+        Dim exe = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/sige3/bin/Debug/Sige3StandIn.exe"))
+        For k = 1 To 120
+            Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 8036)
+            Try
+                l.Start() : l.Stop() : Exit For
+            Catch ex As Net.Sockets.SocketException
+                Threading.Thread.Sleep(1000)
+            End Try
+        Next
+        _sige3 = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", """" & exe & """ 8036 """ & PastaSige3 & """") With {.UseShellExecute = False})
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not _sige3.HasExited Then _sige3.Kill()
+        Threading.Thread.Sleep(1500)
+        Return PastaSige3
+    End Function
+
+    Private Function Alunos() As Ecra
+        Dim e = d.LogOn("admin", "admin")
+        Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
+        d.Click("LblAreaAdministrativa")
+        Return d.Click("lblAlunos")
+    End Function
+
+    Private Function Procura(texto As String) As Ecra
+        d.SetValue("txtProcurar", texto)
+        Return d.PressEnter("txtProcurar")
+    End Function
+
+    Private Function Linha(base As String, sql As String, ParamArray valores() As Object) As DataRow
+        Return d.Query(base, sql, valores).Rows.Cast(Of DataRow).Single()
+    End Function
+
+    <Fact>
+    Public Sub ProcuraPorNumeroPorNomeESemResultado()
+        Aluno("Ana " & S & " Silva", P)
+        Aluno("Ana " & S & " Sousa", P + 1)
+        Dim e = Alunos()
+        Assert.Empty(e.Errors)
+
+        Procura(CStr(P + 1))
+        Assert.Equal("Ana " & S & " Sousa", d.Value("txtNome").Text)
+
+        e = Procura("Ana " & S)
+        Assert.Equal("JResultadosDaPesquisa", e.Dialog)
+        Dim g = d.Grid("DGResultados")
+        Assert.Equal({CStr(P), CStr(P + 1)}, g.Rows.Select(Function(x) x(0)).OrderBy(Function(x) x))
+        d.ClickCell("DGResultados", g.Rows.FindIndex(Function(x) x(0) = CStr(P)), 0, twice:=True)
+        Assert.Equal("Ana " & S & " Silva", d.Value("txtNome").Text)
+        Assert.Equal(CStr(P), d.Value("txtProcesso").Text)
+
+        e = Procura("Ninguem " & S)
+        Assert.Contains("Não foi encontrado nenhum(a) aluno(a).", e.Messages)
+        Assert.Empty(e.Errors)
+    End Sub
+
+    <Fact>
+    Public Sub NovoAlunoGravaDepoisDasValidacoesEGravaDeNovo()
+        Alunos()
+        d.Click("ProcurarIdentificacao2.btNovo")
+        d.SetValue("txtNome", "Bruno " & S)
+        d.Click("msktxtDataNascimento")
+        d.SetValue("txtData", "05-06-2002")
+        d.Click("cmdOK")
+        d.SetValue("rbtSexoMasculino", "True")
+        d.SetValue("txtNIF", "123456780")
+        d.SetValue("txtNomePai", "Carlos " & S)
+        d.SetValue("cmbTipoIdentificacao", "Cartão do Cidadão")
+        d.SetValue("txtIdentificacao", "12345678 9ZZ9")
+        Dim e = d.Click("btGravar")
+        Assert.Contains("NIF do Aluno inválido.", String.Join(vbLf, e.Messages))
+        Assert.Contains("Número de identificação inválido.", String.Join(vbLf, e.Messages))
+        d.Answer("OK")
+
+        ' A Cartão do Cidadão number with its check digit, and a postcode looked up in its dialog.
+        Dim cc = "1" & S.Substring(0, 7) & "0ZZ"
+        Dim soma = 0
+        For k = 0 To 10
+            Dim v = If(Char.IsDigit(cc(k)), AscW(cc(k)) - 48, AscW(cc(k)) - 55)
+            If k Mod 2 = 0 Then v *= 2 : If v > 9 Then v -= 9
+            soma += v
+        Next
+        cc &= CStr((10 - soma Mod 10) Mod 10)
+        d.SetValue("txtIdentificacao", cc)
+        Dim cp = d.Sql("GalmelioMISICnnStr", "INSERT INTO T_Codigos_Postais (Codigo, CP3, Localidade) VALUES (9899, @p0, @p1)", S.Substring(6, 3), "Vila " & S)
+        d.Click("btProcurarLocalidade")
+        d.SetValue("JCodigosPostais.txtCP4", "9899")
+        d.Click("btProcurar")
+        d.ClickCell("DGCodigos", d.Grid("DGCodigos").Rows.FindIndex(Function(x) x(2) = "Vila " & S), 0, twice:=True)
+        Assert.Equal("Vila " & S, d.Value("RegistoDadosAluno1.txtLocalidade").Text)
+        Dim n = Nif()
+        d.SetValue("txtNIF", n)
+        e = d.Click("btGravar")
+        Assert.Contains("Dados gravados com sucesso.", e.Messages)
+        d.Answer("OK")
+        Dim row = Linha(I, "SELECT NumeroProcesso, NFiscal, Pai, Sexo, Nascimento, Id_TipoDocIdent, OutroDocIdent, Id_Codigo_Postal FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)
+        Assert.Equal(5, row("Id_TipoDocIdent"))
+        Assert.Equal(cc, row("OutroDocIdent"))
+        Assert.Equal(cp, row("Id_Codigo_Postal"))
+        Assert.Equal(n, row("NFiscal"))
+        Assert.Equal("Carlos " & S, row("Pai"))
+        Assert.Equal("M", row("Sexo"))
+        Assert.Equal(New Date(2002, 6, 5), row("Nascimento"))
+
+        ' Edited and saved again: the student is still valid and the change is stored.
+        d.SetValue("txtNomePai", "Daniel " & S)
+        e = d.Click("btGravar")
+        Assert.Contains("Dados gravados com sucesso.", e.Messages)
+        Assert.Equal("Daniel " & S, Linha(I, "SELECT Pai FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)(0))
+    End Sub
+    <Fact>
+    Public Sub ExportaOAlunoParaOSige3ComESemFoto()
+        Dim pasta = Sige3()
+        Dim semTurma = Aluno("Eva " & S & " Livre", P + 2)
+        Dim idAluno = Aluno("Eva " & S & " Lima", P + 3)
+        Dim turma = Matricula(idAluno)
+        Alunos()
+        Procura(CStr(P + 2))
+        Dim e = d.Click("MenuIdentificacao1.btSige")
+        d.Answer("Sim")
+        e = d.Answer("Não")
+        Assert.Contains("Este aluno não se encontra matriculado.", e.Messages)
+        d.Answer("OK")
+
+        Procura(CStr(P + 3))
+        d.Click("MenuIdentificacao1.btSige")
+        Assert.Contains("Deseja atualizar a foto?", d.Answer("Sim").Messages)
+        e = d.Answer("Não")
+        Assert.Contains("Aluno Exportado com sucesso!", e.Messages)
+        Assert.Empty(e.Errors)
+        d.Answer("OK")
+        d.Click("MenuIdentificacao1.btSige")
+        d.Answer("Sim")
+        Assert.Contains("Aluno Exportado com sucesso!", d.Answer("Sim").Messages)
+        Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
+        Dim dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
+        Dim t = dados.Element("Turma").Elements.Single(Function(x) CStr(x.Element(NS + "ExternalID")) = "REC_" & turma)
+        Assert.Equal("T" & S, CStr(t.Element(NS + "Nome")))
+        Dim u = dados.Element("Utilizador").Elements.Single(Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(idAluno))
+        Assert.Equal("Eva " & S & " Lima", CStr(u.Element(NS + "Nome")))
+        Assert.Equal(CStr(P + 3), CStr(u.Element(NS + "Processo")))
+        Assert.Equal(CStr(t.Element(NS + "ID")), CStr(u.Element(NS + "TurmaID")))
+        Assert.DoesNotContain(dados.Element("Utilizador").Elements, Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(semTurma))
+    End Sub
+
+    <Fact>
+    Public Sub RepoeOLoginDoAlunoNoSite()
+        Aluno("Rui " & S & " Semdoc", P + 4)
+        Dim idAluno = Aluno("Rui " & S & " Reis", P + 5)
+        d.Sql(I, "UPDATE I_IdentAluno SET Bi = @p0 WHERE Pk_IdentAluno = @p1", "8" & (P + 5), idAluno)
+        Alunos()
+        Procura(CStr(P + 4))
+        d.Click("MenuIdentificacao1.btResetPW")
+        Dim e = d.Answer("Sim")
+        Assert.Contains("O aluno não tem número de identificação.", e.Messages)
+        d.Answer("OK")
+
+        Procura(CStr(P + 5))
+        Assert.Contains("Restaurar o login original para o aluno Rui " & S & " Reis?", d.Click("MenuIdentificacao1.btResetPW").Messages)
+        e = d.Answer("Sim")
+        Assert.Contains("Login e password regeneradas, o aluno pode entrar no site com o processo e nº de identificação.", e.Messages)
+        Assert.Equal(1, d.Query("ConexaoUtilizadores", "SELECT Login FROM Utilizador WHERE Login = @p0 AND Password = @p1", CStr(P + 5), "8" & (P + 5)).Rows.Count)
+    End Sub
+    <Fact>
+    Public Sub ListaOsMatriculadosEAbreAMatriculaSemFaturacao()
+        Dim idAluno = Aluno("Ines " & S & " Matos", P + 6)
+        Matricula(idAluno)
+        Alunos()
+        Dim e = d.Click("ckbAlunosMatriculados")
+        Assert.Equal("JResultadosDaPesquisa", e.Dialog)
+        Dim g = d.Grid("DGResultados")
+        Dim k = g.Rows.FindIndex(Function(x) x(0) = CStr(P + 6))
+        Assert.True(k >= 0)
+        d.ClickCell("DGResultados", k, 0, twice:=True)
+        Assert.Equal("Ines " & S & " Matos", d.Value("txtNome").Text)
+        Dim tabs = d.Value("TabAlunos").Items
+        Assert.Contains(tabs, Function(x) x.Contains("Matr"))
+        Assert.DoesNotContain(tabs, Function(x) x.Contains("Fatura"))
+        Assert.Single(d.Value("MenuMatriculaNew1.cmbMatriculas").Items)
+    End Sub
+
+    <Fact>
+    Public Sub ExportaTurmasParaOSige3DepoisDeConfigurarOsEscaloes()
+        Dim pasta = Sige3()
+        Dim idAluno = Aluno("Luis " & S & " Lobo", P + 7)
+        Matricula(idAluno)
+        d.Sql(R, "DELETE FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026")
+        Alunos()
+        d.Click("ProcurarIdentificacao2.btSige")
+        Dim g = d.Grid("DGTurmas")
+        d.SetCell("DGTurmas", g.Rows.FindIndex(Function(x) x(1) = "T" & S), "dgtSeleccionar", "True")
+        Dim e = d.Click("JActualizaTurmasSige.cmdGo")
+        Assert.Contains("Ainda não configurou os Escalões (botão 'E').", e.Messages)
+        d.Answer("OK")
+
+        d.Click("btEquivalencias")
+        d.SetValue("cmbEscalaoNormal", d.Value("cmbEscalaoNormal").Items.Last())
+        d.Click("JEquivalenciaEscaloesSige3.cmdGo")
+        Assert.NotEqual(0, d.Query(R, "SELECT IDEscalaoNormalSIGE3_Recorrente FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026").Rows(0)(0))
+        e = d.Click("JActualizaTurmasSige.cmdGo")
+        Assert.Equal("MyYesOrNoMessageBox", e.Dialog)
+        e = d.Answer("Sim")
+        For k = 1 To 50
+            If e.Messages.Any(Function(x) x.StartsWith("Foram actualizadas")) Then Exit For
+            Threading.Thread.Sleep(200)
+            e = d.Screen()
+        Next
+        Assert.Contains(e.Messages, Function(x) x.StartsWith("Foram actualizadas 1 Turmas num total de"))
+        Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
+        Dim dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
+        Assert.Single(dados.Element("Utilizador").Elements, Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(idAluno))
+    End Sub
+    <Fact>
+    Public Sub AnulaUmaDisciplinaDaMatriculaEAsOutrasFicamComoEstavam()
+        Dim idAluno = Aluno("Olga " & S & " Alves", P + 8)
+        Matricula(idAluno, 2, 6)
+        Alunos()
+        Procura(CStr(P + 8))
+        d.SelectTab("TabMatricula")
+        Dim e = d.Click("btAM")
+        Assert.Equal("JAnularMatricula", e.Dialog)
+        Assert.Equal(2, d.Grid("DGMatriculas").Rows.Count)
+        d.SetCell("DGMatriculas", 0, "ckbAnulacao", "True")
+        d.ClickCell("DGMatriculas", 0, "dgtDataSituacao", twice:=True)
+        d.SetValue("txtData", "20-11-2026")
+        d.Click("cmdOK")
+        e = d.Click("JAnularMatricula.btGravar")
+        Assert.Empty(e.Errors)
+        Dim linhas = d.Query(R, "SELECT l.Fk_SituacaoMatricula, l.DataSituacao FROM M_LinhaMatricula l JOIN M_Matricula m ON m.Pk_Matricula = l.Fk_Matricula WHERE m.Fk_Aluno = @p0 ORDER BY l.Pk_LinhaMatricula", idAluno).Rows
+        Assert.Equal(2, linhas(0)(0))
+        Assert.Equal(New Date(2026, 11, 20), linhas(0)(1))
+        Assert.Equal(6, linhas(1)(0))
+    End Sub
+    <Fact>
+    Public Sub AdicionaEApagaUmaHabilitacaoDoAluno()
+        Dim idAluno = Aluno("Paulo " & S & " Pires", P + 9)
+        Dim curso = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, Fk_Escola, Fk_SistemaEnsino, CursoOficial) VALUES (@p0, @p1, @p1, 1, 2, 1)", "Curso Oficial " & S, "O" & S)
+        For k = 1 To 2
+            Dim disc = d.Sql(R, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Área" & k & " " & S, "A" & k & S)
+            d.Sql(R, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem, MatrizOficial) VALUES (@p0, @p1, 1, @p2, 1)", curso, disc, k)
+        Next
+        Alunos()
+        Procura(CStr(P + 9))
+        d.SelectTab("TabHabilitacoes")
+        Dim e = d.Click("MenuHabilitacoes1.btAdicionar")
+        Assert.Equal("JCurriculos", e.Dialog)
+        ' The first course's disciplines show as the dialog opens.
+        Assert.NotEmpty(d.Grid("DGDisciplinas").Rows)
+        d.SetValue("cmbCurriculos", "Curso Oficial " & S)
+        Assert.Equal({"Área1 " & S, "Área2 " & S}, d.Grid("DGDisciplinas").Rows.Select(Function(x) x(0)))
+        d.SetCell("DGDisciplinas", 0, "ckbAdicionar", "True")
+        e = d.Click("JCurriculos.btGravar")
+        Assert.Empty(e.Errors)
+        Dim habs = d.Query(R, "SELECT h.Pk_HabilitacoesRecorrente, d.Fk_Disciplina FROM HabilitacoesRecorrente h JOIN HabilitacoesRecorrenteDisciplina d ON d.Fk_HabilitacoesRecorrente = h.Pk_HabilitacoesRecorrente WHERE h.Fk_Aluno = @p0 AND h.Fk_Curso = @p1", idAluno, curso).Rows
+        Assert.Equal(1, habs.Count)
+        Assert.Single(d.Value("cmbHabilitacoes").Items)
+
+        Assert.Contains("Tem a certeza que quer apagar este habilitação?", d.Click("MenuHabilitacoes1.btApagar").Messages)
+        e = d.Answer("Sim")
+        Assert.Empty(e.Errors)
+        Assert.Equal(0, d.Query(R, "SELECT Pk_HabilitacoesRecorrente FROM HabilitacoesRecorrente WHERE Fk_Aluno = @p0", idAluno).Rows.Count)
+    End Sub
+    <Fact>
+    Public Sub JustificaUmaFaltaDaMatriculaNoSeparadorFaltas()
+        Dim idAluno = Aluno("Rita " & S & " Faria", P + 10)
+        Matricula(idAluno)
+        Dim linha = CInt(d.Query(R, "SELECT l.Pk_LinhaMatricula FROM M_LinhaMatricula l JOIN M_Matricula m ON m.Pk_Matricula = l.Fk_Matricula WHERE m.Fk_Aluno = @p0", idAluno).Rows(0)(0))
+        Dim falta = d.Sql(R, "INSERT INTO LinhaMatriculaFalta (DataFalta, Fk_LinhaMatricula) VALUES ('2026-11-10', @p0)", linha)
+        d.Sql(R, "INSERT INTO TempoTipoFalta (Fk_LinhaMatriculaFalta, Fk_TipoFalta, Tempo) VALUES (@p0, 1, 1)", falta)
+        Alunos()
+        Procura(CStr(P + 10))
+        d.SelectTab("tabFaltas")
+        Dim g = d.Grid("DGFaltasPorDisciplina")
+        Assert.Equal("Disciplina1 " & S, Assert.Single(g.Rows)(1))
+
+        ' Unticking the only type leaves the absence with none: refused.
+        d.ClickCell("DGFaltasPorDisciplina", 0, 3)
+        Dim e = d.Click("MenuAlunos.btGuardar")
+        Assert.Contains("Não pode assinalar mais do que um tipo de Falta.", e.Messages)
+        d.Answer("OK")
+
+        d.ClickCell("DGFaltasPorDisciplina", 0, 4)
+        e = d.Click("MenuAlunos.btGuardar")
+        Assert.Empty(e.Errors)
+        Assert.Equal(4, d.Query(R, "SELECT Fk_TipoFalta FROM TempoTipoFalta WHERE Fk_LinhaMatriculaFalta = @p0", falta).Rows(0)(0))
+    End Sub
+    <Fact>
+    Public Sub RegistaUmaVacinaDoAluno()
+        Dim idAluno = Aluno("Sara " & S & " Vaz", P + 11)
+        Dim vacina = d.Sql(R, "INSERT INTO D_TipoVacina (Vacina, Obrigatoria) VALUES (@p0, 1)", "Tétano " & S)
+        Alunos()
+        Procura(CStr(P + 11))
+        Assert.Equal("JVacinasForm", d.Click("RegistoDadosAluno1.btNovo").Dialog)
+        Dim e = d.Click("JVacinasForm.btGravar")
+        Assert.Contains("Não indicou a Data da Vacina.", String.Join(vbLf, e.Messages))
+        d.Answer("OK")
+        d.Click("msktxtDataVacina")
+        d.SetValue("txtData", "01-10-2026")
+        d.Click("cmdOK")
+        d.SetValue("cmbNomeVacina", "Tétano " & S)
+        e = d.Click("JVacinasForm.btGravar")
+        Assert.Empty(e.Errors)
+        Assert.Contains("Tétano " & S, d.Grid("DGVacinas").Rows.SelectMany(Function(x) x))
+        Assert.Contains("Dados gravados com sucesso.", d.Click("MenuIdentificacao1.btGravar").Messages)
+        Dim v = Linha(I, "SELECT Id_Vacina, Ultima_Dose FROM I_BoletimVacinas WHERE Id_Aluno = @p0", idAluno)
+        Assert.Equal(vacina, v("Id_Vacina"))
+    End Sub
+End Class
