@@ -4,7 +4,7 @@ Public Class DTODirectorTurma
 #Region "Atributos"
     Private _FK_Professor As Integer
     Private _Nome As String
-    Private _DiaAtendimento As Date
+    Private _DiaAtendimento As Integer
     Private _DiaAtendimentoTexto As String
     Private _HoraAtendimento As String
     Private _Professor As Object
@@ -13,7 +13,7 @@ Public Class DTODirectorTurma
 #Region "Construtores"
     Public Sub New()
     End Sub
-    Public Sub New(ByVal FK_Professor As Integer, ByVal Nome As String, ByVal DiaAtendimento As Date, ByVal DiaAtendimentoTexto As String, ByVal HoraAtendimento As String, ByVal Professor As Object)
+    Public Sub New(ByVal FK_Professor As Integer, ByVal Nome As String, ByVal DiaAtendimento As Integer, ByVal DiaAtendimentoTexto As String, ByVal HoraAtendimento As String, ByVal Professor As Object)
         Me._FK_Professor = FK_Professor
         Me._Nome = Nome
         Me._DiaAtendimento = DiaAtendimento
@@ -40,11 +40,11 @@ Public Class DTODirectorTurma
             Me._Nome = value
         End Set
     End Property
-    Public Property DiaAtendimento() As Date
+    Public Property DiaAtendimento() As Integer
         Get
             Return Me._DiaAtendimento
         End Get
-        Set(ByVal value As Date)
+        Set(ByVal value As Integer)
             Me._DiaAtendimento = value
         End Set
     End Property
