@@ -36,7 +36,7 @@ Public Class TurmaComDados
         d.Sql(I, "INSERT INTO D_LigacaoUtilizadorProfessor (Fk_Professor, Fk_Utilizador) VALUES (@p0, @p1)", IdProfessor, u)
         IdCurso = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, CursoOficial, AnoInicial, Duracao, Fk_Escola, Cod_Me, Portaria) VALUES (@p0, @p1, @p1, 1, 10, 3, 1, '999', @p2)",
                         "Curso " & S, "C" & S, "Portaria " & S)
-        IdTurma = d.Sql(R, "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, Fk_ProfessorDirectorTurma, Fk_ProfessorDirectorCurso, FK_Escola, ExportarMISI, Global) VALUES (@p0, 2026, 10, @p1, @p1, 1, 1, 0)", Turma, IdProfessor)
+        IdTurma = d.Sql(R, "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, Fk_ProfessorDirectorTurma, Fk_ProfessorDirectorCurso, FK_Escola, ExportarMISI, Global, DTDiaSemanaAtende, Fk_TempoLectivoDTTempoAtende) VALUES (@p0, 2026, 10, @p1, @p1, 1, 1, 0, 0, 0)", Turma, IdProfessor)
         For k = 0 To 1
             IdDisciplina(k) = d.Sql(R, "INSERT INTO C_Disciplina (NomeExtenso, Sigla, Cod_Misi) VALUES (@p0, @p1, @p1)", Disciplinas(k), Disciplinas(k).Substring(0, 2) & S)
             IdMatriz(k) = d.Sql(R, "INSERT INTO C_MatrizCurricular (Ativo, CargaHorariaTotal, Fk_ComponenteFormacao, Fk_Curso, Fk_Disciplina, Fk_GrupoOpcaoDisciplinar, MatrizOficial, Ordem) VALUES (1, 100, 1, @p0, @p1, 0, 1, @p2)", IdCurso, IdDisciplina(k), k + 1)
@@ -151,6 +151,70 @@ Public Class RelatoriosTests
         SemErros(d.SetValue("cmbNomeMes", "Outubro"))
         SemErros(d.Click("BtImprimir"))
         Ficheiro("Relacao_Faltas_Injustificadas.pdf", "Ana Costa " & t.S)
+    End Sub
+
+    <Fact>
+    Public Sub R02_ComunicacaoDeFaltasATodosOsEncarregados_DatasTrocadasAvisa()
+        Dim t As New TurmaComDados(d)
+        Inicial(t)
+        Assert.Equal("EscolherIntervaloDatas", Imprime("R02").Dialog)
+        SemErros(d.SetValue("DTPDataInicio", "30-11-2026"))
+        SemErros(d.SetValue("DTPDataFim", "01-10-2026"))
+        Dim e = d.Click("BtImprimir")
+        Assert.Contains("A Data de Inicio não pode ser maior do que a Data de Fim.", e.Messages)
+        d.Answer("OK")
+        SemErros(d.SetValue("DTPDataInicio", "01-10-2026"))
+        SemErros(d.SetValue("DTPDataFim", "30-11-2026"))
+        e = d.Click("BtImprimir")
+        Assert.Contains("Imprimir apenas Aluno(a) seleccionado(a)?", e.Messages)
+        SemErros(d.Answer("Não"))
+        Ficheiro("Comunicacao_Encarregados_Educacao.pdf", "EE Ana Costa " & t.S, "Ana Costa " & t.S)
+    End Sub
+
+    <Fact>
+    Public Sub R11_MapaDeFaltasDoIntervalo()
+        Dim t As New TurmaComDados(d)
+        Inicial(t)
+        Assert.Equal("EscolherIntervaloDatas", Imprime("R11").Dialog)
+        SemErros(d.SetValue("DTPDataInicio", "01-10-2026"))
+        SemErros(d.SetValue("DTPDataFim", "30-11-2026"))
+        SemErros(d.Click("BtImprimir"))
+        Ficheiro("Mapa_Faltas_Medidas_Correctivas.pdf", "Ana Costa " & t.S, t.Disciplinas(0))
+    End Sub
+
+    <Fact>
+    Public Sub R18_PautaDeAvaliacaoDaTurma()
+        Dim t As New TurmaComDados(d)
+        Inicial(t)
+        Assert.Equal("JEscolhe_PDFouDOCeFaltasAcumuladas", Imprime("R18").Dialog)
+        SemErros(d.Click("btnSave"))
+        Ficheiro("PautaDeAvaliacao.pdf", "Ana Costa " & t.S, t.Disciplinas(0))
+    End Sub
+
+    <Fact>
+    Public Sub R13_AlunosPorRegimeComModulosPorConcluir()
+        Dim t As New TurmaComDados(d)
+        ' The dialog's years are the classes' Fk_Ano 14/15/16 (10th/11th/12th).
+        d.Sql("RecorrenteCnnStr", "UPDATE M_Turma SET Fk_Ano = 14 WHERE Pk_Turma = @p0", t.IdTurma)
+        Turmas(t)
+        Assert.Equal("EscolheRegimeImpressao", Imprime("R13").Dialog)
+        SemErros(d.Click("BtImprimir"))
+        Ficheiro("ListagemAlunosPorRegime.pdf", "Regime: Presencial", "Disc1: Ma" & t.S, "Nome: Bruno Dias " & t.S & " | Disc1: 1")
+    End Sub
+
+    <Fact>
+    Public Sub R14_PautaDeAvaliacaoFinalDoModulo_SemDisciplinaAvisa()
+        Dim t As New TurmaComDados(d)
+        Turmas(t)
+        Assert.Equal("JConfiguraImpAvalicao", Imprime("R14").Dialog)
+        Dim e = d.Click("BtImprimir")
+        Assert.Contains("Tem que selecionar uma disciplina.", e.Messages)
+        d.Answer("OK")
+        SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(1)))
+        SemErros(d.SetValue("cmbModulo", d.Value("cmbModulo").Items(0)))
+        SemErros(d.SetValue("cmbData", d.Value("cmbData").Items(0)))
+        SemErros(d.Click("BtImprimir"))
+        Ficheiro("ListagemAlunosPorRegime.pdf", "Bruno Dias " & t.S, t.Disciplinas(1))
     End Sub
 
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
