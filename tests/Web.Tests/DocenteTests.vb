@@ -25,7 +25,7 @@ Public Class TurmaDeTeste
         IdTurma = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, Fk_ProfessorDirectorTurma, Fk_ProfessorDirectorCurso, FK_Escola) VALUES (@p0, 2026, 10, @p1, @p1, 1)", "T" & S, IdProfessor)
         IdOfertaCurricular = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, 1, 10, 5)", IdTurma, matriz)
         IdOfertaTurno = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", IdOfertaCurricular)
-        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", IdProfessor, IdOfertaTurno)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio, Fim) VALUES (@p0, @p1, 1, '2026-09-01', '2027-08-31')", IdProfessor, IdOfertaTurno)
         For i = 0 To 1
             Processo(i) = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 FROM I_IdentAluno").Rows(0)(0))
             IdAluno(i) = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento) VALUES (@p0, @p1, 1, '2000-01-01')", "Aluno" & i & " " & S, Processo(i))
@@ -68,6 +68,31 @@ Public Class DocenteTests
         Assert.Contains("LblInicial", e.MenuVisible)
         Assert.Equal(CStr(t.IdTurma), e.Session("current_Session_Reporting_FK_Turma"))
         Assert.Empty(e.Messages)
+        Assert.Equal("1(10) T" & t.S, d.Value("CmbTurma").Text)
+        Assert.Equal("Matemática " & t.S, d.Value("CmbDisciplina").Text)
+        ' The student card shows the first student and the class; the entry is logged, and Sair logs the exit.
+        Dim cartao = d.Value("txtNomeAluno").Text
+        Assert.Contains("Aluno0 " & t.S, cartao)
+        Assert.Contains("T" & t.S, cartao)
+        Assert.Equal(CStr(t.Processo(0)), d.Value("LblProcesso").Text)
+        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM ControloAcesso WHERE Fk_Utilizador = @p0 AND DataSaida IS NULL", t.IdUtilizador).Rows.Count)
+        d.Sair()
+        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM ControloAcesso WHERE Fk_Utilizador = @p0 AND DataSaida IS NOT NULL", t.IdUtilizador).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AdministradorEscolheProfessorTurmaNoCabecalho()
+        Dim t As New TurmaDeTeste(d)
+        SemErros(d.LogOn("admin", "admin"))
+        SemErros(d.Click("lblAreaDocente"))
+        ' No class chosen yet: Eventos refuses.
+        Dim e = d.Click("lblEventos")
+        Assert.Contains("Não seleccionou a Turma.", e.Messages)
+        d.Answer("OK")
+        SemErros(d.SetValue("CmbProfessor", "Professor " & t.S))
+        Assert.Contains("T" & t.S, d.Value("CmbTurma").Text)
+        Assert.Equal("Matemática " & t.S, d.Value("CmbDisciplina").Text)
+        Assert.Equal(CStr(t.IdTurma), d.Screen().Session("current_Session_Reporting_FK_Turma"))
         d.Sair()
     End Sub
 
@@ -224,5 +249,91 @@ Public Class DocenteTests
         Finally
             IO.File.Delete(IO.Path.Combine(site, nome))
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub EscreveSumarioMarcaFaltasDaAulaEApagarERecusado()
+        Dim t As New TurmaDeTeste(d)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        SemErros(d.Click("LblSumarios"))
+        Dim e = d.Click("RegistoSumarios5.BtNovo")
+        SemErros(e)
+        Assert.Equal("JSumario", e.Dialog)
+        d.SetValue("CmbTempo", d.Value("CmbTempo").Items.First(Function(x) x.StartsWith("1 »")))
+        e = d.Click("BtGravar")
+        Assert.Contains("Não escreveu o sumário.", e.Messages)
+        d.Answer("OK")
+        d.SetValue("TxtSumario", "Equações " & t.S)
+        SemErros(d.Click("BtGravar"))
+        Dim g = d.Grid("DGRegistoSumarios")
+        Assert.Equal("Equações " & t.S, g.Rows(0)(3))
+        Dim idSumario = CInt(g.Rows(0)(0))
+        Assert.Equal("Equações " & t.S, CStr(d.Query("RecorrenteCnnStr", "SELECT DescricaoSumario FROM ProfessorSumario WHERE Pk_ProfessorSumario = @p0 AND Fk_Professor = @p1", idSumario, t.IdProfessor).Rows(0)(0)))
+
+        ' Mark the first student unjustified in this lesson ("G"): the absence is saved on the summary's day.
+        Dim faltas = d.Grid("DGMarcacaoFaltasPorAluno")
+        Assert.Equal(2, faltas.Rows.Count)
+        d.ClickCell("DGMarcacaoFaltasPorAluno", 0, "2")
+        SemErros(d.Click("btGravarFaltas"))
+        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM LinhaMatriculaFalta WHERE Fk_LinhaMatricula = @p0", t.IdLinhaMatricula(0)).Rows.Count)
+
+        ' The summary can't be deleted while it has absences.
+        e = d.Click("RegistoSumarios5.btApagar")
+        Assert.Contains("Não é possível apagar o sumário porque existem faltas associadas", String.Join(vbLf, e.Messages))
+        d.Answer("OK")
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub SumarioDeCargoEscritoEAlterado()
+        Dim t As New TurmaDeTeste(d)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        SemErros(d.Click("LblSumarios"))
+        SemErros(d.SelectTab("TabCargos"))
+        SemErros(d.ClickCell("DGSeleccaoCargo", 0, "1"))
+        Dim e = d.Click("RegistoSumarioCargo2.BtNovo")
+        SemErros(e)
+        Assert.Equal("JSumarioPorCargo", e.Dialog)
+        e = d.Click("BtGravar")
+        Assert.Contains("Não escreveu o sumário.", e.Messages)
+        d.Answer("OK")
+        d.SetValue("TxtComportamento", "Reunião " & t.S)
+        SemErros(d.Click("BtGravar"))
+        Assert.Equal("Reunião " & t.S, d.Grid("DGSumarios").Rows(0)(2))
+        ' An edit (double-click) shows in the list at once.
+        Assert.Equal("JSumarioPorCargo", d.ClickCell("DGSumarios", 0, "2", True).Dialog)
+        d.SetValue("TxtComportamento", "Reunião corrigida " & t.S)
+        SemErros(d.Click("BtGravar"))
+        Assert.Equal("Reunião corrigida " & t.S, d.Grid("DGSumarios").Rows(0)(2))
+        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM SumarioDTurmaDCurso WHERE Fk_Turma = @p0 AND Sumario = @p1", t.IdTurma, "Reunião corrigida " & t.S).Rows.Count)
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub AbreEApagaProcessoDisciplinar()
+        Dim t As New TurmaDeTeste(d)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO MotivoDisciplinar (Codigo, Descricao, Fk_Escola) VALUES (@p0, @p1, 1)", "M" & t.S, "Agressão " & t.S)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO PenaDisciplinar (Codigo, Descricao, Fk_Escola) VALUES (@p0, @p1, 1)", "P" & t.S, "Repreensão " & t.S)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        Dim e = d.Click("SeleccaoProcessoDisciplinar2.BtNovo")
+        SemErros(e)
+        Assert.Equal("RegistoProcessoDisciplinar", e.Dialog)
+        e = d.Click("Button1")
+        Assert.Contains("Motivo inválido.", e.Messages)
+        d.Answer("OK")
+        d.SetValue("CmbMotivo", "M" & t.S & " » Agressão " & t.S)
+        d.SetValue("CmbMedida", "P" & t.S & " » Repreensão " & t.S)
+        d.SetValue("TxtNumeroProcessoDisciplinar", "7")
+        SemErros(d.Click("Button1"))
+        Dim g = d.Grid("DGSeleccaoprocessoDisciplinar")
+        Assert.Equal(1, g.Rows.Count)
+        Assert.Equal("M" & t.S, g.Rows(0)(1))
+        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM RegistoDisciplinar WHERE Fk_Matricula = @p0", t.IdMatricula(0)).Rows.Count)
+        d.ClickCell("DGSeleccaoprocessoDisciplinar", 0, "1")
+        Assert.Contains("Eliminar o Registo Disciplinar seleccionado", d.Click("SeleccaoProcessoDisciplinar2.BtApagar").Messages)
+        SemErros(d.Answer("Sim"))
+        Assert.Empty(d.Grid("DGSeleccaoprocessoDisciplinar").Rows)
+        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT * FROM RegistoDisciplinar WHERE Fk_Matricula = @p0", t.IdMatricula(0)).Rows.Count)
+        d.Sair()
     End Sub
 End Class
