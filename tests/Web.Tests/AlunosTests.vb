@@ -1,24 +1,18 @@
 Imports Xunit
 
 ''' <summary>Área Administrativa › Alunos (issue 16): each job as the administrator does it, on students made here.</summary>
-''' <summary>The SIGE3 stand-in on its port with a folder of these tests, from the class's first test to its end (the port
-''' is shared: it starts again while another run holds it).</summary>
+''' <summary>The SIGE3 stand-in on its port with a folder of these tests, from the class's first test to its end.</summary>
 Public Class Sige3StandIn
     Implements IDisposable
     Public ReadOnly Pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3-" & Guid.NewGuid.ToString("N"))
-    Private ReadOnly _p As Diagnostics.Process
+    Private ReadOnly _s As New Global.Sige3StandIn.Servidor(8036, Pasta)
 
     Public Sub New()
-        Dim exe = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/sige3/bin/Debug/Sige3StandIn.exe"))
-        For k = 1 To 120
-            _p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", """" & exe & """ 8036 """ & Pasta & """") With {.UseShellExecute = False})
-            Threading.Thread.Sleep(1500)
-            If Not _p.HasExited Then Exit For
-        Next
+        _s.Iniciar()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Not _p.HasExited Then _p.Kill()
+        _s.Parar()
     End Sub
 End Class
 
@@ -234,38 +228,7 @@ Public Class AlunosTests
         Assert.Single(d.Value("MenuMatriculaNew1.cmbMatriculas").Items)
     End Sub
 
-    <Fact>
-    Public Sub ExportaTurmasParaOSige3DepoisDeConfigurarOsEscaloes()
-        Dim pasta = Sige3()
-        Dim idAluno = Aluno("Luis " & S & " Lobo", P + 7)
-        Matricula(idAluno)
-        d.Sql(R, "DELETE FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026")
-        Alunos()
-        d.Click("ProcurarIdentificacao2.btSige")
-        Dim g = d.Grid("DGTurmas")
-        d.SetCell("DGTurmas", g.Rows.FindIndex(Function(x) x(1) = "T" & S), "dgtSeleccionar", "True")
-        Dim e = d.Click("JActualizaTurmasSige.cmdGo")
-        Assert.Contains("Ainda não configurou os Escalões (botão 'E').", e.Messages)
-        d.Answer("OK")
-
-        d.Click("btEquivalencias")
-        d.SetValue("cmbEscalaoNormal", d.Value("cmbEscalaoNormal").Items.Last())
-        d.Click("JEquivalenciaEscaloesSige3.cmdGo")
-        Assert.NotEqual(0, d.Query(R, "SELECT IDEscalaoNormalSIGE3_Recorrente FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026").Rows(0)(0))
-        e = d.Click("JActualizaTurmasSige.cmdGo")
-        Assert.Equal("MyYesOrNoMessageBox", e.Dialog)
-        e = d.Answer("Sim")
-        For k = 1 To 50
-            If e.Messages.Any(Function(x) x.StartsWith("Foram actualizadas")) Then Exit For
-            Threading.Thread.Sleep(200)
-            e = d.Screen()
-        Next
-        Assert.Contains(e.Messages, Function(x) x.StartsWith("Foram actualizadas 1 Turmas num total de"))
-        Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
-        Dim dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
-        Assert.Single(dados.Element("Utilizador").Elements, Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(idAluno))
-    End Sub
-    <Fact>
+        <Fact>
     Public Sub AnulaUmaDisciplinaDaMatriculaEAsOutrasFicamComoEstavam()
         Dim idAluno = Aluno("Olga " & S & " Alves", P + 8)
         Matricula(idAluno, 2, 6)

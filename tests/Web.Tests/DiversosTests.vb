@@ -20,6 +20,7 @@ Public Class DiversosTests
         Assert.True(l.LoggedOn, String.Join(vbLf, l.Messages.Concat(l.Errors)))
         d.Click("LblAreaAdministrativa")
         Dim e = d.Click(menu)
+        If e.Messages.Contains("Não criou uma época para este ano.") Then e = d.Answer("OK")
         If tab IsNot Nothing Then e = d.SelectTab(tab)
         Ok(e)
     End Sub

@@ -75,6 +75,8 @@ Public Class WebTests
         d.Click("LblAreaAdministrativa")
         For Each menu In {"lblAlunos", "LblCursos", "LblTurmas", "lblExameRecup", "lblDiversos"}
             Dim e = d.Click(menu)
+            ' A fresh install has no exam season yet: E. Recuperação says so and opens.
+            If e.Messages.Contains("Não criou uma época para este ano.") Then e = d.Answer("OK")
             Assert.True(e.Errors.Count = 0 AndAlso e.Dialog Is Nothing, menu & ": " & e.Dialog & " " & String.Join(" | ", e.Messages.Concat(e.Errors)))
         Next
         Assert.Contains("Ano Lectivo", d.Value("TabDiversos").Items)
