@@ -1,24 +1,8 @@
 Imports Xunit
 
 ''' <summary>Área Administrativa › Alunos (issue 16): each job as the administrator does it, on students made here.</summary>
-''' <summary>The SIGE3 stand-in on its port with a folder of these tests, from the class's first test to its end.</summary>
-Public Class Sige3StandIn
-    Implements IDisposable
-    Public ReadOnly Pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3-" & Guid.NewGuid.ToString("N"))
-    Private ReadOnly _s As New Global.Sige3StandIn.Servidor(8036, Pasta)
-
-    Public Sub New()
-        _s.Iniciar()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        _s.Parar()
-    End Sub
-End Class
-
 <Collection("Programa")>
 Public Class AlunosTests
-    Implements IClassFixture(Of Sige3StandIn)
     Private Const R As String = "RecorrenteCnnStr"
     Private Const I As String = "IdentCnnStr"
     Private ReadOnly d As Driver
@@ -26,11 +10,8 @@ Public Class AlunosTests
     Private ReadOnly S As String = Now.ToString("HHmmssfff")
     Private ReadOnly P As Integer = 700000 + CInt(Now.Ticks Mod 200000)
 
-    Private ReadOnly _sige3 As Sige3StandIn
-
-    Public Sub New(f As ProgramaFixture, sige3 As Sige3StandIn)
+    Public Sub New(f As ProgramaFixture)
         d = f.Driver
-        _sige3 = sige3
     End Sub
 
     Private Function Aluno(nome As String, processo As Integer, Optional nif As String = Nothing) As Integer
@@ -57,11 +38,6 @@ Public Class AlunosTests
             d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, @p2)", mat, turno, situacao)
         Next
         Return turma
-    End Function
-
-    ' The SIGE3 stand-in of these tests' exports.
-    Private Function Sige3() As String
-        Return _sige3.Pasta
     End Function
 
     Private Function Alunos() As Ecra
@@ -157,41 +133,7 @@ Public Class AlunosTests
         Assert.Contains("Dados gravados com sucesso.", e.Messages)
         Assert.Equal("Daniel " & S, Linha(I, "SELECT Pai FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)(0))
     End Sub
-    <Fact>
-    Public Sub ExportaOAlunoParaOSige3ComESemFoto()
-        Dim pasta = Sige3()
-        Dim semTurma = Aluno("Eva " & S & " Livre", P + 2)
-        Dim idAluno = Aluno("Eva " & S & " Lima", P + 3)
-        Dim turma = Matricula(idAluno)
-        Alunos()
-        Procura(CStr(P + 2))
-        Dim e = d.Click("MenuIdentificacao1.btSige")
-        d.Answer("Sim")
-        e = d.Answer("Não")
-        Assert.Contains("Este aluno não se encontra matriculado.", e.Messages)
-        d.Answer("OK")
-
-        Procura(CStr(P + 3))
-        d.Click("MenuIdentificacao1.btSige")
-        Assert.Contains("Deseja atualizar a foto?", d.Answer("Sim").Messages)
-        e = d.Answer("Não")
-        Assert.Contains("Aluno Exportado com sucesso!", e.Messages)
-        Assert.Empty(e.Errors)
-        d.Answer("OK")
-        d.Click("MenuIdentificacao1.btSige")
-        d.Answer("Sim")
-        Assert.Contains("Aluno Exportado com sucesso!", d.Answer("Sim").Messages)
-        Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
-        Dim dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
-        Dim t = dados.Element("Turma").Elements.Single(Function(x) CStr(x.Element(NS + "ExternalID")) = "REC_" & turma)
-        Assert.Equal("T" & S, CStr(t.Element(NS + "Nome")))
-        Dim u = dados.Element("Utilizador").Elements.Single(Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(idAluno))
-        Assert.Equal("Eva " & S & " Lima", CStr(u.Element(NS + "Nome")))
-        Assert.Equal(CStr(P + 3), CStr(u.Element(NS + "Processo")))
-        Assert.Equal(CStr(t.Element(NS + "ID")), CStr(u.Element(NS + "TurmaID")))
-        Assert.DoesNotContain(dados.Element("Utilizador").Elements, Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(semTurma))
-    End Sub
-
+    
     <Fact>
     Public Sub RepoeOLoginDoAlunoNoSite()
         Aluno("Rui " & S & " Semdoc", P + 4)

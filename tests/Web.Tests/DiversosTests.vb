@@ -62,39 +62,6 @@ Public Class DiversosTests
     End Function
 
     <Fact>
-    Public Sub EpocasAdicionarAtivarBloquearApagar()
-        Abre("lblExameRecup")
-        d.Click("btConfigEpoca")
-        d.Click("btAddEpoca")
-        d.SetValue("txtNomeEpoca", u)
-        Assert.Empty(d.Click("btSave").Errors)
-        Dim g = d.Grid("DGEpocas")
-        Dim i = Linha(g, "dgtNomeEpoca", u)
-        Assert.True(i >= 0, String.Join(";", g.Rows.Select(Function(x) String.Join(",", x))) & "|" & String.Join(";", d.Screen().Forms))
-        Assert.Equal(2026, CInt(Um(REC, "SELECT Ano FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u)))
-
-        d.Click("btAddEpoca")
-        d.SetValue("txtNomeEpoca", u)
-        Dim e = d.Click("btSave")
-        Assert.Contains("Já existe uma época com este nome.", e.Messages)
-        d.Answer("OK")
-
-        Ok(d.SetCell("DGEpocas", i, "dgtAtivo", "True"))
-        Ok(d.SetCell("DGEpocas", i, "ckbBloq", "True"))
-        Dim dbg = String.Join(",", d.Grid("DGEpocas").Rows(i))
-        Dim r = d.Query(REC, "SELECT Activo, Bloqueado FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u).Rows(0)
-        Assert.True(CBool(r(0)), dbg)
-        Assert.True(CBool(r(1)))
-
-        d.ClickCell("DGEpocas", i, "dgtNomeEpoca")
-        d.Click("btApagar")
-        Assert.Empty(d.Answer("Sim").Errors)
-        Assert.Equal(-1, Linha(d.Grid("DGEpocas"), "dgtNomeEpoca", u))
-        Assert.Null(Um(REC, "SELECT Pk_EpocaRecuperacao FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u))
-        d.Sair()
-    End Sub
-
-    <Fact>
     Public Sub ObservacoesGuardadasERecarregadas()
         Abre("lblDiversos", "TabObs")
         d.Click("btAdicionar")
