@@ -131,8 +131,11 @@ Public Class Driver
         End Sub
     End Class
 
+    ''' <summary>How long (s) a step waits for the program before it gives up with an InvalidOperationException.</summary>
+    Private Const Limite As Integer = 60
+
     ''' <summary>Runs f on the UI thread (inside any dialog's loop) and gives its result; its exception is rethrown here.</summary>
-    Private Function OnUi(Of T)(f As Func(Of T)) As T
+    Private Function OnUi(Of T)(f As Func(Of T), Optional until As Date = Nothing) As T
         Dim result As T, failure As Exception = Nothing
         Dim r = _ui.BeginInvoke(New WF.MethodInvoker(Sub()
                                                           Try
@@ -142,7 +145,8 @@ Public Class Driver
                                                               failure = ex
                                                           End Try
                                                       End Sub))
-        If Not r.AsyncWaitHandle.WaitOne(120000) Then Throw New TimeoutException("The program's UI thread does not answer.")
+        Dim wait = If(until = Nothing, TimeSpan.FromSeconds(Limite), until - Now)
+        If Not r.AsyncWaitHandle.WaitOne(If(wait.Ticks > 0, wait, TimeSpan.Zero)) Then Throw New InvalidOperationException("The program's UI thread does not answer in " & Limite & " s.")
         If failure IsNot Nothing Then Throw New InvalidOperationException(If(TypeOf failure Is DriverFault, failure.Message, failure.ToString()))
         Return result
     End Function
@@ -169,13 +173,14 @@ Public Class Driver
                                                       done.Set()
                                                   End Try
                                               End Sub))
-        Dim until = Now.AddSeconds(120)
+        Dim until = Now.AddSeconds(Limite)
         Do Until done.WaitOne(20)
-            If OnUi(Function() Dialogs().Except(before).Any()) Then Exit Do
-            If Now > until Then e.Errors.Add("Timeout: the step did not end nor show a dialog.") : Exit Do
+            If OnUi(Function() Dialogs().Except(before).Any(), until) Then Exit Do
+            If Now > until Then Throw New InvalidOperationException("The step did not end nor show a dialog in " & Limite & " s.")
         Loop
         ' An earlier step's action that waited on the dialog this step closed goes on now: wait for it too, unless a dialog shows.
-        Do While Volatile.Read(_running) > 0 AndAlso Now < until AndAlso Not OnUi(Function() Dialogs().Any())
+        Do While Volatile.Read(_running) > 0 AndAlso Not OnUi(Function() Dialogs().Any(), until)
+            If Now > until Then Throw New InvalidOperationException("An earlier step's action did not end nor show a dialog in " & Limite & " s.")
             Thread.Sleep(20)
         Loop
         If fault IsNot Nothing Then Throw New InvalidOperationException(fault.Message)
@@ -269,27 +274,37 @@ Public Class Driver
         Return e
     End Function
 
-    ''' <summary>Closes every open form (dialogs topmost first) until none is left and the last step's action has ended;
-    ''' a box the closing opens (unsaved changes…) is closed in the next round.</summary>
+    ''' <summary>Closes the open forms, topmost first, one a round, until none is left and the last step's action has
+    ''' ended; a box the closing opens (unsaved changes…) is closed in a later round. A dialog or message box in its modal
+    ''' loop (the host's error box too) is closed, not disposed: that loop would wait forever for a form whose handle is
+    ''' gone. A form that refuses to close is then hidden (a modal loop ends on it) or disposed. Gives up after Limite.</summary>
     Private Sub CloseAll()
-        Dim closing = 0
-        For i = 1 To 50
-            Threading.Interlocked.Increment(closing)
-            _ui.BeginInvoke(New WF.MethodInvoker(Sub()
-                                                      Try
-                                                          Enter()
-                                                          For Each f In WF.Application.OpenForms.Cast(Of WF.Form).Reverse().ToList()
-                                                              f.Close()
-                                                              f.Dispose()
-                                                          Next
-                                                      Catch ex As Exception
-                                                      Finally
-                                                          Threading.Interlocked.Decrement(closing)
-                                                      End Try
-                                                  End Sub))
-            Thread.Sleep(50)
-            If _pending.WaitOne(0) AndAlso closing = 0 AndAlso OnUi(Function() WF.Application.OpenForms.Count = 0) Then Exit For
-        Next
+        Dim until = Now.AddSeconds(Limite)
+        Dim tries As New Dictionary(Of WF.Form, Integer), open = "", rounds = 0
+        Do
+            If Volatile.Read(rounds) < 3 Then
+                Interlocked.Increment(rounds)
+                _ui.BeginInvoke(New WF.MethodInvoker(Sub()
+                                                          Try
+                                                              Enter()
+                                                              open = String.Join(", ", WF.Application.OpenForms.Cast(Of WF.Form).Select(Function(x) x.GetType().Name))
+                                                              Dim f = WF.Application.OpenForms.Cast(Of WF.Form).LastOrDefault()
+                                                              If f Is Nothing Then Return
+                                                              Dim n = If(tries.ContainsKey(f), tries(f), 0)
+                                                              tries(f) = n + 1
+                                                              If n < 5 Then f.Close() Else If f.Modal Then f.Hide() Else f.Dispose()
+                                                              If Not f.Modal AndAlso Not f.IsDisposed AndAlso Not f.Visible Then f.Dispose()
+                                                          Catch ex As Exception
+                                                          Finally
+                                                              Interlocked.Decrement(rounds)
+                                                          End Try
+                                                      End Sub))
+            End If
+            Thread.Sleep(20)
+            If _pending.WaitOne(0) AndAlso Volatile.Read(rounds) = 0 AndAlso OnUi(Function() WF.Application.OpenForms.Count = 0, until) Then Exit Do
+            If Now > until Then Throw New InvalidOperationException(If(Volatile.Read(rounds) < 3, "The open forms (" & open & ") do not close",
+                                                                       "The program's UI thread does not answer") & " in " & Limite & " s.")
+        Loop
         _main = Nothing
     End Sub
 #End Region
