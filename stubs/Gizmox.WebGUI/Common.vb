@@ -62,10 +62,6 @@ Namespace Gizmox.WebGUI.Forms
             End Set
         End Property
     End Class
-
-    Public Class DataGridViewComboBoxCell
-        Inherits WF.DataGridViewComboBoxCell
-    End Class
 End Namespace
 
 Namespace Gizmox.WebGUI.Common.Resources

@@ -154,10 +154,38 @@ Namespace Gizmox.WebGUI.Forms
         End Property
     End Class
 
+    ''' <summary>VWG combo cell: shows the display text of the item (of its data source, else its items) whose value
+    ''' member is the cell's value.</summary>
+    Public Class DataGridViewComboBoxCell
+        Inherits WF.DataGridViewComboBoxCell
+        Protected Overrides Function GetFormattedValue(value As Object, rowIndex As Integer, ByRef cellStyle As WF.DataGridViewCellStyle, valueTypeConverter As System.ComponentModel.TypeConverter,
+                                                       formattedValueTypeConverter As System.ComponentModel.TypeConverter, context As WF.DataGridViewDataErrorContexts) As Object
+            If value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso Not String.IsNullOrEmpty(ValueMember) Then
+                Dim src = If(TypeOf DataSource Is System.ComponentModel.IListSource, CType(DataSource, System.ComponentModel.IListSource).GetList(), TryCast(DataSource, IList))
+                For Each item In If(src, CType(Items, IList))
+                    Dim props = System.ComponentModel.TypeDescriptor.GetProperties(item)
+                    If props(ValueMember) IsNot Nothing AndAlso Convert.ToString(props(ValueMember).GetValue(item)) = Convert.ToString(value) Then
+                        Return If(props(DisplayMember) Is Nothing, item.ToString(), Convert.ToString(props(DisplayMember).GetValue(item)))
+                    End If
+                Next
+            End If
+            Return MyBase.GetFormattedValue(value, rowIndex, cellStyle, valueTypeConverter, formattedValueTypeConverter, context)
+        End Function
+    End Class
+
     Public Class DataGridViewComboBoxColumn
         Inherits DataGridViewColumn
         Public Sub New()
-            MyBase.New(New WF.DataGridViewComboBoxCell())
+            MyBase.New(New DataGridViewComboBoxCell())
+        End Sub
+        ''' <summary>As Windows Forms does, a setting of the column goes to the cells its rows already hold.</summary>
+        Private Sub ToCells(apply As Action(Of WF.DataGridViewComboBoxCell))
+            apply(Template)
+            If DataGridView Is Nothing Then Return
+            For Each row As WF.DataGridViewRow In DataGridView.Rows
+                Dim c = TryCast(row.Cells(Index), WF.DataGridViewComboBoxCell)
+                If c IsNot Nothing Then apply(c)
+            Next
         End Sub
         Private ReadOnly Property Template As WF.DataGridViewComboBoxCell
             Get
@@ -185,7 +213,7 @@ Namespace Gizmox.WebGUI.Forms
                 Return Template.DataSource
             End Get
             Set(value As Object)
-                Template.DataSource = value
+                ToCells(Sub(c) c.DataSource = value)
             End Set
         End Property
         Public Property DisplayMember As String
@@ -193,7 +221,7 @@ Namespace Gizmox.WebGUI.Forms
                 Return Template.DisplayMember
             End Get
             Set(value As String)
-                Template.DisplayMember = value
+                ToCells(Sub(c) c.DisplayMember = value)
             End Set
         End Property
         Public Property ValueMember As String
@@ -201,7 +229,7 @@ Namespace Gizmox.WebGUI.Forms
                 Return Template.ValueMember
             End Get
             Set(value As String)
-                Template.ValueMember = value
+                ToCells(Sub(c) c.ValueMember = value)
             End Set
         End Property
         Public ReadOnly Property Items As WF.DataGridViewComboBoxCell.ObjectCollection

@@ -29,6 +29,8 @@ Public Class Grelha
     Public Columns As New List(Of String)
     Public Headers As New List(Of String)
     Public Rows As New List(Of String())
+    ''' <summary>Each row's fore colour (its DefaultCellStyle's, e.g. "Orange"), "0" when the row sets none.</summary>
+    Public RowColors As New List(Of String)
     Public Function Cell(row As Integer, column As String) As String
         Return Rows(row)(Columns.IndexOf(column))
     End Function
@@ -445,6 +447,7 @@ Public Class Driver
                         For Each row As WF.DataGridViewRow In g.Rows
                             If row.IsNewRow Then Continue For
                             r.Rows.Add(row.Cells.Cast(Of WF.DataGridViewCell).Select(Function(c) CellText(c)).ToArray())
+                            r.RowColors.Add(row.DefaultCellStyle.ForeColor.Name)
                         Next
                         Return r
                     End Function)
@@ -459,6 +462,16 @@ Public Class Driver
             Return Convert.ToString(c.Value)
         End Try
     End Function
+
+    ''' <summary>A check box cell's editing value, as Mono's cell uses it: its content click toggles that value (so it is
+    ''' set to the other one first, toggled:=True) and writes it back when the current cell moves on (so it is the value).</summary>
+    Private Shared Sub EditingValue(c As WF.DataGridViewCell, Optional toggled As Boolean = False)
+        If Not TypeOf c Is WF.DataGridViewCheckBoxCell Then Return
+        Dim v = c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CBool(c.Value) <> toggled
+        Dim editing = CType(c, WF.IDataGridViewEditingCell)
+        editing.EditingCellFormattedValue = If(c.FormattedValueType Is GetType(WF.CheckState), CObj(If(v, WF.CheckState.Checked, WF.CheckState.Unchecked)), v)
+        editing.EditingCellValueChanged = True
+    End Sub
 
     Private Shared Function Cell(g As WF.DataGridView, row As Integer, column As String) As WF.DataGridViewCell
         Dim col = g.Columns.Cast(Of WF.DataGridViewColumn).FirstOrDefault(Function(x) x.Name = column OrElse x.HeaderText = column)
@@ -477,11 +490,15 @@ Public Class Driver
                        Dim a As New Gizmox.WebGUI.Forms.DataGridViewCellEventArgs(c.ColumnIndex, row)
                        Raise(g, "OnCellClick", a)
                        If g.IsDisposed OrElse row >= g.Rows.Count Then Return
+                       EditingValue(c, toggled:=True)
                        Raise(g, "OnCellContentClick", a)
+                       EditingValue(c)
                        If twice Then
                            Raise(g, "OnCellDoubleClick", a)
                            If g.IsDisposed OrElse row >= g.Rows.Count Then Return
+                           EditingValue(c, toggled:=True)
                            Raise(g, "OnCellContentDoubleClick", a)
+                           EditingValue(c)
                        End If
                    End Sub)
     End Function
@@ -501,6 +518,7 @@ Public Class Driver
                            If cancel.Cancel Then Return
                            If combo Is Nothing Then
                                c.Value = CBool(value)
+                               EditingValue(c)
                            Else
                                Dim src = If(TypeOf combo.DataSource Is ComponentModel.IListSource, CType(combo.DataSource, ComponentModel.IListSource).GetList(), combo.DataSource)
                                Dim items = If(src IsNot Nothing, CType(src, IEnumerable), combo.Items).Cast(Of Object)
