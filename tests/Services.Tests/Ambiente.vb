@@ -1,10 +1,9 @@
 Imports TelsaTraDAL.DAL
-Imports MySqlConnector
 
 ''' <summary>
 ''' What the service tests share: the SIGE3 and SMTP stand-ins (started once, in this process, on the
 ''' ports of App.config, each keeping what it receives in its own temporary folder) and the test data
-''' written straight into the MariaDB databases (each test writes its own rows).
+''' written straight into the MariaDB databases (each test writes its own rows, through BaseDados).
 ''' </summary>
 Public Module Ambiente
     Private ReadOnly _trinco As New Object
@@ -49,43 +48,6 @@ Public Module Ambiente
             End If
             Return _smtp
         End SyncLock
-    End Function
-
-    Public Function Cnn(nome As String) As String
-        Return Configuration.ConfigurationManager.ConnectionStrings(nome).ConnectionString
-    End Function
-
-    Private Function Comando(c As MySqlConnection, sql As String, valores() As Object) As MySqlCommand
-        Dim cmd As New MySqlCommand(sql, c)
-        For i As Integer = 0 To valores.Length - 1
-            cmd.Parameters.AddWithValue("@p" & i, If(valores(i), DBNull.Value))
-        Next
-        Return cmd
-    End Function
-
-    Private Function Abre(base As String) As MySqlConnection
-        Dim c As New MySqlConnection(Cnn(base))
-        c.Open()
-        Using m As New MySqlCommand("SET SESSION sql_mode='MSSQL'", c)
-            m.ExecuteNonQuery()
-        End Using
-        Return c
-    End Function
-
-    ''' <summary>Runs an INSERT/UPDATE/DELETE with values @p0, @p1…; gives the new row's id.</summary>
-    Public Function X(base As String, sql As String, ParamArray valores() As Object) As Integer
-        Using c = Abre(base), cmd = Comando(c, sql, valores)
-            cmd.ExecuteNonQuery()
-            Return CInt(cmd.LastInsertedId)
-        End Using
-    End Function
-
-    Public Function Q(base As String, sql As String, ParamArray valores() As Object) As DataTable
-        Using c = Abre(base), cmd = Comando(c, sql, valores), r = cmd.ExecuteReader
-            Dim dt As New DataTable
-            dt.Load(r)
-            Return dt
-        End Using
     End Function
 
     Public Function NovoAluno(nome As String, processo As Integer, nascimento As Date, sexo As String, Optional email As String = "", Optional tipoDoc As Integer = 1, Optional doc As String = "") As Integer

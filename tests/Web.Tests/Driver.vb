@@ -4,7 +4,6 @@ Imports System.Text.RegularExpressions
 Imports System.Threading
 Imports System.Web
 Imports DesktopHost
-Imports MySqlConnector
 Imports WF = System.Windows.Forms
 
 ''' <summary>What the user sees after a step on the forms.</summary>
@@ -607,41 +606,15 @@ Public Class Driver
 #End Region
 
 #Region "Test data"
-    ''' <summary>An open connection to a connection string of Web.config (RecorrenteCnnStr, IdentCnnStr…) or an appSetting
-    ''' (ConexaoUtilizadores), in sql_mode MSSQL as the program's own.</summary>
-    Private Shared Function Abre(base As String) As MySqlConnection
-        Dim cs = System.Configuration.ConfigurationManager.ConnectionStrings(base)
-        Dim c As New MySqlConnection(If(cs Is Nothing, System.Configuration.ConfigurationManager.AppSettings(base), cs.ConnectionString))
-        c.Open()
-        Using m As New MySqlCommand("SET SESSION sql_mode='MSSQL'", c)
-            m.ExecuteNonQuery()
-        End Using
-        Return c
-    End Function
-
-    Private Shared Function Comando(c As MySqlConnection, sql As String, valores() As Object) As MySqlCommand
-        Dim cmd As New MySqlCommand(sql, c)
-        For i = 0 To valores.Length - 1
-            cmd.Parameters.AddWithValue("@p" & i, If(valores(i), DBNull.Value))
-        Next
-        Return cmd
-    End Function
-
-    ''' <summary>Runs an INSERT/UPDATE/DELETE with values @p0, @p1…; gives the new row's id.</summary>
+    ''' <summary>Runs an INSERT/UPDATE/DELETE on a connection string of Web.config (RecorrenteCnnStr, IdentCnnStr…) or an
+    ''' appSetting (ConexaoUtilizadores) with values @p0, @p1…; gives the new row's id.</summary>
     Public Function Sql(base As String, text As String, ParamArray valores() As Object) As Integer
-        Using c = Abre(base), cmd = Comando(c, text, valores)
-            cmd.ExecuteNonQuery()
-            Return CInt(cmd.LastInsertedId)
-        End Using
+        Return BaseDados.X(base, text, valores)
     End Function
 
     ''' <summary>Runs a SELECT with values @p0, @p1…; gives its rows.</summary>
     Public Function Query(base As String, text As String, ParamArray valores() As Object) As DataTable
-        Using c = Abre(base), cmd = Comando(c, text, valores), r = cmd.ExecuteReader()
-            Dim dt As New DataTable("Q")
-            dt.Load(r)
-            Return dt
-        End Using
+        Return BaseDados.Q(base, text, valores)
     End Function
 #End Region
 End Class
