@@ -354,8 +354,13 @@ Public Class DocenteTests
         d.SetValue("txtSenha", t.Senha)
         e = d.Click("cmdOK")
         Dim pergunta = e.Messages.First(Function(m) m.StartsWith("Verificação"))
-        Assert.Matches("^Verificação: quanto é \d \+ \d\?$", pergunta)
-        d.Answer("Cancel")
+        Dim soma = Text.RegularExpressions.Regex.Match(pergunta, "^Verificação: quanto é (\d) \+ (\d)\?$")
+        Assert.True(soma.Success, pergunta)
+        ' The right sum lets the logon go on.
+        d.SetValue("TextBox", CStr(CInt(soma.Groups(1).Value) + CInt(soma.Groups(2).Value)))
+        e = d.Answer("OK")
+        SemErros(e)
+        Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
     End Sub
 
     <Fact>
