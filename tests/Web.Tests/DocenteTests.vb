@@ -96,6 +96,30 @@ Public Class DocenteTests
         d.Sair()
     End Sub
 
+    Private Const REC = "RecorrenteCnnStr"
+
+    ''' <summary>Logs on with the school's configuration changed for this session only (read at logon, then put back).</summary>
+    Private Function LogOnCom(t As TurmaDeTeste, ParamArray colunasValores() As Object) As Ecra
+        Dim antes = d.Query(REC, "SELECT * FROM Configuracao WHERE Fk_Escola = 1").Rows(0)
+        For i = 0 To colunasValores.Length - 1 Step 2
+            d.Sql(REC, "UPDATE Configuracao SET " & CStr(colunasValores(i)) & " = @p0 WHERE Fk_Escola = 1", colunasValores(i + 1))
+        Next
+        Try
+            Return d.LogOn(t.Login, t.Senha)
+        Finally
+            For i = 0 To colunasValores.Length - 1 Step 2
+                d.Sql(REC, "UPDATE Configuracao SET " & CStr(colunasValores(i)) & " = @p0 WHERE Fk_Escola = 1", antes(CStr(colunasValores(i))))
+            Next
+        End Try
+    End Function
+
+    ''' <summary>A summary of the test's discipline (or another), today, in lesson time tempo.</summary>
+    Private Function Sumario(t As TurmaDeTeste, tempo As Integer, texto As String, Optional disciplina As Integer = 0) As Integer
+        Return d.Sql(REC, "INSERT INTO ProfessorSumario (DataSumario, DescricaoSumario, Fk_Disciplina, Fk_DistribuicaoModulo, Fk_OfertaTurno, Fk_Professor, Fk_TempoLectivo, Fk_Turma, NumeroSumario, HoraInicio, HoraFim) " &
+                     "SELECT @p0, @p1, @p2, 0, @p3, @p4, Pk_AnoLectivoTempoLectivo, @p5, 1, HoraInicio, HoraTermo FROM AnoLectivoTempoLectivo WHERE Fk_AnoLectivo = 1 AND Tempo = @p6 LIMIT 1",
+                     Today, texto, If(disciplina = 0, t.IdDisciplina, disciplina), t.IdOfertaTurno, t.IdProfessor, t.IdTurma, tempo)
+    End Function
+
     Private Shared Function Linhas(g As Grelha) As String
         Return String.Join(" / ", g.Rows.Select(Function(r) String.Join(";", r)))
     End Function
@@ -373,5 +397,109 @@ Public Class DocenteTests
         Assert.True(d.Grid("DGRelatorios").Rows.Count >= 8)
         d.CloseForm()
         d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub SumarioVerificaIPHorarioEMesmoTempoEAlterado()
+        Dim t As New TurmaDeTeste(d)
+        Dim fisica = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Física " & t.S, "FIS" & t.S)
+        Sumario(t, 2, "Óptica " & t.S, fisica)
+        d.Sql(REC, "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, @p3, 2)", Today, t.IdOfertaCurricular, t.IdOfertaTurno, t.IdTurma)
+        SemErros(LogOnCom(t, "UsarGamaIPs", 1, "SumariosPeloHorario", 1))
+        SemErros(d.Click("LblSumarios"))
+        ' No IP range holds this computer: refused.
+        Dim e = d.Click("RegistoSumarios5.BtNovo")
+        Assert.Contains("Este computador (IP) não tem permissão para fazer Sumários.", e.Messages)
+        d.Answer("OK")
+        Dim gama = d.Sql(REC, "INSERT INTO GamaIP (Fk_Escola, IPFixo, IPParte_I_Ii_Iii, IPParte_Iv_Inicio, IPParte_Iv_Fim) VALUES (1, 0, '127.0.0', '1', '1')")
+        Try
+            Assert.Equal("JSumario", d.Click("RegistoSumarios5.BtNovo").Dialog)
+            ' Only the lesson times of today's timetable are offered.
+            Dim tempos = d.Value("CmbTempo").Items
+            Assert.Single(tempos)
+            Assert.StartsWith("2 »", tempos(0))
+            d.SetValue("CmbTempo", tempos(0))
+            d.SetValue("TxtSumario", "Equações " & t.S)
+            ' Another discipline of the class has a summary at that time: asked, then saved.
+            e = d.Click("BtGravar")
+            Assert.Contains("Física " & t.S, String.Join(vbLf, e.Messages))
+            SemErros(d.Answer("Sim"))
+            Dim g = d.Grid("DGRegistoSumarios")
+            Assert.Equal("Equações " & t.S, g.Rows(0)(3))
+            Dim id = CInt(g.Rows(0)(0))
+
+            ' The same discipline, day and time again: refused.
+            d.Click("RegistoSumarios5.BtNovo")
+            d.SetValue("CmbTempo", tempos(0))
+            d.SetValue("TxtSumario", "Outra " & t.S)
+            e = d.Click("BtGravar")
+            Assert.Contains("Já existe um sumário nestas condições.", e.Messages)
+            d.Answer("OK")
+            d.CloseForm()
+
+            ' Edit (double-click): the list and the row take the new text.
+            Assert.Equal("JSumario", d.ClickCell("DGRegistoSumarios", 0, "3", True).Dialog)
+            d.SetValue("TxtSumario", "Equações corrigidas " & t.S)
+            SemErros(d.Click("BtGravar"))
+            Assert.Equal("Equações corrigidas " & t.S, d.Grid("DGRegistoSumarios").Rows(0)(3))
+            Assert.Equal("Equações corrigidas " & t.S, CStr(d.Query(REC, "SELECT DescricaoSumario FROM ProfessorSumario WHERE Pk_ProfessorSumario = @p0", id).Rows(0)(0)))
+        Finally
+            d.Sql(REC, "DELETE FROM GamaIP WHERE Pk_GamaIP = @p0", gama)
+        End Try
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub SumarioRecuperaOTextoDoUltimo()
+        Dim t As New TurmaDeTeste(d)
+        Sumario(t, 3, "Funções " & t.S)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        SemErros(d.Click("LblSumarios"))
+        Assert.Equal("JSumario", d.Click("RegistoSumarios5.BtNovo").Dialog)
+        Assert.Equal("", d.Value("TxtSumario").Text)
+        SemErros(d.Click("btRecuperarSumario"))
+        Assert.Equal("Funções " & t.S, d.Value("TxtSumario").Text)
+        d.CloseForm()
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub SumarioAnexaDocumentoDescarregaEApaga()
+        Dim t As New TurmaDeTeste(d)
+        Dim id = Sumario(t, 3, "Geometria " & t.S)
+        Dim ficheiro = IO.Path.Combine(IO.Path.GetTempPath(), "ficha" & t.S & ".txt")
+        IO.File.WriteAllText(ficheiro, "Ficha de trabalho " & t.S)
+        Try
+            SemErros(LogOnCom(t, "ProfessorPodeApagarSumario", 1))
+            SemErros(d.Click("LblSumarios"))
+            Assert.Equal("JSumario", d.ClickCell("DGRegistoSumarios", 0, "3", True).Dialog)
+            Assert.Equal("JAnexoSumario", d.Click("btAnexos").Dialog)
+            d.SetValue("txtDescricao", "Ficha " & t.S)
+            d.Click("btAdicionar")
+            d.SetValue("ComboBox", ficheiro)
+            SemErros(d.Answer("Open"))
+            Assert.Equal({"ficha" & t.S & ".txt", "Ficha " & t.S}, d.Grid("DGAnexos").Rows(0))
+            d.ClickCell("DGAnexos", 0, 0)
+            SemErros(d.Click("btDescarregar"))
+            Dim f = d.LastDownload()
+            Assert.EndsWith("ficha" & t.S & ".txt", f.Name)
+            Assert.Equal("Ficha de trabalho " & t.S, f.Text)
+            d.CloseForm()
+            ' Saved again, the list shows that the summary has attachments.
+            SemErros(d.Click("BtGravar"))
+            Assert.Equal("True", d.Grid("DGRegistoSumarios").Rows(0)(2))
+
+            ' A summary without absences is deleted after the question, its attachment with it.
+            Dim e = d.Click("RegistoSumarios5.btApagar")
+            Assert.Contains("Apagar sumário seleccionado?", e.Messages)
+            SemErros(d.Answer("Sim"))
+            Assert.Empty(d.Grid("DGRegistoSumarios").Rows)
+            Assert.Equal(0, d.Query(REC, "SELECT * FROM ProfessorSumario WHERE Pk_ProfessorSumario = @p0", id).Rows.Count)
+            Assert.Equal(1, d.Query(REC, "SELECT * FROM ProfessorSumarioApagado WHERE Fk_Sumario = @p0", id).Rows.Count)
+            Assert.Equal(0, d.Query("ImagensCnnStr", "SELECT * FROM DocumentosSumariosRecorrente WHERE Fk_Sumario = @p0", id).Rows.Count)
+            d.Sair()
+        Finally
+            IO.File.Delete(ficheiro)
+        End Try
     End Sub
 End Class
