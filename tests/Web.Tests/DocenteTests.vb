@@ -502,4 +502,48 @@ Public Class DocenteTests
             IO.File.Delete(ficheiro)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ProcessoDisciplinarComNovoMotivoENovaMedidaEAlterado()
+        Dim t As New TurmaDeTeste(d)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        Assert.Equal("RegistoProcessoDisciplinar", d.Click("SeleccaoProcessoDisciplinar2.BtNovo").Dialog)
+        ' A new reason (JMotivo): refused while its code is empty, then saved and offered.
+        Assert.Equal("JMotivo", d.Click("BtNovoMotivo").Dialog)
+        d.Click("btNovoMotivo")
+        Dim e = d.Click("BtGravar")
+        Assert.Contains("Existem registos sem Código preenchido.", e.Messages)
+        d.Answer("OK")
+        Dim n = d.Grid("dgMotivo").Rows.Count - 1
+        d.SetCell("dgMotivo", n, "dgtCodigoMotivo", "N" & t.S)
+        d.SetCell("dgMotivo", n, "dgtDescricaoMotivo", "Ameaça " & t.S)
+        SemErros(d.Click("BtGravar"))
+        Assert.Equal("RegistoProcessoDisciplinar", d.Screen().Dialog)
+        Assert.Contains("N" & t.S & " » Ameaça " & t.S, d.Value("CmbMotivo").Items)
+        ' A new measure (JMedidaDisciplinar), the same way.
+        Assert.Equal("JMedidaDisciplinar", d.Click("BtNovaMedida").Dialog)
+        d.Click("btNovaMedida")
+        n = d.Grid("dgMedidaDisciplinar").Rows.Count - 1
+        d.SetCell("dgMedidaDisciplinar", n, "dgtCodigoMedida", "S" & t.S)
+        d.SetCell("dgMedidaDisciplinar", n, "dgtDescricaoMedida", "Suspensão " & t.S)
+        SemErros(d.Click("BtGravar"))
+        Assert.Contains("S" & t.S & " » Suspensão " & t.S, d.Value("CmbMedida").Items)
+        d.SetValue("CmbMotivo", "N" & t.S & " » Ameaça " & t.S)
+        d.SetValue("CmbMedida", "S" & t.S & " » Suspensão " & t.S)
+        d.SetValue("TxtNumeroProcessoDisciplinar", "8")
+        SemErros(d.Click("Button1"))
+        Assert.Equal({"N" & t.S, "8", "S" & t.S}, d.Grid("DGSeleccaoprocessoDisciplinar").Rows(0).Skip(1).Take(3).ToArray())
+
+        ' Edit (double-click): the record shows its reason; the new number and notes are kept.
+        Assert.Equal("RegistoProcessoDisciplinar", d.ClickCell("DGSeleccaoprocessoDisciplinar", 0, "1", True).Dialog)
+        Assert.Equal("N" & t.S & " » Ameaça " & t.S, d.Value("CmbMotivo").Text)
+        d.SetValue("TxtNumeroProcessoDisciplinar", "9")
+        d.SetValue("TxtObservacoesProcessoDisciplinar", "Ouvido o aluno " & t.S)
+        SemErros(d.Click("Button1"))
+        Assert.Equal("9", d.Grid("DGSeleccaoprocessoDisciplinar").Rows(0)(2))
+        Dim r = d.Query(REC, "SELECT NumProcessoDisciplinar, Observacoes FROM RegistoDisciplinar WHERE Fk_Matricula = @p0", t.IdMatricula(0))
+        Assert.Equal(1, r.Rows.Count)
+        Assert.Equal({"9", "Ouvido o aluno " & t.S}, {CStr(r.Rows(0)(0)), CStr(r.Rows(0)(1))})
+        d.Sair()
+    End Sub
 End Class
