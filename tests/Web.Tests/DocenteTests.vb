@@ -546,4 +546,42 @@ Public Class DocenteTests
         Assert.Equal({"9", "Ouvido o aluno " & t.S}, {CStr(r.Rows(0)(0)), CStr(r.Rows(0)(1))})
         d.Sair()
     End Sub
+
+    <Fact>
+    Public Sub AulasConjuntasSumarioEFaltasDoGrupo()
+        Dim t As New TurmaDeTeste(d), t2 As New TurmaDeTeste(d)
+        ' The teacher also teaches t's discipline in t2's class; both shifts are one joint-lesson group (years 10º).
+        d.Sql(REC, "UPDATE M_OfertaCurricular o2 JOIN M_OfertaCurricular o1 ON o1.Pk_OfertaCurricular = @p0 SET o2.Fk_MatrizCurricular = o1.Fk_MatrizCurricular WHERE o2.Pk_OfertaCurricular = @p1", t.IdOfertaCurricular, t2.IdOfertaCurricular)
+        d.Sql(REC, "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio, Fim) VALUES (@p0, @p1, 1, '2026-09-01', '2027-08-31')", t.IdProfessor, t2.IdOfertaTurno)
+        d.Sql(REC, "UPDATE M_Turma SET Fk_Ano = 14 WHERE Pk_Turma IN (@p0, @p1)", t.IdTurma, t2.IdTurma)
+        Dim grupo = t.IdOfertaTurno
+        d.Sql(REC, "INSERT INTO GrupoAulasConjuntas (Fk_OfertaTurnoProfessor, Grupo) SELECT Pk_ProfessorTurno, @p0 FROM ProfessorTurno WHERE Fk_Professor = @p1", grupo, t.IdProfessor)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        Dim nome = d.Value("CmbTurma").Items.Single(Function(x) x.Contains(" + "))
+        Assert.Contains("T" & t2.S, nome)
+        SemErros(d.SetValue("CmbTurma", nome))
+        SemErros(d.Click("LblSumarios"))
+        Assert.Equal({"Matemática " & t.S}, d.Grid("DGDisciplinas").Rows.Select(Function(r) r(0)).Distinct().ToArray())
+        Dim e = d.Click("RegistoSumariosAC1.BtNovo")
+        SemErros(e)
+        Assert.Equal("JSumarioAC", e.Dialog)
+        d.SetValue("CmbTempo", d.Value("CmbTempo").Items.First(Function(x) x.StartsWith("1 »")))
+        d.SetValue("TxtSumario", "Estatística " & t.S)
+        e = d.Click("BtGravar")
+        SemErros(e)
+        Assert.True(e.Dialog Is Nothing, e.Dialog & ": " & String.Join(" | ", e.Messages))
+        Assert.Equal("Estatística " & t.S, d.Grid("RegistoSumariosAC1.DGRegistoSumarios").Rows(0)(3))
+        Dim s = d.Query(REC, "SELECT Fk_Turma FROM ProfessorSumario WHERE DescricaoSumario = @p0 ORDER BY Fk_Turma", "Estatística " & t.S)
+        Assert.Equal({t.IdTurma, t2.IdTurma}, s.Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray())
+
+        ' The new summary is selected, with the students of both classes; one of the other class is marked absent.
+        Dim alunos = d.Grid("MarcacaoFaltasPorAlunoAC1.DGMarcacaoFaltasPorAluno").Rows.Select(Function(r) r(1)).ToList()
+        Assert.Equal({"Aluno0 " & t.S, "Aluno0 " & t2.S, "Aluno1 " & t.S, "Aluno1 " & t2.S}.OrderBy(Function(x) x), alunos.OrderBy(Function(x) x))
+        d.ClickCell("MarcacaoFaltasPorAlunoAC1.DGMarcacaoFaltasPorAluno", alunos.IndexOf("Aluno1 " & t2.S), "2")
+        SemErros(d.Click("MarcacaoFaltasPorAlunoAC1.btGravarFaltas"))
+        Dim f = d.Query(REC, "SELECT Fk_LinhaMatricula, DataFalta FROM LinhaMatriculaFalta WHERE Fk_LinhaMatricula IN (@p0, @p1, @p2, @p3)", t.IdLinhaMatricula(0), t.IdLinhaMatricula(1), t2.IdLinhaMatricula(0), t2.IdLinhaMatricula(1))
+        Assert.Equal(1, f.Rows.Count)
+        Assert.Equal({t2.IdLinhaMatricula(1), Today.Ticks}, {CLng(f.Rows(0)(0)), CDate(f.Rows(0)(1)).Ticks})
+        d.Sair()
+    End Sub
 End Class

@@ -271,9 +271,9 @@ Public Class AulasConjuntasServiceNew
             End If
 
 
-            ' The id is overwritten on every pass, so only the last class's summary id is
-            ' returned.
-            IDPrimeiroSumarioGuardado = MyProfessorservice.GavaSumarioProfessor(IDSumarioOldGuardado, FK_Professor, DataSumario, FK_TempoLectivo, IDTurma, IDOfertaTurno, FK_Disciplina, NumeroSumario, DescricaoSumario, HoraInicio, HoraFim, Guid, IDUtilizador, TipoUtilizador, EnderecoIP)
+            ' The first class's summary id is the one returned.
+            Dim IDSumarioGuardado As Integer = MyProfessorservice.GavaSumarioProfessor(IDSumarioOldGuardado, FK_Professor, DataSumario, FK_TempoLectivo, IDTurma, IDOfertaTurno, FK_Disciplina, NumeroSumario, DescricaoSumario, HoraInicio, HoraFim, Guid, IDUtilizador, TipoUtilizador, EnderecoIP)
+            If IDPrimeiroSumarioGuardado = 0 Then IDPrimeiroSumarioGuardado = IDSumarioGuardado
             Dim ListaIDOfertaTurno As New List(Of Integer)
             ListaIDOfertaTurno.Add(IDOfertaTurno)
             ' Numbering is recalculated for this class's offering within DataMinima..DataMaxima
