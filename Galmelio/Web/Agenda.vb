@@ -96,16 +96,16 @@ Namespace TelsaTra.Agenda
         Private ReadOnly lstHorario As New ListBox With {.Dock = DockStyle.Top, .Height = 120}
         Private ReadOnly lstActividades As New ListBox With {.Name = "lstActividades", .Dock = DockStyle.Fill}
         Private ReadOnly lblTempos As New Label With {.Dock = DockStyle.Bottom, .Height = 40}
+        Private ReadOnly lblDiasMarcados As New Label With {.Name = "lblDiasMarcados", .Dock = DockStyle.Top, .Height = 20}
         Private ReadOnly pnlBotoes As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 30}
         Private ReadOnly btNovo As New Button With {.Text = "Nova"}
         Private ReadOnly btMarcarHorario As New Button With {.Text = "Marcar aula"}
         Private ReadOnly btEditar As New Button With {.Text = "Editar"}
         Private ReadOnly btEliminar As New Button With {.Text = "Eliminar"}
-        Private _marcacoesMes As DataTable
 
         Public Sub New()
             pnlBotoes.Controls.AddRange({btNovo, btMarcarHorario, btEditar, btEliminar})
-            Controls.AddRange({lstActividades, lstHorario, dtpDia, cmbMeses, pnlBotoes, lblTempos})
+            Controls.AddRange({lstActividades, lstHorario, lblDiasMarcados, dtpDia, cmbMeses, pnlBotoes, lblTempos})
             AddHandler dtpDia.ValueChanged, Sub() If Not InPopulateMode Then RaiseEvent AlterouData(dtpDia.Value.Date)
             AddHandler cmbMeses.SelectedIndexChanged, Sub()
                                                           If InPopulateMode OrElse cmbMeses.SelectedItem Is Nothing Then Return
@@ -131,9 +131,9 @@ Namespace TelsaTra.Agenda
             dtpDia.Value = d
         End Sub
 
-        ''' <summary>The days of the month that have marked activities.</summary>
+        ''' <summary>Shows the days of the month that have marked activities (column Dia).</summary>
         Public Sub PreencheMarcacoesMes(dias As DataTable)
-            _marcacoesMes = dias
+            lblDiasMarcados.Text = String.Join(" ", dias.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Dia"))))
         End Sub
 
         Public Sub PreencheActividade(horario As List(Of Models.Horario), actividades As List(Of Models.Agenda))

@@ -143,6 +143,14 @@ Public Class AvaliacoesTests
         Dim r = d.Query("RecorrenteCnnStr", "SELECT Descricao, Data, HoraInicio, HoraTermo, Fk_Professor FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma)
         Assert.Equal({"Teste de Português", dia, "10:10", "10:55", CStr(t.IdProfessor)},
                      {CStr(r.Rows(0)(0)), CDate(r.Rows(0)(1)).ToString("dd-MM-yyyy"), CStr(r.Rows(0)(2)), CStr(r.Rows(0)(3)), CStr(r.Rows(0)(4))})
+        Assert.Equal(dia, d.Value("lblDiasMarcados").Text)
+
+        ' Another day of the month lists its own entries (none) and still marks the day.
+        Dim hoje = Date.ParseExact(dia, "dd-MM-yyyy", Nothing)
+        d.SetValue("dtpDia", New Date(hoje.Year, hoje.Month, If(hoje.Day = 1, 2, 1)).ToString("dd-MM-yyyy"))
+        Assert.Empty(d.Value("lstActividades").Items)
+        Assert.Equal(dia, d.Value("lblDiasMarcados").Text)
+        d.SetValue("dtpDia", dia)
 
         ' A second entry on the same day is asked about; answering no saves nothing.
         d.Click("Nova")
@@ -159,6 +167,7 @@ Public Class AvaliacoesTests
         Assert.Contains("Eliminar registo?", e.Messages)
         d.Answer("Sim")
         Assert.Empty(d.Value("lstActividades").Items)
+        Assert.Equal("", d.Value("lblDiasMarcados").Text)
         Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT 1 FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
         d.Sair()
     End Sub
@@ -268,7 +277,8 @@ Public Class AvaliacoesTests
         Assert.Equal("JMedidaRecuperacao", e.Dialog)
         d.SetValue("TxtMedida", "Prova escrita")
         d.SetValue("txtAvaliacao", "Não satisfaz")
-        d.SetValue("txtRFI", "3")
+        d.SetValue("txtRFI", "-3")
+        Assert.Equal("3", d.Value("txtRFI").Text)
         d.Click("BtGravar")
         Assert.Equal({"Prova escrita|Não satisfaz|0|3"}, d.Grid("DGProvas").Rows.Select(Function(x) String.Join("|", x.Skip(1))))
         Dim r = d.Query("RecorrenteCnnStr", "SELECT Modalidade FROM EstatutoAlunoProvasRecuperacao p JOIN M_LinhaMatricula l ON l.Fk_Matricula = p.Fk_Matricula WHERE l.Pk_LinhaMatricula = @p0", t.IdLinhaMatricula(0))
