@@ -291,12 +291,12 @@ Namespace GalmelioServices.GLOBAL_
         ''' <summary>The months of the current school year (September to August): Mes, Ano and Nome.</summary>
         Public Function DaTabelaMesesLectivos() As DataTable
             Dim dt As New DataTable()
-            dt.Columns.Add("Mes", GetType(Integer)) : dt.Columns.Add("Ano", GetType(Integer)) : dt.Columns.Add("Nome", GetType(String))
+            dt.Columns.Add("Ano", GetType(Integer)) : dt.Columns.Add("Mes", GetType(Integer)) : dt.Columns.Add("Nome", GetType(String))
             Dim inicio As New Date(If(Today.Month >= 9, Today.Year, Today.Year - 1), 9, 1)
             Dim pt = New CultureInfo("pt-PT")
             For i = 0 To 11
                 Dim d = inicio.AddMonths(i)
-                dt.Rows.Add(d.Month, d.Year, pt.TextInfo.ToTitleCase(d.ToString("MMMM", pt)))
+                dt.Rows.Add(d.Year, d.Month, pt.TextInfo.ToTitleCase(d.ToString("MMMM", pt)))
             Next
             Return dt
         End Function

@@ -91,7 +91,7 @@ Namespace TelsaTra.Agenda
         Public Property ModuleContext As ModuleContext
         Public Property InPopulateMode As Boolean
 
-        Private ReadOnly cmbMeses As New ComboBox With {.Dock = DockStyle.Top, .DropDownStyle = ComboBoxStyle.DropDownList}
+        Private ReadOnly cmbMeses As New ComboBox With {.Name = "cmbMeses", .Dock = DockStyle.Top, .DropDownStyle = ComboBoxStyle.DropDownList}
         Private ReadOnly dtpDia As New DateTimePicker With {.Name = "dtpDia", .Dock = DockStyle.Top}
         Private ReadOnly lstHorario As New ListBox With {.Dock = DockStyle.Top, .Height = 120}
         Private ReadOnly lstActividades As New ListBox With {.Name = "lstActividades", .Dock = DockStyle.Fill}
@@ -106,7 +106,10 @@ Namespace TelsaTra.Agenda
         Public Sub New()
             pnlBotoes.Controls.AddRange({btNovo, btMarcarHorario, btEditar, btEliminar})
             Controls.AddRange({lstActividades, lstHorario, lblDiasMarcados, dtpDia, cmbMeses, pnlBotoes, lblTempos})
-            AddHandler dtpDia.ValueChanged, Sub() If Not InPopulateMode Then RaiseEvent AlterouData(dtpDia.Value.Date)
+            AddHandler dtpDia.ValueChanged, Sub()
+                                                MostraMes(dtpDia.Value)
+                                                If Not InPopulateMode Then RaiseEvent AlterouData(dtpDia.Value.Date)
+                                            End Sub
             AddHandler cmbMeses.SelectedIndexChanged, Sub()
                                                           If InPopulateMode OrElse cmbMeses.SelectedItem Is Nothing Then Return
                                                           Dim m = CType(cmbMeses.SelectedItem, DataRowView)
@@ -129,6 +132,16 @@ Namespace TelsaTra.Agenda
 
         Public Sub SetDates(d As Date)
             dtpDia.Value = d
+        End Sub
+
+        ''' <summary>Selects day d's month in the months' combo (raising nothing).</summary>
+        Private Sub MostraMes(d As Date)
+            Dim antes = InPopulateMode
+            InPopulateMode = True
+            For Each m As DataRowView In cmbMeses.Items
+                If CInt(m(0)) = d.Year AndAlso CInt(m(1)) = d.Month Then cmbMeses.SelectedItem = m
+            Next
+            InPopulateMode = antes
         End Sub
 
         ''' <summary>Shows the days of the month that have marked activities (column Dia).</summary>

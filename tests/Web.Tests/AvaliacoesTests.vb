@@ -145,12 +145,17 @@ Public Class AvaliacoesTests
                      {CStr(r.Rows(0)(0)), CDate(r.Rows(0)(1)).ToString("dd-MM-yyyy"), CStr(r.Rows(0)(2)), CStr(r.Rows(0)(3)), CStr(r.Rows(0)(4))})
         Assert.Equal(dia, d.Value("lblDiasMarcados").Text)
 
-        ' Another day of the month lists its own entries (none) and still marks the day.
+        ' Another month (its first day, no entries), then the day again, its month shown.
+        Dim pt As New Globalization.CultureInfo("pt-PT")
         Dim hoje = Date.ParseExact(dia, "dd-MM-yyyy", Nothing)
-        d.SetValue("dtpDia", New Date(hoje.Year, hoje.Month, If(hoje.Day = 1, 2, 1)).ToString("dd-MM-yyyy"))
+        Dim outro = hoje.AddMonths(If(hoje.Month = 9, 1, -1))
+        d.SetValue("cmbMeses", pt.TextInfo.ToTitleCase(outro.ToString("MMMM", pt)))
+        Assert.Equal(New Date(outro.Year, outro.Month, 1).ToString("dd-MM-yyyy"), d.Value("dtpDia").Text)
         Assert.Empty(d.Value("lstActividades").Items)
-        Assert.Equal(dia, d.Value("lblDiasMarcados").Text)
+        Assert.Equal("", d.Value("lblDiasMarcados").Text)
         d.SetValue("dtpDia", dia)
+        Assert.Equal(pt.TextInfo.ToTitleCase(hoje.ToString("MMMM", pt)), d.Value("cmbMeses").Text)
+        Assert.Equal(dia, d.Value("lblDiasMarcados").Text)
 
         ' A second entry on the same day is asked about; answering no saves nothing.
         d.Click("Nova")
@@ -265,6 +270,32 @@ Public Class AvaliacoesTests
         d.Click("btApagaMedida")
         d.Answer("Sim")
         Assert.Empty(d.Grid("DGMedidas").Rows)
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub EstatutoAlunoMostraOAlunoQueAtingiuOLimiteDeFaltas()
+        Dim t As New TurmaDT(d)
+        ' The second student has 5 unjustified absences: the discipline's limit (NumMaxFaltInjustificadas 5).
+        For dia = 2 To 6
+            Dim f = d.Sql("RecorrenteCnnStr", "INSERT INTO LinhaMatriculaFalta (DataFalta, Fk_LinhaMatricula) VALUES (@p0, @p1)", New Date(2026, 10, dia), t.IdLinhaMatricula(1))
+            d.Sql("RecorrenteCnnStr", "INSERT INTO TempoTipoFalta (Fk_LinhaMatriculaFalta, Fk_TipoFalta, Tempo) VALUES (@p0, 1, 1)", f)
+        Next
+        ' Only when the school totals absences per school year (read at logon); the setting is put back at once.
+        Dim anual = d.Query("RecorrenteCnnStr", "SELECT TotalFaltasPorAnoLectivo FROM Configuracao WHERE Fk_Escola = 1").Rows(0)(0)
+        Try
+            d.Sql("RecorrenteCnnStr", "UPDATE Configuracao SET TotalFaltasPorAnoLectivo = 0 WHERE Fk_Escola = 1")
+            Entra(t, "lblEstatutoAluno")
+            Assert.DoesNotContain("Orange", d.Grid("DGAlunos").RowColors)
+            d.Sql("RecorrenteCnnStr", "UPDATE Configuracao SET TotalFaltasPorAnoLectivo = 1 WHERE Fk_Escola = 1")
+            d.LogOn(t.Login, t.Senha)
+        Finally
+            d.Sql("RecorrenteCnnStr", "UPDATE Configuracao SET TotalFaltasPorAnoLectivo = @p0 WHERE Fk_Escola = 1", anual)
+        End Try
+        d.Click("lblEstatutoAluno")
+        Assert.Equal({"Aluno0 " & t.S, "Aluno1 " & t.S}, d.Grid("DGAlunos").Rows.Select(Function(r) r(1)))
+        Assert.NotEqual("Orange", d.Grid("DGAlunos").RowColors(0))
+        Assert.Equal("Orange", d.Grid("DGAlunos").RowColors(1))
         d.Sair()
     End Sub
 
