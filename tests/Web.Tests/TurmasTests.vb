@@ -304,6 +304,59 @@ Public Class TurmasTests
         Assert.Contains("S" & t, d.Grid("DGSalas").Rows.Select(Function(r) r(0)))
     End Sub
 
+    ''' <summary>A student of the school with a qualification (the program enrols only those); its process number.</summary>
+    Private Function Aluno(nome As String) As Integer
+        Dim processo = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 800000) + 1 FROM I_IdentAluno").Rows(0)(0))
+        Dim id = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento, Sexo) VALUES (@p0, @p1, 1, '2000-01-01', 'F')", nome, processo)
+        d.Sql(R, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno, Fk_Curso) VALUES (@p0, 0)", id)
+        Return processo
+    End Function
+
+    <Fact>
+    Public Sub Matriculas_MatriculaOrdenaEApaga()
+        Dim curso = "Curso M " & t
+        Disciplina(Me.Curso(curso, "M" & t, False), "Biologia " & t, 1, 90)
+        Dim ze = Aluno("Zé " & t), ana = Aluno("Ana " & t)
+        Abre("LblTurmas")
+        NovaTurma(curso, "10M" & t)
+        d.SelectTab("tabMatriculas")
+
+        ' By process number, then by name (the search finds the one student).
+        Assert.Equal("JMatriculaNew", d.Click("btMatricular").Dialog)
+        Diz(d.Click("BtGravar"), "Não introduziu um processo!")
+        d.SetValue("txtProcesso", CStr(ze))
+        Assert.Empty(d.PressEnter("txtProcesso").Errors)
+        d.SetCell("DGDisciplinas", 0, "dgtSituacao", "P")
+        Dim e = d.Click("BtGravar")
+        Assert.Empty(e.Errors)
+        Assert.Null(e.Dialog)
+        d.Click("btMatricular")
+        d.SetValue("txtNomeAluno", "Ana " & t)
+        Assert.Empty(d.PressEnter("txtNomeAluno").Errors)
+        Assert.Equal(CStr(ana), d.Value("txtProcesso").Text)
+        d.SetCell("DGDisciplinas", 0, "dgtSituacao", "NP")
+        Assert.Empty(d.Click("BtGravar").Errors)
+        Dim g = d.Grid("DG")
+        Assert.Equal({"Zé " & t, "Ana " & t}, g.Rows.Select(Function(r) r(1)))
+        Assert.Equal(CStr(ze), g.Rows(0)(0))
+
+        ' "N" numbers the class alphabetically; a number typed by hand is kept, a letter refused.
+        Diz(d.Click("btOrdem"), "Deseja ordenar a turma por ordem alfabética?", "Sim")
+        g = d.Grid("DG")
+        Assert.Equal({"1", "Ana " & t}, g.Rows(0).Take(2))
+        Assert.Equal({"2", "Zé " & t}, g.Rows(1).Take(2))
+        Diz(d.SetCell("DG", 1, "dgtOrdem", "a"), "O valor introduzido tem que ser numerico.")
+        d.SetCell("DG", 1, "dgtOrdem", "7")
+        Dim idZe = d.Query("IdentCnnStr", "SELECT Pk_IdentAluno FROM I_IdentAluno WHERE NumeroProcesso = @p0", ze).Rows(0)(0)
+        Assert.Equal(7, CInt(Um("SELECT NumeroOrdemTurma FROM M_Matricula WHERE Fk_Aluno = @p0", idZe)))
+
+        ' "X" deletes the enrolment of the row picked.
+        d.ClickCell("DG", 1, "dgtNome")
+        Diz(d.Click("btApagarProcesso"), "Deseja apagar a matricula?", "Sim")
+        Assert.Equal({"Ana " & t}, d.Grid("DG").Rows.Select(Function(r) r(1)))
+        Assert.Equal(0, d.Query(R, "SELECT 1 FROM M_Matricula WHERE Fk_Aluno = @p0", idZe).Rows.Count)
+    End Sub
+
     <Fact>
     Public Sub Tempos_OsTemposLectivosDoAno()
         Abre("LblTurmas")
