@@ -23,6 +23,7 @@ Namespace ManageExcel
         Private ReadOnly _wb As New HSSFWorkbook()
         Private _folha As ISheet
         Private _linha As Integer
+        Private ReadOnly _estilos As New Dictionary(Of String, ICellStyle)
 
         Public Sub CreatSingleShet(nome As String)
             _folha = _wb.CreateSheet(nome)
@@ -35,14 +36,20 @@ Namespace ManageExcel
             Dim row = _folha.CreateRow(_linha)
             Dim col = colunaInicial
             For Each c In celulas
-                Dim font = _wb.CreateFont()
-                font.FontHeightInPoints = tamanhoLetra
-                Dim st = _wb.CreateCellStyle()
-                st.SetFont(font)
-                st.Alignment = c.Alinhamento
-                If c.CorFundo <> IndexedColors.Automatic.Index Then
-                    st.FillForegroundColor = c.CorFundo
-                    st.FillPattern = FillPattern.SolidForeground
+                ' One style per letter size, colour and alignment (an .xls holds at most 4000 styles).
+                Dim chave = tamanhoLetra & "|" & c.CorFundo & "|" & c.Alinhamento
+                Dim st As ICellStyle = Nothing
+                If Not _estilos.TryGetValue(chave, st) Then
+                    Dim font = _wb.CreateFont()
+                    font.FontHeightInPoints = tamanhoLetra
+                    st = _wb.CreateCellStyle()
+                    st.SetFont(font)
+                    st.Alignment = c.Alinhamento
+                    If c.CorFundo <> IndexedColors.Automatic.Index Then
+                        st.FillForegroundColor = c.CorFundo
+                        st.FillPattern = FillPattern.SolidForeground
+                    End If
+                    _estilos(chave) = st
                 End If
                 Dim cell = row.CreateCell(col)
                 cell.SetCellValue(c.Valor)

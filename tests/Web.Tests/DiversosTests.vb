@@ -61,6 +61,48 @@ Public Class DiversosTests
         Return Nothing
     End Function
 
+    ''' <summary>The rows of the last downloaded .xls (its first sheet), each as its cells' texts.</summary>
+    Private Function Folha(nome As String) As List(Of String())
+        Assert.Equal(nome, d.LastDownload().Name)
+        Using f = IO.File.OpenRead(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "Downloads", nome))
+            Dim s = New NPOI.HSSF.UserModel.HSSFWorkbook(f).GetSheetAt(0)
+            Return Enumerable.Range(0, s.LastRowNum + 1).Select(Function(i) s.GetRow(i).Cells.Select(Function(c) c.StringCellValue).ToArray()).ToList()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub EpocasAdicionarAtivarBloquearApagar()
+        Abre("lblExameRecup")
+        d.Click("btConfigEpoca")
+        d.Click("btAddEpoca")
+        d.SetValue("txtNomeEpoca", u)
+        Assert.Empty(d.Click("btSave").Errors)
+        Dim g = d.Grid("DGEpocas")
+        Dim i = Linha(g, "dgtNomeEpoca", u)
+        Assert.True(i >= 0, String.Join(";", g.Rows.Select(Function(x) String.Join(",", x))) & "|" & String.Join(";", d.Screen().Forms))
+        Assert.Equal(2026, CInt(Um(REC, "SELECT Ano FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u)))
+
+        d.Click("btAddEpoca")
+        d.SetValue("txtNomeEpoca", u)
+        Dim e = d.Click("btSave")
+        Assert.Contains("Já existe uma época com este nome.", e.Messages)
+        d.Answer("OK")
+
+        Ok(d.SetCell("DGEpocas", i, "dgtAtivo", "True"))
+        Ok(d.SetCell("DGEpocas", i, "ckbBloq", "True"))
+        Dim dbg = String.Join(",", d.Grid("DGEpocas").Rows(i))
+        Dim r = d.Query(REC, "SELECT Activo, Bloqueado FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u).Rows(0)
+        Assert.True(CBool(r(0)), dbg)
+        Assert.True(CBool(r(1)))
+
+        d.ClickCell("DGEpocas", i, "dgtNomeEpoca")
+        d.Click("btApagar")
+        Assert.Empty(d.Answer("Sim").Errors)
+        Assert.Equal(-1, Linha(d.Grid("DGEpocas"), "dgtNomeEpoca", u))
+        Assert.Null(Um(REC, "SELECT Pk_EpocaRecuperacao FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u))
+        d.Sair()
+    End Sub
+
     <Fact>
     Public Sub ObservacoesGuardadasERecarregadas()
         Abre("lblDiversos", "TabObs")
@@ -454,8 +496,10 @@ Public Class DiversosTests
         Assert.NotNull(Um(REC, INSCRITO, epoca, aluno))
 
         Ok(d.Click("Button2"))
-        Assert.Equal("Inscricoes_" & u & ".xls", d.LastDownload().Name)
-        Assert.Contains("Rui " & u, d.LastDownload().Text)
+        Dim xls = Folha("Inscricoes_" & u & ".xls")
+        Dim reg = xls.Single(Function(x) x(1) = "Rui " & u)
+        Assert.Equal({CStr(proc), "Disc " & u, "X"}, {reg(0), reg(3), reg(xls(0).ToList().IndexOf("2º Mód. 10º Ano"))})
+        Assert.Equal(1, reg.Count(Function(c) c = "X"))
 
         d.ClickCell("DGListaAlunosInscritos", Linha(d.Grid("DGListaAlunosInscritos"), "dgtNomeAluno", "Rui " & u), "dgtNomeAluno")
         d.Click("btApagar")
