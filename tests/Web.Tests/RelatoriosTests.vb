@@ -217,6 +217,21 @@ Public Class RelatoriosTests
         Ficheiro("ListagemAlunosPorRegime.pdf", "Bruno Dias " & t.S, t.Disciplinas(1))
     End Sub
 
+    <Fact>
+    Public Sub R03_R04_SumariosPorDataEPorDisciplina()
+        Dim t As New TurmaComDados(d)
+        Inicial(t)
+        SemErros(d.Click("LblSumarios"))
+        For Each r In {"R03", "R04"}
+            Assert.Equal("EscolherIntervaloDatas", Imprime(r).Dialog)
+            SemErros(d.SetValue("DTPDataInicio", "01-10-2026"))
+            SemErros(d.Click("BtImprimir"))
+            If r = "R03" Then Ficheiro("Sumarios_Por_Data.pdf", "Sumario " & t.Disciplinas(0), "Sumario " & t.Disciplinas(1), t.Professor)
+        Next
+        Dim f = Ficheiro("Sumarios_Por_Disciplina.pdf", "Sumario " & t.Disciplinas(0))
+        Assert.DoesNotContain("Sumario " & t.Disciplinas(1), f)
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
