@@ -232,6 +232,25 @@ Public Class RelatoriosTests
         Assert.DoesNotContain("Sumario " & t.Disciplinas(1), f)
     End Sub
 
+    <Fact>
+    Public Sub R10_MapaDeFaltasComMedidasCorrectivasNoEstatutoDoAluno()
+        Dim t As New TurmaComDados(d)
+        Inicial(t)
+        SemErros(d.Click("lblEstatutoAluno"))
+        Assert.Equal("EscolherIntervaloDatas", Imprime("R10").Dialog)
+        SemErros(d.SetValue("DTPDataInicio", "01-10-2026"))
+        SemErros(d.Click("BtImprimir"))
+        Ficheiro("Mapa_Faltas_Medidas_Correctivas.pdf", "Disc1: " & t.Disciplinas(0), "NomeAluno: Ana Costa " & t.S & " | FI1: 2", "NomeAluno: Bruno Dias " & t.S & " | FI1: 1 | FJ1: 0 | FI2: 1")
+    End Sub
+
+    <Fact>
+    Public Sub R12_ListagemDosAlunosDoAnoComATurma()
+        Dim t As New TurmaComDados(d)
+        Turmas(t)
+        SemErros(Imprime("R12"))
+        Ficheiro("Listagem_Alunos.pdf", "Processo: " & t.Processo(0) & " | Nome: Ana Costa " & t.S, "Ano:  | Turma: " & t.Turma)
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
