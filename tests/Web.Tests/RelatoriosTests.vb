@@ -47,7 +47,7 @@ Public Class TurmaComDados
             Next
             IdOferta(k) = d.Sql(R, "INSERT INTO M_OfertaCurricular (CargaHoraria, Fk_Escola, Fk_MatrizCurricular, Fk_Turma, NumMaxFaltInjustificadas, NumMaximoFaltas, Ordem) VALUES (4, 1, @p0, @p1, 10, 20, @p2)", IdMatriz(k), IdTurma, k + 1)
             IdTurno(k) = d.Sql(R, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", IdOferta(k))
-            d.Sql(R, "INSERT INTO ProfessorTurno (Activo, Fk_OfertaTurno, Fk_Professor, Inicio) VALUES (1, @p0, @p1, '2026-09-14')", IdTurno(k), IdProfessor)
+            d.Sql(R, "INSERT INTO ProfessorTurno (Activo, Fk_OfertaTurno, Fk_Professor, Inicio, Fim) VALUES (1, @p0, @p1, '2026-09-14', '2027-07-31')", IdTurno(k), IdProfessor)
             d.Sql(R, "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Sala, Fk_Turma, TempoLectivo) VALUES ('2026-10-05', @p0, @p1, 0, @p2, @p3)", IdOferta(k), IdTurno(k), IdTurma, k + 1)
             d.Sql(R, "INSERT INTO ProfessorSumario (DataGravacao, DataSumario, DescricaoSumario, Fk_Disciplina, Fk_OfertaTurno, Fk_Professor, Fk_TempoLectivo, Fk_Turma, HoraInicio, HoraFim, NumeroSumario) " &
                   "VALUES ('2026-10-05', '2026-10-05', @p0, @p1, @p2, @p3, @p4, @p5, '08:30', '09:20', 1)", "Sumario " & Disciplinas(k), IdDisciplina(k), IdTurno(k), IdProfessor, k + 1, IdTurma)
@@ -251,6 +251,27 @@ Public Class RelatoriosTests
         Ficheiro("Listagem_Alunos.pdf", "Processo: " & t.Processo(0) & " | Nome: Ana Costa " & t.S, "Ano:  | Turma: " & t.Turma)
     End Sub
 
+    <Fact>
+    Public Sub R15_CertidaoDeMatriculaDoAluno()
+        Dim t As New TurmaComDados(d)
+        Aluno(t, 1, "TabMatricula")
+        Assert.Equal("JEscolhe_PDFouDOC", Imprime("R15").Dialog)
+        SemErros(d.Click("btnSave"))
+        Ficheiro("Certidao.pdf", "Turma: " & t.Turma & "Numero: 2", "NumProcesso: " & t.Processo(1), "NomeAluno: Bruno Dias " & t.S)
+    End Sub
+
+    <Fact>
+    Public Sub R16_HorarioDaSemanaComAsDisciplinasEOsProfessores()
+        Dim t As New TurmaComDados(d)
+        Turmas(t)
+        SemErros(d.SelectTab("tabHorarios"))
+        ' A lesson of Portuguese in the first slot of the week shown (from Monday, lblDataInicioHorario).
+        Dim segunda = Date.ParseExact(d.Value("lblDataInicioHorario").Text, {"dd-MM-yyyy", "dd/MM/yyyy"}, Nothing, Globalization.DateTimeStyles.None)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Sala, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, 0, @p3, 1)", segunda, t.IdOferta(0), t.IdTurno(0), t.IdTurma)
+        SemErros(Imprime("R16"))
+        Ficheiro("Horario_Turma.pdf", "Disciplina_2Feira: Po" & t.S, "DirectorTurma: " & t.Professor, "Disciplina: " & t.Disciplinas(0) & " | Professor: Prof " & t.S)
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
@@ -273,6 +294,17 @@ Public Class RelatoriosTests
         Dim e = d.LogOn(t.Login, t.Senha)
         Assert.True(e.LoggedOn, String.Join(" | ", e.Messages.Concat(e.Errors)))
         Return e
+    End Function
+
+    ''' <summary>The administrator on Alunos, student a of the class found by its process number, on the tab given.</summary>
+    Private Function Aluno(t As TurmaComDados, a As Integer, tab As String) As Ecra
+        SemErros(d.LogOn("admin", "admin"))
+        SemErros(d.Click("LblAreaAdministrativa"))
+        SemErros(d.Click("lblAlunos"))
+        SemErros(d.SetValue("txtProcurar", CStr(t.Processo(a))))
+        SemErros(d.PressEnter("txtProcurar"))
+        Assert.Equal(t.Alunos(a), d.Value("txtNome").Text)
+        Return d.SelectTab(tab)
     End Function
 
     ''' <summary>The administrator on Turmas, the test's class picked in the class list.</summary>
