@@ -63,12 +63,21 @@ Namespace DesktopHost
         ''' <summary>As the web host does, an exception in a screen's event is shown to the user as an error message and the
         ''' program goes on.</summary>
         Public Shared Sub ShowError(sender As Object, e As Threading.ThreadExceptionEventArgs)
+            ' The application domain is being unloaded: a box would hold the thread and so the unload (the process never ends).
+            If TypeOf e.Exception Is Threading.ThreadAbortException Then Return
             RaiseEvent Failed(sender, e)
             Windows.Forms.MessageBox.Show(e.Exception.Message, "Erro", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
         End Sub
 
-        ''' <summary>The request and session, then Global.asax's Application_Start (its Inherits class).</summary>
+        ''' <summary>The request and session, then Global.asax's Application_Start (its Inherits class). As in a web request, the
+        ''' session's thread gets no Windows Forms synchronization context: Mono's HTTP client (the SIGE3 SOAP calls) goes on
+        ''' with awaited work on the caller's context, which a UI thread waiting in that very call never runs (the call then
+        ''' timed out after its minute).</summary>
         Public Sub Start()
+            Windows.Forms.WindowsFormsSynchronizationContext.AutoInstall = False
+            If TypeOf Threading.SynchronizationContext.Current Is Windows.Forms.WindowsFormsSynchronizationContext Then
+                Threading.SynchronizationContext.SetSynchronizationContext(New Threading.SynchronizationContext())
+            End If
             Windows.Forms.Application.SetUnhandledExceptionMode(Windows.Forms.UnhandledExceptionMode.CatchException)
             AddHandler Windows.Forms.Application.ThreadException, AddressOf ShowError
             NewSession()
