@@ -272,6 +272,24 @@ Public Class RelatoriosTests
         Ficheiro("Horario_Turma.pdf", "Disciplina_2Feira: Po" & t.S, "DirectorTurma: " & t.Professor, "Disciplina: " & t.Disciplinas(0) & " | Professor: Prof " & t.S)
     End Sub
 
+    <Fact>
+    Public Sub R17_PautaDeAvaliacaoDaDisciplinaNoPeriodo()
+        Dim t As New TurmaComDados(d)
+        ' A 10th-year class (Fk_Ano 14) prints, in the 1st period, module 1 of a discipline with six modules in the
+        ' qualification record: Ana's Portuguese gets modules 2 to 6.
+        d.Sql("RecorrenteCnnStr", "UPDATE M_Turma SET Fk_Ano = 14 WHERE Pk_Turma = @p0", t.IdTurma)
+        Dim hd = d.Query("RecorrenteCnnStr", "SELECT d.Pk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplina d JOIN HabilitacoesRecorrente h ON h.Pk_HabilitacoesRecorrente = d.Fk_HabilitacoesRecorrente WHERE h.Fk_Aluno = @p0 AND d.Fk_Disciplina = @p1", t.IdAluno(0), t.IdDisciplina(0)).Rows(0)(0)
+        For m = 2 To 6
+            d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Fk_Situacao, Nota, Num_Modulo, ProvaRecuperacao) VALUES (@p0, @p1, 6, '0', @p1, 0)", hd, m)
+        Next
+        Turmas(t)
+        Assert.Equal("JConfiguraImpR17", Imprime("R17").Dialog)
+        SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(0)))
+        SemErros(d.SetValue("cmbPeriodo", "1º Período"))
+        SemErros(d.Click("BtImprimir"))
+        Ficheiro("PautaDeAvaliacao.pdf", "Periodo: 1º Período", "Disciplina: " & t.Disciplinas(0), "Numero: 1 | Nome: Ana Costa " & t.S & " | Classificacao: 14,00 | Faltas: 3 | Modulo: 1")
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
