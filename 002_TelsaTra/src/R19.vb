@@ -71,6 +71,7 @@ Public Class R19
             Dim frmObs = New JEscolheObs()
             ' The single-student path skips the student picker and only asks for observations.
             AddHandler frmObs.OpcoesEscolhidas, AddressOf Me.GeraReportSingle
+            frmObs.ShowDialog()
         Else
             Dim tmp As New EscolherAluno_Todos_Seleccionado_ComObs()
             AddHandler tmp.PodeImprimir, AddressOf GeraReport

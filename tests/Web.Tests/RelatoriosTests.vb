@@ -290,6 +290,21 @@ Public Class RelatoriosTests
         Ficheiro("PautaDeAvaliacao.pdf", "Periodo: 1º Período", "Disciplina: " & t.Disciplinas(0), "Numero: 1 | Nome: Ana Costa " & t.S & " | Classificacao: 14,00 | Faltas: 3 | Modulo: 1")
     End Sub
 
+    <Fact>
+    Public Sub R19_PedidoDeActualizacaoDeDadosDoAlunoEDeTodaATurma()
+        Dim t As New TurmaComDados(d)
+        Aluno(t, 0, "TabIdentificacao")
+        Assert.Equal("JEscolheObs", Imprime("R19").Dialog)
+        SemErros(d.Click("BtImprimir"))
+        Dim f = Ficheiro("AtualizacaoDados.pdf", "Numero: " & t.Processo(0) & "NomeAluno: Ana Costa " & t.S, "NomeEE: EE Ana Costa " & t.S)
+        Assert.DoesNotContain("Bruno Dias " & t.S, f)
+        Turmas(t)
+        Assert.Equal("EscolherAluno_Todos_Seleccionado_ComObs", Imprime("R19").Dialog)
+        SemErros(d.SetValue("CkbTodosAlunos", "True"))
+        SemErros(d.Click("BtImprimir"))
+        Ficheiro("AtualizacaoDados.pdf", "NomeAluno: Ana Costa " & t.S, "NomeAluno: Bruno Dias " & t.S, "NomeEE: EE Carla Eanes " & t.S)
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
