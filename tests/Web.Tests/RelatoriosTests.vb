@@ -305,6 +305,32 @@ Public Class RelatoriosTests
         Ficheiro("AtualizacaoDados.pdf", "NomeAluno: Ana Costa " & t.S, "NomeAluno: Bruno Dias " & t.S, "NomeEE: EE Carla Eanes " & t.S)
     End Sub
 
+    <Fact>
+    Public Sub R20_R21_R41_FichasDoAlunoSeleccionadoOuDeTodos()
+        Dim t As New TurmaComDados(d)
+        Turmas(t)
+        Dim e = Imprime("R20")
+        Assert.Contains("Não selecionou o(a) Aluno(a) nem a turma.", e.Messages)
+        d.Answer("OK")
+        SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains("Bruno Dias " & t.S)), "0"))
+        For Each r In {"R20", "R21", "R41"}
+            Assert.Equal("EscolherAluno_Todos_Seleccionado", Imprime(r).Dialog)
+            ' R20 for all of the class, the others for the selected student.
+            If r = "R20" Then SemErros(d.SetValue("CkbTodosAlunos", "True"))
+            SemErros(d.Click("BtImprimir"))
+            Select Case r
+                Case "R20"
+                    Ficheiro("R20.pdf", "NomeAluno: Ana Costa " & t.S, "NomeEE: EE Bruno Dias " & t.S, "NumProcesso: " & t.Processo(2))
+                Case "R21"
+                    Dim f = Ficheiro("FichaInformacao.pdf", "Nome: Bruno Dias " & t.S & " | NumProcesso: " & t.Processo(1) & " | Disciplina: " & t.Disciplinas(0) & " | Campo1: Mod. 1",
+                                     "Campo23: 11,00", "Disciplina: " & t.Disciplinas(1), "Campo23: 8,00", "FaltasInjustificadas: 1 | FaltasJustificadas: 0", "DirectoraTurma: Prof " & t.S)
+                    Assert.DoesNotContain("Ana Costa", f)
+                Case "R41"
+                    Ficheiro("DeclMatricula.pdf", "NomeAluno: Bruno Dias " & t.S, "Curso: Curso " & t.S)
+            End Select
+        Next
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
