@@ -331,6 +331,28 @@ Public Class RelatoriosTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub R22_ActaDaEquipaPedagogicaSeleccionada()
+        Dim t As New TurmaComDados(d)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO EquipaPedagogicaActas (Acta, ActaBloqueada, Data, Fk_Presidente, Fk_Secretario, Fk_Turma, Hora) VALUES (@p0, 0, '2027-01-05', @p1, @p1, @p2, '18:00')",
+              "Acta da reunião " & t.S, t.IdProfessor, t.IdTurma)
+        Inicial(t)
+        SemErros(d.Click("LblActas"))
+        Assert.Contains("Gerar a Acta em Word?", Imprime("R22").Messages)
+        d.Answer("Não")
+        Assert.Contains("Não seleccionou a acta para impressão.", d.Answer("Não").Messages)
+        d.Answer("OK")
+        SemErros(d.ClickCell("DGListagemActas", 0, "1"))
+        Dim e As Ecra
+        e = Imprime("R22")
+        Assert.Contains("Gerar a Acta em Word?", e.Messages)
+        e = d.Answer("Não")
+        Assert.Contains("Texto da Ata em nova folha?", e.Messages)
+        SemErros(d.Answer("Não"))
+        Ficheiro("Acta.pdf", "DiaDoMes: cincoMes: JaneiroAno: dois mil e vinte e sete", "PresidenteEscola: " & t.Professor,
+                 "Disciplina: " & t.Disciplinas(0) & " | Docente: " & t.Professor & " | AssuntosDeliberacoes: Acta da reunião " & t.S)
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
