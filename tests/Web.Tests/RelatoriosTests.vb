@@ -353,6 +353,18 @@ Public Class RelatoriosTests
                  "Disciplina: " & t.Disciplinas(0) & " | Docente: " & t.Professor & " | AssuntosDeliberacoes: Acta da reunião " & t.S)
     End Sub
 
+    <Fact>
+    Public Sub R23_TermosDoAlunoSeleccionado()
+        Dim t As New TurmaComDados(d)
+        Turmas(t)
+        SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains("Ana Costa " & t.S)), "0"))
+        Assert.Equal("JConfigR23", Imprime("R23").Dialog)
+        SemErros(d.Click("btnSave"))
+        Dim f = Ficheiro("Termos.pdf", "Nome: Ana Costa " & t.S, "NomeCurso: Curso " & t.S,
+                         "NumProcesso: " & t.Processo(0) & " | Disciplina: " & t.Disciplinas(1) & " | DesignacaoModulo: Módulo 1 | Classificacao: 12 | ClassificacaoFinal: -- | Data: 20/11/2026")
+        Assert.DoesNotContain("\rtf", f)
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
