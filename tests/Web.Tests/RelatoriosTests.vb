@@ -365,6 +365,25 @@ Public Class RelatoriosTests
         Assert.DoesNotContain("\rtf", f)
     End Sub
 
+    <Fact>
+    Public Sub R24_PautaDeChamadaDeUmaDisciplinaDeCursoNaoOficial_SemDisciplinaAvisa()
+        Dim t As New TurmaComDados(d)
+        ' The dialog lists the disciplines of the courses that are not official.
+        d.Sql("RecorrenteCnnStr", "UPDATE C_Curso SET CursoOficial = 0 WHERE Pk_Curso = @p0", t.IdCurso)
+        Turmas(t)
+        Assert.Equal("JEscolhe_Disciplina_DataHoraSala_PDFouDOC", Imprime("R24").Dialog)
+        Assert.Contains("Não selecionou a disciplina.", d.Click("btnSave").Messages)
+        d.Answer("OK")
+        SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(1)))
+        SemErros(d.SetValue("txtSala", "Sala " & t.S))
+        SemErros(d.ClickCell("DGAlunos", d.Grid("DGAlunos").Rows.FindIndex(Function(r) r(0) = "Bruno Dias " & t.S), "dgtchkSel"))
+        SemErros(d.Click("btnSave"))
+        Ficheiro("R24.pdf", "Disciplina: " & t.Disciplinas(1), "Sala: Sala " & t.S, "Numero: " & t.Processo(1) & " | Nome: Bruno Dias " & t.S & " | Turma: " & t.Turma & "##Presencial")
+        ' The dialog stays open for another room.
+        Assert.Equal("JEscolhe_Disciplina_DataHoraSala_PDFouDOC", d.Screen().Dialog)
+        d.CloseForm()
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
