@@ -384,6 +384,29 @@ Public Class RelatoriosTests
         d.CloseForm()
     End Sub
 
+    <Fact>
+    Public Sub R25_R34_PautasDeChamadaEscritaEOralDoExameSeleccionado()
+        Dim t As New TurmaComDados(d)
+        EpocaDoTeste(t)
+        Dim sala = d.Sql("RecorrenteCnnStr", "INSERT INTO SalaParaExame (Designacao, Disponivel, Lutacao) VALUES (@p0, 1, 10)", "Sala " & t.S)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO SalaNoExame (Fk_ExameRecuperacao, Fk_SalaParaExame, Lutacao, Ordem) VALUES (@p0, @p1, 10, 1)", t.IdExame, sala)
+        SemErros(d.LogOn("admin", "admin"))
+        SemErros(d.Click("LblAreaAdministrativa"))
+        SemErros(d.Click("lblExameRecup"))
+        SemErros(d.SelectTab("tabCalendario"))
+        SemErros(d.ClickCell("DGListagemDisciplinas", d.Grid("DGListagemDisciplinas").Rows.FindIndex(Function(r) r.Contains(t.Disciplinas(1))), "dgtNomeDisciplina"))
+        SemErros(d.ClickCell("DGMarcacaoProvasRecuperacao", 0, "dgtNomeModulo"))
+        For Each r In {"R25", "R34"}
+            Assert.Contains("Deseja imprimir o documento em formato Excel?", Imprime(r).Messages)
+            Assert.Equal("JEscolheObs", d.Answer("Não").Dialog)
+            SemErros(d.Click("BtImprimir"))
+            ' The written exam's date (R25) or the oral's (R34); the registered students in the exam's room.
+            Ficheiro(r & ".pdf", "Disciplina: " & t.Disciplinas(1) & "Data: " & If(r = "R25", "10/12/2026Hora: 10:00", "11/12/2026Hora: 11:00"),
+                     "Numero: " & t.Processo(1) & " | Nome: Bruno Dias " & t.S & " | Turma: " & t.Turma & "##Presencial | Sala: Sala " & t.S,
+                     "Nome: Carla Eanes " & t.S)
+        Next
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
@@ -418,6 +441,11 @@ Public Class RelatoriosTests
         Assert.Equal(t.Alunos(a), d.Value("txtNome").Text)
         Return d.SelectTab(tab)
     End Function
+
+    ''' <summary>The test's exam season as the active one of the year (E. Recuperação works on the active season).</summary>
+    Private Sub EpocaDoTeste(t As TurmaComDados)
+        d.Sql("RecorrenteCnnStr", "UPDATE EpocaRecuperacao SET Activo = (Pk_EpocaRecuperacao = @p0)", t.IdEpoca)
+    End Sub
 
     ''' <summary>The administrator on Turmas, the test's class picked in the class list.</summary>
     Private Function Turmas(t As TurmaComDados) As Ecra
