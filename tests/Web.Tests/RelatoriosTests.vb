@@ -407,6 +407,32 @@ Public Class RelatoriosTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub R26_R27_R28_R39_PautasDeExameDoExameSeleccionado()
+        Dim t As New TurmaComDados(d)
+        EpocaDoTeste(t)
+        SemErros(d.LogOn("admin", "admin"))
+        SemErros(d.Click("LblAreaAdministrativa"))
+        SemErros(d.Click("lblExameRecup"))
+        SemErros(d.SelectTab("tabAvaliacao"))
+        Dim linha = d.Grid("DGExames").Rows.FindIndex(Function(r) r.Any(Function(c) c.StartsWith(t.Disciplinas(1))))
+        SemErros(d.ClickCell("DGExames", linha, "1"))
+        ' Each dialog's defaults: PDF, regime Presencial (Bruno and Carla are in regime P in Mathematics).
+        For Each r In {"R26", "R27", "R28", "R39"}
+            Assert.Equal(If(r = "R28", "JEscolhaRegimeEAverbamento", If(r = "R39", "JEscolhaRegimeEAverbamentoEDataImpressao", "JEscolhaRegime")), Imprime(r).Dialog)
+            SemErros(d.Click("btnSave"))
+            Dim bruno = "Nome: Bruno Dias " & t.S & " | " & If(r = "R39", "Turma: " & t.Turma & " | TipoRegime: P", "Regime: P | Turma: " & t.Turma)
+            Select Case r
+                Case "R26", "R27"
+                    Ficheiro(r & ".pdf", "Disciplina: " & t.Disciplinas(1), bruno & " | ClassOral: 14,00 | ClassEscrita: 12,00 | ClassFinal: 13,00 | Data: 10/12/2026", "Nome: Carla Eanes " & t.S)
+                Case "R28"
+                    Ficheiro("R28.pdf", "DataOral: 11/12/2026", bruno & " | ClassOral: 14,00 | ClassEscrita: 12,00 | ClassFinal: 13,00 | Data: Aprovado", "ClassFinal: 9,00 | Data: Não Aprovado")
+                Case "R39"
+                    Ficheiro("R39.pdf", "Prova oral: 11-12-2026", bruno & " | TipoProva1: E | NotaProva1: 12,00 | TipoProva2: O | NotaProva2: 14,00 | CFNota: 13,00 | CFDescricao: treze | SituacaoFinal: Aprovado")
+            End Select
+        Next
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
