@@ -433,6 +433,34 @@ Public Class RelatoriosTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub R31_R32_R33_R35_DocumentosDaHabilitacaoDoAluno()
+        Dim t As New TurmaComDados(d)
+        ' Ana finished the course: Mathematics with final grade 13, course average 14 (the certificate and diploma need them).
+        d.Sql("RecorrenteCnnStr", "UPDATE HabilitacoesRecorrente SET MediaCurso = 14, AnoLectivoConclusao = '2026' WHERE Fk_Aluno = @p0", t.IdAluno(0))
+        d.Sql("RecorrenteCnnStr", "UPDATE HabilitacoesRecorrenteDisciplina d JOIN HabilitacoesRecorrente h ON h.Pk_HabilitacoesRecorrente = d.Fk_HabilitacoesRecorrente SET d.ClassificacaoFinal = 13 WHERE h.Fk_Aluno = @p0 AND d.Fk_Disciplina = @p1", t.IdAluno(0), t.IdDisciplina(1))
+        Aluno(t, 0, "TabHabilitacoes")
+        Dim itens = d.Value("cmbHabilitacoes").Items
+        SemErros(d.SetValue("cmbHabilitacoes", itens.First(Function(i) i.Contains("Curso " & t.S))))
+        For Each r In {"R31", "R32", "R35", "R33"}
+            Assert.Equal(If(r = "R31", "JConfigTermos", If(r = "R32", "JEscolhe_PDFouDOCComObsEMediaEmPontos", "JEscolhe_PDFouDOCComHabilitacao")),
+                         d.Click(r & "." & If(r = "R35", "cmdReport", "btPrint")).Dialog)
+            SemErros(d.Click(If(r = "R31", "BtImprimir", "btnSave")))
+            Select Case r
+                Case "R31"
+                    Ficheiro("RegistoIndividualDoAluno.pdf", "NomeAluno: Ana Costa " & t.S & " | NumProcesso: " & t.Processo(0) & " | Disciplina: " & t.Disciplinas(0) & " | DesignacaoModulo: Mod. 1",
+                             "Situacao: Aprovado | ClassificacaoModulo: 14 (catorze)", "ClassificacaoModulo: 12 (doze)")
+                Case "R32"
+                    Ficheiro("Certificado.pdf", "Aluno: Ana Costa " & t.S, "Classif_Final: 14 (catorze)", "Disciplina: " & t.Disciplinas(1) & " | Classificacao: 13 (treze)")
+                Case "R33"
+                    Assert.DoesNotContain("\rtf", Ficheiro("CertificadoDeHabilitacoes.pdf", "NomeAluno: Ana Costa " & t.S, "MediaFinal: 14 (catorze) valores",
+                                                            "Disciplina: " & t.Disciplinas(1) & " | ModulosConcluidos: 1 | TotalModulos: 1 | ClssificacaoFinal: 13 (treze)"))
+                Case "R35"
+                    Ficheiro("Diploma.pdf", "Aluno: Ana Costa " & t.S, "Curso: Curso " & t.S & " - Recorrente", "Classif_Final: 14 (catorze)")
+            End Select
+        Next
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
