@@ -4,7 +4,6 @@ Imports System.Text.RegularExpressions
 Imports System.Threading
 Imports System.Web
 Imports DesktopHost
-Imports MySqlConnector
 Imports WF = System.Windows.Forms
 
 ''' <summary>What the user sees after a step on the forms.</summary>
@@ -29,6 +28,8 @@ Public Class Grelha
     Public Columns As New List(Of String)
     Public Headers As New List(Of String)
     Public Rows As New List(Of String())
+    ''' <summary>Each row's fore colour (its DefaultCellStyle's, e.g. "Orange"), "0" when the row sets none.</summary>
+    Public RowColors As New List(Of String)
     Public Function Cell(row As Integer, column As String) As String
         Return Rows(row)(Columns.IndexOf(column))
     End Function
@@ -131,8 +132,11 @@ Public Class Driver
         End Sub
     End Class
 
+    ''' <summary>How long (s) a step waits for the program before it gives up with an InvalidOperationException.</summary>
+    Private Const Limite As Integer = 60
+
     ''' <summary>Runs f on the UI thread (inside any dialog's loop) and gives its result; its exception is rethrown here.</summary>
-    Private Function OnUi(Of T)(f As Func(Of T)) As T
+    Private Function OnUi(Of T)(f As Func(Of T), Optional until As Date = Nothing) As T
         Dim result As T, failure As Exception = Nothing
         Dim r = _ui.BeginInvoke(New WF.MethodInvoker(Sub()
                                                           Try
@@ -142,7 +146,8 @@ Public Class Driver
                                                               failure = ex
                                                           End Try
                                                       End Sub))
-        If Not r.AsyncWaitHandle.WaitOne(120000) Then Throw New TimeoutException("The program's UI thread does not answer.")
+        Dim wait = If(until = Nothing, TimeSpan.FromSeconds(Limite), until - Now)
+        If Not r.AsyncWaitHandle.WaitOne(If(wait.Ticks > 0, wait, TimeSpan.Zero)) Then Throw New InvalidOperationException("The program's UI thread does not answer in " & Limite & " s.")
         If failure IsNot Nothing Then Throw New InvalidOperationException(If(TypeOf failure Is DriverFault, failure.Message, failure.ToString()))
         Return result
     End Function
@@ -169,13 +174,14 @@ Public Class Driver
                                                       done.Set()
                                                   End Try
                                               End Sub))
-        Dim until = Now.AddSeconds(120)
+        Dim until = Now.AddSeconds(Limite)
         Do Until done.WaitOne(20)
-            If OnUi(Function() Dialogs().Except(before).Any()) Then Exit Do
-            If Now > until Then e.Errors.Add("Timeout: the step did not end nor show a dialog.") : Exit Do
+            If OnUi(Function() Dialogs().Except(before).Any(), until) Then Exit Do
+            If Now > until Then Throw New InvalidOperationException("The step did not end nor show a dialog in " & Limite & " s.")
         Loop
         ' An earlier step's action that waited on the dialog this step closed goes on now: wait for it too, unless a dialog shows.
-        Do While Volatile.Read(_running) > 0 AndAlso Now < until AndAlso Not OnUi(Function() Dialogs().Any())
+        Do While Volatile.Read(_running) > 0 AndAlso Not OnUi(Function() Dialogs().Any(), until)
+            If Now > until Then Throw New InvalidOperationException("An earlier step's action did not end nor show a dialog in " & Limite & " s.")
             Thread.Sleep(20)
         Loop
         If fault IsNot Nothing Then Throw New InvalidOperationException(fault.Message)
@@ -269,27 +275,37 @@ Public Class Driver
         Return e
     End Function
 
-    ''' <summary>Closes every open form (dialogs topmost first) until none is left and the last step's action has ended;
-    ''' a box the closing opens (unsaved changes…) is closed in the next round.</summary>
+    ''' <summary>Closes the open forms, topmost first, one a round, until none is left and the last step's action has
+    ''' ended; a box the closing opens (unsaved changes…) is closed in a later round. A dialog or message box in its modal
+    ''' loop (the host's error box too) is closed, not disposed: that loop would wait forever for a form whose handle is
+    ''' gone. A form that refuses to close is then hidden (a modal loop ends on it) or disposed. Gives up after Limite.</summary>
     Private Sub CloseAll()
-        Dim closing = 0
-        For i = 1 To 50
-            Threading.Interlocked.Increment(closing)
-            _ui.BeginInvoke(New WF.MethodInvoker(Sub()
-                                                      Try
-                                                          Enter()
-                                                          For Each f In WF.Application.OpenForms.Cast(Of WF.Form).Reverse().ToList()
-                                                              f.Close()
-                                                              f.Dispose()
-                                                          Next
-                                                      Catch ex As Exception
-                                                      Finally
-                                                          Threading.Interlocked.Decrement(closing)
-                                                      End Try
-                                                  End Sub))
-            Thread.Sleep(50)
-            If _pending.WaitOne(0) AndAlso closing = 0 AndAlso OnUi(Function() WF.Application.OpenForms.Count = 0) Then Exit For
-        Next
+        Dim until = Now.AddSeconds(Limite)
+        Dim tries As New Dictionary(Of WF.Form, Integer), open = "", rounds = 0
+        Do
+            If Volatile.Read(rounds) < 3 Then
+                Interlocked.Increment(rounds)
+                _ui.BeginInvoke(New WF.MethodInvoker(Sub()
+                                                          Try
+                                                              Enter()
+                                                              open = String.Join(", ", WF.Application.OpenForms.Cast(Of WF.Form).Select(Function(x) x.GetType().Name))
+                                                              Dim f = WF.Application.OpenForms.Cast(Of WF.Form).LastOrDefault()
+                                                              If f Is Nothing Then Return
+                                                              Dim n = If(tries.ContainsKey(f), tries(f), 0)
+                                                              tries(f) = n + 1
+                                                              If n < 5 Then f.Close() Else If f.Modal Then f.Hide() Else f.Dispose()
+                                                              If Not f.Modal AndAlso Not f.IsDisposed AndAlso Not f.Visible Then f.Dispose()
+                                                          Catch ex As Exception
+                                                          Finally
+                                                              Interlocked.Decrement(rounds)
+                                                          End Try
+                                                      End Sub))
+            End If
+            Thread.Sleep(20)
+            If _pending.WaitOne(0) AndAlso Volatile.Read(rounds) = 0 AndAlso OnUi(Function() WF.Application.OpenForms.Count = 0, until) Then Exit Do
+            If Now > until Then Throw New InvalidOperationException(If(Volatile.Read(rounds) < 3, "The open forms (" & open & ") do not close",
+                                                                       "The program's UI thread does not answer") & " in " & Limite & " s.")
+        Loop
         _main = Nothing
     End Sub
 #End Region
@@ -430,6 +446,7 @@ Public Class Driver
                         For Each row As WF.DataGridViewRow In g.Rows
                             If row.IsNewRow Then Continue For
                             r.Rows.Add(row.Cells.Cast(Of WF.DataGridViewCell).Select(Function(c) CellText(c)).ToArray())
+                            r.RowColors.Add(row.DefaultCellStyle.ForeColor.Name)
                         Next
                         Return r
                     End Function)
@@ -444,6 +461,16 @@ Public Class Driver
             Return Convert.ToString(c.Value)
         End Try
     End Function
+
+    ''' <summary>A check box cell's editing value, as Mono's cell uses it: its content click toggles that value (so it is
+    ''' set to the other one first, toggled:=True) and writes it back when the current cell moves on (so it is the value).</summary>
+    Private Shared Sub EditingValue(c As WF.DataGridViewCell, Optional toggled As Boolean = False)
+        If Not TypeOf c Is WF.DataGridViewCheckBoxCell Then Return
+        Dim v = c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CBool(c.Value) <> toggled
+        Dim editing = CType(c, WF.IDataGridViewEditingCell)
+        editing.EditingCellFormattedValue = If(c.FormattedValueType Is GetType(WF.CheckState), CObj(If(v, WF.CheckState.Checked, WF.CheckState.Unchecked)), v)
+        editing.EditingCellValueChanged = True
+    End Sub
 
     Private Shared Function Cell(g As WF.DataGridView, row As Integer, column As String) As WF.DataGridViewCell
         Dim col = g.Columns.Cast(Of WF.DataGridViewColumn).FirstOrDefault(Function(x) x.Name = column OrElse x.HeaderText = column)
@@ -462,11 +489,15 @@ Public Class Driver
                        Dim a As New Gizmox.WebGUI.Forms.DataGridViewCellEventArgs(c.ColumnIndex, row)
                        Raise(g, "OnCellClick", a)
                        If g.IsDisposed OrElse row >= g.Rows.Count Then Return
+                       EditingValue(c, toggled:=True)
                        Raise(g, "OnCellContentClick", a)
+                       EditingValue(c)
                        If twice Then
                            Raise(g, "OnCellDoubleClick", a)
                            If g.IsDisposed OrElse row >= g.Rows.Count Then Return
+                           EditingValue(c, toggled:=True)
                            Raise(g, "OnCellContentDoubleClick", a)
+                           EditingValue(c)
                        End If
                    End Sub)
     End Function
@@ -486,6 +517,7 @@ Public Class Driver
                            If cancel.Cancel Then Return
                            If combo Is Nothing Then
                                c.Value = CBool(value)
+                               EditingValue(c)
                            Else
                                Dim src = If(TypeOf combo.DataSource Is ComponentModel.IListSource, CType(combo.DataSource, ComponentModel.IListSource).GetList(), combo.DataSource)
                                Dim items = If(src IsNot Nothing, CType(src, IEnumerable), combo.Items).Cast(Of Object)
@@ -574,41 +606,15 @@ Public Class Driver
 #End Region
 
 #Region "Test data"
-    ''' <summary>An open connection to a connection string of Web.config (RecorrenteCnnStr, IdentCnnStr…) or an appSetting
-    ''' (ConexaoUtilizadores), in sql_mode MSSQL as the program's own.</summary>
-    Private Shared Function Abre(base As String) As MySqlConnection
-        Dim cs = System.Configuration.ConfigurationManager.ConnectionStrings(base)
-        Dim c As New MySqlConnection(If(cs Is Nothing, System.Configuration.ConfigurationManager.AppSettings(base), cs.ConnectionString))
-        c.Open()
-        Using m As New MySqlCommand("SET SESSION sql_mode='MSSQL'", c)
-            m.ExecuteNonQuery()
-        End Using
-        Return c
-    End Function
-
-    Private Shared Function Comando(c As MySqlConnection, sql As String, valores() As Object) As MySqlCommand
-        Dim cmd As New MySqlCommand(sql, c)
-        For i = 0 To valores.Length - 1
-            cmd.Parameters.AddWithValue("@p" & i, If(valores(i), DBNull.Value))
-        Next
-        Return cmd
-    End Function
-
-    ''' <summary>Runs an INSERT/UPDATE/DELETE with values @p0, @p1…; gives the new row's id.</summary>
+    ''' <summary>Runs an INSERT/UPDATE/DELETE on a connection string of Web.config (RecorrenteCnnStr, IdentCnnStr…) or an
+    ''' appSetting (ConexaoUtilizadores) with values @p0, @p1…; gives the new row's id.</summary>
     Public Function Sql(base As String, text As String, ParamArray valores() As Object) As Integer
-        Using c = Abre(base), cmd = Comando(c, text, valores)
-            cmd.ExecuteNonQuery()
-            Return CInt(cmd.LastInsertedId)
-        End Using
+        Return BaseDados.X(base, text, valores)
     End Function
 
     ''' <summary>Runs a SELECT with values @p0, @p1…; gives its rows.</summary>
     Public Function Query(base As String, text As String, ParamArray valores() As Object) As DataTable
-        Using c = Abre(base), cmd = Comando(c, text, valores), r = cmd.ExecuteReader()
-            Dim dt As New DataTable("Q")
-            dt.Load(r)
-            Return dt
-        End Using
+        Return BaseDados.Q(base, text, valores)
     End Function
 #End Region
 End Class
