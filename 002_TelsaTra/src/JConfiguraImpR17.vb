@@ -49,6 +49,8 @@ Public Class JConfiguraImpR17
         Next
         Dim disciplina As DTODisciplinaParaImpressao = CType(cmbDisciplina.SelectedItem, MeuItemData).Valor
         Dim periodo As Integer = CInt(CType(cmbPeriodo.SelectedItem, MeuItemData).Valor)
+        ' A discipline of three modules has one module a period: the period's module is the one printed.
+        disciplina.Modulo = CStr(periodo)
         Me.Close()
         Me.Dispose()
         RaiseEvent ConfiguracoesEscolhidas(ckbTurma.Checked, disciplina, lSit, periodo, ckbNegativas.Checked, ckbFaltas.Checked)

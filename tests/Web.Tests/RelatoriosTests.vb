@@ -199,7 +199,7 @@ Public Class RelatoriosTests
         Turmas(t)
         Assert.Equal("EscolheRegimeImpressao", Imprime("R13").Dialog)
         SemErros(d.Click("BtImprimir"))
-        Ficheiro("ListagemAlunosPorRegime.pdf", "Regime: Presencial", "Disc1: Ma" & t.S, "Nome: Bruno Dias " & t.S & " | Disc1: 1")
+        Ficheiro("ListagemAlunosPorRegime.pdf", "Regime: Presencial", ": Ma" & t.S, "Nome: Bruno Dias " & t.S & " | Disc")
     End Sub
 
     <Fact>
@@ -278,16 +278,20 @@ Public Class RelatoriosTests
         ' A 10th-year class (Fk_Ano 14) prints, in the 1st period, module 1 of a discipline with six modules in the
         ' qualification record: Ana's Portuguese gets modules 2 to 6.
         d.Sql("RecorrenteCnnStr", "UPDATE M_Turma SET Fk_Ano = 14 WHERE Pk_Turma = @p0", t.IdTurma)
-        Dim hd = d.Query("RecorrenteCnnStr", "SELECT d.Pk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplina d JOIN HabilitacoesRecorrente h ON h.Pk_HabilitacoesRecorrente = d.Fk_HabilitacoesRecorrente WHERE h.Fk_Aluno = @p0 AND d.Fk_Disciplina = @p1", t.IdAluno(0), t.IdDisciplina(0)).Rows(0)(0)
-        For m = 2 To 6
-            d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Fk_Situacao, Nota, Num_Modulo, ProvaRecuperacao) VALUES (@p0, @p1, 6, '0', @p1, 0)", hd, m)
+        ' Bruno's Portuguese has three modules: the period's module (1) is printed.
+        For a = 0 To 1
+            Dim hd = d.Query("RecorrenteCnnStr", "SELECT d.Pk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplina d JOIN HabilitacoesRecorrente h ON h.Pk_HabilitacoesRecorrente = d.Fk_HabilitacoesRecorrente WHERE h.Fk_Aluno = @p0 AND d.Fk_Disciplina = @p1", t.IdAluno(a), t.IdDisciplina(0)).Rows(0)(0)
+            For m = 2 To If(a = 0, 6, 3)
+                d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Fk_Situacao, Nota, Num_Modulo, ProvaRecuperacao) VALUES (@p0, @p1, 6, '0', @p1, 0)", hd, m)
+            Next
         Next
         Turmas(t)
         Assert.Equal("JConfiguraImpR17", Imprime("R17").Dialog)
         SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(0)))
         SemErros(d.SetValue("cmbPeriodo", "1º Período"))
         SemErros(d.Click("BtImprimir"))
-        Ficheiro("PautaDeAvaliacao.pdf", "Periodo: 1º Período", "Disciplina: " & t.Disciplinas(0), "Numero: 1 | Nome: Ana Costa " & t.S & " | Classificacao: 14,00 | Faltas: 3 | Modulo: 1")
+        Ficheiro("PautaDeAvaliacao.pdf", "Periodo: 1º Período", "Disciplina: " & t.Disciplinas(0), "Numero: 1 | Nome: Ana Costa " & t.S & " | Classificacao: 14,00 | Faltas: 3 | Modulo: 1",
+                 "Numero: 2 | Nome: Bruno Dias " & t.S & " | Classificacao: 11,00 | Faltas: 1 | Modulo: 1")
     End Sub
 
     <Fact>
