@@ -100,5 +100,15 @@ Public Class BaseDadosTests
         Assert.Equal("JMatriculaNew", d.ClickCell("DG", i, "dgtNome", True).Dialog)
         Assert.Equal({"P", "NP"}, d.Grid("DGDisciplinas").Rows.Select(Function(r) r(1)))
         d.CloseForm()
+        ' Alunos: the student's Matrícula tab has the enrolment in the class.
+        Sem(d.Click("lblAlunos"))
+        d.SetValue("txtProcurar", processo)
+        Sem(d.PressEnter("txtProcurar"))
+        Sem(d.SelectTab("TabMatricula"))
+        Assert.Single(d.Value("MenuMatriculaNew1.cmbMatriculas").Items)
+        ' Disciplines with no grade yet show once all are asked for.
+        Assert.Empty(d.Grid("DGMatricula").Rows)
+        Sem(d.Click("MenuMatriculaNew1.btColapse"))
+        Assert.Equal({"Disciplina1 " & t, "Disciplina2 " & t}, d.Grid("DGMatricula").Rows.Select(Function(r) r(0)))
     End Sub
 End Class
