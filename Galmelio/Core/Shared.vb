@@ -57,13 +57,14 @@ Namespace GalmelioMais.Core
             TelsaTra = Recorrente
         End Enum
 
-        ''' <summary>What a download is; the names used for one kind are the same value.</summary>
+        ''' <summary>What a download is; the names used for one kind are the same value. Callers compare the numbers:
+        ''' 4 is PDF (R23, R33), 2 is Word (R28).</summary>
         Public Enum DownloadContentType
-            Pdf = 0
+            Pdf = 4
             ApplicationPdf = Pdf
             PDF_Document = Pdf
             PortableDocumentFormat = Pdf
-            Word = 1
+            Word = 2
             Doc = Word
             DocX = Word
             MSWord = Word
@@ -73,12 +74,12 @@ Namespace GalmelioMais.Core
             WordForWindows = Word
             WordXML = Word
             Office_Document = Word
-            Excel = 2
+            Excel = 1
             EXCEL_Document = Excel
             ExcelWorkbook = Excel
             Zip = 3
-            Text = 4
-            Attachment = 5
+            Text = 5
+            Attachment = 6
         End Enum
 
         ''' <summary>The MIME type of a download kind.</summary>
