@@ -26,13 +26,13 @@ Public Class BaseDadosTests
 
     <Fact>
     Public Sub CursoTurmaEMatriculaFeitosNosEcras()
-        ' An official course of the catalogue, with two disciplines of the 10th year (year 1).
+        ' An official course of the catalogue, with two disciplines of the 11th year (year 2).
         Dim curso = "Curso " & t
         Dim oficial = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, CursoOficial, Fk_Escola, Duracao, Fk_SistemaEnsino) VALUES (@p0, @p0, @p1, 1, 1, 3, 2)", curso, "C" & t)
         For k = 1 To 2
             Dim disc = d.Sql(R, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Disciplina" & k & " " & t, "D" & k & t)
             Dim matriz = d.Sql(R, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ordem, MatrizOficial, Fk_GrupoOpcaoDisciplinar, Fk_TipoAvaliacao) VALUES (@p0, @p1, @p2, 1, 0, 3)", oficial, disc, k)
-            d.Sql(R, "INSERT INTO C_DistribuicaoCurricular (Ano, CargaHorariaMaxima, Fk_Escola, Fk_MatrizCurricular, Ordem) VALUES (1, 90, 1, @p0, @p1)", matriz, k)
+            d.Sql(R, "INSERT INTO C_DistribuicaoCurricular (Ano, CargaHorariaMaxima, Fk_Escola, Fk_MatrizCurricular, Ordem) VALUES (2, 90, 1, @p0, @p1)", matriz, k)
         Next
         Assert.True(d.LogOn("admin", "admin").LoggedOn)
         d.Click("LblAreaAdministrativa")
@@ -45,12 +45,12 @@ Public Class BaseDadosTests
         d.ClickCell("DGSeleccaoCurso", Linha("DGSeleccaoCurso", curso), "0")
         Assert.Equal(2, d.Grid("DGSeleccaoDisciplinaAdicionarModulo").Rows.Count)
 
-        ' Turmas › "+": a 10th-year class of it.
+        ' Turmas › "+": an 11th-year class of it (R13 lists the 10th year's, RelatoriosTests' own).
         Sem(d.Click("LblTurmas"))
         d.SelectTab("tabTempos")
         Assert.Equal("JAddTurma", d.Click("BtNovo").Dialog)
         d.SetValue("cmbCurriculo", curso)
-        d.SetValue("cmbAno", "10º Ano")
+        d.SetValue("cmbAno", "11º Ano")
         d.SetValue("txtTurma", "T" & t)
         Sem(d.Click("BtGravar"))
         Dim turma = CInt(d.Query(R, "SELECT Pk_Turma FROM M_Turma WHERE Designacao = @p0", "T" & t).Rows(0)(0))
