@@ -219,6 +219,15 @@ Namespace SubSonic
             Return New [Select]().From(Schema).ExecuteTypedList(Of T)()
         End Function
 
+        ''' <summary>The value of the record's descriptor column: its first text column that is not the key (else its
+        ''' first other column).</summary>
+        Public Overrides Function ToString() As String
+            Dim c = If(Schema.Columns.FirstOrDefault(Function(x) x.SystemType Is GetType(String) AndAlso Not x.IsPrimaryKey),
+                       Schema.Columns.FirstOrDefault(Function(x) Not x.IsPrimaryKey))
+            If c Is Nothing Then Return MyBase.ToString()
+            Return Convert.ToString(GetType(T).GetProperty(c.PropertyName).GetValue(Me))
+        End Function
+
         ''' <summary>The record's columns as an XML element (the class name, one child per column).</summary>
         Public Function ToXML() As String
             Return New XElement(GetType(T).Name, Schema.Columns.Select(Function(c) New XElement(c.ColumnName, GetType(T).GetProperty(c.PropertyName).GetValue(Me)))).ToString()
