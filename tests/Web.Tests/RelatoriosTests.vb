@@ -465,6 +465,21 @@ Public Class RelatoriosTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub R37_R37a_RenovacaoDeMatriculaDoAlunoSeleccionadoEEmBranco()
+        Dim t As New TurmaComDados(d)
+        Turmas(t)
+        SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains("Bruno Dias " & t.S)), "0"))
+        Assert.Equal("JEscolhe_AnoParaRenovacao", Imprime("R37").Dialog)
+        SemErros(d.Click("btnSave"))
+        Ficheiro("renovacao.pdf", "CURSO: Curso " & t.S, "NomeAluno: Bruno Dias " & t.S & " | NTeleEscola:  | NumBeneficiario:  | NumeroAluno: 2 | NumeroProcesso: " & t.Processo(1),
+                 "EENome: EE Bruno Dias " & t.S & " | EEParentesco: Pai")
+        ' R37a: the same form, blank.
+        SemErros(Imprime("R37a"))
+        Dim f = Ficheiro("renovacao.pdf", "Boletim de matricula ou renovação de matricula do Ensino Recorrente", "NomeAluno:  | ")
+        Assert.DoesNotContain(t.S, f)
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
