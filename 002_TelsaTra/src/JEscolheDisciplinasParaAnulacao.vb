@@ -16,7 +16,7 @@ Public Class JEscolheDisciplinasParaAnulacao
         Next
         DGDisciplinas.ReadOnly = False
         DGDisciplinas.DataSource = _dt
-        For Each c As Gizmox.WebGUI.Forms.DataGridViewColumn In DGDisciplinas.Columns
+        For Each c In DGDisciplinas.Columns
             c.ReadOnly = c.Name <> ColunaEscolha
         Next
     End Sub

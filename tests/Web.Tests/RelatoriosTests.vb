@@ -480,6 +480,19 @@ Public Class RelatoriosTests
         Assert.DoesNotContain(t.S, f)
     End Sub
 
+    <Fact>
+    Public Sub R36_RequerimentoDeAnulacaoDasDisciplinasEscolhidas_SemDisciplinaAvisa()
+        Dim t As New TurmaComDados(d)
+        Aluno(t, 1, "TabMatricula")
+        Assert.Equal("JEscolheDisciplinasParaAnulacao", Imprime("R36").Dialog)
+        Assert.Contains("Não seleccionou nenhuma disciplina.", d.Click("BtImprimir").Messages)
+        d.Answer("OK")
+        SemErros(d.ClickCell("DGDisciplinas", d.Grid("DGDisciplinas").Rows.FindIndex(Function(r) r.Contains(t.Disciplinas(0))), "Anular"))
+        SemErros(d.Click("BtImprimir"))
+        Dim f = Ficheiro("R36.pdf", "NomeEE: EE Bruno Dias " & t.S & "NomeAluno: Bruno Dias " & t.S, "NumProcesso: " & t.Processo(1), "Disciplinas: " & t.Disciplinas(0) & " | Turma: " & t.Turma)
+        Assert.DoesNotContain(t.Disciplinas(1), f)
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
