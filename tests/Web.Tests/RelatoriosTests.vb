@@ -493,6 +493,25 @@ Public Class RelatoriosTests
         Assert.DoesNotContain(t.Disciplinas(1), f)
     End Sub
 
+    <Fact>
+    Public Sub R40_PautaDoModuloDaDisciplinaDoProfessor()
+        Dim t As New TurmaComDados(d)
+        ' A 12th-year class (Fk_Ano 16) of one-year disciplines (one distribution, year 16): Avaliações lists modules 1-3.
+        d.Sql("RecorrenteCnnStr", "UPDATE M_Turma SET Fk_Ano = 16 WHERE Pk_Turma = @p0", t.IdTurma)
+        d.Sql("RecorrenteCnnStr", "UPDATE C_DistribuicaoCurricular SET Ano = 16 WHERE Fk_MatrizCurricular IN (@p0, @p1)", t.IdMatriz(0), t.IdMatriz(1))
+        Inicial(t)
+        SemErros(d.Click("LblAvaliacoes"))
+        Assert.Equal({"Módulo 1", "Módulo 2", "Módulo 3"}, d.Grid("DGSeleccaoModulo").Rows.Select(Function(r) r.First(Function(c) c.StartsWith("Módulo"))))
+        SemErros(d.ClickCell("DGSeleccaoModulo", 0, "dgtModulo"))
+        Assert.Equal("JEscolhaRegimeEAverbamentoEDataImpressao", Imprime("R40").Dialog)
+        SemErros(d.Click("btnSave"))
+        ' Regime Presencial: Ana and Bruno (Carla attends Portuguese in regime NP).
+        Dim f = Ficheiro("R40.pdf", "Disciplina: " & t.Disciplinas(0) & " | Modulos: 1",
+                         "Nr: " & t.Processo(0) & " | Nome: Ana Costa " & t.S & " | Turma: " & t.Turma & " | TipoRegime: P", "CFNota: 14 | CFDescricao: catorze | SituacaoFinal: Aprovado",
+                         "Nome: Bruno Dias " & t.S, "CFNota: 11 | CFDescricao: onze")
+        Assert.DoesNotContain("Carla Eanes", f)
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
