@@ -85,6 +85,8 @@ Partial Public Class Global_asax
 
     Sub Application_Start(ByVal sender As Object, ByVal e As EventArgs)
         Style.Styler.EnableWith(Reflection.Assembly.GetExecutingAssembly)
+        ' ServiceStack.Text (UiExtensions.DeepClone) reads back the data layer's records only when their types are allowed.
+        ServiceStack.Text.JsConfig.AllowRuntimeTypeInTypesWithNamespaces.Add("TelsaTraDAL.DAL")
         ' Must run before VerificaActualizacao, which reads the database through these
         ' connections.
         SetConnectionString()

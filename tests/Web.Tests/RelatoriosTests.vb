@@ -512,6 +512,18 @@ Public Class RelatoriosTests
         Assert.DoesNotContain("Carla Eanes", f)
     End Sub
 
+    <Fact>
+    Public Sub R38_RegistoBiograficoDoAlunoSeleccionado()
+        Dim t As New TurmaComDados(d)
+        Turmas(t)
+        SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains("Bruno Dias " & t.S)), "0"))
+        Assert.Equal("JEscolhe_PDFouDOCComObsSoR38", Imprime("R38").Dialog)
+        SemErros(d.Click("btnSave"))
+        ' Bruno: Portuguese module 1 with 11 (approved, A), Mathematics module 1 with 8 (not approved, NA: its grade left out by default).
+        Ficheiro("R38.pdf", "NomeAluno: Bruno Dias " & t.S, "NumProcesso: " & t.Processo(1), "Disciplina1: " & t.Disciplinas(0) & " | NumModulos1: 1",
+                 "Modulo1: 1 | Regime1: P | Classificacao1: 11,00 | Data1: 11/26 | Faltas1: 1 | Averbamento1: A", "Disciplina2: " & t.Disciplinas(1), "Classificacao2:  | Data2:  | Faltas2: 1 | Averbamento2: NA")
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
