@@ -474,6 +474,8 @@ Public Class DocenteTests
             SemErros(d.Click("LblSumarios"))
             Assert.Equal("JSumario", d.ClickCell("DGRegistoSumarios", 0, "3", True).Dialog)
             Assert.Equal("JAnexoSumario", d.Click("btAnexos").Dialog)
+            Assert.Contains("Não seleccionou o Anexo.", d.Click("JAnexoSumario.btApagar").Messages)
+            d.Answer("OK")
             d.SetValue("txtDescricao", "Ficha " & t.S)
             d.Click("btAdicionar")
             d.SetValue("ComboBox", ficheiro)
@@ -565,6 +567,9 @@ Public Class DocenteTests
         Dim e = d.Click("RegistoSumariosAC1.BtNovo")
         SemErros(e)
         Assert.Equal("JSumarioAC", e.Dialog)
+        e = d.Click("BtGravar")
+        Assert.Contains("Não indicou o Tempo Lectivo.", e.Messages)
+        d.Answer("OK")
         d.SetValue("CmbTempo", d.Value("CmbTempo").Items.First(Function(x) x.StartsWith("1 »")))
         d.SetValue("TxtSumario", "Estatística " & t.S)
         e = d.Click("BtGravar")
@@ -582,6 +587,22 @@ Public Class DocenteTests
         Dim f = d.Query(REC, "SELECT Fk_LinhaMatricula, DataFalta FROM LinhaMatriculaFalta WHERE Fk_LinhaMatricula IN (@p0, @p1, @p2, @p3)", t.IdLinhaMatricula(0), t.IdLinhaMatricula(1), t2.IdLinhaMatricula(0), t2.IdLinhaMatricula(1))
         Assert.Equal(1, f.Rows.Count)
         Assert.Equal({t2.IdLinhaMatricula(1), Today.Ticks}, {CLng(f.Rows(0)(0)), CDate(f.Rows(0)(1)).Ticks})
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub InicialAssinalaOsAlunosNoLimiteDeFaltas()
+        Dim t As New TurmaDeTeste(d)
+        For k = 1 To 5
+            t.Falta(0, "2026-10-0" & k, 1, 1)
+        Next
+        t.Falta(1, "2026-10-01", 1, 1)
+        ' Totals per school year: the DT sees who reached a discipline's maximum (5 unjustified) in orange.
+        SemErros(LogOnCom(t, "TotalFaltasPorAnoLectivo", 1))
+        Dim alunos = d.Grid("DGAlunos")
+        Assert.Equal({"Aluno0 " & t.S, "Aluno1 " & t.S}, alunos.Rows.Select(Function(r) r(1)).ToArray())
+        Assert.Equal({"Orange", "0"}, alunos.RowColors.ToArray())
+        Assert.Equal("Orange", d.Grid("DGSeleccaoDisciplina").RowColors(0))
         d.Sair()
     End Sub
 End Class
