@@ -97,6 +97,8 @@ Public Class DocenteTests
     End Sub
 
     Private Const REC = "RecorrenteCnnStr"
+    ''' <summary>The summaries' day: today, or Saturday when today is Sunday (no lessons, refused).</summary>
+    Private Shared ReadOnly Dia As Date = If(Today.DayOfWeek = DayOfWeek.Sunday, Today.AddDays(-1), Today)
 
     ''' <summary>Logs on with the school's configuration changed for this session only (read at logon, then put back).</summary>
     Private Function LogOnCom(t As TurmaDeTeste, ParamArray colunasValores() As Object) As Ecra
@@ -117,7 +119,7 @@ Public Class DocenteTests
     Private Function Sumario(t As TurmaDeTeste, tempo As Integer, texto As String, Optional disciplina As Integer = 0) As Integer
         Return d.Sql(REC, "INSERT INTO ProfessorSumario (DataSumario, DescricaoSumario, Fk_Disciplina, Fk_DistribuicaoModulo, Fk_OfertaTurno, Fk_Professor, Fk_TempoLectivo, Fk_Turma, NumeroSumario, HoraInicio, HoraFim) " &
                      "SELECT @p0, @p1, @p2, 0, @p3, @p4, Pk_AnoLectivoTempoLectivo, @p5, 1, HoraInicio, HoraTermo FROM AnoLectivoTempoLectivo WHERE Fk_AnoLectivo = 1 AND Tempo = @p6 LIMIT 1",
-                     Today, texto, If(disciplina = 0, t.IdDisciplina, disciplina), t.IdOfertaTurno, t.IdProfessor, t.IdTurma, tempo)
+                     Dia, texto, If(disciplina = 0, t.IdDisciplina, disciplina), t.IdOfertaTurno, t.IdProfessor, t.IdTurma, tempo)
     End Function
 
     Private Shared Function Linhas(g As Grelha) As String
@@ -283,6 +285,7 @@ Public Class DocenteTests
         Dim e = d.Click("RegistoSumarios5.BtNovo")
         SemErros(e)
         Assert.Equal("JSumario", e.Dialog)
+        d.SetValue("DTPData", Dia.ToString("dd-MM-yyyy"))
         d.SetValue("CmbTempo", d.Value("CmbTempo").Items.First(Function(x) x.StartsWith("1 »")))
         e = d.Click("BtGravar")
         Assert.Contains("Não escreveu o sumário.", e.Messages)
@@ -404,7 +407,7 @@ Public Class DocenteTests
         Dim t As New TurmaDeTeste(d)
         Dim fisica = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Física " & t.S, "FIS" & t.S)
         Sumario(t, 2, "Óptica " & t.S, fisica)
-        d.Sql(REC, "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, @p3, 2)", Today, t.IdOfertaCurricular, t.IdOfertaTurno, t.IdTurma)
+        d.Sql(REC, "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, @p3, 2)", Dia, t.IdOfertaCurricular, t.IdOfertaTurno, t.IdTurma)
         SemErros(LogOnCom(t, "UsarGamaIPs", 1, "SumariosPeloHorario", 1))
         SemErros(d.Click("LblSumarios"))
         ' No IP range holds this computer: refused.
@@ -415,6 +418,7 @@ Public Class DocenteTests
         Try
             Assert.Equal("JSumario", d.Click("RegistoSumarios5.BtNovo").Dialog)
             ' Only the lesson times of today's timetable are offered.
+            d.SetValue("DTPData", Dia.ToString("dd-MM-yyyy"))
             Dim tempos = d.Value("CmbTempo").Items
             Assert.Single(tempos)
             Assert.StartsWith("2 »", tempos(0))
@@ -430,6 +434,7 @@ Public Class DocenteTests
 
             ' The same discipline, day and time again: refused.
             d.Click("RegistoSumarios5.BtNovo")
+            d.SetValue("DTPData", Dia.ToString("dd-MM-yyyy"))
             d.SetValue("CmbTempo", tempos(0))
             d.SetValue("TxtSumario", "Outra " & t.S)
             e = d.Click("BtGravar")
@@ -570,6 +575,7 @@ Public Class DocenteTests
         e = d.Click("BtGravar")
         Assert.Contains("Não indicou o Tempo Lectivo.", e.Messages)
         d.Answer("OK")
+        d.SetValue("DTPData", Dia.ToString("dd-MM-yyyy"))
         d.SetValue("CmbTempo", d.Value("CmbTempo").Items.First(Function(x) x.StartsWith("1 »")))
         d.SetValue("TxtSumario", "Estatística " & t.S)
         e = d.Click("BtGravar")
@@ -586,7 +592,7 @@ Public Class DocenteTests
         SemErros(d.Click("MarcacaoFaltasPorAlunoAC1.btGravarFaltas"))
         Dim f = d.Query(REC, "SELECT Fk_LinhaMatricula, DataFalta FROM LinhaMatriculaFalta WHERE Fk_LinhaMatricula IN (@p0, @p1, @p2, @p3)", t.IdLinhaMatricula(0), t.IdLinhaMatricula(1), t2.IdLinhaMatricula(0), t2.IdLinhaMatricula(1))
         Assert.Equal(1, f.Rows.Count)
-        Assert.Equal({t2.IdLinhaMatricula(1), Today.Ticks}, {CLng(f.Rows(0)(0)), CDate(f.Rows(0)(1)).Ticks})
+        Assert.Equal({t2.IdLinhaMatricula(1), Dia.Ticks}, {CLng(f.Rows(0)(0)), CDate(f.Rows(0)(1)).Ticks})
         d.Sair()
     End Sub
 
