@@ -592,14 +592,15 @@ Public Class DocenteTests
         Dim s = d.Query(REC, "SELECT Fk_Turma FROM ProfessorSumario WHERE DescricaoSumario = @p0 ORDER BY Fk_Turma", "Estatística " & t.S)
         Assert.Equal({t.IdTurma, t2.IdTurma}, s.Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray())
 
-        ' The new summary is selected, with the students of both classes; one of the other class is marked absent.
+        ' The new summary is selected, with the students of both classes; one of each class is marked absent.
         Dim alunos = d.Grid("MarcacaoFaltasPorAlunoAC1.DGMarcacaoFaltasPorAluno").Rows.Select(Function(r) r(1)).ToList()
         Assert.Equal({"Aluno0 " & t.S, "Aluno0 " & t2.S, "Aluno1 " & t.S, "Aluno1 " & t2.S}.OrderBy(Function(x) x), alunos.OrderBy(Function(x) x))
+        d.ClickCell("MarcacaoFaltasPorAlunoAC1.DGMarcacaoFaltasPorAluno", alunos.IndexOf("Aluno0 " & t.S), "2")
         d.ClickCell("MarcacaoFaltasPorAlunoAC1.DGMarcacaoFaltasPorAluno", alunos.IndexOf("Aluno1 " & t2.S), "2")
         SemErros(d.Click("MarcacaoFaltasPorAlunoAC1.btGravarFaltas"))
-        Dim f = d.Query(REC, "SELECT Fk_LinhaMatricula, DataFalta FROM LinhaMatriculaFalta WHERE Fk_LinhaMatricula IN (@p0, @p1, @p2, @p3)", t.IdLinhaMatricula(0), t.IdLinhaMatricula(1), t2.IdLinhaMatricula(0), t2.IdLinhaMatricula(1))
-        Assert.Equal(1, f.Rows.Count)
-        Assert.Equal({t2.IdLinhaMatricula(1), Dia.Ticks}, {CLng(f.Rows(0)(0)), CDate(f.Rows(0)(1)).Ticks})
+        Dim f = d.Query(REC, "SELECT Fk_LinhaMatricula, DataFalta FROM LinhaMatriculaFalta WHERE Fk_LinhaMatricula IN (@p0, @p1, @p2, @p3) ORDER BY Fk_LinhaMatricula", t.IdLinhaMatricula(0), t.IdLinhaMatricula(1), t2.IdLinhaMatricula(0), t2.IdLinhaMatricula(1))
+        Assert.Equal({t.IdLinhaMatricula(0), t2.IdLinhaMatricula(1)}, f.Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray())
+        Assert.All(f.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(Dia, CDate(r(1))))
         d.Sair()
     End Sub
 
