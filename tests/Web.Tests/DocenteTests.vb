@@ -447,7 +447,7 @@ Public Class DocenteTests
             e = d.Click("BtGravar")
             Assert.Contains("Já existe um sumário nestas condições.", e.Messages)
             d.Answer("OK")
-            d.CloseForm()
+            Assert.Null(d.CloseForm().Dialog)
 
             ' Edit (double-click): the list and the row take the new text.
             Assert.Equal("JSumario", d.ClickCell("DGRegistoSumarios", 0, "3", True).Dialog)
@@ -471,7 +471,7 @@ Public Class DocenteTests
         Assert.Equal("", d.Value("TxtSumario").Text)
         SemErros(d.Click("btRecuperarSumario"))
         Assert.Equal("Funções " & t.S, d.Value("TxtSumario").Text)
-        d.CloseForm()
+        Assert.Null(d.CloseForm().Dialog)
         d.Sair()
     End Sub
 
@@ -498,7 +498,7 @@ Public Class DocenteTests
             Dim f = d.LastDownload()
             Assert.EndsWith("ficha" & t.S & ".txt", f.Name)
             Assert.Equal("Ficha de trabalho " & t.S, f.Text)
-            d.CloseForm()
+            Assert.Equal("JSumario", d.CloseForm().Dialog)
             ' Saved again, the list shows that the summary has attachments.
             SemErros(d.Click("BtGravar"))
             Assert.Equal("True", d.Grid("DGRegistoSumarios").Rows(0)(2))
