@@ -10,7 +10,7 @@ Public Class TurmaDT
     Public ReadOnly S As String = Guid.NewGuid().ToString("N").Substring(0, 8)
     Public ReadOnly Login As String = "dt" & S
     Public ReadOnly Senha As String = "senha" & S
-    Public IdProfessor, IdTurma As Integer
+    Public IdProfessor, IdColega, IdTurma, IdTurno As Integer
     Public IdAluno(1), IdLinhaMatricula(1), IdHabModulo1(1) As Integer
 
     Public Sub New(d As Driver)
@@ -19,21 +19,21 @@ Public Class TurmaDT
         d.Sql("ConexaoUtilizadores", "INSERT INTO NomesUtilizadores (FK_Utilizador, Nome) VALUES (@p0, @p1)", u, "Professor " & S)
         IdProfessor = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NomeReduzido, Fk_Escola, Apagado, Email) VALUES (@p0, @p1, 1, 0, @p2)", "Professor " & S, "Prof " & S, Login & "@example.org")
         d.Sql("IdentCnnStr", "INSERT INTO D_LigacaoUtilizadorProfessor (Fk_Professor, Fk_Utilizador) VALUES (@p0, @p1)", IdProfessor, u)
-        d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NomeReduzido, Fk_Escola, Apagado, Email) VALUES (@p0, @p1, 1, 0, @p2)", "Colega " & S, "Col " & S, "colega" & S & "@example.org")
+        IdColega = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NomeReduzido, Fk_Escola, Apagado, Email) VALUES (@p0, @p1, 1, 0, @p2)", "Colega " & S, "Col " & S, "colega" & S & "@example.org")
         Dim curso = d.Sql("RecorrenteCnnStr", "INSERT INTO C_Curso (Nome, Abreviatura, Fk_Escola) VALUES (@p0, @p1, 1)", "Curso " & S, "C" & S)
         Dim disciplina = d.Sql("RecorrenteCnnStr", "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Português " & S, "PT" & S)
         Dim matriz = d.Sql("RecorrenteCnnStr", "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, 1)", curso, disciplina)
         d.Sql("RecorrenteCnnStr", "INSERT INTO C_DistribuicaoCurricular (Ano, Fk_MatrizCurricular, Fk_Escola, Ordem) VALUES (16, @p0, 1, 1)", matriz)
         IdTurma = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, Fk_ProfessorDirectorTurma, FK_Escola) VALUES (@p0, 2026, 16, @p1, 1)", "T" & S, IdProfessor)
         Dim oferta = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, 1, 10, 5)", IdTurma, matriz)
-        Dim turno = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", oferta)
-        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", IdProfessor, turno)
+        IdTurno = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", oferta)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", IdProfessor, IdTurno)
         For i = 0 To 1
             Dim processo = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 FROM I_IdentAluno").Rows(0)(0))
             IdAluno(i) = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento, Email) VALUES (@p0, @p1, 1, '2000-01-01', @p2)", "Aluno" & i & " " & S, processo, "aluno" & i & S & "@example.org")
             Dim ee = d.Sql("RecorrenteCnnStr", "INSERT INTO D_EncarregadoEducacao (Nome, Email) VALUES (@p0, @p1)", "EE" & i & " " & S, "ee" & i & S & "@example.org")
             Dim matricula = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva, EncarregadoEducacao) VALUES (@p0, @p1, 1, '2026-09-14', 1, @p2)", IdAluno(i), i + 1, ee)
-            IdLinhaMatricula(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 6)", matricula, turno)
+            IdLinhaMatricula(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 6)", matricula, IdTurno)
             Dim h = d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrente (Fk_Aluno, Fk_Curso) VALUES (@p0, @p1)", IdAluno(i), curso)
             Dim hd = d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, Fk_Disciplina, Fk_GrupoOpcaoDisciplina, NomeDisciplina) VALUES (@p0, @p1, 0, @p2)", h, disciplina, "Português " & S)
             For m = 3 To 1 Step -1
@@ -204,14 +204,23 @@ Public Class AvaliacoesTests
         d.Answer("OK")
         EscreveConvocatoria(t, False)
         Assert.Equal({"05/01/2027|18:00"}, d.Grid("DGListagemActas").Rows.Select(Function(r) r(1) & "|" & r(2)))
-        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EquipaPedagogicaActas WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
+        Dim acta = d.Query("RecorrenteCnnStr", "SELECT Pk_EquipaPedagogicaActas FROM EquipaPedagogicaActas WHERE Fk_Turma = @p0", t.IdTurma).Rows(0)(0)
 
+        ' A member taken out of the minutes is deleted at once.
         d.ClickCell("DGListagemActas", 0, "1")
+        d.ClickCell("DGOutrosElemtosActa", 0, "1")
+        e = d.Click("Convocatoria1.BtApagar")
+        Assert.Contains("Apagar o Elemento seleccionado?", e.Messages)
+        d.Answer("Sim")
+        Assert.Empty(d.Grid("DGOutrosElemtosActa").Rows)
+        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EquipaPedagogicaActasOutrosElementos WHERE Fk_EquipaPedagogicaActas = @p0", acta).Rows.Count)
+
         e = d.Click("ListagemActas5.BtApagar")
         Assert.Contains("Apagar a Convocatória seleccionada?", e.Messages)
         d.Answer("Sim")
         Assert.Empty(d.Grid("DGListagemActas").Rows)
         Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EquipaPedagogicaActas WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
+        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EquipaPedagogicaActasOrdemTrabalhos WHERE Fk_EquipaPedagogicaActas = @p0", acta).Rows.Count)
         d.Sair()
     End Sub
 
@@ -229,6 +238,8 @@ Public Class AvaliacoesTests
         Assert.Equal("Acta da reunião", d.Value("TxtTextoActa").Text)
         Assert.False(d.Value("Convocatoria1.BtGravar").Enabled)
 
+        ' The colleague teaches the class too: each teacher gets the convocation.
+        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", t.IdColega, t.IdTurno)
         Dim eml = Emails(Sub()
                              Dim e = d.Click("btE")
                              Assert.Contains("Deseja enviar a convocatória por email a todos os professores da turma?", e.Messages)
@@ -236,8 +247,9 @@ Public Class AvaliacoesTests
                              Assert.Contains("Email enviado com sucesso.", e.Messages)
                              d.Answer("OK")
                          End Sub)
-        Dim m = Assert.Single(eml)
-        Assert.Contains("To: " & t.Login & "@example.org", m)
+        Assert.Equal(2, eml.Count)
+        Assert.Single(eml, Function(x) x.Contains("To: colega" & t.S & "@example.org"))
+        Dim m = Assert.Single(eml, Function(x) x.Contains(vbLf & "To: " & t.Login & "@example.org"))
         Assert.Contains("Subject: =?utf-8?Q?Reuni=C3=A3o=20Conselho=20de=20Turma?=", m)
         Dim corpo = Text.Encoding.UTF8.GetString(Convert.FromBase64String(m.Substring(m.IndexOf(vbCrLf & vbCrLf) + 4)))
         Assert.Contains("no dia 05-01-2027, pelas 18:00 horas", corpo)
