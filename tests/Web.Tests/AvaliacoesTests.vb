@@ -167,13 +167,30 @@ Public Class AvaliacoesTests
         d.Answer("Não")
         Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT 1 FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
 
+        ' Editing asks the texts again and keeps the entry.
+        d.SetValue("lstActividades", item)
+        d.Click("Editar")
+        d.SetValue("TextBox", "Teste corrigido")
+        d.Answer("OK")
+        d.Answer("OK")
+        d.Answer("OK")
+        item = "10:10-10:55 Português " & t.S & ": Teste corrigido"
+        Assert.Equal({item}, d.Value("lstActividades").Items)
+        Assert.Equal("Teste corrigido", CStr(d.Query("RecorrenteCnnStr", "SELECT Descricao FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Cast(Of DataRow).Single()(0)))
+
+        ' A colleague's entry of the day; the teacher deletes his own, not the colleague's.
+        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorAgenda (Data, Descricao, Fk_Disciplina, Fk_Professor, Fk_Turma, HoraInicio, HoraTermo) SELECT Data, 'Visita', Fk_Disciplina, @p0, Fk_Turma, '14:10', '14:55' FROM ProfessorAgenda WHERE Fk_Turma = @p1", t.IdColega, t.IdTurma)
         d.SetValue("lstActividades", item)
         e = d.Click("Eliminar")
         Assert.Contains("Eliminar registo?", e.Messages)
         d.Answer("Sim")
-        Assert.Empty(d.Value("lstActividades").Items)
-        Assert.Equal("", d.Value("lblDiasMarcados").Text)
-        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT 1 FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
+        Dim colega = "14:10-14:55 Português " & t.S & ": Visita"
+        Assert.Equal({colega}, d.Value("lstActividades").Items)
+        d.SetValue("lstActividades", colega)
+        e = d.Click("Eliminar")
+        Assert.Contains("Não pode alterar o registo selecionado, pois pertence a outro docente.", e.Messages)
+        d.Answer("OK")
+        Assert.Equal({CStr(t.IdColega)}, d.Query("RecorrenteCnnStr", "SELECT Fk_Professor FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Cast(Of DataRow).Select(Function(x) CStr(x(0))))
         d.Sair()
     End Sub
 
