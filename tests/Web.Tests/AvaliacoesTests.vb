@@ -384,6 +384,7 @@ Public Class AvaliacoesTests
     <Fact>
     Public Sub EmailAosAlunosEEncarregadosDaTurmaEApagadoDosEnviados()
         Dim t As New TurmaDT(d)
+        d.Sql("RecorrenteCnnStr", "UPDATE D_EncarregadoEducacao SET Email = '' WHERE Nome = @p0", "EE1 " & t.S)
         Entra(t, "lblEmails")
         d.SelectTab("TabPage2")
         Assert.Equal(2, d.Grid("DGAlunos").Rows.Count)
@@ -394,20 +395,23 @@ Public Class AvaliacoesTests
         d.SetValue("txtTextoEmailTurma", "Aviso à turma.")
         d.SetValue("chkTodosAlunos", "True")
         d.SetValue("chkTodosEE", "True")
-        Dim eml = Emails(Sub() d.Click("btEnviarEmailTurma"))
-        Assert.Equal(4, eml.Count)
-        For Each para In {"aluno0", "ee0", "aluno1", "ee1"}
+        ' The guardian with no e-mail is named in a warning after the others are sent.
+        Dim eml = Emails(Sub() e = d.Click("btEnviarEmailTurma"))
+        Assert.Contains(e.Messages, Function(m) m.Contains("Aluno1 " & t.S & " (EE)"))
+        d.Answer("OK")
+        Assert.Equal(3, eml.Count)
+        For Each para In {"aluno0", "ee0", "aluno1"}
             Assert.Single(eml, Function(m) m.Contains("To: " & para & t.S & "@example.org"))
         Next
-        Assert.Equal(4, d.Grid("DGEmails").Rows.Count)
+        Assert.Equal(3, d.Grid("DGEmails").Rows.Count)
         Assert.All(d.Query("RecorrenteCnnStr", "SELECT Enviado FROM EmailEnviado WHERE Assunto_Email = @p0", "Turma " & t.S).Rows.Cast(Of DataRow), Sub(r) Assert.True(CBool(r(0))))
 
         d.ClickCell("DGEmails", 0, "dgtAssunto")
         e = d.Click("btApagar")
         Assert.Contains("Apagar o Email seleccionado?", e.Messages)
         d.Answer("Sim")
-        Assert.Equal(3, d.Grid("DGEmails").Rows.Count)
-        Assert.Equal(3, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EmailEnviado WHERE Assunto_Email = @p0", "Turma " & t.S).Rows.Count)
+        Assert.Equal(2, d.Grid("DGEmails").Rows.Count)
+        Assert.Equal(2, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EmailEnviado WHERE Assunto_Email = @p0", "Turma " & t.S).Rows.Count)
         d.Sair()
     End Sub
 End Class
