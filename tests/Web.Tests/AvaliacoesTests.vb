@@ -108,6 +108,16 @@ Public Class AvaliacoesTests
         Dim globais = d.Grid("DGDisc")
         Assert.Equal("Português " & t.S, globais.Cell(0, "dgtDisciplina"))
         Assert.Equal("15", globais.Cell(0, "dgt12M1"))
+
+        ' The class's other teacher, not its DT, has no Classificações Globais tab.
+        Dim u = d.Sql("ConexaoUtilizadores", "INSERT INTO Utilizador (Login, Password) VALUES (@p0, @p1)", "co" & t.S, t.Senha)
+        d.Sql("ConexaoUtilizadores", "INSERT INTO UtilizadorNoPerfil (FK_Utilizador, FK_PerfilDaAplicacao) VALUES (@p0, 2)", u)
+        d.Sql("ConexaoUtilizadores", "INSERT INTO NomesUtilizadores (FK_Utilizador, Nome) VALUES (@p0, @p1)", u, "Colega " & t.S)
+        d.Sql("IdentCnnStr", "INSERT INTO D_LigacaoUtilizadorProfessor (Fk_Professor, Fk_Utilizador) VALUES (@p0, @p1)", t.IdColega, u)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", t.IdColega, t.IdTurno)
+        Assert.True(d.LogOn("co" & t.S, t.Senha).LoggedOn)
+        d.Click("LblAvaliacoes")
+        Assert.Equal({"Classificações", "Percurso", "Agenda"}, d.Value("TabAvaliacoes").Items)
         d.Sair()
     End Sub
 
