@@ -93,7 +93,7 @@ Namespace TelsaTra.Agenda
 
         Private ReadOnly cmbMeses As New ComboBox With {.Name = "cmbMeses", .Dock = DockStyle.Top, .DropDownStyle = ComboBoxStyle.DropDownList}
         Private ReadOnly dtpDia As New DateTimePicker With {.Name = "dtpDia", .Dock = DockStyle.Top}
-        Private ReadOnly lstHorario As New ListBox With {.Dock = DockStyle.Top, .Height = 120}
+        Private ReadOnly lstHorario As New ListBox With {.Name = "lstHorario", .Dock = DockStyle.Top, .Height = 120}
         Private ReadOnly lstActividades As New ListBox With {.Name = "lstActividades", .Dock = DockStyle.Fill}
         Private ReadOnly lblTempos As New Label With {.Dock = DockStyle.Bottom, .Height = 40}
         Private ReadOnly lblDiasMarcados As New Label With {.Name = "lblDiasMarcados", .Dock = DockStyle.Top, .Height = 20}

@@ -10,7 +10,7 @@ Public Class TurmaDT
     Public ReadOnly S As String = Guid.NewGuid().ToString("N").Substring(0, 8)
     Public ReadOnly Login As String = "dt" & S
     Public ReadOnly Senha As String = "senha" & S
-    Public IdProfessor, IdColega, IdTurma, IdTurno As Integer
+    Public IdProfessor, IdColega, IdTurma, IdOferta, IdTurno As Integer
     Public IdAluno(1), IdLinhaMatricula(1), IdHabModulo1(1) As Integer
 
     Public Sub New(d As Driver)
@@ -25,8 +25,8 @@ Public Class TurmaDT
         Dim matriz = d.Sql("RecorrenteCnnStr", "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, 1)", curso, disciplina)
         d.Sql("RecorrenteCnnStr", "INSERT INTO C_DistribuicaoCurricular (Ano, Fk_MatrizCurricular, Fk_Escola, Ordem) VALUES (16, @p0, 1, 1)", matriz)
         IdTurma = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, Fk_ProfessorDirectorTurma, FK_Escola) VALUES (@p0, 2026, 16, @p1, 1)", "T" & S, IdProfessor)
-        Dim oferta = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, 1, 10, 5)", IdTurma, matriz)
-        IdTurno = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", oferta)
+        IdOferta = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, 1, 10, 5)", IdTurma, matriz)
+        IdTurno = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", IdOferta)
         d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", IdProfessor, IdTurno)
         For i = 0 To 1
             Dim processo = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 FROM I_IdentAluno").Rows(0)(0))
@@ -201,6 +201,21 @@ Public Class AvaliacoesTests
         Assert.Contains("Não pode alterar o registo selecionado, pois pertence a outro docente.", e.Messages)
         d.Answer("OK")
         Assert.Equal({CStr(t.IdColega)}, d.Query("RecorrenteCnnStr", "SELECT Fk_Professor FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Cast(Of DataRow).Select(Function(x) CStr(x(0))))
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub AgendaMarcaUmaAulaDoHorarioDoDia()
+        Dim t As New TurmaDT(d)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, @p3, 3)", Today, t.IdOferta, t.IdTurno, t.IdTurma)
+        Entra(t, "LblAvaliacoes")
+        d.SelectTab("TabAgenda")
+        Dim aula = "10:10-10:55 Português " & t.S & " (Professor " & t.S & ", )"
+        Assert.Equal({aula}, d.Value("lstHorario").Items)
+        d.SetValue("lstHorario", aula)
+        d.Click("Marcar aula")
+        Assert.Equal({"10:10-10:55 Português " & t.S & ": Teste de Português " & t.S & ", Professor " & t.S}, d.Value("lstActividades").Items)
+        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT 1 FROM ProfessorAgenda WHERE Fk_Turma = @p0 AND HoraInicio = '10:10'", t.IdTurma).Rows.Count)
         d.Sair()
     End Sub
 
