@@ -318,6 +318,45 @@ Public Class DiversosTests
         Assert.Equal(-1, Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Prof " & u))
     End Sub
     <Fact>
+    Public Sub DocentesImportadosComUtilizador()
+        Dim nif = NovoNIF()
+        d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NumeroContribuinte, NumID, Email, Fk_Escola, Apagado) VALUES (@p0, @p1, @p2, @p3, 1, 0)", "Imp " & u, nif, "BI" & u, u & "@example.org")
+        Abre("lblDiversos", "TabDocentes")
+        d.Click("MenuDocentes1.btImportar")
+        Dim e = Ok(d.Click("JImportarDocente.btImportar"))
+        Assert.True(e.Messages.Count = 1 AndAlso e.Messages(0).EndsWith("#"), String.Join(vbLf, e.Messages))
+        d.Answer("OK")
+        Dim pk = Um(REC, "SELECT PK_Professor FROM P_Professor WHERE NumeroContribuinte = @p0 AND Nome = @p1", nif, "Imp " & u)
+        Dim r = d.Query(REC, "SELECT Login, Password, Email FROM RM_Utilizador WHERE FK_Professor = @p0", pk).Rows(0)
+        Assert.Equal({"BI" & u, nif, u & "@example.org"}, r.ItemArray.Select(Function(x) CStr(x)))
+    End Sub
+
+    <Fact>
+    Public Sub AulasConjuntasGrupoDeDuasTurmas()
+        Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Conj " & u)
+        Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_Escola) VALUES (@p0, 1)", "Curso " & u)
+        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+        Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Fk_ComponenteFormacao, Fk_GrupoOpcaoDisciplinar) VALUES (@p0, @p1, 0, 0)", curso, disc)
+        Dim pts As New List(Of Integer)
+        For Each t In {"A", "B"}
+            Dim turma = d.Sql(REC, "INSERT INTO M_Turma (AnoLectivo, Designacao, Fk_Ano) VALUES (2026, @p0, 14)", u & t)
+            Dim oferta = d.Sql(REC, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_Escola, Fk_MatrizCurricular) VALUES (@p0, 1, @p1)", turma, matriz)
+            Dim turno = d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta)
+            pts.Add(d.Sql(REC, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo) VALUES (@p0, @p1, 1)", turno, prof))
+        Next
+        Abre("lblDiversos", "TabDocentes")
+        Ok(d.ClickCell("DGListaDocentes", Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Conj " & u), "dgtC"))
+        Assert.Equal(2, d.Grid("DGVAulasConjuntas").Rows.Count)
+        d.SetCell("DGVAulasConjuntas", 0, "txtGrupoColumn", "1")
+        Assert.Contains(d.Click("JAulasConjuntas.btGravar").Messages, Function(m) m.Contains("Tem que ter no mínimo 2 disciplinas por grupo."))
+        d.Answer("OK")
+        d.SetCell("DGVAulasConjuntas", 1, "txtGrupoColumn", "1")
+        Ok(d.Click("JAulasConjuntas.btGravar"))
+        Dim grupos = d.Query(REC, "SELECT Grupo FROM GrupoAulasConjuntas WHERE Fk_OfertaTurnoProfessor IN (@p0, @p1)", pts(0), pts(1))
+        Assert.Equal({1, 1}, grupos.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))))
+    End Sub
+
+    <Fact>
     Public Sub EnesExportaOsAlunosMarcados()
         Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Sexo, Nascimento, BI, ID_TipoDocIdent, Residencia) VALUES (@p0, @p2, 1, 'F', '2000-01-02', '12345678', 1, @p1)", "Ines " & u, "Rua " & u, proc)
         Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_SistemaEnsino, Fk_Escola) VALUES (@p0, 2, 1)", u)
