@@ -615,12 +615,17 @@ Public Class DiversosTests
         d.Answer("OK")
         Assert.Equal(New Date(2027, 7, 21), CDate(Um(REC, "SELECT DataAvaliacao FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
 
-        Ok(d.SetCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Eva " & u), "dgtNotaProva", "14"))
-        Assert.Equal(14, CInt(Um(REC, "SELECT Nota FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
+        Ok(d.SetCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Eva " & u), "dgtNotaProva", "12"))
+        Assert.Equal(12, CInt(Um(REC, "SELECT Nota FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
+        ' With no oral exam, a written grade of 10 or more is the final grade.
+        Ok(d.SetCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Eva " & u), "dgtNotaEscrita", "14"))
+        Dim notas = d.Query(REC, "SELECT NotaEscrita, Nota FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc).Rows(0)
+        Assert.Equal({14, 14}, {CInt(notas(0)), CInt(notas(1))})
 
         Ok(d.Click("tabAvaliacao.Button2"))
-        Assert.Equal("Avaliações.xls", d.LastDownload().Name)
-        Assert.Contains("Eva " & u, d.LastDownload().Text)
+        Dim xls = Folha("Avaliações.xls")
+        Dim reg = xls.Single(Function(x) x.Contains("Eva " & u))
+        Assert.Equal(14D, Decimal.Parse(reg(Array.IndexOf(xls(0), "Nota Final")), New Globalization.CultureInfo("pt-PT")))
 
         d.Click("btActualizaHab")
         Ok(d.Answer("Sim"))
