@@ -13,7 +13,9 @@ Public Class JImportarDocente
         Cursor = Gizmox.WebGUI.Forms.Cursors.WaitCursor
         Dim resultado As String = New RecorrenteService.Services.ImpProfessores().ImportDocentesAlunosParaProfissional(UserHelper.EscolaNumeroNIF)
         Cursor = Gizmox.WebGUI.Forms.Cursors.Default
-        If Trim(resultado) <> "" Then MyMsg.W(resultado)
+        ' The service answers "<count>#<error, if any>".
+        Dim partes = resultado.Split({"#"c}, 2)
+        MyMsg.W(partes(0) & " docente(s) importado(s)." & If(partes.Length > 1 AndAlso partes(1) <> "", vbNewLine & partes(1), ""))
         Me.Close()
         Me.Dispose()
         RaiseEvent ImportouDocentes()

@@ -324,7 +324,7 @@ Public Class DiversosTests
         Abre("lblDiversos", "TabDocentes")
         d.Click("MenuDocentes1.btImportar")
         Dim e = Ok(d.Click("JImportarDocente.btImportar"))
-        Assert.True(e.Messages.Count = 1 AndAlso e.Messages(0).EndsWith("#"), String.Join(vbLf, e.Messages))
+        Assert.True(e.Messages.Count = 1 AndAlso e.Messages(0).EndsWith(" docente(s) importado(s)."), String.Join(vbLf, e.Messages))
         d.Answer("OK")
         Dim pk = Um(REC, "SELECT PK_Professor FROM P_Professor WHERE NumeroContribuinte = @p0 AND Nome = @p1", nif, "Imp " & u)
         Dim r = d.Query(REC, "SELECT Login, Password, Email FROM RM_Utilizador WHERE FK_Professor = @p0", pk).Rows(0)
