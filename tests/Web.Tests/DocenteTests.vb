@@ -96,6 +96,30 @@ Public Class DocenteTests
         d.Sair()
     End Sub
 
+    Private Const REC = "RecorrenteCnnStr"
+
+    ''' <summary>Logs on with the school's configuration changed for this session only (read at logon, then put back).</summary>
+    Private Function LogOnCom(t As TurmaDeTeste, ParamArray colunasValores() As Object) As Ecra
+        Dim antes = d.Query(REC, "SELECT * FROM Configuracao WHERE Fk_Escola = 1").Rows(0)
+        For i = 0 To colunasValores.Length - 1 Step 2
+            d.Sql(REC, "UPDATE Configuracao SET " & CStr(colunasValores(i)) & " = @p0 WHERE Fk_Escola = 1", colunasValores(i + 1))
+        Next
+        Try
+            Return d.LogOn(t.Login, t.Senha)
+        Finally
+            For i = 0 To colunasValores.Length - 1 Step 2
+                d.Sql(REC, "UPDATE Configuracao SET " & CStr(colunasValores(i)) & " = @p0 WHERE Fk_Escola = 1", antes(CStr(colunasValores(i))))
+            Next
+        End Try
+    End Function
+
+    ''' <summary>A summary of the test's discipline (or another), today, in lesson time tempo.</summary>
+    Private Function Sumario(t As TurmaDeTeste, tempo As Integer, texto As String, Optional disciplina As Integer = 0) As Integer
+        Return d.Sql(REC, "INSERT INTO ProfessorSumario (DataSumario, DescricaoSumario, Fk_Disciplina, Fk_DistribuicaoModulo, Fk_OfertaTurno, Fk_Professor, Fk_TempoLectivo, Fk_Turma, NumeroSumario, HoraInicio, HoraFim) " &
+                     "SELECT @p0, @p1, @p2, 0, @p3, @p4, Pk_AnoLectivoTempoLectivo, @p5, 1, HoraInicio, HoraTermo FROM AnoLectivoTempoLectivo WHERE Fk_AnoLectivo = 1 AND Tempo = @p6 LIMIT 1",
+                     Today, texto, If(disciplina = 0, t.IdDisciplina, disciplina), t.IdOfertaTurno, t.IdProfessor, t.IdTurma, tempo)
+    End Function
+
     Private Shared Function Linhas(g As Grelha) As String
         Return String.Join(" / ", g.Rows.Select(Function(r) String.Join(";", r)))
     End Function
@@ -354,8 +378,13 @@ Public Class DocenteTests
         d.SetValue("txtSenha", t.Senha)
         e = d.Click("cmdOK")
         Dim pergunta = e.Messages.First(Function(m) m.StartsWith("Verificação"))
-        Assert.Matches("^Verificação: quanto é \d \+ \d\?$", pergunta)
-        d.Answer("Cancel")
+        Dim soma = Text.RegularExpressions.Regex.Match(pergunta, "^Verificação: quanto é (\d) \+ (\d)\?$")
+        Assert.True(soma.Success, pergunta)
+        ' The right sum lets the logon go on.
+        d.SetValue("TextBox", CStr(CInt(soma.Groups(1).Value) + CInt(soma.Groups(2).Value)))
+        e = d.Answer("OK")
+        SemErros(e)
+        Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
     End Sub
 
     <Fact>
@@ -367,6 +396,192 @@ Public Class DocenteTests
         Assert.Equal("JListagemRelatorios", e.Dialog)
         Assert.True(d.Grid("DGRelatorios").Rows.Count >= 8)
         d.CloseForm()
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub SumarioVerificaIPHorarioEMesmoTempoEAlterado()
+        Dim t As New TurmaDeTeste(d)
+        Dim fisica = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Física " & t.S, "FIS" & t.S)
+        Sumario(t, 2, "Óptica " & t.S, fisica)
+        d.Sql(REC, "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, @p3, 2)", Today, t.IdOfertaCurricular, t.IdOfertaTurno, t.IdTurma)
+        SemErros(LogOnCom(t, "UsarGamaIPs", 1, "SumariosPeloHorario", 1))
+        SemErros(d.Click("LblSumarios"))
+        ' No IP range holds this computer: refused.
+        Dim e = d.Click("RegistoSumarios5.BtNovo")
+        Assert.Contains("Este computador (IP) não tem permissão para fazer Sumários.", e.Messages)
+        d.Answer("OK")
+        Dim gama = d.Sql(REC, "INSERT INTO GamaIP (Fk_Escola, IPFixo, IPParte_I_Ii_Iii, IPParte_Iv_Inicio, IPParte_Iv_Fim) VALUES (1, 0, '127.0.0', '1', '1')")
+        Try
+            Assert.Equal("JSumario", d.Click("RegistoSumarios5.BtNovo").Dialog)
+            ' Only the lesson times of today's timetable are offered.
+            Dim tempos = d.Value("CmbTempo").Items
+            Assert.Single(tempos)
+            Assert.StartsWith("2 »", tempos(0))
+            d.SetValue("CmbTempo", tempos(0))
+            d.SetValue("TxtSumario", "Equações " & t.S)
+            ' Another discipline of the class has a summary at that time: asked, then saved.
+            e = d.Click("BtGravar")
+            Assert.Contains("Física " & t.S, String.Join(vbLf, e.Messages))
+            SemErros(d.Answer("Sim"))
+            Dim g = d.Grid("DGRegistoSumarios")
+            Assert.Equal("Equações " & t.S, g.Rows(0)(3))
+            Dim id = CInt(g.Rows(0)(0))
+
+            ' The same discipline, day and time again: refused.
+            d.Click("RegistoSumarios5.BtNovo")
+            d.SetValue("CmbTempo", tempos(0))
+            d.SetValue("TxtSumario", "Outra " & t.S)
+            e = d.Click("BtGravar")
+            Assert.Contains("Já existe um sumário nestas condições.", e.Messages)
+            d.Answer("OK")
+            d.CloseForm()
+
+            ' Edit (double-click): the list and the row take the new text.
+            Assert.Equal("JSumario", d.ClickCell("DGRegistoSumarios", 0, "3", True).Dialog)
+            d.SetValue("TxtSumario", "Equações corrigidas " & t.S)
+            SemErros(d.Click("BtGravar"))
+            Assert.Equal("Equações corrigidas " & t.S, d.Grid("DGRegistoSumarios").Rows(0)(3))
+            Assert.Equal("Equações corrigidas " & t.S, CStr(d.Query(REC, "SELECT DescricaoSumario FROM ProfessorSumario WHERE Pk_ProfessorSumario = @p0", id).Rows(0)(0)))
+        Finally
+            d.Sql(REC, "DELETE FROM GamaIP WHERE Pk_GamaIP = @p0", gama)
+        End Try
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub SumarioRecuperaOTextoDoUltimo()
+        Dim t As New TurmaDeTeste(d)
+        Sumario(t, 3, "Funções " & t.S)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        SemErros(d.Click("LblSumarios"))
+        Assert.Equal("JSumario", d.Click("RegistoSumarios5.BtNovo").Dialog)
+        Assert.Equal("", d.Value("TxtSumario").Text)
+        SemErros(d.Click("btRecuperarSumario"))
+        Assert.Equal("Funções " & t.S, d.Value("TxtSumario").Text)
+        d.CloseForm()
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub SumarioAnexaDocumentoDescarregaEApaga()
+        Dim t As New TurmaDeTeste(d)
+        Dim id = Sumario(t, 3, "Geometria " & t.S)
+        Dim ficheiro = IO.Path.Combine(IO.Path.GetTempPath(), "ficha" & t.S & ".txt")
+        IO.File.WriteAllText(ficheiro, "Ficha de trabalho " & t.S)
+        Try
+            SemErros(LogOnCom(t, "ProfessorPodeApagarSumario", 1))
+            SemErros(d.Click("LblSumarios"))
+            Assert.Equal("JSumario", d.ClickCell("DGRegistoSumarios", 0, "3", True).Dialog)
+            Assert.Equal("JAnexoSumario", d.Click("btAnexos").Dialog)
+            d.SetValue("txtDescricao", "Ficha " & t.S)
+            d.Click("btAdicionar")
+            d.SetValue("ComboBox", ficheiro)
+            SemErros(d.Answer("Open"))
+            Assert.Equal({"ficha" & t.S & ".txt", "Ficha " & t.S}, d.Grid("DGAnexos").Rows(0))
+            d.ClickCell("DGAnexos", 0, 0)
+            SemErros(d.Click("btDescarregar"))
+            Dim f = d.LastDownload()
+            Assert.EndsWith("ficha" & t.S & ".txt", f.Name)
+            Assert.Equal("Ficha de trabalho " & t.S, f.Text)
+            d.CloseForm()
+            ' Saved again, the list shows that the summary has attachments.
+            SemErros(d.Click("BtGravar"))
+            Assert.Equal("True", d.Grid("DGRegistoSumarios").Rows(0)(2))
+
+            ' A summary without absences is deleted after the question, its attachment with it.
+            Dim e = d.Click("RegistoSumarios5.btApagar")
+            Assert.Contains("Apagar sumário seleccionado?", e.Messages)
+            SemErros(d.Answer("Sim"))
+            Assert.Empty(d.Grid("DGRegistoSumarios").Rows)
+            Assert.Equal(0, d.Query(REC, "SELECT * FROM ProfessorSumario WHERE Pk_ProfessorSumario = @p0", id).Rows.Count)
+            Assert.Equal(1, d.Query(REC, "SELECT * FROM ProfessorSumarioApagado WHERE Fk_Sumario = @p0", id).Rows.Count)
+            Assert.Equal(0, d.Query("ImagensCnnStr", "SELECT * FROM DocumentosSumariosRecorrente WHERE Fk_Sumario = @p0", id).Rows.Count)
+            d.Sair()
+        Finally
+            IO.File.Delete(ficheiro)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ProcessoDisciplinarComNovoMotivoENovaMedidaEAlterado()
+        Dim t As New TurmaDeTeste(d)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        Assert.Equal("RegistoProcessoDisciplinar", d.Click("SeleccaoProcessoDisciplinar2.BtNovo").Dialog)
+        ' A new reason (JMotivo): refused while its code is empty, then saved and offered.
+        Assert.Equal("JMotivo", d.Click("BtNovoMotivo").Dialog)
+        d.Click("btNovoMotivo")
+        Dim e = d.Click("BtGravar")
+        Assert.Contains("Existem registos sem Código preenchido.", e.Messages)
+        d.Answer("OK")
+        Dim n = d.Grid("dgMotivo").Rows.Count - 1
+        d.SetCell("dgMotivo", n, "dgtCodigoMotivo", "N" & t.S)
+        d.SetCell("dgMotivo", n, "dgtDescricaoMotivo", "Ameaça " & t.S)
+        SemErros(d.Click("BtGravar"))
+        Assert.Equal("RegistoProcessoDisciplinar", d.Screen().Dialog)
+        Assert.Contains("N" & t.S & " » Ameaça " & t.S, d.Value("CmbMotivo").Items)
+        ' A new measure (JMedidaDisciplinar), the same way.
+        Assert.Equal("JMedidaDisciplinar", d.Click("BtNovaMedida").Dialog)
+        d.Click("btNovaMedida")
+        n = d.Grid("dgMedidaDisciplinar").Rows.Count - 1
+        d.SetCell("dgMedidaDisciplinar", n, "dgtCodigoMedida", "S" & t.S)
+        d.SetCell("dgMedidaDisciplinar", n, "dgtDescricaoMedida", "Suspensão " & t.S)
+        SemErros(d.Click("BtGravar"))
+        Assert.Contains("S" & t.S & " » Suspensão " & t.S, d.Value("CmbMedida").Items)
+        d.SetValue("CmbMotivo", "N" & t.S & " » Ameaça " & t.S)
+        d.SetValue("CmbMedida", "S" & t.S & " » Suspensão " & t.S)
+        d.SetValue("TxtNumeroProcessoDisciplinar", "8")
+        SemErros(d.Click("Button1"))
+        Assert.Equal({"N" & t.S, "8", "S" & t.S}, d.Grid("DGSeleccaoprocessoDisciplinar").Rows(0).Skip(1).Take(3).ToArray())
+
+        ' Edit (double-click): the record shows its reason; the new number and notes are kept.
+        Assert.Equal("RegistoProcessoDisciplinar", d.ClickCell("DGSeleccaoprocessoDisciplinar", 0, "1", True).Dialog)
+        Assert.Equal("N" & t.S & " » Ameaça " & t.S, d.Value("CmbMotivo").Text)
+        d.SetValue("TxtNumeroProcessoDisciplinar", "9")
+        d.SetValue("TxtObservacoesProcessoDisciplinar", "Ouvido o aluno " & t.S)
+        SemErros(d.Click("Button1"))
+        Assert.Equal("9", d.Grid("DGSeleccaoprocessoDisciplinar").Rows(0)(2))
+        Dim r = d.Query(REC, "SELECT NumProcessoDisciplinar, Observacoes FROM RegistoDisciplinar WHERE Fk_Matricula = @p0", t.IdMatricula(0))
+        Assert.Equal(1, r.Rows.Count)
+        Assert.Equal({"9", "Ouvido o aluno " & t.S}, {CStr(r.Rows(0)(0)), CStr(r.Rows(0)(1))})
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub AulasConjuntasSumarioEFaltasDoGrupo()
+        Dim t As New TurmaDeTeste(d), t2 As New TurmaDeTeste(d)
+        ' The teacher also teaches t's discipline in t2's class; both shifts are one joint-lesson group (years 10º).
+        d.Sql(REC, "UPDATE M_OfertaCurricular o2 JOIN M_OfertaCurricular o1 ON o1.Pk_OfertaCurricular = @p0 SET o2.Fk_MatrizCurricular = o1.Fk_MatrizCurricular WHERE o2.Pk_OfertaCurricular = @p1", t.IdOfertaCurricular, t2.IdOfertaCurricular)
+        d.Sql(REC, "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio, Fim) VALUES (@p0, @p1, 1, '2026-09-01', '2027-08-31')", t.IdProfessor, t2.IdOfertaTurno)
+        d.Sql(REC, "UPDATE M_Turma SET Fk_Ano = 14 WHERE Pk_Turma IN (@p0, @p1)", t.IdTurma, t2.IdTurma)
+        Dim grupo = t.IdOfertaTurno
+        d.Sql(REC, "INSERT INTO GrupoAulasConjuntas (Fk_OfertaTurnoProfessor, Grupo) SELECT Pk_ProfessorTurno, @p0 FROM ProfessorTurno WHERE Fk_Professor = @p1", grupo, t.IdProfessor)
+        SemErros(d.LogOn(t.Login, t.Senha))
+        Dim nome = d.Value("CmbTurma").Items.Single(Function(x) x.Contains(" + "))
+        Assert.Contains("T" & t2.S, nome)
+        SemErros(d.SetValue("CmbTurma", nome))
+        SemErros(d.Click("LblSumarios"))
+        Assert.Equal({"Matemática " & t.S}, d.Grid("DGDisciplinas").Rows.Select(Function(r) r(0)).Distinct().ToArray())
+        Dim e = d.Click("RegistoSumariosAC1.BtNovo")
+        SemErros(e)
+        Assert.Equal("JSumarioAC", e.Dialog)
+        d.SetValue("CmbTempo", d.Value("CmbTempo").Items.First(Function(x) x.StartsWith("1 »")))
+        d.SetValue("TxtSumario", "Estatística " & t.S)
+        e = d.Click("BtGravar")
+        SemErros(e)
+        Assert.True(e.Dialog Is Nothing, e.Dialog & ": " & String.Join(" | ", e.Messages))
+        Assert.Equal("Estatística " & t.S, d.Grid("RegistoSumariosAC1.DGRegistoSumarios").Rows(0)(3))
+        Dim s = d.Query(REC, "SELECT Fk_Turma FROM ProfessorSumario WHERE DescricaoSumario = @p0 ORDER BY Fk_Turma", "Estatística " & t.S)
+        Assert.Equal({t.IdTurma, t2.IdTurma}, s.Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray())
+
+        ' The new summary is selected, with the students of both classes; one of the other class is marked absent.
+        Dim alunos = d.Grid("MarcacaoFaltasPorAlunoAC1.DGMarcacaoFaltasPorAluno").Rows.Select(Function(r) r(1)).ToList()
+        Assert.Equal({"Aluno0 " & t.S, "Aluno0 " & t2.S, "Aluno1 " & t.S, "Aluno1 " & t2.S}.OrderBy(Function(x) x), alunos.OrderBy(Function(x) x))
+        d.ClickCell("MarcacaoFaltasPorAlunoAC1.DGMarcacaoFaltasPorAluno", alunos.IndexOf("Aluno1 " & t2.S), "2")
+        SemErros(d.Click("MarcacaoFaltasPorAlunoAC1.btGravarFaltas"))
+        Dim f = d.Query(REC, "SELECT Fk_LinhaMatricula, DataFalta FROM LinhaMatriculaFalta WHERE Fk_LinhaMatricula IN (@p0, @p1, @p2, @p3)", t.IdLinhaMatricula(0), t.IdLinhaMatricula(1), t2.IdLinhaMatricula(0), t2.IdLinhaMatricula(1))
+        Assert.Equal(1, f.Rows.Count)
+        Assert.Equal({t2.IdLinhaMatricula(1), Today.Ticks}, {CLng(f.Rows(0)(0)), CDate(f.Rows(0)(1)).Ticks})
         d.Sair()
     End Sub
 End Class
