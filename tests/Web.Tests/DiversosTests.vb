@@ -94,7 +94,13 @@ Public Class DiversosTests
         Dim r = d.Query(REC, "SELECT Activo, Bloqueado FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u).Rows(0)
         Assert.True(CBool(r(0)), dbg)
         Assert.True(CBool(r(1)))
+        ' Closed, the screen works on the active season, locked: registrations can't be saved.
+        Ok(d.CloseForm())
+        Assert.Contains(u & " (Bloqueada) (Ativa)", d.Value("cmbEpoca").Items)
+        Assert.False(d.Value("MenuEpocaRecuperacaoInscricao1.btGuardar").Enabled)
 
+        d.Click("btConfigEpoca")
+        i = Linha(d.Grid("DGEpocas"), "dgtNomeEpoca", u)
         d.ClickCell("DGEpocas", i, "dgtNomeEpoca")
         d.Click("btApagar")
         Assert.Empty(d.Answer("Sim").Errors)
@@ -373,7 +379,9 @@ Public Class DiversosTests
         Assert.Equal("TelsaTra_ENES.zip", f.Name)
         Dim zip = New ICSharpCode.SharpZipLib.Zip.ZipFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "Downloads", f.Name))
         Dim texto = Function(n As String) New IO.StreamReader(zip.GetInputStream(zip.GetEntry(n)), Text.Encoding.Default).ReadToEnd()
-        Assert.Contains("Ines " & u, texto("alunos.txt"))
+        ' Fixed-width: document (14), name (60), birth date yyyyMMdd, sex, municipality code (3), school year.
+        Dim l = texto("alunos.txt").Split({vbCrLf}, StringSplitOptions.None).Single(Function(x) x.Contains("Ines " & u))
+        Assert.Equal({"Ines " & u, "20000102F", "2026"}, {l.Substring(14, 60).TrimEnd(), l.Substring(74, 9), l.Substring(86, 4)})
         Assert.Contains("Rua " & u, texto("alumora.txt"))
         zip.Close()
     End Sub
