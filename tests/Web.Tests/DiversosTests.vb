@@ -413,9 +413,8 @@ Public Class DiversosTests
         Ok(d.Screen())
         Assert.True(d.Grid("dgvDados").Rows.Count > 0)
         Ok(d.Click("btExcel"))
-        Dim f = d.LastDownload()
-        Assert.Equal("DadosFiltrados.xls", f.Name)
-        Assert.Contains(u, f.Text)
+        Dim reg = Folha("DadosFiltrados.xls").Single(Function(x) x.Contains(CStr(proc)))
+        Assert.Contains(u, reg)
     End Sub
     <Fact>
     Public Sub FotosProcuraAluno()
