@@ -360,6 +360,11 @@ Public Class DiversosTests
         Ok(d.Click("JAulasConjuntas.btGravar"))
         Dim grupos = d.Query(REC, "SELECT Grupo FROM GrupoAulasConjuntas WHERE Fk_OfertaTurnoProfessor IN (@p0, @p1)", pts(0), pts(1))
         Assert.Equal({1, 1}, grupos.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))))
+        ' A teacher with classes is not deleted.
+        Dim e = d.ClickCell("DGListaDocentes", Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Conj " & u), "dgtDelete")
+        Assert.Contains(e.Messages, Function(m) m.StartsWith("Não pode apagar este docente porque tem Turmas associadas."))
+        d.Answer("OK")
+        Assert.False(CBool(Um("IdentCnnStr", "SELECT Apagado FROM D_Professor WHERE Pk_Professor = @p0", prof)))
     End Sub
 
     <Fact>
