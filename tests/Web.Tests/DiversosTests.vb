@@ -328,6 +328,7 @@ Public Class DiversosTests
         Dim nif = NovoNIF()
         d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NumeroContribuinte, NumID, Email, Fk_Escola, Apagado) VALUES (@p0, @p1, @p2, @p3, 1, 0)", "Imp " & u, nif, "BI" & u, u & "@example.org")
         Abre("lblDiversos", "TabDocentes")
+        Assert.True(d.Value("MenuDocentes1.btImportar").Visible)
         d.Click("MenuDocentes1.btImportar")
         Dim e = Ok(d.Click("JImportarDocente.btImportar"))
         Assert.True(e.Messages.Count = 1 AndAlso e.Messages(0).EndsWith(" docente(s) importado(s)."), String.Join(vbLf, e.Messages))
