@@ -513,7 +513,12 @@ Public Class DiversosTests
         Dim i = Linha(d.Grid("DGSalas"), "dgtNomeSala", "Sala " & u)
         Ok(d.SetCell("DGSalas", i, "dgtLutacao", "40"))
         Assert.Equal(40, CInt(Um(REC, "SELECT Lutacao FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u)))
+        ' A room chosen for an exam is not deleted.
+        Dim uso = d.Sql(REC, "INSERT INTO SalaNoExame (Fk_SalaParaExame, Fk_ExameRecuperacao) SELECT Pk_SalaParaExame, 0 FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u)
         d.ClickCell("DGSalas", i, "dgtNomeSala")
+        Assert.Contains("Esta sala está em uso, não pode ser apagada.", d.Click("btApagar").Messages)
+        d.Answer("OK")
+        d.Sql(REC, "DELETE FROM SalaNoExame WHERE Pk_SalaNoExame = @p0", uso)
         Ok(d.Click("btApagar"))
         Assert.Null(Um(REC, "SELECT Pk_SalaParaExame FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u))
         d.Sair()
