@@ -79,7 +79,7 @@ Public Class DiversosTests
         Assert.Empty(d.Click("btSave").Errors)
         Dim g = d.Grid("DGEpocas")
         Dim i = Linha(g, "dgtNomeEpoca", u)
-        Assert.True(i >= 0, String.Join(";", g.Rows.Select(Function(x) String.Join(",", x))) & "|" & String.Join(";", d.Screen().Forms))
+        Assert.True(i >= 0)
         Assert.Equal(2026, CInt(Um(REC, "SELECT Ano FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u)))
 
         d.Click("btAddEpoca")
@@ -90,10 +90,8 @@ Public Class DiversosTests
 
         Ok(d.SetCell("DGEpocas", i, "dgtAtivo", "True"))
         Ok(d.SetCell("DGEpocas", i, "ckbBloq", "True"))
-        Dim dbg = String.Join(",", d.Grid("DGEpocas").Rows(i))
         Dim r = d.Query(REC, "SELECT Activo, Bloqueado FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u).Rows(0)
-        Assert.True(CBool(r(0)), dbg)
-        Assert.True(CBool(r(1)))
+        Assert.True(CBool(r(0)) AndAlso CBool(r(1)))
         ' Closed, the screen works on the active season, locked: registrations can't be saved.
         Ok(d.CloseForm())
         Assert.Contains(u & " (Bloqueada) (Ativa)", d.Value("cmbEpoca").Items)
