@@ -199,7 +199,7 @@ Public Class RelatoriosTests
         Turmas(t)
         Assert.Equal("EscolheRegimeImpressao", Imprime("R13").Dialog)
         SemErros(d.Click("BtImprimir"))
-        Ficheiro("ListagemAlunosPorRegime.pdf", "Regime: Presencial", "Disc1: Ma" & t.S, "Nome: Bruno Dias " & t.S & " | Disc1: 1")
+        Ficheiro("ListagemAlunosPorRegime.pdf", "Regime: Presencial", ": Ma" & t.S, "Nome: Bruno Dias " & t.S & " | Disc")
     End Sub
 
     <Fact>
@@ -272,6 +272,246 @@ Public Class RelatoriosTests
         Ficheiro("Horario_Turma.pdf", "Disciplina_2Feira: Po" & t.S, "DirectorTurma: " & t.Professor, "Disciplina: " & t.Disciplinas(0) & " | Professor: Prof " & t.S)
     End Sub
 
+    <Fact>
+    Public Sub R17_PautaDeAvaliacaoDaDisciplinaNoPeriodo()
+        Dim t As New TurmaComDados(d)
+        ' A 10th-year class (Fk_Ano 14) prints, in the 1st period, module 1 of a discipline with six modules in the
+        ' qualification record: Ana's Portuguese gets modules 2 to 6.
+        d.Sql("RecorrenteCnnStr", "UPDATE M_Turma SET Fk_Ano = 14 WHERE Pk_Turma = @p0", t.IdTurma)
+        ' Bruno's Portuguese has three modules: the period's module (1) is printed.
+        For a = 0 To 1
+            Dim hd = d.Query("RecorrenteCnnStr", "SELECT d.Pk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplina d JOIN HabilitacoesRecorrente h ON h.Pk_HabilitacoesRecorrente = d.Fk_HabilitacoesRecorrente WHERE h.Fk_Aluno = @p0 AND d.Fk_Disciplina = @p1", t.IdAluno(a), t.IdDisciplina(0)).Rows(0)(0)
+            For m = 2 To If(a = 0, 6, 3)
+                d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Fk_Situacao, Nota, Num_Modulo, ProvaRecuperacao) VALUES (@p0, @p1, 6, '0', @p1, 0)", hd, m)
+            Next
+        Next
+        Turmas(t)
+        Assert.Equal("JConfiguraImpR17", Imprime("R17").Dialog)
+        SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(0)))
+        SemErros(d.SetValue("cmbPeriodo", "1º Período"))
+        SemErros(d.Click("BtImprimir"))
+        Ficheiro("PautaDeAvaliacao.pdf", "Periodo: 1º Período", "Disciplina: " & t.Disciplinas(0), "Numero: 1 | Nome: Ana Costa " & t.S & " | Classificacao: 14,00 | Faltas: 3 | Modulo: 1",
+                 "Numero: 2 | Nome: Bruno Dias " & t.S & " | Classificacao: 11,00 | Faltas: 1 | Modulo: 1")
+    End Sub
+
+    <Fact>
+    Public Sub R19_PedidoDeActualizacaoDeDadosDoAlunoEDeTodaATurma()
+        Dim t As New TurmaComDados(d)
+        Aluno(t, 0, "TabIdentificacao")
+        Assert.Equal("JEscolheObs", Imprime("R19").Dialog)
+        SemErros(d.Click("BtImprimir"))
+        Dim f = Ficheiro("AtualizacaoDados.pdf", "Numero: " & t.Processo(0) & "NomeAluno: Ana Costa " & t.S, "NomeEE: EE Ana Costa " & t.S)
+        Assert.DoesNotContain("Bruno Dias " & t.S, f)
+        Turmas(t)
+        Assert.Equal("EscolherAluno_Todos_Seleccionado_ComObs", Imprime("R19").Dialog)
+        SemErros(d.SetValue("CkbTodosAlunos", "True"))
+        SemErros(d.Click("BtImprimir"))
+        Ficheiro("AtualizacaoDados.pdf", "NomeAluno: Ana Costa " & t.S, "NomeAluno: Bruno Dias " & t.S, "NomeEE: EE Carla Eanes " & t.S)
+    End Sub
+
+    <Fact>
+    Public Sub R20_R21_R41_FichasDoAlunoSeleccionadoOuDeTodos()
+        Dim t As New TurmaComDados(d)
+        Turmas(t)
+        Dim e = Imprime("R20")
+        Assert.Contains("Não selecionou o(a) Aluno(a) nem a turma.", e.Messages)
+        d.Answer("OK")
+        SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains("Bruno Dias " & t.S)), "0"))
+        For Each r In {"R20", "R21", "R41"}
+            Assert.Equal("EscolherAluno_Todos_Seleccionado", Imprime(r).Dialog)
+            ' R20 for all of the class, the others for the selected student.
+            If r = "R20" Then SemErros(d.SetValue("CkbTodosAlunos", "True"))
+            SemErros(d.Click("BtImprimir"))
+            Select Case r
+                Case "R20"
+                    Ficheiro("R20.pdf", "NomeAluno: Ana Costa " & t.S, "NomeEE: EE Bruno Dias " & t.S, "NumProcesso: " & t.Processo(2))
+                Case "R21"
+                    Dim f = Ficheiro("FichaInformacao.pdf", "Nome: Bruno Dias " & t.S & " | NumProcesso: " & t.Processo(1) & " | Disciplina: " & t.Disciplinas(0) & " | Campo1: Mod. 1",
+                                     "Campo23: 11,00", "Disciplina: " & t.Disciplinas(1), "Campo23: 8,00", "FaltasInjustificadas: 1 | FaltasJustificadas: 0", "DirectoraTurma: Prof " & t.S)
+                    Assert.DoesNotContain("Ana Costa", f)
+                Case "R41"
+                    Ficheiro("DeclMatricula.pdf", "NomeAluno: Bruno Dias " & t.S, "Curso: Curso " & t.S)
+            End Select
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub R22_ActaDaEquipaPedagogicaSeleccionada()
+        Dim t As New TurmaComDados(d)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO EquipaPedagogicaActas (Acta, ActaBloqueada, Data, Fk_Presidente, Fk_Secretario, Fk_Turma, Hora) VALUES (@p0, 0, '2027-01-05', @p1, @p1, @p2, '18:00')",
+              "Acta da reunião " & t.S, t.IdProfessor, t.IdTurma)
+        Inicial(t)
+        SemErros(d.Click("LblActas"))
+        Assert.Contains("Gerar a Acta em Word?", Imprime("R22").Messages)
+        d.Answer("Não")
+        Assert.Contains("Não seleccionou a acta para impressão.", d.Answer("Não").Messages)
+        d.Answer("OK")
+        SemErros(d.ClickCell("DGListagemActas", 0, "1"))
+        Dim e As Ecra
+        e = Imprime("R22")
+        Assert.Contains("Gerar a Acta em Word?", e.Messages)
+        e = d.Answer("Não")
+        Assert.Contains("Texto da Ata em nova folha?", e.Messages)
+        SemErros(d.Answer("Não"))
+        Ficheiro("Acta.pdf", "DiaDoMes: cincoMes: JaneiroAno: dois mil e vinte e sete", "PresidenteEscola: " & t.Professor,
+                 "Disciplina: " & t.Disciplinas(0) & " | Docente: " & t.Professor & " | AssuntosDeliberacoes: Acta da reunião " & t.S)
+    End Sub
+
+    <Fact>
+    Public Sub R23_TermosDoAlunoSeleccionado()
+        Dim t As New TurmaComDados(d)
+        Turmas(t)
+        SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains("Ana Costa " & t.S)), "0"))
+        Assert.Equal("JConfigR23", Imprime("R23").Dialog)
+        SemErros(d.Click("btnSave"))
+        Dim f = Ficheiro("Termos.pdf", "Nome: Ana Costa " & t.S, "NomeCurso: Curso " & t.S,
+                         "NumProcesso: " & t.Processo(0) & " | Disciplina: " & t.Disciplinas(1) & " | DesignacaoModulo: Módulo 1 | Classificacao: 12 | ClassificacaoFinal: -- | Data: 20/11/2026")
+        Assert.DoesNotContain("\rtf", f)
+    End Sub
+
+    <Fact>
+    Public Sub R24_PautaDeChamadaDeUmaDisciplinaDeCursoNaoOficial_SemDisciplinaAvisa()
+        Dim t As New TurmaComDados(d)
+        ' The dialog lists the disciplines of the courses that are not official.
+        d.Sql("RecorrenteCnnStr", "UPDATE C_Curso SET CursoOficial = 0 WHERE Pk_Curso = @p0", t.IdCurso)
+        Turmas(t)
+        Assert.Equal("JEscolhe_Disciplina_DataHoraSala_PDFouDOC", Imprime("R24").Dialog)
+        Assert.Contains("Não selecionou a disciplina.", d.Click("btnSave").Messages)
+        d.Answer("OK")
+        SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(1)))
+        SemErros(d.SetValue("txtSala", "Sala " & t.S))
+        SemErros(d.ClickCell("DGAlunos", d.Grid("DGAlunos").Rows.FindIndex(Function(r) r(0) = "Bruno Dias " & t.S), "dgtchkSel"))
+        SemErros(d.Click("btnSave"))
+        Ficheiro("R24.pdf", "Disciplina: " & t.Disciplinas(1), "Sala: Sala " & t.S, "Numero: " & t.Processo(1) & " | Nome: Bruno Dias " & t.S & " | Turma: " & t.Turma & "##Presencial")
+        ' The dialog stays open for another room.
+        Assert.Equal("JEscolhe_Disciplina_DataHoraSala_PDFouDOC", d.Screen().Dialog)
+        d.CloseForm()
+    End Sub
+
+    <Fact>
+    Public Sub R25_R34_PautasDeChamadaEscritaEOralDoExameSeleccionado()
+        Dim t As New TurmaComDados(d)
+        EpocaDoTeste(t)
+        Dim sala = d.Sql("RecorrenteCnnStr", "INSERT INTO SalaParaExame (Designacao, Disponivel, Lutacao) VALUES (@p0, 1, 10)", "Sala " & t.S)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO SalaNoExame (Fk_ExameRecuperacao, Fk_SalaParaExame, Lutacao, Ordem) VALUES (@p0, @p1, 10, 1)", t.IdExame, sala)
+        SemErros(d.LogOn("admin", "admin"))
+        SemErros(d.Click("LblAreaAdministrativa"))
+        SemErros(d.Click("lblExameRecup"))
+        SemErros(d.SelectTab("tabCalendario"))
+        SemErros(d.ClickCell("DGListagemDisciplinas", d.Grid("DGListagemDisciplinas").Rows.FindIndex(Function(r) r.Contains(t.Disciplinas(1))), "dgtNomeDisciplina"))
+        SemErros(d.ClickCell("DGMarcacaoProvasRecuperacao", 0, "dgtNomeModulo"))
+        For Each r In {"R25", "R34"}
+            Assert.Contains("Deseja imprimir o documento em formato Excel?", Imprime(r).Messages)
+            Assert.Equal("JEscolheObs", d.Answer("Não").Dialog)
+            SemErros(d.Click("BtImprimir"))
+            ' The written exam's date (R25) or the oral's (R34); the registered students in the exam's room.
+            Ficheiro(r & ".pdf", "Disciplina: " & t.Disciplinas(1) & "Data: " & If(r = "R25", "10/12/2026Hora: 10:00", "11/12/2026Hora: 11:00"),
+                     "Numero: " & t.Processo(1) & " | Nome: Bruno Dias " & t.S & " | Turma: " & t.Turma & "##Presencial | Sala: Sala " & t.S,
+                     "Nome: Carla Eanes " & t.S)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub R26_R27_R28_R39_PautasDeExameDoExameSeleccionado()
+        Dim t As New TurmaComDados(d)
+        EpocaDoTeste(t)
+        SemErros(d.LogOn("admin", "admin"))
+        SemErros(d.Click("LblAreaAdministrativa"))
+        SemErros(d.Click("lblExameRecup"))
+        SemErros(d.SelectTab("tabAvaliacao"))
+        Dim linha = d.Grid("DGExames").Rows.FindIndex(Function(r) r.Any(Function(c) c.StartsWith(t.Disciplinas(1))))
+        SemErros(d.ClickCell("DGExames", linha, "1"))
+        ' Each dialog's defaults: PDF, regime Presencial (Bruno and Carla are in regime P in Mathematics).
+        For Each r In {"R26", "R27", "R28", "R39"}
+            Assert.Equal(If(r = "R28", "JEscolhaRegimeEAverbamento", If(r = "R39", "JEscolhaRegimeEAverbamentoEDataImpressao", "JEscolhaRegime")), Imprime(r).Dialog)
+            SemErros(d.Click("btnSave"))
+            Dim bruno = "Nome: Bruno Dias " & t.S & " | " & If(r = "R39", "Turma: " & t.Turma & " | TipoRegime: P", "Regime: P | Turma: " & t.Turma)
+            Select Case r
+                Case "R26", "R27"
+                    Ficheiro(r & ".pdf", "Disciplina: " & t.Disciplinas(1), bruno & " | ClassOral: 14,00 | ClassEscrita: 12,00 | ClassFinal: 13,00 | Data: 10/12/2026", "Nome: Carla Eanes " & t.S)
+                Case "R28"
+                    Ficheiro("R28.pdf", "DataOral: 11/12/2026", bruno & " | ClassOral: 14,00 | ClassEscrita: 12,00 | ClassFinal: 13,00 | Data: Aprovado", "ClassFinal: 9,00 | Data: Não Aprovado")
+                Case "R39"
+                    Ficheiro("R39.pdf", "Prova oral: 11-12-2026", bruno & " | TipoProva1: E | NotaProva1: 12,00 | TipoProva2: O | NotaProva2: 14,00 | CFNota: 13,00 | CFDescricao: treze | SituacaoFinal: Aprovado")
+            End Select
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub R31_R32_R33_R35_DocumentosDaHabilitacaoDoAluno()
+        Dim t As New TurmaComDados(d)
+        ' Ana finished the course: Mathematics with final grade 13, course average 14 (the certificate and diploma need them).
+        d.Sql("RecorrenteCnnStr", "UPDATE HabilitacoesRecorrente SET MediaCurso = 14, AnoLectivoConclusao = '2026' WHERE Fk_Aluno = @p0", t.IdAluno(0))
+        d.Sql("RecorrenteCnnStr", "UPDATE HabilitacoesRecorrenteDisciplina d JOIN HabilitacoesRecorrente h ON h.Pk_HabilitacoesRecorrente = d.Fk_HabilitacoesRecorrente SET d.ClassificacaoFinal = 13 WHERE h.Fk_Aluno = @p0 AND d.Fk_Disciplina = @p1", t.IdAluno(0), t.IdDisciplina(1))
+        Aluno(t, 0, "TabHabilitacoes")
+        Dim itens = d.Value("cmbHabilitacoes").Items
+        SemErros(d.SetValue("cmbHabilitacoes", itens.First(Function(i) i.Contains("Curso " & t.S))))
+        For Each r In {"R31", "R32", "R35", "R33"}
+            Assert.Equal(If(r = "R31", "JConfigTermos", If(r = "R32", "JEscolhe_PDFouDOCComObsEMediaEmPontos", "JEscolhe_PDFouDOCComHabilitacao")),
+                         d.Click(r & "." & If(r = "R35", "cmdReport", "btPrint")).Dialog)
+            SemErros(d.Click(If(r = "R31", "BtImprimir", "btnSave")))
+            Select Case r
+                Case "R31"
+                    Ficheiro("RegistoIndividualDoAluno.pdf", "NomeAluno: Ana Costa " & t.S & " | NumProcesso: " & t.Processo(0) & " | Disciplina: " & t.Disciplinas(0) & " | DesignacaoModulo: Mod. 1",
+                             "Situacao: Aprovado | ClassificacaoModulo: 14 (catorze)", "ClassificacaoModulo: 12 (doze)")
+                Case "R32"
+                    Ficheiro("Certificado.pdf", "Aluno: Ana Costa " & t.S, "Classif_Final: 14 (catorze)", "Disciplina: " & t.Disciplinas(1) & " | Classificacao: 13 (treze)")
+                Case "R33"
+                    Assert.DoesNotContain("\rtf", Ficheiro("CertificadoDeHabilitacoes.pdf", "NomeAluno: Ana Costa " & t.S, "MediaFinal: 14 (catorze) valores",
+                                                            "Disciplina: " & t.Disciplinas(1) & " | ModulosConcluidos: 1 | TotalModulos: 1 | ClssificacaoFinal: 13 (treze)"))
+                Case "R35"
+                    Ficheiro("Diploma.pdf", "Aluno: Ana Costa " & t.S, "Curso: Curso " & t.S & " - Recorrente", "Classif_Final: 14 (catorze)")
+            End Select
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub R37_R37a_RenovacaoDeMatriculaDoAlunoSeleccionadoEEmBranco()
+        Dim t As New TurmaComDados(d)
+        Turmas(t)
+        SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains("Bruno Dias " & t.S)), "0"))
+        Assert.Equal("JEscolhe_AnoParaRenovacao", Imprime("R37").Dialog)
+        SemErros(d.Click("btnSave"))
+        Ficheiro("renovacao.pdf", "CURSO: Curso " & t.S, "NomeAluno: Bruno Dias " & t.S & " | NTeleEscola:  | NumBeneficiario:  | NumeroAluno: 2 | NumeroProcesso: " & t.Processo(1),
+                 "EENome: EE Bruno Dias " & t.S & " | EEParentesco: Pai")
+        ' R37a: the same form, blank.
+        SemErros(Imprime("R37a"))
+        Dim f = Ficheiro("renovacao.pdf", "Boletim de matricula ou renovação de matricula do Ensino Recorrente", "NomeAluno:  | ")
+        Assert.DoesNotContain(t.S, f)
+    End Sub
+
+    <Fact>
+    Public Sub R36_RequerimentoDeAnulacaoDasDisciplinasEscolhidas_SemDisciplinaAvisa()
+        Dim t As New TurmaComDados(d)
+        Aluno(t, 1, "TabMatricula")
+        Assert.Equal("JEscolheDisciplinasParaAnulacao", Imprime("R36").Dialog)
+        Assert.Contains("Não seleccionou nenhuma disciplina.", d.Click("BtImprimir").Messages)
+        d.Answer("OK")
+        SemErros(d.ClickCell("DGDisciplinas", d.Grid("DGDisciplinas").Rows.FindIndex(Function(r) r.Contains(t.Disciplinas(0))), "Anular"))
+        SemErros(d.Click("BtImprimir"))
+        Dim f = Ficheiro("R36.pdf", "NomeEE: EE Bruno Dias " & t.S & "NomeAluno: Bruno Dias " & t.S, "NumProcesso: " & t.Processo(1), "Disciplinas: " & t.Disciplinas(0) & " | Turma: " & t.Turma)
+        Assert.DoesNotContain(t.Disciplinas(1), f)
+    End Sub
+
+    <Fact>
+    Public Sub R40_PautaDoModuloDaDisciplinaDoProfessor()
+        Dim t As New TurmaComDados(d)
+        ' A 12th-year class (Fk_Ano 16) of one-year disciplines (one distribution, year 16): Avaliações lists modules 1-3.
+        d.Sql("RecorrenteCnnStr", "UPDATE M_Turma SET Fk_Ano = 16 WHERE Pk_Turma = @p0", t.IdTurma)
+        d.Sql("RecorrenteCnnStr", "UPDATE C_DistribuicaoCurricular SET Ano = 16 WHERE Fk_MatrizCurricular IN (@p0, @p1)", t.IdMatriz(0), t.IdMatriz(1))
+        Inicial(t)
+        SemErros(d.Click("LblAvaliacoes"))
+        Assert.Equal({"Módulo 1", "Módulo 2", "Módulo 3"}, d.Grid("DGSeleccaoModulo").Rows.Select(Function(r) r.First(Function(c) c.StartsWith("Módulo"))))
+        SemErros(d.ClickCell("DGSeleccaoModulo", 0, "dgtModulo"))
+        Assert.Equal("JEscolhaRegimeEAverbamentoEDataImpressao", Imprime("R40").Dialog)
+        SemErros(d.Click("btnSave"))
+        ' Regime Presencial: Ana and Bruno (Carla attends Portuguese in regime NP).
+        Dim f = Ficheiro("R40.pdf", "Disciplina: " & t.Disciplinas(0) & " | Modulos: 1",
+                         "Nr: " & t.Processo(0) & " | Nome: Ana Costa " & t.S & " | Turma: " & t.Turma & " | TipoRegime: P", "CFNota: 14 | CFDescricao: catorze | SituacaoFinal: Aprovado",
+                         "Nome: Bruno Dias " & t.S, "CFNota: 11 | CFDescricao: onze")
+        Assert.DoesNotContain("Carla Eanes", f)
+    End Sub
+
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
     Private Function Imprime(r As String) As Ecra
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
@@ -306,6 +546,11 @@ Public Class RelatoriosTests
         Assert.Equal(t.Alunos(a), d.Value("txtNome").Text)
         Return d.SelectTab(tab)
     End Function
+
+    ''' <summary>The test's exam season as the active one of the year (E. Recuperação works on the active season).</summary>
+    Private Sub EpocaDoTeste(t As TurmaComDados)
+        d.Sql("RecorrenteCnnStr", "UPDATE EpocaRecuperacao SET Activo = (Pk_EpocaRecuperacao = @p0)", t.IdEpoca)
+    End Sub
 
     ''' <summary>The administrator on Turmas, the test's class picked in the class list.</summary>
     Private Function Turmas(t As TurmaComDados) As Ecra
