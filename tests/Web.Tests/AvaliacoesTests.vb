@@ -10,7 +10,7 @@ Public Class TurmaDT
     Public ReadOnly S As String = Guid.NewGuid().ToString("N").Substring(0, 8)
     Public ReadOnly Login As String = "dt" & S
     Public ReadOnly Senha As String = "senha" & S
-    Public IdProfessor, IdTurma As Integer
+    Public IdProfessor, IdColega, IdTurma, IdOferta, IdTurno As Integer
     Public IdAluno(1), IdLinhaMatricula(1), IdHabModulo1(1) As Integer
 
     Public Sub New(d As Driver)
@@ -19,21 +19,21 @@ Public Class TurmaDT
         d.Sql("ConexaoUtilizadores", "INSERT INTO NomesUtilizadores (FK_Utilizador, Nome) VALUES (@p0, @p1)", u, "Professor " & S)
         IdProfessor = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NomeReduzido, Fk_Escola, Apagado, Email) VALUES (@p0, @p1, 1, 0, @p2)", "Professor " & S, "Prof " & S, Login & "@example.org")
         d.Sql("IdentCnnStr", "INSERT INTO D_LigacaoUtilizadorProfessor (Fk_Professor, Fk_Utilizador) VALUES (@p0, @p1)", IdProfessor, u)
-        d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NomeReduzido, Fk_Escola, Apagado, Email) VALUES (@p0, @p1, 1, 0, @p2)", "Colega " & S, "Col " & S, "colega" & S & "@example.org")
+        IdColega = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NomeReduzido, Fk_Escola, Apagado, Email) VALUES (@p0, @p1, 1, 0, @p2)", "Colega " & S, "Col " & S, "colega" & S & "@example.org")
         Dim curso = d.Sql("RecorrenteCnnStr", "INSERT INTO C_Curso (Nome, Abreviatura, Fk_Escola) VALUES (@p0, @p1, 1)", "Curso " & S, "C" & S)
         Dim disciplina = d.Sql("RecorrenteCnnStr", "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Português " & S, "PT" & S)
         Dim matriz = d.Sql("RecorrenteCnnStr", "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, 1)", curso, disciplina)
         d.Sql("RecorrenteCnnStr", "INSERT INTO C_DistribuicaoCurricular (Ano, Fk_MatrizCurricular, Fk_Escola, Ordem) VALUES (16, @p0, 1, 1)", matriz)
         IdTurma = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, Fk_ProfessorDirectorTurma, FK_Escola) VALUES (@p0, 2026, 16, @p1, 1)", "T" & S, IdProfessor)
-        Dim oferta = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, 1, 10, 5)", IdTurma, matriz)
-        Dim turno = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", oferta)
-        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", IdProfessor, turno)
+        IdOferta = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, 1, 10, 5)", IdTurma, matriz)
+        IdTurno = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", IdOferta)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", IdProfessor, IdTurno)
         For i = 0 To 1
             Dim processo = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 FROM I_IdentAluno").Rows(0)(0))
             IdAluno(i) = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento, Email) VALUES (@p0, @p1, 1, '2000-01-01', @p2)", "Aluno" & i & " " & S, processo, "aluno" & i & S & "@example.org")
             Dim ee = d.Sql("RecorrenteCnnStr", "INSERT INTO D_EncarregadoEducacao (Nome, Email) VALUES (@p0, @p1)", "EE" & i & " " & S, "ee" & i & S & "@example.org")
             Dim matricula = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva, EncarregadoEducacao) VALUES (@p0, @p1, 1, '2026-09-14', 1, @p2)", IdAluno(i), i + 1, ee)
-            IdLinhaMatricula(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 6)", matricula, turno)
+            IdLinhaMatricula(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 6)", matricula, IdTurno)
             Dim h = d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrente (Fk_Aluno, Fk_Curso) VALUES (@p0, @p1)", IdAluno(i), curso)
             Dim hd = d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, Fk_Disciplina, Fk_GrupoOpcaoDisciplina, NomeDisciplina) VALUES (@p0, @p1, 0, @p2)", h, disciplina, "Português " & S)
             For m = 3 To 1 Step -1
@@ -108,6 +108,16 @@ Public Class AvaliacoesTests
         Dim globais = d.Grid("DGDisc")
         Assert.Equal("Português " & t.S, globais.Cell(0, "dgtDisciplina"))
         Assert.Equal("15", globais.Cell(0, "dgt12M1"))
+
+        ' The class's other teacher, not its DT, has no Classificações Globais tab.
+        Dim u = d.Sql("ConexaoUtilizadores", "INSERT INTO Utilizador (Login, Password) VALUES (@p0, @p1)", "co" & t.S, t.Senha)
+        d.Sql("ConexaoUtilizadores", "INSERT INTO UtilizadorNoPerfil (FK_Utilizador, FK_PerfilDaAplicacao) VALUES (@p0, 2)", u)
+        d.Sql("ConexaoUtilizadores", "INSERT INTO NomesUtilizadores (FK_Utilizador, Nome) VALUES (@p0, @p1)", u, "Colega " & t.S)
+        d.Sql("IdentCnnStr", "INSERT INTO D_LigacaoUtilizadorProfessor (Fk_Professor, Fk_Utilizador) VALUES (@p0, @p1)", t.IdColega, u)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", t.IdColega, t.IdTurno)
+        Assert.True(d.LogOn("co" & t.S, t.Senha).LoggedOn)
+        d.Click("LblAvaliacoes")
+        Assert.Equal({"Classificações", "Percurso", "Agenda"}, d.Value("TabAvaliacoes").Items)
         d.Sair()
     End Sub
 
@@ -167,13 +177,45 @@ Public Class AvaliacoesTests
         d.Answer("Não")
         Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT 1 FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
 
+        ' Editing asks the texts again and keeps the entry.
+        d.SetValue("lstActividades", item)
+        d.Click("Editar")
+        d.SetValue("TextBox", "Teste corrigido")
+        d.Answer("OK")
+        d.Answer("OK")
+        d.Answer("OK")
+        item = "10:10-10:55 Português " & t.S & ": Teste corrigido"
+        Assert.Equal({item}, d.Value("lstActividades").Items)
+        Assert.Equal("Teste corrigido", CStr(d.Query("RecorrenteCnnStr", "SELECT Descricao FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Cast(Of DataRow).Single()(0)))
+
+        ' A colleague's entry of the day; the teacher deletes his own, not the colleague's.
+        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorAgenda (Data, Descricao, Fk_Disciplina, Fk_Professor, Fk_Turma, HoraInicio, HoraTermo) SELECT Data, 'Visita', Fk_Disciplina, @p0, Fk_Turma, '14:10', '14:55' FROM ProfessorAgenda WHERE Fk_Turma = @p1", t.IdColega, t.IdTurma)
         d.SetValue("lstActividades", item)
         e = d.Click("Eliminar")
         Assert.Contains("Eliminar registo?", e.Messages)
         d.Answer("Sim")
-        Assert.Empty(d.Value("lstActividades").Items)
-        Assert.Equal("", d.Value("lblDiasMarcados").Text)
-        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT 1 FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
+        Dim colega = "14:10-14:55 Português " & t.S & ": Visita"
+        Assert.Equal({colega}, d.Value("lstActividades").Items)
+        d.SetValue("lstActividades", colega)
+        e = d.Click("Eliminar")
+        Assert.Contains("Não pode alterar o registo selecionado, pois pertence a outro docente.", e.Messages)
+        d.Answer("OK")
+        Assert.Equal({CStr(t.IdColega)}, d.Query("RecorrenteCnnStr", "SELECT Fk_Professor FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Cast(Of DataRow).Select(Function(x) CStr(x(0))))
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub AgendaMarcaUmaAulaDoHorarioDoDia()
+        Dim t As New TurmaDT(d)
+        d.Sql("RecorrenteCnnStr", "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, @p3, 3)", Today, t.IdOferta, t.IdTurno, t.IdTurma)
+        Entra(t, "LblAvaliacoes")
+        d.SelectTab("TabAgenda")
+        Dim aula = "10:10-10:55 Português " & t.S & " (Professor " & t.S & ", )"
+        Assert.Equal({aula}, d.Value("lstHorario").Items)
+        d.SetValue("lstHorario", aula)
+        d.Click("Marcar aula")
+        Assert.Equal({"10:10-10:55 Português " & t.S & ": Teste de Português " & t.S & ", Professor " & t.S}, d.Value("lstActividades").Items)
+        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT 1 FROM ProfessorAgenda WHERE Fk_Turma = @p0 AND HoraInicio = '10:10'", t.IdTurma).Rows.Count)
         d.Sair()
     End Sub
 
@@ -204,14 +246,23 @@ Public Class AvaliacoesTests
         d.Answer("OK")
         EscreveConvocatoria(t, False)
         Assert.Equal({"05/01/2027|18:00"}, d.Grid("DGListagemActas").Rows.Select(Function(r) r(1) & "|" & r(2)))
-        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EquipaPedagogicaActas WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
+        Dim acta = d.Query("RecorrenteCnnStr", "SELECT Pk_EquipaPedagogicaActas FROM EquipaPedagogicaActas WHERE Fk_Turma = @p0", t.IdTurma).Rows(0)(0)
 
+        ' A member taken out of the minutes is deleted at once.
         d.ClickCell("DGListagemActas", 0, "1")
+        d.ClickCell("DGOutrosElemtosActa", 0, "1")
+        e = d.Click("Convocatoria1.BtApagar")
+        Assert.Contains("Apagar o Elemento seleccionado?", e.Messages)
+        d.Answer("Sim")
+        Assert.Empty(d.Grid("DGOutrosElemtosActa").Rows)
+        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EquipaPedagogicaActasOutrosElementos WHERE Fk_EquipaPedagogicaActas = @p0", acta).Rows.Count)
+
         e = d.Click("ListagemActas5.BtApagar")
         Assert.Contains("Apagar a Convocatória seleccionada?", e.Messages)
         d.Answer("Sim")
         Assert.Empty(d.Grid("DGListagemActas").Rows)
         Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EquipaPedagogicaActas WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
+        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EquipaPedagogicaActasOrdemTrabalhos WHERE Fk_EquipaPedagogicaActas = @p0", acta).Rows.Count)
         d.Sair()
     End Sub
 
@@ -229,6 +280,8 @@ Public Class AvaliacoesTests
         Assert.Equal("Acta da reunião", d.Value("TxtTextoActa").Text)
         Assert.False(d.Value("Convocatoria1.BtGravar").Enabled)
 
+        ' The colleague teaches the class too: each teacher gets the convocation.
+        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", t.IdColega, t.IdTurno)
         Dim eml = Emails(Sub()
                              Dim e = d.Click("btE")
                              Assert.Contains("Deseja enviar a convocatória por email a todos os professores da turma?", e.Messages)
@@ -236,8 +289,9 @@ Public Class AvaliacoesTests
                              Assert.Contains("Email enviado com sucesso.", e.Messages)
                              d.Answer("OK")
                          End Sub)
-        Dim m = Assert.Single(eml)
-        Assert.Contains("To: " & t.Login & "@example.org", m)
+        Assert.Equal(2, eml.Count)
+        Assert.Single(eml, Function(x) x.Contains("To: colega" & t.S & "@example.org"))
+        Dim m = Assert.Single(eml, Function(x) x.Contains(vbLf & "To: " & t.Login & "@example.org"))
         Assert.Contains("Subject: =?utf-8?Q?Reuni=C3=A3o=20Conselho=20de=20Turma?=", m)
         Dim corpo = Text.Encoding.UTF8.GetString(Convert.FromBase64String(m.Substring(m.IndexOf(vbCrLf & vbCrLf) + 4)))
         Assert.Contains("no dia 05-01-2027, pelas 18:00 horas", corpo)
@@ -355,6 +409,7 @@ Public Class AvaliacoesTests
     <Fact>
     Public Sub EmailAosAlunosEEncarregadosDaTurmaEApagadoDosEnviados()
         Dim t As New TurmaDT(d)
+        d.Sql("RecorrenteCnnStr", "UPDATE D_EncarregadoEducacao SET Email = '' WHERE Nome = @p0", "EE1 " & t.S)
         Entra(t, "lblEmails")
         d.SelectTab("TabPage2")
         Assert.Equal(2, d.Grid("DGAlunos").Rows.Count)
@@ -365,20 +420,23 @@ Public Class AvaliacoesTests
         d.SetValue("txtTextoEmailTurma", "Aviso à turma.")
         d.SetValue("chkTodosAlunos", "True")
         d.SetValue("chkTodosEE", "True")
-        Dim eml = Emails(Sub() d.Click("btEnviarEmailTurma"))
-        Assert.Equal(4, eml.Count)
-        For Each para In {"aluno0", "ee0", "aluno1", "ee1"}
+        ' The guardian with no e-mail is named in a warning after the others are sent.
+        Dim eml = Emails(Sub() e = d.Click("btEnviarEmailTurma"))
+        Assert.Contains(e.Messages, Function(m) m.Contains("Aluno1 " & t.S & " (EE)"))
+        d.Answer("OK")
+        Assert.Equal(3, eml.Count)
+        For Each para In {"aluno0", "ee0", "aluno1"}
             Assert.Single(eml, Function(m) m.Contains("To: " & para & t.S & "@example.org"))
         Next
-        Assert.Equal(4, d.Grid("DGEmails").Rows.Count)
+        Assert.Equal(3, d.Grid("DGEmails").Rows.Count)
         Assert.All(d.Query("RecorrenteCnnStr", "SELECT Enviado FROM EmailEnviado WHERE Assunto_Email = @p0", "Turma " & t.S).Rows.Cast(Of DataRow), Sub(r) Assert.True(CBool(r(0))))
 
         d.ClickCell("DGEmails", 0, "dgtAssunto")
         e = d.Click("btApagar")
         Assert.Contains("Apagar o Email seleccionado?", e.Messages)
         d.Answer("Sim")
-        Assert.Equal(3, d.Grid("DGEmails").Rows.Count)
-        Assert.Equal(3, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EmailEnviado WHERE Assunto_Email = @p0", "Turma " & t.S).Rows.Count)
+        Assert.Equal(2, d.Grid("DGEmails").Rows.Count)
+        Assert.Equal(2, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EmailEnviado WHERE Assunto_Email = @p0", "Turma " & t.S).Rows.Count)
         d.Sair()
     End Sub
 End Class
