@@ -380,9 +380,11 @@ Public Class RelatoriosTests
         d.Answer("OK")
         SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(1)))
         SemErros(d.SetValue("txtSala", "Sala " & t.S))
-        SemErros(d.ClickCell("DGAlunos", d.Grid("DGAlunos").Rows.FindIndex(Function(r) r(0) = "Bruno Dias " & t.S), "dgtchkSel"))
+        ' Todos ticks every student of the discipline.
+        SemErros(d.Click("ckbTodos"))
         SemErros(d.Click("btnSave"))
-        Ficheiro("R24.pdf", "Disciplina: " & t.Disciplinas(1), "Sala: Sala " & t.S, "Numero: " & t.Processo(1) & " | Nome: Bruno Dias " & t.S & " | Turma: " & t.Turma & "##Presencial")
+        Ficheiro("R24.pdf", "Disciplina: " & t.Disciplinas(1), "Sala: Sala " & t.S, "Numero: " & t.Processo(1) & " | Nome: Bruno Dias " & t.S & " | Turma: " & t.Turma & "##Presencial",
+                 "Nome: Ana Costa " & t.S, "Nome: Carla Eanes " & t.S)
         ' The dialog stays open for another room.
         Assert.Equal("JEscolhe_Disciplina_DataHoraSala_PDFouDOC", d.Screen().Dialog)
         d.CloseForm()
