@@ -287,6 +287,8 @@ Public Class RelatoriosTests
         Next
         Turmas(t)
         Assert.Equal("JConfiguraImpR17", Imprime("R17").Dialog)
+        Assert.Contains("Tem que selecionar uma disciplina.", d.Click("BtImprimir").Messages)
+        d.Answer("OK")
         SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(0)))
         SemErros(d.SetValue("cmbPeriodo", "1º Período"))
         SemErros(d.Click("BtImprimir"))
@@ -358,9 +360,11 @@ Public Class RelatoriosTests
     End Sub
 
     <Fact>
-    Public Sub R23_TermosDoAlunoSeleccionado()
+    Public Sub R23_TermosDoAlunoSeleccionado_SemAlunoAvisa()
         Dim t As New TurmaComDados(d)
         Turmas(t)
+        Assert.Contains("Não indicou o Aluno.", Imprime("R23").Messages)
+        d.Answer("OK")
         SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains("Ana Costa " & t.S)), "0"))
         Assert.Equal("JConfigR23", Imprime("R23").Dialog)
         SemErros(d.Click("btnSave"))
