@@ -349,11 +349,8 @@ Public Class RelatoriosTests
         Assert.Contains("Não seleccionou a acta para impressão.", d.Answer("Não").Messages)
         d.Answer("OK")
         SemErros(d.ClickCell("DGListagemActas", 0, "1"))
-        Dim e As Ecra
-        e = Imprime("R22")
-        Assert.Contains("Gerar a Acta em Word?", e.Messages)
-        e = d.Answer("Não")
-        Assert.Contains("Texto da Ata em nova folha?", e.Messages)
+        Assert.Contains("Gerar a Acta em Word?", Imprime("R22").Messages)
+        Assert.Contains("Texto da Ata em nova folha?", d.Answer("Não").Messages)
         SemErros(d.Answer("Não"))
         Ficheiro("Acta.pdf", "DiaDoMes: cincoMes: JaneiroAno: dois mil e vinte e sete", "PresidenteEscola: " & t.Professor,
                  "Disciplina: " & t.Disciplinas(0) & " | Docente: " & t.Professor & " | AssuntosDeliberacoes: Acta da reunião " & t.S)
