@@ -27,7 +27,7 @@ Public Class TurmaDeTeste
         IdOfertaTurno = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", IdOfertaCurricular)
         d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio, Fim) VALUES (@p0, @p1, 1, '2026-09-01', '2027-08-31')", IdProfessor, IdOfertaTurno)
         For i = 0 To 1
-            Processo(i) = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 FROM I_IdentAluno").Rows(0)(0))
+            Processo(i) = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 + FLOOR(RAND() * 1000) FROM I_IdentAluno").Rows(0)(0))
             IdAluno(i) = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento) VALUES (@p0, @p1, 1, '2000-01-01')", "Aluno" & i & " " & S, Processo(i))
             IdMatricula(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, @p2, '1', '2026-09-14', '1')", IdAluno(i), IdTurma, i + 1)
             IdLinhaMatricula(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", IdMatricula(i), IdOfertaTurno)
