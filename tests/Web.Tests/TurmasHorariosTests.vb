@@ -1,0 +1,70 @@
+Imports Xunit
+
+''' <summary>Área Administrativa › Turmas (issue 17): the teachers of a class's disciplines and its timetable, driven as the
+''' administrator does, on a course, class and teacher each test makes with its own names.</summary>
+<Collection("Programa")>
+Public Class TurmasHorariosTests
+    Private Const R As String = "RecorrenteCnnStr"
+    Private ReadOnly d As Driver
+    Private ReadOnly t As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+
+    Public Sub New(f As ProgramaFixture)
+        d = f.Driver
+    End Sub
+
+#Region "Test data"
+    ''' <summary>A course of one discipline taught in the 1st year (minutes a week), logged on at Turmas with a new 10th-year class of
+    ''' that course selected; the class's key.</summary>
+    Private Function Turma(disciplina As String, nome As String) As Integer
+        Dim curso = "Curso " & nome
+        Dim idCurso = d.Sql(R, "INSERT INTO Curso (Nome, Abreviatura, CodigoInterno, CursoOficial, Cod_Me, Fk_Escola, Duracao) VALUES (@p0, @p0, @p1, 0, 0, 1, 3)", curso, nome)
+        Dim idDisc = d.Sql(R, "INSERT INTO Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", disciplina, Left(disciplina, 3).ToUpper())
+        Dim idMatriz = d.Sql(R, "INSERT INTO MatrizCurricular (Ativo, Fk_Curso, Fk_Disciplina, MatrizOficial, Ordem, Fk_GrupoOpcaoDisciplinar, Fk_ComponenteFormacao, Fk_TipoAvaliacao, CargaHorariaTotal) " &
+                             "VALUES (1, @p0, @p1, 1, 1, 0, 0, 3, 0)", idCurso, idDisc)
+        d.Sql(R, "INSERT INTO DistribuicaoCurricular (Ano, CargaHorariaMaxima, Fk_Escola, Fk_MatrizCurricular, Ordem) VALUES (1, 90, 1, @p0, 1)", idMatriz)
+        Dim e = d.LogOn("admin", "admin")
+        Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
+        d.Click("LblAreaAdministrativa")
+        Assert.Empty(d.Click("LblTurmas").Errors)
+        d.SelectTab("tabTempos")
+        Assert.Equal("JAddTurma", d.Click("BtNovo").Dialog)
+        d.SetValue("cmbCurriculo", curso)
+        d.SetValue("cmbAno", "10º Ano")
+        d.SetValue("txtTurma", nome)
+        Assert.Empty(d.Click("BtGravar").Errors)
+        Dim g = d.Grid("DGSeleccaoTurma")
+        Assert.Empty(d.ClickCell("DGSeleccaoTurma", g.Rows.FindLastIndex(Function(r) r(0) = nome), "0").Errors)
+        Return CInt(Um("SELECT Pk_Turma FROM Turma WHERE Designacao = @p0", nome))
+    End Function
+
+    Private Function Um(sql As String, ParamArray valores() As Object) As Object
+        Return d.Query(R, sql, valores).Rows(0)(0)
+    End Function
+
+    ''' <summary>The message the user is shown, answered; what follows the answer.</summary>
+    Private Function Diz(e As Ecra, mensagem As String, Optional botao As String = "OK") As Ecra
+        Assert.True(e.Messages.Contains(mensagem), String.Join(" | ", e.Messages.Concat(e.Errors)))
+        Return d.Answer(botao)
+    End Function
+#End Region
+
+    <Fact>
+    Public Sub Professores_AtribuiOProfessorAoTurnoDaDisciplina()
+        Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Prof " & t)
+        Dim turma = Me.Turma("Física " & t, "10P" & t)
+        d.SelectTab("tabCurriculo")
+        Assert.Equal("JAdicionaProfessor", d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtEdProf").Dialog)
+        d.Click("btAdiciona")
+        Diz(d.Click("btGuarda"), "Não selecionou um professor!")
+        d.SetValue("cmbDocente", "Prof " & t)
+        Dim e = d.Click("btGuarda")
+        Assert.Empty(e.Errors)
+        Assert.Equal({"Prof " & t, "1"}, d.Grid("DGProfessores").Rows(0).Take(2))
+        d.CloseForm()
+        Assert.Equal("Prof " & t, d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Cell(0, "dgtProfessor"))
+        Dim linha = d.Query(R, "SELECT pt.Activo, ot.Numero FROM ProfessorTurno pt JOIN OfertaTurno ot ON ot.Pk_OfertaTurno = pt.Fk_OfertaTurno " &
+                            "JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = ot.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0 AND pt.Fk_Professor = @p1", turma, prof).Rows
+        Assert.Equal(1, linha.Count)
+        Assert.True(CBool(linha(0)(0)))
+    End Sub
+End Class
