@@ -358,6 +358,48 @@ Public Class TurmasTests
     End Sub
 
     <Fact>
+    Public Sub Matriculas_DadosDoEncarregadoComAProfissaoEscolhida()
+        Dim curso = "Curso E " & t
+        Disciplina(Me.Curso(curso, "E" & t, False), "Física " & t, 1, 90)
+        Dim processo = Aluno("Rui " & t)
+        Dim idAluno = d.Query("IdentCnnStr", "SELECT Pk_IdentAluno FROM I_IdentAluno WHERE NumeroProcesso = @p0", processo).Rows(0)(0)
+        ' The mother has a name, a birthplace, an education and a profession but no NIF.
+        d.Sql("IdentCnnStr", "UPDATE I_IdentAluno SET Mae = @p0, Id_Nacionalidade_Mae = 1, Id_Naturalidade_Mae = 1, Codigo_Nivel_Mae = '4', Codigo_Socio_Mae = '1', Id_Freguesia_Residencia = 1, Id_Codigo_Postal = 1 WHERE Pk_IdentAluno = @p1", "Mãe " & t, idAluno)
+        Abre("LblTurmas")
+        Dim turma = NovaTurma(curso, "10E" & t)
+        Dim mat = d.Sql(R, "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, 1, 1, '2026-09-14', 1)", idAluno)
+        d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) SELECT @p0, t.Pk_OfertaTurno, 6 FROM OfertaTurno t JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p1", mat, turma)
+        Escolhe("10E" & t)
+        d.SelectTab("tabMatriculas")
+
+        Assert.Equal("JEncarregadoEduNew", d.ClickCell("DG", 0, "dgtEditarEd").Dialog)
+        Dim e = d.SetValue("CmbParentescoEncarregadoEducacao", "Mãe")
+        Assert.Empty(e.Errors)
+        Assert.Equal("Mãe " & t, d.Value("TxtNomeEncarregadoEducacao").Text)
+        Assert.Equal("", d.Value("TxtNIF").Text)
+        e = d.Click("BtGravar")
+        Assert.Contains("Não indicou o Distrito de Residência do Encarregado de Educação", String.Join(" ", e.Messages))
+        d.Answer("OK")
+
+        ' The profession is found by a word of its name and picked with a double click.
+        Assert.Equal("JSeleccionarProfissao", d.Click("btProcurarProfissao").Dialog)
+        d.SetValue("TxtProc", "escrit")
+        Assert.Equal({"> Empregado de escritório"}, d.Value("lstProfissao").Items)
+        d.Click("lstProfissao", twice:=True)
+        Assert.Equal("Empregado de escritório", d.Value("CmbProfissao").Text)
+        For Each c In {"CmbDistrito|Lisboa", "CmbConcelho|Lisboa", "CmbFreguesia|Arroios", "CmbFormacaoAcademica|Ensino secundário", "CmbSituacaoEmprego|Desempregado", "CmbComputador|Sim", "CmbContratoMinisterio|Prestação de serviços"}
+            d.SetValue(c.Split("|"c)(0), c.Split("|"c)(1))
+        Next
+        d.SetValue("txtObservacoes", "Obs " & t)
+        e = d.Click("BtGravar")
+        Assert.Empty(e.Errors)
+        Assert.True(e.Dialog Is Nothing, String.Join(" | ", e.Messages))
+
+        Dim ee = d.Query(R, "SELECT e.Nome, e.Tipo, e.Fk_Profissao, e.Fk_Freguesia, m.TemComputador, m.Fk_ContratoME, m.Observacoes FROM M_Matricula m JOIN EncarregadoEducacao e ON e.Pk_EncarregadoEducacao = m.EncarregadoEducacao WHERE m.Pk_Matricula = @p0", mat).Rows(0)
+        Assert.Equal({"Mãe " & t, "2", "2", "1", "True", "3", "Obs " & t}, ee.ItemArray.Select(Function(x) CStr(x)))
+    End Sub
+
+    <Fact>
     Public Sub Tempos_OsTemposLectivosDoAno()
         Abre("LblTurmas")
         d.SelectTab("tabTempos")
