@@ -400,6 +400,35 @@ Public Class TurmasTests
     End Sub
 
     <Fact>
+    Public Sub Turnos_AlunosDistribuidosPelosTurnos()
+        Dim curso = "Curso S " & t
+        Disciplina(Me.Curso(curso, "S" & t, False), "Inglês " & t, 1, 90)
+        Abre("LblTurmas")
+        Dim turma = NovaTurma(curso, "10S" & t)
+        d.SelectTab("tabCurriculo")
+        d.SetCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtTurnos", "2")
+        Dim turnos = "SELECT t.Pk_OfertaTurno FROM OfertaTurno t JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0 AND t.Numero = @p1"
+        Dim turno1 = Um(turnos, turma, 1), turno2 = Um(turnos, turma, 2)
+        Dim linhas As New List(Of Integer)
+        For Each nome In {"Ana " & t, "Rui " & t}
+            Dim idAluno = d.Query("IdentCnnStr", "SELECT Pk_IdentAluno FROM I_IdentAluno WHERE NumeroProcesso = @p0", Aluno(nome)).Rows(0)(0)
+            Dim mat = d.Sql(R, "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, @p1, 1, '2026-09-14', 1)", idAluno, linhas.Count + 1)
+            linhas.Add(d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 6)", mat, turno1))
+        Next
+        Escolhe("10S" & t)
+        d.SelectTab("tabTurnos")
+
+        d.ClickCell("DGSeleccaoDisciplinaTurnos", 0, "0")
+        Assert.Equal({"Ana " & t, "Rui " & t}, d.Grid("DGSeleccaoAlunoTurnos").Rows.Select(Function(r) r(1)))
+        Diz(d.SetCell("DGSeleccaoAlunoTurnos", 1, "dgtTurnoAluno", "3"), "Turno Inválido")
+        d.SetCell("DGSeleccaoAlunoTurnos", 1, "dgtTurnoAluno", "2")
+        Assert.Empty(d.Click("EscolhaAlunosTurnoNew1.BtGravar").Errors)
+        Assert.Equal({"1", "2"}, d.Grid("DGSeleccaoAlunoTurnos").Rows.Select(Function(r) r(2)))
+        Assert.Equal(turno1, Um("SELECT Fk_OfertaTurno FROM M_LinhaMatricula WHERE Pk_LinhaMatricula = @p0", linhas(0)))
+        Assert.Equal(turno2, Um("SELECT Fk_OfertaTurno FROM M_LinhaMatricula WHERE Pk_LinhaMatricula = @p0", linhas(1)))
+    End Sub
+
+    <Fact>
     Public Sub Tempos_OsTemposLectivosDoAno()
         Abre("LblTurmas")
         d.SelectTab("tabTempos")
