@@ -89,7 +89,7 @@ Partial Class NotaFinalPorDisciplinaNew
         Me.DGNotaFinalPorDisciplina.RowsDefaultCellStyle = DataGridViewCellStyle4
         Me.DGNotaFinalPorDisciplina.RowTemplate.DefaultCellStyle.FormatProvider = New System.Globalization.CultureInfo("pt-PT")
         Me.DGNotaFinalPorDisciplina.ScrollBars = Gizmox.WebGUI.Forms.ScrollBars.Vertical
-        Me.DGNotaFinalPorDisciplina.SelectionMode = Gizmox.WebGUI.Forms.DataGridViewSelectionMode.FullColumnSelect
+        Me.DGNotaFinalPorDisciplina.SelectionMode = Gizmox.WebGUI.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DGNotaFinalPorDisciplina.Size = New System.Drawing.Size(380, 361)
         Me.DGNotaFinalPorDisciplina.TabIndex = 0
         Me.DGNotaFinalPorDisciplina.UseInternalPaging = False
