@@ -88,4 +88,64 @@ Public Class AlunosHabilitacoesTests
         Assert.Equal({"Disc1 " & S}, d.Grid("DGNotaFinalPorDisciplina").Rows.Select(Function(x) x(1)))
         Assert.Equal(0, d.Query(R, sql, "Disc2 " & S).Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub NotasDosModulosGravaEApagaUmModulo()
+        Dim idAluno = Aluno("Ivo " & S & " Inacio", P + 1)
+        Dim hd = Habilitacao(idAluno, 12, 0, 0)
+        Abre(P + 1, "TabHabilitacoes")
+        d.ClickCell("DGNotaFinalPorDisciplina", 0, "dgtNomeDisciplina")
+        Assert.Equal({"Módulo 1", "Módulo 2", "Módulo 3"}, d.Grid("DGNotaPorModulo").Rows.Select(Function(x) x(0)))
+
+        ' A module grade under 10 is refused and nothing is saved.
+        d.SetCell("DGNotaPorModulo", 1, "dgtNotaModulo", "9")
+        Dim e = d.Click("ClassificacaoPorModuloNew1.btGravar")
+        Assert.Contains("Os seguintes módulos têm notas inválidas (devem ser entre 10 e 20):" & Environment.NewLine & "-Módulo 2", e.Messages)
+        d.Answer("OK")
+        Dim sql = "SELECT Nota, DataNota FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Fk_HabilitacoesRecorrenteDisciplinas = @p0 ORDER BY Fk_Modulo"
+        Assert.Equal(0D, CDec(d.Query(R, sql, hd).Rows(1)(0)))
+
+        d.SetCell("DGNotaPorModulo", 1, "dgtNotaModulo", "17")
+        d.SetCell("DGNotaPorModulo", 1, "dgtData", "15-07-2026")
+        e = d.Click("ClassificacaoPorModuloNew1.btGravar")
+        Assert.Empty(e.Errors)
+        Dim linhas = d.Query(R, sql, hd).Rows
+        Assert.Equal(17D, CDec(linhas(1)(0)))
+        Assert.Equal(New Date(2026, 7, 15), linhas(1)(1))
+        Assert.Equal(12D, CDec(linhas(0)(0)))
+
+        ' The third module deleted (administrator).
+        d.ClickCell("DGNotaPorModulo", 2, "dgtModulo")
+        Assert.Contains("Deseja apagar o modulo selecionado?", d.Click("btApagaModulo").Messages)
+        e = d.Answer("Sim")
+        Assert.Empty(e.Errors)
+        Assert.Equal(2, d.Query(R, sql, hd).Rows.Count)
+        Assert.Equal(2, d.Grid("DGNotaPorModulo").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ResultadosDaHabilitacaoGravados()
+        Dim idAluno = Aluno("Joana " & S & " Jesus", P + 2)
+        Dim hd = Habilitacao(idAluno, 12, 14, 15)
+        Abre(P + 2, "TabHabilitacoes")
+        d.SetValue("txtMediaCurso", "15")
+        d.SetValue("txtMediaAcessoEnsinoSuperior", "153")
+        ' A school year that isn't four digits is stored empty.
+        d.SetValue("txtAnoLectivoConclusao_AnoInicio", "202")
+        d.SetValue("mskData", "30-06-2026")
+        d.SetValue("txtLivroTermos", "3")
+        d.SetValue("txtFolhaTermos", "12")
+        Dim e = d.Click("DadosHabilitacoesNew1.btGravar")
+        Assert.Contains("Dados gravados com sucesso.", e.Messages)
+        d.Answer("OK")
+        Dim sql = "SELECT h.MediaCurso, h.MediaAcessoES, h.AnoLectivoConclusao, h.Data, h.TermoLivro, h.TermoFolha FROM HabilitacoesRecorrente h JOIN HabilitacoesRecorrenteDisciplina d ON d.Fk_HabilitacoesRecorrente = h.Pk_HabilitacoesRecorrente WHERE d.Pk_HabilitacoesRecorrenteDisciplinas = @p0"
+        Dim h = d.Query(R, sql, hd).Rows(0)
+        Assert.Equal({"15", "153", "", "30-06-2026", "3", "12"}, {CDec(h(0)).ToString("0"), CDec(h(1)).ToString("0"), CStr(h(2)), CDate(h(3)).ToString("dd-MM-yyyy"), CStr(h(4)), CStr(h(5))})
+
+        d.SetValue("txtAnoLectivoConclusao_AnoInicio", "2025")
+        Assert.Equal("26", d.Value("txtAnoLectivoConclusao_AnoFim").Text)
+        d.Click("DadosHabilitacoesNew1.btGravar")
+        d.Answer("OK")
+        Assert.Equal("2025", d.Query(R, sql, hd).Rows(0)(2))
+    End Sub
 End Class
