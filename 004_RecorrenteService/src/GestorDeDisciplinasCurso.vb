@@ -94,18 +94,18 @@ Public Class GestorDeDisciplinasCurso
       Dim d3 As DistribuicaoCurricular = lDist.Find(Function(x) x.Ano = 3)
 
       If d1 IsNot Nothing Then
-        ' The carga value must be numeric text here, because CInt throws on anything else.
-        d1.CargaHorariaMaxima = CInt(disc.carga10)
+        ' "--" is how GetDisciplinas shows a load of 0: Val reads it back as 0.
+        d1.CargaHorariaMaxima = CInt(Val(disc.carga10))
         d1.Save()
       End If
 
       If d2 IsNot Nothing Then
-        d2.CargaHorariaMaxima = CInt(disc.carga11)
+        d2.CargaHorariaMaxima = CInt(Val(disc.carga11))
         d2.Save()
       End If
 
       If d3 IsNot Nothing Then
-        d3.CargaHorariaMaxima = CInt(disc.carga12)
+        d3.CargaHorariaMaxima = CInt(Val(disc.carga12))
         d3.Save()
       End If
 

@@ -13,22 +13,32 @@ Public Class TurmasHorariosTests
     End Sub
 
 #Region "Test data"
-    ''' <summary>A course of one discipline taught in the 1st year (minutes a week), logged on at Turmas with a new 10th-year class of
-    ''' that course selected; the class's key.</summary>
-    Private Function Turma(disciplina As String, nome As String) As Integer
-        Dim curso = "Curso " & nome
-        Dim idCurso = d.Sql(R, "INSERT INTO Curso (Nome, Abreviatura, CodigoInterno, CursoOficial, Cod_Me, Fk_Escola, Duracao) VALUES (@p0, @p0, @p1, 0, 0, 1, 3)", curso, nome)
+    ''' <summary>The course "Curso nome" of one discipline with a distribution row (its weekly minutes) for each year given.</summary>
+    Private Sub Curso(disciplina As String, nome As String, ParamArray cargas() As Integer)
+        Dim idCurso = d.Sql(R, "INSERT INTO Curso (Nome, Abreviatura, CodigoInterno, CursoOficial, Cod_Me, Fk_Escola, Duracao) VALUES (@p0, @p0, @p1, 0, 0, 1, 3)", "Curso " & nome, nome)
         Dim idDisc = d.Sql(R, "INSERT INTO Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", disciplina, Left(disciplina, 3).ToUpper())
         Dim idMatriz = d.Sql(R, "INSERT INTO MatrizCurricular (Ativo, Fk_Curso, Fk_Disciplina, MatrizOficial, Ordem, Fk_GrupoOpcaoDisciplinar, Fk_ComponenteFormacao, Fk_TipoAvaliacao, CargaHorariaTotal) " &
                              "VALUES (1, @p0, @p1, 1, 1, 0, 0, 3, 0)", idCurso, idDisc)
-        d.Sql(R, "INSERT INTO DistribuicaoCurricular (Ano, CargaHorariaMaxima, Fk_Escola, Fk_MatrizCurricular, Ordem) VALUES (1, 90, 1, @p0, 1)", idMatriz)
+        For ano = 1 To cargas.Length
+            d.Sql(R, "INSERT INTO DistribuicaoCurricular (Ano, CargaHorariaMaxima, Fk_Escola, Fk_MatrizCurricular, Ordem) VALUES (@p0, @p1, 1, @p2, @p0)", ano, cargas(ano - 1), idMatriz)
+        Next
+    End Sub
+
+    Private Sub Abre(menu As String)
         Dim e = d.LogOn("admin", "admin")
         Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
         d.Click("LblAreaAdministrativa")
-        Assert.Empty(d.Click("LblTurmas").Errors)
+        Assert.Empty(d.Click(menu).Errors)
+    End Sub
+
+    ''' <summary>A course of one discipline (90 minutes in the 1st year), logged on at Turmas with a new 10th-year class of that
+    ''' course selected; the class's key.</summary>
+    Private Function Turma(disciplina As String, nome As String) As Integer
+        Curso(disciplina, nome, 90)
+        Abre("LblTurmas")
         d.SelectTab("tabTempos")
         Assert.Equal("JAddTurma", d.Click("BtNovo").Dialog)
-        d.SetValue("cmbCurriculo", curso)
+        d.SetValue("cmbCurriculo", "Curso " & nome)
         d.SetValue("cmbAno", "10º Ano")
         d.SetValue("txtTurma", nome)
         Assert.Empty(d.Click("BtGravar").Errors)
@@ -66,5 +76,21 @@ Public Class TurmasHorariosTests
                             "JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = ot.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0 AND pt.Fk_Professor = @p1", turma, prof).Rows
         Assert.Equal(1, linha.Count)
         Assert.True(CBool(linha(0)(0)))
+    End Sub
+
+    ''' <summary>A year whose load is 0 is shown "--" (locked); saving the loads again keeps it 0.</summary>
+    <Fact>
+    Public Sub Cursos_CargaZeroGuardadaDeNovo()
+        Curso("Geografia " & t, "Z" & t, 90, 0)
+        Abre("LblCursos")
+        Dim g = d.Grid("DGSeleccaoCurso")
+        d.ClickCell("DGSeleccaoCurso", g.Rows.FindLastIndex(Function(r) r(0) = "Curso Z" & t), "0")
+        Assert.Equal({"Geografia " & t, "90", "--", "--"}, d.Grid("DGSeleccaoDisciplinaAdicionarModulo").Rows(0).Take(4))
+        d.SetCell("DGSeleccaoDisciplinaAdicionarModulo", 0, "dgt10", "120")
+        Dim e = d.Click("btGuardarDisciplinas")
+        Assert.Empty(e.Errors)
+        Diz(e, "Cargas horarias guardadas com sucesso!")
+        Assert.Equal({120, 0}, d.Query(R, "SELECT CargaHorariaMaxima FROM DistribuicaoCurricular dc JOIN MatrizCurricular m ON m.Pk_MatrizCurricular = dc.Fk_MatrizCurricular " &
+                                      "JOIN Curso c ON c.Pk_Curso = m.Fk_Curso WHERE c.CodigoInterno = @p0 ORDER BY dc.Ano", "Z" & t).Rows.Cast(Of Data.DataRow)().Select(Function(r) CInt(r(0))))
     End Sub
 End Class
