@@ -47,6 +47,10 @@ Public Class TurmasHorariosTests
         Return CInt(Um("SELECT Pk_Turma FROM Turma WHERE Designacao = @p0", nome))
     End Function
 
+    Private Shared Function Dia(texto As String) As Date
+        Return Date.Parse(texto, Globalization.CultureInfo.GetCultureInfo("pt-PT"))
+    End Function
+
     Private Function Um(sql As String, ParamArray valores() As Object) As Object
         Return d.Query(R, sql, valores).Rows(0)(0)
     End Function
@@ -92,5 +96,42 @@ Public Class TurmasHorariosTests
         Diz(e, "Cargas horarias guardadas com sucesso!")
         Assert.Equal({120, 0}, d.Query(R, "SELECT CargaHorariaMaxima FROM DistribuicaoCurricular dc JOIN MatrizCurricular m ON m.Pk_MatrizCurricular = dc.Fk_MatrizCurricular " &
                                       "JOIN Curso c ON c.Pk_Curso = m.Fk_Curso WHERE c.CodigoInterno = @p0 ORDER BY dc.Ano", "Z" & t).Rows.Cast(Of Data.DataRow)().Select(Function(r) CInt(r(0))))
+    End Sub
+    ''' <summary>The timetable: a lesson ticked in a cell, copied to the rest of the year, a later week shown by its date, and that
+    ''' weekday's lessons deleted from then on.</summary>
+    <Fact>
+    Public Sub Horario_AulaCopiadaMostradaPorDataEApagada()
+        Dim turma = Me.Turma("Química " & t, "10Q" & t)
+        d.SelectTab("tabHorarios")
+        Dim segunda = Dia(d.Value("lblDataInicioHorario").Text)
+        Assert.Equal("JListagemDisciplinas", d.ClickCell("DGHorarioPorTurma", 0, "dgtDisciplina_2F", True).Dialog)
+        d.SetCell("DGDisciplinas", 0, "chkActiva", "True")
+        Assert.Empty(d.Click("btnGravar").Errors)
+        Assert.Equal("QUÍ", d.Grid("DGHorarioPorTurma").Cell(0, "dgtDisciplina_2F"))
+        Const DATAS = "SELECT Data FROM HorarioData WHERE Fk_Turma = @p0 AND TempoLectivo = 1 ORDER BY Data"
+        Assert.Equal({segunda}, d.Query(R, DATAS, turma).Rows.Cast(Of Data.DataRow)().Select(Function(r) CDate(r(0))))
+
+        Assert.Equal("MyYesOrNoMessageBox", d.Click("btAplicarAoFuturo").Dialog)
+        Diz(d.Answer("Sim"), "Operação efectuado com sucesso.")
+        Dim aulas = d.Query(R, DATAS, turma).Rows.Cast(Of Data.DataRow)().Select(Function(r) CDate(r(0))).ToList()
+        Assert.True(aulas.Count > 10, aulas.Count.ToString())
+        Assert.All(aulas, Sub(a) Assert.Equal(DayOfWeek.Monday, a.DayOfWeek))
+
+        ' The end date picks the week shown; a date outside the school year is refused.
+        Dim outra = aulas(aulas.Count \ 2)
+        d.Click("lblDataTermoHorario")
+        d.SetValue("txtData", "01-01-2030")
+        Diz(d.Click("cmdOK"), "Data inválida para este Ano Lectivo.")
+        d.Click("lblDataTermoHorario")
+        d.SetValue("txtData", outra.ToString("dd-MM-yyyy"))
+        Assert.Empty(d.Click("cmdOK").Errors)
+        Assert.Equal(outra, Dia(d.Value("lblDataInicioHorario").Text))
+        Assert.Equal("QUÍ", d.Grid("DGHorarioPorTurma").Cell(0, "dgtDisciplina_2F"))
+
+        Assert.Equal("JApagarHorario", d.Click("MenuHorariosNew1.btApagar").Dialog)
+        d.SetValue("rbSemana", "True")
+        Assert.Empty(d.Click("btApagar").Errors)
+        Assert.Equal("", d.Grid("DGHorarioPorTurma").Cell(0, "dgtDisciplina_2F"))
+        Assert.Equal(aulas.Where(Function(a) a < outra), d.Query(R, DATAS, turma).Rows.Cast(Of Data.DataRow)().Select(Function(r) CDate(r(0))))
     End Sub
 End Class
