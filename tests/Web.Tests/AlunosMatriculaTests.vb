@@ -1,0 +1,80 @@
+Imports Xunit
+
+''' <summary>Área Administrativa › Alunos › Matrícula (issue 16): the enrolment's situation dialogs, on students made here.</summary>
+<Collection("Programa")>
+Public Class AlunosMatriculaTests
+    Private Const R As String = "RecorrenteCnnStr"
+    Private ReadOnly d As Driver
+    Private ReadOnly S As String = Now.ToString("HHmmssfff")
+    Private ReadOnly P As Integer = 500000 + CInt(Now.Ticks Mod 200000)
+
+    Public Sub New(f As ProgramaFixture)
+        d = f.Driver
+    End Sub
+
+    ' A student (process P + k) enrolled in a class of this year with two disciplines in situation P (6); gives the student's id.
+    Private Function AlunoMatriculado(k As Integer) As Integer
+        Dim idAluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento, Sexo, Id_TipoDocIdent) VALUES (@p0, @p1, 1, '2001-02-03', 'F', 9)", "Aluno " & S & " " & k, P + k)
+        Dim curso = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, Fk_Escola, Fk_SistemaEnsino) VALUES (@p0, @p1, @p1, 1, 2)", "Curso " & S & k, "C" & S & k)
+        Dim turma = d.Sql(R, "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, FK_Escola) VALUES (@p0, 2026, 14, 1)", "T" & S & k)
+        Dim mat = d.Sql(R, "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, 1, '1', '2026-09-14', '1')", idAluno)
+        For n = 1 To 2
+            Dim disc = d.Sql(R, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Disciplina" & n & " " & S, "D" & n & S)
+            Dim matriz = d.Sql(R, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, @p2)", curso, disc, n)
+            Dim oferta = d.Sql(R, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, @p2, 10, 5)", turma, matriz, n)
+            Dim turno = d.Sql(R, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", oferta)
+            d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 6)", mat, turno)
+        Next
+        Return idAluno
+    End Function
+
+    ' The student's Matrícula tab, and its "Situação" dialog (JAnularMatricula) open.
+    Private Function Situacao(k As Integer) As Ecra
+        Assert.True(d.LogOn("admin", "admin").LoggedOn)
+        d.Click("LblAreaAdministrativa")
+        d.Click("lblAlunos")
+        d.SetValue("txtProcurar", CStr(P + k))
+        d.PressEnter("txtProcurar")
+        d.SelectTab("TabMatricula")
+        Return d.Click("btAM")
+    End Function
+
+    Private Function Linhas(idAluno As Integer) As DataRowCollection
+        Return d.Query(R, "SELECT l.Fk_SituacaoMatricula, l.DataSituacao, l.Fk_Matricula FROM M_LinhaMatricula l JOIN M_Matricula m ON m.Pk_Matricula = l.Fk_Matricula WHERE m.Fk_Aluno = @p0 ORDER BY l.Pk_LinhaMatricula", idAluno).Rows
+    End Function
+
+    <Fact>
+    Public Sub TransfereAMatriculaParaOutraEscola()
+        Dim idAluno = AlunoMatriculado(1)
+        Assert.Equal("JAnularMatricula", Situacao(1).Dialog)
+        d.SetValue("cmbSituacao", "TR - Transferida")
+        Dim e = d.Click("JAnularMatricula.btGravar")
+        Assert.Empty(e.Errors)
+        Assert.Equal("JTransferenciaMatriculaNew", e.Dialog)
+
+        ' No school named: refused.
+        e = d.Click("JTransferenciaMatriculaNew.btGravar")
+        Assert.Contains("Tem que preencher os dados da escola para onde o aluno vai ser tranferido.", e.Messages)
+        d.Answer("OK")
+        d.SetValue("txtCodigoEscola", "401234")
+        d.SetValue("txtNomeEscola", "Escola " & S)
+        d.SetValue("cmbTipoEscola", "Escola Básica")
+        d.SetValue("dtpDataTransferencia", "20-11-2026")
+        e = d.Click("JTransferenciaMatriculaNew.btGravar")
+        Assert.Empty(e.Errors)
+        Dim l = Linhas(idAluno)
+        For Each x As DataRow In l
+            Assert.Equal({3, New Date(2026, 11, 20)}, {x(0), CDate(x(1)).Date})
+        Next
+        Dim t = d.Query(R, "SELECT CodigoEscola, NomeEscola, Fk_TipologiaEscolaMISI FROM MatriculaTransferida WHERE Fk_Matricula = @p0", l(0)(2)).Rows
+        Assert.Equal(1, t.Count)
+        Assert.Equal({"401234", "Escola " & S, "2"}, t(0).ItemArray.Select(Function(x) CStr(x)))
+
+        ' Opened again, the transfer shows what was saved.
+        Situacao(1)
+        Assert.Equal("JTransferenciaMatriculaNew", d.Click("JAnularMatricula.btGravar").Dialog)
+        Assert.Equal("Escola " & S, d.Value("txtNomeEscola").Text)
+        Assert.Equal("20-11-2026", d.Value("dtpDataTransferencia").Text)
+        d.CloseForm()
+    End Sub
+End Class
