@@ -12,8 +12,8 @@ Public Class AlunosMatriculaTests
         d = f.Driver
     End Sub
 
-    ' A student (process P + k) enrolled in a class of this year with two disciplines in situation P (6); gives the student's id.
-    Private Function AlunoMatriculado(k As Integer) As Integer
+    ' A student (process P + k) enrolled in a class of this year with two disciplines in one situation (P, 6); gives the student's id.
+    Private Function AlunoMatriculado(k As Integer, Optional situacao As Integer = 6) As Integer
         Dim idAluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento, Sexo, Id_TipoDocIdent) VALUES (@p0, @p1, 1, '2001-02-03', 'F', 9)", "Aluno " & S & " " & k, P + k)
         Dim curso = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, Fk_Escola, Fk_SistemaEnsino) VALUES (@p0, @p1, @p1, 1, 2)", "Curso " & S & k, "C" & S & k)
         Dim turma = d.Sql(R, "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, FK_Escola) VALUES (@p0, 2026, 14, 1)", "T" & S & k)
@@ -23,7 +23,7 @@ Public Class AlunosMatriculaTests
             Dim matriz = d.Sql(R, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, @p2)", curso, disc, n)
             Dim oferta = d.Sql(R, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, @p2, 10, 5)", turma, matriz, n)
             Dim turno = d.Sql(R, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", oferta)
-            d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 6)", mat, turno)
+            d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, @p2)", mat, turno, situacao)
         Next
         Return idAluno
     End Function
@@ -42,6 +42,34 @@ Public Class AlunosMatriculaTests
     Private Function Linhas(idAluno As Integer) As DataRowCollection
         Return d.Query(R, "SELECT l.Fk_SituacaoMatricula, l.DataSituacao, l.Fk_Matricula FROM M_LinhaMatricula l JOIN M_Matricula m ON m.Pk_Matricula = l.Fk_Matricula WHERE m.Fk_Aluno = @p0 ORDER BY l.Pk_LinhaMatricula", idAluno).Rows
     End Function
+
+    <Fact>
+    Public Sub ExcluiUmaDisciplinaPorFaltasEDepoisAnulaAMatricula()
+        ' Both disciplines NP (7): excluding one for absences leaves the other NP.
+        Dim idAluno = AlunoMatriculado(2, 7)
+        Assert.Equal("JAnularMatricula", Situacao(2).Dialog)
+        Assert.Equal("NP - Não Presencial", d.Value("cmbSituacao").Text)
+        ' AM ticked, then EF on the same row: the row keeps EF only.
+        d.ClickCell("DGMatriculas", 0, "ckbAnulacao")
+        d.ClickCell("DGMatriculas", 0, "dgtCkbEF")
+        Assert.Equal({"True", "False"}, {d.Grid("DGMatriculas").Cell(0, "dgtCkbEF"), d.Grid("DGMatriculas").Cell(0, "ckbAnulacao")})
+        d.ClickCell("DGMatriculas", 0, "dgtDataSituacao", twice:=True)
+        d.SetValue("txtData", "20-11-2026")
+        d.Click("cmdOK")
+        Dim e = d.Click("JAnularMatricula.btGravar")
+        Assert.Empty(e.Errors)
+        Dim l = Linhas(idAluno)
+        Assert.Equal({4, New Date(2026, 11, 20), 7, New Date(1900, 1, 1)}, {l(0)(0), l(0)(1), l(1)(0), l(1)(1)})
+
+        ' The whole enrolment cancelled at the student's request (AN, 11) on one date.
+        Situacao(2)
+        d.SetValue("mskDataSit", "25-11-2026")
+        d.SetValue("cmbSituacao", "AN - Anulação a pedido do aluno")
+        e = d.Click("JAnularMatricula.btGravar")
+        Assert.Empty(e.Errors)
+        l = Linhas(idAluno)
+        Assert.Equal({11, New Date(2026, 11, 25), 11, New Date(2026, 11, 25)}, {l(0)(0), l(0)(1), l(1)(0), l(1)(1)})
+    End Sub
 
     <Fact>
     Public Sub TransfereAMatriculaParaOutraEscola()
