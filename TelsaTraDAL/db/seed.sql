@@ -93,7 +93,8 @@ INSERT IGNORE INTO ClasseProfissaoMISI (Pk_ClasseProfissaoMISI, Classe_Profissao
 INSERT IGNORE INTO ProfissoesExemplosMISI (Pk_ProfissoesExemplosMISI, Fk_ProfissaoMISI, Profissao) SELECT Pk_ProfissoesExemplosMISI, Fk_ProfissaoMISI, Profissao FROM Misi.ProfissoesExemplosMISI;
 INSERT IGNORE INTO TipoContratoMEMISI (Pk_TipoContratoMEMISI, CodME, Designacao, Descricao) VALUES
   (1, '1', 'Contrato de trabalho em funções públicas', 'Contrato de trabalho em funções públicas'),
-  (2, '2', 'Contrato a termo resolutivo', 'Contrato a termo resolutivo'), (3, '3', 'Prestação de serviços', 'Prestação de serviços');
+  (2, '2', 'Contrato a termo resolutivo', 'Contrato a termo resolutivo'), (3, '3', 'Prestação de serviços', 'Prestação de serviços'),
+  (6, '6', 'Não existe', 'Não existe');
 INSERT IGNORE INTO TipologiaEscolaMISI (Pk_TipologiaEscolaMISI, CodigoMISI, Designacao, Tipologia) VALUES
   (1, 'ES', 'Escola Secundária', 'Escola Secundária'), (2, 'EB', 'Escola Básica', 'Escola Básica');
 USE Ident;
