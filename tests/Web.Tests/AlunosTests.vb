@@ -133,7 +133,29 @@ Public Class AlunosTests
         Assert.Contains("Dados gravados com sucesso.", e.Messages)
         Assert.Equal("Daniel " & S, Linha(I, "SELECT Pai FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)(0))
     End Sub
-    
+
+    <Fact>
+    Public Sub EscolheAProfissaoDoPaiNaLista()
+        Dim idAluno = Aluno("Xavier " & S & " Xisto", P + 14)
+        Dim classe = d.Sql("GalmelioMISICnnStr", "INSERT INTO ClasseProfissaoMISI (Classe_Profissao) VALUES (@p0)", "Classe " & S)
+        Dim prof = d.Sql("GalmelioMISICnnStr", "INSERT INTO Profissao_Misi (Profissao, Classe_Id) VALUES (@p0, @p1)", "Oficio " & S, classe)
+        Alunos()
+        Procura(CStr(P + 14))
+        d.SelectTab("TabFiliacao")
+        Assert.Equal("JSeleccionarProfissaoForm", d.Click("btProcurarProfissao").Dialog)
+        d.SetValue("txtProc", "Nada " & S)
+        Assert.Empty(d.Value("lstProfissao").Items)
+        Assert.Contains("Não indicou nenhuma Profissão.", d.Click("JSeleccionarProfissaoForm.btOK").Messages)
+        d.Answer("OK")
+
+        d.SetValue("txtProc", "Oficio " & S)
+        Assert.Equal({"> Oficio " & S}, d.Value("lstProfissao").Items)
+        Dim e = d.Click("JSeleccionarProfissaoForm.btOK")
+        Assert.Empty(e.Errors)
+        Assert.Equal("Oficio " & S, d.Value("cmbProfissaoPai").Text)
+        Assert.Contains("Dados gravados com sucesso.", d.Click("MenuIdentificacao1.btGravar").Messages)
+        Assert.Equal(prof, Linha(I, "SELECT Codigo_Socio_Pai FROM I_IdentAluno WHERE Pk_IdentAluno = @p0", idAluno)(0))
+    End Sub
     <Fact>
     Public Sub RepoeOLoginDoAlunoNoSite()
         Aluno("Rui " & S & " Semdoc", P + 4)
@@ -170,7 +192,46 @@ Public Class AlunosTests
         Assert.Single(d.Value("MenuMatriculaNew1.cmbMatriculas").Items)
     End Sub
 
-        <Fact>
+    <Fact>
+    Public Sub MatriculaMostraOsModulosEAlteraASituacaoDeUm()
+        Dim idAluno = Aluno("Tiago " & S & " Teles", P + 12)
+        MatriculaComHabilitacao(idAluno)
+        Alunos()
+        Procura(CStr(P + 12))
+        d.SelectTab("TabMatricula")
+        Dim g = d.Grid("DGMatricula")
+        Assert.Equal("Disciplina1 " & S, Assert.Single(g.Rows)(0))
+        Assert.Equal("12", g.Cell(0, "dgtM112"))
+
+        ' A graded module can't change its situation; the second one is set to A (8).
+        Dim e = d.ClickCell("DGMatricula", 0, "dgtM212", twice:=True)
+        Assert.Equal("JAlteraModulo", e.Dialog)
+        Assert.False(d.Value("cmbSituacao1").Enabled)
+        d.SetValue("cmbSituacao2", "A")
+        e = d.Click("JAlteraModulo.btGravar")
+        Assert.Empty(e.Errors)
+        Assert.Equal({0, 8, 0}, SituacoesDosModulos(idAluno))
+    End Sub
+
+    <Fact>
+    Public Sub ConfiguraAsSituacoesPNPDosModulosDaMatricula()
+        Dim idAluno = Aluno("Vera " & S & " Valente", P + 13)
+        MatriculaComHabilitacao(idAluno)
+        Alunos()
+        Procura(CStr(P + 13))
+        d.SelectTab("TabMatricula")
+        Dim e = d.Click("MenuMatriculaNew1.Button1")
+        Assert.Equal("JConfiguracaoHab", e.Dialog)
+        ' A module with no situation of its own shows the enrolment line's (P).
+        Dim g = d.Grid("JConfiguracaoHab.DG")
+        Assert.Equal({"Disciplina1 " & S, "P", "P", "P"}, Assert.Single(g.Rows).Take(4))
+        d.SetCell("JConfiguracaoHab.DG", 0, "dgtMod3", "NP")
+        e = d.Click("JConfiguracaoHab.btGravar")
+        Assert.Empty(e.Errors)
+        Assert.Equal({6, 6, 7}, SituacoesDosModulos(idAluno))
+    End Sub
+
+    <Fact>
     Public Sub AnulaUmaDisciplinaDaMatriculaEAsOutrasFicamComoEstavam()
         Dim idAluno = Aluno("Olga " & S & " Alves", P + 8)
         Matricula(idAluno, 2, 6)
