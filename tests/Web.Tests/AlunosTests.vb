@@ -134,6 +134,7 @@ Public Class AlunosTests
         Assert.Equal("Daniel " & S, Linha(I, "SELECT Pai FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)(0))
     End Sub
 
+
     <Fact>
     Public Sub EscolheAProfissaoDoPaiNaLista()
         Dim idAluno = Aluno("Xavier " & S & " Xisto", P + 14)
@@ -191,6 +192,29 @@ Public Class AlunosTests
         Assert.DoesNotContain(tabs, Function(x) x.Contains("Fatura"))
         Assert.Single(d.Value("MenuMatriculaNew1.cmbMatriculas").Items)
     End Sub
+
+    ' The student's qualification record of the class course's official course (same internal code), as the program's
+    ' enrolment makes it: the class's discipline with its three modules (12th-year columns), the first graded 12; the
+    ' class course offers the discipline in years 1-3. Gives the enrolment's class.
+    Private Function MatriculaComHabilitacao(idAluno As Integer) As Integer
+        Dim turma = Matricula(idAluno, 1, 6)
+        Dim disc = d.Query(R, "SELECT Pk_Disciplina FROM C_Disciplina WHERE Sigla = @p0", "D1" & S).Rows(0)(0)
+        Dim matriz = d.Query(R, "SELECT Pk_MatrizCurricular FROM C_MatrizCurricular WHERE Fk_Disciplina = @p0", disc).Rows(0)(0)
+        For ano = 1 To 3
+            d.Sql(R, "INSERT INTO C_DistribuicaoCurricular (Ano, Fk_MatrizCurricular) VALUES (@p0, @p1)", ano, matriz)
+        Next
+        Dim oficial = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, Fk_Escola, Fk_SistemaEnsino, CursoOficial) VALUES (@p0, @p1, @p1, 1, 2, 1)", "Oficial " & S, "C" & S)
+        Dim hab = d.Sql(R, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno, Fk_Curso, NomeCurso) VALUES (@p0, @p1, @p2)", idAluno, oficial, "Oficial " & S)
+        Dim habD = d.Sql(R, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, Fk_Disciplina, Fk_GrupoOpcaoDisciplina, Fk_Componente, NomeDisciplina) VALUES (@p0, @p1, 0, 0, @p2)", hab, disc, "Disciplina1 " & S)
+        For m = 1 To 3
+            d.Sql(R, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota, Fk_Situacao) VALUES (@p0, @p1, @p2, 0)", habD, m, If(m = 1, 12, 0))
+        Next
+        Return turma
+    End Function
+
+    Private Function SituacoesDosModulos(idAluno As Integer) As Integer()
+        Return d.Query(R, "SELECT m.Fk_Situacao FROM HabilitacoesRecorrenteDisciplinasModulo m JOIN HabilitacoesRecorrenteDisciplina h ON h.Pk_HabilitacoesRecorrenteDisciplinas = m.Fk_HabilitacoesRecorrenteDisciplinas JOIN HabilitacoesRecorrente r ON r.Pk_HabilitacoesRecorrente = h.Fk_HabilitacoesRecorrente WHERE r.Fk_Aluno = @p0 ORDER BY m.Fk_Modulo", idAluno).Rows.Cast(Of DataRow).Select(Function(x) CInt(x(0))).ToArray()
+    End Function
 
     <Fact>
     Public Sub MatriculaMostraOsModulosEAlteraASituacaoDeUm()
