@@ -329,6 +329,22 @@ Public Class AlunosTests
         Assert.Equal(0, d.Query(R, "SELECT Pk_HabilitacoesRecorrente FROM HabilitacoesRecorrente WHERE Fk_Aluno = @p0", idAluno).Rows.Count)
     End Sub
     <Fact>
+    Public Sub GuardaANotaFinalDeUmaDisciplinaDaHabilitacao()
+        Dim idAluno = Aluno("Beatriz " & S & " Bento", P + 16)
+        MatriculaComHabilitacao(idAluno)
+        Alunos()
+        Procura(CStr(P + 16))
+        d.SelectTab("TabHabilitacoes")
+        Assert.Equal("Disciplina1 " & S, Assert.Single(d.Grid("DGNotaFinalPorDisciplina").Rows)(1))
+        ' A grade above 20 is put back; 14 is kept and saved.
+        d.SetCell("DGNotaFinalPorDisciplina", 0, "dgtClassificacaoFinal", "25")
+        Assert.Equal("0", d.Grid("DGNotaFinalPorDisciplina").Cell(0, "dgtClassificacaoFinal"))
+        d.SetCell("DGNotaFinalPorDisciplina", 0, "dgtClassificacaoFinal", "14")
+        Dim e = d.Click("NotaFinalPorDisciplinaNew1.btGravar")
+        Assert.Empty(e.Errors)
+        Assert.Equal(14D, CDec(Linha(R, "SELECT h.ClassificacaoFinal FROM HabilitacoesRecorrenteDisciplina h JOIN HabilitacoesRecorrente r ON r.Pk_HabilitacoesRecorrente = h.Fk_HabilitacoesRecorrente WHERE r.Fk_Aluno = @p0", idAluno)(0)))
+    End Sub
+    <Fact>
     Public Sub JustificaUmaFaltaDaMatriculaNoSeparadorFaltas()
         Dim idAluno = Aluno("Rita " & S & " Faria", P + 10)
         Matricula(idAluno)
