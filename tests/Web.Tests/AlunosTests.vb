@@ -133,7 +133,30 @@ Public Class AlunosTests
         Assert.Contains("Dados gravados com sucesso.", e.Messages)
         Assert.Equal("Daniel " & S, Linha(I, "SELECT Pai FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)(0))
     End Sub
-    
+
+
+    <Fact>
+    Public Sub EscolheAProfissaoDoPaiNaLista()
+        Dim idAluno = Aluno("Xavier " & S & " Xisto", P + 14)
+        Dim classe = d.Sql("GalmelioMISICnnStr", "INSERT INTO ClasseProfissaoMISI (Classe_Profissao) VALUES (@p0)", "Classe " & S)
+        Dim prof = d.Sql("GalmelioMISICnnStr", "INSERT INTO Profissao_Misi (Profissao, Classe_Id) VALUES (@p0, @p1)", "Oficio " & S, classe)
+        Alunos()
+        Procura(CStr(P + 14))
+        d.SelectTab("TabFiliacao")
+        Assert.Equal("JSeleccionarProfissaoForm", d.Click("btProcurarProfissao").Dialog)
+        d.SetValue("txtProc", "Nada " & S)
+        Assert.Empty(d.Value("lstProfissao").Items)
+        Assert.Contains("Não indicou nenhuma Profissão.", d.Click("JSeleccionarProfissaoForm.btOK").Messages)
+        d.Answer("OK")
+
+        d.SetValue("txtProc", "Oficio " & S)
+        Assert.Equal({"> Oficio " & S}, d.Value("lstProfissao").Items)
+        Dim e = d.Click("JSeleccionarProfissaoForm.btOK")
+        Assert.Empty(e.Errors)
+        Assert.Equal("Oficio " & S, d.Value("cmbProfissaoPai").Text)
+        Assert.Contains("Dados gravados com sucesso.", d.Click("MenuIdentificacao1.btGravar").Messages)
+        Assert.Equal(prof, Linha(I, "SELECT Codigo_Socio_Pai FROM I_IdentAluno WHERE Pk_IdentAluno = @p0", idAluno)(0))
+    End Sub
     <Fact>
     Public Sub RepoeOLoginDoAlunoNoSite()
         Aluno("Rui " & S & " Semdoc", P + 4)
@@ -170,7 +193,69 @@ Public Class AlunosTests
         Assert.Single(d.Value("MenuMatriculaNew1.cmbMatriculas").Items)
     End Sub
 
-        <Fact>
+    ' The student's qualification record of the class course's official course (same internal code), as the program's
+    ' enrolment makes it: the class's discipline with its three modules (12th-year columns), the first graded 12; the
+    ' class course offers the discipline in years 1-3. Gives the enrolment's class.
+    Private Function MatriculaComHabilitacao(idAluno As Integer) As Integer
+        Dim turma = Matricula(idAluno, 1, 6)
+        Dim disc = d.Query(R, "SELECT Pk_Disciplina FROM C_Disciplina WHERE Sigla = @p0", "D1" & S).Rows(0)(0)
+        Dim matriz = d.Query(R, "SELECT Pk_MatrizCurricular FROM C_MatrizCurricular WHERE Fk_Disciplina = @p0", disc).Rows(0)(0)
+        For ano = 1 To 3
+            d.Sql(R, "INSERT INTO C_DistribuicaoCurricular (Ano, Fk_MatrizCurricular) VALUES (@p0, @p1)", ano, matriz)
+        Next
+        Dim oficial = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, Fk_Escola, Fk_SistemaEnsino, CursoOficial) VALUES (@p0, @p1, @p1, 1, 2, 1)", "Oficial " & S, "C" & S)
+        Dim hab = d.Sql(R, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno, Fk_Curso, NomeCurso) VALUES (@p0, @p1, @p2)", idAluno, oficial, "Oficial " & S)
+        Dim habD = d.Sql(R, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, Fk_Disciplina, Fk_GrupoOpcaoDisciplina, Fk_Componente, NomeDisciplina) VALUES (@p0, @p1, 0, 0, @p2)", hab, disc, "Disciplina1 " & S)
+        For m = 1 To 3
+            d.Sql(R, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota, Fk_Situacao) VALUES (@p0, @p1, @p2, 0)", habD, m, If(m = 1, 12, 0))
+        Next
+        Return turma
+    End Function
+
+    Private Function SituacoesDosModulos(idAluno As Integer) As Integer()
+        Return d.Query(R, "SELECT m.Fk_Situacao FROM HabilitacoesRecorrenteDisciplinasModulo m JOIN HabilitacoesRecorrenteDisciplina h ON h.Pk_HabilitacoesRecorrenteDisciplinas = m.Fk_HabilitacoesRecorrenteDisciplinas JOIN HabilitacoesRecorrente r ON r.Pk_HabilitacoesRecorrente = h.Fk_HabilitacoesRecorrente WHERE r.Fk_Aluno = @p0 ORDER BY m.Fk_Modulo", idAluno).Rows.Cast(Of DataRow).Select(Function(x) CInt(x(0))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub MatriculaMostraOsModulosEAlteraASituacaoDeUm()
+        Dim idAluno = Aluno("Tiago " & S & " Teles", P + 12)
+        MatriculaComHabilitacao(idAluno)
+        Alunos()
+        Procura(CStr(P + 12))
+        d.SelectTab("TabMatricula")
+        Dim g = d.Grid("DGMatricula")
+        Assert.Equal("Disciplina1 " & S, Assert.Single(g.Rows)(0))
+        Assert.Equal("12", g.Cell(0, "dgtM112"))
+
+        ' A graded module can't change its situation; the second one is set to A (8).
+        Dim e = d.ClickCell("DGMatricula", 0, "dgtM212", twice:=True)
+        Assert.Equal("JAlteraModulo", e.Dialog)
+        Assert.False(d.Value("cmbSituacao1").Enabled)
+        d.SetValue("cmbSituacao2", "A")
+        e = d.Click("JAlteraModulo.btGravar")
+        Assert.Empty(e.Errors)
+        Assert.Equal({0, 8, 0}, SituacoesDosModulos(idAluno))
+    End Sub
+
+    <Fact>
+    Public Sub ConfiguraAsSituacoesPNPDosModulosDaMatricula()
+        Dim idAluno = Aluno("Vera " & S & " Valente", P + 13)
+        MatriculaComHabilitacao(idAluno)
+        Alunos()
+        Procura(CStr(P + 13))
+        d.SelectTab("TabMatricula")
+        Dim e = d.Click("MenuMatriculaNew1.Button1")
+        Assert.Equal("JConfiguracaoHab", e.Dialog)
+        ' A module with no situation of its own shows the enrolment line's (P).
+        Dim g = d.Grid("JConfiguracaoHab.DG")
+        Assert.Equal({"Disciplina1 " & S, "P", "P", "P"}, Assert.Single(g.Rows).Take(4))
+        d.SetCell("JConfiguracaoHab.DG", 0, "dgtMod3", "NP")
+        e = d.Click("JConfiguracaoHab.btGravar")
+        Assert.Empty(e.Errors)
+        Assert.Equal({6, 6, 7}, SituacoesDosModulos(idAluno))
+    End Sub
+
+    <Fact>
     Public Sub AnulaUmaDisciplinaDaMatriculaEAsOutrasFicamComoEstavam()
         Dim idAluno = Aluno("Olga " & S & " Alves", P + 8)
         Matricula(idAluno, 2, 6)
@@ -190,6 +275,29 @@ Public Class AlunosTests
         Assert.Equal(2, linhas(0)(0))
         Assert.Equal(New Date(2026, 11, 20), linhas(0)(1))
         Assert.Equal(6, linhas(1)(0))
+    End Sub
+    <Fact>
+    Public Sub TransfereAMatriculaParaOutraEscola()
+        Dim idAluno = Aluno("Zita " & S & " Zorro", P + 15)
+        Matricula(idAluno, 1, 6)
+        Alunos()
+        Procura(CStr(P + 15))
+        d.SelectTab("TabMatricula")
+        d.Click("btAM")
+        d.SetValue("cmbSituacao", "TR - Transferida")
+        Dim e = d.Click("JAnularMatricula.btGravar")
+        Assert.Equal("JTransferenciaMatriculaNew", e.Dialog)
+        d.SetValue("dtpDataTransferencia", "02-12-2026")
+        Assert.Contains("Tem que preencher os dados da escola para onde o aluno vai ser tranferido.", d.Click("JTransferenciaMatriculaNew.btGravar").Messages)
+        d.Answer("OK")
+        d.SetValue("txtNomeEscola", "Escola " & S)
+        d.SetValue("txtCodigoEscola", "401234")
+        d.SetValue("cmbTipoEscola", "Escola Básica")
+        e = d.Click("JTransferenciaMatriculaNew.btGravar")
+        Assert.Empty(e.Errors)
+        Dim t = Linha(R, "SELECT t.CodigoEscola, t.Fk_TipologiaEscolaMISI, l.Fk_SituacaoMatricula, l.DataSituacao FROM MatriculaTransferida t JOIN M_Matricula m ON m.Pk_Matricula = t.Fk_Matricula JOIN M_LinhaMatricula l ON l.Fk_Matricula = m.Pk_Matricula WHERE m.Fk_Aluno = @p0", idAluno)
+        Assert.Equal({"401234", "2", "3"}, {CStr(t(0)), CStr(t(1)), CStr(t(2))})
+        Assert.Equal(New Date(2026, 12, 2), t(3))
     End Sub
     <Fact>
     Public Sub AdicionaEApagaUmaHabilitacaoDoAluno()
@@ -219,6 +327,22 @@ Public Class AlunosTests
         e = d.Answer("Sim")
         Assert.Empty(e.Errors)
         Assert.Equal(0, d.Query(R, "SELECT Pk_HabilitacoesRecorrente FROM HabilitacoesRecorrente WHERE Fk_Aluno = @p0", idAluno).Rows.Count)
+    End Sub
+    <Fact>
+    Public Sub GuardaANotaFinalDeUmaDisciplinaDaHabilitacao()
+        Dim idAluno = Aluno("Beatriz " & S & " Bento", P + 16)
+        MatriculaComHabilitacao(idAluno)
+        Alunos()
+        Procura(CStr(P + 16))
+        d.SelectTab("TabHabilitacoes")
+        Assert.Equal("Disciplina1 " & S, Assert.Single(d.Grid("DGNotaFinalPorDisciplina").Rows)(1))
+        ' A grade above 20 is put back; 14 is kept and saved.
+        d.SetCell("DGNotaFinalPorDisciplina", 0, "dgtClassificacaoFinal", "25")
+        Assert.Equal("0", d.Grid("DGNotaFinalPorDisciplina").Cell(0, "dgtClassificacaoFinal"))
+        d.SetCell("DGNotaFinalPorDisciplina", 0, "dgtClassificacaoFinal", "14")
+        Dim e = d.Click("NotaFinalPorDisciplinaNew1.btGravar")
+        Assert.Empty(e.Errors)
+        Assert.Equal(14D, CDec(Linha(R, "SELECT h.ClassificacaoFinal FROM HabilitacoesRecorrenteDisciplina h JOIN HabilitacoesRecorrente r ON r.Pk_HabilitacoesRecorrente = h.Fk_HabilitacoesRecorrente WHERE r.Fk_Aluno = @p0", idAluno)(0)))
     End Sub
     <Fact>
     Public Sub JustificaUmaFaltaDaMatriculaNoSeparadorFaltas()
