@@ -429,6 +429,45 @@ Public Class TurmasTests
     End Sub
 
     <Fact>
+    Public Sub Horarios_AulaNoHorarioCopiadaParaOFuturoEApagadaNumDia()
+        Dim curso = "Curso G " & t
+        Disciplina(Me.Curso(curso, "G" & t, False), "Geologia " & t, 1, 90)
+        Abre("LblTurmas")
+        Dim turma = NovaTurma(curso, "10G" & t)
+        d.SelectTab("tabHorarios")
+        Dim segunda = Dia(d.Value("lblDataInicioHorario").Text)
+
+        ' Monday's first lesson: the discipline ticked in JListagemDisciplinas.
+        Assert.Equal("JListagemDisciplinas", d.ClickCell("DGHorarioPorTurma", 0, "dgtDisciplina_2F", True).Dialog)
+        d.ClickCell("DGDisciplinas", 0, "chkActiva")
+        Assert.Empty(d.Click("btnGravar").Errors)
+        Assert.Equal("GEO", d.Grid("DGHorarioPorTurma").Cell(0, "dgtDisciplina_2F"))
+        Dim aulas = "SELECT Data FROM HorarioData WHERE Fk_Turma = @p0 AND TempoLectivo = 1 ORDER BY Data"
+        Assert.Equal(segunda, CDate(Um(aulas, turma)))
+
+        ' "C" copies the week to every later week of the year (Mondays only, here).
+        Diz(Diz(d.Click("btAplicarAoFuturo"), "Deseja copiar o Horário actual para o resto do Ano Lectivo activo?" & vbCrLf & vbCrLf & "Obs. Esta Operação pode demorar conforme os dias em falta.", "Sim"), "Operação efectuado com sucesso.")
+        Dim datas = d.Query(R, aulas, turma).Rows.Cast(Of Data.DataRow).Select(Function(r) CDate(r(0))).ToList()
+        Assert.True(datas.Count > 1, datas.Count.ToString())
+        Assert.All(datas, Sub(x) Assert.Equal(DayOfWeek.Monday, x.DayOfWeek))
+
+        ' The week of a date typed in JData (one outside the year refused), then "X" deletes its Monday only.
+        d.Click("lblDataTermoHorario")
+        d.SetValue("txtData", "01-01-2031")
+        Diz(d.Click("cmdOK"), "Data inválida para este Ano Lectivo.")
+        d.Click("lblDataTermoHorario")
+        d.SetValue("txtData", datas(1).ToString("dd-MM-yyyy"))
+        d.Click("cmdOK")
+        Assert.Equal(datas(1), Dia(d.Value("lblDataInicioHorario").Text))
+        Assert.Equal("GEO", d.Grid("DGHorarioPorTurma").Cell(0, "dgtDisciplina_2F"))
+        Assert.Equal("JApagarHorario", d.Click("btApagar").Dialog)
+        Assert.Empty(d.Click("JApagarHorario.btApagar").Errors)
+        Assert.Equal("", d.Grid("DGHorarioPorTurma").Cell(0, "dgtDisciplina_2F"))
+        Assert.Equal(datas.Count - 1, d.Query(R, aulas, turma).Rows.Count)
+        Assert.Equal(0, d.Query(R, "SELECT 1 FROM HorarioData WHERE Fk_Turma = @p0 AND Data = @p1", turma, datas(1)).Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub Tempos_OsTemposLectivosDoAno()
         Abre("LblTurmas")
         d.SelectTab("tabTempos")
