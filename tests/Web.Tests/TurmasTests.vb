@@ -273,6 +273,34 @@ Public Class TurmasTests
     End Sub
 
     <Fact>
+    Public Sub Curriculo_ProfessorAtribuidoAoTurnoERemovido()
+        Dim curso = "Curso P " & t
+        Disciplina(Me.Curso(curso, "P" & t, False), "Desenho " & t, 1, 90)
+        Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Prof " & t)
+        Abre("LblTurmas")
+        Dim turma = NovaTurma(curso, "10P" & t)
+        d.SelectTab("tabCurriculo")
+
+        Assert.Equal("JAdicionaProfessor", d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtEdProf").Dialog)
+        d.Click("btAdiciona")
+        Diz(d.Click("btGuarda"), "Não selecionou um professor!")
+        d.SetValue("cmbDocente", "Prof " & t)
+        Assert.Empty(d.Click("btGuarda").Errors)
+        Assert.Equal({"Prof " & t, "1"}, d.Grid("DGProfessores").Rows.Single().Take(2))
+        d.CloseForm()
+        Assert.Equal("Prof " & t, d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Cell(0, "dgtProfessor"))
+        Dim turno = "SELECT p.Fk_Professor FROM ProfessorTurno p JOIN OfertaTurno t ON t.Pk_OfertaTurno = p.Fk_OfertaTurno JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0"
+        Assert.Equal(prof, CInt(Um(turno, turma)))
+
+        d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtEdProf")
+        d.ClickCell("DGProfessores", 0, "dgtNome")
+        Diz(d.Click("btApaga"), "Deseja remover o professor selecionado?", "Sim")
+        Assert.Empty(d.Grid("DGProfessores").Rows)
+        d.CloseForm()
+        Assert.Equal(0, d.Query(R, turno, turma).Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub Horarios_SemanaDeSegundaASabadoSalasENavegacao()
         Dim curso = "Curso H " & t
         Disciplina(Me.Curso(curso, "H" & t, False), "Química " & t, 1, 90)
