@@ -272,31 +272,25 @@ Public Class TurmasTests
         Assert.Equal(0, d.Query(R, "SELECT 1 FROM OfertaCurricular WHERE Pk_OfertaCurricular = @p0", portugues).Rows.Count)
     End Sub
 
+    ''' <summary>A teacher of a discipline's shift removed in JAdicionaProfessor (the assignment: TurmasHorariosTests).</summary>
     <Fact>
-    Public Sub Curriculo_ProfessorAtribuidoAoTurnoERemovido()
+    Public Sub Curriculo_ProfessorRemovidoDoTurno()
         Dim curso = "Curso P " & t
         Disciplina(Me.Curso(curso, "P" & t, False), "Desenho " & t, 1, 90)
         Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Prof " & t)
         Abre("LblTurmas")
         Dim turma = NovaTurma(curso, "10P" & t)
+        Dim turno = "SELECT p.Fk_Professor FROM ProfessorTurno p JOIN OfertaTurno t ON t.Pk_OfertaTurno = p.Fk_OfertaTurno JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0"
+        d.Sql(R, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo, Inicio, Fim) SELECT t.Pk_OfertaTurno, @p0, 1, '2026-09-15', '2027-06-30' FROM OfertaTurno t JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p1", prof, turma)
         d.SelectTab("tabCurriculo")
 
         Assert.Equal("JAdicionaProfessor", d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtEdProf").Dialog)
-        d.Click("btAdiciona")
-        Diz(d.Click("btGuarda"), "Não selecionou um professor!")
-        d.SetValue("cmbDocente", "Prof " & t)
-        Assert.Empty(d.Click("btGuarda").Errors)
         Assert.Equal({"Prof " & t, "1"}, d.Grid("DGProfessores").Rows.Single().Take(2))
-        d.CloseForm()
-        Assert.Equal("Prof " & t, d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Cell(0, "dgtProfessor"))
-        Dim turno = "SELECT p.Fk_Professor FROM ProfessorTurno p JOIN OfertaTurno t ON t.Pk_OfertaTurno = p.Fk_OfertaTurno JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0"
-        Assert.Equal(prof, CInt(Um(turno, turma)))
-
-        d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtEdProf")
         d.ClickCell("DGProfessores", 0, "dgtNome")
         Diz(d.Click("btApaga"), "Deseja remover o professor selecionado?", "Sim")
         Assert.Empty(d.Grid("DGProfessores").Rows)
         d.CloseForm()
+        Assert.Equal("", d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Cell(0, "dgtProfessor"))
         Assert.Equal(0, d.Query(R, turno, turma).Rows.Count)
     End Sub
 
@@ -454,45 +448,6 @@ Public Class TurmasTests
         Assert.Equal({"1", "2"}, d.Grid("DGSeleccaoAlunoTurnos").Rows.Select(Function(r) r(2)))
         Assert.Equal(turno1, Um("SELECT Fk_OfertaTurno FROM M_LinhaMatricula WHERE Pk_LinhaMatricula = @p0", linhas(0)))
         Assert.Equal(turno2, Um("SELECT Fk_OfertaTurno FROM M_LinhaMatricula WHERE Pk_LinhaMatricula = @p0", linhas(1)))
-    End Sub
-
-    <Fact>
-    Public Sub Horarios_AulaNoHorarioCopiadaParaOFuturoEApagadaNumDia()
-        Dim curso = "Curso G " & t
-        Disciplina(Me.Curso(curso, "G" & t, False), "Geologia " & t, 1, 90)
-        Abre("LblTurmas")
-        Dim turma = NovaTurma(curso, "10G" & t)
-        d.SelectTab("tabHorarios")
-        Dim segunda = Dia(d.Value("lblDataInicioHorario").Text)
-
-        ' Monday's first lesson: the discipline ticked in JListagemDisciplinas.
-        Assert.Equal("JListagemDisciplinas", d.ClickCell("DGHorarioPorTurma", 0, "dgtDisciplina_2F", True).Dialog)
-        d.ClickCell("DGDisciplinas", 0, "chkActiva")
-        Assert.Empty(d.Click("btnGravar").Errors)
-        Assert.Equal("GEO", d.Grid("DGHorarioPorTurma").Cell(0, "dgtDisciplina_2F"))
-        Dim aulas = "SELECT Data FROM HorarioData WHERE Fk_Turma = @p0 AND TempoLectivo = 1 ORDER BY Data"
-        Assert.Equal(segunda, CDate(Um(aulas, turma)))
-
-        ' "C" copies the week to every later week of the year (Mondays only, here).
-        Diz(Diz(d.Click("btAplicarAoFuturo"), "Deseja copiar o Horário actual para o resto do Ano Lectivo activo?" & vbCrLf & vbCrLf & "Obs. Esta Operação pode demorar conforme os dias em falta.", "Sim"), "Operação efectuado com sucesso.")
-        Dim datas = d.Query(R, aulas, turma).Rows.Cast(Of Data.DataRow).Select(Function(r) CDate(r(0))).ToList()
-        Assert.True(datas.Count > 1, datas.Count.ToString())
-        Assert.All(datas, Sub(x) Assert.Equal(DayOfWeek.Monday, x.DayOfWeek))
-
-        ' The week of a date typed in JData (one outside the year refused), then "X" deletes its Monday only.
-        d.Click("lblDataTermoHorario")
-        d.SetValue("txtData", "01-01-2031")
-        Diz(d.Click("cmdOK"), "Data inválida para este Ano Lectivo.")
-        d.Click("lblDataTermoHorario")
-        d.SetValue("txtData", datas(1).ToString("dd-MM-yyyy"))
-        d.Click("cmdOK")
-        Assert.Equal(datas(1), Dia(d.Value("lblDataInicioHorario").Text))
-        Assert.Equal("GEO", d.Grid("DGHorarioPorTurma").Cell(0, "dgtDisciplina_2F"))
-        Assert.Equal("JApagarHorario", d.Click("btApagar").Dialog)
-        Assert.Empty(d.Click("JApagarHorario.btApagar").Errors)
-        Assert.Equal("", d.Grid("DGHorarioPorTurma").Cell(0, "dgtDisciplina_2F"))
-        Assert.Equal(datas.Count - 1, d.Query(R, aulas, turma).Rows.Count)
-        Assert.Equal(0, d.Query(R, "SELECT 1 FROM HorarioData WHERE Fk_Turma = @p0 AND Data = @p1", turma, datas(1)).Rows.Count)
     End Sub
 
     <Fact>
