@@ -272,6 +272,28 @@ Public Class TurmasTests
         Assert.Equal(0, d.Query(R, "SELECT 1 FROM OfertaCurricular WHERE Pk_OfertaCurricular = @p0", portugues).Rows.Count)
     End Sub
 
+    ''' <summary>A teacher of a discipline's shift removed in JAdicionaProfessor (the assignment: TurmasHorariosTests).</summary>
+    <Fact>
+    Public Sub Curriculo_ProfessorRemovidoDoTurno()
+        Dim curso = "Curso P " & t
+        Disciplina(Me.Curso(curso, "P" & t, False), "Desenho " & t, 1, 90)
+        Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Prof " & t)
+        Abre("LblTurmas")
+        Dim turma = NovaTurma(curso, "10P" & t)
+        Dim turno = "SELECT p.Fk_Professor FROM ProfessorTurno p JOIN OfertaTurno t ON t.Pk_OfertaTurno = p.Fk_OfertaTurno JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0"
+        d.Sql(R, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo, Inicio, Fim) SELECT t.Pk_OfertaTurno, @p0, 1, '2026-09-15', '2027-06-30' FROM OfertaTurno t JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p1", prof, turma)
+        d.SelectTab("tabCurriculo")
+
+        Assert.Equal("JAdicionaProfessor", d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtEdProf").Dialog)
+        Assert.Equal({"Prof " & t, "1"}, d.Grid("DGProfessores").Rows.Single().Take(2))
+        d.ClickCell("DGProfessores", 0, "dgtNome")
+        Diz(d.Click("btApaga"), "Deseja remover o professor selecionado?", "Sim")
+        Assert.Empty(d.Grid("DGProfessores").Rows)
+        d.CloseForm()
+        Assert.Equal("", d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Cell(0, "dgtProfessor"))
+        Assert.Equal(0, d.Query(R, turno, turma).Rows.Count)
+    End Sub
+
     <Fact>
     Public Sub Horarios_SemanaDeSegundaASabadoSalasENavegacao()
         Dim curso = "Curso H " & t
