@@ -148,4 +148,40 @@ Public Class AlunosHabilitacoesTests
         d.Answer("OK")
         Assert.Equal("2025", d.Query(R, sql, hd).Rows(0)(2))
     End Sub
+
+    <Fact>
+    Public Sub DocumentosDoAlunoCarregaListaDescarregaEApaga()
+        Dim idAluno = Aluno("Luis " & S & " Lopes", P + 3)
+        Dim ficheiro = IO.Path.Combine(IO.Path.GetTempPath(), "certificado" & S & ".txt")
+        IO.File.WriteAllText(ficheiro, "Certificado " & S)
+        Abre(P + 3, "TabDocumentos")
+        Assert.Equal("JAdicionarFicheiros", d.Click("MenuDocumentos1.btNovo").Dialog)
+        ' An impossible date is refused.
+        d.SetValue("msktxtData", "31-02-2026")
+        Assert.Contains("A data não é válida.", d.Click("CmdGravar").Messages)
+        d.Answer("OK")
+        d.SetValue("msktxtData", "10-12-2026")
+        d.SetValue("txtEntidade", "Escola " & S)
+        d.SetValue("txtAssunto", "Certificado")
+        d.Click("txtFicheiro", twice:=True)
+        d.SetValue("ComboBox", ficheiro)
+        d.Answer("Open")
+        Dim e = d.Click("CmdGravar")
+        Assert.Empty(e.Errors)
+        Dim g = d.Grid("DGDocumentos")
+        Assert.Equal({"10-12-2026", "Escola " & S, "Certificado", IO.Path.GetFileName(ficheiro)}, Assert.Single(g.Rows).Select(Function(x) x.Replace("/", "-")))
+
+        d.ClickCell("DGDocumentos", 0, "dgtAssunto")
+        e = d.Click("btDescarregar")
+        Assert.Empty(e.Errors)
+        Dim f = d.LastDownload()
+        Assert.Equal(IO.Path.GetFileName(ficheiro), f.Name)
+        Assert.Equal("Certificado " & S, f.Text)
+
+        Assert.Contains("Apagar o Documento seleccionado?", d.Click("MenuDocumentos1.btApagar").Messages)
+        d.Answer("Sim")
+        Assert.Empty(d.Grid("DGDocumentos").Rows)
+        Assert.Equal(0, d.Query("ImagensCnnStr", "SELECT Pk_DocumentoAluno FROM DocumentosAluno WHERE Fk_Aluno = @p0", idAluno).Rows.Count)
+        IO.File.Delete(ficheiro)
+    End Sub
 End Class
