@@ -12,6 +12,10 @@ Public Class AlunosHabilitacoesTests
         d = f.Driver
     End Sub
 
+    Private Sub Ok(e As Ecra)
+        Assert.True(e.Errors.Count = 0, String.Join(vbLf, e.Errors))
+    End Sub
+
     Private Function Aluno(nome As String, processo As Integer) As Integer
         Return d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento, Sexo, Id_TipoDocIdent) VALUES (@p0, @p1, 1, '2001-02-03', 'F', 9)", nome, processo)
     End Function
@@ -49,7 +53,7 @@ Public Class AlunosHabilitacoesTests
         Dim idAluno = Aluno("Hugo " & S & " Horta", P)
         Dim hd = Habilitacao(idAluno, 12, 14, 15)
         Dim e = Abre(P, "TabHabilitacoes")
-        Assert.Empty(e.Errors)
+        Ok(e)
         Assert.Equal("Disc1 " & S, Assert.Single(d.Grid("DGNotaFinalPorDisciplina").Rows)(1))
 
         ' A final grade over 20 is put back as it was.
@@ -63,7 +67,7 @@ Public Class AlunosHabilitacoesTests
         d.Answer("OK")
         Assert.Equal("14", d.Grid("DGNotaFinalPorDisciplina").Cell(0, "dgtClassificacaoFinal"))
         e = d.Click("NotaFinalPorDisciplinaNew1.btGravar")
-        Assert.Empty(e.Errors)
+        Ok(e)
         Assert.Equal(14D, CDec(d.Query(R, "SELECT ClassificacaoFinal FROM HabilitacoesRecorrenteDisciplina WHERE Pk_HabilitacoesRecorrenteDisciplinas = @p0", hd).Rows(0)(0)))
 
         ' The course's other discipline added through JAddDisciplina, then shown.
@@ -71,12 +75,12 @@ Public Class AlunosHabilitacoesTests
         Assert.Equal("Disc2 " & S, Assert.Single(d.Grid("JAddDisciplina.DGDisciplinas").Rows)(0))
         d.SetCell("JAddDisciplina.DGDisciplinas", 0, "ckbAdicionar", "True")
         e = d.Click("JAddDisciplina.btGravar")
-        Assert.Empty(e.Errors)
+        Ok(e)
         Dim g = d.Grid("DGNotaFinalPorDisciplina")
         Dim k = g.Rows.FindIndex(Function(x) x(1) = "Disc2 " & S)
         Assert.True(k >= 0)
         e = d.ClickCell("DGNotaFinalPorDisciplina", k, "dgtNomeDisciplina")
-        Assert.Empty(e.Errors)
+        Ok(e)
         Assert.Equal("Disc2 " & S, d.Value("lblNomeDisciplina").Text)
         Dim sql = "SELECT Pk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplina WHERE NomeDisciplina = @p0"
         Assert.Equal(1, d.Query(R, sql, "Disc2 " & S).Rows.Count)
@@ -84,9 +88,16 @@ Public Class AlunosHabilitacoesTests
         ' And removed again.
         Assert.Contains("Ao apagar a(s) disciplina(s) vai apagar todos os módulos associados e as respetivas notas.", d.Click("NotaFinalPorDisciplinaNew1.btRemoveDisciplina").Messages)
         e = d.Answer("Sim")
-        Assert.Empty(e.Errors)
+        Ok(e)
         Assert.Equal({"Disc1 " & S}, d.Grid("DGNotaFinalPorDisciplina").Rows.Select(Function(x) x(1)))
         Assert.Equal(0, d.Query(R, sql, "Disc2 " & S).Rows.Count)
+
+        ' The training component (F column) is stored at once: E is the specific one. (Last: under Mono the grid
+        ' refilled while its cell is being edited can't be cleared again.)
+        e = d.SetCell("DGNotaFinalPorDisciplina", 0, "dgtFormacao", "E")
+        Ok(e)
+        Assert.Equal(2, d.Query(R, "SELECT Fk_Componente FROM HabilitacoesRecorrenteDisciplina WHERE Pk_HabilitacoesRecorrenteDisciplinas = @p0", hd).Rows(0)(0))
+        Assert.Equal("E", d.Grid("DGNotaFinalPorDisciplina").Cell(0, "dgtFormacao"))
     End Sub
 
     <Fact>
@@ -108,7 +119,7 @@ Public Class AlunosHabilitacoesTests
         d.SetCell("DGNotaPorModulo", 1, "dgtNotaModulo", "17")
         d.SetCell("DGNotaPorModulo", 1, "dgtData", "15-07-2026")
         e = d.Click("ClassificacaoPorModuloNew1.btGravar")
-        Assert.Empty(e.Errors)
+        Ok(e)
         Dim linhas = d.Query(R, sql, hd).Rows
         Assert.Equal(17D, CDec(linhas(1)(0)))
         Assert.Equal(New Date(2026, 7, 15), linhas(1)(1))
@@ -118,7 +129,7 @@ Public Class AlunosHabilitacoesTests
         d.ClickCell("DGNotaPorModulo", 2, "dgtModulo")
         Assert.Contains("Deseja apagar o modulo selecionado?", d.Click("btApagaModulo").Messages)
         e = d.Answer("Sim")
-        Assert.Empty(e.Errors)
+        Ok(e)
         Assert.Equal(2, d.Query(R, sql, hd).Rows.Count)
         Assert.Equal(2, d.Grid("DGNotaPorModulo").Rows.Count)
     End Sub
@@ -167,13 +178,13 @@ Public Class AlunosHabilitacoesTests
         d.SetValue("ComboBox", ficheiro)
         d.Answer("Open")
         Dim e = d.Click("CmdGravar")
-        Assert.Empty(e.Errors)
+        Ok(e)
         Dim g = d.Grid("DGDocumentos")
         Assert.Equal({"10-12-2026", "Escola " & S, "Certificado", IO.Path.GetFileName(ficheiro)}, Assert.Single(g.Rows).Select(Function(x) x.Replace("/", "-")))
 
         d.ClickCell("DGDocumentos", 0, "dgtAssunto")
         e = d.Click("btDescarregar")
-        Assert.Empty(e.Errors)
+        Ok(e)
         Dim f = d.LastDownload()
         Assert.Equal(IO.Path.GetFileName(ficheiro), f.Name)
         Assert.Equal("Certificado " & S, f.Text)
