@@ -287,6 +287,8 @@ Public Class RelatoriosTests
         Next
         Turmas(t)
         Assert.Equal("JConfiguraImpR17", Imprime("R17").Dialog)
+        Assert.Contains("Tem que selecionar uma disciplina.", d.Click("BtImprimir").Messages)
+        d.Answer("OK")
         SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(0)))
         SemErros(d.SetValue("cmbPeriodo", "1º Período"))
         SemErros(d.Click("BtImprimir"))
@@ -347,20 +349,19 @@ Public Class RelatoriosTests
         Assert.Contains("Não seleccionou a acta para impressão.", d.Answer("Não").Messages)
         d.Answer("OK")
         SemErros(d.ClickCell("DGListagemActas", 0, "1"))
-        Dim e As Ecra
-        e = Imprime("R22")
-        Assert.Contains("Gerar a Acta em Word?", e.Messages)
-        e = d.Answer("Não")
-        Assert.Contains("Texto da Ata em nova folha?", e.Messages)
+        Assert.Contains("Gerar a Acta em Word?", Imprime("R22").Messages)
+        Assert.Contains("Texto da Ata em nova folha?", d.Answer("Não").Messages)
         SemErros(d.Answer("Não"))
         Ficheiro("Acta.pdf", "DiaDoMes: cincoMes: JaneiroAno: dois mil e vinte e sete", "PresidenteEscola: " & t.Professor,
                  "Disciplina: " & t.Disciplinas(0) & " | Docente: " & t.Professor & " | AssuntosDeliberacoes: Acta da reunião " & t.S)
     End Sub
 
     <Fact>
-    Public Sub R23_TermosDoAlunoSeleccionado()
+    Public Sub R23_TermosDoAlunoSeleccionado_SemAlunoAvisa()
         Dim t As New TurmaComDados(d)
         Turmas(t)
+        Assert.Contains("Não indicou o Aluno.", Imprime("R23").Messages)
+        d.Answer("OK")
         SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains("Ana Costa " & t.S)), "0"))
         Assert.Equal("JConfigR23", Imprime("R23").Dialog)
         SemErros(d.Click("btnSave"))
@@ -380,9 +381,11 @@ Public Class RelatoriosTests
         d.Answer("OK")
         SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(1)))
         SemErros(d.SetValue("txtSala", "Sala " & t.S))
-        SemErros(d.ClickCell("DGAlunos", d.Grid("DGAlunos").Rows.FindIndex(Function(r) r(0) = "Bruno Dias " & t.S), "dgtchkSel"))
+        ' Todos ticks every student of the discipline.
+        SemErros(d.Click("ckbTodos"))
         SemErros(d.Click("btnSave"))
-        Ficheiro("R24.pdf", "Disciplina: " & t.Disciplinas(1), "Sala: Sala " & t.S, "Numero: " & t.Processo(1) & " | Nome: Bruno Dias " & t.S & " | Turma: " & t.Turma & "##Presencial")
+        Ficheiro("R24.pdf", "Disciplina: " & t.Disciplinas(1), "Sala: Sala " & t.S, "Numero: " & t.Processo(1) & " | Nome: Bruno Dias " & t.S & " | Turma: " & t.Turma & "##Presencial",
+                 "Nome: Ana Costa " & t.S, "Nome: Carla Eanes " & t.S)
         ' The dialog stays open for another room.
         Assert.Equal("JEscolhe_Disciplina_DataHoraSala_PDFouDOC", d.Screen().Dialog)
         d.CloseForm()
@@ -510,6 +513,18 @@ Public Class RelatoriosTests
                          "Nr: " & t.Processo(0) & " | Nome: Ana Costa " & t.S & " | Turma: " & t.Turma & " | TipoRegime: P", "CFNota: 14 | CFDescricao: catorze | SituacaoFinal: Aprovado",
                          "Nome: Bruno Dias " & t.S, "CFNota: 11 | CFDescricao: onze")
         Assert.DoesNotContain("Carla Eanes", f)
+    End Sub
+
+    <Fact>
+    Public Sub R38_RegistoBiograficoDoAlunoSeleccionado()
+        Dim t As New TurmaComDados(d)
+        Turmas(t)
+        SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains("Bruno Dias " & t.S)), "0"))
+        Assert.Equal("JEscolhe_PDFouDOCComObsSoR38", Imprime("R38").Dialog)
+        SemErros(d.Click("btnSave"))
+        ' Bruno: Portuguese module 1 with 11 (approved, A), Mathematics module 1 with 8 (not approved, NA: its grade left out by default).
+        Ficheiro("R38.pdf", "NomeAluno: Bruno Dias " & t.S, "NumProcesso: " & t.Processo(1), "Disciplina1: " & t.Disciplinas(0) & " | NumModulos1: 1",
+                 "Modulo1: 1 | Regime1: P | Classificacao1: 11,00 | Data1: 11/26 | Faltas1: 1 | Averbamento1: A", "Disciplina2: " & t.Disciplinas(1), "Classificacao2:  | Data2:  | Faltas2: 1 | Averbamento2: NA")
     End Sub
 
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
