@@ -63,7 +63,7 @@ Public Class TurmasHorariosTests
 #End Region
 
     <Fact>
-    Public Sub Professores_AtribuiOProfessorAoTurnoDaDisciplina()
+    Public Sub Professores_AtribuiERemoveOProfessorDoTurnoDaDisciplina()
         Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Prof " & t)
         Dim turma = Me.Turma("Física " & t, "10P" & t)
         d.SelectTab("tabCurriculo")
@@ -80,6 +80,18 @@ Public Class TurmasHorariosTests
                             "JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = ot.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0 AND pt.Fk_Professor = @p1", turma, prof).Rows
         Assert.Equal(1, linha.Count)
         Assert.True(CBool(linha(0)(0)))
+
+        ' "X" removes the teacher picked in the list, unless the teacher is the class's director.
+        d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtEdProf")
+        d.ClickCell("DGProfessores", 0, "dgtNome")
+        d.Sql(R, "UPDATE Turma SET Fk_ProfessorDirectorTurma = @p0 WHERE Pk_Turma = @p1", prof, turma)
+        Diz(d.Click("btApaga"), "Não pode remover o professor!")
+        d.Sql(R, "UPDATE Turma SET Fk_ProfessorDirectorTurma = 0 WHERE Pk_Turma = @p0", turma)
+        Diz(d.Click("btApaga"), "Deseja remover o professor selecionado?", "Sim")
+        Assert.Empty(d.Grid("DGProfessores").Rows)
+        d.CloseForm()
+        Assert.Equal("", d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Cell(0, "dgtProfessor"))
+        Assert.Equal(0, d.Query(R, "SELECT 1 FROM ProfessorTurno WHERE Fk_Professor = @p0", prof).Rows.Count)
     End Sub
 
     ''' <summary>A year whose load is 0 is shown "--" (locked); saving the loads again keeps it 0.</summary>
