@@ -79,7 +79,7 @@ Public Class DiversosTests
         Assert.Empty(d.Click("btSave").Errors)
         Dim g = d.Grid("DGEpocas")
         Dim i = Linha(g, "dgtNomeEpoca", u)
-        Assert.True(i >= 0, String.Join(";", g.Rows.Select(Function(x) String.Join(",", x))) & "|" & String.Join(";", d.Screen().Forms))
+        Assert.True(i >= 0)
         Assert.Equal(2026, CInt(Um(REC, "SELECT Ano FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u)))
 
         d.Click("btAddEpoca")
@@ -90,11 +90,15 @@ Public Class DiversosTests
 
         Ok(d.SetCell("DGEpocas", i, "dgtAtivo", "True"))
         Ok(d.SetCell("DGEpocas", i, "ckbBloq", "True"))
-        Dim dbg = String.Join(",", d.Grid("DGEpocas").Rows(i))
         Dim r = d.Query(REC, "SELECT Activo, Bloqueado FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u).Rows(0)
-        Assert.True(CBool(r(0)), dbg)
-        Assert.True(CBool(r(1)))
+        Assert.True(CBool(r(0)) AndAlso CBool(r(1)))
+        ' Closed, the screen works on the active season, locked: registrations can't be saved.
+        Ok(d.CloseForm())
+        Assert.Contains(u & " (Bloqueada) (Ativa)", d.Value("cmbEpoca").Items)
+        Assert.False(d.Value("MenuEpocaRecuperacaoInscricao1.btGuardar").Enabled)
 
+        d.Click("btConfigEpoca")
+        i = Linha(d.Grid("DGEpocas"), "dgtNomeEpoca", u)
         d.ClickCell("DGEpocas", i, "dgtNomeEpoca")
         d.Click("btApagar")
         Assert.Empty(d.Answer("Sim").Errors)
@@ -318,6 +322,51 @@ Public Class DiversosTests
         Assert.Equal(-1, Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Prof " & u))
     End Sub
     <Fact>
+    Public Sub DocentesImportadosComUtilizador()
+        Dim nif = NovoNIF()
+        d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NumeroContribuinte, NumID, Email, Fk_Escola, Apagado) VALUES (@p0, @p1, @p2, @p3, 1, 0)", "Imp " & u, nif, "BI" & u, u & "@example.org")
+        Abre("lblDiversos", "TabDocentes")
+        Assert.True(d.Value("MenuDocentes1.btImportar").Visible)
+        d.Click("MenuDocentes1.btImportar")
+        Dim e = Ok(d.Click("JImportarDocente.btImportar"))
+        Assert.True(e.Messages.Count = 1 AndAlso e.Messages(0).EndsWith(" docente(s) importado(s)."), String.Join(vbLf, e.Messages))
+        d.Answer("OK")
+        Dim pk = Um(REC, "SELECT PK_Professor FROM P_Professor WHERE NumeroContribuinte = @p0 AND Nome = @p1", nif, "Imp " & u)
+        Dim r = d.Query(REC, "SELECT Login, Password, Email FROM RM_Utilizador WHERE FK_Professor = @p0", pk).Rows(0)
+        Assert.Equal({"BI" & u, nif, u & "@example.org"}, r.ItemArray.Select(Function(x) CStr(x)))
+    End Sub
+
+    <Fact>
+    Public Sub AulasConjuntasGrupoDeDuasTurmas()
+        Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Conj " & u)
+        Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_Escola) VALUES (@p0, 1)", "Curso " & u)
+        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+        Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Fk_ComponenteFormacao, Fk_GrupoOpcaoDisciplinar) VALUES (@p0, @p1, 0, 0)", curso, disc)
+        Dim pts As New List(Of Integer)
+        For Each t In {"A", "B"}
+            Dim turma = d.Sql(REC, "INSERT INTO M_Turma (AnoLectivo, Designacao, Fk_Ano) VALUES (2026, @p0, 14)", u & t)
+            Dim oferta = d.Sql(REC, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_Escola, Fk_MatrizCurricular) VALUES (@p0, 1, @p1)", turma, matriz)
+            Dim turno = d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta)
+            pts.Add(d.Sql(REC, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo) VALUES (@p0, @p1, 1)", turno, prof))
+        Next
+        Abre("lblDiversos", "TabDocentes")
+        Ok(d.ClickCell("DGListaDocentes", Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Conj " & u), "dgtC"))
+        Assert.Equal(2, d.Grid("DGVAulasConjuntas").Rows.Count)
+        d.SetCell("DGVAulasConjuntas", 0, "txtGrupoColumn", "1")
+        Assert.Contains(d.Click("JAulasConjuntas.btGravar").Messages, Function(m) m.Contains("Tem que ter no mínimo 2 disciplinas por grupo."))
+        d.Answer("OK")
+        d.SetCell("DGVAulasConjuntas", 1, "txtGrupoColumn", "1")
+        Ok(d.Click("JAulasConjuntas.btGravar"))
+        Dim grupos = d.Query(REC, "SELECT Grupo FROM GrupoAulasConjuntas WHERE Fk_OfertaTurnoProfessor IN (@p0, @p1)", pts(0), pts(1))
+        Assert.Equal({1, 1}, grupos.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))))
+        ' A teacher with classes is not deleted.
+        Dim e = d.ClickCell("DGListaDocentes", Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Conj " & u), "dgtDelete")
+        Assert.Contains(e.Messages, Function(m) m.StartsWith("Não pode apagar este docente porque tem Turmas associadas."))
+        d.Answer("OK")
+        Assert.False(CBool(Um("IdentCnnStr", "SELECT Apagado FROM D_Professor WHERE Pk_Professor = @p0", prof)))
+    End Sub
+
+    <Fact>
     Public Sub EnesExportaOsAlunosMarcados()
         Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Sexo, Nascimento, BI, ID_TipoDocIdent, Residencia) VALUES (@p0, @p2, 1, 'F', '2000-01-02', '12345678', 1, @p1)", "Ines " & u, "Rua " & u, proc)
         Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_SistemaEnsino, Fk_Escola) VALUES (@p0, 2, 1)", u)
@@ -334,7 +383,9 @@ Public Class DiversosTests
         Assert.Equal("TelsaTra_ENES.zip", f.Name)
         Dim zip = New ICSharpCode.SharpZipLib.Zip.ZipFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "Downloads", f.Name))
         Dim texto = Function(n As String) New IO.StreamReader(zip.GetInputStream(zip.GetEntry(n)), Text.Encoding.Default).ReadToEnd()
-        Assert.Contains("Ines " & u, texto("alunos.txt"))
+        ' Fixed-width: document (14), name (60), birth date yyyyMMdd, sex, municipality code (3), school year.
+        Dim l = texto("alunos.txt").Split({vbCrLf}, StringSplitOptions.None).Single(Function(x) x.Contains("Ines " & u))
+        Assert.Equal({"Ines " & u, "20000102F", "2026"}, {l.Substring(14, 60).TrimEnd(), l.Substring(74, 9), l.Substring(86, 4)})
         Assert.Contains("Rua " & u, texto("alumora.txt"))
         zip.Close()
     End Sub
@@ -366,9 +417,8 @@ Public Class DiversosTests
         Ok(d.Screen())
         Assert.True(d.Grid("dgvDados").Rows.Count > 0)
         Ok(d.Click("btExcel"))
-        Dim f = d.LastDownload()
-        Assert.Equal("DadosFiltrados.xls", f.Name)
-        Assert.Contains(u, f.Text)
+        Dim reg = Folha("DadosFiltrados.xls").Single(Function(x) x.Contains(CStr(proc)))
+        Assert.Contains(u, reg)
     End Sub
     <Fact>
     Public Sub FotosProcuraAluno()
@@ -461,7 +511,12 @@ Public Class DiversosTests
         Dim i = Linha(d.Grid("DGSalas"), "dgtNomeSala", "Sala " & u)
         Ok(d.SetCell("DGSalas", i, "dgtLutacao", "40"))
         Assert.Equal(40, CInt(Um(REC, "SELECT Lutacao FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u)))
+        ' A room chosen for an exam is not deleted.
+        Dim uso = d.Sql(REC, "INSERT INTO SalaNoExame (Fk_SalaParaExame, Fk_ExameRecuperacao) SELECT Pk_SalaParaExame, 0 FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u)
         d.ClickCell("DGSalas", i, "dgtNomeSala")
+        Assert.Contains("Esta sala está em uso, não pode ser apagada.", d.Click("btApagar").Messages)
+        d.Answer("OK")
+        d.Sql(REC, "DELETE FROM SalaNoExame WHERE Pk_SalaNoExame = @p0", uso)
         Ok(d.Click("btApagar"))
         Assert.Null(Um(REC, "SELECT Pk_SalaParaExame FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u))
         d.Sair()
@@ -576,12 +631,17 @@ Public Class DiversosTests
         d.Answer("OK")
         Assert.Equal(New Date(2027, 7, 21), CDate(Um(REC, "SELECT DataAvaliacao FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
 
-        Ok(d.SetCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Eva " & u), "dgtNotaProva", "14"))
-        Assert.Equal(14, CInt(Um(REC, "SELECT Nota FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
+        Ok(d.SetCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Eva " & u), "dgtNotaProva", "12"))
+        Assert.Equal(12, CInt(Um(REC, "SELECT Nota FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
+        ' With no oral exam, a written grade of 10 or more is the final grade.
+        Ok(d.SetCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Eva " & u), "dgtNotaEscrita", "14"))
+        Dim notas = d.Query(REC, "SELECT NotaEscrita, Nota FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc).Rows(0)
+        Assert.Equal({14, 14}, {CInt(notas(0)), CInt(notas(1))})
 
         Ok(d.Click("tabAvaliacao.Button2"))
-        Assert.Equal("Avaliações.xls", d.LastDownload().Name)
-        Assert.Contains("Eva " & u, d.LastDownload().Text)
+        Dim xls = Folha("Avaliações.xls")
+        Dim reg = xls.Single(Function(x) x.Contains("Eva " & u))
+        Assert.Equal(14D, Decimal.Parse(reg(Array.IndexOf(xls(0), "Nota Final")), New Globalization.CultureInfo("pt-PT")))
 
         d.Click("btActualizaHab")
         Ok(d.Answer("Sim"))

@@ -27,7 +27,7 @@ Public Class TurmaDeTeste
         IdOfertaTurno = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", IdOfertaCurricular)
         d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio, Fim) VALUES (@p0, @p1, 1, '2026-09-01', '2027-08-31')", IdProfessor, IdOfertaTurno)
         For i = 0 To 1
-            Processo(i) = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 FROM I_IdentAluno").Rows(0)(0))
+            Processo(i) = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 + FLOOR(RAND() * 1000) FROM I_IdentAluno").Rows(0)(0))
             IdAluno(i) = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento) VALUES (@p0, @p1, 1, '2000-01-01')", "Aluno" & i & " " & S, Processo(i))
             IdMatricula(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, @p2, '1', '2026-09-14', '1')", IdAluno(i), IdTurma, i + 1)
             IdLinhaMatricula(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", IdMatricula(i), IdOfertaTurno)
@@ -97,6 +97,8 @@ Public Class DocenteTests
     End Sub
 
     Private Const REC = "RecorrenteCnnStr"
+    ''' <summary>The summaries' day: today, or Saturday when today is Sunday (no lessons, refused).</summary>
+    Private Shared ReadOnly Dia As Date = If(Today.DayOfWeek = DayOfWeek.Sunday, Today.AddDays(-1), Today)
 
     ''' <summary>Logs on with the school's configuration changed for this session only (read at logon, then put back).</summary>
     Private Function LogOnCom(t As TurmaDeTeste, ParamArray colunasValores() As Object) As Ecra
@@ -117,7 +119,7 @@ Public Class DocenteTests
     Private Function Sumario(t As TurmaDeTeste, tempo As Integer, texto As String, Optional disciplina As Integer = 0) As Integer
         Return d.Sql(REC, "INSERT INTO ProfessorSumario (DataSumario, DescricaoSumario, Fk_Disciplina, Fk_DistribuicaoModulo, Fk_OfertaTurno, Fk_Professor, Fk_TempoLectivo, Fk_Turma, NumeroSumario, HoraInicio, HoraFim) " &
                      "SELECT @p0, @p1, @p2, 0, @p3, @p4, Pk_AnoLectivoTempoLectivo, @p5, 1, HoraInicio, HoraTermo FROM AnoLectivoTempoLectivo WHERE Fk_AnoLectivo = 1 AND Tempo = @p6 LIMIT 1",
-                     Today, texto, If(disciplina = 0, t.IdDisciplina, disciplina), t.IdOfertaTurno, t.IdProfessor, t.IdTurma, tempo)
+                     Dia, texto, If(disciplina = 0, t.IdDisciplina, disciplina), t.IdOfertaTurno, t.IdProfessor, t.IdTurma, tempo)
     End Function
 
     Private Shared Function Linhas(g As Grelha) As String
@@ -244,11 +246,18 @@ Public Class DocenteTests
     Public Sub EventosMostraAsFaltasDaTurmaEVerificaAsDatas()
         Dim t As New TurmaDeTeste(d)
         t.Falta(0, Today.AddDays(-3).ToString("yyyy-MM-dd"), 1, 1)
+        t.Falta(1, Today.AddDays(-2).ToString("yyyy-MM-dd"), 1, 1)
         SemErros(d.LogOn(t.Login, t.Senha))
         Dim e = d.Click("lblEventos")
         SemErros(e)
         Dim textos = String.Join(vbLf, d.Texts("flowEventos"))
         Assert.Contains("Aluno0 " & t.S, textos)
+        Assert.Contains("Aluno1 " & t.S, textos)
+        ' Filtered by student: only that student's events.
+        SemErros(d.SetValue("cmbAluno", "Aluno1 " & t.S))
+        textos = String.Join(vbLf, d.Texts("flowEventos"))
+        Assert.Contains("Aluno1 " & t.S, textos)
+        Assert.DoesNotContain("Aluno0 " & t.S, textos)
         e = d.SetValue("dtpInicio", Today.AddDays(5).ToString("dd-MM-yyyy"))
         Assert.Contains("Data de inicio não pode ser maior que a data de termo.", e.Messages)
         d.Answer("OK")
@@ -283,6 +292,7 @@ Public Class DocenteTests
         Dim e = d.Click("RegistoSumarios5.BtNovo")
         SemErros(e)
         Assert.Equal("JSumario", e.Dialog)
+        d.SetValue("DTPData", Dia.ToString("dd-MM-yyyy"))
         d.SetValue("CmbTempo", d.Value("CmbTempo").Items.First(Function(x) x.StartsWith("1 »")))
         e = d.Click("BtGravar")
         Assert.Contains("Não escreveu o sumário.", e.Messages)
@@ -404,7 +414,7 @@ Public Class DocenteTests
         Dim t As New TurmaDeTeste(d)
         Dim fisica = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Física " & t.S, "FIS" & t.S)
         Sumario(t, 2, "Óptica " & t.S, fisica)
-        d.Sql(REC, "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, @p3, 2)", Today, t.IdOfertaCurricular, t.IdOfertaTurno, t.IdTurma)
+        d.Sql(REC, "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, @p3, 2)", Dia, t.IdOfertaCurricular, t.IdOfertaTurno, t.IdTurma)
         SemErros(LogOnCom(t, "UsarGamaIPs", 1, "SumariosPeloHorario", 1))
         SemErros(d.Click("LblSumarios"))
         ' No IP range holds this computer: refused.
@@ -415,6 +425,7 @@ Public Class DocenteTests
         Try
             Assert.Equal("JSumario", d.Click("RegistoSumarios5.BtNovo").Dialog)
             ' Only the lesson times of today's timetable are offered.
+            d.SetValue("DTPData", Dia.ToString("dd-MM-yyyy"))
             Dim tempos = d.Value("CmbTempo").Items
             Assert.Single(tempos)
             Assert.StartsWith("2 »", tempos(0))
@@ -430,12 +441,13 @@ Public Class DocenteTests
 
             ' The same discipline, day and time again: refused.
             d.Click("RegistoSumarios5.BtNovo")
+            d.SetValue("DTPData", Dia.ToString("dd-MM-yyyy"))
             d.SetValue("CmbTempo", tempos(0))
             d.SetValue("TxtSumario", "Outra " & t.S)
             e = d.Click("BtGravar")
             Assert.Contains("Já existe um sumário nestas condições.", e.Messages)
             d.Answer("OK")
-            d.CloseForm()
+            Assert.Null(d.CloseForm().Dialog)
 
             ' Edit (double-click): the list and the row take the new text.
             Assert.Equal("JSumario", d.ClickCell("DGRegistoSumarios", 0, "3", True).Dialog)
@@ -459,7 +471,7 @@ Public Class DocenteTests
         Assert.Equal("", d.Value("TxtSumario").Text)
         SemErros(d.Click("btRecuperarSumario"))
         Assert.Equal("Funções " & t.S, d.Value("TxtSumario").Text)
-        d.CloseForm()
+        Assert.Null(d.CloseForm().Dialog)
         d.Sair()
     End Sub
 
@@ -474,6 +486,8 @@ Public Class DocenteTests
             SemErros(d.Click("LblSumarios"))
             Assert.Equal("JSumario", d.ClickCell("DGRegistoSumarios", 0, "3", True).Dialog)
             Assert.Equal("JAnexoSumario", d.Click("btAnexos").Dialog)
+            Assert.Contains("Não seleccionou o Anexo.", d.Click("JAnexoSumario.btApagar").Messages)
+            d.Answer("OK")
             d.SetValue("txtDescricao", "Ficha " & t.S)
             d.Click("btAdicionar")
             d.SetValue("ComboBox", ficheiro)
@@ -484,7 +498,7 @@ Public Class DocenteTests
             Dim f = d.LastDownload()
             Assert.EndsWith("ficha" & t.S & ".txt", f.Name)
             Assert.Equal("Ficha de trabalho " & t.S, f.Text)
-            d.CloseForm()
+            Assert.Equal("JSumario", d.CloseForm().Dialog)
             ' Saved again, the list shows that the summary has attachments.
             SemErros(d.Click("BtGravar"))
             Assert.Equal("True", d.Grid("DGRegistoSumarios").Rows(0)(2))
@@ -565,6 +579,10 @@ Public Class DocenteTests
         Dim e = d.Click("RegistoSumariosAC1.BtNovo")
         SemErros(e)
         Assert.Equal("JSumarioAC", e.Dialog)
+        e = d.Click("BtGravar")
+        Assert.Contains("Não indicou o Tempo Lectivo.", e.Messages)
+        d.Answer("OK")
+        d.SetValue("DTPData", Dia.ToString("dd-MM-yyyy"))
         d.SetValue("CmbTempo", d.Value("CmbTempo").Items.First(Function(x) x.StartsWith("1 »")))
         d.SetValue("TxtSumario", "Estatística " & t.S)
         e = d.Click("BtGravar")
@@ -574,14 +592,31 @@ Public Class DocenteTests
         Dim s = d.Query(REC, "SELECT Fk_Turma FROM ProfessorSumario WHERE DescricaoSumario = @p0 ORDER BY Fk_Turma", "Estatística " & t.S)
         Assert.Equal({t.IdTurma, t2.IdTurma}, s.Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray())
 
-        ' The new summary is selected, with the students of both classes; one of the other class is marked absent.
+        ' The new summary is selected, with the students of both classes; one of each class is marked absent.
         Dim alunos = d.Grid("MarcacaoFaltasPorAlunoAC1.DGMarcacaoFaltasPorAluno").Rows.Select(Function(r) r(1)).ToList()
         Assert.Equal({"Aluno0 " & t.S, "Aluno0 " & t2.S, "Aluno1 " & t.S, "Aluno1 " & t2.S}.OrderBy(Function(x) x), alunos.OrderBy(Function(x) x))
+        d.ClickCell("MarcacaoFaltasPorAlunoAC1.DGMarcacaoFaltasPorAluno", alunos.IndexOf("Aluno0 " & t.S), "2")
         d.ClickCell("MarcacaoFaltasPorAlunoAC1.DGMarcacaoFaltasPorAluno", alunos.IndexOf("Aluno1 " & t2.S), "2")
         SemErros(d.Click("MarcacaoFaltasPorAlunoAC1.btGravarFaltas"))
-        Dim f = d.Query(REC, "SELECT Fk_LinhaMatricula, DataFalta FROM LinhaMatriculaFalta WHERE Fk_LinhaMatricula IN (@p0, @p1, @p2, @p3)", t.IdLinhaMatricula(0), t.IdLinhaMatricula(1), t2.IdLinhaMatricula(0), t2.IdLinhaMatricula(1))
-        Assert.Equal(1, f.Rows.Count)
-        Assert.Equal({t2.IdLinhaMatricula(1), Today.Ticks}, {CLng(f.Rows(0)(0)), CDate(f.Rows(0)(1)).Ticks})
+        Dim f = d.Query(REC, "SELECT Fk_LinhaMatricula, DataFalta FROM LinhaMatriculaFalta WHERE Fk_LinhaMatricula IN (@p0, @p1, @p2, @p3) ORDER BY Fk_LinhaMatricula", t.IdLinhaMatricula(0), t.IdLinhaMatricula(1), t2.IdLinhaMatricula(0), t2.IdLinhaMatricula(1))
+        Assert.Equal({t.IdLinhaMatricula(0), t2.IdLinhaMatricula(1)}, f.Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray())
+        Assert.All(f.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(Dia, CDate(r(1))))
+        d.Sair()
+    End Sub
+
+    <Fact>
+    Public Sub InicialAssinalaOsAlunosNoLimiteDeFaltas()
+        Dim t As New TurmaDeTeste(d)
+        For k = 1 To 5
+            t.Falta(0, "2026-10-0" & k, 1, 1)
+        Next
+        t.Falta(1, "2026-10-01", 1, 1)
+        ' Totals per school year: the DT sees who reached a discipline's maximum (5 unjustified) in orange.
+        SemErros(LogOnCom(t, "TotalFaltasPorAnoLectivo", 1))
+        Dim alunos = d.Grid("DGAlunos")
+        Assert.Equal({"Aluno0 " & t.S, "Aluno1 " & t.S}, alunos.Rows.Select(Function(r) r(1)).ToArray())
+        Assert.Equal({"Orange", "0"}, alunos.RowColors.ToArray())
+        Assert.Equal("Orange", d.Grid("DGSeleccaoDisciplina").RowColors(0))
         d.Sair()
     End Sub
 End Class

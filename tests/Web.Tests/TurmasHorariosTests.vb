@@ -1,0 +1,149 @@
+Imports Xunit
+
+''' <summary>Área Administrativa › Turmas (issue 17): the teachers of a class's disciplines and its timetable, driven as the
+''' administrator does, on a course, class and teacher each test makes with its own names.</summary>
+<Collection("Programa")>
+Public Class TurmasHorariosTests
+    Private Const R As String = "RecorrenteCnnStr"
+    Private ReadOnly d As Driver
+    Private ReadOnly t As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+
+    Public Sub New(f As ProgramaFixture)
+        d = f.Driver
+    End Sub
+
+#Region "Test data"
+    ''' <summary>The course "Curso nome" of one discipline with a distribution row (its weekly minutes) for each year given.</summary>
+    Private Sub Curso(disciplina As String, nome As String, ParamArray cargas() As Integer)
+        Dim idCurso = d.Sql(R, "INSERT INTO Curso (Nome, Abreviatura, CodigoInterno, CursoOficial, Cod_Me, Fk_Escola, Duracao) VALUES (@p0, @p0, @p1, 0, 0, 1, 3)", "Curso " & nome, nome)
+        Dim idDisc = d.Sql(R, "INSERT INTO Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", disciplina, Left(disciplina, 3).ToUpper())
+        Dim idMatriz = d.Sql(R, "INSERT INTO MatrizCurricular (Ativo, Fk_Curso, Fk_Disciplina, MatrizOficial, Ordem, Fk_GrupoOpcaoDisciplinar, Fk_ComponenteFormacao, Fk_TipoAvaliacao, CargaHorariaTotal) " &
+                             "VALUES (1, @p0, @p1, 1, 1, 0, 0, 3, 0)", idCurso, idDisc)
+        For ano = 1 To cargas.Length
+            d.Sql(R, "INSERT INTO DistribuicaoCurricular (Ano, CargaHorariaMaxima, Fk_Escola, Fk_MatrizCurricular, Ordem) VALUES (@p0, @p1, 1, @p2, @p0)", ano, cargas(ano - 1), idMatriz)
+        Next
+    End Sub
+
+    Private Sub Abre(menu As String)
+        Dim e = d.LogOn("admin", "admin")
+        Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
+        d.Click("LblAreaAdministrativa")
+        Assert.Empty(d.Click(menu).Errors)
+    End Sub
+
+    ''' <summary>A course of one discipline (90 minutes in the 1st year), logged on at Turmas with a new 10th-year class of that
+    ''' course selected; the class's key.</summary>
+    Private Function Turma(disciplina As String, nome As String) As Integer
+        Curso(disciplina, nome, 90)
+        Abre("LblTurmas")
+        d.SelectTab("tabTempos")
+        Assert.Equal("JAddTurma", d.Click("BtNovo").Dialog)
+        d.SetValue("cmbCurriculo", "Curso " & nome)
+        d.SetValue("cmbAno", "10º Ano")
+        d.SetValue("txtTurma", nome)
+        Assert.Empty(d.Click("BtGravar").Errors)
+        Dim g = d.Grid("DGSeleccaoTurma")
+        Assert.Empty(d.ClickCell("DGSeleccaoTurma", g.Rows.FindLastIndex(Function(r) r(0) = nome), "0").Errors)
+        Return CInt(Um("SELECT Pk_Turma FROM Turma WHERE Designacao = @p0", nome))
+    End Function
+
+    Private Shared Function Dia(texto As String) As Date
+        Return Date.Parse(texto, Globalization.CultureInfo.GetCultureInfo("pt-PT"))
+    End Function
+
+    Private Function Um(sql As String, ParamArray valores() As Object) As Object
+        Return d.Query(R, sql, valores).Rows(0)(0)
+    End Function
+
+    ''' <summary>The message the user is shown, answered; what follows the answer.</summary>
+    Private Function Diz(e As Ecra, mensagem As String, Optional botao As String = "OK") As Ecra
+        Assert.True(e.Messages.Contains(mensagem), String.Join(" | ", e.Messages.Concat(e.Errors)))
+        Return d.Answer(botao)
+    End Function
+#End Region
+
+    <Fact>
+    Public Sub Professores_AtribuiERemoveOProfessorDoTurnoDaDisciplina()
+        Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Prof " & t)
+        Dim turma = Me.Turma("Física " & t, "10P" & t)
+        d.SelectTab("tabCurriculo")
+        Assert.Equal("JAdicionaProfessor", d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtEdProf").Dialog)
+        d.Click("btAdiciona")
+        Diz(d.Click("btGuarda"), "Não selecionou um professor!")
+        d.SetValue("cmbDocente", "Prof " & t)
+        Dim e = d.Click("btGuarda")
+        Assert.Empty(e.Errors)
+        Assert.Equal({"Prof " & t, "1"}, d.Grid("DGProfessores").Rows(0).Take(2))
+        d.CloseForm()
+        Assert.Equal("Prof " & t, d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Cell(0, "dgtProfessor"))
+        Dim linha = d.Query(R, "SELECT pt.Activo, ot.Numero FROM ProfessorTurno pt JOIN OfertaTurno ot ON ot.Pk_OfertaTurno = pt.Fk_OfertaTurno " &
+                            "JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = ot.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0 AND pt.Fk_Professor = @p1", turma, prof).Rows
+        Assert.Equal(1, linha.Count)
+        Assert.True(CBool(linha(0)(0)))
+
+        ' "X" removes the teacher picked in the list, unless the teacher is the class's director.
+        d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtEdProf")
+        d.ClickCell("DGProfessores", 0, "dgtNome")
+        d.Sql(R, "UPDATE Turma SET Fk_ProfessorDirectorTurma = @p0 WHERE Pk_Turma = @p1", prof, turma)
+        Diz(d.Click("btApaga"), "Não pode remover o professor!")
+        d.Sql(R, "UPDATE Turma SET Fk_ProfessorDirectorTurma = 0 WHERE Pk_Turma = @p0", turma)
+        Diz(d.Click("btApaga"), "Deseja remover o professor selecionado?", "Sim")
+        Assert.Empty(d.Grid("DGProfessores").Rows)
+        d.CloseForm()
+        Assert.Equal("", d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Cell(0, "dgtProfessor"))
+        Assert.Equal(0, d.Query(R, "SELECT 1 FROM ProfessorTurno WHERE Fk_Professor = @p0", prof).Rows.Count)
+    End Sub
+
+    ''' <summary>A year whose load is 0 is shown "--" (locked); saving the loads again keeps it 0.</summary>
+    <Fact>
+    Public Sub Cursos_CargaZeroGuardadaDeNovo()
+        Curso("Geografia " & t, "Z" & t, 90, 0)
+        Abre("LblCursos")
+        Dim g = d.Grid("DGSeleccaoCurso")
+        d.ClickCell("DGSeleccaoCurso", g.Rows.FindLastIndex(Function(r) r(0) = "Curso Z" & t), "0")
+        Assert.Equal({"Geografia " & t, "90", "--", "--"}, d.Grid("DGSeleccaoDisciplinaAdicionarModulo").Rows(0).Take(4))
+        d.SetCell("DGSeleccaoDisciplinaAdicionarModulo", 0, "dgt10", "120")
+        Dim e = d.Click("btGuardarDisciplinas")
+        Assert.Empty(e.Errors)
+        Diz(e, "Cargas horarias guardadas com sucesso!")
+        Assert.Equal({120, 0}, d.Query(R, "SELECT CargaHorariaMaxima FROM DistribuicaoCurricular dc JOIN MatrizCurricular m ON m.Pk_MatrizCurricular = dc.Fk_MatrizCurricular " &
+                                      "JOIN Curso c ON c.Pk_Curso = m.Fk_Curso WHERE c.CodigoInterno = @p0 ORDER BY dc.Ano", "Z" & t).Rows.Cast(Of Data.DataRow)().Select(Function(r) CInt(r(0))))
+    End Sub
+    ''' <summary>The timetable: a lesson ticked in a cell, copied to the rest of the year, a later week shown by its date, and that
+    ''' weekday's lessons deleted from then on.</summary>
+    <Fact>
+    Public Sub Horario_AulaCopiadaMostradaPorDataEApagada()
+        Dim turma = Me.Turma("Química " & t, "10Q" & t)
+        d.SelectTab("tabHorarios")
+        Dim segunda = Dia(d.Value("lblDataInicioHorario").Text)
+        Assert.Equal("JListagemDisciplinas", d.ClickCell("DGHorarioPorTurma", 0, "dgtDisciplina_2F", True).Dialog)
+        d.SetCell("DGDisciplinas", 0, "chkActiva", "True")
+        Assert.Empty(d.Click("btnGravar").Errors)
+        Assert.Equal("QUÍ", d.Grid("DGHorarioPorTurma").Cell(0, "dgtDisciplina_2F"))
+        Const DATAS = "SELECT Data FROM HorarioData WHERE Fk_Turma = @p0 AND TempoLectivo = 1 ORDER BY Data"
+        Assert.Equal({segunda}, d.Query(R, DATAS, turma).Rows.Cast(Of Data.DataRow)().Select(Function(r) CDate(r(0))))
+
+        Assert.Equal("MyYesOrNoMessageBox", d.Click("btAplicarAoFuturo").Dialog)
+        Diz(d.Answer("Sim"), "Operação efectuado com sucesso.")
+        Dim aulas = d.Query(R, DATAS, turma).Rows.Cast(Of Data.DataRow)().Select(Function(r) CDate(r(0))).ToList()
+        Assert.True(aulas.Count > 10, aulas.Count.ToString())
+        Assert.All(aulas, Sub(a) Assert.Equal(DayOfWeek.Monday, a.DayOfWeek))
+
+        ' The end date picks the week shown; a date outside the school year is refused.
+        Dim outra = aulas(aulas.Count \ 2)
+        d.Click("lblDataTermoHorario")
+        d.SetValue("txtData", "01-01-2030")
+        Diz(d.Click("cmdOK"), "Data inválida para este Ano Lectivo.")
+        d.Click("lblDataTermoHorario")
+        d.SetValue("txtData", outra.ToString("dd-MM-yyyy"))
+        Assert.Empty(d.Click("cmdOK").Errors)
+        Assert.Equal(outra, Dia(d.Value("lblDataInicioHorario").Text))
+        Assert.Equal("QUÍ", d.Grid("DGHorarioPorTurma").Cell(0, "dgtDisciplina_2F"))
+
+        Assert.Equal("JApagarHorario", d.Click("MenuHorariosNew1.btApagar").Dialog)
+        d.SetValue("rbSemana", "True")
+        Assert.Empty(d.Click("btApagar").Errors)
+        Assert.Equal("", d.Grid("DGHorarioPorTurma").Cell(0, "dgtDisciplina_2F"))
+        Assert.Equal(aulas.Where(Function(a) a < outra), d.Query(R, DATAS, turma).Rows.Cast(Of Data.DataRow)().Select(Function(r) CDate(r(0))))
+    End Sub
+End Class
