@@ -46,6 +46,16 @@ Namespace Gizmox.WebGUI.Forms
         Public Sub New()
             BindingPush.Hook(Me)
         End Sub
+        ''' <summary>As the VWG control does, a change of Checked raises CheckStateChanged too (Mono's raises only
+        ''' CheckedChanged; its CheckState raises both).</summary>
+        Public Shadows Property Checked As Boolean
+            Get
+                Return MyBase.Checked
+            End Get
+            Set(value As Boolean)
+                CheckState = If(value, System.Windows.Forms.CheckState.Checked, System.Windows.Forms.CheckState.Unchecked)
+            End Set
+        End Property
         Public Property BorderStyle As BorderStyle
         Public Property BorderColor As BorderColor
         Public Property BorderWidth As BorderWidth
@@ -280,6 +290,15 @@ Namespace Gizmox.WebGUI.Forms
         Public Sub New()
             BindingPush.Hook(Me)
         End Sub
+        ''' <summary>VWG takes Nothing (a NULL column) as no selection; Windows Forms' list control throws.</summary>
+        Public Shadows Property SelectedValue As Object
+            Get
+                Return MyBase.SelectedValue
+            End Get
+            Set(value As Object)
+                If value Is Nothing OrElse IsDBNull(value) Then SelectedIndex = -1 Else MyBase.SelectedValue = value
+            End Set
+        End Property
         Public Property BorderStyle As BorderStyle
         Public Property BorderColor As BorderColor
         Public Property BorderWidth As BorderWidth
@@ -295,6 +314,15 @@ Namespace Gizmox.WebGUI.Forms
     Partial Public Class ListBox
         Inherits System.Windows.Forms.ListBox
         Implements Control
+        ''' <summary>VWG takes Nothing (a NULL column) as no selection; Windows Forms' list control throws.</summary>
+        Public Shadows Property SelectedValue As Object
+            Get
+                Return MyBase.SelectedValue
+            End Get
+            Set(value As Object)
+                If value Is Nothing OrElse IsDBNull(value) Then SelectedIndex = -1 Else MyBase.SelectedValue = value
+            End Set
+        End Property
         Private _borderStyle As BorderStyle
         Public Shadows Property BorderStyle As BorderStyle
             Get

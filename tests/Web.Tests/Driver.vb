@@ -44,6 +44,8 @@ Public Class Controlo
     Public Enabled As Boolean
     ''' <summary>Where it shows on the screen (x, y, width, height) and the part of it its parents leave visible.</summary>
     Public Bounds, VisibleBounds As Drawing.Rectangle
+    ''' <summary>The size of the image it shows (a picture box's Image, else its BackgroundImage), Size.Empty when none.</summary>
+    Public ImageSize As Drawing.Size
     Public Items As New List(Of String)
 End Class
 
@@ -377,7 +379,7 @@ Public Class Driver
                                If i < 0 AndAlso TypeOf c Is WF.ComboBox Then c.Text = value Else l.SelectedIndex = i
                                If TypeOf c Is WF.ComboBox Then Raise(c, "OnSelectionChangeCommitted", EventArgs.Empty)
                            Case TypeOf c Is WF.CheckBox
-                               CType(c, WF.CheckBox).Checked = CBool(value)
+                               CType(c, WF.CheckBox).CheckState = If(CBool(value), WF.CheckState.Checked, WF.CheckState.Unchecked)
                            Case TypeOf c Is WF.RadioButton
                                CType(c, WF.RadioButton).Checked = CBool(value)
                            Case TypeOf c Is WF.DateTimePicker
@@ -424,6 +426,8 @@ Public Class Driver
                             r.VisibleBounds.Intersect(p.RectangleToScreen(p.ClientRectangle))
                             p = p.Parent
                         End While
+                        Dim image = If(TryCast(c, WF.PictureBox)?.Image, c.BackgroundImage)
+                        If image IsNot Nothing Then r.ImageSize = image.Size
                         If TypeOf c Is WF.CheckBox Then r.Text = CType(c, WF.CheckBox).Checked.ToString()
                         If TypeOf c Is WF.RadioButton Then r.Text = CType(c, WF.RadioButton).Checked.ToString()
                         If TypeOf c Is WF.DateTimePicker Then r.Text = CType(c, WF.DateTimePicker).Value.ToString("dd-MM-yyyy")
