@@ -140,10 +140,15 @@ Public Class TurmasHorariosTests
         Assert.Equal(outra, Dia(d.Value("lblDataInicioHorario").Text))
         Assert.Equal("QUÍ", d.Grid("DGHorarioPorTurma").Cell(0, "dgtDisciplina_2F"))
 
+        ' A day with a lesson summary keeps its timetable, and the user is told which.
+        d.Sql(R, "INSERT INTO ProfessorSumario (Fk_Turma, DataSumario) VALUES (@p0, @p1)", turma, aulas.Last())
         Assert.Equal("JApagarHorario", d.Click("MenuHorariosNew1.btApagar").Dialog)
         d.SetValue("rbSemana", "True")
-        Assert.Empty(d.Click("btApagar").Errors)
+        Dim e = d.Click("btApagar")
+        Assert.Empty(e.Errors)
+        Assert.Contains(e.Messages, Function(m) m.StartsWith("Já existem Sumários no(s) dia(s):") AndAlso m.Contains(aulas.Last().ToString("d", Globalization.CultureInfo.GetCultureInfo("pt-PT"))))
+        d.Answer("OK")
         Assert.Equal("", d.Grid("DGHorarioPorTurma").Cell(0, "dgtDisciplina_2F"))
-        Assert.Equal(aulas.Where(Function(a) a < outra), d.Query(R, DATAS, turma).Rows.Cast(Of Data.DataRow)().Select(Function(r) CDate(r(0))))
+        Assert.Equal(aulas.Where(Function(a) a < outra OrElse a = aulas.Last()), d.Query(R, DATAS, turma).Rows.Cast(Of Data.DataRow)().Select(Function(r) CDate(r(0))))
     End Sub
 End Class
