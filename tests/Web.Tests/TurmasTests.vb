@@ -272,6 +272,28 @@ Public Class TurmasTests
         Assert.Equal(0, d.Query(R, "SELECT 1 FROM OfertaCurricular WHERE Pk_OfertaCurricular = @p0", portugues).Rows.Count)
     End Sub
 
+    ''' <summary>A teacher of a discipline's shift removed in JAdicionaProfessor (the assignment: TurmasHorariosTests).</summary>
+    <Fact>
+    Public Sub Curriculo_ProfessorRemovidoDoTurno()
+        Dim curso = "Curso P " & t
+        Disciplina(Me.Curso(curso, "P" & t, False), "Desenho " & t, 1, 90)
+        Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Prof " & t)
+        Abre("LblTurmas")
+        Dim turma = NovaTurma(curso, "10P" & t)
+        Dim turno = "SELECT p.Fk_Professor FROM ProfessorTurno p JOIN OfertaTurno t ON t.Pk_OfertaTurno = p.Fk_OfertaTurno JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0"
+        d.Sql(R, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo, Inicio, Fim) SELECT t.Pk_OfertaTurno, @p0, 1, '2026-09-15', '2027-06-30' FROM OfertaTurno t JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p1", prof, turma)
+        d.SelectTab("tabCurriculo")
+
+        Assert.Equal("JAdicionaProfessor", d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtEdProf").Dialog)
+        Assert.Equal({"Prof " & t, "1"}, d.Grid("DGProfessores").Rows.Single().Take(2))
+        d.ClickCell("DGProfessores", 0, "dgtNome")
+        Diz(d.Click("btApaga"), "Deseja remover o professor selecionado?", "Sim")
+        Assert.Empty(d.Grid("DGProfessores").Rows)
+        d.CloseForm()
+        Assert.Equal("", d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Cell(0, "dgtProfessor"))
+        Assert.Equal(0, d.Query(R, turno, turma).Rows.Count)
+    End Sub
+
     <Fact>
     Public Sub Horarios_SemanaDeSegundaASabadoSalasENavegacao()
         Dim curso = "Curso H " & t
@@ -355,6 +377,77 @@ Public Class TurmasTests
         Diz(d.Click("btApagarProcesso"), "Deseja apagar a matricula?", "Sim")
         Assert.Equal({"Ana " & t}, d.Grid("DG").Rows.Select(Function(r) r(1)))
         Assert.Equal(0, d.Query(R, "SELECT 1 FROM M_Matricula WHERE Fk_Aluno = @p0", idZe).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Matriculas_DadosDoEncarregadoComAProfissaoEscolhida()
+        Dim curso = "Curso E " & t
+        Disciplina(Me.Curso(curso, "E" & t, False), "Física " & t, 1, 90)
+        Dim processo = Aluno("Rui " & t)
+        Dim idAluno = d.Query("IdentCnnStr", "SELECT Pk_IdentAluno FROM I_IdentAluno WHERE NumeroProcesso = @p0", processo).Rows(0)(0)
+        ' The mother has a name, a birthplace, an education and a profession but no NIF.
+        d.Sql("IdentCnnStr", "UPDATE I_IdentAluno SET Mae = @p0, Id_Nacionalidade_Mae = 1, Id_Naturalidade_Mae = 1, Codigo_Nivel_Mae = '4', Codigo_Socio_Mae = '1', Id_Freguesia_Residencia = 1, Id_Codigo_Postal = 1 WHERE Pk_IdentAluno = @p1", "Mãe " & t, idAluno)
+        Abre("LblTurmas")
+        Dim turma = NovaTurma(curso, "10E" & t)
+        Dim mat = d.Sql(R, "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, 1, 1, '2026-09-14', 1)", idAluno)
+        d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) SELECT @p0, t.Pk_OfertaTurno, 6 FROM OfertaTurno t JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p1", mat, turma)
+        Escolhe("10E" & t)
+        d.SelectTab("tabMatriculas")
+
+        Assert.Equal("JEncarregadoEduNew", d.ClickCell("DG", 0, "dgtEditarEd").Dialog)
+        Dim e = d.SetValue("CmbParentescoEncarregadoEducacao", "Mãe")
+        Assert.Empty(e.Errors)
+        Assert.Equal("Mãe " & t, d.Value("TxtNomeEncarregadoEducacao").Text)
+        Assert.Equal("", d.Value("TxtNIF").Text)
+        e = d.Click("BtGravar")
+        Assert.Contains("Não indicou o Distrito de Residência do Encarregado de Educação", String.Join(" ", e.Messages))
+        d.Answer("OK")
+
+        ' The profession is found by a word of its name and picked with a double click.
+        Assert.Equal("JSeleccionarProfissao", d.Click("btProcurarProfissao").Dialog)
+        d.SetValue("TxtProc", "escrit")
+        Assert.Equal({"> Empregado de escritório"}, d.Value("lstProfissao").Items)
+        d.Click("lstProfissao", twice:=True)
+        Assert.Equal("Empregado de escritório", d.Value("CmbProfissao").Text)
+        For Each c In {"CmbDistrito|Lisboa", "CmbConcelho|Lisboa", "CmbFreguesia|Arroios", "CmbFormacaoAcademica|Ensino secundário", "CmbSituacaoEmprego|Desempregado", "CmbComputador|Sim", "CmbContratoMinisterio|Prestação de serviços"}
+            d.SetValue(c.Split("|"c)(0), c.Split("|"c)(1))
+        Next
+        d.SetValue("txtObservacoes", "Obs " & t)
+        e = d.Click("BtGravar")
+        Assert.Empty(e.Errors)
+        Assert.True(e.Dialog Is Nothing, String.Join(" | ", e.Messages))
+
+        Dim ee = d.Query(R, "SELECT e.Nome, e.Tipo, e.Fk_Profissao, e.Fk_Freguesia, m.TemComputador, m.Fk_ContratoME, m.Observacoes FROM M_Matricula m JOIN EncarregadoEducacao e ON e.Pk_EncarregadoEducacao = m.EncarregadoEducacao WHERE m.Pk_Matricula = @p0", mat).Rows(0)
+        Assert.Equal({"Mãe " & t, "2", "2", "1", "True", "3", "Obs " & t}, ee.ItemArray.Select(Function(x) CStr(x)))
+    End Sub
+
+    <Fact>
+    Public Sub Turnos_AlunosDistribuidosPelosTurnos()
+        Dim curso = "Curso S " & t
+        Disciplina(Me.Curso(curso, "S" & t, False), "Inglês " & t, 1, 90)
+        Abre("LblTurmas")
+        Dim turma = NovaTurma(curso, "10S" & t)
+        d.SelectTab("tabCurriculo")
+        d.SetCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtTurnos", "2")
+        Dim turnos = "SELECT t.Pk_OfertaTurno FROM OfertaTurno t JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0 AND t.Numero = @p1"
+        Dim turno1 = Um(turnos, turma, 1), turno2 = Um(turnos, turma, 2)
+        Dim linhas As New List(Of Integer)
+        For Each nome In {"Ana " & t, "Rui " & t}
+            Dim idAluno = d.Query("IdentCnnStr", "SELECT Pk_IdentAluno FROM I_IdentAluno WHERE NumeroProcesso = @p0", Aluno(nome)).Rows(0)(0)
+            Dim mat = d.Sql(R, "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, @p1, 1, '2026-09-14', 1)", idAluno, linhas.Count + 1)
+            linhas.Add(d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 6)", mat, turno1))
+        Next
+        Escolhe("10S" & t)
+        d.SelectTab("tabTurnos")
+
+        d.ClickCell("DGSeleccaoDisciplinaTurnos", 0, "0")
+        Assert.Equal({"Ana " & t, "Rui " & t}, d.Grid("DGSeleccaoAlunoTurnos").Rows.Select(Function(r) r(1)))
+        Diz(d.SetCell("DGSeleccaoAlunoTurnos", 1, "dgtTurnoAluno", "3"), "Turno Inválido")
+        d.SetCell("DGSeleccaoAlunoTurnos", 1, "dgtTurnoAluno", "2")
+        Assert.Empty(d.Click("EscolhaAlunosTurnoNew1.BtGravar").Errors)
+        Assert.Equal({"1", "2"}, d.Grid("DGSeleccaoAlunoTurnos").Rows.Select(Function(r) r(2)))
+        Assert.Equal(turno1, Um("SELECT Fk_OfertaTurno FROM M_LinhaMatricula WHERE Pk_LinhaMatricula = @p0", linhas(0)))
+        Assert.Equal(turno2, Um("SELECT Fk_OfertaTurno FROM M_LinhaMatricula WHERE Pk_LinhaMatricula = @p0", linhas(1)))
     End Sub
 
     <Fact>
