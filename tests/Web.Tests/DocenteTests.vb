@@ -61,6 +61,10 @@ Public Class DocenteTests
     <Fact>
     Public Sub ProfessorEntraNoInicialComATurmaEADisciplinaNoCabecalho()
         Dim t As New TurmaDeTeste(d)
+        Using foto As New Drawing.Bitmap(7, 5), png As New IO.MemoryStream
+            foto.Save(png, Drawing.Imaging.ImageFormat.Png)
+            d.Sql("ImagensCnnStr", "INSERT INTO Imagem (Fk_Aluno, Imagem) VALUES (@p0, @p1)", t.IdAluno(0), png.ToArray())
+        End Using
         Dim e = d.LogOn(t.Login, t.Senha)
         SemErros(e)
         Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
@@ -75,6 +79,7 @@ Public Class DocenteTests
         Assert.Contains("Aluno0 " & t.S, cartao)
         Assert.Contains("T" & t.S, cartao)
         Assert.Equal(CStr(t.Processo(0)), d.Value("LblProcesso").Text)
+        Assert.Equal(New Drawing.Size(7, 5), d.Value("Foto1").ImageSize)
         Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM ControloAcesso WHERE Fk_Utilizador = @p0 AND DataSaida IS NULL", t.IdUtilizador).Rows.Count)
         d.Sair()
         Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM ControloAcesso WHERE Fk_Utilizador = @p0 AND DataSaida IS NOT NULL", t.IdUtilizador).Rows.Count)
