@@ -194,7 +194,7 @@ Public Class AlunosTests
     End Sub
 
     ' The student's qualification record of the class course's official course (same internal code), as the program's
-    ' enrolment makes it: the class's discipline with its three modules (12th-year columns), the first graded 12; the
+    ' enrolment makes it: the class's discipline with its three modules (12th-year columns), the first graded 12 on 30-06-2026; the
     ' class course offers the discipline in years 1-3. Gives the enrolment's class.
     Private Function MatriculaComHabilitacao(idAluno As Integer) As Integer
         Dim turma = Matricula(idAluno, 1, 6)
@@ -207,7 +207,7 @@ Public Class AlunosTests
         Dim hab = d.Sql(R, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno, Fk_Curso, NomeCurso) VALUES (@p0, @p1, @p2)", idAluno, oficial, "Oficial " & S)
         Dim habD = d.Sql(R, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, Fk_Disciplina, Fk_GrupoOpcaoDisciplina, Fk_Componente, NomeDisciplina) VALUES (@p0, @p1, 0, 0, @p2)", hab, disc, "Disciplina1 " & S)
         For m = 1 To 3
-            d.Sql(R, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota, Fk_Situacao) VALUES (@p0, @p1, @p2, 0)", habD, m, If(m = 1, 12, 0))
+            d.Sql(R, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota, DataNota, Fk_Situacao) VALUES (@p0, @p1, @p2, @p3, 0)", habD, m, If(m = 1, 12, 0), If(m = 1, New Date(2026, 6, 30), CObj(DBNull.Value)))
         Next
         Return turma
     End Function
@@ -343,6 +343,28 @@ Public Class AlunosTests
         Dim e = d.Click("NotaFinalPorDisciplinaNew1.btGravar")
         Assert.Empty(e.Errors)
         Assert.Equal(14D, CDec(Linha(R, "SELECT h.ClassificacaoFinal FROM HabilitacoesRecorrenteDisciplina h JOIN HabilitacoesRecorrente r ON r.Pk_HabilitacoesRecorrente = h.Fk_HabilitacoesRecorrente WHERE r.Fk_Aluno = @p0", idAluno)(0)))
+    End Sub
+    <Fact>
+    Public Sub GuardaANotaDeUmModuloDaHabilitacao()
+        Dim idAluno = Aluno("Carla " & S & " Cunha", P + 17)
+        MatriculaComHabilitacao(idAluno)
+        Alunos()
+        Procura(CStr(P + 17))
+        d.SelectTab("TabHabilitacoes")
+        d.ClickCell("DGNotaFinalPorDisciplina", 0, "dgtNomeDisciplina")
+        Assert.Equal(3, d.Grid("DGNotaPorModulo").Rows.Count)
+        ' A grade below 10 is refused; 15 with its date is stored.
+        d.SetCell("DGNotaPorModulo", 1, "dgtNotaModulo", "8")
+        Dim e = d.Click("ClassificacaoPorModuloNew1.btGravar")
+        Assert.Contains(e.Messages, Function(x) x.StartsWith("Os seguintes módulos têm notas inválidas (devem ser entre 10 e 20):"))
+        d.Answer("OK")
+        d.SetCell("DGNotaPorModulo", 1, "dgtNotaModulo", "15")
+        d.SetCell("DGNotaPorModulo", 1, "dgtData", "10-11-2026")
+        e = d.Click("ClassificacaoPorModuloNew1.btGravar")
+        Assert.Empty(e.Errors)
+        Dim m = Linha(R, "SELECT m.Nota, m.DataNota FROM HabilitacoesRecorrenteDisciplinasModulo m JOIN HabilitacoesRecorrenteDisciplina h ON h.Pk_HabilitacoesRecorrenteDisciplinas = m.Fk_HabilitacoesRecorrenteDisciplinas JOIN HabilitacoesRecorrente r ON r.Pk_HabilitacoesRecorrente = h.Fk_HabilitacoesRecorrente WHERE r.Fk_Aluno = @p0 AND m.Fk_Modulo = 2", idAluno)
+        Assert.Equal(15D, CDec(m(0)))
+        Assert.Equal(New Date(2026, 11, 10), m(1))
     End Sub
     <Fact>
     Public Sub JustificaUmaFaltaDaMatriculaNoSeparadorFaltas()
