@@ -1,8 +1,24 @@
 Imports Xunit
 
+''' <summary>The SIGE3 stand-in on its port with a folder of these tests, from the class's first test to its end.</summary>
+Public Class Sige3StandIn
+    Implements IDisposable
+    Public ReadOnly Pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3-" & Guid.NewGuid.ToString("N"))
+    Private ReadOnly _s As New Global.Sige3StandIn.Servidor(8036, Pasta)
+
+    Public Sub New()
+        _s.Iniciar()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _s.Parar()
+    End Sub
+End Class
+
 ''' <summary>Área Administrativa › Alunos (issue 16): each job as the administrator does it, on students made here.</summary>
 <Collection("Programa")>
 Public Class AlunosTests
+    Implements IClassFixture(Of Sige3StandIn)
     Private Const R As String = "RecorrenteCnnStr"
     Private Const I As String = "IdentCnnStr"
     Private ReadOnly d As Driver
@@ -10,8 +26,11 @@ Public Class AlunosTests
     Private ReadOnly S As String = Now.ToString("HHmmssfff")
     Private ReadOnly P As Integer = 700000 + CInt(Now.Ticks Mod 200000)
 
-    Public Sub New(f As ProgramaFixture)
+    Private ReadOnly _sige3 As Sige3StandIn
+
+    Public Sub New(f As ProgramaFixture, sige3 As Sige3StandIn)
         d = f.Driver
+        _sige3 = sige3
     End Sub
 
     Private Function Aluno(nome As String, processo As Integer, Optional nif As String = Nothing) As Integer
@@ -134,6 +153,40 @@ Public Class AlunosTests
         Assert.Equal("Daniel " & S, Linha(I, "SELECT Pai FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)(0))
     End Sub
 
+    <Fact>
+    Public Sub ExportaOAlunoParaOSige3ComESemFoto()
+        Dim pasta = _sige3.Pasta
+        Dim semTurma = Aluno("Eva " & S & " Livre", P + 2)
+        Dim idAluno = Aluno("Eva " & S & " Lima", P + 3)
+        Dim turma = Matricula(idAluno)
+        Alunos()
+        Procura(CStr(P + 2))
+        Dim e = d.Click("MenuIdentificacao1.btSige")
+        d.Answer("Sim")
+        e = d.Answer("Não")
+        Assert.Contains("Este aluno não se encontra matriculado.", e.Messages)
+        d.Answer("OK")
+
+        Procura(CStr(P + 3))
+        d.Click("MenuIdentificacao1.btSige")
+        Assert.Contains("Deseja atualizar a foto?", d.Answer("Sim").Messages)
+        e = d.Answer("Não")
+        Assert.Contains("Aluno Exportado com sucesso!", e.Messages)
+        Assert.Empty(e.Errors)
+        d.Answer("OK")
+        d.Click("MenuIdentificacao1.btSige")
+        d.Answer("Sim")
+        Assert.Contains("Aluno Exportado com sucesso!", d.Answer("Sim").Messages)
+        Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
+        Dim dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
+        Dim t = dados.Element("Turma").Elements.Single(Function(x) CStr(x.Element(NS + "ExternalID")) = "REC_" & turma)
+        Assert.Equal("T" & S, CStr(t.Element(NS + "Nome")))
+        Dim u = dados.Element("Utilizador").Elements.Single(Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(idAluno))
+        Assert.Equal("Eva " & S & " Lima", CStr(u.Element(NS + "Nome")))
+        Assert.Equal(CStr(P + 3), CStr(u.Element(NS + "Processo")))
+        Assert.Equal(CStr(t.Element(NS + "ID")), CStr(u.Element(NS + "TurmaID")))
+        Assert.DoesNotContain(dados.Element("Utilizador").Elements, Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(semTurma))
+    End Sub
 
     <Fact>
     Public Sub EscolheAProfissaoDoPaiNaLista()
@@ -193,6 +246,37 @@ Public Class AlunosTests
         Assert.Single(d.Value("MenuMatriculaNew1.cmbMatriculas").Items)
     End Sub
 
+    <Fact>
+    Public Sub ExportaTurmasParaOSige3DepoisDeConfigurarOsEscaloes()
+        Dim pasta = _sige3.Pasta
+        Dim idAluno = Aluno("Luis " & S & " Lobo", P + 7)
+        Matricula(idAluno)
+        d.Sql(R, "DELETE FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026")
+        Alunos()
+        d.Click("ProcurarIdentificacao2.btSige")
+        Dim g = d.Grid("DGTurmas")
+        d.SetCell("DGTurmas", g.Rows.FindIndex(Function(x) x(1) = "T" & S), "dgtSeleccionar", "True")
+        Dim e = d.Click("JActualizaTurmasSige.cmdGo")
+        Assert.Contains("Ainda não configurou os Escalões (botão 'E').", e.Messages)
+        d.Answer("OK")
+
+        d.Click("btEquivalencias")
+        d.SetValue("cmbEscalaoNormal", d.Value("cmbEscalaoNormal").Items.Last())
+        d.Click("JEquivalenciaEscaloesSige3.cmdGo")
+        Assert.NotEqual(0, d.Query(R, "SELECT IDEscalaoNormalSIGE3_Recorrente FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026").Rows(0)(0))
+        e = d.Click("JActualizaTurmasSige.cmdGo")
+        Assert.Equal("MyYesOrNoMessageBox", e.Dialog)
+        e = d.Answer("Sim")
+        For k = 1 To 50
+            If e.Messages.Any(Function(x) x.StartsWith("Foram actualizadas")) Then Exit For
+            Threading.Thread.Sleep(200)
+            e = d.Screen()
+        Next
+        Assert.Contains(e.Messages, Function(x) x.StartsWith("Foram actualizadas 1 Turmas num total de"))
+        Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
+        Dim dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
+        Assert.Single(dados.Element("Utilizador").Elements, Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(idAluno))
+    End Sub
     ' The student's qualification record of the class course's official course (same internal code), as the program's
     ' enrolment makes it: the class's discipline with its three modules (12th-year columns), the first graded 12 on 30-06-2026; the
     ' class course offers the discipline in years 1-3. Gives the enrolment's class.
