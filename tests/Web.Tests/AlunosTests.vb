@@ -451,6 +451,21 @@ Public Class AlunosTests
         Assert.Equal(New Date(2026, 11, 10), m(1))
     End Sub
     <Fact>
+    Public Sub GuardaOsResultadosDaHabilitacao()
+        Dim idAluno = Aluno("Diana " & S & " Dias", P + 18)
+        MatriculaComHabilitacao(idAluno)
+        Alunos()
+        Procura(CStr(P + 18))
+        d.SelectTab("TabHabilitacoes")
+        d.SetValue("txtMediaCurso", "15")
+        d.SetValue("txtAnoLectivoConclusao_AnoInicio", "2026")
+        Dim e = d.Click("DadosHabilitacoesNew1.btGravar")
+        Assert.Contains("Dados gravados com sucesso.", e.Messages)
+        Dim h = Linha(R, "SELECT MediaCurso, AnoLectivoConclusao FROM HabilitacoesRecorrente WHERE Fk_Aluno = @p0", idAluno)
+        Assert.Equal(15D, CDec(h(0)))
+        Assert.Equal("2026", h(1))
+    End Sub
+    <Fact>
     Public Sub JustificaUmaFaltaDaMatriculaNoSeparadorFaltas()
         Dim idAluno = Aluno("Rita " & S & " Faria", P + 10)
         Matricula(idAluno)
