@@ -196,7 +196,8 @@ Public Class AlunosTests
         Alunos()
         Procura(CStr(P + 14))
         d.SelectTab("TabFiliacao")
-        Assert.Equal("JSeleccionarProfissaoForm", d.Click("btProcurarProfissao").Dialog)
+        Dim e = d.Click("btProcurarProfissao")
+        Assert.True(e.Dialog = "JSeleccionarProfissaoForm", String.Join(" | ", e.Messages.Concat(e.Errors)))
         d.SetValue("txtProc", "Nada " & S)
         Assert.Empty(d.Value("lstProfissao").Items)
         Assert.Contains("Não indicou nenhuma Profissão.", d.Click("JSeleccionarProfissaoForm.btOK").Messages)
@@ -204,7 +205,7 @@ Public Class AlunosTests
 
         d.SetValue("txtProc", "Oficio " & S)
         Assert.Equal({"> Oficio " & S}, d.Value("lstProfissao").Items)
-        Dim e = d.Click("JSeleccionarProfissaoForm.btOK")
+        e = d.Click("JSeleccionarProfissaoForm.btOK")
         Assert.Empty(e.Errors)
         Assert.Equal("Oficio " & S, d.Value("cmbProfissaoPai").Text)
         Assert.Contains("Dados gravados com sucesso.", d.Click("MenuIdentificacao1.btGravar").Messages)
