@@ -253,23 +253,26 @@ Public Class TurmasTests
         Assert.Equal(5 * minutos, CInt(Um("SELECT CargaHoraria FROM OfertaCurricular WHERE Pk_OfertaCurricular = @p0", portugues)))
         d.SetCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtTurnos", "2")
         Assert.Equal(2, CInt(Um("SELECT COUNT(*) FROM OfertaTurno WHERE Fk_OfertaCurricular = @p0", portugues)))
+        ' The English teacher is offered as the class's DT.
+        Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Prof " & t)
+        d.Sql(R, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo, Inicio, Fim) SELECT Pk_OfertaTurno, @p0, 1, '2026-09-15', '2027-06-30' FROM OfertaTurno WHERE Fk_OfertaCurricular = @p1", prof, ingles)
         Escolhe("10C" & t)
         Assert.Equal({"Português " & t, "5", "2"}, d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Rows(0).Take(3))
 
+        d.SetValue("CmbDirectorTurma", d.Value("CmbDirectorTurma").Items.Single(Function(x) x.Trim() <> ""))
         d.SetValue("CmbDiaAtendimento", "Terça-Feira")
         d.SetValue("CmbTempoAtendimento", "2 » 09:05 - 09:50")
         Diz(d.Click("MenuCurriculosNew1.BtGravar"), "Deseja guardar as alterações no atendimento?", "Sim")
-        Assert.Equal(3, CInt(Um("SELECT DTDiaSemanaAtende FROM Turma WHERE Pk_Turma = @p0", turma)))
+        Assert.Equal({prof, 3}, d.Query(R, "SELECT Fk_ProfessorDirectorTurma, DTDiaSemanaAtende FROM Turma WHERE Pk_Turma = @p0", turma).Rows(0).ItemArray.Select(Function(x) CInt(x)))
 
         ' A discipline with a teacher stays; the one picked next is the one removed.
-        Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Prof " & t)
-        d.Sql(R, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo, Inicio, Fim) SELECT Pk_OfertaTurno, @p0, 1, '2026-09-15', '2027-06-30' FROM OfertaTurno WHERE Fk_OfertaCurricular = @p1", prof, ingles)
         d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 1, "dgtDisciplina")
         Diz(Diz(d.Click("MenuCurriculosNew1.BtApagar"), "Deseja apagar a(s) disciplina(s) selecionada(s)?", "Sim"), "Enquanto houver alunos ou professores associados não é possivel apagar a disciplina!")
         d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtDisciplina")
         Diz(d.Click("MenuCurriculosNew1.BtApagar"), "Deseja apagar a(s) disciplina(s) selecionada(s)?", "Sim")
         Assert.Equal({"Inglês " & t}, d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Rows.Select(Function(r) r(0)))
         Assert.Equal(0, d.Query(R, "SELECT 1 FROM OfertaCurricular WHERE Pk_OfertaCurricular = @p0", portugues).Rows.Count)
+
     End Sub
 
     ''' <summary>A teacher of a discipline's shift removed in JAdicionaProfessor (the assignment: TurmasHorariosTests).</summary>
