@@ -121,6 +121,12 @@ Namespace Gizmox.WebGUI.Forms
                 Return VWGContext.Current
             End Get
         End Property
+        ''' <summary>A screen docked at the top that is taller than its panel scrolls there, as the browser's page lets the
+        ''' user reach its lower part.</summary>
+        Protected Overrides Sub OnControlAdded(e As System.Windows.Forms.ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            If e.Control.Dock = System.Windows.Forms.DockStyle.Top AndAlso e.Control.Height > Height Then AutoScroll = True
+        End Sub
     End Class
     Partial Public Class FlowLayoutPanel
         Inherits System.Windows.Forms.FlowLayoutPanel
