@@ -63,8 +63,8 @@ Namespace DesktopHost
         ''' <summary>As the web host does, an exception in a screen's event is shown to the user as an error message and the
         ''' program goes on.</summary>
         Public Shared Sub ShowError(sender As Object, e As Threading.ThreadExceptionEventArgs)
-            ' The application domain is being unloaded: a box would hold the thread and so the unload (the process never ends).
-            If TypeOf e.Exception Is Threading.ThreadAbortException Then Return
+            ' The application domain is being unloaded (the abort, also wrapped in another exception): a box would hold the thread and so the unload (the process never ends).
+            If TypeOf e.Exception.GetBaseException() Is Threading.ThreadAbortException Then Return
             RaiseEvent Failed(sender, e)
             Windows.Forms.MessageBox.Show(e.Exception.Message, "Erro", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
         End Sub
