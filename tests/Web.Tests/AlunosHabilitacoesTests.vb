@@ -16,10 +16,6 @@ Public Class AlunosHabilitacoesTests
         Assert.True(e.Errors.Count = 0, String.Join(vbLf, e.Errors))
     End Sub
 
-    Private Function Aluno(nome As String, processo As Integer) As Integer
-        Return d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento, Sexo, Id_TipoDocIdent) VALUES (@p0, @p1, 1, '2001-02-03', 'F', 9)", nome, processo)
-    End Function
-
     ' The student opened in Alunos by its process number, on the given tab.
     Private Function Abre(processo As Integer, separador As String) As Ecra
         Assert.True(d.LogOn("admin", "admin").LoggedOn)
@@ -50,7 +46,7 @@ Public Class AlunosHabilitacoesTests
 
     <Fact>
     Public Sub NotasFinaisPorDisciplinaRecalculaGravaAdicionaERemove()
-        Dim idAluno = Aluno("Hugo " & S & " Horta", P)
+        Dim idAluno = AlunosTests.Aluno(d, "Hugo " & S & " Horta", P)
         Dim hd = Habilitacao(idAluno, 12, 14, 15)
         Dim e = Abre(P, "TabHabilitacoes")
         Ok(e)
@@ -102,7 +98,7 @@ Public Class AlunosHabilitacoesTests
 
     <Fact>
     Public Sub NotasDosModulosGravaEApagaUmModulo()
-        Dim idAluno = Aluno("Ivo " & S & " Inacio", P + 1)
+        Dim idAluno = AlunosTests.Aluno(d, "Ivo " & S & " Inacio", P + 1)
         Dim hd = Habilitacao(idAluno, 12, 0, 0)
         Abre(P + 1, "TabHabilitacoes")
         d.ClickCell("DGNotaFinalPorDisciplina", 0, "dgtNomeDisciplina")
@@ -136,7 +132,7 @@ Public Class AlunosHabilitacoesTests
 
     <Fact>
     Public Sub ResultadosDaHabilitacaoGravados()
-        Dim idAluno = Aluno("Joana " & S & " Jesus", P + 2)
+        Dim idAluno = AlunosTests.Aluno(d, "Joana " & S & " Jesus", P + 2)
         Dim hd = Habilitacao(idAluno, 12, 14, 15)
         Abre(P + 2, "TabHabilitacoes")
         d.SetValue("txtMediaCurso", "15")
@@ -162,7 +158,7 @@ Public Class AlunosHabilitacoesTests
 
     <Fact>
     Public Sub DocumentosDoAlunoCarregaListaDescarregaEApaga()
-        Dim idAluno = Aluno("Luis " & S & " Lopes", P + 3)
+        Dim idAluno = AlunosTests.Aluno(d, "Luis " & S & " Lopes", P + 3)
         Dim ficheiro = IO.Path.Combine(IO.Path.GetTempPath(), "certificado" & S & ".txt")
         IO.File.WriteAllText(ficheiro, "Certificado " & S)
         Abre(P + 3, "TabDocumentos")

@@ -33,7 +33,8 @@ Public Class AlunosTests
         _sige3 = sige3
     End Sub
 
-    Private Function Aluno(nome As String, processo As Integer, Optional nif As String = Nothing) As Integer
+    ' A student of this run (also made so by the other Alunos classes); gives its id.
+    Friend Shared Function Aluno(d As Driver, nome As String, processo As Integer, Optional nif As String = Nothing) As Integer
         Return d.Sql(I, "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento, Sexo, NFiscal, Id_TipoDocIdent) VALUES (@p0, @p1, 1, '2001-02-03', 'F', @p2, 9)", nome, processo, nif)
     End Function
 
@@ -45,7 +46,7 @@ Public Class AlunosTests
     End Function
 
     ' A class of this school year (10th year, key 14) with one discipline, and the student enrolled in it; gives the class.
-    Private Function Matricula(idAluno As Integer, Optional disciplinas As Integer = 1, Optional situacao As Integer = 1) As Integer
+    Friend Shared Function Matricula(d As Driver, S As String, idAluno As Integer, Optional disciplinas As Integer = 1, Optional situacao As Integer = 1) As Integer
         Dim curso = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, Fk_Escola, Fk_SistemaEnsino) VALUES (@p0, @p1, @p1, 1, 2)", "Curso " & S, "C" & S)
         Dim turma = d.Sql(R, "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, FK_Escola) VALUES (@p0, 2026, 14, 1)", "T" & S)
         Dim mat = d.Sql(R, "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, 1, '1', '2026-09-14', '1')", idAluno)
@@ -77,8 +78,8 @@ Public Class AlunosTests
 
     <Fact>
     Public Sub ProcuraPorNumeroPorNomeESemResultado()
-        Aluno("Ana " & S & " Silva", P)
-        Aluno("Ana " & S & " Sousa", P + 1)
+        Aluno(d, "Ana " & S & " Silva", P)
+        Aluno(d, "Ana " & S & " Sousa", P + 1)
         Dim e = Alunos()
         Assert.Empty(e.Errors)
 
@@ -156,9 +157,9 @@ Public Class AlunosTests
     <Fact>
     Public Sub ExportaOAlunoParaOSige3ComESemFoto()
         Dim pasta = _sige3.Pasta
-        Dim semTurma = Aluno("Eva " & S & " Livre", P + 2)
-        Dim idAluno = Aluno("Eva " & S & " Lima", P + 3)
-        Dim turma = Matricula(idAluno)
+        Dim semTurma = Aluno(d, "Eva " & S & " Livre", P + 2)
+        Dim idAluno = Aluno(d, "Eva " & S & " Lima", P + 3)
+        Dim turma = Matricula(d, S, idAluno)
         Alunos()
         Procura(CStr(P + 2))
         Dim e = d.Click("MenuIdentificacao1.btSige")
@@ -190,7 +191,7 @@ Public Class AlunosTests
 
     <Fact>
     Public Sub EscolheAProfissaoDoPaiNaLista()
-        Dim idAluno = Aluno("Xavier " & S & " Xisto", P + 14)
+        Dim idAluno = Aluno(d, "Xavier " & S & " Xisto", P + 14)
         Dim classe = d.Sql("GalmelioMISICnnStr", "INSERT INTO ClasseProfissaoMISI (Classe_Profissao) VALUES (@p0)", "Classe " & S)
         Dim prof = d.Sql("GalmelioMISICnnStr", "INSERT INTO Profissao_Misi (Profissao, Classe_Id) VALUES (@p0, @p1)", "Oficio " & S, classe)
         Alunos()
@@ -213,8 +214,8 @@ Public Class AlunosTests
     End Sub
     <Fact>
     Public Sub RepoeOLoginDoAlunoNoSite()
-        Aluno("Rui " & S & " Semdoc", P + 4)
-        Dim idAluno = Aluno("Rui " & S & " Reis", P + 5)
+        Aluno(d, "Rui " & S & " Semdoc", P + 4)
+        Dim idAluno = Aluno(d, "Rui " & S & " Reis", P + 5)
         d.Sql(I, "UPDATE I_IdentAluno SET Bi = @p0 WHERE Pk_IdentAluno = @p1", "8" & (P + 5), idAluno)
         Alunos()
         Procura(CStr(P + 4))
@@ -231,8 +232,8 @@ Public Class AlunosTests
     End Sub
     <Fact>
     Public Sub ListaOsMatriculadosEAbreAMatriculaSemFaturacao()
-        Dim idAluno = Aluno("Ines " & S & " Matos", P + 6)
-        Matricula(idAluno)
+        Dim idAluno = Aluno(d, "Ines " & S & " Matos", P + 6)
+        Matricula(d, S, idAluno)
         Alunos()
         Dim e = d.Click("ckbAlunosMatriculados")
         Assert.Equal("JResultadosDaPesquisa", e.Dialog)
@@ -250,8 +251,8 @@ Public Class AlunosTests
     <Fact>
     Public Sub ExportaTurmasParaOSige3DepoisDeConfigurarOsEscaloes()
         Dim pasta = _sige3.Pasta
-        Dim idAluno = Aluno("Luis " & S & " Lobo", P + 7)
-        Matricula(idAluno)
+        Dim idAluno = Aluno(d, "Luis " & S & " Lobo", P + 7)
+        Matricula(d, S, idAluno)
         d.Sql(R, "DELETE FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026")
         Alunos()
         d.Click("ProcurarIdentificacao2.btSige")
@@ -282,7 +283,7 @@ Public Class AlunosTests
     ' enrolment makes it: the class's discipline with its three modules (12th-year columns), the first graded 12 on 30-06-2026; the
     ' class course offers the discipline in years 1-3. Gives the enrolment's class.
     Private Function MatriculaComHabilitacao(idAluno As Integer) As Integer
-        Dim turma = Matricula(idAluno, 1, 6)
+        Dim turma = Matricula(d, S, idAluno, 1, 6)
         Dim disc = d.Query(R, "SELECT Pk_Disciplina FROM C_Disciplina WHERE Sigla = @p0", "D1" & S).Rows(0)(0)
         Dim matriz = d.Query(R, "SELECT Pk_MatrizCurricular FROM C_MatrizCurricular WHERE Fk_Disciplina = @p0", disc).Rows(0)(0)
         For ano = 1 To 3
@@ -303,7 +304,7 @@ Public Class AlunosTests
 
     <Fact>
     Public Sub MatriculaMostraOsModulosEAlteraASituacaoDeUm()
-        Dim idAluno = Aluno("Tiago " & S & " Teles", P + 12)
+        Dim idAluno = Aluno(d, "Tiago " & S & " Teles", P + 12)
         MatriculaComHabilitacao(idAluno)
         Alunos()
         Procura(CStr(P + 12))
@@ -324,7 +325,7 @@ Public Class AlunosTests
 
     <Fact>
     Public Sub ConfiguraAsSituacoesPNPDosModulosDaMatricula()
-        Dim idAluno = Aluno("Vera " & S & " Valente", P + 13)
+        Dim idAluno = Aluno(d, "Vera " & S & " Valente", P + 13)
         MatriculaComHabilitacao(idAluno)
         Alunos()
         Procura(CStr(P + 13))
@@ -341,7 +342,7 @@ Public Class AlunosTests
     End Sub
     <Fact>
     Public Sub AdicionaEApagaUmaHabilitacaoDoAluno()
-        Dim idAluno = Aluno("Paulo " & S & " Pires", P + 9)
+        Dim idAluno = Aluno(d, "Paulo " & S & " Pires", P + 9)
         Dim curso = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, Fk_Escola, Fk_SistemaEnsino, CursoOficial) VALUES (@p0, @p1, @p1, 1, 2, 1)", "Curso Oficial " & S, "O" & S)
         For k = 1 To 2
             Dim disc = d.Sql(R, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Área" & k & " " & S, "A" & k & S)
@@ -369,8 +370,8 @@ Public Class AlunosTests
         Assert.Equal(0, d.Query(R, "SELECT Pk_HabilitacoesRecorrente FROM HabilitacoesRecorrente WHERE Fk_Aluno = @p0", idAluno).Rows.Count)
     End Sub
     Public Sub JustificaUmaFaltaDaMatriculaNoSeparadorFaltas()
-        Dim idAluno = Aluno("Rita " & S & " Faria", P + 10)
-        Matricula(idAluno)
+        Dim idAluno = Aluno(d, "Rita " & S & " Faria", P + 10)
+        Matricula(d, S, idAluno)
         Dim linha = CInt(d.Query(R, "SELECT l.Pk_LinhaMatricula FROM M_LinhaMatricula l JOIN M_Matricula m ON m.Pk_Matricula = l.Fk_Matricula WHERE m.Fk_Aluno = @p0", idAluno).Rows(0)(0))
         Dim falta = d.Sql(R, "INSERT INTO LinhaMatriculaFalta (DataFalta, Fk_LinhaMatricula) VALUES ('2026-11-10', @p0)", linha)
         d.Sql(R, "INSERT INTO TempoTipoFalta (Fk_LinhaMatriculaFalta, Fk_TipoFalta, Tempo) VALUES (@p0, 1, 1)", falta)
@@ -393,7 +394,7 @@ Public Class AlunosTests
     End Sub
     <Fact>
     Public Sub RegistaUmaVacinaDoAluno()
-        Dim idAluno = Aluno("Sara " & S & " Vaz", P + 11)
+        Dim idAluno = Aluno(d, "Sara " & S & " Vaz", P + 11)
         Dim vacina = d.Sql(R, "INSERT INTO D_TipoVacina (Vacina, Obrigatoria) VALUES (@p0, 1)", "Tétano " & S)
         Alunos()
         Procura(CStr(P + 11))
