@@ -14,30 +14,18 @@ Public Class TurmaDT
     Public IdAluno(1), IdLinhaMatricula(1), IdHabModulo1(1) As Integer
 
     Public Sub New(d As Driver)
-        Dim u = d.Sql("ConexaoUtilizadores", "INSERT INTO Utilizador (Login, Password, Email) VALUES (@p0, @p1, @p2)", Login, Senha, Login & "@example.org")
-        d.Sql("ConexaoUtilizadores", "INSERT INTO UtilizadorNoPerfil (FK_Utilizador, FK_PerfilDaAplicacao) VALUES (@p0, 2)", u)
-        d.Sql("ConexaoUtilizadores", "INSERT INTO NomesUtilizadores (FK_Utilizador, Nome) VALUES (@p0, @p1)", u, "Professor " & S)
-        IdProfessor = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NomeReduzido, Fk_Escola, Apagado, Email) VALUES (@p0, @p1, 1, 0, @p2)", "Professor " & S, "Prof " & S, Login & "@example.org")
-        d.Sql("IdentCnnStr", "INSERT INTO D_LigacaoUtilizadorProfessor (Fk_Professor, Fk_Utilizador) VALUES (@p0, @p1)", IdProfessor, u)
-        IdColega = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NomeReduzido, Fk_Escola, Apagado, Email) VALUES (@p0, @p1, 1, 0, @p2)", "Colega " & S, "Col " & S, "colega" & S & "@example.org")
-        Dim curso = d.Sql("RecorrenteCnnStr", "INSERT INTO C_Curso (Nome, Abreviatura, Fk_Escola) VALUES (@p0, @p1, 1)", "Curso " & S, "C" & S)
-        Dim disciplina = d.Sql("RecorrenteCnnStr", "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Português " & S, "PT" & S)
-        Dim matriz = d.Sql("RecorrenteCnnStr", "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, 1)", curso, disciplina)
-        d.Sql("RecorrenteCnnStr", "INSERT INTO C_DistribuicaoCurricular (Ano, Fk_MatrizCurricular, Fk_Escola, Ordem) VALUES (16, @p0, 1, 1)", matriz)
-        IdTurma = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, Fk_ProfessorDirectorTurma, FK_Escola) VALUES (@p0, 2026, 16, @p1, 1)", "T" & S, IdProfessor)
-        IdOferta = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, 1, 10, 5)", IdTurma, matriz)
-        IdTurno = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", IdOferta)
-        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", IdProfessor, IdTurno)
+        IdProfessor = Dados.Professor(d, "Professor " & S, "Prof " & S, Login & "@example.org")
+        Dados.Utilizador(d, Login, Senha, "Professor " & S, IdProfessor)
+        IdColega = Dados.Professor(d, "Colega " & S, "Col " & S, "colega" & S & "@example.org")
+        Dim c = Dados.TurmaComDisciplinas(d, S, 16, IdProfessor, "Português " & S)
+        IdTurma = c.IdTurma : IdOferta = c.IdOferta(0) : IdTurno = c.IdTurno(0)
         For i = 0 To 1
-            Dim processo = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 FROM I_IdentAluno").Rows(0)(0))
-            IdAluno(i) = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento, Email) VALUES (@p0, @p1, 1, '2000-01-01', @p2)", "Aluno" & i & " " & S, processo, "aluno" & i & S & "@example.org")
-            Dim ee = d.Sql("RecorrenteCnnStr", "INSERT INTO D_EncarregadoEducacao (Nome, Email) VALUES (@p0, @p1)", "EE" & i & " " & S, "ee" & i & S & "@example.org")
-            Dim matricula = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva, EncarregadoEducacao) VALUES (@p0, @p1, 1, '2026-09-14', 1, @p2)", IdAluno(i), i + 1, ee)
-            IdLinhaMatricula(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 6)", matricula, IdTurno)
-            Dim h = d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrente (Fk_Aluno, Fk_Curso) VALUES (@p0, @p1)", IdAluno(i), curso)
-            Dim hd = d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, Fk_Disciplina, Fk_GrupoOpcaoDisciplina, NomeDisciplina) VALUES (@p0, @p1, 0, @p2)", h, disciplina, "Português " & S)
+            IdAluno(i) = Dados.Aluno(d, "Aluno" & i & " " & S, "aluno" & i & S & "@example.org").Id
+            Dim ee = Dados.Encarregado(d, "Aluno" & i & " " & S, "ee" & i & S & "@example.org")
+            IdLinhaMatricula(i) = Dados.Matricula(d, IdAluno(i), i + 1, ee, {IdTurno}, 6).Linhas(0)
+            Dim hd = Dados.Habilitacao(d, IdAluno(i), c.IdCurso, "Curso " & S, c.IdDisciplina, {"Português " & S})(0)
             For m = 3 To 1 Step -1
-                IdHabModulo1(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota) VALUES (@p0, @p1, 0)", hd, m)
+                IdHabModulo1(i) = Dados.ModuloHab(d, hd, m, 0)
             Next
         Next
     End Sub
@@ -110,10 +98,7 @@ Public Class AvaliacoesTests
         Assert.Equal("15", globais.Cell(0, "dgt12M1"))
 
         ' The class's other teacher, not its DT, has no Classificações Globais tab.
-        Dim u = d.Sql("ConexaoUtilizadores", "INSERT INTO Utilizador (Login, Password) VALUES (@p0, @p1)", "co" & t.S, t.Senha)
-        d.Sql("ConexaoUtilizadores", "INSERT INTO UtilizadorNoPerfil (FK_Utilizador, FK_PerfilDaAplicacao) VALUES (@p0, 2)", u)
-        d.Sql("ConexaoUtilizadores", "INSERT INTO NomesUtilizadores (FK_Utilizador, Nome) VALUES (@p0, @p1)", u, "Colega " & t.S)
-        d.Sql("IdentCnnStr", "INSERT INTO D_LigacaoUtilizadorProfessor (Fk_Professor, Fk_Utilizador) VALUES (@p0, @p1)", t.IdColega, u)
+        Dados.Utilizador(d, "co" & t.S, t.Senha, "Colega " & t.S, t.IdColega)
         d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", t.IdColega, t.IdTurno)
         Assert.True(d.LogOn("co" & t.S, t.Senha).LoggedOn)
         d.Click("LblAvaliacoes")
@@ -332,8 +317,7 @@ Public Class AvaliacoesTests
         Dim t As New TurmaDT(d)
         ' The second student has 5 unjustified absences: the discipline's limit (NumMaxFaltInjustificadas 5).
         For dia = 2 To 6
-            Dim f = d.Sql("RecorrenteCnnStr", "INSERT INTO LinhaMatriculaFalta (DataFalta, Fk_LinhaMatricula) VALUES (@p0, @p1)", New Date(2026, 10, dia), t.IdLinhaMatricula(1))
-            d.Sql("RecorrenteCnnStr", "INSERT INTO TempoTipoFalta (Fk_LinhaMatriculaFalta, Fk_TipoFalta, Tempo) VALUES (@p0, 1, 1)", f)
+            Dados.Falta(d, t.IdLinhaMatricula(1), "2026-10-0" & dia, 1, 1)
         Next
         ' Only when the school totals absences per school year (read at logon); the setting is put back at once.
         Dim anual = d.Query("RecorrenteCnnStr", "SELECT TotalFaltasPorAnoLectivo FROM Configuracao WHERE Fk_Escola = 1").Rows(0)(0)
@@ -409,7 +393,7 @@ Public Class AvaliacoesTests
     <Fact>
     Public Sub EmailAosAlunosEEncarregadosDaTurmaEApagadoDosEnviados()
         Dim t As New TurmaDT(d)
-        d.Sql("RecorrenteCnnStr", "UPDATE D_EncarregadoEducacao SET Email = '' WHERE Nome = @p0", "EE1 " & t.S)
+        d.Sql("RecorrenteCnnStr", "UPDATE D_EncarregadoEducacao SET Email = '' WHERE Nome = @p0", "EE Aluno1 " & t.S)
         Entra(t, "lblEmails")
         d.SelectTab("TabPage2")
         Assert.Equal(2, d.Grid("DGAlunos").Rows.Count)

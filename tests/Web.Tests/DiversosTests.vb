@@ -42,12 +42,8 @@ Public Class DiversosTests
 
     ''' <summary>A student (Ident) enrolled in a class of its own (Recorrente) of the school year; gives the enrolment's key.</summary>
     Private Function Matricula(aluno As Integer, ano As Integer, Optional fkAno As Integer = 0, Optional matriz As Integer = 0) As Integer
-        Dim turma = d.Sql(REC, "INSERT INTO M_Turma (AnoLectivo, Designacao, Fk_Ano) VALUES (@p0, @p1, @p2)", ano, u, fkAno)
-        Dim oferta = d.Sql(REC, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_Escola, Fk_MatrizCurricular) VALUES (@p0, 1, @p1)", turma, matriz)
-        Dim turno = d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta)
-        Dim m = d.Sql(REC, "INSERT INTO M_Matricula (Fk_Aluno) VALUES (@p0)", aluno)
-        d.Sql(REC, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", m, turno)
-        Return m
+        Dim turno = Dados.Oferta(d, Dados.NovaTurma(d, u, ano, fkAno), matriz).Turno
+        Return Dados.Matricula(d, aluno, 1, Nothing, {turno}, 1).Id
     End Function
 
     ''' <summary>The first cell of sql once the program has written it (a file dialog's FileOk runs after its step).</summary>
@@ -258,7 +254,7 @@ Public Class DiversosTests
 
     <Fact>
     Public Sub ExportacaoParaCartoesJPM()
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, proc)
+        Dim aluno = Dados.Aluno(d, "Rui " & u, processo:=proc).Id
         Matricula(aluno, 2026)
         Abre("lblDiversos", "tabAuxilios")
         Ok(d.Click("btExpJPM"))
@@ -273,7 +269,7 @@ Public Class DiversosTests
     Public Sub AuxiliosLimparHabilitacoesECriarEEs()
         Dim orfa = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, NomeDisciplina) VALUES (-1, @p0)", u)
         Dim ano = 2100 + Now.Second
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Email) VALUES (@p0, @p2, 1, @p1)", "Eva " & u, u & "@example.org", proc)
+        Dim aluno = Dados.Aluno(d, "Eva " & u, u & "@example.org", proc).Id
         Dim mat = Matricula(aluno, ano)
         Abre("lblDiversos", "tabAuxilios")
         Ok(d.Click("Button1"))
@@ -338,16 +334,13 @@ Public Class DiversosTests
 
     <Fact>
     Public Sub AulasConjuntasGrupoDeDuasTurmas()
-        Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Conj " & u)
+        Dim prof = Dados.Professor(d, "Conj " & u)
         Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_Escola) VALUES (@p0, 1)", "Curso " & u)
         Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
         Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Fk_ComponenteFormacao, Fk_GrupoOpcaoDisciplinar) VALUES (@p0, @p1, 0, 0)", curso, disc)
         Dim pts As New List(Of Integer)
         For Each t In {"A", "B"}
-            Dim turma = d.Sql(REC, "INSERT INTO M_Turma (AnoLectivo, Designacao, Fk_Ano) VALUES (2026, @p0, 14)", u & t)
-            Dim oferta = d.Sql(REC, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_Escola, Fk_MatrizCurricular) VALUES (@p0, 1, @p1)", turma, matriz)
-            Dim turno = d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta)
-            pts.Add(d.Sql(REC, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo) VALUES (@p0, @p1, 1)", turno, prof))
+            pts.Add(Dados.Oferta(d, Dados.NovaTurma(d, u & t, 2026, 14), matriz, prof).ProfessorTurno)
         Next
         Abre("lblDiversos", "TabDocentes")
         Ok(d.ClickCell("DGListaDocentes", Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Conj " & u), "dgtC"))
@@ -410,7 +403,7 @@ Public Class DiversosTests
     End Sub
     <Fact>
     Public Sub FiltrosParaExcel()
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rita " & u, proc)
+        Dim aluno = Dados.Aluno(d, "Rita " & u, processo:=proc).Id
         Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_Escola) VALUES (@p0, 1)", u)
         Matricula(aluno, 2026, 10, d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso) VALUES (@p0)", curso))
         Abre("lblDiversos", "tabFiltros")
@@ -422,7 +415,7 @@ Public Class DiversosTests
     End Sub
     <Fact>
     Public Sub FotosProcuraAluno()
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Vera " & u, proc)
+        Dim aluno = Dados.Aluno(d, "Vera " & u, processo:=proc).Id
         Matricula(aluno, 2026)
         Abre("lblDiversos", "TabFotos")
         Assert.Contains("Indique o processo ou o nome do aluno.", d.Click("btProcurar").Messages)
@@ -446,8 +439,7 @@ Public Class DiversosTests
     <Fact>
     Public Sub ApagaNotasNegativasDasHabilitacoes()
         Dim disc = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, NomeDisciplina) VALUES (0, @p0)", u)
-        Dim negativa = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota) VALUES (@p0, 1, 7)", disc)
-        Dim positiva = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota) VALUES (@p0, 2, 14)", disc)
+        Dim negativa = Dados.ModuloHab(d, disc, 1, 7), positiva = Dados.ModuloHab(d, disc, 2, 14)
         Abre("lblDiversos", "tabAuxilios")
         d.Click("btApagarNotasNegativasHab")
         Assert.Contains("módulo(s) com classificação negativa", d.Value("lblInfo").Text)
@@ -478,14 +470,9 @@ Public Class DiversosTests
         Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Disciplina, Fk_GrupoOpcaoDisciplinar) VALUES (@p0, 0)", disc)
         Dim turnos As New List(Of Integer)
         For Each t In {"A", "B"}
-            Dim turma = d.Sql(REC, "INSERT INTO M_Turma (AnoLectivo, Designacao, Fk_Ano) VALUES (2026, @p0, 0)", u & t)
-            Dim oferta = d.Sql(REC, "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_Escola, Fk_MatrizCurricular) VALUES (@p0, 1, @p1)", turma, matriz)
-            turnos.Add(d.Sql(REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", oferta))
-            d.Sql(REC, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo) VALUES (@p0, 1, 1)", turnos.Last())
+            turnos.Add(Dados.Oferta(d, Dados.NovaTurma(d, u & t, 2026, 0), matriz, 1).Turno)
         Next
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Luis " & u, proc)
-        Dim m = d.Sql(REC, "INSERT INTO M_Matricula (Fk_Aluno) VALUES (@p0)", aluno)
-        Dim linha = d.Sql(REC, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", m, turnos(0))
+        Dim linha = Dados.Matricula(d, Dados.Aluno(d, "Luis " & u, processo:=proc).Id, 1, Nothing, {turnos(0)}, 1).Linhas(0)
         Abre("lblDiversos", "tabAuxilios")
         d.Click("btMudancaTurma")
         d.SetValue("cmbTurma", u & "A")
@@ -530,12 +517,11 @@ Public Class DiversosTests
     <Fact>
     Public Sub InscricoesRegistarExportarValidarApagar()
         Dim epoca = EpocaAtiva()
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, proc)
+        Dim aluno = Dados.Aluno(d, "Rui " & u, processo:=proc).Id
         Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
-        Dim hab = d.Sql(REC, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno) VALUES (@p0)", aluno)
-        Dim hd = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_Disciplina, Fk_GrupoOpcaoDisciplina, Fk_HabilitacoesRecorrente) VALUES (@p0, 0, @p1)", disc, hab)
+        Dim hd = Dados.Habilitacao(d, aluno, Nothing, Nothing, {disc})(0)
         For m = 1 To 6
-            d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota) VALUES (@p0, @p1, @p2)", hd, m, If(m = 2, 7, 12))
+            Dados.ModuloHab(d, hd, m, If(m = 2, 7, 12))
         Next
         Abre("lblExameRecup")
         d.SetValue("txtProcurar", "abc")
@@ -582,9 +568,9 @@ Public Class DiversosTests
         Dim epoca = EpocaAtiva()
         Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
         Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos) VALUES (@p0, @p1, 0, '2')", disc, epoca)
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Ana " & u, proc)
+        Dim aluno = Dados.Aluno(d, "Ana " & u, processo:=proc).Id
         d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame)
-        d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Juri " & u)
+        Dados.Professor(d, "Juri " & u)
         Abre("lblExameRecup", "tabCalendario")
         d.ClickCell("DGListagemDisciplinas", Linha(d.Grid("DGListagemDisciplinas"), "dgtNomeDisciplina", "Disc " & u), "dgtNomeDisciplina")
         d.ClickCell("DGMarcacaoProvasRecuperacao", 0, "dgtNomeModulo", twice:=True)
@@ -616,11 +602,9 @@ Public Class DiversosTests
         Dim epoca = EpocaAtiva()
         Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
         Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos, DataExEscrito) VALUES (@p0, @p1, 0, '2', '2027-07-20')", disc, epoca)
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Eva " & u, proc)
+        Dim aluno = Dados.Aluno(d, "Eva " & u, processo:=proc).Id
         Dim insc = d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame)
-        Dim hab = d.Sql(REC, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno) VALUES (@p0)", aluno)
-        Dim hd = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_Disciplina, Fk_GrupoOpcaoDisciplina, Fk_HabilitacoesRecorrente) VALUES (@p0, 0, @p1)", disc, hab)
-        Dim modulo = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Nota) VALUES (@p0, 2, 7)", hd)
+        Dim modulo = Dados.ModuloHab(d, Dados.Habilitacao(d, aluno, Nothing, Nothing, {disc})(0), 2, 7)
         Abre("lblExameRecup", "tabAvaliacao")
         d.ClickCell("DGExames", Linha(d.Grid("DGExames"), "dgtNomeModulo", "Disc " & u & " - 2"), "dgtNomeModulo")
         d.SetValue("msktxtData", "")
@@ -671,7 +655,7 @@ Public Class DiversosTests
         Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
         Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos, SujeitoExameOral, DataExEscrito, DataExOral, HoraExOral) VALUES (@p0, @p1, 0, '3', 1, '2027-07-20', '2027-07-25', '10:00')", disc, epoca)
         For Each nome In {"Ana", "Bia"}
-            Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Email) VALUES (@p0, @p1, 1, @p2)", nome & " " & u, proc + If(nome = "Ana", 0, 1), If(nome = "Ana", u & "@example.org", ""))
+            Dim aluno = Dados.Aluno(d, nome & " " & u, If(nome = "Ana", u & "@example.org", ""), proc + If(nome = "Ana", 0, 1)).Id
             d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao, NotaEscrita) VALUES (@p0, @p1, 9)", aluno, exame)
         Next
         Abre("lblExameRecup", "tabAvaliacao")
@@ -701,7 +685,7 @@ Public Class DiversosTests
         Const EXAME As String = "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos, DataExEscrito) VALUES (@p0, @p1, @p2, '1', '2027-07-20')"
         Dim exame0 = d.Sql(REC, EXAME, disc, epoca, 0)
         Dim exame21 = d.Sql(REC, EXAME, disc, epoca, 21)
-        Dim aluno = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola) VALUES (@p0, @p1, 1)", "Rui " & u, proc)
+        Dim aluno = Dados.Aluno(d, "Rui " & u, processo:=proc).Id
         Dim insc = d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame0)
         Abre("lblExameRecup", "tabAvaliacao")
         d.ClickCell("DGExames", Linha(d.Grid("DGExames"), "dgtNomeModulo", INGLES & " - 1"), "dgtNomeModulo")

@@ -1,4 +1,4 @@
-Imports Xunit
+﻿Imports Xunit
 
 ''' <summary>
 ''' A teacher (user, profile "Pessoal Docente", linked to Ident.Professor) who teaches one discipline of a class
@@ -13,28 +13,17 @@ Public Class TurmaDeTeste
     Public IdAluno(1), Processo(1), IdMatricula(1), IdLinhaMatricula(1) As Integer
 
     Public Sub New(d As Driver)
-        IdUtilizador = d.Sql("ConexaoUtilizadores", "INSERT INTO Utilizador (Login, Password, Email) VALUES (@p0, @p1, @p2)", Login, Senha, Login & "@example.org")
-        d.Sql("ConexaoUtilizadores", "INSERT INTO UtilizadorNoPerfil (FK_Utilizador, FK_PerfilDaAplicacao) VALUES (@p0, 2)", IdUtilizador)
-        d.Sql("ConexaoUtilizadores", "INSERT INTO NomesUtilizadores (FK_Utilizador, Nome) VALUES (@p0, @p1)", IdUtilizador, "Professor " & S)
-        IdProfessor = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, NomeReduzido, Fk_Escola, Apagado, Email) VALUES (@p0, @p1, 1, 0, @p2)", "Professor " & S, "Prof " & S, Login & "@example.org")
-        d.Sql("IdentCnnStr", "INSERT INTO D_LigacaoUtilizadorProfessor (Fk_Professor, Fk_Utilizador) VALUES (@p0, @p1)", IdProfessor, IdUtilizador)
-        d.Sql("RecorrenteCnnStr", "INSERT IGNORE INTO D_NomeAnoEscolar (Pk_NomeAnoEscolar, Designacao) VALUES (10, '10')")
-        IdCurso = d.Sql("RecorrenteCnnStr", "INSERT INTO C_Curso (Nome, Abreviatura, Fk_Escola) VALUES (@p0, @p1, 1)", "Curso " & S, "C" & S)
-        IdDisciplina = d.Sql("RecorrenteCnnStr", "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Matemática " & S, "MAT" & S)
-        Dim matriz = d.Sql("RecorrenteCnnStr", "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem) VALUES (@p0, @p1, 1, 1)", IdCurso, IdDisciplina)
-        IdTurma = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, Fk_ProfessorDirectorTurma, Fk_ProfessorDirectorCurso, FK_Escola) VALUES (@p0, 2026, 10, @p1, @p1, 1)", "T" & S, IdProfessor)
-        IdOfertaCurricular = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaCurricular (Fk_Turma, Fk_MatrizCurricular, CargaHoraria, Fk_Escola, Ordem, NumMaximoFaltas, NumMaxFaltInjustificadas) VALUES (@p0, @p1, 90, 1, 1, 10, 5)", IdTurma, matriz)
-        IdOfertaTurno = d.Sql("RecorrenteCnnStr", "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", IdOfertaCurricular)
-        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio, Fim) VALUES (@p0, @p1, 1, '2026-09-01', '2027-08-31')", IdProfessor, IdOfertaTurno)
+        IdProfessor = Dados.Professor(d, "Professor " & S, "Prof " & S, Login & "@example.org")
+        IdUtilizador = Dados.Utilizador(d, Login, Senha, "Professor " & S, IdProfessor)
+        Dim c = Dados.TurmaComDisciplinas(d, S, 10, IdProfessor, "Matemática " & S)
+        IdCurso = c.IdCurso : IdDisciplina = c.IdDisciplina(0) : IdTurma = c.IdTurma : IdOfertaCurricular = c.IdOferta(0) : IdOfertaTurno = c.IdTurno(0)
         For i = 0 To 1
-            Processo(i) = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 + FLOOR(RAND() * 1000) FROM I_IdentAluno").Rows(0)(0))
-            IdAluno(i) = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento) VALUES (@p0, @p1, 1, '2000-01-01')", "Aluno" & i & " " & S, Processo(i))
-            IdMatricula(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, @p2, '1', '2026-09-14', '1')", IdAluno(i), IdTurma, i + 1)
-            IdLinhaMatricula(i) = d.Sql("RecorrenteCnnStr", "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 1)", IdMatricula(i), IdOfertaTurno)
-        Next
-        For k = 1 To 3
-            d.Sql("RecorrenteCnnStr", "INSERT INTO AnoLectivoTempoLectivo (Fk_AnoLectivo, Tempo, HoraInicio, HoraTermo) SELECT 1, @p0, @p1, @p2 FROM DUAL " &
-                  "WHERE NOT EXISTS (SELECT 1 FROM AnoLectivoTempoLectivo WHERE Fk_AnoLectivo = 1 AND Tempo = @p0)", k, (7 + k) & ":00", (7 + k) & ":45")
+            With Dados.Aluno(d, "Aluno" & i & " " & S)
+                IdAluno(i) = .Id : Processo(i) = .Processo
+            End With
+            With Dados.Matricula(d, IdAluno(i), i + 1, Nothing, {IdOfertaTurno}, 1)
+                IdMatricula(i) = .Id : IdLinhaMatricula(i) = .Linhas(0)
+            End With
         Next
         Me.d = d
     End Sub
@@ -43,9 +32,7 @@ Public Class TurmaDeTeste
 
     ''' <summary>An absence of student i on a day, in one lesson time, of a type (1 I, 2 M, 3 D, 4 J).</summary>
     Public Function Falta(i As Integer, dia As String, tempo As Integer, tipo As Integer) As Integer
-        Dim id = d.Sql("RecorrenteCnnStr", "INSERT INTO LinhaMatriculaFalta (DataFalta, Fk_LinhaMatricula) VALUES (@p0, @p1)", dia, IdLinhaMatricula(i))
-        d.Sql("RecorrenteCnnStr", "INSERT INTO TempoTipoFalta (Fk_LinhaMatriculaFalta, Fk_TipoFalta, Tempo) VALUES (@p0, @p1, @p2)", id, tipo, tempo)
-        Return id
+        Return Dados.Falta(d, IdLinhaMatricula(i), dia, tempo, tipo)
     End Function
 End Class
 
@@ -96,7 +83,7 @@ Public Class DocenteTests
         d.Answer("OK")
         SemErros(d.SetValue("CmbProfessor", "Professor " & t.S))
         Assert.Contains("T" & t.S, d.Value("CmbTurma").Text)
-        Assert.Equal("Matemática " & t.S, d.Value("CmbDisciplina").Text)
+        Assert.Equal("Matemática " & t.S & " (G)", d.Value("CmbDisciplina").Text)
         Assert.Equal(CStr(t.IdTurma), d.Screen().Session("current_Session_Reporting_FK_Turma"))
         d.Sair()
     End Sub

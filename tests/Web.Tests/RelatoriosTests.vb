@@ -1,4 +1,4 @@
-Imports Xunit
+﻿Imports Xunit
 
 ''' <summary>
 ''' A class of the active year (2026/2027, 10th year) of an official course with two disciplines of two modules each,
@@ -25,55 +25,40 @@ Public Class TurmaComDados
     ''' <summary>Grades of module 1 (modules are stored by their number) of each discipline: student a, discipline d at (2 * a + d).</summary>
     Public ReadOnly Notas As Integer() = {14, 12, 11, 8, 16, 15}
 
-    Private Const R As String = "RecorrenteCnnStr"
-    Private Const I As String = "IdentCnnStr"
+    Private Const R As String = Dados.REC
 
     Public Sub New(d As Driver)
-        Dim u = d.Sql("ConexaoUtilizadores", "INSERT INTO Utilizador (Login, Password, Email) VALUES (@p0, @p1, @p2)", Login, Senha, Login & "@example.org")
-        d.Sql("ConexaoUtilizadores", "INSERT INTO UtilizadorNoPerfil (FK_Utilizador, FK_PerfilDaAplicacao) VALUES (@p0, 2)", u)
-        d.Sql("ConexaoUtilizadores", "INSERT INTO NomesUtilizadores (FK_Utilizador, Nome) VALUES (@p0, @p1)", u, Professor)
-        IdProfessor = d.Sql(I, "INSERT INTO D_Professor (Nome, NomeReduzido, Fk_Escola, Apagado, Email) VALUES (@p0, @p1, 1, 0, @p2)", Professor, "Prof " & S, Login & "@example.org")
-        d.Sql(I, "INSERT INTO D_LigacaoUtilizadorProfessor (Fk_Professor, Fk_Utilizador) VALUES (@p0, @p1)", IdProfessor, u)
-        IdCurso = d.Sql(R, "INSERT INTO C_Curso (Nome, Abreviatura, CodigoInterno, CursoOficial, AnoInicial, Duracao, Fk_Escola, Cod_Me, Portaria) VALUES (@p0, @p1, @p1, 1, 10, 3, 1, '999', @p2)",
-                        "Curso " & S, "C" & S, "Portaria " & S)
-        IdTurma = d.Sql(R, "INSERT INTO M_Turma (Designacao, AnoLectivo, Fk_Ano, Fk_ProfessorDirectorTurma, Fk_ProfessorDirectorCurso, FK_Escola, ExportarMISI, Global, DTDiaSemanaAtende, Fk_TempoLectivoDTTempoAtende) VALUES (@p0, 2026, 10, @p1, @p1, 1, 1, 0, 0, 0)", Turma, IdProfessor)
+        IdProfessor = Dados.Professor(d, Professor, "Prof " & S, Login & "@example.org")
+        Dados.Utilizador(d, Login, Senha, Professor, IdProfessor)
+        Dim c = Dados.TurmaComDisciplinas(d, S, 10, IdProfessor, Disciplinas)
+        IdCurso = c.IdCurso : IdTurma = c.IdTurma : IdDisciplina = c.IdDisciplina : IdMatriz = c.IdMatriz : IdOferta = c.IdOferta : IdTurno = c.IdTurno
         For k = 0 To 1
-            IdDisciplina(k) = d.Sql(R, "INSERT INTO C_Disciplina (NomeExtenso, Sigla, Cod_Misi) VALUES (@p0, @p1, @p1)", Disciplinas(k), Disciplinas(k).Substring(0, 2) & S)
-            IdMatriz(k) = d.Sql(R, "INSERT INTO C_MatrizCurricular (Ativo, CargaHorariaTotal, Fk_ComponenteFormacao, Fk_Curso, Fk_Disciplina, Fk_GrupoOpcaoDisciplinar, MatrizOficial, Ordem) VALUES (1, 100, 1, @p0, @p1, 0, 1, @p2)", IdCurso, IdDisciplina(k), k + 1)
-            d.Sql(R, "INSERT INTO C_DistribuicaoCurricular (Ano, CargaHorariaMaxima, Fk_Escola, Fk_MatrizCurricular, Ordem) VALUES (10, 4, 1, @p0, @p1)", IdMatriz(k), k + 1)
             For m = 0 To 1
                 IdModulo(2 * k + m) = d.Sql(R, "INSERT INTO C_ModuloCurricular (Codigo, Designacao, Numero) VALUES (@p0, @p1, @p2)", "M" & (m + 1), "Modulo " & (m + 1) & " " & Disciplinas(k), m + 1)
                 d.Sql(R, "INSERT INTO ModuloDisciplina (Fk_MatrizCurricular, Fk_ModuloCurricular) VALUES (@p0, @p1)", IdMatriz(k), IdModulo(2 * k + m))
             Next
-            IdOferta(k) = d.Sql(R, "INSERT INTO M_OfertaCurricular (CargaHoraria, Fk_Escola, Fk_MatrizCurricular, Fk_Turma, NumMaxFaltInjustificadas, NumMaximoFaltas, Ordem) VALUES (4, 1, @p0, @p1, 10, 20, @p2)", IdMatriz(k), IdTurma, k + 1)
-            IdTurno(k) = d.Sql(R, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 0)", IdOferta(k))
-            d.Sql(R, "INSERT INTO ProfessorTurno (Activo, Fk_OfertaTurno, Fk_Professor, Inicio, Fim) VALUES (1, @p0, @p1, '2026-09-14', '2027-07-31')", IdTurno(k), IdProfessor)
             d.Sql(R, "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Sala, Fk_Turma, TempoLectivo) VALUES ('2026-10-05', @p0, @p1, 0, @p2, @p3)", IdOferta(k), IdTurno(k), IdTurma, k + 1)
             d.Sql(R, "INSERT INTO ProfessorSumario (DataGravacao, DataSumario, DescricaoSumario, Fk_Disciplina, Fk_OfertaTurno, Fk_Professor, Fk_TempoLectivo, Fk_Turma, HoraInicio, HoraFim, NumeroSumario) " &
                   "VALUES ('2026-10-05', '2026-10-05', @p0, @p1, @p2, @p3, @p4, @p5, '08:30', '09:20', 1)", "Sumario " & Disciplinas(k), IdDisciplina(k), IdTurno(k), IdProfessor, k + 1, IdTurma)
         Next
         For a = 0 To 2
-            Processo(a) = CInt(d.Query(I, "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 FROM I_IdentAluno").Rows(0)(0))
-            IdAluno(a) = d.Sql(I, "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento, Sexo, Residencia, Email, Telemovel, Pai, Mae) VALUES (@p0, @p1, 1, '1990-03-01', 'F', @p2, @p3, '910000001', 'Pai', 'Mae')",
-                            Alunos(a), Processo(a), "Rua " & Alunos(a), "a" & a & S & "@example.org")
-            IdEE(a) = d.Sql(R, "INSERT INTO D_EncarregadoEducacao (Nome, Residencia, Email, Telemovel, Sexo, Tipo) VALUES (@p0, @p1, @p2, '920000001', 'F', 1)", "EE " & Alunos(a), "Rua EE " & Alunos(a), "ee" & a & S & "@example.org")
-            IdMatricula(a) = d.Sql(R, "INSERT INTO M_Matricula (Fk_Aluno, EncarregadoEducacao, NumeroOrdemTurma, DataMatricula, MatriculaActiva, Presencial, CreatedOn) VALUES (@p0, @p1, @p2, '2026-09-10', 'S', 'S', '2026-09-10')", IdAluno(a), IdEE(a), a + 1)
-            Dim hab = d.Sql(R, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno, Fk_Curso, NomeCurso, Data, AnoLectivoConclusao, MediaCurso) VALUES (@p0, @p1, @p2, '2026-12-01', '', 0)", IdAluno(a), IdCurso, "Curso " & S)
+            With Dados.Aluno(d, Alunos(a), "a" & a & S & "@example.org")
+                IdAluno(a) = .Id : Processo(a) = .Processo
+            End With
+            IdEE(a) = Dados.Encarregado(d, Alunos(a), "ee" & a & S & "@example.org")
+            With Dados.Matricula(d, IdAluno(a), a + 1, IdEE(a), IdTurno, If(a = 2, 7, 6), 6)
+                IdMatricula(a) = .Id : Array.Copy(.Linhas, 0, IdLinha, 2 * a, 2)
+            End With
+            Dim hd = Dados.Habilitacao(d, IdAluno(a), IdCurso, "Curso " & S, IdDisciplina, Disciplinas)
             For k = 0 To 1
                 Dim n = Notas(2 * a + k)
-                IdLinha(2 * a + k) = d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula, DataSituacao, ClassificacaoFinal) VALUES (@p0, @p1, @p2, '2026-09-10', @p3)",
-                                           IdMatricula(a), IdTurno(k), If(a = 2 And k = 0, 7, 6), n)
                 d.Sql(R, "INSERT INTO M_LinhaMatriculaModulo (Data, Fk_LinhaMatricula, Fk_Modulo, Nota) VALUES ('2026-11-20', @p0, 1, @p1)", IdLinha(2 * a + k), n)
-                Dim hd = d.Sql(R, "INSERT INTO HabilitacoesRecorrenteDisciplina (ClassificacaoFinal, Fk_Componente, Fk_Disciplina, Fk_GrupoOpcaoDisciplina, Fk_HabilitacoesRecorrente, NomeDisciplina) VALUES (0, 1, @p0, 0, @p1, @p2)", IdDisciplina(k), hab, Disciplinas(k))
-                d.Sql(R, "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (DataNota, Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Fk_Situacao, Nota, Num_Modulo, ProvaRecuperacao) VALUES ('2026-11-20', @p0, 1, @p1, @p2, 1, 0)",
-                      hd, If(a = 2 And k = 0, 7, 6), n)
+                Dados.ModuloHab(d, hd(k), 1, n, If(a = 2 And k = 0, 7, 6), "2026-11-20")
             Next
         Next
         ' Absences: Ana 2 unjustified and 1 justified in Portuguese, Bruno 1 unjustified in each discipline.
         For Each f In {(0, "2026-10-05", 1, 1), (0, "2026-10-05", 2, 1), (0, "2026-10-06", 1, 4), (2, "2026-10-07", 1, 1), (3, "2026-11-09", 1, 1)}
-            Dim id = d.Sql(R, "INSERT INTO LinhaMatriculaFalta (DataFalta, Fk_LinhaMatricula) SELECT @p0, @p1 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM LinhaMatriculaFalta WHERE DataFalta = @p0 AND Fk_LinhaMatricula = @p1)", f.Item2, IdLinha(f.Item1))
-            If id = 0 Then id = CInt(d.Query(R, "SELECT Pk_LinhaMatriculaFalta FROM LinhaMatriculaFalta WHERE DataFalta = @p0 AND Fk_LinhaMatricula = @p1", f.Item2, IdLinha(f.Item1)).Rows(0)(0))
-            d.Sql(R, "INSERT INTO TempoTipoFalta (Fk_LinhaMatriculaFalta, Fk_TipoFalta, Tempo) VALUES (@p0, @p1, @p2)", id, f.Item4, f.Item3)
+            Dados.Falta(d, IdLinha(f.Item1), f.Item2, f.Item3, f.Item4)
         Next
         d.Sql(R, "INSERT INTO MatriculaComportamentoAluno (Comportamento, Data, Fk_Disciplina, Fk_Matricula, Fk_Professor, Fk_Turma, Grau) VALUES (@p0, '2026-10-05', @p1, @p2, @p3, @p4, '1')",
               "Conversa " & S, IdDisciplina(0), IdMatricula(1), IdProfessor, IdTurma)
