@@ -90,18 +90,15 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub R01_RelacaoDeTurmaNoInicialComOsNomesReduzidosEORegimePorDisciplina()
-        Dim t As New TurmaComDados(d)
-        Inicial(t)
-        Dim e = Imprime("R01")
-        Assert.Contains("Deseja imprimir com os nomes reduzidos?", e.Messages)
+        Dim t = Inicial()
+        Assert.Contains("Deseja imprimir com os nomes reduzidos?", Imprime("R01").Messages)
         SemErros(d.Answer("Sim"))
         Ficheiro("Relacao_Turma.pdf", "NomeTurma: 1(10) " & t.Turma, "Disc1: " & t.Disciplinas(0), "NomeAluno: Ana " & t.S & " | D1: P | D2: P", "NomeAluno: Carla " & t.S & " | D1: NP | D2: P")
     End Sub
 
     <Fact>
     Public Sub R05_R06_ComportamentosDoAlunoSeleccionadoEPorDocente()
-        Dim t As New TurmaComDados(d)
-        Inicial(t)
+        Dim t = Inicial()
         SemErros(d.ClickCell("DGAlunos", 1, "1"))
         SemErros(Imprime("R05"))
         Ficheiro("Registo_Comportamentos_Por_Aluno.pdf", "Conversa " & t.S, "05/10/2026")
@@ -111,28 +108,23 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub R07_MapaDeFaltasAnualComAsFaltasPorDisciplina()
-        Dim t As New TurmaComDados(d)
-        Inicial(t)
+        Dim t = Inicial()
         SemErros(Imprime("R07"))
         Ficheiro("Mapa_Faltas_Anual.pdf", "Disc2: " & t.Disciplinas(1), "NomeAluno: Ana Costa " & t.S & " | FI1: 2 | FJ1: 0", "NomeAluno: Bruno Dias " & t.S & " | FI1: 1 | FJ1: 0 | FI2: 1")
     End Sub
 
     <Fact>
     Public Sub R08_RelacaoDeTurmaComFotos()
-        Dim t As New TurmaComDados(d)
-        Inicial(t)
+        Dim t = Inicial()
         SemErros(Imprime("R08"))
         Ficheiro("Relacao_Turma.pdf", "Turma: 1(10) " & t.Turma, "NomeAluno_1: Ana " & t.S & " | NomeAluno_2: Bruno " & t.S & " | NomeAluno_3: Carla " & t.S)
     End Sub
 
     <Fact>
     Public Sub R09_FaltasInjustificadasDoMesEscolhido_SemMesAvisa()
-        Dim t As New TurmaComDados(d)
-        Inicial(t)
+        Dim t = Inicial()
         Assert.Equal("EscolherMes", Imprime("R09").Dialog)
-        Dim e = d.Click("BtImprimir")
-        Assert.Contains("Não indicou o Mês.", e.Messages)
-        d.Answer("OK")
+        Avisa(d.Click("BtImprimir"), "Não indicou o Mês.")
         SemErros(d.SetValue("cmbNomeMes", "Outubro"))
         SemErros(d.Click("BtImprimir"))
         Ficheiro("Relacao_Faltas_Injustificadas.pdf", "Ana Costa " & t.S)
@@ -140,39 +132,24 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub R02_ComunicacaoDeFaltasATodosOsEncarregados_DatasTrocadasAvisa()
-        Dim t As New TurmaComDados(d)
-        Inicial(t)
-        Assert.Equal("EscolherIntervaloDatas", Imprime("R02").Dialog)
-        SemErros(d.SetValue("DTPDataInicio", "30-11-2026"))
-        SemErros(d.SetValue("DTPDataFim", "01-10-2026"))
-        Dim e = d.Click("BtImprimir")
-        Assert.Contains("A Data de Inicio não pode ser maior do que a Data de Fim.", e.Messages)
-        d.Answer("OK")
-        SemErros(d.SetValue("DTPDataInicio", "01-10-2026"))
-        SemErros(d.SetValue("DTPDataFim", "30-11-2026"))
-        e = d.Click("BtImprimir")
-        Assert.Contains("Imprimir apenas Aluno(a) seleccionado(a)?", e.Messages)
+        Dim t = Inicial()
+        Avisa(Intervalo("R02", "30-11-2026", "01-10-2026"), "A Data de Inicio não pode ser maior do que a Data de Fim.")
+        Assert.Contains("Imprimir apenas Aluno(a) seleccionado(a)?", Datas("01-10-2026", "30-11-2026").Messages)
         SemErros(d.Answer("Não"))
         Ficheiro("Comunicacao_Encarregados_Educacao.pdf", "EE Ana Costa " & t.S, "Ana Costa " & t.S)
     End Sub
 
     <Fact>
     Public Sub R11_MapaDeFaltasDoIntervalo()
-        Dim t As New TurmaComDados(d)
-        Inicial(t)
-        Assert.Equal("EscolherIntervaloDatas", Imprime("R11").Dialog)
-        SemErros(d.SetValue("DTPDataInicio", "01-10-2026"))
-        SemErros(d.SetValue("DTPDataFim", "30-11-2026"))
-        SemErros(d.Click("BtImprimir"))
+        Dim t = Inicial()
+        SemErros(Intervalo("R11", "01-10-2026", "30-11-2026"))
         Ficheiro("Mapa_Faltas_Medidas_Correctivas.pdf", "Ana Costa " & t.S, t.Disciplinas(0))
     End Sub
 
     <Fact>
     Public Sub R18_PautaDeAvaliacaoDaTurma()
-        Dim t As New TurmaComDados(d)
-        Inicial(t)
-        Assert.Equal("JEscolhe_PDFouDOCeFaltasAcumuladas", Imprime("R18").Dialog)
-        SemErros(d.Click("btnSave"))
+        Dim t = Inicial()
+        Opcoes("R18", "JEscolhe_PDFouDOCeFaltasAcumuladas")
         Ficheiro("PautaDeAvaliacao.pdf", "Ana Costa " & t.S, t.Disciplinas(0))
     End Sub
 
@@ -180,21 +157,17 @@ Public Class RelatoriosTests
     Public Sub R13_AlunosPorRegimeComModulosPorConcluir()
         Dim t As New TurmaComDados(d)
         ' The dialog's years are the classes' Fk_Ano 14/15/16 (10th/11th/12th).
-        d.Sql("RecorrenteCnnStr", "UPDATE M_Turma SET Fk_Ano = 14 WHERE Pk_Turma = @p0", t.IdTurma)
+        d.Sql(Dados.REC, "UPDATE M_Turma SET Fk_Ano = 14 WHERE Pk_Turma = @p0", t.IdTurma)
         Turmas(t)
-        Assert.Equal("EscolheRegimeImpressao", Imprime("R13").Dialog)
-        SemErros(d.Click("BtImprimir"))
+        Opcoes("R13", "EscolheRegimeImpressao", "BtImprimir")
         Ficheiro("ListagemAlunosPorRegime.pdf", "Regime: Presencial", ": Ma" & t.S, "Nome: Bruno Dias " & t.S & " | Disc")
     End Sub
 
     <Fact>
     Public Sub R14_PautaDeAvaliacaoFinalDoModulo_SemDisciplinaAvisa()
-        Dim t As New TurmaComDados(d)
-        Turmas(t)
+        Dim t = Turmas()
         Assert.Equal("JConfiguraImpAvalicao", Imprime("R14").Dialog)
-        Dim e = d.Click("BtImprimir")
-        Assert.Contains("Tem que selecionar uma disciplina.", e.Messages)
-        d.Answer("OK")
+        Avisa(d.Click("BtImprimir"), "Tem que selecionar uma disciplina.")
         SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(1)))
         SemErros(d.SetValue("cmbModulo", d.Value("cmbModulo").Items(0)))
         SemErros(d.SetValue("cmbData", d.Value("cmbData").Items(0)))
@@ -204,13 +177,9 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub R03_R04_SumariosPorDataEPorDisciplina()
-        Dim t As New TurmaComDados(d)
-        Inicial(t)
-        SemErros(d.Click("LblSumarios"))
+        Dim t = Inicial("LblSumarios")
         For Each r In {"R03", "R04"}
-            Assert.Equal("EscolherIntervaloDatas", Imprime(r).Dialog)
-            SemErros(d.SetValue("DTPDataInicio", "01-10-2026"))
-            SemErros(d.Click("BtImprimir"))
+            SemErros(Intervalo(r, "01-10-2026"))
             If r = "R03" Then Ficheiro("Sumarios_Por_Data.pdf", "Sumario " & t.Disciplinas(0), "Sumario " & t.Disciplinas(1), t.Professor)
         Next
         Dim f = Ficheiro("Sumarios_Por_Disciplina.pdf", "Sumario " & t.Disciplinas(0))
@@ -219,40 +188,32 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub R10_MapaDeFaltasComMedidasCorrectivasNoEstatutoDoAluno()
-        Dim t As New TurmaComDados(d)
-        Inicial(t)
-        SemErros(d.Click("lblEstatutoAluno"))
-        Assert.Equal("EscolherIntervaloDatas", Imprime("R10").Dialog)
-        SemErros(d.SetValue("DTPDataInicio", "01-10-2026"))
-        SemErros(d.Click("BtImprimir"))
+        Dim t = Inicial("lblEstatutoAluno")
+        SemErros(Intervalo("R10", "01-10-2026"))
         Ficheiro("Mapa_Faltas_Medidas_Correctivas.pdf", "Disc1: " & t.Disciplinas(0), "NomeAluno: Ana Costa " & t.S & " | FI1: 2", "NomeAluno: Bruno Dias " & t.S & " | FI1: 1 | FJ1: 0 | FI2: 1")
     End Sub
 
     <Fact>
     Public Sub R12_ListagemDosAlunosDoAnoComATurma()
-        Dim t As New TurmaComDados(d)
-        Turmas(t)
+        Dim t = Turmas()
         SemErros(Imprime("R12"))
         Ficheiro("Listagem_Alunos.pdf", "Processo: " & t.Processo(0) & " | Nome: Ana Costa " & t.S, "Ano:  | Turma: " & t.Turma)
     End Sub
 
     <Fact>
     Public Sub R15_CertidaoDeMatriculaDoAluno()
-        Dim t As New TurmaComDados(d)
-        Aluno(t, 1, "TabMatricula")
-        Assert.Equal("JEscolhe_PDFouDOC", Imprime("R15").Dialog)
-        SemErros(d.Click("btnSave"))
+        Dim t = Aluno(1, "TabMatricula")
+        Opcoes("R15", "JEscolhe_PDFouDOC")
         Ficheiro("Certidao.pdf", "Turma: " & t.Turma & "Numero: 2", "NumProcesso: " & t.Processo(1), "NomeAluno: Bruno Dias " & t.S)
     End Sub
 
     <Fact>
     Public Sub R16_HorarioDaSemanaComAsDisciplinasEOsProfessores()
-        Dim t As New TurmaComDados(d)
-        Turmas(t)
+        Dim t = Turmas()
         SemErros(d.SelectTab("tabHorarios"))
         ' A lesson of Portuguese in the first slot of the week shown (from Monday, lblDataInicioHorario).
         Dim segunda = Date.ParseExact(d.Value("lblDataInicioHorario").Text, {"dd-MM-yyyy", "dd/MM/yyyy"}, Nothing, Globalization.DateTimeStyles.None)
-        d.Sql("RecorrenteCnnStr", "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Sala, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, 0, @p3, 1)", segunda, t.IdOferta(0), t.IdTurno(0), t.IdTurma)
+        d.Sql(Dados.REC, "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Sala, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, 0, @p3, 1)", segunda, t.IdOferta(0), t.IdTurno(0), t.IdTurma)
         SemErros(Imprime("R16"))
         Ficheiro("Horario_Turma.pdf", "Disciplina_2Feira: Po" & t.S, "DirectorTurma: " & t.Professor, "Disciplina: " & t.Disciplinas(0) & " | Professor: Prof " & t.S)
     End Sub
@@ -262,18 +223,17 @@ Public Class RelatoriosTests
         Dim t As New TurmaComDados(d)
         ' A 10th-year class (Fk_Ano 14) prints, in the 1st period, module 1 of a discipline with six modules in the
         ' qualification record: Ana's Portuguese gets modules 2 to 6.
-        d.Sql("RecorrenteCnnStr", "UPDATE M_Turma SET Fk_Ano = 14 WHERE Pk_Turma = @p0", t.IdTurma)
+        d.Sql(Dados.REC, "UPDATE M_Turma SET Fk_Ano = 14 WHERE Pk_Turma = @p0", t.IdTurma)
         ' Bruno's Portuguese has three modules: the period's module (1) is printed.
         For a = 0 To 1
-            Dim hd = d.Query("RecorrenteCnnStr", "SELECT d.Pk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplina d JOIN HabilitacoesRecorrente h ON h.Pk_HabilitacoesRecorrente = d.Fk_HabilitacoesRecorrente WHERE h.Fk_Aluno = @p0 AND d.Fk_Disciplina = @p1", t.IdAluno(a), t.IdDisciplina(0)).Rows(0)(0)
+            Dim hd = d.Query(Dados.REC, "SELECT d.Pk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplina d JOIN HabilitacoesRecorrente h ON h.Pk_HabilitacoesRecorrente = d.Fk_HabilitacoesRecorrente WHERE h.Fk_Aluno = @p0 AND d.Fk_Disciplina = @p1", t.IdAluno(a), t.IdDisciplina(0)).Rows(0)(0)
             For m = 2 To If(a = 0, 6, 3)
-                d.Sql("RecorrenteCnnStr", "INSERT INTO HabilitacoesRecorrenteDisciplinasModulo (Fk_HabilitacoesRecorrenteDisciplinas, Fk_Modulo, Fk_Situacao, Nota, Num_Modulo, ProvaRecuperacao) VALUES (@p0, @p1, 6, '0', @p1, 0)", hd, m)
+                Dados.ModuloHab(d, CInt(hd), m, 0, 6)
             Next
         Next
         Turmas(t)
         Assert.Equal("JConfiguraImpR17", Imprime("R17").Dialog)
-        Assert.Contains("Tem que selecionar uma disciplina.", d.Click("BtImprimir").Messages)
-        d.Answer("OK")
+        Avisa(d.Click("BtImprimir"), "Tem que selecionar uma disciplina.")
         SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(0)))
         SemErros(d.SetValue("cmbPeriodo", "1º Período"))
         SemErros(d.Click("BtImprimir"))
@@ -283,10 +243,8 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub R19_PedidoDeActualizacaoDeDadosDoAlunoEDeTodaATurma()
-        Dim t As New TurmaComDados(d)
-        Aluno(t, 0, "TabIdentificacao")
-        Assert.Equal("JEscolheObs", Imprime("R19").Dialog)
-        SemErros(d.Click("BtImprimir"))
+        Dim t = Aluno(0, "TabIdentificacao")
+        Opcoes("R19", "JEscolheObs", "BtImprimir")
         Dim f = Ficheiro("AtualizacaoDados.pdf", "Numero: " & t.Processo(0) & "NomeAluno: Ana Costa " & t.S, "NomeEE: EE Ana Costa " & t.S)
         Assert.DoesNotContain("Bruno Dias " & t.S, f)
         Turmas(t)
@@ -298,12 +256,9 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub R20_R21_R41_FichasDoAlunoSeleccionadoOuDeTodos()
-        Dim t As New TurmaComDados(d)
-        Turmas(t)
-        Dim e = Imprime("R20")
-        Assert.Contains("Não selecionou o(a) Aluno(a) nem a turma.", e.Messages)
-        d.Answer("OK")
-        SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains("Bruno Dias " & t.S)), "0"))
+        Dim t = Turmas()
+        Avisa(Imprime("R20"), "Não selecionou o(a) Aluno(a) nem a turma.")
+        Escolhe("Bruno Dias " & t.S)
         For Each r In {"R20", "R21", "R41"}
             Assert.Equal("EscolherAluno_Todos_Seleccionado", Imprime(r).Dialog)
             ' R20 for all of the class, the others for the selected student.
@@ -325,14 +280,12 @@ Public Class RelatoriosTests
     <Fact>
     Public Sub R22_ActaDaEquipaPedagogicaSeleccionada()
         Dim t As New TurmaComDados(d)
-        d.Sql("RecorrenteCnnStr", "INSERT INTO EquipaPedagogicaActas (Acta, ActaBloqueada, Data, Fk_Presidente, Fk_Secretario, Fk_Turma, Hora) VALUES (@p0, 0, '2027-01-05', @p1, @p1, @p2, '18:00')",
+        d.Sql(Dados.REC, "INSERT INTO EquipaPedagogicaActas (Acta, ActaBloqueada, Data, Fk_Presidente, Fk_Secretario, Fk_Turma, Hora) VALUES (@p0, 0, '2027-01-05', @p1, @p1, @p2, '18:00')",
               "Acta da reunião " & t.S, t.IdProfessor, t.IdTurma)
-        Inicial(t)
-        SemErros(d.Click("LblActas"))
+        Inicial("LblActas", t)
         Assert.Contains("Gerar a Acta em Word?", Imprime("R22").Messages)
         d.Answer("Não")
-        Assert.Contains("Não seleccionou a acta para impressão.", d.Answer("Não").Messages)
-        d.Answer("OK")
+        Avisa(d.Answer("Não"), "Não seleccionou a acta para impressão.")
         SemErros(d.ClickCell("DGListagemActas", 0, "1"))
         Assert.Contains("Gerar a Acta em Word?", Imprime("R22").Messages)
         Assert.Contains("Texto da Ata em nova folha?", d.Answer("Não").Messages)
@@ -343,13 +296,10 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub R23_TermosDoAlunoSeleccionado_SemAlunoAvisa()
-        Dim t As New TurmaComDados(d)
-        Turmas(t)
-        Assert.Contains("Não indicou o Aluno.", Imprime("R23").Messages)
-        d.Answer("OK")
-        SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains("Ana Costa " & t.S)), "0"))
-        Assert.Equal("JConfigR23", Imprime("R23").Dialog)
-        SemErros(d.Click("btnSave"))
+        Dim t = Turmas()
+        Avisa(Imprime("R23"), "Não indicou o Aluno.")
+        Escolhe("Ana Costa " & t.S)
+        Opcoes("R23", "JConfigR23")
         Dim f = Ficheiro("Termos.pdf", "Nome: Ana Costa " & t.S, "NomeCurso: Curso " & t.S,
                          "NumProcesso: " & t.Processo(0) & " | Disciplina: " & t.Disciplinas(1) & " | DesignacaoModulo: Módulo 1 | Classificacao: 12 | ClassificacaoFinal: -- | Data: 20/11/2026")
         Assert.DoesNotContain("\rtf", f)
@@ -359,11 +309,10 @@ Public Class RelatoriosTests
     Public Sub R24_PautaDeChamadaDeUmaDisciplinaDeCursoNaoOficial_SemDisciplinaAvisa()
         Dim t As New TurmaComDados(d)
         ' The dialog lists the disciplines of the courses that are not official.
-        d.Sql("RecorrenteCnnStr", "UPDATE C_Curso SET CursoOficial = 0 WHERE Pk_Curso = @p0", t.IdCurso)
+        d.Sql(Dados.REC, "UPDATE C_Curso SET CursoOficial = 0 WHERE Pk_Curso = @p0", t.IdCurso)
         Turmas(t)
         Assert.Equal("JEscolhe_Disciplina_DataHoraSala_PDFouDOC", Imprime("R24").Dialog)
-        Assert.Contains("Não selecionou a disciplina.", d.Click("btnSave").Messages)
-        d.Answer("OK")
+        Avisa(d.Click("btnSave"), "Não selecionou a disciplina.")
         SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(1)))
         SemErros(d.SetValue("txtSala", "Sala " & t.S))
         ' Todos ticks every student of the discipline.
@@ -379,13 +328,9 @@ Public Class RelatoriosTests
     <Fact>
     Public Sub R25_R34_PautasDeChamadaEscritaEOralDoExameSeleccionado()
         Dim t As New TurmaComDados(d)
-        EpocaDoTeste(t)
-        Dim sala = d.Sql("RecorrenteCnnStr", "INSERT INTO SalaParaExame (Designacao, Disponivel, Lutacao) VALUES (@p0, 1, 10)", "Sala " & t.S)
-        d.Sql("RecorrenteCnnStr", "INSERT INTO SalaNoExame (Fk_ExameRecuperacao, Fk_SalaParaExame, Lutacao, Ordem) VALUES (@p0, @p1, 10, 1)", t.IdExame, sala)
-        SemErros(d.LogOn("admin", "admin"))
-        SemErros(d.Click("LblAreaAdministrativa"))
-        SemErros(d.Click("lblExameRecup"))
-        SemErros(d.SelectTab("tabCalendario"))
+        Dim sala = d.Sql(Dados.REC, "INSERT INTO SalaParaExame (Designacao, Disponivel, Lutacao) VALUES (@p0, 1, 10)", "Sala " & t.S)
+        d.Sql(Dados.REC, "INSERT INTO SalaNoExame (Fk_ExameRecuperacao, Fk_SalaParaExame, Lutacao, Ordem) VALUES (@p0, @p1, 10, 1)", t.IdExame, sala)
+        ExameRecup(t, "tabCalendario")
         SemErros(d.ClickCell("DGListagemDisciplinas", d.Grid("DGListagemDisciplinas").Rows.FindIndex(Function(r) r.Contains(t.Disciplinas(1))), "dgtNomeDisciplina"))
         SemErros(d.ClickCell("DGMarcacaoProvasRecuperacao", 0, "dgtNomeModulo"))
         For Each r In {"R25", "R34"}
@@ -402,17 +347,12 @@ Public Class RelatoriosTests
     <Fact>
     Public Sub R26_R27_R28_R39_PautasDeExameDoExameSeleccionado()
         Dim t As New TurmaComDados(d)
-        EpocaDoTeste(t)
-        SemErros(d.LogOn("admin", "admin"))
-        SemErros(d.Click("LblAreaAdministrativa"))
-        SemErros(d.Click("lblExameRecup"))
-        SemErros(d.SelectTab("tabAvaliacao"))
+        ExameRecup(t, "tabAvaliacao")
         Dim linha = d.Grid("DGExames").Rows.FindIndex(Function(r) r.Any(Function(c) c.StartsWith(t.Disciplinas(1))))
         SemErros(d.ClickCell("DGExames", linha, "1"))
         ' Each dialog's defaults: PDF, regime Presencial (Bruno and Carla are in regime P in Mathematics).
         For Each r In {"R26", "R27", "R28", "R39"}
-            Assert.Equal(If(r = "R28", "JEscolhaRegimeEAverbamento", If(r = "R39", "JEscolhaRegimeEAverbamentoEDataImpressao", "JEscolhaRegime")), Imprime(r).Dialog)
-            SemErros(d.Click("btnSave"))
+            Opcoes(r, If(r = "R28", "JEscolhaRegimeEAverbamento", If(r = "R39", "JEscolhaRegimeEAverbamentoEDataImpressao", "JEscolhaRegime")))
             Dim bruno = "Nome: Bruno Dias " & t.S & " | " & If(r = "R39", "Turma: " & t.Turma & " | TipoRegime: P", "Regime: P | Turma: " & t.Turma)
             Select Case r
                 Case "R26", "R27"
@@ -429,9 +369,9 @@ Public Class RelatoriosTests
     Public Sub R31_R32_R33_R35_DocumentosDaHabilitacaoDoAluno()
         Dim t As New TurmaComDados(d)
         ' Ana finished the course: Mathematics with final grade 13, course average 14 (the certificate and diploma need them).
-        d.Sql("RecorrenteCnnStr", "UPDATE HabilitacoesRecorrente SET MediaCurso = 14, AnoLectivoConclusao = '2026' WHERE Fk_Aluno = @p0", t.IdAluno(0))
-        d.Sql("RecorrenteCnnStr", "UPDATE HabilitacoesRecorrenteDisciplina d JOIN HabilitacoesRecorrente h ON h.Pk_HabilitacoesRecorrente = d.Fk_HabilitacoesRecorrente SET d.ClassificacaoFinal = 13 WHERE h.Fk_Aluno = @p0 AND d.Fk_Disciplina = @p1", t.IdAluno(0), t.IdDisciplina(1))
-        Aluno(t, 0, "TabHabilitacoes")
+        d.Sql(Dados.REC, "UPDATE HabilitacoesRecorrente SET MediaCurso = 14, AnoLectivoConclusao = '2026' WHERE Fk_Aluno = @p0", t.IdAluno(0))
+        d.Sql(Dados.REC, "UPDATE HabilitacoesRecorrenteDisciplina d JOIN HabilitacoesRecorrente h ON h.Pk_HabilitacoesRecorrente = d.Fk_HabilitacoesRecorrente SET d.ClassificacaoFinal = 13 WHERE h.Fk_Aluno = @p0 AND d.Fk_Disciplina = @p1", t.IdAluno(0), t.IdDisciplina(1))
+        Aluno(0, "TabHabilitacoes", t)
         Dim itens = d.Value("cmbHabilitacoes").Items
         SemErros(d.SetValue("cmbHabilitacoes", itens.First(Function(i) i.Contains("Curso " & t.S))))
         For Each r In {"R31", "R32", "R35", "R33"}
@@ -455,11 +395,9 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub R37_R37a_RenovacaoDeMatriculaDoAlunoSeleccionadoEEmBranco()
-        Dim t As New TurmaComDados(d)
-        Turmas(t)
-        SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains("Bruno Dias " & t.S)), "0"))
-        Assert.Equal("JEscolhe_AnoParaRenovacao", Imprime("R37").Dialog)
-        SemErros(d.Click("btnSave"))
+        Dim t = Turmas()
+        Escolhe("Bruno Dias " & t.S)
+        Opcoes("R37", "JEscolhe_AnoParaRenovacao")
         Ficheiro("renovacao.pdf", "CURSO: Curso " & t.S, "NomeAluno: Bruno Dias " & t.S & " | NTeleEscola:  | NumBeneficiario:  | NumeroAluno: 2 | NumeroProcesso: " & t.Processo(1),
                  "EENome: EE Bruno Dias " & t.S & " | EEParentesco: Pai")
         ' R37a: the same form, blank.
@@ -470,11 +408,9 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub R36_RequerimentoDeAnulacaoDasDisciplinasEscolhidas_SemDisciplinaAvisa()
-        Dim t As New TurmaComDados(d)
-        Aluno(t, 1, "TabMatricula")
+        Dim t = Aluno(1, "TabMatricula")
         Assert.Equal("JEscolheDisciplinasParaAnulacao", Imprime("R36").Dialog)
-        Assert.Contains("Não seleccionou nenhuma disciplina.", d.Click("BtImprimir").Messages)
-        d.Answer("OK")
+        Avisa(d.Click("BtImprimir"), "Não seleccionou nenhuma disciplina.")
         SemErros(d.ClickCell("DGDisciplinas", d.Grid("DGDisciplinas").Rows.FindIndex(Function(r) r.Contains(t.Disciplinas(0))), "Anular"))
         SemErros(d.Click("BtImprimir"))
         Dim f = Ficheiro("R36.pdf", "NomeEE: EE Bruno Dias " & t.S & "NomeAluno: Bruno Dias " & t.S, "NumProcesso: " & t.Processo(1), "Disciplinas: " & t.Disciplinas(0) & " | Turma: " & t.Turma)
@@ -485,14 +421,12 @@ Public Class RelatoriosTests
     Public Sub R40_PautaDoModuloDaDisciplinaDoProfessor()
         Dim t As New TurmaComDados(d)
         ' A 12th-year class (Fk_Ano 16) of one-year disciplines (one distribution, year 16): Avaliações lists modules 1-3.
-        d.Sql("RecorrenteCnnStr", "UPDATE M_Turma SET Fk_Ano = 16 WHERE Pk_Turma = @p0", t.IdTurma)
-        d.Sql("RecorrenteCnnStr", "UPDATE C_DistribuicaoCurricular SET Ano = 16 WHERE Fk_MatrizCurricular IN (@p0, @p1)", t.IdMatriz(0), t.IdMatriz(1))
-        Inicial(t)
-        SemErros(d.Click("LblAvaliacoes"))
+        d.Sql(Dados.REC, "UPDATE M_Turma SET Fk_Ano = 16 WHERE Pk_Turma = @p0", t.IdTurma)
+        d.Sql(Dados.REC, "UPDATE C_DistribuicaoCurricular SET Ano = 16 WHERE Fk_MatrizCurricular IN (@p0, @p1)", t.IdMatriz(0), t.IdMatriz(1))
+        Inicial("LblAvaliacoes", t)
         Assert.Equal({"Módulo 1", "Módulo 2", "Módulo 3"}, d.Grid("DGSeleccaoModulo").Rows.Select(Function(r) r.First(Function(c) c.StartsWith("Módulo"))))
         SemErros(d.ClickCell("DGSeleccaoModulo", 0, "dgtModulo"))
-        Assert.Equal("JEscolhaRegimeEAverbamentoEDataImpressao", Imprime("R40").Dialog)
-        SemErros(d.Click("btnSave"))
+        Opcoes("R40", "JEscolhaRegimeEAverbamentoEDataImpressao")
         ' Regime Presencial: Ana and Bruno (Carla attends Portuguese in regime NP).
         Dim f = Ficheiro("R40.pdf", "Disciplina: " & t.Disciplinas(0) & " | Modulos: 1",
                          "Nr: " & t.Processo(0) & " | Nome: Ana Costa " & t.S & " | Turma: " & t.Turma & " | TipoRegime: P", "CFNota: 14 | CFDescricao: catorze | SituacaoFinal: Aprovado",
@@ -502,11 +436,9 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub R38_RegistoBiograficoDoAlunoSeleccionado()
-        Dim t As New TurmaComDados(d)
-        Turmas(t)
-        SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains("Bruno Dias " & t.S)), "0"))
-        Assert.Equal("JEscolhe_PDFouDOCComObsSoR38", Imprime("R38").Dialog)
-        SemErros(d.Click("btnSave"))
+        Dim t = Turmas()
+        Escolhe("Bruno Dias " & t.S)
+        Opcoes("R38", "JEscolhe_PDFouDOCComObsSoR38")
         ' Bruno: Portuguese module 1 with 11 (approved, A), Mathematics module 1 with 8 (not approved, NA: its grade left out by default).
         Ficheiro("R38.pdf", "NomeAluno: Bruno Dias " & t.S, "NumProcesso: " & t.Processo(1), "Disciplina1: " & t.Disciplinas(0) & " | NumModulos1: 1",
                  "Modulo1: 1 | Regime1: P | Classificacao1: 11,00 | Data1: 11/26 | Faltas1: 1 | Averbamento1: A", "Disciplina2: " & t.Disciplinas(1), "Classificacao2:  | Data2:  | Faltas2: 1 | Averbamento2: NA")
@@ -517,6 +449,31 @@ Public Class RelatoriosTests
         Dim botao = If({"R35", "R37", "R37a", "R38", "R41"}.Contains(r), "cmdReport", If(String.Compare(r, "R24") >= 0, "btPrint", "btRpt"))
         Return d.Click(r & "." & botao)
     End Function
+
+    ''' <summary>Report r's options dialog (the one given) confirmed with its defaults.</summary>
+    Private Sub Opcoes(r As String, dialogo As String, Optional botao As String = "btnSave")
+        Assert.Equal(dialogo, Imprime(r).Dialog)
+        SemErros(d.Click(botao))
+    End Sub
+
+    ''' <summary>Report r's date interval dialog (EscolherIntervaloDatas) printed from inicio (to fim).</summary>
+    Private Function Intervalo(r As String, inicio As String, Optional fim As String = Nothing) As Ecra
+        Assert.Equal("EscolherIntervaloDatas", Imprime(r).Dialog)
+        Return Datas(inicio, fim)
+    End Function
+
+    ''' <summary>The open interval dialog printed from inicio (to fim).</summary>
+    Private Function Datas(inicio As String, Optional fim As String = Nothing) As Ecra
+        SemErros(d.SetValue("DTPDataInicio", inicio))
+        If fim IsNot Nothing Then SemErros(d.SetValue("DTPDataFim", fim))
+        Return d.Click("BtImprimir")
+    End Function
+
+    ''' <summary>The step showed the message texto; answered OK.</summary>
+    Private Sub Avisa(e As Ecra, texto As String)
+        Assert.Contains(texto, e.Messages)
+        d.Answer("OK")
+    End Sub
 
     ''' <summary>The file the last step sent: its name and its text holding each value.</summary>
     Private Function Ficheiro(nome As String, ParamArray valores As String()) As String
@@ -529,38 +486,56 @@ Public Class RelatoriosTests
         Return f.Text
     End Function
 
-    ''' <summary>The class's teacher (its DT) logged on: Inicial with the class and its first discipline in the header.</summary>
-    Private Function Inicial(t As TurmaComDados) As Ecra
+    ''' <summary>The class's teacher (its DT) logged on (a new class t, unless given): Inicial with the class and its first
+    ''' discipline in the header, then the menu label given.</summary>
+    Private Function Inicial(Optional menu As String = Nothing, Optional t As TurmaComDados = Nothing) As TurmaComDados
+        t = If(t, New TurmaComDados(d))
         Dim e = d.LogOn(t.Login, t.Senha)
         Assert.True(e.LoggedOn, String.Join(" | ", e.Messages.Concat(e.Errors)))
-        Return e
+        If menu IsNot Nothing Then SemErros(d.Click(menu))
+        Return t
     End Function
 
-    ''' <summary>The administrator on Alunos, student a of the class found by its process number, on the tab given.</summary>
-    Private Function Aluno(t As TurmaComDados, a As Integer, tab As String) As Ecra
+    ''' <summary>The administrator on a menu label of Área Administrativa.</summary>
+    Private Sub Admin(menu As String)
         SemErros(d.LogOn("admin", "admin"))
         SemErros(d.Click("LblAreaAdministrativa"))
-        SemErros(d.Click("lblAlunos"))
+        SemErros(d.Click(menu))
+    End Sub
+
+    ''' <summary>The administrator on Alunos, student a of the class (a new class t, unless given) found by its process number,
+    ''' on the tab given.</summary>
+    Private Function Aluno(a As Integer, tab As String, Optional t As TurmaComDados = Nothing) As TurmaComDados
+        t = If(t, New TurmaComDados(d))
+        Admin("lblAlunos")
         SemErros(d.SetValue("txtProcurar", CStr(t.Processo(a))))
         SemErros(d.PressEnter("txtProcurar"))
         Assert.Equal(t.Alunos(a), d.Value("txtNome").Text)
-        Return d.SelectTab(tab)
+        SemErros(d.SelectTab(tab))
+        Return t
     End Function
 
-    ''' <summary>The test's exam season as the active one of the year (E. Recuperação works on the active season).</summary>
-    Private Sub EpocaDoTeste(t As TurmaComDados)
-        d.Sql("RecorrenteCnnStr", "UPDATE EpocaRecuperacao SET Activo = (Pk_EpocaRecuperacao = @p0)", t.IdEpoca)
+    ''' <summary>The administrator on E. Recuperação's tab given, with the test's exam season as the active one of the year
+    ''' (the screen works on the active season).</summary>
+    Private Sub ExameRecup(t As TurmaComDados, tab As String)
+        d.Sql(Dados.REC, "UPDATE EpocaRecuperacao SET Activo = (Pk_EpocaRecuperacao = @p0)", t.IdEpoca)
+        Admin("lblExameRecup")
+        SemErros(d.SelectTab(tab))
     End Sub
 
-    ''' <summary>The administrator on Turmas, the test's class picked in the class list.</summary>
-    Private Function Turmas(t As TurmaComDados) As Ecra
-        SemErros(d.LogOn("admin", "admin"))
-        SemErros(d.Click("LblAreaAdministrativa"))
-        SemErros(d.Click("LblTurmas"))
+    ''' <summary>The administrator on Turmas › Matriculas, the class (a new class t, unless given) picked in the class list.</summary>
+    Private Function Turmas(Optional t As TurmaComDados = Nothing) As TurmaComDados
+        t = If(t, New TurmaComDados(d))
+        Admin("LblTurmas")
         Dim linha = d.Grid("DGSeleccaoTurma").Rows.FindIndex(Function(r) r(0) = t.Turma)
         Assert.True(linha >= 0)
-        Dim e = d.ClickCell("DGSeleccaoTurma", linha, "0")
-        SemErros(e)
-        Return d.SelectTab("Matriculas")
+        SemErros(d.ClickCell("DGSeleccaoTurma", linha, "0"))
+        d.SelectTab("Matriculas")
+        Return t
     End Function
+
+    ''' <summary>The student named picked in Turmas › Matriculas' list.</summary>
+    Private Sub Escolhe(nome As String)
+        SemErros(d.ClickCell("DG", d.Grid("DG").Rows.FindIndex(Function(r) r.Contains(nome)), "0"))
+    End Sub
 End Class
