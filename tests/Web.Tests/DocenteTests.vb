@@ -52,9 +52,7 @@ Public Class DocenteTests
             foto.Save(png, Drawing.Imaging.ImageFormat.Png)
             d.Sql("ImagensCnnStr", "INSERT INTO Imagem (Fk_Aluno, Imagem) VALUES (@p0, @p1)", t.IdAluno(0), png.ToArray())
         End Using
-        Dim e = d.LogOn(t.Login, t.Senha)
-        SemErros(e)
-        Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
+        Dim e = Entra(t)
         Assert.Contains("Inicial", e.Forms)
         Assert.Contains("LblInicial", e.MenuVisible)
         Assert.Equal(CStr(t.IdTurma), e.Session("current_Session_Reporting_FK_Turma"))
@@ -67,9 +65,9 @@ Public Class DocenteTests
         Assert.Contains("T" & t.S, cartao)
         Assert.Equal(CStr(t.Processo(0)), d.Value("LblProcesso").Text)
         Assert.Equal(New Drawing.Size(7, 5), d.Value("Foto1").ImageSize)
-        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM ControloAcesso WHERE Fk_Utilizador = @p0 AND DataSaida IS NULL", t.IdUtilizador).Rows.Count)
+        Assert.Equal(1, d.Query(REC, "SELECT * FROM ControloAcesso WHERE Fk_Utilizador = @p0 AND DataSaida IS NULL", t.IdUtilizador).Rows.Count)
         d.Sair()
-        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM ControloAcesso WHERE Fk_Utilizador = @p0 AND DataSaida IS NOT NULL", t.IdUtilizador).Rows.Count)
+        Assert.Equal(1, d.Query(REC, "SELECT * FROM ControloAcesso WHERE Fk_Utilizador = @p0 AND DataSaida IS NOT NULL", t.IdUtilizador).Rows.Count)
     End Sub
 
     <Fact>
@@ -78,9 +76,7 @@ Public Class DocenteTests
         SemErros(d.LogOn("admin", "admin"))
         SemErros(d.Click("lblAreaDocente"))
         ' No class chosen yet: Eventos refuses.
-        Dim e = d.Click("lblEventos")
-        Assert.Contains("Não seleccionou a Turma.", e.Messages)
-        d.Answer("OK")
+        Avisa(d.Click("lblEventos"), "Não seleccionou a Turma.")
         SemErros(d.SetValue("CmbProfessor", "Professor " & t.S))
         Assert.Contains("T" & t.S, d.Value("CmbTurma").Text)
         Assert.Equal("Matemática " & t.S & " (G)", d.Value("CmbDisciplina").Text)
@@ -88,24 +84,35 @@ Public Class DocenteTests
         d.Sair()
     End Sub
 
-    Private Const REC = "RecorrenteCnnStr"
+    Private Const REC = Dados.REC
     ''' <summary>The summaries' day: today, or Saturday when today is Sunday (no lessons, refused).</summary>
     Private Shared ReadOnly Dia As Date = If(Today.DayOfWeek = DayOfWeek.Sunday, Today.AddDays(-1), Today)
 
-    ''' <summary>Logs on with the school's configuration changed for this session only (read at logon, then put back).</summary>
-    Private Function LogOnCom(t As TurmaDeTeste, ParamArray colunasValores() As Object) As Ecra
+    ''' <summary>The teacher logged on (Inicial), then on the menu label given.</summary>
+    Private Function Entra(t As TurmaDeTeste, Optional menu As String = Nothing) As Ecra
+        Dim e = d.LogOn(t.Login, t.Senha)
+        SemErros(e)
+        Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
+        If menu IsNot Nothing Then SemErros(d.Click(menu))
+        Return e
+    End Function
+
+    ''' <summary>Logs on with the school's configuration changed for this session only (read at logon, then put back), then
+    ''' opens the menu label given.</summary>
+    Private Sub EntraCom(t As TurmaDeTeste, menu As String, ParamArray colunasValores() As Object)
         Dim antes = d.Query(REC, "SELECT * FROM Configuracao WHERE Fk_Escola = 1").Rows(0)
         For i = 0 To colunasValores.Length - 1 Step 2
             d.Sql(REC, "UPDATE Configuracao SET " & CStr(colunasValores(i)) & " = @p0 WHERE Fk_Escola = 1", colunasValores(i + 1))
         Next
         Try
-            Return d.LogOn(t.Login, t.Senha)
+            Entra(t)
         Finally
             For i = 0 To colunasValores.Length - 1 Step 2
                 d.Sql(REC, "UPDATE Configuracao SET " & CStr(colunasValores(i)) & " = @p0 WHERE Fk_Escola = 1", antes(CStr(colunasValores(i))))
             Next
         End Try
-    End Function
+        If menu IsNot Nothing Then SemErros(d.Click(menu))
+    End Sub
 
     ''' <summary>A summary of the test's discipline (or another), today, in lesson time tempo.</summary>
     Private Function Sumario(t As TurmaDeTeste, tempo As Integer, texto As String, Optional disciplina As Integer = 0) As Integer
@@ -114,9 +121,26 @@ Public Class DocenteTests
                      Dia, texto, If(disciplina = 0, t.IdDisciplina, disciplina), t.IdOfertaTurno, t.IdProfessor, t.IdTurma, tempo)
     End Function
 
-    Private Shared Function Linhas(g As Grelha) As String
-        Return String.Join(" / ", g.Rows.Select(Function(r) String.Join(";", r)))
+    ''' <summary>Clicks botao, which opens the dialog given, without errors.</summary>
+    Private Function Abre(botao As String, dialogo As String) As Ecra
+        Dim e = d.Click(botao)
+        SemErros(e)
+        Assert.Equal(dialogo, e.Dialog)
+        Return e
     End Function
+
+    ''' <summary>The step showed a message holding texto; answered OK.</summary>
+    Private Sub Avisa(e As Ecra, texto As String)
+        Assert.True(e.Messages.Any(Function(m) m.Contains(texto)), texto & " not in " & String.Join(" | ", e.Messages))
+        d.Answer("OK")
+    End Sub
+
+    ''' <summary>The open summary dialog on the summaries' day, in lesson time tempo (with text texto).</summary>
+    Private Sub Aula(tempo As Integer, Optional texto As String = Nothing)
+        d.SetValue("DTPData", Dia.ToString("dd-MM-yyyy"))
+        d.SetValue("CmbTempo", d.Value("CmbTempo").Items.First(Function(x) x.StartsWith(tempo & " »")))
+        If texto IsNot Nothing Then d.SetValue("TxtSumario", texto)
+    End Sub
 
     Private Shared Sub SemErros(e As Ecra)
         Assert.True(e.Errors.Count = 0, String.Join(vbLf, e.Errors))
@@ -129,7 +153,7 @@ Public Class DocenteTests
             t.Falta(0, "2026-10-0" & k, 1, 1)
         Next
         t.Falta(0, "2026-10-07", 2, 4)
-        SemErros(d.LogOn(t.Login, t.Senha))
+        Entra(t)
         Dim alunos = d.Grid("DGAlunos")
         Assert.Equal({"Aluno0 " & t.S, "Aluno1 " & t.S}, alunos.Rows.Select(Function(r) r(1)).ToArray())
         ' Totals of the first student in the discipline: 6 unjustified, 1 justified, maxima 5 and 10.
@@ -141,14 +165,13 @@ Public Class DocenteTests
         Assert.Equal({"07/10/2026", "J", "2"}, det.Rows(6))
 
         ' The DT sets the discipline's maxima (double-click on MI): the row and the class's offer take them.
-        Dim e = d.ClickCell("DGSeleccaoDisciplina", 0, "8", True)
-        Assert.Equal("JMaximoFaltasInjustificadas_Total", e.Dialog)
+        Assert.Equal("JMaximoFaltasInjustificadas_Total", d.ClickCell("DGSeleccaoDisciplina", 0, "8", True).Dialog)
         Assert.Equal("10", d.Value("txtMaxFaltas").Text)
         d.SetValue("txtMaxFaltas", "12")
         d.SetValue("txtMaxFaltasInjustificadas", "7")
         SemErros(d.Click("BtGravar"))
         Assert.Equal({"7", "12"}, d.Grid("DGSeleccaoDisciplina").Rows(0).Skip(8).Take(2).ToArray())
-        Dim oc = d.Query("RecorrenteCnnStr", "SELECT NumMaximoFaltas, NumMaxFaltInjustificadas FROM OfertaCurricular WHERE Pk_OfertaCurricular = @p0", t.IdOfertaCurricular).Rows(0)
+        Dim oc = d.Query(REC, "SELECT NumMaximoFaltas, NumMaxFaltInjustificadas FROM OfertaCurricular WHERE Pk_OfertaCurricular = @p0", t.IdOfertaCurricular).Rows(0)
         Assert.Equal({12, 7}, {CInt(oc(0)), CInt(oc(1))})
         d.Sair()
     End Sub
@@ -158,39 +181,33 @@ Public Class DocenteTests
         Dim t As New TurmaDeTeste(d)
         Dim f1 = t.Falta(0, "2026-10-01", 1, 1)
         Dim f2 = t.Falta(0, "2026-10-02", 1, 1)
-        SemErros(d.LogOn(t.Login, t.Senha))
-        Dim e = d.Click("MarcacaoFaltas10.BtNovo")
-        SemErros(e)
-        Assert.Equal("JFaltas", e.Dialog)
+        Entra(t)
+        Abre("MarcacaoFaltas10.BtNovo", "JFaltas")
         Assert.Equal(2, d.Grid("DGFaltasPorDisciplina").Rows.Count)
 
         ' Unticking the only type of a row is refused.
         d.ClickCell("DGFaltasPorDisciplina", 0, "3")
-        e = d.Click("BtGravar")
-        Assert.Contains("Não pode assinalar mais do que um tipo de Falta.", e.Messages)
-        d.Answer("OK")
+        Avisa(d.Click("BtGravar"), "Não pode assinalar mais do que um tipo de Falta.")
 
         ' Justify the first: saved, and the detail behind shows J once the dialog is closed.
         d.ClickCell("DGFaltasPorDisciplina", 0, "4")
         SemErros(d.Click("BtGravar"))
-        Assert.Equal(4, CInt(d.Query("RecorrenteCnnStr", "SELECT Fk_TipoFalta FROM TempoTipoFalta WHERE Fk_LinhaMatriculaFalta = @p0", f1).Rows(0)(0)))
+        Assert.Equal(4, CInt(d.Query(REC, "SELECT Fk_TipoFalta FROM TempoTipoFalta WHERE Fk_LinhaMatriculaFalta = @p0", f1).Rows(0)(0)))
 
         ' Add one by hand (AddFalta): material absence on 05-10-2026, time 2.
-        Assert.Equal("AddFalta", d.Click("btAddFalta").Dialog)
+        Abre("btAddFalta", "AddFalta")
         d.SetValue("DTPData", "05-10-2026")
         d.SetValue("cmbDisciplinas", "Matemática " & t.S)
         d.SetValue("CmbTempo", d.Value("CmbTempo").Items.First(Function(x) x.StartsWith("2 »")))
         d.SetValue("cmbTipo", "Material")
         SemErros(d.Click("BtGravar"))
-        Dim linhas = d.Grid("DGFaltasPorDisciplina").Rows
-        Assert.Equal(3, linhas.Count)
+        Assert.Equal(3, d.Grid("DGFaltasPorDisciplina").Rows.Count)
 
         ' Delete the second absence, after the question.
         d.ClickCell("DGFaltasPorDisciplina", 1, "1")
-        e = d.Click("BtApagar")
-        Assert.Contains("Eliminar a Falta seleccionada ?", e.Messages)
+        Assert.Contains("Eliminar a Falta seleccionada ?", d.Click("BtApagar").Messages)
         SemErros(d.Answer("Sim"))
-        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT * FROM LinhaMatriculaFalta WHERE Pk_LinhaMatriculaFalta = @p0", f2).Rows.Count)
+        Assert.Equal(0, d.Query(REC, "SELECT * FROM LinhaMatriculaFalta WHERE Pk_LinhaMatriculaFalta = @p0", f2).Rows.Count)
         SemErros(d.CloseForm())
         Dim det = d.Grid("DGMarcacaoFaltas")
         Assert.Equal({"01/10/2026;J;1", "05/10/2026;M;2"}, det.Rows.Select(Function(r) String.Join(";", r)).ToArray())
@@ -200,23 +217,19 @@ Public Class DocenteTests
     <Fact>
     Public Sub RegistaAlteraEApagaComportamentos()
         Dim t As New TurmaDeTeste(d)
-        SemErros(d.LogOn(t.Login, t.Senha))
-        Dim e = d.Click("RegistoComportamento10.BtNovo")
-        SemErros(e)
-        Assert.Equal("JComportamento", e.Dialog)
-        e = d.Click("BtGravar")
-        Assert.Contains("Não indicou o Comportamento", String.Join(vbLf, e.Messages))
-        d.Answer("OK")
+        Entra(t)
+        Abre("RegistoComportamento10.BtNovo", "JComportamento")
+        Avisa(d.Click("BtGravar"), "Não indicou o Comportamento")
         d.SetValue("txtDataComp", "05-10-2026")
         d.SetValue("txtHoraComp", "10:30")
         d.SetValue("CmbGrauComportamento", "3")
         d.SetValue("TxtComportamento", "Falou alto " & t.S)
-        e = d.Click("BtGravar")
+        Dim e = d.Click("BtGravar")
         Assert.True(e.Dialog Is Nothing, e.Dialog & ": " & String.Join(" | ", e.Messages.Concat(e.Errors)))
         Dim g = d.Grid("DGRegistoComportamento")
         Assert.Equal({"Falou alto " & t.S, "3"}, g.Rows(0).Skip(1).Take(2).ToArray())
         Dim id = CInt(g.Rows(0)(0))
-        Assert.Equal("Falou alto " & t.S, CStr(d.Query("RecorrenteCnnStr", "SELECT Comportamento FROM MatriculaComportamentoAluno WHERE Pk_MatriculaComportamentoAluno = @p0 AND Fk_Matricula = @p1", id, t.IdMatricula(0)).Rows(0)(0)))
+        Assert.Equal("Falou alto " & t.S, CStr(d.Query(REC, "SELECT Comportamento FROM MatriculaComportamentoAluno WHERE Pk_MatriculaComportamentoAluno = @p0 AND Fk_Matricula = @p1", id, t.IdMatricula(0)).Rows(0)(0)))
 
         ' Edit (double-click): the new text and grade are kept.
         Assert.Equal("JComportamento", d.ClickCell("DGRegistoComportamento", 0, "1", True).Dialog)
@@ -230,7 +243,7 @@ Public Class DocenteTests
         Assert.Contains("Apagar o Comportamento seleccionado?", d.Click("RegistoComportamento10.btApagar").Messages)
         SemErros(d.Answer("Sim"))
         Assert.Empty(d.Grid("DGRegistoComportamento").Rows)
-        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT * FROM MatriculaComportamentoAluno WHERE Pk_MatriculaComportamentoAluno = @p0", id).Rows.Count)
+        Assert.Equal(0, d.Query(REC, "SELECT * FROM MatriculaComportamentoAluno WHERE Pk_MatriculaComportamentoAluno = @p0", id).Rows.Count)
         d.Sair()
     End Sub
 
@@ -239,9 +252,7 @@ Public Class DocenteTests
         Dim t As New TurmaDeTeste(d)
         t.Falta(0, Today.AddDays(-3).ToString("yyyy-MM-dd"), 1, 1)
         t.Falta(1, Today.AddDays(-2).ToString("yyyy-MM-dd"), 1, 1)
-        SemErros(d.LogOn(t.Login, t.Senha))
-        Dim e = d.Click("lblEventos")
-        SemErros(e)
+        Entra(t, "lblEventos")
         Dim textos = String.Join(vbLf, d.Texts("flowEventos"))
         Assert.Contains("Aluno0 " & t.S, textos)
         Assert.Contains("Aluno1 " & t.S, textos)
@@ -250,9 +261,7 @@ Public Class DocenteTests
         textos = String.Join(vbLf, d.Texts("flowEventos"))
         Assert.Contains("Aluno1 " & t.S, textos)
         Assert.DoesNotContain("Aluno0 " & t.S, textos)
-        e = d.SetValue("dtpInicio", Today.AddDays(5).ToString("dd-MM-yyyy"))
-        Assert.Contains("Data de inicio não pode ser maior que a data de termo.", e.Messages)
-        d.Answer("OK")
+        Avisa(d.SetValue("dtpInicio", Today.AddDays(5).ToString("dd-MM-yyyy")), "Data de inicio não pode ser maior que a data de termo.")
         d.Sair()
     End Sub
 
@@ -264,7 +273,7 @@ Public Class DocenteTests
         Dim site = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, ".."))
         IO.File.WriteAllText(IO.Path.Combine(site, nome), "Erros da actualização")
         Try
-            Dim e = d.LogOn("admin", "admin")
+            d.LogOn("admin", "admin")
             Assert.True(d.Value("lblErrosActualizacao").Visible)
             SemErros(d.Click("lblErrosActualizacao"))
             Dim f = d.LastDownload()
@@ -279,50 +288,36 @@ Public Class DocenteTests
     <Fact>
     Public Sub EscreveSumarioMarcaFaltasDaAulaEApagarERecusado()
         Dim t As New TurmaDeTeste(d)
-        SemErros(d.LogOn(t.Login, t.Senha))
-        SemErros(d.Click("LblSumarios"))
-        Dim e = d.Click("RegistoSumarios5.BtNovo")
-        SemErros(e)
-        Assert.Equal("JSumario", e.Dialog)
-        d.SetValue("DTPData", Dia.ToString("dd-MM-yyyy"))
-        d.SetValue("CmbTempo", d.Value("CmbTempo").Items.First(Function(x) x.StartsWith("1 »")))
-        e = d.Click("BtGravar")
-        Assert.Contains("Não escreveu o sumário.", e.Messages)
-        d.Answer("OK")
+        Entra(t, "LblSumarios")
+        Abre("RegistoSumarios5.BtNovo", "JSumario")
+        Aula(1)
+        Avisa(d.Click("BtGravar"), "Não escreveu o sumário.")
         d.SetValue("TxtSumario", "Equações " & t.S)
         SemErros(d.Click("BtGravar"))
         Dim g = d.Grid("DGRegistoSumarios")
         Assert.Equal("Equações " & t.S, g.Rows(0)(3))
         Dim idSumario = CInt(g.Rows(0)(0))
-        Assert.Equal("Equações " & t.S, CStr(d.Query("RecorrenteCnnStr", "SELECT DescricaoSumario FROM ProfessorSumario WHERE Pk_ProfessorSumario = @p0 AND Fk_Professor = @p1", idSumario, t.IdProfessor).Rows(0)(0)))
+        Assert.Equal("Equações " & t.S, CStr(d.Query(REC, "SELECT DescricaoSumario FROM ProfessorSumario WHERE Pk_ProfessorSumario = @p0 AND Fk_Professor = @p1", idSumario, t.IdProfessor).Rows(0)(0)))
 
         ' Mark the first student unjustified in this lesson ("G"): the absence is saved on the summary's day.
-        Dim faltas = d.Grid("DGMarcacaoFaltasPorAluno")
-        Assert.Equal(2, faltas.Rows.Count)
+        Assert.Equal(2, d.Grid("DGMarcacaoFaltasPorAluno").Rows.Count)
         d.ClickCell("DGMarcacaoFaltasPorAluno", 0, "2")
         SemErros(d.Click("btGravarFaltas"))
-        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM LinhaMatriculaFalta WHERE Fk_LinhaMatricula = @p0", t.IdLinhaMatricula(0)).Rows.Count)
+        Assert.Equal(1, d.Query(REC, "SELECT * FROM LinhaMatriculaFalta WHERE Fk_LinhaMatricula = @p0", t.IdLinhaMatricula(0)).Rows.Count)
 
         ' The summary can't be deleted while it has absences.
-        e = d.Click("RegistoSumarios5.btApagar")
-        Assert.Contains("Não é possível apagar o sumário porque existem faltas associadas", String.Join(vbLf, e.Messages))
-        d.Answer("OK")
+        Avisa(d.Click("RegistoSumarios5.btApagar"), "Não é possível apagar o sumário porque existem faltas associadas")
         d.Sair()
     End Sub
 
     <Fact>
     Public Sub SumarioDeCargoEscritoEAlterado()
         Dim t As New TurmaDeTeste(d)
-        SemErros(d.LogOn(t.Login, t.Senha))
-        SemErros(d.Click("LblSumarios"))
+        Entra(t, "LblSumarios")
         SemErros(d.SelectTab("TabCargos"))
         SemErros(d.ClickCell("DGSeleccaoCargo", 0, "1"))
-        Dim e = d.Click("RegistoSumarioCargo2.BtNovo")
-        SemErros(e)
-        Assert.Equal("JSumarioPorCargo", e.Dialog)
-        e = d.Click("BtGravar")
-        Assert.Contains("Não escreveu o sumário.", e.Messages)
-        d.Answer("OK")
+        Abre("RegistoSumarioCargo2.BtNovo", "JSumarioPorCargo")
+        Avisa(d.Click("BtGravar"), "Não escreveu o sumário.")
         d.SetValue("TxtComportamento", "Reunião " & t.S)
         SemErros(d.Click("BtGravar"))
         Assert.Equal("Reunião " & t.S, d.Grid("DGSumarios").Rows(0)(2))
@@ -331,22 +326,18 @@ Public Class DocenteTests
         d.SetValue("TxtComportamento", "Reunião corrigida " & t.S)
         SemErros(d.Click("BtGravar"))
         Assert.Equal("Reunião corrigida " & t.S, d.Grid("DGSumarios").Rows(0)(2))
-        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM SumarioDTurmaDCurso WHERE Fk_Turma = @p0 AND Sumario = @p1", t.IdTurma, "Reunião corrigida " & t.S).Rows.Count)
+        Assert.Equal(1, d.Query(REC, "SELECT * FROM SumarioDTurmaDCurso WHERE Fk_Turma = @p0 AND Sumario = @p1", t.IdTurma, "Reunião corrigida " & t.S).Rows.Count)
         d.Sair()
     End Sub
 
     <Fact>
     Public Sub AbreEApagaProcessoDisciplinar()
         Dim t As New TurmaDeTeste(d)
-        d.Sql("RecorrenteCnnStr", "INSERT INTO MotivoDisciplinar (Codigo, Descricao, Fk_Escola) VALUES (@p0, @p1, 1)", "M" & t.S, "Agressão " & t.S)
-        d.Sql("RecorrenteCnnStr", "INSERT INTO PenaDisciplinar (Codigo, Descricao, Fk_Escola) VALUES (@p0, @p1, 1)", "P" & t.S, "Repreensão " & t.S)
-        SemErros(d.LogOn(t.Login, t.Senha))
-        Dim e = d.Click("SeleccaoProcessoDisciplinar2.BtNovo")
-        SemErros(e)
-        Assert.Equal("RegistoProcessoDisciplinar", e.Dialog)
-        e = d.Click("Button1")
-        Assert.Contains("Motivo inválido.", e.Messages)
-        d.Answer("OK")
+        d.Sql(REC, "INSERT INTO MotivoDisciplinar (Codigo, Descricao, Fk_Escola) VALUES (@p0, @p1, 1)", "M" & t.S, "Agressão " & t.S)
+        d.Sql(REC, "INSERT INTO PenaDisciplinar (Codigo, Descricao, Fk_Escola) VALUES (@p0, @p1, 1)", "P" & t.S, "Repreensão " & t.S)
+        Entra(t)
+        Abre("SeleccaoProcessoDisciplinar2.BtNovo", "RegistoProcessoDisciplinar")
+        Avisa(d.Click("Button1"), "Motivo inválido.")
         d.SetValue("CmbMotivo", "M" & t.S & " » Agressão " & t.S)
         d.SetValue("CmbMedida", "P" & t.S & " » Repreensão " & t.S)
         d.SetValue("TxtNumeroProcessoDisciplinar", "7")
@@ -354,12 +345,12 @@ Public Class DocenteTests
         Dim g = d.Grid("DGSeleccaoprocessoDisciplinar")
         Assert.Equal(1, g.Rows.Count)
         Assert.Equal("M" & t.S, g.Rows(0)(1))
-        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT * FROM RegistoDisciplinar WHERE Fk_Matricula = @p0", t.IdMatricula(0)).Rows.Count)
+        Assert.Equal(1, d.Query(REC, "SELECT * FROM RegistoDisciplinar WHERE Fk_Matricula = @p0", t.IdMatricula(0)).Rows.Count)
         d.ClickCell("DGSeleccaoprocessoDisciplinar", 0, "1")
         Assert.Contains("Eliminar o Registo Disciplinar seleccionado", d.Click("SeleccaoProcessoDisciplinar2.BtApagar").Messages)
         SemErros(d.Answer("Sim"))
         Assert.Empty(d.Grid("DGSeleccaoprocessoDisciplinar").Rows)
-        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT * FROM RegistoDisciplinar WHERE Fk_Matricula = @p0", t.IdMatricula(0)).Rows.Count)
+        Assert.Equal(0, d.Query(REC, "SELECT * FROM RegistoDisciplinar WHERE Fk_Matricula = @p0", t.IdMatricula(0)).Rows.Count)
         d.Sair()
     End Sub
 
@@ -372,14 +363,11 @@ Public Class DocenteTests
         Assert.Contains("Login/Senha inválidos.", e.Messages)
         For i = 1 To 2
             d.SetValue("txtSenha", "errada")
-            e = d.Click("cmdOK")
-            Assert.Contains("Login/Senha inválidos.", e.Messages)
-            d.Answer("OK")
+            Avisa(d.Click("cmdOK"), "Login/Senha inválidos.")
         Next
         d.SetValue("txtLogin", t.Login)
         d.SetValue("txtSenha", t.Senha)
-        e = d.Click("cmdOK")
-        Dim pergunta = e.Messages.First(Function(m) m.StartsWith("Verificação"))
+        Dim pergunta = d.Click("cmdOK").Messages.First(Function(m) m.StartsWith("Verificação"))
         Dim soma = Text.RegularExpressions.Regex.Match(pergunta, "^Verificação: quanto é (\d) \+ (\d)\?$")
         Assert.True(soma.Success, pergunta)
         ' The right sum lets the logon go on.
@@ -391,11 +379,8 @@ Public Class DocenteTests
 
     <Fact>
     Public Sub InterrogacaoListaOsRelatoriosDaBarra()
-        Dim t As New TurmaDeTeste(d)
-        SemErros(d.LogOn(t.Login, t.Senha))
-        Dim e = d.Click("BarraImpressoes1.btListagemReports")
-        SemErros(e)
-        Assert.Equal("JListagemRelatorios", e.Dialog)
+        Entra(New TurmaDeTeste(d))
+        Abre("BarraImpressoes1.btListagemReports", "JListagemRelatorios")
         Assert.True(d.Grid("DGRelatorios").Rows.Count >= 8)
         d.CloseForm()
         d.Sair()
@@ -407,12 +392,9 @@ Public Class DocenteTests
         Dim fisica = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Física " & t.S, "FIS" & t.S)
         Sumario(t, 2, "Óptica " & t.S, fisica)
         d.Sql(REC, "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, @p3, 2)", Dia, t.IdOfertaCurricular, t.IdOfertaTurno, t.IdTurma)
-        SemErros(LogOnCom(t, "UsarGamaIPs", 1, "SumariosPeloHorario", 1))
-        SemErros(d.Click("LblSumarios"))
+        EntraCom(t, "LblSumarios", "UsarGamaIPs", 1, "SumariosPeloHorario", 1)
         ' No IP range holds this computer: refused.
-        Dim e = d.Click("RegistoSumarios5.BtNovo")
-        Assert.Contains("Este computador (IP) não tem permissão para fazer Sumários.", e.Messages)
-        d.Answer("OK")
+        Avisa(d.Click("RegistoSumarios5.BtNovo"), "Este computador (IP) não tem permissão para fazer Sumários.")
         Dim gama = d.Sql(REC, "INSERT INTO GamaIP (Fk_Escola, IPFixo, IPParte_I_Ii_Iii, IPParte_Iv_Inicio, IPParte_Iv_Fim) VALUES (1, 0, '127.0.0', '1', '1')")
         Try
             Assert.Equal("JSumario", d.Click("RegistoSumarios5.BtNovo").Dialog)
@@ -421,11 +403,9 @@ Public Class DocenteTests
             Dim tempos = d.Value("CmbTempo").Items
             Assert.Single(tempos)
             Assert.StartsWith("2 »", tempos(0))
-            d.SetValue("CmbTempo", tempos(0))
-            d.SetValue("TxtSumario", "Equações " & t.S)
+            Aula(2, "Equações " & t.S)
             ' Another discipline of the class has a summary at that time: asked, then saved.
-            e = d.Click("BtGravar")
-            Assert.Contains("Física " & t.S, String.Join(vbLf, e.Messages))
+            Assert.Contains("Física " & t.S, String.Join(vbLf, d.Click("BtGravar").Messages))
             SemErros(d.Answer("Sim"))
             Dim g = d.Grid("DGRegistoSumarios")
             Assert.Equal("Equações " & t.S, g.Rows(0)(3))
@@ -433,12 +413,8 @@ Public Class DocenteTests
 
             ' The same discipline, day and time again: refused.
             d.Click("RegistoSumarios5.BtNovo")
-            d.SetValue("DTPData", Dia.ToString("dd-MM-yyyy"))
-            d.SetValue("CmbTempo", tempos(0))
-            d.SetValue("TxtSumario", "Outra " & t.S)
-            e = d.Click("BtGravar")
-            Assert.Contains("Já existe um sumário nestas condições.", e.Messages)
-            d.Answer("OK")
+            Aula(2, "Outra " & t.S)
+            Avisa(d.Click("BtGravar"), "Já existe um sumário nestas condições.")
             Assert.Null(d.CloseForm().Dialog)
 
             ' Edit (double-click): the list and the row take the new text.
@@ -457,9 +433,8 @@ Public Class DocenteTests
     Public Sub SumarioRecuperaOTextoDoUltimo()
         Dim t As New TurmaDeTeste(d)
         Sumario(t, 3, "Funções " & t.S)
-        SemErros(d.LogOn(t.Login, t.Senha))
-        SemErros(d.Click("LblSumarios"))
-        Assert.Equal("JSumario", d.Click("RegistoSumarios5.BtNovo").Dialog)
+        Entra(t, "LblSumarios")
+        Abre("RegistoSumarios5.BtNovo", "JSumario")
         Assert.Equal("", d.Value("TxtSumario").Text)
         SemErros(d.Click("btRecuperarSumario"))
         Assert.Equal("Funções " & t.S, d.Value("TxtSumario").Text)
@@ -474,12 +449,10 @@ Public Class DocenteTests
         Dim ficheiro = IO.Path.Combine(IO.Path.GetTempPath(), "ficha" & t.S & ".txt")
         IO.File.WriteAllText(ficheiro, "Ficha de trabalho " & t.S)
         Try
-            SemErros(LogOnCom(t, "ProfessorPodeApagarSumario", 1))
-            SemErros(d.Click("LblSumarios"))
+            EntraCom(t, "LblSumarios", "ProfessorPodeApagarSumario", 1)
             Assert.Equal("JSumario", d.ClickCell("DGRegistoSumarios", 0, "3", True).Dialog)
-            Assert.Equal("JAnexoSumario", d.Click("btAnexos").Dialog)
-            Assert.Contains("Não seleccionou o Anexo.", d.Click("JAnexoSumario.btApagar").Messages)
-            d.Answer("OK")
+            Abre("btAnexos", "JAnexoSumario")
+            Avisa(d.Click("JAnexoSumario.btApagar"), "Não seleccionou o Anexo.")
             d.SetValue("txtDescricao", "Ficha " & t.S)
             d.Click("btAdicionar")
             d.SetValue("ComboBox", ficheiro)
@@ -496,8 +469,7 @@ Public Class DocenteTests
             Assert.Equal("True", d.Grid("DGRegistoSumarios").Rows(0)(2))
 
             ' A summary without absences is deleted after the question, its attachment with it.
-            Dim e = d.Click("RegistoSumarios5.btApagar")
-            Assert.Contains("Apagar sumário seleccionado?", e.Messages)
+            Assert.Contains("Apagar sumário seleccionado?", d.Click("RegistoSumarios5.btApagar").Messages)
             SemErros(d.Answer("Sim"))
             Assert.Empty(d.Grid("DGRegistoSumarios").Rows)
             Assert.Equal(0, d.Query(REC, "SELECT * FROM ProfessorSumario WHERE Pk_ProfessorSumario = @p0", id).Rows.Count)
@@ -512,14 +484,12 @@ Public Class DocenteTests
     <Fact>
     Public Sub ProcessoDisciplinarComNovoMotivoENovaMedidaEAlterado()
         Dim t As New TurmaDeTeste(d)
-        SemErros(d.LogOn(t.Login, t.Senha))
-        Assert.Equal("RegistoProcessoDisciplinar", d.Click("SeleccaoProcessoDisciplinar2.BtNovo").Dialog)
+        Entra(t)
+        Abre("SeleccaoProcessoDisciplinar2.BtNovo", "RegistoProcessoDisciplinar")
         ' A new reason (JMotivo): refused while its code is empty, then saved and offered.
-        Assert.Equal("JMotivo", d.Click("BtNovoMotivo").Dialog)
+        Abre("BtNovoMotivo", "JMotivo")
         d.Click("btNovoMotivo")
-        Dim e = d.Click("BtGravar")
-        Assert.Contains("Existem registos sem Código preenchido.", e.Messages)
-        d.Answer("OK")
+        Avisa(d.Click("BtGravar"), "Existem registos sem Código preenchido.")
         Dim n = d.Grid("dgMotivo").Rows.Count - 1
         d.SetCell("dgMotivo", n, "dgtCodigoMotivo", "N" & t.S)
         d.SetCell("dgMotivo", n, "dgtDescricaoMotivo", "Ameaça " & t.S)
@@ -527,7 +497,7 @@ Public Class DocenteTests
         Assert.Equal("RegistoProcessoDisciplinar", d.Screen().Dialog)
         Assert.Contains("N" & t.S & " » Ameaça " & t.S, d.Value("CmbMotivo").Items)
         ' A new measure (JMedidaDisciplinar), the same way.
-        Assert.Equal("JMedidaDisciplinar", d.Click("BtNovaMedida").Dialog)
+        Abre("BtNovaMedida", "JMedidaDisciplinar")
         d.Click("btNovaMedida")
         n = d.Grid("dgMedidaDisciplinar").Rows.Count - 1
         d.SetCell("dgMedidaDisciplinar", n, "dgtCodigoMedida", "S" & t.S)
@@ -562,22 +532,16 @@ Public Class DocenteTests
         d.Sql(REC, "UPDATE M_Turma SET Fk_Ano = 14 WHERE Pk_Turma IN (@p0, @p1)", t.IdTurma, t2.IdTurma)
         Dim grupo = t.IdOfertaTurno
         d.Sql(REC, "INSERT INTO GrupoAulasConjuntas (Fk_OfertaTurnoProfessor, Grupo) SELECT Pk_ProfessorTurno, @p0 FROM ProfessorTurno WHERE Fk_Professor = @p1", grupo, t.IdProfessor)
-        SemErros(d.LogOn(t.Login, t.Senha))
+        Entra(t)
         Dim nome = d.Value("CmbTurma").Items.Single(Function(x) x.Contains(" + "))
         Assert.Contains("T" & t2.S, nome)
         SemErros(d.SetValue("CmbTurma", nome))
         SemErros(d.Click("LblSumarios"))
         Assert.Equal({"Matemática " & t.S}, d.Grid("DGDisciplinas").Rows.Select(Function(r) r(0)).Distinct().ToArray())
-        Dim e = d.Click("RegistoSumariosAC1.BtNovo")
-        SemErros(e)
-        Assert.Equal("JSumarioAC", e.Dialog)
-        e = d.Click("BtGravar")
-        Assert.Contains("Não indicou o Tempo Lectivo.", e.Messages)
-        d.Answer("OK")
-        d.SetValue("DTPData", Dia.ToString("dd-MM-yyyy"))
-        d.SetValue("CmbTempo", d.Value("CmbTempo").Items.First(Function(x) x.StartsWith("1 »")))
-        d.SetValue("TxtSumario", "Estatística " & t.S)
-        e = d.Click("BtGravar")
+        Abre("RegistoSumariosAC1.BtNovo", "JSumarioAC")
+        Avisa(d.Click("BtGravar"), "Não indicou o Tempo Lectivo.")
+        Aula(1, "Estatística " & t.S)
+        Dim e = d.Click("BtGravar")
         SemErros(e)
         Assert.True(e.Dialog Is Nothing, e.Dialog & ": " & String.Join(" | ", e.Messages))
         Assert.Equal("Estatística " & t.S, d.Grid("RegistoSumariosAC1.DGRegistoSumarios").Rows(0)(3))
@@ -604,7 +568,7 @@ Public Class DocenteTests
         Next
         t.Falta(1, "2026-10-01", 1, 1)
         ' Totals per school year: the DT sees who reached a discipline's maximum (5 unjustified) in orange.
-        SemErros(LogOnCom(t, "TotalFaltasPorAnoLectivo", 1))
+        EntraCom(t, Nothing, "TotalFaltasPorAnoLectivo", 1)
         Dim alunos = d.Grid("DGAlunos")
         Assert.Equal({"Aluno0 " & t.S, "Aluno1 " & t.S}, alunos.Rows.Select(Function(r) r(1)).ToArray())
         Assert.Equal({"Orange", "0"}, alunos.RowColors.ToArray())
