@@ -40,14 +40,37 @@ Public Class AvaliacoesTests
         d = f.Driver
     End Sub
 
-    Private Function Entra(t As TurmaDT, menu As String) As Ecra
-        Dim e = d.LogOn(t.Login, t.Senha)
+    ''' <summary>The class's DT (or the user login) logged on, on the menu label given.</summary>
+    Private Function Entra(t As TurmaDT, menu As String, Optional login As String = Nothing) As Ecra
+        Dim e = d.LogOn(If(login, t.Login), t.Senha)
         Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
         Return d.Click(menu)
     End Function
 
     Private Function Linhas(grid As String) As List(Of String)
         Return d.Grid(grid).Rows.Select(Function(r) String.Join("|", r)).ToList()
+    End Function
+
+    ''' <summary>The step showed a message holding texto; answered OK.</summary>
+    Private Sub Avisa(e As Ecra, texto As String)
+        Assert.True(e.Messages.Any(Function(m) m.Contains(texto)), texto & " not in " & String.Join(" | ", e.Messages))
+        d.Answer("OK")
+    End Sub
+
+    ''' <summary>Clicks botao, which asks the question given; answers it.</summary>
+    Private Function Pergunta(botao As String, texto As String, resposta As String) As Ecra
+        Assert.Contains(texto, d.Click(botao).Messages)
+        Return d.Answer(resposta)
+    End Function
+
+    ''' <summary>Answers the agenda's next input boxes (description, start, end) OK, each with its text typed (Nothing: kept).</summary>
+    Private Function Caixas(ParamArray textos() As String) As Ecra
+        Dim e As Ecra = Nothing
+        For Each x In textos
+            If x IsNot Nothing Then d.SetValue("TextBox", x)
+            e = d.Answer("OK")
+        Next
+        Return e
     End Function
 
     ''' <summary>The e-mails the SMTP stand-in received while f ran (its .eml files, headers and decoded body).</summary>
@@ -73,20 +96,17 @@ Public Class AvaliacoesTests
         Dim notas = d.Grid("DGNotasPorModulo")
         Assert.Equal({"Aluno0 " & t.S, "Aluno1 " & t.S}, notas.Rows.Select(Function(r) r(notas.Columns.IndexOf("dgtNome"))))
 
-        Dim e = d.SetCell("DGNotasPorModulo", 0, "dgtNotaMatricula", "25")
-        Assert.Contains("A avaliação da disciplina tem que ser um valor entre 0 e 20.", e.Messages)
-        d.Answer("OK")
+        Avisa(d.SetCell("DGNotasPorModulo", 0, "dgtNotaMatricula", "25"), "A avaliação da disciplina tem que ser um valor entre 0 e 20.")
         d.SetCell("DGNotasPorModulo", 0, "dgtNotaMatricula", "15")
-        e = d.ClickCell("DGNotasPorModulo", 0, "dgtData", twice:=True)
-        Assert.Equal("JData", e.Dialog)
+        Assert.Equal("JData", d.ClickCell("DGNotasPorModulo", 0, "dgtData", twice:=True).Dialog)
         d.SetValue("txtData", "03-10-2026")
         d.Click("cmdOK")
         Assert.Equal("03-10-2026", d.Grid("DGNotasPorModulo").Cell(0, "dgtData"))
         d.Click("BtGravar")
-        Dim hab = d.Query("RecorrenteCnnStr", "SELECT Nota, DataNota FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0", t.IdHabModulo1(0)).Rows(0)
+        Dim hab = d.Query(Dados.REC, "SELECT Nota, DataNota FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0", t.IdHabModulo1(0)).Rows(0)
         Assert.Equal(15D, CDec(hab("Nota")))
         Assert.Equal(New Date(2026, 10, 3), CDate(hab("DataNota")))
-        Dim lin = d.Query("RecorrenteCnnStr", "SELECT Nota, Data FROM M_LinhaMatriculaModulo WHERE Fk_LinhaMatricula = @p0 AND Fk_Modulo = 1", t.IdLinhaMatricula(0)).Rows(0)
+        Dim lin = d.Query(Dados.REC, "SELECT Nota, Data FROM M_LinhaMatriculaModulo WHERE Fk_LinhaMatricula = @p0 AND Fk_Modulo = 1", t.IdLinhaMatricula(0)).Rows(0)
         Assert.Equal(15D, CDec(lin("Nota")))
         Assert.Equal(New Date(2026, 10, 3), CDate(lin("Data")))
 
@@ -99,9 +119,8 @@ Public Class AvaliacoesTests
 
         ' The class's other teacher, not its DT, has no Classificações Globais tab.
         Dados.Utilizador(d, "co" & t.S, t.Senha, "Colega " & t.S, t.IdColega)
-        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", t.IdColega, t.IdTurno)
-        Assert.True(d.LogOn("co" & t.S, t.Senha).LoggedOn)
-        d.Click("LblAvaliacoes")
+        d.Sql(Dados.REC, "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", t.IdColega, t.IdTurno)
+        Entra(t, "LblAvaliacoes", "co" & t.S)
         Assert.Equal({"Classificações", "Percurso", "Agenda"}, d.Value("TabAvaliacoes").Items)
         d.Sair()
     End Sub
@@ -109,7 +128,7 @@ Public Class AvaliacoesTests
     <Fact>
     Public Sub PercursoListaOPercursoAnteriorDeUmAlunoSemMatriculaNoBasico()
         Dim t As New TurmaDT(d)
-        d.Sql("IdentCnnStr", "INSERT INTO D_PercursoEscolarAluno (Fk_Aluno, AnoLectivo, AnoLectivoTexto, NomeEscola, FK_AnoEscolar, NomeAnoEscolar) VALUES (@p0, 2019, '2019/2020', @p1, 9, '9º ano')", t.IdAluno(0), "Escola Anterior " & t.S)
+        d.Sql(Dados.IDENT, "INSERT INTO D_PercursoEscolarAluno (Fk_Aluno, AnoLectivo, AnoLectivoTexto, NomeEscola, FK_AnoEscolar, NomeAnoEscolar) VALUES (@p0, 2019, '2019/2020', @p1, 9, '9º ano')", t.IdAluno(0), "Escola Anterior " & t.S)
         Entra(t, "LblAvaliacoes")
         d.SelectTab("TabPercurso")
         Dim p = Linhas("DGPercurso")
@@ -125,17 +144,11 @@ Public Class AvaliacoesTests
         Entra(t, "LblAvaliacoes")
         d.SelectTab("TabAgenda")
         Dim dia = d.Value("dtpDia").Text
-        Dim e = d.Click("Nova")
-        Assert.Contains("Descrição", e.Messages)
-        d.SetValue("TextBox", "Teste de Português")
-        d.Answer("OK")
-        d.SetValue("TextBox", "10:10")
-        d.Answer("OK")
-        d.SetValue("TextBox", "10:55")
-        d.Answer("OK")
+        Assert.Contains("Descrição", d.Click("Nova").Messages)
+        Caixas("Teste de Português", "10:10", "10:55")
         Dim item = "10:10-10:55 Português " & t.S & ": Teste de Português"
         Assert.Equal({item}, d.Value("lstActividades").Items)
-        Dim r = d.Query("RecorrenteCnnStr", "SELECT Descricao, Data, HoraInicio, HoraTermo, Fk_Professor FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma)
+        Dim r = d.Query(Dados.REC, "SELECT Descricao, Data, HoraInicio, HoraTermo, Fk_Professor FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma)
         Assert.Equal({"Teste de Português", dia, "10:10", "10:55", CStr(t.IdProfessor)},
                      {CStr(r.Rows(0)(0)), CDate(r.Rows(0)(1)).ToString("dd-MM-yyyy"), CStr(r.Rows(0)(2)), CStr(r.Rows(0)(3)), CStr(r.Rows(0)(4))})
         Assert.Equal(dia, d.Value("lblDiasMarcados").Text)
@@ -154,45 +167,34 @@ Public Class AvaliacoesTests
 
         ' A second entry on the same day is asked about; answering no saves nothing.
         d.Click("Nova")
-        d.SetValue("TextBox", "Outro teste")
-        d.Answer("OK")
-        d.Answer("OK")
-        e = d.Answer("OK")
-        Assert.Contains("Já existe uma marcação para este dia. Deseja continuar?", e.Messages)
+        Assert.Contains("Já existe uma marcação para este dia. Deseja continuar?", Caixas("Outro teste", Nothing, Nothing).Messages)
         d.Answer("Não")
-        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT 1 FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
+        Assert.Equal(1, d.Query(Dados.REC, "SELECT 1 FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
 
         ' Editing asks the texts again and keeps the entry.
         d.SetValue("lstActividades", item)
         d.Click("Editar")
-        d.SetValue("TextBox", "Teste corrigido")
-        d.Answer("OK")
-        d.Answer("OK")
-        d.Answer("OK")
+        Caixas("Teste corrigido", Nothing, Nothing)
         item = "10:10-10:55 Português " & t.S & ": Teste corrigido"
         Assert.Equal({item}, d.Value("lstActividades").Items)
-        Assert.Equal("Teste corrigido", CStr(d.Query("RecorrenteCnnStr", "SELECT Descricao FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Cast(Of DataRow).Single()(0)))
+        Assert.Equal("Teste corrigido", CStr(d.Query(Dados.REC, "SELECT Descricao FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Cast(Of DataRow).Single()(0)))
 
         ' A colleague's entry of the day; the teacher deletes his own, not the colleague's.
-        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorAgenda (Data, Descricao, Fk_Disciplina, Fk_Professor, Fk_Turma, HoraInicio, HoraTermo) SELECT Data, 'Visita', Fk_Disciplina, @p0, Fk_Turma, '14:10', '14:55' FROM ProfessorAgenda WHERE Fk_Turma = @p1", t.IdColega, t.IdTurma)
+        d.Sql(Dados.REC, "INSERT INTO ProfessorAgenda (Data, Descricao, Fk_Disciplina, Fk_Professor, Fk_Turma, HoraInicio, HoraTermo) SELECT Data, 'Visita', Fk_Disciplina, @p0, Fk_Turma, '14:10', '14:55' FROM ProfessorAgenda WHERE Fk_Turma = @p1", t.IdColega, t.IdTurma)
         d.SetValue("lstActividades", item)
-        e = d.Click("Eliminar")
-        Assert.Contains("Eliminar registo?", e.Messages)
-        d.Answer("Sim")
+        Pergunta("Eliminar", "Eliminar registo?", "Sim")
         Dim colega = "14:10-14:55 Português " & t.S & ": Visita"
         Assert.Equal({colega}, d.Value("lstActividades").Items)
         d.SetValue("lstActividades", colega)
-        e = d.Click("Eliminar")
-        Assert.Contains("Não pode alterar o registo selecionado, pois pertence a outro docente.", e.Messages)
-        d.Answer("OK")
-        Assert.Equal({CStr(t.IdColega)}, d.Query("RecorrenteCnnStr", "SELECT Fk_Professor FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Cast(Of DataRow).Select(Function(x) CStr(x(0))))
+        Avisa(d.Click("Eliminar"), "Não pode alterar o registo selecionado, pois pertence a outro docente.")
+        Assert.Equal({CStr(t.IdColega)}, d.Query(Dados.REC, "SELECT Fk_Professor FROM ProfessorAgenda WHERE Fk_Turma = @p0", t.IdTurma).Rows.Cast(Of DataRow).Select(Function(x) CStr(x(0))))
         d.Sair()
     End Sub
 
     <Fact>
     Public Sub AgendaMarcaUmaAulaDoHorarioDoDia()
         Dim t As New TurmaDT(d)
-        d.Sql("RecorrenteCnnStr", "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, @p3, 3)", Today, t.IdOferta, t.IdTurno, t.IdTurma)
+        d.Sql(Dados.REC, "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, @p3, 3)", Today, t.IdOferta, t.IdTurno, t.IdTurma)
         Entra(t, "LblAvaliacoes")
         d.SelectTab("TabAgenda")
         Dim aula = "10:10-10:55 Português " & t.S & " (Professor " & t.S & ", )"
@@ -200,7 +202,7 @@ Public Class AvaliacoesTests
         d.SetValue("lstHorario", aula)
         d.Click("Marcar aula")
         Assert.Equal({"10:10-10:55 Português " & t.S & ": Teste de Português " & t.S & ", Professor " & t.S}, d.Value("lstActividades").Items)
-        Assert.Equal(1, d.Query("RecorrenteCnnStr", "SELECT 1 FROM ProfessorAgenda WHERE Fk_Turma = @p0 AND HoraInicio = '10:10'", t.IdTurma).Rows.Count)
+        Assert.Equal(1, d.Query(Dados.REC, "SELECT 1 FROM ProfessorAgenda WHERE Fk_Turma = @p0 AND HoraInicio = '10:10'", t.IdTurma).Rows.Count)
         d.Sair()
     End Sub
 
@@ -226,28 +228,22 @@ Public Class AvaliacoesTests
         Entra(t, "LblActas")
         Assert.Empty(d.Grid("DGListagemActas").Rows)
         d.Click("ListagemActas5.BtNovo")
-        Dim e = d.Click("Convocatoria1.BtGravar")
-        Assert.Contains("Data inválida.", e.Messages)
-        d.Answer("OK")
+        Avisa(d.Click("Convocatoria1.BtGravar"), "Data inválida.")
         EscreveConvocatoria(t, False)
         Assert.Equal({"05/01/2027|18:00"}, d.Grid("DGListagemActas").Rows.Select(Function(r) r(1) & "|" & r(2)))
-        Dim acta = d.Query("RecorrenteCnnStr", "SELECT Pk_EquipaPedagogicaActas FROM EquipaPedagogicaActas WHERE Fk_Turma = @p0", t.IdTurma).Rows(0)(0)
+        Dim acta = d.Query(Dados.REC, "SELECT Pk_EquipaPedagogicaActas FROM EquipaPedagogicaActas WHERE Fk_Turma = @p0", t.IdTurma).Rows(0)(0)
 
         ' A member taken out of the minutes is deleted at once.
         d.ClickCell("DGListagemActas", 0, "1")
         d.ClickCell("DGOutrosElemtosActa", 0, "1")
-        e = d.Click("Convocatoria1.BtApagar")
-        Assert.Contains("Apagar o Elemento seleccionado?", e.Messages)
-        d.Answer("Sim")
+        Pergunta("Convocatoria1.BtApagar", "Apagar o Elemento seleccionado?", "Sim")
         Assert.Empty(d.Grid("DGOutrosElemtosActa").Rows)
-        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EquipaPedagogicaActasOutrosElementos WHERE Fk_EquipaPedagogicaActas = @p0", acta).Rows.Count)
+        Assert.Equal(0, d.Query(Dados.REC, "SELECT 1 FROM EquipaPedagogicaActasOutrosElementos WHERE Fk_EquipaPedagogicaActas = @p0", acta).Rows.Count)
 
-        e = d.Click("ListagemActas5.BtApagar")
-        Assert.Contains("Apagar a Convocatória seleccionada?", e.Messages)
-        d.Answer("Sim")
+        Pergunta("ListagemActas5.BtApagar", "Apagar a Convocatória seleccionada?", "Sim")
         Assert.Empty(d.Grid("DGListagemActas").Rows)
-        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EquipaPedagogicaActas WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
-        Assert.Equal(0, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EquipaPedagogicaActasOrdemTrabalhos WHERE Fk_EquipaPedagogicaActas = @p0", acta).Rows.Count)
+        Assert.Equal(0, d.Query(Dados.REC, "SELECT 1 FROM EquipaPedagogicaActas WHERE Fk_Turma = @p0", t.IdTurma).Rows.Count)
+        Assert.Equal(0, d.Query(Dados.REC, "SELECT 1 FROM EquipaPedagogicaActasOrdemTrabalhos WHERE Fk_EquipaPedagogicaActas = @p0", acta).Rows.Count)
         d.Sair()
     End Sub
 
@@ -266,14 +262,8 @@ Public Class AvaliacoesTests
         Assert.False(d.Value("Convocatoria1.BtGravar").Enabled)
 
         ' The colleague teaches the class too: each teacher gets the convocation.
-        d.Sql("RecorrenteCnnStr", "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", t.IdColega, t.IdTurno)
-        Dim eml = Emails(Sub()
-                             Dim e = d.Click("btE")
-                             Assert.Contains("Deseja enviar a convocatória por email a todos os professores da turma?", e.Messages)
-                             e = d.Answer("Sim")
-                             Assert.Contains("Email enviado com sucesso.", e.Messages)
-                             d.Answer("OK")
-                         End Sub)
+        d.Sql(Dados.REC, "INSERT INTO ProfessorTurno (Fk_Professor, Fk_OfertaTurno, Activo, Inicio) VALUES (@p0, @p1, 1, '2026-09-01')", t.IdColega, t.IdTurno)
+        Dim eml = Emails(Sub() Avisa(Pergunta("btE", "Deseja enviar a convocatória por email a todos os professores da turma?", "Sim"), "Email enviado com sucesso."))
         Assert.Equal(2, eml.Count)
         Assert.Single(eml, Function(x) x.Contains("To: colega" & t.S & "@example.org"))
         Dim m = Assert.Single(eml, Function(x) x.Contains(vbLf & "To: " & t.Login & "@example.org"))
@@ -289,22 +279,19 @@ Public Class AvaliacoesTests
         Dim t As New TurmaDT(d)
         Entra(t, "lblEstatutoAluno")
         d.ClickCell("DGAlunos", 1, "1")
-        Dim e = d.Click("btNovaMedida")
-        Assert.Equal("JMedidaCorrectiva", e.Dialog)
+        Assert.Equal("JMedidaCorrectiva", d.Click("btNovaMedida").Dialog)
         d.SetValue("TxtMedida", "Trabalho de casa")
         d.SetValue("txtAvaliacao", "Satisfaz")
         d.SetValue("txtRFJ", "2")
         d.SetValue("txtRFI", "1")
         d.Click("BtGravar")
-        Dim r = d.Query("RecorrenteCnnStr", "SELECT Modalidade, Avaliacao, FaltasJustificadasRecupera, FaltasInJustificadasRecupera FROM EstatutoAlunoMedidasCorrectivas m JOIN M_LinhaMatricula l ON l.Fk_Matricula = m.Fk_Matricula WHERE l.Pk_LinhaMatricula = @p0", t.IdLinhaMatricula(1))
+        Dim r = d.Query(Dados.REC, "SELECT Modalidade, Avaliacao, FaltasJustificadasRecupera, FaltasInJustificadasRecupera FROM EstatutoAlunoMedidasCorrectivas m JOIN M_LinhaMatricula l ON l.Fk_Matricula = m.Fk_Matricula WHERE l.Pk_LinhaMatricula = @p0", t.IdLinhaMatricula(1))
         Assert.Equal({"Trabalho de casa", "Satisfaz", "2", "1"}, r.Rows(0).ItemArray.Select(Function(x) CStr(x)))
         Assert.Equal({"Trabalho de casa|Satisfaz|2|1"}, d.Grid("DGMedidas").Rows.Select(Function(x) String.Join("|", x.Skip(1))))
 
         ' Deleting asks first: "Não" keeps it, "Sim" deletes it.
         d.ClickCell("DGMedidas", 0, "1")
-        e = d.Click("btApagaMedida")
-        Assert.Contains("Eliminar a Medida Correctiva seleccionada?", e.Messages)
-        d.Answer("Não")
+        Pergunta("btApagaMedida", "Eliminar a Medida Correctiva seleccionada?", "Não")
         Assert.Single(d.Grid("DGMedidas").Rows)
         d.Click("btApagaMedida")
         d.Answer("Sim")
@@ -320,15 +307,15 @@ Public Class AvaliacoesTests
             Dados.Falta(d, t.IdLinhaMatricula(1), "2026-10-0" & dia, 1, 1)
         Next
         ' Only when the school totals absences per school year (read at logon); the setting is put back at once.
-        Dim anual = d.Query("RecorrenteCnnStr", "SELECT TotalFaltasPorAnoLectivo FROM Configuracao WHERE Fk_Escola = 1").Rows(0)(0)
+        Dim anual = d.Query(Dados.REC, "SELECT TotalFaltasPorAnoLectivo FROM Configuracao WHERE Fk_Escola = 1").Rows(0)(0)
         Try
-            d.Sql("RecorrenteCnnStr", "UPDATE Configuracao SET TotalFaltasPorAnoLectivo = 0 WHERE Fk_Escola = 1")
+            d.Sql(Dados.REC, "UPDATE Configuracao SET TotalFaltasPorAnoLectivo = 0 WHERE Fk_Escola = 1")
             Entra(t, "lblEstatutoAluno")
             Assert.DoesNotContain("Orange", d.Grid("DGAlunos").RowColors)
-            d.Sql("RecorrenteCnnStr", "UPDATE Configuracao SET TotalFaltasPorAnoLectivo = 1 WHERE Fk_Escola = 1")
+            d.Sql(Dados.REC, "UPDATE Configuracao SET TotalFaltasPorAnoLectivo = 1 WHERE Fk_Escola = 1")
             d.LogOn(t.Login, t.Senha)
         Finally
-            d.Sql("RecorrenteCnnStr", "UPDATE Configuracao SET TotalFaltasPorAnoLectivo = @p0 WHERE Fk_Escola = 1", anual)
+            d.Sql(Dados.REC, "UPDATE Configuracao SET TotalFaltasPorAnoLectivo = @p0 WHERE Fk_Escola = 1", anual)
         End Try
         d.Click("lblEstatutoAluno")
         Assert.Equal({"Aluno0 " & t.S, "Aluno1 " & t.S}, d.Grid("DGAlunos").Rows.Select(Function(r) r(1)))
@@ -342,15 +329,14 @@ Public Class AvaliacoesTests
         Dim t As New TurmaDT(d)
         Entra(t, "lblEstatutoAluno")
         d.ClickCell("DGAlunos", 0, "1")
-        Dim e = d.Click("btNovaProva")
-        Assert.Equal("JMedidaRecuperacao", e.Dialog)
+        Assert.Equal("JMedidaRecuperacao", d.Click("btNovaProva").Dialog)
         d.SetValue("TxtMedida", "Prova escrita")
         d.SetValue("txtAvaliacao", "Não satisfaz")
         d.SetValue("txtRFI", "-3")
         Assert.Equal("3", d.Value("txtRFI").Text)
         d.Click("BtGravar")
         Assert.Equal({"Prova escrita|Não satisfaz|0|3"}, d.Grid("DGProvas").Rows.Select(Function(x) String.Join("|", x.Skip(1))))
-        Dim r = d.Query("RecorrenteCnnStr", "SELECT Modalidade FROM EstatutoAlunoProvasRecuperacao p JOIN M_LinhaMatricula l ON l.Fk_Matricula = p.Fk_Matricula WHERE l.Pk_LinhaMatricula = @p0", t.IdLinhaMatricula(0))
+        Dim r = d.Query(Dados.REC, "SELECT Modalidade FROM EstatutoAlunoProvasRecuperacao p JOIN M_LinhaMatricula l ON l.Fk_Matricula = p.Fk_Matricula WHERE l.Pk_LinhaMatricula = @p0", t.IdLinhaMatricula(0))
         Assert.Equal("Prova escrita", CStr(r.Rows(0)(0)))
         d.Sair()
     End Sub
@@ -361,9 +347,7 @@ Public Class AvaliacoesTests
         Dim anexo = IO.Path.Combine(IO.Path.GetTempPath(), "anexo" & t.S & ".txt")
         IO.File.WriteAllText(anexo, "conteúdo do anexo")
         Entra(t, "lblEmails")
-        Dim e = d.Click("btEnviarEmailNormal")
-        Assert.Contains("Não indicou o(s) Destinatário(s) do Email.", e.Messages)
-        d.Answer("OK")
+        Avisa(d.Click("btEnviarEmailNormal"), "Não indicou o(s) Destinatário(s) do Email.")
         d.Click("btListaDocentes")
         Dim docentes = d.Grid("DGDocentes")
         Dim linha = docentes.Rows.FindIndex(Function(x) x(docentes.Columns.IndexOf("dgtNome")) = "Colega " & t.S)
@@ -381,7 +365,7 @@ Public Class AvaliacoesTests
         Assert.Contains(IO.Path.GetFileName(anexo), m)
 
         ' The sent e-mail, logged as sent, with its attachment.
-        Dim r = d.Query("RecorrenteCnnStr", "SELECT Enviado, Erro FROM EmailEnviado WHERE Assunto_Email = @p0", "Reunião " & t.S).Rows(0)
+        Dim r = d.Query(Dados.REC, "SELECT Enviado, Erro FROM EmailEnviado WHERE Assunto_Email = @p0", "Reunião " & t.S).Rows(0)
         Assert.Equal({"True", ""}, {CBool(r(0)).ToString(), CStr(r(1))})
         Assert.Equal("Colega " & t.S, d.Grid("DGEmails").Cell(0, "dgtDestinatario"))
         d.ClickCell("DGEmails", 0, "dgtAssunto")
@@ -393,34 +377,30 @@ Public Class AvaliacoesTests
     <Fact>
     Public Sub EmailAosAlunosEEncarregadosDaTurmaEApagadoDosEnviados()
         Dim t As New TurmaDT(d)
-        d.Sql("RecorrenteCnnStr", "UPDATE D_EncarregadoEducacao SET Email = '' WHERE Nome = @p0", "EE Aluno1 " & t.S)
+        d.Sql(Dados.REC, "UPDATE D_EncarregadoEducacao SET Email = '' WHERE Nome = @p0", "EE Aluno1 " & t.S)
         Entra(t, "lblEmails")
         d.SelectTab("TabPage2")
         Assert.Equal(2, d.Grid("DGAlunos").Rows.Count)
-        Dim e = d.Click("btEnviarEmailTurma")
-        Assert.Contains("Não indicou o Assunto do Email.", e.Messages)
-        d.Answer("OK")
+        Avisa(d.Click("btEnviarEmailTurma"), "Não indicou o Assunto do Email.")
         d.SetValue("txtAssuntoTurma", "Turma " & t.S)
         d.SetValue("txtTextoEmailTurma", "Aviso à turma.")
         d.SetValue("chkTodosAlunos", "True")
         d.SetValue("chkTodosEE", "True")
         ' The guardian with no e-mail is named in a warning after the others are sent.
+        Dim e As Ecra = Nothing
         Dim eml = Emails(Sub() e = d.Click("btEnviarEmailTurma"))
-        Assert.Contains(e.Messages, Function(m) m.Contains("Aluno1 " & t.S & " (EE)"))
-        d.Answer("OK")
+        Avisa(e, "Aluno1 " & t.S & " (EE)")
         Assert.Equal(3, eml.Count)
         For Each para In {"aluno0", "ee0", "aluno1"}
             Assert.Single(eml, Function(m) m.Contains("To: " & para & t.S & "@example.org"))
         Next
         Assert.Equal(3, d.Grid("DGEmails").Rows.Count)
-        Assert.All(d.Query("RecorrenteCnnStr", "SELECT Enviado FROM EmailEnviado WHERE Assunto_Email = @p0", "Turma " & t.S).Rows.Cast(Of DataRow), Sub(r) Assert.True(CBool(r(0))))
+        Assert.All(d.Query(Dados.REC, "SELECT Enviado FROM EmailEnviado WHERE Assunto_Email = @p0", "Turma " & t.S).Rows.Cast(Of DataRow), Sub(r) Assert.True(CBool(r(0))))
 
         d.ClickCell("DGEmails", 0, "dgtAssunto")
-        e = d.Click("btApagar")
-        Assert.Contains("Apagar o Email seleccionado?", e.Messages)
-        d.Answer("Sim")
+        Pergunta("btApagar", "Apagar o Email seleccionado?", "Sim")
         Assert.Equal(2, d.Grid("DGEmails").Rows.Count)
-        Assert.Equal(2, d.Query("RecorrenteCnnStr", "SELECT 1 FROM EmailEnviado WHERE Assunto_Email = @p0", "Turma " & t.S).Rows.Count)
+        Assert.Equal(2, d.Query(Dados.REC, "SELECT 1 FROM EmailEnviado WHERE Assunto_Email = @p0", "Turma " & t.S).Rows.Count)
         d.Sair()
     End Sub
 End Class
