@@ -35,6 +35,34 @@ Public Class DiversosTests
         Return g.Rows.FindIndex(Function(r) r(g.Columns.IndexOf(coluna)) = texto)
     End Function
 
+    ''' <summary>Clicks (twice) cell celula (else coluna) of grid's row whose column coluna shows texto.</summary>
+    Private Function Clica(grid As String, coluna As String, texto As String, Optional celula As String = Nothing, Optional twice As Boolean = False) As Ecra
+        Return d.ClickCell(grid, Linha(d.Grid(grid), coluna, texto), If(celula, coluna), twice)
+    End Function
+
+    ''' <summary>The step showed a message holding texto; answered OK.</summary>
+    Private Sub Avisa(e As Ecra, texto As String)
+        Assert.True(e.Messages.Any(Function(m) m.Contains(texto)), texto & " not in " & String.Join(" | ", e.Messages))
+        d.Answer("OK")
+    End Sub
+
+    ''' <summary>Clicks botao and answers its question Sim, without errors.</summary>
+    Private Function Confirma(botao As String) As Ecra
+        d.Click(botao)
+        Return Ok(d.Answer("Sim"))
+    End Function
+
+    ''' <summary>A discipline of this test ("Disc " and its unique name); gives its key.</summary>
+    Private Function Disciplina() As Integer
+        Return d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+    End Function
+
+    ''' <summary>E.Recuperação › Avaliação with the exam shown as modulo (its discipline and module) picked.</summary>
+    Private Sub Exames(modulo As String)
+        Abre("lblExameRecup", "tabAvaliacao")
+        Clica("DGExames", "dgtNomeModulo", modulo)
+    End Sub
+
     Private Function Um(base As String, sql As String, ParamArray v() As Object) As Object
         Dim t = d.Query(base, sql, v)
         Return If(t.Rows.Count = 0, Nothing, t.Rows(0)(0))
@@ -80,9 +108,7 @@ Public Class DiversosTests
 
         d.Click("btAddEpoca")
         d.SetValue("txtNomeEpoca", u)
-        Dim e = d.Click("btSave")
-        Assert.Contains("Já existe uma época com este nome.", e.Messages)
-        d.Answer("OK")
+        Avisa(d.Click("btSave"), "Já existe uma época com este nome.")
 
         Ok(d.SetCell("DGEpocas", i, "dgtAtivo", "True"))
         Ok(d.SetCell("DGEpocas", i, "ckbBloq", "True"))
@@ -94,10 +120,8 @@ Public Class DiversosTests
         Assert.False(d.Value("MenuEpocaRecuperacaoInscricao1.btGuardar").Enabled)
 
         d.Click("btConfigEpoca")
-        i = Linha(d.Grid("DGEpocas"), "dgtNomeEpoca", u)
-        d.ClickCell("DGEpocas", i, "dgtNomeEpoca")
-        d.Click("btApagar")
-        Assert.Empty(d.Answer("Sim").Errors)
+        Clica("DGEpocas", "dgtNomeEpoca", u)
+        Confirma("btApagar")
         Assert.Equal(-1, Linha(d.Grid("DGEpocas"), "dgtNomeEpoca", u))
         Assert.Null(Um(REC, "SELECT Pk_EpocaRecuperacao FROM EpocaRecuperacao WHERE NomeEpoca = @p0", u))
         d.Sair()
@@ -154,9 +178,7 @@ Public Class DiversosTests
         d.Click("btNovo")
         d.SetValue("msktxtEndereco", parte & ".50")
         d.SetValue("msktxtAte", "20")
-        Dim e = d.Click("btGravar")
-        Assert.Contains("O intervalo de IP não é válido.", e.Messages)
-        d.Answer("OK")
+        Avisa(d.Click("btGravar"), "O intervalo de IP não é válido.")
         d.SetValue("msktxtAte", "60")
         Ok(d.Click("btGravar"))
         Dim i = Linha(d.Grid("DGGamaIP"), "dgtEndercoIP", parte & ".50")
@@ -164,8 +186,7 @@ Public Class DiversosTests
         Assert.Equal("60", CStr(Um(REC, "SELECT IPParte_Iv_Fim FROM GamaIP WHERE IPParte_I_Ii_Iii = @p0", parte)))
 
         d.ClickCell("DGGamaIP", i, "dgtEndercoIP")
-        d.Click("btApagar")
-        Ok(d.Answer("Sim"))
+        Confirma("btApagar")
         Assert.Null(Um(REC, "SELECT Pk_GamaIP FROM GamaIP WHERE IPParte_I_Ii_Iii = @p0", parte))
     End Sub
 
@@ -188,22 +209,18 @@ Public Class DiversosTests
         Assert.True(gr.Dialog Is Nothing, String.Join(";", gr.Messages))
         Assert.Equal("segura#123", CStr(Um(UTIL, "SELECT Password FROM Utilizador WHERE Login = @p0", u)))
 
-        Dim i = Linha(d.Grid("DGUtilizadores"), "dgtNomeUtilizador", "Ana " & u)
-        Assert.True(i >= 0)
-        d.ClickCell("DGUtilizadores", i, "dgtNomeUtilizador", twice:=True)
+        Assert.True(Linha(d.Grid("DGUtilizadores"), "dgtNomeUtilizador", "Ana " & u) >= 0)
+        Clica("DGUtilizadores", "dgtNomeUtilizador", "Ana " & u, twice:=True)
         d.SetValue("txtEmail", "novo" & u & "@example.org")
         Ok(d.Click("btGravar"))
         Assert.Equal("novo" & u & "@example.org", CStr(Um(UTIL, "SELECT Email FROM Utilizador WHERE Login = @p0", u)))
 
-        i = Linha(d.Grid("DGUtilizadores"), "dgtNomeUtilizador", "Ana " & u)
-        d.ClickCell("DGUtilizadores", i, "dgtNomeUtilizador")
-        d.Click("btnRemover")
-        Ok(d.Answer("Sim"))
+        Clica("DGUtilizadores", "dgtNomeUtilizador", "Ana " & u)
+        Confirma("btnRemover")
         Assert.Null(Um(UTIL, "SELECT PK_Utilizador FROM Utilizador WHERE Login = @p0", u))
 
         d.Sql(UTIL, "INSERT INTO Utilizador (Login, Password) VALUES (@p0, 'x')", "orfao" & u)
-        d.Click("lblDelOrphanUsers")
-        Ok(d.Answer("Sim"))
+        Confirma("lblDelOrphanUsers")
         Assert.Null(Um(UTIL, "SELECT PK_Utilizador FROM Utilizador WHERE Login = @p0", "orfao" & u))
         Assert.NotNull(Um(UTIL, "SELECT PK_Utilizador FROM Utilizador WHERE Login = 'admin'"))
     End Sub
@@ -223,19 +240,15 @@ Public Class DiversosTests
     Public Sub AnoLectivoDatasCriarTemposEAtivarLocalmente()
         Abre("lblDiversos", "TabAnoLectivo")
         d.SetValue("mktxtDataInicioPrimeiroPeriodo", "31-02-2026")
-        Dim e = d.Click("MenuAnoLectivo1.btGravar")
-        Assert.Contains("Data de Inicio do 1º Periodo inválida.", e.Messages)
-        d.Answer("OK")
+        Avisa(d.Click("MenuAnoLectivo1.btGravar"), "Data de Inicio do 1º Periodo inválida.")
         d.SetValue("mktxtDataInicioPrimeiroPeriodo", "14-09-2026")
-        Assert.Contains("Dados alterados com sucesso.", Ok(d.Click("MenuAnoLectivo1.btGravar")).Messages)
-        d.Answer("OK")
+        Avisa(Ok(d.Click("MenuAnoLectivo1.btGravar")), "Dados alterados com sucesso.")
         Assert.Equal(New Date(2026, 9, 14), CDate(Um(REC, "SELECT P1DataInicio FROM AnoLectivo WHERE Ano = 2026 AND Fk_Escola = 1")))
 
         d.Click("MenuAnoLectivo1.btNovo")
         Dim novo = CInt(Um(REC, "SELECT MAX(Ano) FROM AnoLectivo WHERE Fk_Escola = 1")) + 1
         Assert.StartsWith(novo & "/", d.Value("AnoLectivoNovo").Text)
-        d.Click("btSim")
-        Ok(d.Answer("Sim"))
+        Confirma("btSim")
         Dim pk = CInt(Um(REC, "SELECT Pk_AnoLectivo FROM AnoLectivo WHERE Ano = @p0", novo))
         Assert.Equal("08:20", CStr(Um(REC, "SELECT HoraInicio FROM AnoLectivoTempoLectivo WHERE Fk_AnoLectivo = @p0 AND Tempo = 1", pk)))
 
@@ -276,8 +289,7 @@ Public Class DiversosTests
         Assert.Null(Um(REC, "SELECT Pk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplina WHERE Pk_HabilitacoesRecorrenteDisciplinas = @p0", orfa))
 
         d.SetValue("txtAno", "dois mil")
-        Assert.Contains("Ano inválido.", d.Click("Button2").Messages)
-        d.Answer("OK")
+        Avisa(d.Click("Button2"), "Ano inválido.")
         d.SetValue("txtAno", CStr(ano))
         d.SetValue("cmbTipo", "Proprio")
         Assert.Contains("Encarregados de educação criados com sucesso.", Ok(d.Click("Button2")).Messages)
@@ -299,20 +311,17 @@ Public Class DiversosTests
         d.SetValue("txtNome", "Prof " & u)
         d.SetValue("txtCC", u)
         d.SetValue("txtNIF", "123456780")
-        Assert.Contains(d.Click("btGuardar").Messages, Function(m) m.Contains("NIF inválido"))
-        d.Answer("OK")
+        Avisa(d.Click("btGuardar"), "NIF inválido")
         d.SetValue("txtNIF", NovoNIF())
         Ok(d.Click("btGuardar"))
         Dim pk = CInt(Um(IDENT, "SELECT Pk_Professor FROM D_Professor WHERE Nome = @p0", "Prof " & u))
 
-        Dim i = Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Prof " & u)
-        d.ClickCell("DGListaDocentes", i, "dgtEdit")
+        Clica("DGListaDocentes", "dgtNomeDocente", "Prof " & u, "dgtEdit")
         d.SetValue("txtReduzido", "P" & u)
         Ok(d.Click("btGuardar"))
         Assert.Equal("P" & u, CStr(Um(IDENT, "SELECT NomeReduzido FROM D_Professor WHERE Pk_Professor = @p0", pk)))
 
-        i = Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Prof " & u)
-        d.ClickCell("DGListaDocentes", i, "dgtDelete")
+        Clica("DGListaDocentes", "dgtNomeDocente", "Prof " & u, "dgtDelete")
         Ok(d.Answer("Sim"))
         Assert.True(CBool(Um(IDENT, "SELECT Apagado FROM D_Professor WHERE Pk_Professor = @p0", pk)))
         Assert.Equal(-1, Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Prof " & u))
@@ -336,26 +345,22 @@ Public Class DiversosTests
     Public Sub AulasConjuntasGrupoDeDuasTurmas()
         Dim prof = Dados.Professor(d, "Conj " & u)
         Dim curso = d.Sql(REC, "INSERT INTO C_Curso (Nome, Fk_Escola) VALUES (@p0, 1)", "Curso " & u)
-        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
-        Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Fk_ComponenteFormacao, Fk_GrupoOpcaoDisciplinar) VALUES (@p0, @p1, 0, 0)", curso, disc)
+        Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Fk_ComponenteFormacao, Fk_GrupoOpcaoDisciplinar) VALUES (@p0, @p1, 0, 0)", curso, Disciplina())
         Dim pts As New List(Of Integer)
         For Each t In {"A", "B"}
             pts.Add(Dados.Oferta(d, Dados.NovaTurma(d, u & t, 2026, 14), matriz, prof).ProfessorTurno)
         Next
         Abre("lblDiversos", "TabDocentes")
-        Ok(d.ClickCell("DGListaDocentes", Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Conj " & u), "dgtC"))
+        Ok(Clica("DGListaDocentes", "dgtNomeDocente", "Conj " & u, "dgtC"))
         Assert.Equal(2, d.Grid("DGVAulasConjuntas").Rows.Count)
         d.SetCell("DGVAulasConjuntas", 0, "txtGrupoColumn", "1")
-        Assert.Contains(d.Click("JAulasConjuntas.btGravar").Messages, Function(m) m.Contains("Tem que ter no mínimo 2 disciplinas por grupo."))
-        d.Answer("OK")
+        Avisa(d.Click("JAulasConjuntas.btGravar"), "Tem que ter no mínimo 2 disciplinas por grupo.")
         d.SetCell("DGVAulasConjuntas", 1, "txtGrupoColumn", "1")
         Ok(d.Click("JAulasConjuntas.btGravar"))
         Dim grupos = d.Query(REC, "SELECT Grupo FROM GrupoAulasConjuntas WHERE Fk_OfertaTurnoProfessor IN (@p0, @p1)", pts(0), pts(1))
         Assert.Equal({1, 1}, grupos.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))))
         ' A teacher with classes is not deleted.
-        Dim e = d.ClickCell("DGListaDocentes", Linha(d.Grid("DGListaDocentes"), "dgtNomeDocente", "Conj " & u), "dgtDelete")
-        Assert.Contains(e.Messages, Function(m) m.StartsWith("Não pode apagar este docente porque tem Turmas associadas."))
-        d.Answer("OK")
+        Avisa(Clica("DGListaDocentes", "dgtNomeDocente", "Conj " & u, "dgtDelete"), "Não pode apagar este docente porque tem Turmas associadas.")
         Assert.False(CBool(Um("IdentCnnStr", "SELECT Apagado FROM D_Professor WHERE Pk_Professor = @p0", prof)))
     End Sub
 
@@ -366,12 +371,9 @@ Public Class DiversosTests
         Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Curso) VALUES (@p0)", curso)
         Matricula(aluno, 2026, 16, matriz)
         Abre("lblDiversos", "TabEnes")
-        Assert.Contains("Gerar Ficheiro ENES", d.Click("btExportar").Messages)
-        d.Answer("OK")
-        Dim i = Linha(d.Grid("DGEnes"), "dgtPerfilUtilizador", "Ines " & u)
-        d.ClickCell("DGEnes", i, "dgtCheck")
-        d.Click("btExportar")
-        Ok(d.Answer("Sim"))
+        Avisa(d.Click("btExportar"), "Gerar Ficheiro ENES")
+        Clica("DGEnes", "dgtPerfilUtilizador", "Ines " & u, "dgtCheck")
+        Confirma("btExportar")
         Dim f = d.LastDownload()
         Assert.Equal("TelsaTra_ENES.zip", f.Name)
         Dim zip = New ICSharpCode.SharpZipLib.Zip.ZipFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "Downloads", f.Name))
@@ -388,8 +390,7 @@ Public Class DiversosTests
         Dim dias = d.Value("txtDiasSumarioMaximo").Text
         Dim pauta = If(d.Value("rbtNumeroPauta_Processo").Text = "True", "rbtNumeroPauta_Processo", "rbtNumeroPauta_NumeroNaTurma")
         d.SetValue(pauta, "False")
-        Assert.Contains("Validação de Campos", d.Click("DadosConfiguracoes8.btGravar").Messages)
-        d.Answer("OK")
+        Avisa(d.Click("DadosConfiguracoes8.btGravar"), "Validação de Campos")
         d.SetValue(pauta, "True")
         Try
             d.SetValue("txtDiasSumarioMaximo", "45")
@@ -418,8 +419,7 @@ Public Class DiversosTests
         Dim aluno = Dados.Aluno(d, "Vera " & u, processo:=proc).Id
         Matricula(aluno, 2026)
         Abre("lblDiversos", "TabFotos")
-        Assert.Contains("Indique o processo ou o nome do aluno.", d.Click("btProcurar").Messages)
-        d.Answer("OK")
+        Avisa(d.Click("btProcurar"), "Indique o processo ou o nome do aluno.")
         d.SetValue("txtProcura", u)
         Ok(d.Click("btProcurar"))
         Dim g = d.Grid("DGFotos")
@@ -443,8 +443,7 @@ Public Class DiversosTests
         Abre("lblDiversos", "tabAuxilios")
         d.Click("btApagarNotasNegativasHab")
         Assert.Contains("módulo(s) com classificação negativa", d.Value("lblInfo").Text)
-        d.Click("btApagar")
-        Ok(d.Answer("Sim"))
+        Confirma("btApagar")
         Const FK As String = "SELECT Fk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0"
         Assert.Equal(-disc, CInt(Um(REC, FK, negativa)))
         Assert.Equal(disc, CInt(Um(REC, FK, positiva)))
@@ -455,8 +454,7 @@ Public Class DiversosTests
         Abre("lblDiversos")
         Dim nif = d.Value("MenuEscola2.txtNIF").Text
         d.SetValue("MenuEscola2.txtNIF", "123")
-        Assert.Contains("O Número de Contribuinte é inválido.", d.Click("MenuEscola2.btGravar").Messages)
-        d.Answer("OK")
+        Avisa(d.Click("MenuEscola2.btGravar"), "O Número de Contribuinte é inválido.")
         d.SetValue("MenuEscola2.txtNIF", nif)
         Dim fax = Now.ToString("2HHmmssff")
         d.SetValue("MenuEscola2.txtFax", fax)
@@ -466,8 +464,7 @@ Public Class DiversosTests
     End Sub
     <Fact>
     Public Sub MudarAlunosDeTurma()
-        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
-        Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Disciplina, Fk_GrupoOpcaoDisciplinar) VALUES (@p0, 0)", disc)
+        Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Fk_Disciplina, Fk_GrupoOpcaoDisciplinar) VALUES (@p0, 0)", Disciplina())
         Dim turnos As New List(Of Integer)
         For Each t In {"A", "B"}
             turnos.Add(Dados.Oferta(d, Dados.NovaTurma(d, u & t, 2026, 0), matriz, 1).Turno)
@@ -478,8 +475,7 @@ Public Class DiversosTests
         d.SetValue("cmbTurma", u & "A")
         Assert.Equal("Luis " & u, d.Grid("DGAlunos").Cell(0, "dgtAluno"))
         d.SetValue("cmbTurmaDestino", u & "B")
-        d.Click("btMudar")
-        Ok(d.Answer("Sim"))
+        Confirma("btMudar")
         Assert.Equal(turnos(1), CInt(Um(REC, "SELECT Fk_OfertaTurno FROM M_LinhaMatricula WHERE Pk_LinhaMatricula = @p0", linha)))
     End Sub
     <Fact>
@@ -490,8 +486,7 @@ Public Class DiversosTests
         d.Click("btAdicionarSala")
         d.SetValue("txtDesignacao", "Sala " & u)
         d.SetValue("txtLutacao", "trinta")
-        Assert.Contains("A lotação tem que ser um valor inteiro.", d.Click("BtGravar").Messages)
-        d.Answer("OK")
+        Avisa(d.Click("BtGravar"), "A lotação tem que ser um valor inteiro.")
         d.SetValue("txtLutacao", "30")
         Ok(d.Click("BtGravar"))
         Assert.Equal(30, CInt(Um(REC, "SELECT Lutacao FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u)))
@@ -501,8 +496,7 @@ Public Class DiversosTests
         ' A room chosen for an exam is not deleted.
         Dim uso = d.Sql(REC, "INSERT INTO SalaNoExame (Fk_SalaParaExame, Fk_ExameRecuperacao) SELECT Pk_SalaParaExame, 0 FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u)
         d.ClickCell("DGSalas", i, "dgtNomeSala")
-        Assert.Contains("Esta sala está em uso, não pode ser apagada.", d.Click("btApagar").Messages)
-        d.Answer("OK")
+        Avisa(d.Click("btApagar"), "Esta sala está em uso, não pode ser apagada.")
         d.Sql(REC, "DELETE FROM SalaNoExame WHERE Pk_SalaNoExame = @p0", uso)
         Ok(d.Click("btApagar"))
         Assert.Null(Um(REC, "SELECT Pk_SalaParaExame FROM SalaParaExame WHERE Designacao = @p0", "Sala " & u))
@@ -518,21 +512,18 @@ Public Class DiversosTests
     Public Sub InscricoesRegistarExportarValidarApagar()
         Dim epoca = EpocaAtiva()
         Dim aluno = Dados.Aluno(d, "Rui " & u, processo:=proc).Id
-        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
-        Dim hd = Dados.Habilitacao(d, aluno, Nothing, Nothing, {disc})(0)
+        Dim hd = Dados.Habilitacao(d, aluno, Nothing, Nothing, {Disciplina()})(0)
         For m = 1 To 6
             Dados.ModuloHab(d, hd, m, If(m = 2, 7, 12))
         Next
         Abre("lblExameRecup")
         d.SetValue("txtProcurar", "abc")
-        Assert.Contains("Numero de Processo Inválido.", d.PressEnter("txtProcurar").Messages)
-        d.Answer("OK")
+        Avisa(d.PressEnter("txtProcurar"), "Numero de Processo Inválido.")
         d.SetValue("txtProcurar", CStr(proc))
         Ok(d.PressEnter("txtProcurar"))
         Assert.Equal("Rui " & u, d.Grid("DGListaAlunosInscritos").Rows.Last().Last())
         Ok(d.SetCell("DGDisciplinas", 0, "dgtMod2", "True"))
-        Assert.Contains(Ok(d.Click("btGuardar")).Messages, Function(m) m.StartsWith("Registos guardados."))
-        d.Answer("OK")
+        Avisa(Ok(d.Click("btGuardar")), "Registos guardados.")
         Const INSCRITO As String = "SELECT i.Pk_InscricaoExame FROM InscricaoExame i JOIN ExameRecuperacao e ON e.Pk_ExameRecuperacao = i.Fk_ExameRecuperacao WHERE e.Fk_EpocaRecuperacao = @p0 AND i.Fk_Aluno = @p1 AND e.IDsModulos = '2'"
         Assert.NotNull(Um(REC, INSCRITO, epoca, aluno))
 
@@ -542,9 +533,8 @@ Public Class DiversosTests
         Assert.Equal({CStr(proc), "Disc " & u, "X"}, {reg(0), reg(3), reg(xls(0).ToList().IndexOf("2º Mód. 10º Ano"))})
         Assert.Equal(1, reg.Count(Function(c) c = "X"))
 
-        d.ClickCell("DGListaAlunosInscritos", Linha(d.Grid("DGListaAlunosInscritos"), "dgtNomeAluno", "Rui " & u), "dgtNomeAluno")
-        d.Click("btApagar")
-        Ok(d.Answer("Sim"))
+        Clica("DGListaAlunosInscritos", "dgtNomeAluno", "Rui " & u)
+        Confirma("btApagar")
         Assert.Null(Um(REC, INSCRITO, epoca, aluno))
         d.SetValue("txtProcurar", CStr(proc))
         d.PressEnter("txtProcurar")
@@ -558,21 +548,19 @@ Public Class DiversosTests
         Dim i = Linha(g, "dgtAluno", "Rui " & u & " (" & proc & ")")
         Assert.Equal("Disc " & u & " / 2", g.Cell(i, "dgtDisciplina"))
         d.ClickCell("JShowErros.DG", i, "ckbApaga")
-        d.Click("JShowErros.Button1")
-        Ok(d.Answer("Sim"))
+        Confirma("JShowErros.Button1")
         Assert.Null(Um(REC, INSCRITO, epoca, aluno))
         d.Sair()
     End Sub
     <Fact>
     Public Sub CalendarioInscritosEMarcacaoComJuri()
         Dim epoca = EpocaAtiva()
-        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
-        Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos) VALUES (@p0, @p1, 0, '2')", disc, epoca)
+        Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos) VALUES (@p0, @p1, 0, '2')", Disciplina(), epoca)
         Dim aluno = Dados.Aluno(d, "Ana " & u, processo:=proc).Id
         d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame)
         Dados.Professor(d, "Juri " & u)
         Abre("lblExameRecup", "tabCalendario")
-        d.ClickCell("DGListagemDisciplinas", Linha(d.Grid("DGListagemDisciplinas"), "dgtNomeDisciplina", "Disc " & u), "dgtNomeDisciplina")
+        Clica("DGListagemDisciplinas", "dgtNomeDisciplina", "Disc " & u)
         d.ClickCell("DGMarcacaoProvasRecuperacao", 0, "dgtNomeModulo", twice:=True)
         Assert.Contains(d.Grid("DGAlunos").Rows, Function(x) x.Contains("Ana " & u))
         d.CloseForm()
@@ -600,19 +588,16 @@ Public Class DiversosTests
     <Fact>
     Public Sub AvaliacaoNotaDataHabilitacoesEExcel()
         Dim epoca = EpocaAtiva()
-        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
+        Dim disc = Disciplina()
         Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos, DataExEscrito) VALUES (@p0, @p1, 0, '2', '2027-07-20')", disc, epoca)
         Dim aluno = Dados.Aluno(d, "Eva " & u, processo:=proc).Id
         Dim insc = d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame)
         Dim modulo = Dados.ModuloHab(d, Dados.Habilitacao(d, aluno, Nothing, Nothing, {disc})(0), 2, 7)
-        Abre("lblExameRecup", "tabAvaliacao")
-        d.ClickCell("DGExames", Linha(d.Grid("DGExames"), "dgtNomeModulo", "Disc " & u & " - 2"), "dgtNomeModulo")
+        Exames("Disc " & u & " - 2")
         d.SetValue("msktxtData", "")
-        Assert.Contains("Data inválida.", d.Click("btDataAval").Messages)
-        d.Answer("OK")
+        Avisa(d.Click("btDataAval"), "Data inválida.")
         d.SetValue("msktxtData", "21-07-2027")
-        Assert.Contains("Data guardada com sucesso!", Ok(d.Click("btDataAval")).Messages)
-        d.Answer("OK")
+        Avisa(Ok(d.Click("btDataAval")), "Data guardada com sucesso!")
         Assert.Equal(New Date(2027, 7, 21), CDate(Um(REC, "SELECT DataAvaliacao FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
 
         Ok(d.SetCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Eva " & u), "dgtNotaProva", "12"))
@@ -627,8 +612,7 @@ Public Class DiversosTests
         Dim reg = xls.Single(Function(x) x.Contains("Eva " & u))
         Assert.Equal(14D, Decimal.Parse(reg(Array.IndexOf(xls(0), "Nota Final")), New Globalization.CultureInfo("pt-PT")))
 
-        d.Click("btActualizaHab")
-        Ok(d.Answer("Sim"))
+        Confirma("btActualizaHab")
         Assert.Contains("Atualização feita com sucesso!", d.Answer("OK").Messages)
         d.Sair()
         Assert.Equal(14, CInt(Um(REC, "SELECT Nota FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0", modulo)))
@@ -645,29 +629,25 @@ Public Class DiversosTests
         d.SetValue("ComboBox", png)
         Ok(d.Answer("Open"))
         Assert.Equal(New IO.FileInfo(png).Length, CLng(Escrito("ImagensCnnStr", MT)))
-        d.Click("cmdApagarLogotipoMT")
-        Ok(d.Answer("Sim"))
+        Confirma("cmdApagarLogotipoMT")
         Assert.IsType(Of DBNull)(Um("ImagensCnnStr", MT))
     End Sub
     <Fact>
     Public Sub ConvocatoriaDaProvaOralPorEmail()
         Dim epoca = EpocaAtiva()
-        Dim disc = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso) VALUES (@p0)", "Disc " & u)
-        Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos, SujeitoExameOral, DataExEscrito, DataExOral, HoraExOral) VALUES (@p0, @p1, 0, '3', 1, '2027-07-20', '2027-07-25', '10:00')", disc, epoca)
+        Dim exame = d.Sql(REC, "INSERT INTO ExameRecuperacao (Fk_Disciplina, Fk_EpocaRecuperacao, Fk_GrupoOpcaoDisciplinar, IDsModulos, SujeitoExameOral, DataExEscrito, DataExOral, HoraExOral) VALUES (@p0, @p1, 0, '3', 1, '2027-07-20', '2027-07-25', '10:00')", Disciplina(), epoca)
         For Each nome In {"Ana", "Bia"}
             Dim aluno = Dados.Aluno(d, nome & " " & u, If(nome = "Ana", u & "@example.org", ""), proc + If(nome = "Ana", 0, 1)).Id
             d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao, NotaEscrita) VALUES (@p0, @p1, 9)", aluno, exame)
         Next
-        Abre("lblExameRecup", "tabAvaliacao")
-        d.ClickCell("DGExames", Linha(d.Grid("DGExames"), "dgtNomeModulo", "Disc " & u & " - 3"), "dgtNomeModulo")
-        Ok(d.ClickCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Bia " & u), "dgtEmail"))
-        Assert.Contains("O aluno não tem o email configurado.", d.Answer("Sim").Messages)
-        d.Answer("OK")
+        Exames("Disc " & u & " - 3")
+        Ok(Clica("DGClassificacaoProvaRecuperacao", "dgtNomeAluno", "Bia " & u, "dgtEmail"))
+        Avisa(d.Answer("Sim"), "O aluno não tem o email configurado.")
         Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "w18-smtp-" & u)
         Dim smtp As New SmtpStandIn.Servidor(2525, pasta)
         smtp.Iniciar()
         Try
-            d.ClickCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Ana " & u), "dgtEmail")
+            Clica("DGClassificacaoProvaRecuperacao", "dgtNomeAluno", "Ana " & u, "dgtEmail")
             Ok(d.Answer("Sim"))
         Finally
             smtp.Parar()
@@ -687,9 +667,8 @@ Public Class DiversosTests
         Dim exame21 = d.Sql(REC, EXAME, disc, epoca, 21)
         Dim aluno = Dados.Aluno(d, "Rui " & u, processo:=proc).Id
         Dim insc = d.Sql(REC, "INSERT INTO InscricaoExame (Fk_Aluno, Fk_ExameRecuperacao) VALUES (@p0, @p1)", aluno, exame0)
-        Abre("lblExameRecup", "tabAvaliacao")
-        d.ClickCell("DGExames", Linha(d.Grid("DGExames"), "dgtNomeModulo", INGLES & " - 1"), "dgtNomeModulo")
-        d.ClickCell("DGClassificacaoProvaRecuperacao", Linha(d.Grid("DGClassificacaoProvaRecuperacao"), "dgtNomeAluno", "Rui " & u), "dgtNomeAluno", twice:=True)
+        Exames(INGLES & " - 1")
+        Clica("DGClassificacaoProvaRecuperacao", "dgtNomeAluno", "Rui " & u, twice:=True)
         d.SetValue("rbtLEGeral1011", "True")
         Assert.Equal(exame21, CInt(Um(REC, "SELECT Fk_ExameRecuperacao FROM InscricaoExame WHERE Pk_InscricaoExame = @p0", insc)))
         d.Sair()
