@@ -4,63 +4,11 @@ Imports Xunit
 ''' administrator does, on a course, class and teacher each test makes with its own names.</summary>
 <Collection("Programa")>
 Public Class TurmasHorariosTests
-    Private Const R As String = "RecorrenteCnnStr"
-    Private ReadOnly d As Driver
-    Private ReadOnly t As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+    Inherits TurmasDados
 
     Public Sub New(f As ProgramaFixture)
-        d = f.Driver
+        MyBase.New(f)
     End Sub
-
-#Region "Test data"
-    ''' <summary>The course "Curso nome" of one discipline with a distribution row (its weekly minutes) for each year given.</summary>
-    Private Sub Curso(disciplina As String, nome As String, ParamArray cargas() As Integer)
-        Dim idCurso = d.Sql(R, "INSERT INTO Curso (Nome, Abreviatura, CodigoInterno, CursoOficial, Cod_Me, Fk_Escola, Duracao) VALUES (@p0, @p0, @p1, 0, 0, 1, 3)", "Curso " & nome, nome)
-        Dim idDisc = d.Sql(R, "INSERT INTO Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", disciplina, Left(disciplina, 3).ToUpper())
-        Dim idMatriz = d.Sql(R, "INSERT INTO MatrizCurricular (Ativo, Fk_Curso, Fk_Disciplina, MatrizOficial, Ordem, Fk_GrupoOpcaoDisciplinar, Fk_ComponenteFormacao, Fk_TipoAvaliacao, CargaHorariaTotal) " &
-                             "VALUES (1, @p0, @p1, 1, 1, 0, 0, 3, 0)", idCurso, idDisc)
-        For ano = 1 To cargas.Length
-            d.Sql(R, "INSERT INTO DistribuicaoCurricular (Ano, CargaHorariaMaxima, Fk_Escola, Fk_MatrizCurricular, Ordem) VALUES (@p0, @p1, 1, @p2, @p0)", ano, cargas(ano - 1), idMatriz)
-        Next
-    End Sub
-
-    Private Sub Abre(menu As String)
-        Dim e = d.LogOn("admin", "admin")
-        Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
-        d.Click("LblAreaAdministrativa")
-        Assert.Empty(d.Click(menu).Errors)
-    End Sub
-
-    ''' <summary>A course of one discipline (90 minutes in the 1st year), logged on at Turmas with a new 10th-year class of that
-    ''' course selected; the class's key.</summary>
-    Private Function Turma(disciplina As String, nome As String) As Integer
-        Curso(disciplina, nome, 90)
-        Abre("LblTurmas")
-        d.SelectTab("tabTempos")
-        Assert.Equal("JAddTurma", d.Click("BtNovo").Dialog)
-        d.SetValue("cmbCurriculo", "Curso " & nome)
-        d.SetValue("cmbAno", "10º Ano")
-        d.SetValue("txtTurma", nome)
-        Assert.Empty(d.Click("BtGravar").Errors)
-        Dim g = d.Grid("DGSeleccaoTurma")
-        Assert.Empty(d.ClickCell("DGSeleccaoTurma", g.Rows.FindLastIndex(Function(r) r(0) = nome), "0").Errors)
-        Return CInt(Um("SELECT Pk_Turma FROM Turma WHERE Designacao = @p0", nome))
-    End Function
-
-    Private Shared Function Dia(texto As String) As Date
-        Return Date.Parse(texto, Globalization.CultureInfo.GetCultureInfo("pt-PT"))
-    End Function
-
-    Private Function Um(sql As String, ParamArray valores() As Object) As Object
-        Return d.Query(R, sql, valores).Rows(0)(0)
-    End Function
-
-    ''' <summary>The message the user is shown, answered; what follows the answer.</summary>
-    Private Function Diz(e As Ecra, mensagem As String, Optional botao As String = "OK") As Ecra
-        Assert.True(e.Messages.Contains(mensagem), String.Join(" | ", e.Messages.Concat(e.Errors)))
-        Return d.Answer(botao)
-    End Function
-#End Region
 
     <Fact>
     Public Sub Professores_AtribuiERemoveOProfessorDoTurnoDaDisciplina()
@@ -97,10 +45,9 @@ Public Class TurmasHorariosTests
     ''' <summary>A year whose load is 0 is shown "--" (locked); saving the loads again keeps it 0.</summary>
     <Fact>
     Public Sub Cursos_CargaZeroGuardadaDeNovo()
-        Curso("Geografia " & t, "Z" & t, 90, 0)
+        Disciplina(Curso("Curso Z" & t, "Z" & t, False), "Geografia " & t, 1, 90, 0)
         Abre("LblCursos")
-        Dim g = d.Grid("DGSeleccaoCurso")
-        d.ClickCell("DGSeleccaoCurso", g.Rows.FindLastIndex(Function(r) r(0) = "Curso Z" & t), "0")
+        d.ClickCell("DGSeleccaoCurso", Linha(d.Grid("DGSeleccaoCurso"), "Curso Z" & t), "0")
         Assert.Equal({"Geografia " & t, "90", "--", "--"}, d.Grid("DGSeleccaoDisciplinaAdicionarModulo").Rows(0).Take(4))
         d.SetCell("DGSeleccaoDisciplinaAdicionarModulo", 0, "dgt10", "120")
         Dim e = d.Click("btGuardarDisciplinas")

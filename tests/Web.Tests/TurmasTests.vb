@@ -1,61 +1,67 @@
 Imports Xunit
 
-''' <summary>Área Administrativa › Cursos and Turmas (issue 17), driven as the administrator does, on courses, disciplines
-''' and classes each test makes with its own names.</summary>
-<Collection("Programa")>
-Public Class TurmasTests
-    Private Const R As String = "RecorrenteCnnStr"
-    Private ReadOnly d As Driver
-    Private ReadOnly t As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+''' <summary>What the Turmas test classes share: the driver, a suffix for the names of their rows, the makers of courses,
+''' disciplines and classes, and the steps they repeat.</summary>
+Public MustInherit Class TurmasDados
+    Protected Const R As String = "RecorrenteCnnStr"
+    Protected ReadOnly d As Driver
+    Protected ReadOnly t As String = Guid.NewGuid().ToString("N").Substring(0, 6)
 
-    Public Sub New(f As ProgramaFixture)
+    Protected Sub New(f As ProgramaFixture)
         d = f.Driver
     End Sub
 
-#Region "Test data"
-    Private Function Curso(nome As String, codigo As String, oficial As Boolean, Optional codMe As Integer = 0) As Integer
+    Protected Function Curso(nome As String, codigo As String, oficial As Boolean, Optional codMe As Integer = 0) As Integer
         Return d.Sql(R, "INSERT INTO Curso (Nome, Abreviatura, CodigoInterno, CursoOficial, Cod_Me, Fk_Escola, Duracao) VALUES (@p0, @p0, @p1, @p2, @p3, 1, 3)",
                      nome, codigo, oficial, codMe)
     End Function
 
-    ''' <summary>A discipline of the course with its weekly loads (minutes) of the 1st, 2nd and 3rd year (0 = not taught that year).</summary>
-    Private Function Disciplina(idCurso As Integer, nome As String, ordem As Integer, ParamArray cargas() As Integer) As Integer
+    ''' <summary>A discipline of the course with its weekly loads (minutes) of the 1st, 2nd… year (0 is shown "--").</summary>
+    Protected Function Disciplina(idCurso As Integer, nome As String, ordem As Integer, ParamArray cargas() As Integer) As Integer
         Dim idDisc = d.Sql(R, "INSERT INTO Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", nome, Left(nome, 3).ToUpper())
         Dim idMatriz = d.Sql(R, "INSERT INTO MatrizCurricular (Ativo, Fk_Curso, Fk_Disciplina, MatrizOficial, Ordem, Fk_GrupoOpcaoDisciplinar, Fk_ComponenteFormacao, Fk_TipoAvaliacao, CargaHorariaTotal) " &
                              "VALUES (1, @p0, @p1, 1, @p2, 0, 0, 3, 0)", idCurso, idDisc, ordem)
         For ano = 1 To cargas.Length
-            If cargas(ano - 1) > 0 Then d.Sql(R, "INSERT INTO DistribuicaoCurricular (Ano, CargaHorariaMaxima, Fk_Escola, Fk_MatrizCurricular, Ordem) VALUES (@p0, @p1, 1, @p2, @p0)", ano, cargas(ano - 1), idMatriz)
+            d.Sql(R, "INSERT INTO DistribuicaoCurricular (Ano, CargaHorariaMaxima, Fk_Escola, Fk_MatrizCurricular, Ordem) VALUES (@p0, @p1, 1, @p2, @p0)", ano, cargas(ano - 1), idMatriz)
         Next
         Return idDisc
     End Function
 
-    Private Function Um(sql As String, ParamArray valores() As Object) As Object
+    ''' <summary>The course "Curso nome" of one discipline (90 minutes in the 1st year); logged on at Turmas, a new 10th-year class
+    ''' "nome" of it made and selected; the class's key.</summary>
+    Protected Function Turma(disciplina As String, nome As String) As Integer
+        Me.Disciplina(Curso("Curso " & nome, nome, False), disciplina, 1, 90)
+        Abre("LblTurmas")
+        Return NovaTurma("Curso " & nome, nome)
+    End Function
+
+    Protected Function Um(sql As String, ParamArray valores() As Object) As Object
         Return d.Query(R, sql, valores).Rows(0)(0)
     End Function
 
-    Private Shared Function Dia(texto As String) As Date
+    Protected Shared Function Dia(texto As String) As Date
         Return Date.Parse(texto, Globalization.CultureInfo.GetCultureInfo("pt-PT"))
     End Function
 
-    Private Shared Function Linha(g As Grelha, texto As String) As Integer
+    Protected Shared Function Linha(g As Grelha, texto As String) As Integer
         Return g.Rows.FindLastIndex(Function(r) r(0) = texto)
     End Function
 
-    Private Sub Abre(menu As String)
+    Protected Sub Abre(menu As String)
         Dim e = d.LogOn("admin", "admin")
         Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
         d.Click("LblAreaAdministrativa")
-        e = d.Click(menu)
-        Assert.Empty(e.Errors)
+        Assert.Empty(d.Click(menu).Errors)
     End Sub
 
     ''' <summary>The message the user is shown, answered; what follows the answer.</summary>
-    Private Function Diz(e As Ecra, mensagem As String, Optional botao As String = "OK") As Ecra
+    Protected Function Diz(e As Ecra, mensagem As String, Optional botao As String = "OK") As Ecra
         Assert.True(e.Messages.Contains(mensagem), String.Join(" | ", e.Messages.Concat(e.Errors)))
         Return d.Answer(botao)
     End Function
+
     ''' <summary>A class of the course made as the administrator does (Turmas › "+"), then selected in the list.</summary>
-    Private Function NovaTurma(curso As String, nome As String) As Integer
+    Protected Function NovaTurma(curso As String, nome As String) As Integer
         ' With the Tempos tab shown, "+" is the class list's (the Curriculo tab has its own).
         d.SelectTab("tabTempos")
         Assert.Equal("JAddTurma", d.Click("BtNovo").Dialog)
@@ -67,7 +73,7 @@ Public Class TurmasTests
         Return CInt(Um("SELECT Pk_Turma FROM Turma WHERE Designacao = @p0", nome))
     End Function
 
-    Private Function Escolhe(turma As String) As Ecra
+    Protected Function Escolhe(turma As String) As Ecra
         Dim g = d.Grid("DGSeleccaoTurma")
         Dim i = Linha(g, turma)
         Assert.True(i >= 0, String.Join(", ", g.Rows.Select(Function(r) r(0))))
@@ -75,7 +81,17 @@ Public Class TurmasTests
         Assert.Empty(e.Errors)
         Return e
     End Function
-#End Region
+End Class
+
+''' <summary>Área Administrativa › Cursos and Turmas (issue 17), driven as the administrator does, on courses, disciplines
+''' and classes each test makes with its own names.</summary>
+<Collection("Programa")>
+Public Class TurmasTests
+    Inherits TurmasDados
+
+    Public Sub New(f As ProgramaFixture)
+        MyBase.New(f)
+    End Sub
 
 #Region "Cursos"
     <Fact>
@@ -275,34 +291,30 @@ Public Class TurmasTests
 
     End Sub
 
-    ''' <summary>A teacher of a discipline's shift removed in JAdicionaProfessor (the assignment: TurmasHorariosTests).</summary>
+    ''' <summary>"+" of the Curriculo tab: a discipline put in the course's matrix after the class was made, and one of another course.</summary>
     <Fact>
-    Public Sub Curriculo_ProfessorRemovidoDoTurno()
-        Dim curso = "Curso P " & t
-        Disciplina(Me.Curso(curso, "P" & t, False), "Desenho " & t, 1, 90)
-        Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Prof " & t)
-        Abre("LblTurmas")
-        Dim turma = NovaTurma(curso, "10P" & t)
-        Dim turno = "SELECT p.Fk_Professor FROM ProfessorTurno p JOIN OfertaTurno t ON t.Pk_OfertaTurno = p.Fk_OfertaTurno JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0"
-        d.Sql(R, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo, Inicio, Fim) SELECT t.Pk_OfertaTurno, @p0, 1, '2026-09-15', '2027-06-30' FROM OfertaTurno t JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p1", prof, turma)
+    Public Sub Curriculo_AdicionaDisciplinasDoCursoEDeOutro()
+        Dim turma = Me.Turma("Português " & t, "10N" & t)
+        Disciplina(CInt(Um("SELECT Pk_Curso FROM Curso WHERE CodigoInterno = @p0", "10N" & t)), "Alemão " & t, 2, 90)
+        Disciplina(Me.Curso("Outro " & t, "O" & t, False), "Latim " & t, 1, 90)
         d.SelectTab("tabCurriculo")
-
-        Assert.Equal("JAdicionaProfessor", d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtEdProf").Dialog)
-        Assert.Equal({"Prof " & t, "1"}, d.Grid("DGProfessores").Rows.Single().Take(2))
-        d.ClickCell("DGProfessores", 0, "dgtNome")
-        Diz(d.Click("btApaga"), "Deseja remover o professor selecionado?", "Sim")
-        Assert.Empty(d.Grid("DGProfessores").Rows)
-        d.CloseForm()
-        Assert.Equal("", d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Cell(0, "dgtProfessor"))
-        Assert.Equal(0, d.Query(R, turno, turma).Rows.Count)
+        Dim e = d.Click("MenuCurriculosNew1.BtNovo")
+        Assert.Equal("JAddDisciplinaCurso", e.Dialog)
+        Assert.Equal({"Alemão " & t}, d.Grid("DGDisciplinasCurso").Rows.Select(Function(r) r(0)))
+        Dim i = Linha(d.Grid("DGDisciplinas"), "Latim " & t)
+        d.ClickCell("DGDisciplinasCurso", 0, "dgtAddCurso")
+        d.ClickCell("DGDisciplinas", i, "ckbUsa")
+        e = d.Click("BtGravar")
+        Assert.Empty(e.Errors)
+        Assert.Equal({"Português " & t, "Alemão " & t, "Latim " & t}, d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Rows.Select(Function(r) r(0)))
+        ' Each is offered to the class through a matrix row of the class's course.
+        Assert.Equal({"Alemão " & t, "Latim " & t, "Português " & t}, d.Query(R, "SELECT x.NomeExtenso FROM OfertaCurricular o JOIN MatrizCurricular m ON m.Pk_MatrizCurricular = o.Fk_MatrizCurricular JOIN Disciplina x ON x.Pk_Disciplina = m.Fk_Disciplina " &
+                     "JOIN Curso c ON c.Pk_Curso = m.Fk_Curso WHERE o.Fk_Turma = @p0 AND c.CodigoInterno = @p1 ORDER BY x.NomeExtenso", turma, "10N" & t).Rows.Cast(Of Data.DataRow)().Select(Function(r) CStr(r(0))))
     End Sub
 
     <Fact>
     Public Sub Horarios_SemanaDeSegundaASabadoSalasENavegacao()
-        Dim curso = "Curso H " & t
-        Disciplina(Me.Curso(curso, "H" & t, False), "Química " & t, 1, 90)
-        Abre("LblTurmas")
-        Dim turma = NovaTurma(curso, "10H" & t)
+        Turma("Química " & t, "10H" & t)
         d.SelectTab("tabHorarios")
         Dim g = d.Grid("DGHorarioPorTurma")
         Dim segunda = Dia(d.Value("lblDataInicioHorario").Text)
@@ -339,11 +351,8 @@ Public Class TurmasTests
 
     <Fact>
     Public Sub Matriculas_MatriculaOrdenaEApaga()
-        Dim curso = "Curso M " & t
-        Disciplina(Me.Curso(curso, "M" & t, False), "Biologia " & t, 1, 90)
         Dim ze = Aluno("Zé " & t), ana = Aluno("Ana " & t)
-        Abre("LblTurmas")
-        NovaTurma(curso, "10M" & t)
+        Turma("Biologia " & t, "10M" & t)
         d.SelectTab("tabMatriculas")
 
         ' By process number, then by name (the search finds the one student).
@@ -384,14 +393,11 @@ Public Class TurmasTests
 
     <Fact>
     Public Sub Matriculas_DadosDoEncarregadoComAProfissaoEscolhida()
-        Dim curso = "Curso E " & t
-        Disciplina(Me.Curso(curso, "E" & t, False), "Física " & t, 1, 90)
         Dim processo = Aluno("Rui " & t)
         Dim idAluno = d.Query("IdentCnnStr", "SELECT Pk_IdentAluno FROM I_IdentAluno WHERE NumeroProcesso = @p0", processo).Rows(0)(0)
         ' The mother has a name, a birthplace, an education and a profession but no NIF.
         d.Sql("IdentCnnStr", "UPDATE I_IdentAluno SET Mae = @p0, Id_Nacionalidade_Mae = 1, Id_Naturalidade_Mae = 1, Codigo_Nivel_Mae = '4', Codigo_Socio_Mae = '1', Id_Freguesia_Residencia = 1, Id_Codigo_Postal = 1 WHERE Pk_IdentAluno = @p1", "Mãe " & t, idAluno)
-        Abre("LblTurmas")
-        Dim turma = NovaTurma(curso, "10E" & t)
+        Dim turma = Me.Turma("Física " & t, "10E" & t)
         Dim mat = d.Sql(R, "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, 1, 1, '2026-09-14', 1)", idAluno)
         d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) SELECT @p0, t.Pk_OfertaTurno, 6 FROM OfertaTurno t JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p1", mat, turma)
         Escolhe("10E" & t)
@@ -426,10 +432,7 @@ Public Class TurmasTests
 
     <Fact>
     Public Sub Turnos_AlunosDistribuidosPelosTurnos()
-        Dim curso = "Curso S " & t
-        Disciplina(Me.Curso(curso, "S" & t, False), "Inglês " & t, 1, 90)
-        Abre("LblTurmas")
-        Dim turma = NovaTurma(curso, "10S" & t)
+        Dim turma = Me.Turma("Inglês " & t, "10S" & t)
         d.SelectTab("tabCurriculo")
         d.SetCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtTurnos", "2")
         Dim turnos = "SELECT t.Pk_OfertaTurno FROM OfertaTurno t JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0 AND t.Numero = @p1"
