@@ -460,8 +460,11 @@ Public Class TurmasTests
     Public Sub Tempos_OsTemposLectivosDoAno()
         Abre("LblTurmas")
         d.SelectTab("tabTempos")
-        Dim g = d.Grid("DGTempos")
-        Assert.NotEmpty(g.Rows)
+        ' The active year's periods that have start and end hours.
+        Dim tempos = d.Query(R, "SELECT t.Pk_AnoLectivoTempoLectivo, t.Tempo FROM AnoLectivoTempoLectivo t JOIN AnoLectivo a ON a.Pk_AnoLectivo = t.Fk_AnoLectivo " &
+                             "WHERE a.Fk_Escola = 1 AND a.Activo = 1 AND t.HoraInicio <> '' AND t.HoraTermo <> ''").Rows.Cast(Of Data.DataRow)().Select(Function(r) CStr(r(0)) & "|" & CStr(r(1)))
+        Assert.NotEmpty(tempos)
+        Assert.Equal(tempos.OrderBy(Function(x) x), d.Grid("DGTempos").Rows.Select(Function(r) String.Join("|", r)).OrderBy(Function(x) x))
     End Sub
 #End Region
 End Class
