@@ -275,9 +275,20 @@ Public Class AlunosTests
             e = d.Screen()
         Next
         Assert.Contains(e.Messages, Function(x) x.StartsWith("Foram actualizadas 1 Turmas num total de"))
+        d.Answer("OK")
         Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
         Dim dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
-        Assert.Single(dados.Element("Utilizador").Elements, Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(idAluno))
+        Dim u = dados.Element("Utilizador").Elements.Single(Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(idAluno))
+        Assert.NotNull(u.Element(NS + "TurmaID"))
+
+        ' Every student of SIGE3 put without class.
+        Assert.Contains("Colocar todos os alunos Sem Turma no programa S.I.G.E ?", d.Click("cmdAnulaTurmas").Messages)
+        e = d.Answer("Sim")
+        Assert.Empty(e.Errors)
+        Assert.Contains("Dados actualizados", e.Messages)
+        d.Answer("OK")
+        dados = Xml.Linq.XElement.Load(IO.Path.Combine(pasta, "sige3.xml"))
+        Assert.DoesNotContain(dados.Element("Utilizador").Elements, Function(x) x.Element(NS + "TurmaID") IsNot Nothing)
     End Sub
     ' The student's qualification record of the class course's official course (same internal code), as the program's
     ' enrolment makes it: the class's discipline with its three modules (12th-year columns), the first graded 12 on 30-06-2026; the
