@@ -12,7 +12,7 @@ Public Class TurmasHorariosTests
 
     <Fact>
     Public Sub Professores_AtribuiERemoveOProfessorDoTurnoDaDisciplina()
-        Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Prof " & t)
+        Dim prof = Dados.Professor(d, "Prof " & t)
         Dim turma = Me.Turma("Física " & t, "10P" & t)
         d.SelectTab("tabCurriculo")
         Assert.Equal("JAdicionaProfessor", d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtEdProf").Dialog)

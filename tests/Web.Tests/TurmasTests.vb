@@ -270,7 +270,7 @@ Public Class TurmasTests
         d.SetCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtTurnos", "2")
         Assert.Equal(2, CInt(Um("SELECT COUNT(*) FROM OfertaTurno WHERE Fk_OfertaCurricular = @p0", portugues)))
         ' The English teacher is offered as the class's DT.
-        Dim prof = d.Sql("IdentCnnStr", "INSERT INTO D_Professor (Nome, Fk_Escola, Apagado) VALUES (@p0, 1, 0)", "Prof " & t)
+        Dim prof = Dados.Professor(d, "Prof " & t)
         d.Sql(R, "INSERT INTO ProfessorTurno (Fk_OfertaTurno, Fk_Professor, Activo, Inicio, Fim) SELECT Pk_OfertaTurno, @p0, 1, '2026-09-15', '2027-06-30' FROM OfertaTurno WHERE Fk_OfertaCurricular = @p1", prof, ingles)
         Escolhe("10C" & t)
         Assert.Equal({"Português " & t, "5", "2"}, d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Rows(0).Take(3))
@@ -341,12 +341,11 @@ Public Class TurmasTests
         Assert.Contains("S" & t, d.Grid("DGSalas").Rows.Select(Function(r) r(0)))
     End Sub
 
-    ''' <summary>A student of the school with a qualification (the program enrols only those); its process number.</summary>
-    Private Function Aluno(nome As String) As Integer
-        Dim processo = CInt(d.Query("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 800000) + 1 FROM I_IdentAluno").Rows(0)(0))
-        Dim id = d.Sql("IdentCnnStr", "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, Nascimento, Sexo) VALUES (@p0, @p1, 1, '2000-01-01', 'F')", nome, processo)
-        d.Sql(R, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno, Fk_Curso) VALUES (@p0, 0)", id)
-        Return processo
+    ''' <summary>A student of the school with a qualification (the program enrols only those).</summary>
+    Private Function Aluno(nome As String) As (Id As Integer, Processo As Integer)
+        Dim a = Dados.Aluno(d, nome)
+        d.Sql(R, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno, Fk_Curso) VALUES (@p0, 0)", a.Id)
+        Return a
     End Function
 
     <Fact>
@@ -358,7 +357,7 @@ Public Class TurmasTests
         ' By process number, then by name (the search finds the one student).
         Assert.Equal("JMatriculaNew", d.Click("btMatricular").Dialog)
         Diz(d.Click("BtGravar"), "Não introduziu um processo!")
-        d.SetValue("txtProcesso", CStr(ze))
+        d.SetValue("txtProcesso", CStr(ze.Processo))
         Assert.Empty(d.PressEnter("txtProcesso").Errors)
         d.SetCell("DGDisciplinas", 0, "dgtSituacao", "P")
         Dim e = d.Click("BtGravar")
@@ -367,12 +366,12 @@ Public Class TurmasTests
         d.Click("btMatricular")
         d.SetValue("txtNomeAluno", "Ana " & t)
         Assert.Empty(d.PressEnter("txtNomeAluno").Errors)
-        Assert.Equal(CStr(ana), d.Value("txtProcesso").Text)
+        Assert.Equal(CStr(ana.Processo), d.Value("txtProcesso").Text)
         d.SetCell("DGDisciplinas", 0, "dgtSituacao", "NP")
         Assert.Empty(d.Click("BtGravar").Errors)
         Dim g = d.Grid("DG")
         Assert.Equal({"Zé " & t, "Ana " & t}, g.Rows.Select(Function(r) r(1)))
-        Assert.Equal(CStr(ze), g.Rows(0)(0))
+        Assert.Equal(CStr(ze.Processo), g.Rows(0)(0))
 
         ' "N" numbers the class alphabetically; a number typed by hand is kept, a letter refused.
         Diz(d.Click("btOrdem"), "Deseja ordenar a turma por ordem alfabética?", "Sim")
@@ -381,25 +380,22 @@ Public Class TurmasTests
         Assert.Equal({"2", "Zé " & t}, g.Rows(1).Take(2))
         Diz(d.SetCell("DG", 1, "dgtOrdem", "a"), "O valor introduzido tem que ser numerico.")
         d.SetCell("DG", 1, "dgtOrdem", "7")
-        Dim idZe = d.Query("IdentCnnStr", "SELECT Pk_IdentAluno FROM I_IdentAluno WHERE NumeroProcesso = @p0", ze).Rows(0)(0)
-        Assert.Equal(7, CInt(Um("SELECT NumeroOrdemTurma FROM M_Matricula WHERE Fk_Aluno = @p0", idZe)))
+        Assert.Equal(7, CInt(Um("SELECT NumeroOrdemTurma FROM M_Matricula WHERE Fk_Aluno = @p0", ze.Id)))
 
         ' "X" deletes the enrolment of the row picked.
         d.ClickCell("DG", 1, "dgtNome")
         Diz(d.Click("btApagarProcesso"), "Deseja apagar a matricula?", "Sim")
         Assert.Equal({"Ana " & t}, d.Grid("DG").Rows.Select(Function(r) r(1)))
-        Assert.Equal(0, d.Query(R, "SELECT 1 FROM M_Matricula WHERE Fk_Aluno = @p0", idZe).Rows.Count)
+        Assert.Equal(0, d.Query(R, "SELECT 1 FROM M_Matricula WHERE Fk_Aluno = @p0", ze.Id).Rows.Count)
     End Sub
 
     <Fact>
     Public Sub Matriculas_DadosDoEncarregadoComAProfissaoEscolhida()
-        Dim processo = Aluno("Rui " & t)
-        Dim idAluno = d.Query("IdentCnnStr", "SELECT Pk_IdentAluno FROM I_IdentAluno WHERE NumeroProcesso = @p0", processo).Rows(0)(0)
+        Dim idAluno = Aluno("Rui " & t).Id
         ' The mother has a name, a birthplace, an education and a profession but no NIF.
         d.Sql("IdentCnnStr", "UPDATE I_IdentAluno SET Mae = @p0, Id_Nacionalidade_Mae = 1, Id_Naturalidade_Mae = 1, Codigo_Nivel_Mae = '4', Codigo_Socio_Mae = '1', Id_Freguesia_Residencia = 1, Id_Codigo_Postal = 1 WHERE Pk_IdentAluno = @p1", "Mãe " & t, idAluno)
         Dim turma = Me.Turma("Física " & t, "10E" & t)
-        Dim mat = d.Sql(R, "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, 1, 1, '2026-09-14', 1)", idAluno)
-        d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) SELECT @p0, t.Pk_OfertaTurno, 6 FROM OfertaTurno t JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p1", mat, turma)
+        Dim mat = Dados.Matricula(d, idAluno, 1, Nothing, {CInt(Um("SELECT t.Pk_OfertaTurno FROM OfertaTurno t JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0", turma))}, 6).Id
         Escolhe("10E" & t)
         d.SelectTab("tabMatriculas")
 
@@ -439,9 +435,7 @@ Public Class TurmasTests
         Dim turno1 = Um(turnos, turma, 1), turno2 = Um(turnos, turma, 2)
         Dim linhas As New List(Of Integer)
         For Each nome In {"Ana " & t, "Rui " & t}
-            Dim idAluno = d.Query("IdentCnnStr", "SELECT Pk_IdentAluno FROM I_IdentAluno WHERE NumeroProcesso = @p0", Aluno(nome)).Rows(0)(0)
-            Dim mat = d.Sql(R, "INSERT INTO M_Matricula (Fk_Aluno, NumeroOrdemTurma, Presencial, DataMatricula, MatriculaActiva) VALUES (@p0, @p1, 1, '2026-09-14', 1)", idAluno, linhas.Count + 1)
-            linhas.Add(d.Sql(R, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula) VALUES (@p0, @p1, 6)", mat, turno1))
+            linhas.Add(Dados.Matricula(d, Aluno(nome).Id, linhas.Count + 1, Nothing, {CInt(turno1)}, 6).Linhas(0))
         Next
         Escolhe("10S" & t)
         d.SelectTab("tabTurnos")
