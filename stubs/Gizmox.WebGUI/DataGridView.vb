@@ -69,6 +69,21 @@ Namespace Gizmox.WebGUI.Forms
             Next
             Return -1
         End Function
+        ''' <summary>Removes a row as Windows Forms does where Mono falls short: the removed row's index (and its cells'
+        ''' RowIndex) becomes -1, where Mono kept the old one, so a cell of it in a list taken before (the selected
+        ''' cells) passed for a cell of the row now at that place; and the current cell leaves the row first, for the
+        ''' next row (else the previous one), where Mono left it on the removed row.</summary>
+        Public Overrides Sub Remove(dataGridViewRow As WF.DataGridViewRow)
+            Dim grid = dataGridViewRow.DataGridView
+            If grid IsNot Nothing AndAlso grid.CurrentCell IsNot Nothing AndAlso grid.CurrentCell.OwningRow Is dataGridViewRow Then
+                Dim i = dataGridViewRow.Index, col = grid.CurrentCell.ColumnIndex
+                Dim other = If(i + 1 < Count AndAlso Item(i + 1).Visible, i + 1, If(i > 0 AndAlso Item(i - 1).Visible, i - 1, -1))
+                grid.CurrentCell = If(other < 0, Nothing, Item(other).Cells(col))
+            End If
+            MyBase.Remove(dataGridViewRow)
+            SetBandIndex.Invoke(dataGridViewRow, {-1})
+        End Sub
+        Private Shared ReadOnly SetBandIndex As Reflection.MethodInfo = GetType(WF.DataGridViewBand).GetMethod("SetIndex", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     End Class
 
     ''' <summary>VWG's collection of the selected cells.</summary>

@@ -481,14 +481,14 @@ Public Class Driver
         Return g.Rows(row).Cells(If(col Is Nothing, CInt(column), col.Index))
     End Function
 
-    ''' <summary>Clicks a grid cell (column by name, header text or index) as the user does: it becomes the current cell, a
-    ''' check box cell toggles, then CellClick and CellContentClick; twice: then CellDoubleClick and CellContentDoubleClick.</summary>
+    ''' <summary>Clicks a grid cell (column by name, header text or index) as the user does: it becomes the current cell,
+    ''' which, as a plain click, leaves only it (its row, its column in the full row/column modes) selected; a check box cell
+    ''' toggles, then CellClick and CellContentClick; twice: then CellDoubleClick and CellContentDoubleClick.</summary>
     Public Function ClickCell(grid As String, row As Integer, column As String, Optional twice As Boolean = False) As Ecra
         Return Run(Sub()
                        Dim g = CType(Find(grid), WF.DataGridView)
                        Dim c = Cell(g, row, column)
                        If c.Visible Then g.CurrentCell = c
-                       c.Selected = True
                        If TypeOf c Is WF.DataGridViewCheckBoxCell AndAlso Not c.ReadOnly Then c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CBool(c.Value))
                        Dim a As New Gizmox.WebGUI.Forms.DataGridViewCellEventArgs(c.ColumnIndex, row)
                        Raise(g, "OnCellClick", a)
