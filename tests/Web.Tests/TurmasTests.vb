@@ -285,7 +285,8 @@ Public Class TurmasTests
         d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 1, "dgtDisciplina")
         Diz(Diz(d.Click("MenuCurriculosNew1.BtApagar"), "Deseja apagar a(s) disciplina(s) selecionada(s)?", "Sim"), "Enquanto houver alunos ou professores associados não é possivel apagar a disciplina!")
         d.ClickCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtDisciplina")
-        Diz(d.Click("MenuCurriculosNew1.BtApagar"), "Deseja apagar a(s) disciplina(s) selecionada(s)?", "Sim")
+        Dim e = Diz(d.Click("MenuCurriculosNew1.BtApagar"), "Deseja apagar a(s) disciplina(s) selecionada(s)?", "Sim")
+        Assert.True(e.Dialog Is Nothing, String.Join(" | ", e.Messages))
         Assert.Equal({"Inglês " & t}, d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Rows.Select(Function(r) r(0)))
         Assert.Equal(0, d.Query(R, "SELECT 1 FROM OfertaCurricular WHERE Pk_OfertaCurricular = @p0", portugues).Rows.Count)
 
