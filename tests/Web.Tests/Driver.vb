@@ -65,6 +65,7 @@ Public Class Driver
     Inherits MarshalByRefObject
 
     Private _ui As WF.Control
+    Private _uiThread As Thread
     Private _main As WF.Form
     Private _step As Ecra
     Private _pending As ManualResetEvent = New ManualResetEvent(True)
@@ -108,9 +109,21 @@ Public Class Driver
                                 If failure Is Nothing Then WF.Application.Run()
                             End Sub) With {.IsBackground = True}
         t.SetApartmentState(ApartmentState.STA)
+        _uiThread = t
         t.Start()
         ready.WaitOne()
         If failure IsNot Nothing Then Throw New InvalidOperationException(failure.ToString())
+    End Sub
+
+    ''' <summary>At the end of the run: the open forms closed and the UI thread's loop ended, so that no thread of the
+    ''' program is left for the runner's unload to wait on (a box left open by the last test kept the runner from ending).</summary>
+    Public Sub [Stop]()
+        Try
+            CloseAll()
+        Finally
+            _ui.BeginInvoke(New WF.MethodInvoker(AddressOf WF.Application.ExitThread))
+            _uiThread.Join(TimeSpan.FromSeconds(Limite))
+        End Try
     End Sub
 
     Public Function Connection(item As GalmelioMais.Core.Shared.BdItem) As String

@@ -25,6 +25,7 @@ Public Class ProgramaFixture
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Driver.Stop()
     End Sub
 End Class
 
