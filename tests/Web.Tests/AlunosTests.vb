@@ -380,6 +380,8 @@ Public Class AlunosTests
         Assert.Empty(e.Errors)
         Assert.Equal(0, d.Query(R, "SELECT Pk_HabilitacoesRecorrente FROM HabilitacoesRecorrente WHERE Fk_Aluno = @p0", idAluno).Rows.Count)
     End Sub
+
+    <Fact>
     Public Sub JustificaUmaFaltaDaMatriculaNoSeparadorFaltas()
         Dim idAluno = Aluno(d, "Rita " & S & " Faria", P + 10)
         Matricula(d, S, idAluno)
