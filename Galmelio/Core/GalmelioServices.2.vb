@@ -26,9 +26,10 @@ Namespace GalmelioServices.EnsinoBasico
             Return DaNomeSeDocIdentAlunoJaExiste(processo, tipoDoc, doc) <> ""
         End Function
 
-        ''' <summary>The name of another pupil with this identity document (type and number), "" when there is none.</summary>
+        ''' <summary>The name of another pupil with this identity document (type and number, which the student's screen
+        ''' stores in OutroDocIdent), "" when there is none or no number is given.</summary>
         Public Function DaNomeSeDocIdentAlunoJaExiste(processo As Integer, tipoDoc As Integer, doc As String) As String
-            Return OutroAluno(processo, "Id_TipoDocIdent = @tipo AND Bi = @doc", SQL.Parameter("tipo", tipoDoc), SQL.Parameter("doc", Trim(doc)))
+            Return OutroAluno(processo, "Id_TipoDocIdent = @tipo AND OutroDocIdent = @doc AND @doc <> ''", SQL.Parameter("tipo", tipoDoc), SQL.Parameter("doc", Trim(doc)))
         End Function
     End Class
 

@@ -6,10 +6,11 @@ Public Class AlunosMatriculaTests
     Private Const R As String = "RecorrenteCnnStr"
     Private ReadOnly d As Driver
     Private ReadOnly S As String = Now.ToString("HHmmssfff")
-    Private ReadOnly P As Integer = 500000 + CInt(Now.Ticks Mod 200000)
+    Private ReadOnly P As Integer
 
     Public Sub New(f As ProgramaFixture)
         d = f.Driver
+        P = AlunosTests.Processos(d, 500000)
     End Sub
 
     ' A student (process P + k) enrolled in a class of this year with two disciplines in one situation (P, 6); gives the student's id.

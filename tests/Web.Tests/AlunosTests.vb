@@ -24,14 +24,24 @@ Public Class AlunosTests
     Private ReadOnly d As Driver
     ' A suffix and process numbers of this run, so the rows are this test's own.
     Private ReadOnly S As String = Now.ToString("HHmmssfff")
-    Private ReadOnly P As Integer = 700000 + CInt(Now.Ticks Mod 200000)
+    Private ReadOnly P As Integer
 
     Private ReadOnly _sige3 As Sige3StandIn
 
     Public Sub New(f As ProgramaFixture, sige3 As Sige3StandIn)
         d = f.Driver
         _sige3 = sige3
+        P = Processos(d, 700000)
     End Sub
+
+    ' A first process number of this run (base to base + 199999) with the next 20 unused, so that a search by number finds
+    ' only this test's student.
+    Friend Shared Function Processos(d As Driver, base As Integer) As Integer
+        Do
+            Dim n = base + CInt(Now.Ticks Mod 200000)
+            If d.Query(I, "SELECT Pk_IdentAluno FROM I_IdentAluno WHERE NumeroProcesso BETWEEN @p0 AND @p0 + 19", n).Rows.Count = 0 Then Return n
+        Loop
+    End Function
 
     ' A student of this run (also made so by the other Alunos classes); gives its id.
     Friend Shared Function Aluno(d As Driver, nome As String, processo As Integer, Optional nif As String = Nothing) As Integer
@@ -152,6 +162,14 @@ Public Class AlunosTests
         e = d.Click("btGravar")
         Assert.Contains("Dados gravados com sucesso.", e.Messages)
         Assert.Equal("Daniel " & S, Linha(I, "SELECT Pai FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)(0))
+        d.Answer("OK")
+
+        ' Another student with the same NIF and the same document: refused, naming that student.
+        d.Sql(I, "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, NFiscal, Id_TipoDocIdent, OutroDocIdent) VALUES (@p0, @p1, 1, @p2, 5, @p3)", "Outro " & S, P, n, cc)
+        e = d.Click("btGravar")
+        Assert.Contains("O número de identificação fiscal já existe no(a) aluno(a) Outro " & S & ".", String.Join(vbLf, e.Messages))
+        Assert.Contains("O número de identificação já existe no(a) aluno(a) Outro " & S & ".", String.Join(vbLf, e.Messages))
+        d.Answer("OK")
     End Sub
 
     <Fact>
@@ -195,9 +213,10 @@ Public Class AlunosTests
         Dim classe = d.Sql("GalmelioMISICnnStr", "INSERT INTO ClasseProfissaoMISI (Classe_Profissao) VALUES (@p0)", "Classe " & S)
         Dim prof = d.Sql("GalmelioMISICnnStr", "INSERT INTO Profissao_Misi (Profissao, Classe_Id) VALUES (@p0, @p1)", "Oficio " & S, classe)
         Alunos()
-        Procura(CStr(P + 14))
+        Dim e = Procura(CStr(P + 14))
+        Assert.True(e.Dialog Is Nothing AndAlso e.Errors.Count = 0, e.Dialog & ": " & String.Join(" | ", e.Messages.Concat(e.Errors)))
         d.SelectTab("TabFiliacao")
-        Dim e = d.Click("btProcurarProfissao")
+        e = d.Click("btProcurarProfissao")
         Assert.True(e.Dialog = "JSeleccionarProfissaoForm", String.Join(" | ", e.Messages.Concat(e.Errors)))
         d.SetValue("txtProc", "Nada " & S)
         Assert.Empty(d.Value("lstProfissao").Items)
