@@ -353,10 +353,11 @@ Namespace GalmelioServices.GLOBAL_
 
         ''' <summary>
         ''' Regenerates the pupil's access to the portal: login is the process number, password the
-        ''' identity document number. Item1 tells whether it was done, Item2 why not.
+        ''' identity document number (the one the student's screen stores, OutroDocIdent, else the old BI). Item1 tells
+        ''' whether it was done, Item2 why not.
         ''' </summary>
         Public Function DesbloqueiaAcessoAlunoAoConsulta(idAluno As Integer, numeroProcesso As Integer, quem As String, ip As String, idUtilizador As Integer, criaSeNaoExiste As Boolean) As Tuple(Of Boolean, String)
-            Dim doc = SQL.Q(BdItem.Ident, "SELECT Bi FROM I_IdentAluno WHERE Pk_IdentAluno = @id", SQL.Parameter("id", idAluno)).FirstCell("").Trim()
+            Dim doc = SQL.Q(BdItem.Ident, "SELECT COALESCE(NULLIF(OutroDocIdent, ''), Bi) FROM I_IdentAluno WHERE Pk_IdentAluno = @id", SQL.Parameter("id", idAluno)).FirstCell("").Trim()
             If doc = "" Then Return Tuple.Create(False, "O aluno não tem número de identificação.")
             If numeroProcesso <= 0 Then Return Tuple.Create(False, "O aluno não tem número de processo.")
             Dim login = CStr(numeroProcesso)

@@ -229,13 +229,14 @@ Public Class AlunosTests
         Assert.Empty(e.Errors)
         Assert.Equal("Oficio " & S, d.Value("cmbProfissaoPai").Text)
         Assert.Contains("Dados gravados com sucesso.", d.Click("MenuIdentificacao1.btGravar").Messages)
+        d.Answer("OK")
         Assert.Equal(prof, Linha(I, "SELECT Codigo_Socio_Pai FROM I_IdentAluno WHERE Pk_IdentAluno = @p0", idAluno)(0))
     End Sub
     <Fact>
     Public Sub RepoeOLoginDoAlunoNoSite()
         Aluno(d, "Rui " & S & " Semdoc", P + 4)
         Dim idAluno = Aluno(d, "Rui " & S & " Reis", P + 5)
-        d.Sql(I, "UPDATE I_IdentAluno SET Bi = @p0 WHERE Pk_IdentAluno = @p1", "8" & (P + 5), idAluno)
+        d.Sql(I, "UPDATE I_IdentAluno SET Id_TipoDocIdent = 5, OutroDocIdent = @p0 WHERE Pk_IdentAluno = @p1", "8" & (P + 5), idAluno)
         Alunos()
         Procura(CStr(P + 4))
         d.Click("MenuIdentificacao1.btResetPW")
@@ -247,6 +248,7 @@ Public Class AlunosTests
         Assert.Contains("Restaurar o login original para o aluno Rui " & S & " Reis?", d.Click("MenuIdentificacao1.btResetPW").Messages)
         e = d.Answer("Sim")
         Assert.Contains("Login e password regeneradas, o aluno pode entrar no site com o processo e nº de identificação.", e.Messages)
+        d.Answer("OK")
         Assert.Equal(1, d.Query("ConexaoUtilizadores", "SELECT Login FROM Utilizador WHERE Login = @p0 AND Password = @p1", CStr(P + 5), "8" & (P + 5)).Rows.Count)
     End Sub
     <Fact>
@@ -442,6 +444,7 @@ Public Class AlunosTests
         Assert.Empty(e.Errors)
         Assert.Contains("Tétano " & S, d.Grid("DGVacinas").Rows.SelectMany(Function(x) x))
         Assert.Contains("Dados gravados com sucesso.", d.Click("MenuIdentificacao1.btGravar").Messages)
+        d.Answer("OK")
         Dim v = Linha(I, "SELECT Id_Vacina, Ultima_Dose FROM I_BoletimVacinas WHERE Id_Aluno = @p0", idAluno)
         Assert.Equal(vacina, v("Id_Vacina"))
     End Sub
