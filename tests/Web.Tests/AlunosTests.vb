@@ -72,7 +72,7 @@ Public Class AlunosTests
 
     Private Function Alunos() As Ecra
         Dim e = d.LogOn("admin", "admin")
-        Assert.True(e.LoggedOn, String.Join(" | ", e.Messages))
+        Assert.True(e.LoggedOn AndAlso e.Errors.Count = 0, String.Join(" | ", e.Messages.Concat(e.Errors)))
         d.Click("LblAreaAdministrativa")
         Return d.Click("lblAlunos")
     End Function
