@@ -157,11 +157,16 @@ Public Class AlunosTests
         Assert.Equal("M", row("Sexo"))
         Assert.Equal(New Date(2002, 6, 5), row("Nascimento"))
 
-        ' Edited and saved again: the student is still valid and the change is stored.
+        ' Edited and saved again, with a postcode typed by hand (Enter looks its locality up): the change is stored.
+        Dim cp2 = d.Sql("GalmelioMISICnnStr", "INSERT INTO T_Codigos_Postais (Codigo, CP3, Localidade) VALUES (9898, @p0, @p1)", S.Substring(6, 3), "Aldeia " & S)
         d.SetValue("txtNomePai", "Daniel " & S)
+        d.SetValue("RegistoDadosAluno1.txtCodPostal4", "9898")
+        d.SetValue("RegistoDadosAluno1.txtCodPostal3", S.Substring(6, 3))
+        d.PressEnter("RegistoDadosAluno1.txtCodPostal3")
+        Assert.Equal("Aldeia " & S, d.Value("RegistoDadosAluno1.txtLocalidade").Text)
         e = d.Click("btGravar")
         Assert.Contains("Dados gravados com sucesso.", e.Messages)
-        Assert.Equal("Daniel " & S, Linha(I, "SELECT Pai FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)(0))
+        Assert.Equal({"Daniel " & S, CStr(cp2)}, Linha(I, "SELECT Pai, Id_Codigo_Postal FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S).ItemArray.Select(Function(x) CStr(x)))
         d.Answer("OK")
 
         ' Another student with the same NIF and the same document: refused, naming that student.
