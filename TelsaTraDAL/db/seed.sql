@@ -61,13 +61,14 @@ INSERT INTO ModuloDisciplina (Fk_MatrizCurricular, Fk_ModuloCurricular)
   WHERE m.Pk_MatrizCurricular <= 14 ORDER BY m.Pk_MatrizCurricular, c.Pk_ModuloCurricular;
 
 -- The MISI look-ups the identification, guardian and school screens fill their combos from (a few rows each;
--- a municipality's code starts with its district's, a parish's with its municipality's), in Misi and, where
+-- a municipality's code starts with its district's, a parish's with its municipality's; district, municipality and
+-- parish keys are their codes, as the guardian screen selects them by code), in Misi and, where
 -- the program's own SQL reads them there, in Recorrente.
 USE Misi;
-INSERT IGNORE INTO Distritos_Misi (Pk_Distritos_Misi, CodDist, Distrito) VALUES (1, '11', 'Lisboa'), (2, '13', 'Porto'), (3, '06', 'Coimbra');
-INSERT IGNORE INTO Concelhos_Misi (Pk_ConcelhosMISI, CodConc, Concelho) VALUES (1, '1106', 'Lisboa'), (2, '1312', 'Porto'), (3, '0603', 'Coimbra');
+INSERT IGNORE INTO Distritos_Misi (Pk_Distritos_Misi, CodDist, Distrito) VALUES (11, '11', 'Lisboa'), (13, '13', 'Porto'), (6, '06', 'Coimbra');
+INSERT IGNORE INTO Concelhos_Misi (Pk_ConcelhosMISI, CodConc, Concelho) VALUES (1106, '1106', 'Lisboa'), (1312, '1312', 'Porto'), (603, '0603', 'Coimbra');
 INSERT IGNORE INTO Freguesias_Misi (Pk_FreguesiasMISI, CodFreg, Freguesia) VALUES
-  (1, '110601', 'Arroios'), (2, '110602', 'Avenidas Novas'), (3, '131201', 'Bonfim'), (4, '060301', 'Sé Nova');
+  (110601, '110601', 'Arroios'), (110602, '110602', 'Avenidas Novas'), (131201, '131201', 'Bonfim'), (60301, '060301', 'Sé Nova');
 INSERT IGNORE INTO Nacionalidade_Misi (Pk_Nacionalidade_Misi, Nacionalidade, Sigla) VALUES (1, 'Portuguesa', 'PT'), (2, 'Brasileira', 'BR'), (3, 'Espanhola', 'ES');
 INSERT IGNORE INTO Parentesco_Misi (Pk_Parentesco_Misi, Parentesco) VALUES (1, 'Pai'), (2, 'Mãe'), (3, 'Próprio'), (4, 'Avô/Avó'), (5, 'Outro');
 INSERT IGNORE INTO FormacaoAcademica_Misi (Pk_FormacaoAcademica_Misi, CodFormacao, FormacaoAcademica) VALUES

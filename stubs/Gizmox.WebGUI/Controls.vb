@@ -296,12 +296,22 @@ Namespace Gizmox.WebGUI.Forms
         Public Sub New()
             BindingPush.Hook(Me)
         End Sub
-        ''' <summary>VWG takes Nothing (a NULL column) as no selection; Windows Forms' list control throws.</summary>
+        ''' <summary>VWG takes Nothing (a NULL column) as no selection; Windows Forms' list control throws. A value given as text is
+        ''' found in the type of the list's values, as .NET's DataView finds a key (Mono compares it as given).</summary>
         Public Shadows Property SelectedValue As Object
             Get
                 Return MyBase.SelectedValue
             End Get
             Set(value As Object)
+                If TypeOf value Is String AndAlso Items.Count > 0 AndAlso ValueMember <> "" Then
+                    Dim key = FilterItemOnProperty(Items(0), ValueMember)
+                    If key IsNot Nothing AndAlso Not TypeOf key Is String Then
+                        Try
+                            value = Convert.ChangeType(value, key.GetType(), Globalization.CultureInfo.InvariantCulture)
+                        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException OrElse TypeOf ex Is InvalidCastException
+                        End Try
+                    End If
+                End If
                 If value Is Nothing OrElse IsDBNull(value) Then SelectedIndex = -1 Else MyBase.SelectedValue = value
             End Set
         End Property

@@ -393,8 +393,8 @@ Public Class TurmasTests
     <Fact>
     Public Sub Matriculas_DadosDoEncarregadoComAProfissaoEscolhida()
         Dim idAluno = Aluno("Rui " & t).Id
-        ' The mother has a name, a birthplace, an education and a profession but no NIF.
-        d.Sql("IdentCnnStr", "UPDATE I_IdentAluno SET Mae = @p0, Id_Nacionalidade_Mae = 1, Id_Naturalidade_Mae = 1, Codigo_Nivel_Mae = '4', Codigo_Socio_Mae = '1', Id_Freguesia_Residencia = 1, Id_Codigo_Postal = 1 WHERE Pk_IdentAluno = @p1", "Mãe " & t, idAluno)
+        ' The mother has a name, a birthplace, a parish of residence (Arroios), an education and a profession but no NIF.
+        d.Sql("IdentCnnStr", "UPDATE I_IdentAluno SET Mae = @p0, Id_Nacionalidade_Mae = 1, Id_Naturalidade_Mae = 1, Codigo_Nivel_Mae = '4', Codigo_Socio_Mae = '1', Id_Freguesia_Residencia = 110601, Id_Codigo_Postal = 1 WHERE Pk_IdentAluno = @p1", "Mãe " & t, idAluno)
         Dim turma = Me.Turma("Física " & t, "10E" & t)
         Dim mat = Dados.Matricula(d, idAluno, 1, Nothing, {CInt(Um("SELECT t.Pk_OfertaTurno FROM OfertaTurno t JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0", turma))}, 6).Id
         Escolhe("10E" & t)
@@ -405,8 +405,9 @@ Public Class TurmasTests
         Assert.Empty(e.Errors)
         Assert.Equal("Mãe " & t, d.Value("TxtNomeEncarregadoEducacao").Text)
         Assert.Equal("", d.Value("TxtNIF").Text)
+        Assert.Equal({"Lisboa", "Lisboa", "Arroios"}, {"CmbDistrito", "CmbConcelho", "CmbFreguesia"}.Select(Function(c) d.Value(c).Text))
         e = d.Click("BtGravar")
-        Assert.Contains("Não indicou o Distrito de Residência do Encarregado de Educação", String.Join(" ", e.Messages))
+        Assert.Contains("Não indicou a Situação no Emprego do Encarregado de Educação", String.Join(" ", e.Messages))
         d.Answer("OK")
 
         ' The profession is found by a word of its name and picked with a double click.
@@ -415,7 +416,7 @@ Public Class TurmasTests
         Assert.Equal({"> Empregado de escritório"}, d.Value("lstProfissao").Items)
         d.Click("lstProfissao", twice:=True)
         Assert.Equal("Empregado de escritório", d.Value("CmbProfissao").Text)
-        For Each c In {"CmbDistrito|Lisboa", "CmbConcelho|Lisboa", "CmbFreguesia|Arroios", "CmbFormacaoAcademica|Ensino secundário", "CmbSituacaoEmprego|Desempregado", "CmbComputador|Sim", "CmbContratoMinisterio|Prestação de serviços"}
+        For Each c In {"CmbFormacaoAcademica|Ensino secundário", "CmbSituacaoEmprego|Desempregado", "CmbComputador|Sim", "CmbContratoMinisterio|Prestação de serviços"}
             d.SetValue(c.Split("|"c)(0), c.Split("|"c)(1))
         Next
         d.SetValue("txtObservacoes", "Obs " & t)
@@ -424,7 +425,7 @@ Public Class TurmasTests
         Assert.True(e.Dialog Is Nothing, String.Join(" | ", e.Messages))
 
         Dim ee = d.Query(R, "SELECT e.Nome, e.Tipo, e.Fk_Profissao, e.Fk_Freguesia, m.TemComputador, m.Fk_ContratoME, m.Observacoes FROM M_Matricula m JOIN EncarregadoEducacao e ON e.Pk_EncarregadoEducacao = m.EncarregadoEducacao WHERE m.Pk_Matricula = @p0", mat).Rows(0)
-        Assert.Equal({"Mãe " & t, "2", "2", "1", "True", "3", "Obs " & t}, ee.ItemArray.Select(Function(x) CStr(x)))
+        Assert.Equal({"Mãe " & t, "2", "2", "110601", "True", "3", "Obs " & t}, ee.ItemArray.Select(Function(x) CStr(x)))
     End Sub
 
     <Fact>
