@@ -194,9 +194,8 @@ Public Class Driver
             If OnUi(Function() Dialogs().Except(before).Any(), until) Then Exit Do
             If Now > until Then Throw New InvalidOperationException("The step did not end nor show a dialog in " & Limite & " s.")
         Loop
-        ' An earlier step's action that waited on the dialog this step closed goes on now: wait for it too, until each action
-        ' still running waits on a dialog that is open (one each).
-        Do While Volatile.Read(_running) > OnUi(Function() Dialogs().Count, until)
+        ' An earlier step's action that waited on the dialog this step closed goes on now: wait for it too, unless a dialog shows.
+        Do While Volatile.Read(_running) > 0 AndAlso Not OnUi(Function() Dialogs().Any(), until)
             If Now > until Then Throw New InvalidOperationException("An earlier step's action did not end nor show a dialog in " & Limite & " s.")
             Thread.Sleep(20)
         Loop
