@@ -17,16 +17,6 @@ Public Class AlunosHabilitacoesTests
         Assert.True(e.Errors.Count = 0, String.Join(vbLf, e.Errors))
     End Sub
 
-    ' The student opened in Alunos by its process number, on the given tab.
-    Private Function Abre(processo As Integer, separador As String) As Ecra
-        Assert.True(d.LogOn("admin", "admin").LoggedOn)
-        d.Click("LblAreaAdministrativa")
-        d.Click("lblAlunos")
-        d.SetValue("txtProcurar", CStr(processo))
-        d.PressEnter("txtProcurar")
-        Return d.SelectTab(separador)
-    End Function
-
     ' An official course (internal code 4: no course average) with two disciplines (the second with no distribution, so
     ' no modules), and the student's qualification in it holding the first one with module grades; gives that row.
     Private Function Habilitacao(idAluno As Integer, ParamArray notas() As Integer) As Integer
@@ -49,7 +39,7 @@ Public Class AlunosHabilitacoesTests
     Public Sub NotasFinaisPorDisciplinaRecalculaGravaAdicionaERemove()
         Dim idAluno = AlunosTests.Aluno(d, "Hugo " & S & " Horta", P)
         Dim hd = Habilitacao(idAluno, 12, 14, 15)
-        Dim e = Abre(P, "TabHabilitacoes")
+        Dim e = AlunosTests.Abre(d, P, "TabHabilitacoes")
         Ok(e)
         Assert.Equal("Disc1 " & S, Assert.Single(d.Grid("DGNotaFinalPorDisciplina").Rows)(1))
 
@@ -101,7 +91,7 @@ Public Class AlunosHabilitacoesTests
     Public Sub NotasDosModulosGravaEApagaUmModulo()
         Dim idAluno = AlunosTests.Aluno(d, "Ivo " & S & " Inacio", P + 1)
         Dim hd = Habilitacao(idAluno, 12, 0, 0)
-        Abre(P + 1, "TabHabilitacoes")
+        AlunosTests.Abre(d, P + 1, "TabHabilitacoes")
         d.ClickCell("DGNotaFinalPorDisciplina", 0, "dgtNomeDisciplina")
         Assert.Equal({"Módulo 1", "Módulo 2", "Módulo 3"}, d.Grid("DGNotaPorModulo").Rows.Select(Function(x) x(0)))
 
@@ -135,7 +125,7 @@ Public Class AlunosHabilitacoesTests
     Public Sub ResultadosDaHabilitacaoGravados()
         Dim idAluno = AlunosTests.Aluno(d, "Joana " & S & " Jesus", P + 2)
         Dim hd = Habilitacao(idAluno, 12, 14, 15)
-        Abre(P + 2, "TabHabilitacoes")
+        AlunosTests.Abre(d, P + 2, "TabHabilitacoes")
         d.SetValue("txtMediaCurso", "15")
         d.SetValue("txtMediaAcessoEnsinoSuperior", "153")
         ' A school year that isn't four digits is stored empty.
@@ -162,7 +152,7 @@ Public Class AlunosHabilitacoesTests
         Dim idAluno = AlunosTests.Aluno(d, "Luis " & S & " Lopes", P + 3)
         Dim ficheiro = IO.Path.Combine(IO.Path.GetTempPath(), "certificado" & S & ".txt")
         IO.File.WriteAllText(ficheiro, "Certificado " & S)
-        Abre(P + 3, "TabDocumentos")
+        AlunosTests.Abre(d, P + 3, "TabDocumentos")
         Assert.Equal("JAdicionarFicheiros", d.Click("MenuDocumentos1.btNovo").Dialog)
         ' An impossible date is refused.
         d.SetValue("msktxtData", "31-02-2026")

@@ -22,12 +22,7 @@ Public Class AlunosMatriculaTests
 
     ' The student's Matrícula tab, and its "Situação" dialog (JAnularMatricula) open.
     Private Function Situacao(k As Integer) As Ecra
-        Assert.True(d.LogOn("admin", "admin").LoggedOn)
-        d.Click("LblAreaAdministrativa")
-        d.Click("lblAlunos")
-        d.SetValue("txtProcurar", CStr(P + k))
-        d.PressEnter("txtProcurar")
-        d.SelectTab("TabMatricula")
+        AlunosTests.Abre(d, P + k, "TabMatricula")
         Return d.Click("btAM")
     End Function
 

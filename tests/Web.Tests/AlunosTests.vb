@@ -70,11 +70,20 @@ Public Class AlunosTests
         Return turma
     End Function
 
-    Private Function Alunos() As Ecra
+    ' Alunos opened as the administrator (also by the other Alunos classes).
+    Friend Shared Function Alunos(d As Driver) As Ecra
         Dim e = d.LogOn("admin", "admin")
         Assert.True(e.LoggedOn AndAlso e.Errors.Count = 0, String.Join(" | ", e.Messages.Concat(e.Errors)))
         d.Click("LblAreaAdministrativa")
         Return d.Click("lblAlunos")
+    End Function
+
+    ' The student found by its process number in Alunos, on the given tab (also by the other Alunos classes).
+    Friend Shared Function Abre(d As Driver, processo As Integer, separador As String) As Ecra
+        Alunos(d)
+        d.SetValue("txtProcurar", CStr(processo))
+        d.PressEnter("txtProcurar")
+        Return d.SelectTab(separador)
     End Function
 
     Private Function Procura(texto As String) As Ecra
@@ -90,7 +99,7 @@ Public Class AlunosTests
     Public Sub ProcuraPorNumeroPorNomeESemResultado()
         Aluno(d, "Ana " & S & " Silva", P)
         Aluno(d, "Ana " & S & " Sousa", P + 1)
-        Dim e = Alunos()
+        Dim e = Alunos(d)
         Assert.Empty(e.Errors)
 
         Procura(CStr(P + 1))
@@ -111,7 +120,7 @@ Public Class AlunosTests
 
     <Fact>
     Public Sub NovoAlunoGravaDepoisDasValidacoesEGravaDeNovo()
-        Alunos()
+        Alunos(d)
         d.Click("ProcurarIdentificacao2.btNovo")
         d.SetValue("txtNome", "Bruno " & S)
         d.Click("msktxtDataNascimento")
@@ -183,7 +192,7 @@ Public Class AlunosTests
         Dim semTurma = Aluno(d, "Eva " & S & " Livre", P + 2)
         Dim idAluno = Aluno(d, "Eva " & S & " Lima", P + 3)
         Dim turma = Matricula(d, S, idAluno)
-        Alunos()
+        Alunos(d)
         Procura(CStr(P + 2))
         Dim e = d.Click("MenuIdentificacao1.btSige")
         d.Answer("Sim")
@@ -217,7 +226,7 @@ Public Class AlunosTests
         Dim idAluno = Aluno(d, "Xavier " & S & " Xisto", P + 14)
         Dim classe = d.Sql("GalmelioMISICnnStr", "INSERT INTO ClasseProfissaoMISI (Classe_Profissao) VALUES (@p0)", "Classe " & S)
         Dim prof = d.Sql("GalmelioMISICnnStr", "INSERT INTO Profissao_Misi (Profissao, Classe_Id) VALUES (@p0, @p1)", "Oficio " & S, classe)
-        Alunos()
+        Alunos(d)
         Dim e = Procura(CStr(P + 14))
         Assert.True(e.Dialog Is Nothing AndAlso e.Errors.Count = 0, e.Dialog & ": " & String.Join(" | ", e.Messages.Concat(e.Errors)))
         d.SelectTab("TabFiliacao")
@@ -242,7 +251,7 @@ Public Class AlunosTests
         Aluno(d, "Rui " & S & " Semdoc", P + 4)
         Dim idAluno = Aluno(d, "Rui " & S & " Reis", P + 5)
         d.Sql(I, "UPDATE I_IdentAluno SET Id_TipoDocIdent = 5, OutroDocIdent = @p0 WHERE Pk_IdentAluno = @p1", "8" & (P + 5), idAluno)
-        Alunos()
+        Alunos(d)
         Procura(CStr(P + 4))
         d.Click("MenuIdentificacao1.btResetPW")
         Dim e = d.Answer("Sim")
@@ -260,7 +269,7 @@ Public Class AlunosTests
     Public Sub ListaOsMatriculadosEAbreAMatriculaSemFaturacao()
         Dim idAluno = Aluno(d, "Ines " & S & " Matos", P + 6)
         Matricula(d, S, idAluno)
-        Alunos()
+        Alunos(d)
         Dim e = d.Click("ckbAlunosMatriculados")
         Assert.Equal("JResultadosDaPesquisa", e.Dialog)
         Dim g = d.Grid("DGResultados")
@@ -280,7 +289,7 @@ Public Class AlunosTests
         Dim idAluno = Aluno(d, "Luis " & S & " Lobo", P + 7)
         Matricula(d, S, idAluno)
         d.Sql(R, "DELETE FROM EquivEscalaoSIGE3 WHERE Fk_Escola = 1 AND AnoLectivo = 2026")
-        Alunos()
+        Alunos(d)
         d.Click("ProcurarIdentificacao2.btSige")
         Dim g = d.Grid("DGTurmas")
         d.SetCell("DGTurmas", g.Rows.FindIndex(Function(x) x(1) = "T" & S), "dgtSeleccionar", "True")
@@ -343,9 +352,7 @@ Public Class AlunosTests
     Public Sub MatriculaMostraOsModulosEAlteraASituacaoDeUm()
         Dim idAluno = Aluno(d, "Tiago " & S & " Teles", P + 12)
         MatriculaComHabilitacao(idAluno)
-        Alunos()
-        Procura(CStr(P + 12))
-        d.SelectTab("TabMatricula")
+        Abre(d, P + 12, "TabMatricula")
         Dim g = d.Grid("DGMatricula")
         Assert.Equal("Disciplina1 " & S, Assert.Single(g.Rows)(0))
         Assert.Equal("12", g.Cell(0, "dgtM112"))
@@ -364,9 +371,7 @@ Public Class AlunosTests
     Public Sub ConfiguraAsSituacoesPNPDosModulosDaMatricula()
         Dim idAluno = Aluno(d, "Vera " & S & " Valente", P + 13)
         MatriculaComHabilitacao(idAluno)
-        Alunos()
-        Procura(CStr(P + 13))
-        d.SelectTab("TabMatricula")
+        Abre(d, P + 13, "TabMatricula")
         Dim e = d.Click("MenuMatriculaNew1.Button1")
         Assert.Equal("JConfiguracaoHab", e.Dialog)
         ' A module with no situation of its own shows the enrolment line's (P).
@@ -385,9 +390,7 @@ Public Class AlunosTests
             Dim disc = d.Sql(R, "INSERT INTO C_Disciplina (NomeExtenso, Sigla) VALUES (@p0, @p1)", "Área" & k & " " & S, "A" & k & S)
             d.Sql(R, "INSERT INTO C_MatrizCurricular (Fk_Curso, Fk_Disciplina, Ativo, Ordem, MatrizOficial) VALUES (@p0, @p1, 1, @p2, 1)", curso, disc, k)
         Next
-        Alunos()
-        Procura(CStr(P + 9))
-        d.SelectTab("TabHabilitacoes")
+        Abre(d, P + 9, "TabHabilitacoes")
         Dim e = d.Click("MenuHabilitacoes1.btAdicionar")
         Assert.Equal("JCurriculos", e.Dialog)
         ' The first course's disciplines show as the dialog opens.
@@ -414,9 +417,7 @@ Public Class AlunosTests
         Dim linha = CInt(d.Query(R, "SELECT l.Pk_LinhaMatricula FROM M_LinhaMatricula l JOIN M_Matricula m ON m.Pk_Matricula = l.Fk_Matricula WHERE m.Fk_Aluno = @p0", idAluno).Rows(0)(0))
         Dim falta = d.Sql(R, "INSERT INTO LinhaMatriculaFalta (DataFalta, Fk_LinhaMatricula) VALUES ('2026-11-10', @p0)", linha)
         d.Sql(R, "INSERT INTO TempoTipoFalta (Fk_LinhaMatriculaFalta, Fk_TipoFalta, Tempo) VALUES (@p0, 1, 1)", falta)
-        Alunos()
-        Procura(CStr(P + 10))
-        d.SelectTab("tabFaltas")
+        Abre(d, P + 10, "tabFaltas")
         Dim g = d.Grid("DGFaltasPorDisciplina")
         Assert.Equal("Disciplina1 " & S, Assert.Single(g.Rows)(1))
 
@@ -435,7 +436,7 @@ Public Class AlunosTests
     Public Sub RegistaUmaVacinaDoAluno()
         Dim idAluno = Aluno(d, "Sara " & S & " Vaz", P + 11)
         Dim vacina = d.Sql(R, "INSERT INTO D_TipoVacina (Vacina, Obrigatoria) VALUES (@p0, 1)", "Tétano " & S)
-        Alunos()
+        Alunos(d)
         Procura(CStr(P + 11))
         Assert.Equal("JVacinasForm", d.Click("RegistoDadosAluno1.btNovo").Dialog)
         Dim e = d.Click("JVacinasForm.btGravar")
