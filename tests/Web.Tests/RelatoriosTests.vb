@@ -132,11 +132,14 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub R02_ComunicacaoDeFaltasATodosOsEncarregados_DatasTrocadasAvisa()
-        Dim t = Inicial()
+        Dim t As New TurmaComDados(d)
+        ' The DT attends on Tuesdays (3) in the school year's period 12.
+        d.Sql(Dados.REC, "UPDATE M_Turma SET DTDiaSemanaAtende = 3, Fk_TempoLectivoDTTempoAtende = 12 WHERE Pk_Turma = @p0", t.IdTurma)
+        Inicial(t:=t)
         Avisa(Intervalo("R02", "30-11-2026", "01-10-2026"), "A Data de Inicio não pode ser maior do que a Data de Fim.")
         Assert.Contains("Imprimir apenas Aluno(a) seleccionado(a)?", Datas("01-10-2026", "30-11-2026").Messages)
         SemErros(d.Answer("Não"))
-        Ficheiro("Comunicacao_Encarregados_Educacao.pdf", "EE Ana Costa " & t.S, "Ana Costa " & t.S)
+        Ficheiro("Comunicacao_Encarregados_Educacao.pdf", "EE Ana Costa " & t.S, "Ana Costa " & t.S, "DiaSemana: terça-feiraHoraAtendimento: 17:35 às 18:20 horas")
     End Sub
 
     <Fact>

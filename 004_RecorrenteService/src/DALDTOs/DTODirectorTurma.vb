@@ -6,20 +6,20 @@ Public Class DTODirectorTurma
     Private _Nome As String
     Private _DiaAtendimento As Integer
     Private _DiaAtendimentoTexto As String
+    Private _FK_TempoAtendimento As Integer
     Private _HoraAtendimento As String
-    Private _Professor As Object
 #End Region
 
 #Region "Construtores"
     Public Sub New()
     End Sub
-    Public Sub New(ByVal FK_Professor As Integer, ByVal Nome As String, ByVal DiaAtendimento As Integer, ByVal DiaAtendimentoTexto As String, ByVal HoraAtendimento As String, ByVal Professor As Object)
+    Public Sub New(ByVal FK_Professor As Integer, ByVal Nome As String, ByVal DiaAtendimento As Integer, ByVal DiaAtendimentoTexto As String, ByVal FK_TempoAtendimento As Integer, ByVal HoraAtendimento As String)
         Me._FK_Professor = FK_Professor
         Me._Nome = Nome
         Me._DiaAtendimento = DiaAtendimento
         Me._DiaAtendimentoTexto = DiaAtendimentoTexto
+        Me._FK_TempoAtendimento = FK_TempoAtendimento
         Me._HoraAtendimento = HoraAtendimento
-        Me._Professor = Professor
     End Sub
 #End Region
 
@@ -56,20 +56,20 @@ Public Class DTODirectorTurma
             Me._DiaAtendimentoTexto = value
         End Set
     End Property
+    Public Property FK_TempoAtendimento() As Integer
+        Get
+            Return Me._FK_TempoAtendimento
+        End Get
+        Set(ByVal value As Integer)
+            Me._FK_TempoAtendimento = value
+        End Set
+    End Property
     Public Property HoraAtendimento() As String
         Get
             Return Me._HoraAtendimento
         End Get
         Set(ByVal value As String)
             Me._HoraAtendimento = value
-        End Set
-    End Property
-    Public Property Professor() As Object
-        Get
-            Return Me._Professor
-        End Get
-        Set(ByVal value As Object)
-            Me._Professor = value
         End Set
     End Property
 #End Region
