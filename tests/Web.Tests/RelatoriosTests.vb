@@ -56,8 +56,8 @@ Public Class TurmaComDados
                 Dados.ModuloHab(d, hd(k), 1, n, If(a = 2 And k = 0, 7, 6), "2026-11-20")
             Next
         Next
-        ' Absences: Ana 2 unjustified and 1 justified in Portuguese, Bruno 1 unjustified in each discipline.
-        For Each f In {(0, "2026-10-05", 1, 1), (0, "2026-10-05", 2, 1), (0, "2026-10-06", 1, 4), (2, "2026-10-07", 1, 1), (3, "2026-11-09", 1, 1)}
+        ' Absences: Ana 2 unjustified and 1 justified in Portuguese and 1 material in Mathematics, Bruno 1 unjustified in each discipline.
+        For Each f In {(0, "2026-10-05", 1, 1), (0, "2026-10-05", 2, 1), (0, "2026-10-06", 1, 4), (1, "2026-10-06", 2, 2), (2, "2026-10-07", 1, 1), (3, "2026-11-09", 1, 1)}
             Dados.Falta(d, IdLinha(f.Item1), f.Item2, f.Item3, f.Item4)
         Next
         d.Sql(R, "INSERT INTO MatriculaComportamentoAluno (Comportamento, Data, Fk_Disciplina, Fk_Matricula, Fk_Professor, Fk_Turma, Grau) VALUES (@p0, '2026-10-05', @p1, @p2, @p3, @p4, '1')",
@@ -110,7 +110,7 @@ Public Class RelatoriosTests
     Public Sub R07_MapaDeFaltasAnualComAsFaltasPorDisciplina()
         Dim t = Inicial()
         SemErros(Imprime("R07"))
-        Ficheiro("Mapa_Faltas_Anual.pdf", "Disc2: " & t.Disciplinas(1), "NomeAluno: Ana Costa " & t.S & " | FI1: 2 | FJ1: 0", "NomeAluno: Bruno Dias " & t.S & " | FI1: 1 | FJ1: 0 | FI2: 1")
+        Ficheiro("Mapa_Faltas_Anual.pdf", "Disc2: " & t.Disciplinas(1), "NomeAluno: Ana Costa " & t.S & " | FI1: 2 | FJ1: 1 | FI2: 0 | FJ2: 0", "NomeAluno: Bruno Dias " & t.S & " | FI1: 1 | FJ1: 0 | FI2: 1")
     End Sub
 
     <Fact>
@@ -193,7 +193,7 @@ Public Class RelatoriosTests
     Public Sub R10_MapaDeFaltasComMedidasCorrectivasNoEstatutoDoAluno()
         Dim t = Inicial("lblEstatutoAluno")
         SemErros(Intervalo("R10", "01-10-2026"))
-        Ficheiro("Mapa_Faltas_Medidas_Correctivas.pdf", "Disc1: " & t.Disciplinas(0), "NomeAluno: Ana Costa " & t.S & " | FI1: 2", "NomeAluno: Bruno Dias " & t.S & " | FI1: 1 | FJ1: 0 | FI2: 1")
+        Ficheiro("Mapa_Faltas_Medidas_Correctivas.pdf", "Disc1: " & t.Disciplinas(0), "NomeAluno: Ana Costa " & t.S & " | FI1: 2 | FJ1: 1 | FI2: 0 | FJ2: 0", "NomeAluno: Bruno Dias " & t.S & " | FI1: 1 | FJ1: 0 | FI2: 1")
     End Sub
 
     <Fact>

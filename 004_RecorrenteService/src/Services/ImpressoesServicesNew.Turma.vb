@@ -137,7 +137,7 @@ Partial Public Class ImpressoesServicesNew
                 Dim idDisciplina As Integer = CInt(Val(Split(disc, "#")(0)))
                 Dim doAluno = faltas.AsEnumerable.Where(Function(r) r.Try("Fk_Matricula", 0) = a.IDMatricula AndAlso idDisciplina <> 0 AndAlso r.Try("Fk_Disciplina", 0) = idDisciplina).ToList
                 Dim fi As Integer = doAluno.Where(Function(r) r.Try("Fk_TipoFalta", 0) = 1).Count
-                Dim fj As Integer = doAluno.Where(Function(r) r.Try("Fk_TipoFalta", 0) = 2).Count
+                Dim fj As Integer = doAluno.Where(Function(r) r.Try("Fk_TipoFalta", 0) = 4).Count
                 valores.Add(fi)
                 valores.Add(fj)
                 total += fi + fj
