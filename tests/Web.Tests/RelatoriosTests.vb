@@ -146,7 +146,7 @@ Public Class RelatoriosTests
     Public Sub R11_MapaDeFaltasDoIntervalo()
         Dim t = Inicial()
         SemErros(Intervalo("R11", "01-10-2026", "30-11-2026"))
-        Ficheiro("Mapa_Faltas_Medidas_Correctivas.pdf", "Ana Costa " & t.S, t.Disciplinas(0))
+        Ficheiro("Mapa_Faltas_Medidas_Correctivas.pdf", "Nome: Ana Costa " & t.S & " | FI1: 2 | FJ1: 1 | FM1: - | FD1: - | FI2: - | FJ2: - | FM2: 1 | FD2: -", t.Disciplinas(0))
     End Sub
 
     <Fact>

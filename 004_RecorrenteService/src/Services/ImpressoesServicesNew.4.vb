@@ -87,12 +87,12 @@ Namespace Services
 
                     If rows.Length <> 0 Then
 
-                        ' Each row is counted by type code 1 to 4. Rows with any other code,
-                        ' including those without an absence, add to none of the four counts.
+                        ' Each row is counted by its TipoFalta code: I 1, J 4, M 2, D 3. Rows with any
+                        ' other code, including those without an absence, add to none of the four counts.
                         Dim faltasIn As Integer = rows.Where(Function(x) (CType(x(TempoTipoFaltum.Columns.Fk_TipoFalta), Integer) = 1)).Count
-                        Dim faltasJust As Integer = rows.Where(Function(x) (CType(x(TempoTipoFaltum.Columns.Fk_TipoFalta), Integer) = 2)).Count
-                        Dim faltasMat As Integer = rows.Where(Function(x) (CType(x(TempoTipoFaltum.Columns.Fk_TipoFalta), Integer) = 3)).Count
-                        Dim faltasDiss As Integer = rows.Where(Function(x) (CType(x(TempoTipoFaltum.Columns.Fk_TipoFalta), Integer) = 4)).Count
+                        Dim faltasJust As Integer = rows.Where(Function(x) (CType(x(TempoTipoFaltum.Columns.Fk_TipoFalta), Integer) = 4)).Count
+                        Dim faltasMat As Integer = rows.Where(Function(x) (CType(x(TempoTipoFaltum.Columns.Fk_TipoFalta), Integer) = 2)).Count
+                        Dim faltasDiss As Integer = rows.Where(Function(x) (CType(x(TempoTipoFaltum.Columns.Fk_TipoFalta), Integer) = 3)).Count
 
                         ' The constructor takes the counts in the order Mat, Diss, In, Just, which
                         ' differs from the order they are counted in.
