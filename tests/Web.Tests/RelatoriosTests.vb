@@ -225,23 +225,25 @@ Public Class RelatoriosTests
     Public Sub R17_PautaDeAvaliacaoDaDisciplinaNoPeriodo()
         Dim t As New TurmaComDados(d)
         ' A 10th-year class (Fk_Ano 14) prints, in the 1st period, module 1 of a discipline with six modules in the
-        ' qualification record: Ana's Portuguese gets modules 2 to 6.
+        ' qualification record: Ana's disciplines get modules 2 to 6.
         d.Sql(Dados.REC, "UPDATE M_Turma SET Fk_Ano = 14 WHERE Pk_Turma = @p0", t.IdTurma)
-        ' Bruno's Portuguese has three modules: the period's module (1) is printed.
+        ' Bruno's have three modules: the period's module (1) is printed.
         For a = 0 To 1
-            Dim hd = d.Query(Dados.REC, "SELECT d.Pk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplina d JOIN HabilitacoesRecorrente h ON h.Pk_HabilitacoesRecorrente = d.Fk_HabilitacoesRecorrente WHERE h.Fk_Aluno = @p0 AND d.Fk_Disciplina = @p1", t.IdAluno(a), t.IdDisciplina(0)).Rows(0)(0)
-            For m = 2 To If(a = 0, 6, 3)
-                Dados.ModuloHab(d, CInt(hd), m, 0, 6)
+            For Each hd As DataRow In d.Query(Dados.REC, "SELECT d.Pk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplina d JOIN HabilitacoesRecorrente h ON h.Pk_HabilitacoesRecorrente = d.Fk_HabilitacoesRecorrente WHERE h.Fk_Aluno = @p0", t.IdAluno(a)).Rows
+                For m = 2 To If(a = 0, 6, 3)
+                    Dados.ModuloHab(d, CInt(hd(0)), m, 0, 6)
+                Next
             Next
         Next
         Turmas(t)
         Assert.Equal("JConfiguraImpR17", Imprime("R17").Dialog)
         Avisa(d.Click("BtImprimir"), "Tem que selecionar uma disciplina.")
-        SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(0)))
+        ' Mathematics, the second discipline of the record: its grades, not Portuguese's.
+        SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(1)))
         SemErros(d.SetValue("cmbPeriodo", "1º Período"))
         SemErros(d.Click("BtImprimir"))
-        Ficheiro("PautaDeAvaliacao.pdf", "Periodo: 1º Período", "Disciplina: " & t.Disciplinas(0), "Numero: 1 | Nome: Ana Costa " & t.S & " | Classificacao: 14,00 | Faltas: 3 | Modulo: 1",
-                 "Numero: 2 | Nome: Bruno Dias " & t.S & " | Classificacao: 11,00 | Faltas: 1 | Modulo: 1")
+        Ficheiro("PautaDeAvaliacao.pdf", "Periodo: 1º Período", "Disciplina: " & t.Disciplinas(1), "Numero: 1 | Nome: Ana Costa " & t.S & " | Classificacao: 12,00 | Faltas: 1 | Modulo: 1",
+                 "Numero: 2 | Nome: Bruno Dias " & t.S & " | Classificacao: 8,00 | Faltas: 1 | Modulo: 1")
     End Sub
 
     <Fact>

@@ -130,11 +130,11 @@ Partial Public Class ImpressoesServicesNew
             ' its name without a Nothing check.
             Dim aluno As GalmelioDal.DALIDENT.IdentAluno = lAlunos.Find(Function(x) x.PkIdentAluno = fk_aluno)
             ' Only the first habilitation found for the student is used, and the next lookup
-            ' likewise takes its first discipline row. Neither list is filtered by disc.
+            ' takes its row of disc's discipline.
             Dim hAluno As DAL.HabilitacoesRecorrente = lHabilitacoes.Find(Function(x) x.FkAluno = fk_aluno)
 
             If hAluno Is Nothing Then Continue For
-            Dim habDisciplina As DAL.HabilitacoesRecorrenteDisciplina = lHabDisciplinas.Find(Function(x) x.FkHabilitacoesRecorrente = hAluno.PkHabilitacoesRecorrente)
+            Dim habDisciplina As DAL.HabilitacoesRecorrenteDisciplina = lHabDisciplinas.Find(Function(x) x.FkHabilitacoesRecorrente = hAluno.PkHabilitacoesRecorrente AndAlso x.Fk_Disciplina = disc.IDDisciplina)
 
             If habDisciplina Is Nothing Then Continue For
             ' FindAll gives an empty list rather than Nothing when no module rows match. An empty
