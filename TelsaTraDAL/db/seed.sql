@@ -62,7 +62,8 @@ INSERT INTO ModuloDisciplina (Fk_MatrizCurricular, Fk_ModuloCurricular)
 
 -- The MISI look-ups the identification, guardian and school screens fill their combos from (a few rows each;
 -- a municipality's code starts with its district's, a parish's with its municipality's; district, municipality and
--- parish keys are their codes, as the guardian screen selects them by code), in Misi and, where
+-- parish keys are their codes, as the guardian screen selects them by code; kinship 9, education 13, profession 9998 and
+-- job situation 8 are the codes the program gives a student who is his own guardian), in Misi and, where
 -- the program's own SQL reads them there, in Recorrente.
 USE Misi;
 INSERT IGNORE INTO Distritos_Misi (Pk_Distritos_Misi, CodDist, Distrito) VALUES (11, '11', 'Lisboa'), (13, '13', 'Porto'), (6, '06', 'Coimbra');
@@ -70,19 +71,19 @@ INSERT IGNORE INTO Concelhos_Misi (Pk_ConcelhosMISI, CodConc, Concelho) VALUES (
 INSERT IGNORE INTO Freguesias_Misi (Pk_FreguesiasMISI, CodFreg, Freguesia) VALUES
   (110601, '110601', 'Arroios'), (110602, '110602', 'Avenidas Novas'), (131201, '131201', 'Bonfim'), (60301, '060301', 'Sé Nova');
 INSERT IGNORE INTO Nacionalidade_Misi (Pk_Nacionalidade_Misi, Nacionalidade, Sigla) VALUES (1, 'Portuguesa', 'PT'), (2, 'Brasileira', 'BR'), (3, 'Espanhola', 'ES');
-INSERT IGNORE INTO Parentesco_Misi (Pk_Parentesco_Misi, Parentesco) VALUES (1, 'Pai'), (2, 'Mãe'), (3, 'Próprio'), (4, 'Avô/Avó'), (5, 'Outro');
+INSERT IGNORE INTO Parentesco_Misi (Pk_Parentesco_Misi, Parentesco) VALUES (1, 'Pai'), (2, 'Mãe'), (3, 'Irmão/Irmã'), (4, 'Avô/Avó'), (5, 'Outro'), (9, 'Próprio');
 INSERT IGNORE INTO FormacaoAcademica_Misi (Pk_FormacaoAcademica_Misi, CodFormacao, FormacaoAcademica) VALUES
   (1, '1', '1.º ciclo do ensino básico'), (2, '2', '2.º ciclo do ensino básico'), (3, '3', '3.º ciclo do ensino básico'),
-  (4, '4', 'Ensino secundário'), (5, '5', 'Licenciatura');
+  (4, '4', 'Ensino secundário'), (5, '5', 'Licenciatura'), (13, '13', 'Sem informação');
 INSERT IGNORE INTO ClasseProfissaoMISI (Pk_ClasseProfissaoMISI, Classe_Profissao) VALUES
   (1, 'Especialistas das atividades intelectuais e científicas'), (2, 'Pessoal administrativo'), (3, 'Trabalhadores dos serviços pessoais e vendedores');
 INSERT IGNORE INTO Profissao_Misi (Pk_ProfissaoMISI, Classe_Id, CodProf, Profissao) VALUES
-  (1, 1, '2341', 'Professor do ensino básico'), (2, 2, '4110', 'Empregado de escritório'), (3, 3, '5223', 'Vendedor em loja');
+  (1, 1, '2341', 'Professor do ensino básico'), (2, 2, '4110', 'Empregado de escritório'), (3, 3, '5223', 'Vendedor em loja'), (9998, NULL, '9998', 'Sem informação');
 INSERT IGNORE INTO ProfissoesExemplosMISI (Pk_ProfissoesExemplosMISI, Fk_ProfissaoMISI, Profissao) VALUES
   (1, 1, 'Professor primário'), (2, 2, 'Escriturário'), (3, 3, 'Caixeiro');
 INSERT IGNORE INTO SituacaoEmprego_Misi (Pk_SituacaoEmprego_Misi, CodSitEmp, SituacaoEmp, SituacaoEmprego) VALUES
   (1, '1', 'Empregado por conta de outrem', 'Empregado por conta de outrem'), (2, '2', 'Empregado por conta própria', 'Empregado por conta própria'),
-  (3, '3', 'Desempregado', 'Desempregado'), (4, '4', 'Estudante', 'Estudante'), (5, '5', 'Reformado', 'Reformado');
+  (3, '3', 'Desempregado', 'Desempregado'), (4, '4', 'Estudante', 'Estudante'), (5, '5', 'Reformado', 'Reformado'), (8, '8', 'Sem informação', 'Sem informação');
 INSERT IGNORE INTO SistemaSaude (Pk_SistemaSaude, Nome, SistemaSaude) VALUES (1, 'Serviço Nacional de Saúde', 'Serviço Nacional de Saúde'), (2, 'ADSE', 'ADSE');
 INSERT IGNORE INTO NivelEnsino (Pk_NivelEnsino, Designacao) VALUES
   (1, 'Pré-escolar'), (2, '1.º ciclo'), (3, '2.º ciclo'), (4, '3.º ciclo'), (5, 'Ensino secundário');

@@ -392,20 +392,30 @@ Public Class TurmasTests
 
     <Fact>
     Public Sub Matriculas_DadosDoEncarregadoComAProfissaoEscolhida()
-        Dim idAluno = Aluno("Rui " & t).Id
+        Dim rui = Aluno("Rui " & t)
         ' The mother has a name, a birthplace, a parish of residence (Arroios), an education and a profession but no NIF.
-        d.Sql("IdentCnnStr", "UPDATE I_IdentAluno SET Mae = @p0, Id_Nacionalidade_Mae = 1, Id_Naturalidade_Mae = 1, Codigo_Nivel_Mae = '4', Codigo_Socio_Mae = '1', Id_Freguesia_Residencia = 110601, Id_Codigo_Postal = 1 WHERE Pk_IdentAluno = @p1", "Mãe " & t, idAluno)
-        Dim turma = Me.Turma("Física " & t, "10E" & t)
-        Dim mat = Dados.Matricula(d, idAluno, 1, Nothing, {CInt(Um("SELECT t.Pk_OfertaTurno FROM OfertaTurno t JOIN OfertaCurricular o ON o.Pk_OfertaCurricular = t.Fk_OfertaCurricular WHERE o.Fk_Turma = @p0", turma))}, 6).Id
-        Escolhe("10E" & t)
+        d.Sql("IdentCnnStr", "UPDATE I_IdentAluno SET Mae = @p0, Id_Nacionalidade_Mae = 1, Id_Naturalidade_Mae = 1, Codigo_Nivel_Mae = '4', Codigo_Socio_Mae = '1', Id_Freguesia_Residencia = 110601, Id_Codigo_Postal = 1 WHERE Pk_IdentAluno = @p1", "Mãe " & t, rui.Id)
+        Me.Turma("Física " & t, "10E" & t)
         d.SelectTab("tabMatriculas")
+        d.Click("btMatricular")
+        d.SetValue("txtProcesso", CStr(rui.Processo))
+        d.PressEnter("txtProcesso")
+        d.SetCell("DGDisciplinas", 0, "dgtSituacao", "P")
+        Assert.Empty(d.Click("BtGravar").Errors)
 
+        ' The enrolment's own guardian is the student himself, with the codes the program gives him.
         Assert.Equal("JEncarregadoEduNew", d.ClickCell("DG", 0, "dgtEditarEd").Dialog)
+        Dim combos = {"CmbParentescoEncarregadoEducacao", "CmbFormacaoAcademica", "CmbProfissao", "CmbSituacaoEmprego"}
+        Assert.Equal({"Próprio", "Sem informação", "Sem informação", "Sem informação"}, combos.Select(Function(c) d.Value(c).Text))
         Dim e = d.SetValue("CmbParentescoEncarregadoEducacao", "Mãe")
         Assert.Empty(e.Errors)
         Assert.Equal("Mãe " & t, d.Value("TxtNomeEncarregadoEducacao").Text)
         Assert.Equal("", d.Value("TxtNIF").Text)
         Assert.Equal({"Lisboa", "Lisboa", "Arroios"}, {"CmbDistrito", "CmbConcelho", "CmbFreguesia"}.Select(Function(c) d.Value(c).Text))
+        ' "Próprio" fills in the student's own data.
+        Assert.Empty(d.SetValue("CmbParentescoEncarregadoEducacao", "Próprio").Errors)
+        Assert.Equal({"Rui " & t, "Sem informação", "Sem informação", "Sem informação"}, {"TxtNomeEncarregadoEducacao"}.Concat(combos.Skip(1)).Select(Function(c) d.Value(c).Text))
+        d.SetValue("CmbParentescoEncarregadoEducacao", "Mãe")
         e = d.Click("BtGravar")
         Assert.Contains("Não indicou a Situação no Emprego do Encarregado de Educação", String.Join(" ", e.Messages))
         d.Answer("OK")
@@ -424,7 +434,7 @@ Public Class TurmasTests
         Assert.Empty(e.Errors)
         Assert.True(e.Dialog Is Nothing, String.Join(" | ", e.Messages))
 
-        Dim ee = d.Query(R, "SELECT e.Nome, e.Tipo, e.Fk_Profissao, e.Fk_Freguesia, m.TemComputador, m.Fk_ContratoME, m.Observacoes FROM M_Matricula m JOIN EncarregadoEducacao e ON e.Pk_EncarregadoEducacao = m.EncarregadoEducacao WHERE m.Pk_Matricula = @p0", mat).Rows(0)
+        Dim ee = d.Query(R, "SELECT e.Nome, e.Tipo, e.Fk_Profissao, e.Fk_Freguesia, m.TemComputador, m.Fk_ContratoME, m.Observacoes FROM M_Matricula m JOIN EncarregadoEducacao e ON e.Pk_EncarregadoEducacao = m.EncarregadoEducacao WHERE m.Fk_Aluno = @p0", rui.Id).Rows(0)
         Assert.Equal({"Mãe " & t, "2", "2", "110601", "True", "3", "Obs " & t}, ee.ItemArray.Select(Function(x) CStr(x)))
     End Sub
 
