@@ -316,6 +316,8 @@ Public Class TurmasTests
     <Fact>
     Public Sub Horarios_SemanaDeSegundaASabadoSalasENavegacao()
         Turma("Química " & t, "10H" & t)
+        d.SelectTab("tabCurriculo")
+        d.SetCell("DGSeleccaoDisciplinaAdicionarProfessor", 0, "dgtTurnos", "2")
         d.SelectTab("tabHorarios")
         Dim g = d.Grid("DGHorarioPorTurma")
         Dim segunda = Dia(d.Value("lblDataInicioHorario").Text)
@@ -330,6 +332,8 @@ Public Class TurmasTests
 
         ' A room saved in JListagemSalas is offered in the timetable's room list.
         Assert.Equal("JListagemDisciplinas", d.ClickCell("DGHorarioPorTurma", 0, "dgtDisciplina_2F", True).Dialog)
+        ' A discipline of two shifts is offered whole and by shift.
+        Assert.Equal({"Química " & t & " (T. Turnos)", "Química " & t & " (T1)", "Química " & t & " (T2)"}, d.Grid("DGDisciplinas").Rows.Select(Function(r) r(2)))
         Assert.Equal("JListagemSalas", d.Click("btSala").Dialog)
         d.Click("btNovaSala")
         Dim nova = d.Grid("DGSalas").Rows.Count - 1

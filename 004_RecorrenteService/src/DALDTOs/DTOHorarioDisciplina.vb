@@ -6,7 +6,7 @@ Public Class DTOHorarioDisciplina
     Private _FK_Turma As Integer
     Private _FK_Disciplina As Integer
     Private _NomeExtenso As String
-    Private _Turno As String
+    Private _NomeAbreviado As String
     Private _FK_Sala As Integer
     Private _FK_MatrizCurricular As Integer
     Private _NumeroTurno As Integer
@@ -17,12 +17,12 @@ Public Class DTOHorarioDisciplina
 #Region "Construtores"
     Public Sub New()
     End Sub
-    Public Sub New(ByVal Seleccionada As Boolean, ByVal FK_Turma As Integer, ByVal FK_Disciplina As Integer, ByVal NomeExtenso As String, ByVal Turno As String, ByVal FK_Sala As Integer, ByVal FK_MatrizCurricular As Integer, ByVal NumeroTurno As Integer, ByVal Pk_OfertaTurno As Integer, ByVal FK_OfertaCurricular As Integer)
+    Public Sub New(ByVal Seleccionada As Boolean, ByVal FK_Turma As Integer, ByVal FK_Disciplina As Integer, ByVal NomeAbreviado As String, ByVal NomeExtenso As String, ByVal FK_Sala As Integer, ByVal FK_MatrizCurricular As Integer, ByVal NumeroTurno As Integer, ByVal Pk_OfertaTurno As Integer, ByVal FK_OfertaCurricular As Integer)
         Me._Seleccionada = Seleccionada
         Me._FK_Turma = FK_Turma
         Me._FK_Disciplina = FK_Disciplina
         Me._NomeExtenso = NomeExtenso
-        Me._Turno = Turno
+        Me._NomeAbreviado = NomeAbreviado
         Me._FK_Sala = FK_Sala
         Me._FK_MatrizCurricular = FK_MatrizCurricular
         Me._NumeroTurno = NumeroTurno
@@ -64,12 +64,12 @@ Public Class DTOHorarioDisciplina
             Me._NomeExtenso = value
         End Set
     End Property
-    Public Property Turno() As String
+    Public Property NomeAbreviado() As String
         Get
-            Return Me._Turno
+            Return Me._NomeAbreviado
         End Get
         Set(ByVal value As String)
-            Me._Turno = value
+            Me._NomeAbreviado = value
         End Set
     End Property
     Public Property FK_Sala() As Integer
