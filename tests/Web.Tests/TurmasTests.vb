@@ -343,7 +343,10 @@ Public Class TurmasTests
         d.Click("btnGravar")
         Assert.Equal("Sala " & t, Um("SELECT Sala FROM Sala WHERE Abreviatura = @p0", "S" & t))
         d.Click("btSala")
-        Assert.Contains("S" & t, d.Grid("DGSalas").Rows.Select(Function(r) r(0)))
+        ' Listed with its name, it keeps it when the list is saved again.
+        Assert.Contains({"S" & t, "Sala " & t}, d.Grid("DGSalas").Rows)
+        d.Click("btnGravar")
+        Assert.Equal("Sala " & t, Um("SELECT Sala FROM Sala WHERE Abreviatura = @p0", "S" & t))
     End Sub
 
     ''' <summary>A student of the school with a qualification (the program enrols only those).</summary>

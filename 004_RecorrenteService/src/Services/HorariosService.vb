@@ -92,7 +92,7 @@ Public Class HorariosService
             .OrderAsc(DALIDENT.Sala.Columns.Abreviatura) _
             .ExecuteAsCollection(Of DALIDENT.SalaCollection)()
         For Each sala In salas
-            Lista.Add(New DALDTOs.DTOHorarioSala(sala.Pk_Sala, sala.Abreviatura, sala.Abreviatura))
+            Lista.Add(New DALDTOs.DTOHorarioSala(sala.Pk_Sala, sala.Abreviatura, sala.SalaX))
         Next
 
         Return Lista
