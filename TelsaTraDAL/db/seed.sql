@@ -32,7 +32,7 @@ INSERT IGNORE INTO Ident.D_NomeAnoEscolar (Pk_NomeAnoEscolar, Designacao, FK_Niv
 
 -- The official course catalogue (CursoOficial = 1) that Cursos › "+" copies (CursoServiceNew.CriaCurso) and the
 -- non-attendance configuration takes disciplines and export codes from (CriaCursoNP): courses, their disciplines
--- (matrices, training component), three years of distribution each and the modules 1-9 of every matrix.
+-- (matrices, training component), three years of distribution each (weekly loads in minutes) and the modules 1-9 of every matrix.
 INSERT IGNORE INTO ComponenteFormacao (Pk_ComponenteFormacao, Designacao) VALUES (1, 'Formação Geral'), (2, 'Formação Específica');
 INSERT IGNORE INTO C_ModuloCurricular (Pk_ModuloCurricular, Codigo, Designacao, Numero) VALUES
   (1, 'M1', 'Módulo 1', 1), (2, 'M2', 'Módulo 2', 2), (3, 'M3', 'Módulo 3', 3), (4, 'M4', 'Módulo 4', 4), (5, 'M5', 'Módulo 5', 5),
@@ -54,7 +54,7 @@ INSERT IGNORE INTO C_MatrizCurricular (Pk_MatrizCurricular, Ativo, CargaHorariaT
   (10, 1, 12, 2, 2, 7, 0, 3, 1, 4, 1), (11, 1, 9, 2, 2, 8, 0, 3, 1, 5, 1),
   (12, 1, 3, 1, 3, 1, 0, 3, 1, 1, 1), (13, 1, 3, 1, 3, 2, 0, 3, 1, 2, 0), (14, 1, 3, 2, 3, 4, 0, 3, 1, 3, 1);
 INSERT INTO C_DistribuicaoCurricular (Ano, CargaHorariaMaxima, Fk_Escola, Fk_MatrizCurricular, Ordem)
-  SELECT a.n, m.CargaHorariaTotal DIV 3, 1, m.Pk_MatrizCurricular, a.n FROM C_MatrizCurricular m
+  SELECT a.n, m.CargaHorariaTotal DIV 3 * 90, 1, m.Pk_MatrizCurricular, a.n FROM C_MatrizCurricular m
   CROSS JOIN (SELECT 1 n UNION SELECT 2 UNION SELECT 3) a WHERE m.Pk_MatrizCurricular <= 14 ORDER BY m.Pk_MatrizCurricular, a.n;
 INSERT INTO ModuloDisciplina (Fk_MatrizCurricular, Fk_ModuloCurricular)
   SELECT m.Pk_MatrizCurricular, c.Pk_ModuloCurricular FROM C_MatrizCurricular m CROSS JOIN C_ModuloCurricular c

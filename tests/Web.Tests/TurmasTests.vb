@@ -290,6 +290,16 @@ Public Class TurmasTests
         Assert.Equal({"Inglês " & t}, d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Rows.Select(Function(r) r(0)))
         Assert.Equal(0, d.Query(R, "SELECT 1 FROM OfertaCurricular WHERE Pk_OfertaCurricular = @p0", portugues).Rows.Count)
 
+        ' A class of a course copied from the catalogue (Cursos › "+", named after this test): Português's 270 weekly minutes.
+        Abre("LblCursos")
+        d.Click("BtNovo")
+        d.SetValue("CmbCurso", "Ciências e Tecnologias")
+        Assert.Empty(d.Click("BtGravar").Errors)
+        d.Sql(R, "UPDATE Curso SET Nome = @p0 WHERE Pk_Curso = @p1", "CT " & t, Um("SELECT MAX(Pk_Curso) FROM Curso WHERE Nome = 'Ciências e Tecnologias' AND CursoOficial = 0"))
+        Abre("LblTurmas")
+        NovaTurma("CT " & t, "10G" & t)
+        d.SelectTab("tabCurriculo")
+        Assert.Equal({"Português", CStr(Math.Ceiling(270 / minutos))}, d.Grid("DGSeleccaoDisciplinaAdicionarProfessor").Rows(0).Take(2))
     End Sub
 
     ''' <summary>"+" of the Curriculo tab: a discipline put in the course's matrix after the class was made, and one of another course.</summary>
