@@ -245,6 +245,11 @@ Public Class AlunosTests
         Assert.Contains("Dados gravados com sucesso.", d.Click("MenuIdentificacao1.btGravar").Messages)
         d.Answer("OK")
         Assert.Equal(prof, Linha(I, "SELECT Codigo_Socio_Pai FROM I_IdentAluno WHERE Pk_IdentAluno = @p0", idAluno)(0))
+
+        ' Saved with Filiação shown (its NIFs left blank), the student is found and opens again.
+        e = Procura(CStr(P + 14))
+        Assert.True(e.Errors.Count = 0, String.Join(" | ", e.Errors))
+        Assert.Equal("Xavier " & S & " Xisto", d.Value("txtNome").Text)
     End Sub
     <Fact>
     Public Sub RepoeOLoginDoAlunoNoSite()
