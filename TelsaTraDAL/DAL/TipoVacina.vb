@@ -1,5 +1,7 @@
 ' Table D_TipoVacina of the Recorrente database, an ActiveRecord over the SubSonic stand-in: TableInfo names the table,
-' its provider and its key; the table's columns are the properties below.
+' its provider and its key; the table's columns are the properties below. Only the identification migration
+' (MigradorIdentificacao) reads this older copy: the vaccine types live in Ident (GalmelioDal.DALIDENT.TipoVacina), and
+' the schema (db/) holds them there only.
 Imports SubSonic
 
 Namespace DAL

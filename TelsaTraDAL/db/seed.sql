@@ -29,6 +29,10 @@ INSERT IGNORE INTO D_NomeAnoEscolar (Pk_NomeAnoEscolar, Designacao) VALUES
   (10, '10'), (11, '11'), (12, '12'), (14, '10'), (15, '11'), (16, '12');
 INSERT IGNORE INTO Ident.D_NomeAnoEscolar (Pk_NomeAnoEscolar, Designacao, FK_NivelEnsino) VALUES
   (10, '10', 5), (11, '11', 5), (12, '12', 5), (14, '10', 5), (15, '11', 5), (16, '12', 5);
+-- The vaccine types, in Ident (their one home: the vaccine dialog's list and the student's vaccines read them there);
+-- Obrigatoria is the "Obrigatória" column of the student's vaccines.
+INSERT IGNORE INTO Ident.D_TipoVacina (Pk_TipoVacina, Vacina, Obrigatoria) VALUES
+  (1, 'Tétano e difteria (Td)', 1), (2, 'Sarampo, parotidite epidémica e rubéola (VASPR)', 0), (3, 'Hepatite B (VHB)', 0);
 
 -- The official course catalogue (CursoOficial = 1) that Cursos › "+" copies (CursoServiceNew.CriaCurso) and the
 -- non-attendance configuration takes disciplines and export codes from (CriaCursoNP): courses, their disciplines

@@ -440,7 +440,7 @@ Public Class AlunosTests
     <Fact>
     Public Sub RegistaUmaVacinaDoAluno()
         Dim idAluno = Aluno(d, "Sara " & S & " Vaz", P + 11)
-        Dim vacina = d.Sql(R, "INSERT INTO D_TipoVacina (Vacina, Obrigatoria) VALUES (@p0, 1)", "Tétano " & S)
+        Dim vacina = d.Sql(I, "INSERT INTO D_TipoVacina (Vacina, Obrigatoria) VALUES (@p0, 1)", "Tétano " & S)
         Alunos(d)
         Procura(CStr(P + 11))
         Assert.Equal("JVacinasForm", d.Click("RegistoDadosAluno1.btNovo").Dialog)
@@ -458,5 +458,10 @@ Public Class AlunosTests
         d.Answer("OK")
         Dim v = Linha(I, "SELECT Id_Vacina, Ultima_Dose FROM I_BoletimVacinas WHERE Id_Aluno = @p0", idAluno)
         Assert.Equal(vacina, v("Id_Vacina"))
+
+        ' Reopened, the student's vaccine shows its name and that it is obligatory.
+        Procura(CStr(P + 11))
+        Dim g = d.Grid("DGVacinas")
+        Assert.Equal({"Tétano " & S, "True"}, {g.Cell(0, "VacinaColumntxt"), g.Cell(0, "dgckbObrigatoriedadeDaVacina")})
     End Sub
 End Class

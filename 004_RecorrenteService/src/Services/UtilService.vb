@@ -63,12 +63,13 @@ Public Class UtilService
         Return ImpressoesServicesNew.DaIdentAlunos(IDsAlunos.ToList)
     End Function
 
-    ''' <summary>Rows of a look-up table for a combo box: PK and description, optional filter and order.</summary>
+    ''' <summary>Rows of a look-up table for a combo box: PK and description, optional filter and order, read in
+    ''' Recorrente; the vaccine types (D_TipoVacina, GalmelioDal.DALIDENT) are read in Ident, their one home.</summary>
     Public Shared Function PreencheDSComboBoxes(ByVal Tabela As String, ByVal CampoPK As String, ByVal CampoDescricao As String, ByVal Filtro As String, ByVal Ordem As String) As DataSet
         Dim s As String = "SELECT " & CampoPK & ", " & CampoDescricao & " FROM " & Tabela
         If Filtro <> "" Then s &= " WHERE " & Filtro
         If Ordem <> "" Then s &= " ORDER BY " & Ordem
-        Return GetDataSet(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, s)
+        Return GetDataSet(If(Tabela = GalmelioDal.DALIDENT.Tables.TipoVacina, TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Ident, TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente), s)
     End Function
 
     ''' <summary>Writes a SIGE export or annulment to the program's log (Log): action, class, year and IP.</summary>
