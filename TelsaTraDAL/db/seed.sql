@@ -43,8 +43,8 @@ INSERT IGNORE INTO C_ModuloCurricular (Pk_ModuloCurricular, Codigo, Designacao, 
   (6, 'M6', 'Módulo 6', 6), (7, 'M7', 'Módulo 7', 7), (8, 'M8', 'Módulo 8', 8), (9, 'M9', 'Módulo 9', 9);
 INSERT IGNORE INTO C_Curso (Pk_Curso, Abreviatura, AnoInicial, Cod_Me, CodigoInterno, CursoOficial, DataPortaria, Duracao, FamiliaProfissional,
   Fk_AreaFormacao, Fk_AreaFormacaoMisi, Fk_Escola, Fk_NivelEnsino, Fk_SistemaEnsino, Fk_TipoAvaliacao, Fk_TipologiaCurso, Nome, Portaria, SaidaProfissional) VALUES
-  (1, 'CT', 2012, '6101', 'CT', 1, '2012-07-05', 3, '', 0, 22, 1, 5, 0, 3, 0, 'Ciências e Tecnologias', '242/2012', ''),
-  (2, 'LH', 2012, '6104', 'LH', 1, '2012-07-05', 3, '', 0, 22, 1, 5, 0, 3, 0, 'Línguas e Humanidades', '242/2012', ''),
+  (1, 'CT', 2012, '6101', '1', 1, '2012-07-05', 3, '', 0, 22, 1, 5, 0, 3, 0, 'Ciências e Tecnologias', '242/2012', ''),
+  (2, 'LH', 2012, '6104', '20', 1, '2012-07-05', 3, '', 0, 22, 1, 5, 0, 3, 0, 'Línguas e Humanidades', '242/2012', ''),
   (3, 'NP', 2012, '6199', 'NP', 1, '2012-07-05', 3, '', 0, 22, 1, 5, 0, 3, 0, 'Ensino Recorrente Não Presencial', '242/2012', '');
 INSERT IGNORE INTO C_Disciplina (Pk_Disciplina, Cod_Misi, NomeExtenso, ParametroDisciplinaMISI, PodeMexerCodMISI, Sigla) VALUES
   (1, '101', 'Português', '', 0, 'PORT'), (2, '102', 'Inglês', '', 0, 'ING'), (3, '103', 'Filosofia', '', 0, 'FIL'),

@@ -85,6 +85,15 @@ Public Class AlunosHabilitacoesTests
         Ok(e)
         Assert.Equal(2, d.Query(R, "SELECT Fk_Componente FROM HabilitacoesRecorrenteDisciplina WHERE Pk_HabilitacoesRecorrenteDisciplinas = @p0", hd).Rows(0)(0))
         Assert.Equal("E", d.Grid("DGNotaFinalPorDisciplina").Cell(0, "dgtFormacao"))
+
+        ' The qualification in the seed's official course Ciências e Tecnologias (internal code 1) recalculated too: its
+        ' course average needs disciplines the seed doesn't hold.
+        d.Sql(R, "UPDATE HabilitacoesRecorrente SET Fk_Curso = 1 WHERE Fk_Aluno = @p0", idAluno)
+        AlunosTests.Abre(d, P, "TabHabilitacoes")
+        d.Click("NotaFinalPorDisciplinaNew1.btRecalcular")
+        e = d.Answer("Sim")
+        Ok(e)
+        Assert.Contains("Não é possivel calcular a média final.", e.Messages)
     End Sub
 
     <Fact>
