@@ -29,6 +29,10 @@ INSERT IGNORE INTO D_NomeAnoEscolar (Pk_NomeAnoEscolar, Designacao) VALUES
   (10, '10'), (11, '11'), (12, '12'), (14, '10'), (15, '11'), (16, '12');
 INSERT IGNORE INTO Ident.D_NomeAnoEscolar (Pk_NomeAnoEscolar, Designacao, FK_NivelEnsino) VALUES
   (10, '10', 5), (11, '11', 5), (12, '12', 5), (14, '10', 5), (15, '11', 5), (16, '12', 5);
+-- The vaccine types, in Ident (their one home: the vaccine dialog's list and the student's vaccines read them there);
+-- Obrigatoria is the "Obrigatória" column of the student's vaccines.
+INSERT IGNORE INTO Ident.D_TipoVacina (Pk_TipoVacina, Vacina, Obrigatoria) VALUES
+  (1, 'Tétano e difteria (Td)', 1), (2, 'Sarampo, parotidite epidémica e rubéola (VASPR)', 0), (3, 'Hepatite B (VHB)', 0);
 
 -- The official course catalogue (CursoOficial = 1) that Cursos › "+" copies (CursoServiceNew.CriaCurso) and the
 -- non-attendance configuration takes disciplines and export codes from (CriaCursoNP): courses, their disciplines
@@ -39,8 +43,8 @@ INSERT IGNORE INTO C_ModuloCurricular (Pk_ModuloCurricular, Codigo, Designacao, 
   (6, 'M6', 'Módulo 6', 6), (7, 'M7', 'Módulo 7', 7), (8, 'M8', 'Módulo 8', 8), (9, 'M9', 'Módulo 9', 9);
 INSERT IGNORE INTO C_Curso (Pk_Curso, Abreviatura, AnoInicial, Cod_Me, CodigoInterno, CursoOficial, DataPortaria, Duracao, FamiliaProfissional,
   Fk_AreaFormacao, Fk_AreaFormacaoMisi, Fk_Escola, Fk_NivelEnsino, Fk_SistemaEnsino, Fk_TipoAvaliacao, Fk_TipologiaCurso, Nome, Portaria, SaidaProfissional) VALUES
-  (1, 'CT', 2012, '6101', 'CT', 1, '2012-07-05', 3, '', 0, 22, 1, 5, 0, 3, 0, 'Ciências e Tecnologias', '242/2012', ''),
-  (2, 'LH', 2012, '6104', 'LH', 1, '2012-07-05', 3, '', 0, 22, 1, 5, 0, 3, 0, 'Línguas e Humanidades', '242/2012', ''),
+  (1, 'CT', 2012, '6101', '1', 1, '2012-07-05', 3, '', 0, 22, 1, 5, 0, 3, 0, 'Ciências e Tecnologias', '242/2012', ''),
+  (2, 'LH', 2012, '6104', '20', 1, '2012-07-05', 3, '', 0, 22, 1, 5, 0, 3, 0, 'Línguas e Humanidades', '242/2012', ''),
   (3, 'NP', 2012, '6199', 'NP', 1, '2012-07-05', 3, '', 0, 22, 1, 5, 0, 3, 0, 'Ensino Recorrente Não Presencial', '242/2012', '');
 INSERT IGNORE INTO C_Disciplina (Pk_Disciplina, Cod_Misi, NomeExtenso, ParametroDisciplinaMISI, PodeMexerCodMISI, Sigla) VALUES
   (1, '101', 'Português', '', 0, 'PORT'), (2, '102', 'Inglês', '', 0, 'ING'), (3, '103', 'Filosofia', '', 0, 'FIL'),

@@ -245,6 +245,11 @@ Public Class AlunosTests
         Assert.Contains("Dados gravados com sucesso.", d.Click("MenuIdentificacao1.btGravar").Messages)
         d.Answer("OK")
         Assert.Equal(prof, Linha(I, "SELECT Codigo_Socio_Pai FROM I_IdentAluno WHERE Pk_IdentAluno = @p0", idAluno)(0))
+
+        ' Saved with Filiação shown (its NIFs left blank), the student is found and opens again.
+        e = Procura(CStr(P + 14))
+        Assert.True(e.Errors.Count = 0, String.Join(" | ", e.Errors))
+        Assert.Equal("Xavier " & S & " Xisto", d.Value("txtNome").Text)
     End Sub
     <Fact>
     Public Sub RepoeOLoginDoAlunoNoSite()
@@ -435,7 +440,7 @@ Public Class AlunosTests
     <Fact>
     Public Sub RegistaUmaVacinaDoAluno()
         Dim idAluno = Aluno(d, "Sara " & S & " Vaz", P + 11)
-        Dim vacina = d.Sql(R, "INSERT INTO D_TipoVacina (Vacina, Obrigatoria) VALUES (@p0, 1)", "Tétano " & S)
+        Dim vacina = d.Sql(I, "INSERT INTO D_TipoVacina (Vacina, Obrigatoria) VALUES (@p0, 1)", "Tétano " & S)
         Alunos(d)
         Procura(CStr(P + 11))
         Assert.Equal("JVacinasForm", d.Click("RegistoDadosAluno1.btNovo").Dialog)
@@ -453,5 +458,10 @@ Public Class AlunosTests
         d.Answer("OK")
         Dim v = Linha(I, "SELECT Id_Vacina, Ultima_Dose FROM I_BoletimVacinas WHERE Id_Aluno = @p0", idAluno)
         Assert.Equal(vacina, v("Id_Vacina"))
+
+        ' Reopened, the student's vaccine shows its name and that it is obligatory.
+        Procura(CStr(P + 11))
+        Dim g = d.Grid("DGVacinas")
+        Assert.Equal({"Tétano " & S, "True"}, {g.Cell(0, "VacinaColumntxt"), g.Cell(0, "dgckbObrigatoriedadeDaVacina")})
     End Sub
 End Class
