@@ -117,10 +117,23 @@ Namespace Gizmox.WebGUI.Forms
         End Sub
     End Class
 
+    ''' <summary>VWG text cell: a cell of no value type of its own (rows the program adds) takes the text typed as its
+    ''' value, as the web grid sends it and Windows Forms keeps it (Mono parsed it with the converter of the value the cell
+    ''' held, so "16,5" or "abc" in a cell holding an Integer failed, EndEdit left the cell in edit mode and CellEndEdit,
+    ''' which reads the typed text, never ran).</summary>
+    Public Class DataGridViewTextBoxCell
+        Inherits WF.DataGridViewTextBoxCell
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As WF.DataGridViewCellStyle, formattedValueTypeConverter As System.ComponentModel.TypeConverter,
+                                                      valueTypeConverter As System.ComponentModel.TypeConverter) As Object
+            If ValueType Is GetType(Object) AndAlso TypeOf formattedValue Is String Then Return formattedValue
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
+    End Class
+
     Public Class DataGridViewTextBoxColumn
         Inherits DataGridViewColumn
         Public Sub New()
-            MyBase.New(New WF.DataGridViewTextBoxCell())
+            MyBase.New(New DataGridViewTextBoxCell())
             SortMode = WF.DataGridViewColumnSortMode.Automatic
         End Sub
         Public Property MaxInputLength As Integer

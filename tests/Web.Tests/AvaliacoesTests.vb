@@ -102,7 +102,12 @@ Public Class AvaliacoesTests
         d.SetValue("txtData", "03-10-2026")
         d.Click("cmdOK")
         Assert.Equal("03-10-2026", d.Grid("DGNotasPorModulo").Cell(0, "dgtData"))
+        ' The typed text reaches the program: a text is refused, a decimal grade is rounded.
+        Avisa(d.SetCell("DGNotasPorModulo", 1, "dgtNotaMatricula", "abc"), "A nota só pode ser um valor numérico.")
+        d.SetCell("DGNotasPorModulo", 1, "dgtNotaMatricula", "16,5")
+        Assert.Equal("17", d.Grid("DGNotasPorModulo").Cell(1, "dgtNotaMatricula"))
         d.Click("BtGravar")
+        Assert.Equal(17D, CDec(d.Query(Dados.REC, "SELECT Nota FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0", t.IdHabModulo1(1)).Rows(0)(0)))
         Dim hab = d.Query(Dados.REC, "SELECT Nota, DataNota FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0", t.IdHabModulo1(0)).Rows(0)
         Assert.Equal(15D, CDec(hab("Nota")))
         Assert.Equal(New Date(2026, 10, 3), CDate(hab("DataNota")))
