@@ -172,6 +172,7 @@ Public Class Driver
         e = If(e, New Ecra)
         _step = e
         Dim before = OnUi(Function() Dialogs())
+        Dim top = OnUi(Function() before.LastOrDefault(Function(f) f.Modal))
         Dim done As New ManualResetEvent(False)
         Dim fault As DriverFault = Nothing
         _pending = done
@@ -194,6 +195,11 @@ Public Class Driver
             If OnUi(Function() Dialogs().Except(before).Any(), until) Then Exit Do
             If Now > until Then Throw New InvalidOperationException("The step did not end nor show a dialog in " & Limite & " s.")
         Loop
+        ' The dialog the step closed ends its modal loop, and the action that waited on it goes on, only on a window message.
+        Do While done.WaitOne(0) AndAlso OnUi(Function() Leaving(top, before), until)
+            If Now > until Then Throw New InvalidOperationException("The closed dialog " & top.GetType().Name & " did not end its modal loop in " & Limite & " s.")
+            Thread.Sleep(20)
+        Loop
         ' An earlier step's action that waited on the dialog this step closed goes on now: wait for it too, unless a dialog shows.
         Do While Volatile.Read(_running) > 0 AndAlso Not OnUi(Function() Dialogs().Any(), until)
             If Now > until Then Throw New InvalidOperationException("An earlier step's action did not end nor show a dialog in " & Limite & " s.")
@@ -204,6 +210,20 @@ Public Class Driver
             OnUi(Function() True)
         Next
         Return OnUi(Function() Snapshot(e))
+    End Function
+
+    Private Shared ReadOnly ClosingField As FieldInfo = GetType(WF.Form).GetField("closing", BindingFlags.NonPublic Or BindingFlags.Instance)
+
+    ''' <summary>Whether a modal dialog was closed (or hidden) but is still in its modal loop, no other dialog having shown:
+    ''' Mono's loop sees the closing only after a message of the window system, and the driver's calls, which it runs while
+    ''' it waits for one, are none (so the action that opened the dialog, a file dialog's FileOk filling a grid…, could go
+    ''' on after the next step had read the screen); a repaint is then asked for, which is one.</summary>
+    Private Shared Function Leaving(f As WF.Form, before As List(Of WF.Form)) As Boolean
+        If f Is Nothing OrElse Not f.Modal OrElse Not f.IsHandleCreated OrElse (f.Visible AndAlso Not CBool(ClosingField.GetValue(f))) OrElse
+            Dialogs().Except(before).Any() Then Return False
+        Dim shown = If(f.Visible, f, WF.Application.OpenForms.Cast(Of WF.Form).LastOrDefault(Function(x) x.Visible))
+        If shown IsNot Nothing Then shown.Invalidate()
+        Return True
     End Function
 
     ''' <summary>The open dialogs and message boxes (visible forms other than the logon and main forms), topmost last.</summary>
