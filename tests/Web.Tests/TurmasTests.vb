@@ -342,8 +342,10 @@ Public Class TurmasTests
 
         ' A room saved in JListagemSalas is offered in the timetable's room list.
         Assert.Equal("JListagemDisciplinas", d.ClickCell("DGHorarioPorTurma", 0, "dgtDisciplina_2F", True).Dialog)
-        ' A discipline of two shifts is offered whole and by shift.
-        Assert.Equal({"Química " & t & " (T. Turnos)", "Química " & t & " (T1)", "Química " & t & " (T2)"}, d.Grid("DGDisciplinas").Rows.Select(Function(r) r(2)))
+        ' A discipline of two shifts is offered whole, then by shift (the service orders the shifts by nothing).
+        Dim rotulos = d.Grid("DGDisciplinas").Rows.Select(Function(r) r(2)).ToList()
+        Assert.Equal("Química " & t & " (T. Turnos)", rotulos(0))
+        Assert.Equal({"Química " & t & " (T1)", "Química " & t & " (T2)"}, rotulos.Skip(1).OrderBy(Function(x) x))
         Assert.Equal("JListagemSalas", d.Click("btSala").Dialog)
         d.Click("btNovaSala")
         Dim nova = d.Grid("DGSalas").Rows.Count - 1
