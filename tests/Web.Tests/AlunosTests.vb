@@ -166,7 +166,9 @@ Public Class AlunosTests
         Assert.Equal("M", row("Sexo"))
         Assert.Equal(New Date(2002, 6, 5), row("Nascimento"))
 
-        ' Edited and saved again, with a postcode typed by hand (Enter looks its locality up): the change is stored.
+        ' Edited and saved again, with a postcode typed by hand (Enter looks its locality up): the change is stored. (Postcode
+        ' 9898 is this test's own: an earlier run's row with the same part 3 could be the one Enter finds.)
+        d.Sql("GalmelioMISICnnStr", "DELETE FROM T_Codigos_Postais WHERE Codigo = 9898 AND CP3 = @p0", S.Substring(6, 3))
         Dim cp2 = d.Sql("GalmelioMISICnnStr", "INSERT INTO T_Codigos_Postais (Codigo, CP3, Localidade) VALUES (9898, @p0, @p1)", S.Substring(6, 3), "Aldeia " & S)
         d.SetValue("txtNomePai", "Daniel " & S)
         d.SetValue("RegistoDadosAluno1.txtCodPostal4", "9898")
