@@ -215,7 +215,7 @@ Public Class RelatoriosTests
         Dim t = Turmas()
         SemErros(d.SelectTab("tabHorarios"))
         ' A lesson of Portuguese in the first slot of the week shown (from Monday, lblDataInicioHorario).
-        Dim segunda = Date.ParseExact(d.Value("lblDataInicioHorario").Text, {"dd-MM-yyyy", "dd/MM/yyyy"}, Nothing, Globalization.DateTimeStyles.None)
+        Dim segunda = Date.ParseExact(d.Value("lblDataInicioHorario").Text, {"dd-MM-yyyy", "dd/MM/yyyy"}, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None)
         d.Sql(Dados.REC, "INSERT INTO HorarioData (Data, Fk_OfertaCurricular, Fk_OfertaTurno, Fk_Sala, Fk_Turma, TempoLectivo) VALUES (@p0, @p1, @p2, 0, @p3, 1)", segunda, t.IdOferta(0), t.IdTurno(0), t.IdTurma)
         SemErros(Imprime("R16"))
         Ficheiro("Horario_Turma.pdf", "Disciplina_2Feira: Po" & t.S, "DirectorTurma: " & t.Professor, "Disciplina: " & t.Disciplinas(0) & " | Professor: Prof " & t.S)
