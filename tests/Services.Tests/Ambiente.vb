@@ -16,6 +16,8 @@ Public Module Ambiente
     Private _preparado As Boolean
     ''' <summary>What the program's start (Global.asax SetConnectionString) does: the SQL helper's databases.</summary>
     Public Sub Prepara()
+        ' The test's thread in the program's culture (Web.config's globalization, as the host sets it), not the machine's.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
         SyncLock _trinco
             If _preparado Then Return
             Dim s = Sub(item As GalmelioMais.Core.Shared.BdItem, cs As String) GalmelioMais.Core.SQL.SetConnectionString(item, cs)
@@ -55,10 +57,10 @@ Public Module Ambiente
                  nome, processo, nascimento, sexo, email, tipoDoc, doc)
     End Function
 
-    Private _processo As Integer = 900000 + (Environment.TickCount And &HFFFF)
+    ''' <summary>Numbers above those in use (earlier runs'), each given out once to the test classes running in parallel.</summary>
+    Private _processo As Integer = CInt(Q("IdentCnnStr", "SELECT COALESCE(MAX(NumeroProcesso), 900000) FROM I_IdentAluno").Rows(0)(0)) + (Environment.TickCount And &HFFF)
     Public Function NovoProcesso() As Integer
-        _processo += 1
-        Return _processo
+        Return Threading.Interlocked.Increment(_processo)
     End Function
 End Module
 

@@ -161,7 +161,7 @@ Public Class AvaliacaoExamesTests
         Dim av As New AvaliacaoERecuperacaoService
 
         av.GuardaClassificacaoFinal(nome & " (Geral 10/11)", "123", epoca, TurmaTeste.AnoLectivo,
-                                    New DTOAvaliacaoInscricoesERecuperacao With {.Processo = turma.Processos(0), .DataAvaliacao = New Date(2026, 1, 20), .Nota = "14.5"})
+                                    New DTOAvaliacaoInscricoesERecuperacao With {.Processo = turma.Processos(0), .DataAvaliacao = New Date(2026, 1, 20), .Nota = "14,5"})
 
         Dim i = Assert.Single(av.CarregaAlunosMatriculadosExame(nome & " (Geral 10/11)", "123", epoca, TurmaTeste.AnoLectivo))
         Assert.Equal(turma.Processos(0), i.Processo)
@@ -207,7 +207,8 @@ Public Class SumariosTests
 
     <Fact>
     Public Sub GamaIP_SoAceitaEnderecosDasGamasDaEscola()
-        Dim escola = 7000 + (Environment.TickCount And &HFFF)
+        ' A school above every one with ranges (earlier runs'), so that neither it nor the next has any yet.
+        Dim escola = CInt(Q("RecorrenteCnnStr", "SELECT COALESCE(MAX(Fk_Escola), 7000) + 1 FROM GamaIP").Rows(0)(0))
         Dim g As New GamaIPService
         g.GravaEnderecoIP(0, escola, "10.1.2.", 10, 20)
 
