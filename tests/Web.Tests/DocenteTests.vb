@@ -268,7 +268,6 @@ Public Class DocenteTests
     <Fact>
     Public Sub ErrosDaActualizacaoDescarregaOFicheiro()
         Dim v = GetType(TelsaTra.Inicial).Assembly.GetName().Version
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
         Dim nome = "Erros_Actualizacao_" & Replace(TelsaTra.Utils.ConstroiVersaoDoPrograma(v.Major, v.Minor, True), ".", "_") & ".pdf"
         Dim site = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, ".."))
         IO.File.WriteAllText(IO.Path.Combine(site, nome), "Erros da actualização")
