@@ -7,11 +7,12 @@ Public Class DiversosTests
     Private ReadOnly d As Driver
     ''' <summary>A name no other run or test uses.</summary>
     Private ReadOnly u As String = "T" & Now.ToString("HHmmssfff")
-    ''' <summary>A student's process number no other run or test uses (the program finds students by it).</summary>
-    Private ReadOnly proc As Integer = CInt(Now.ToString("HHmmssff"))
+    ''' <summary>A student's process number no other run or test uses (the program finds students by it): above those in use, the next one free as well.</summary>
+    Private ReadOnly proc As Integer
 
     Public Sub New(f As ProgramaFixture)
         d = f.Driver
+        proc = CInt(d.Query(Dados.IDENT, "SELECT COALESCE(MAX(NumeroProcesso), 0) + 1 FROM I_IdentAluno").Rows(0)(0))
     End Sub
 
     ''' <summary>Logs on as admin and opens an Área Administrativa menu label (and a tab of it).</summary>
