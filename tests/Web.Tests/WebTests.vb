@@ -102,7 +102,7 @@ Public Class WebTests
         Dim json As String = Nothing
         For i = 1 To 20
             Try
-                json = New WebClient().DownloadString("http://127.0.0.1:" & port & "/api/versao")
+                json = New WebClient() With {.Encoding = Text.Encoding.UTF8}.DownloadString("http://127.0.0.1:" & port & "/api/versao")
                 Exit For
             Catch ex As WebException When i < 20
                 Threading.Thread.Sleep(500)
