@@ -12,7 +12,7 @@ Public Class DiversosTests
 
     Public Sub New(f As ProgramaFixture)
         d = f.Driver
-        proc = CInt(d.Query(Dados.IDENT, "SELECT COALESCE(MAX(NumeroProcesso), 0) + 1 FROM I_IdentAluno").Rows(0)(0))
+        proc = CInt(d.Query(Dados.IDENT, "SELECT COALESCE(MAX(NumeroProcesso), 900000) + 1 FROM I_IdentAluno").Rows(0)(0))
     End Sub
 
     ''' <summary>Logs on as admin and opens an Área Administrativa menu label (and a tab of it).</summary>
