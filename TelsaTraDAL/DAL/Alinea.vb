@@ -13,16 +13,20 @@ Namespace DAL
         Public Class Columns
             Public Const Pk_Alineas As String = "Pk_Alineas"
             Public Const Descricao As String = "Descricao"
-            Public Const PkAlinea As String = "PkAlinea"
             Public Const Sigla As String = "Sigla"
         End Class
 
         Public Property Pk_Alineas As Integer
         Public Property Descricao As String
-        Public Property PkAlinea As Integer
         Public Property Sigla As String
 
         Public ReadOnly Property Pk_Alinea As Integer
+            Get
+                Return Pk_Alineas
+            End Get
+        End Property
+
+        Public ReadOnly Property PkAlinea As Integer
             Get
                 Return Pk_Alineas
             End Get

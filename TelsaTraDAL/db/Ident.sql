@@ -87,7 +87,7 @@ CREATE TABLE IF NOT EXISTS [I_IdentAluno] (
   [Mae] VARCHAR(255) NULL,
   [NArquivoMorto] VARCHAR(255) NULL,
   [NElementosAgregado] VARCHAR(255) NULL,
-  [NFiscal] VARCHAR(255) NULL,
+  [NFiscal] INT NULL,
   [NFiscalMAE] INT NULL,
   [NFiscalPAI] INT NULL,
   [N_Benef] VARCHAR(255) NULL,
@@ -115,6 +115,7 @@ CREATE TABLE IF NOT EXISTS [I_IdentAluno] (
   [Tempo_Percurso] TINYINT(1) NULL,
   [ValidadeDocIdent] DATETIME NULL
 );
+ALTER TABLE [I_IdentAluno] MODIFY [NFiscal] INT NULL;
 
 CREATE TABLE IF NOT EXISTS [Sala] (
   [Pk_Sala] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,

@@ -29,7 +29,6 @@ CREATE TABLE IF NOT EXISTS [ActasDireccaoCursoOutrosElementos] (
 CREATE TABLE IF NOT EXISTS [Alineas] (
   [Pk_Alineas] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   [Descricao] TEXT NULL,
-  [PkAlinea] INT NULL,
   [Sigla] VARCHAR(255) NULL
 );
 
@@ -414,11 +413,12 @@ CREATE TABLE IF NOT EXISTS [HabilitacoesRecorrenteDisciplinasModulo] (
   [Fk_HabilitacoesRecorrenteDisciplinas] INT NULL,
   [Fk_Modulo] INT NULL,
   [Fk_Situacao] INT NULL,
-  [Nota] DECIMAL(12,2) NULL,
+  [Nota] INT NULL,
   [NotaEquivalencia] DECIMAL(12,2) NULL,
   [Num_Modulo] INT NULL,
   [ProvaRecuperacao] TINYINT(1) NULL
 );
+ALTER TABLE [HabilitacoesRecorrenteDisciplinasModulo] MODIFY [Nota] INT NULL;
 
 CREATE TABLE IF NOT EXISTS [HorarioData] (
   [Pk_HorarioDatas] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -477,8 +477,9 @@ CREATE TABLE IF NOT EXISTS [M_LinhaMatriculaModulo] (
   [Data] DATETIME NULL,
   [Fk_LinhaMatricula] INT NULL,
   [Fk_Modulo] INT NULL,
-  [Nota] DECIMAL(12,2) NULL
+  [Nota] INT NULL
 );
+ALTER TABLE [M_LinhaMatriculaModulo] MODIFY [Nota] INT NULL;
 
 CREATE TABLE IF NOT EXISTS [M_Matricula] (
   [Pk_Matricula] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -836,11 +837,12 @@ CREATE TABLE IF NOT EXISTS [M_LinhaMatriculaModulo_tmp] (
   [Pk_LinhaMatriculaModulo] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   [FK_LinhaMatricula] INT NULL,
   [FK_DistribuicaoModulo] INT NULL,
-  [Nota] DECIMAL(12,2) NULL,
+  [Nota] INT NULL,
   [NotaPorEquivalencia] DECIMAL(12,2) NULL,
   [DataNota] DATETIME NULL,
   [ProvaRecuperacao] TINYINT(1) NULL
 );
+ALTER TABLE [M_LinhaMatriculaModulo_tmp] MODIFY [Nota] INT NULL;
 
 CREATE TABLE IF NOT EXISTS [M_DistribuicaoModulo_tmp] (
   [Pk_DistribuicaoModulo] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,

@@ -161,7 +161,7 @@ Public Class AlunosTests
         Assert.Equal(5, row("Id_TipoDocIdent"))
         Assert.Equal(cc, row("OutroDocIdent"))
         Assert.Equal(cp, row("Id_Codigo_Postal"))
-        Assert.Equal(n, row("NFiscal"))
+        Assert.Equal(CInt(n), row("NFiscal"))
         Assert.Equal("Carlos " & S, row("Pai"))
         Assert.Equal("M", row("Sexo"))
         Assert.Equal(New Date(2002, 6, 5), row("Nascimento"))
@@ -179,6 +179,15 @@ Public Class AlunosTests
         Assert.Contains("Dados gravados com sucesso.", e.Messages)
         Assert.Equal({"Daniel " & S, CStr(cp2)}, Linha(I, "SELECT Pai, Id_Codigo_Postal FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S).ItemArray.Select(Function(x) CStr(x)))
         d.Answer("OK")
+
+        ' The NIF cleared and saved: stored as 0 ("no NIF"), and the student is found by name and opens again.
+        d.SetValue("txtNIF", "")
+        Assert.Contains("Dados gravados com sucesso.", d.Click("btGravar").Messages)
+        d.Answer("OK")
+        Assert.Equal(0, Linha(I, "SELECT NFiscal FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)(0))
+        Assert.Empty(Procura("Bruno " & S).Errors)
+        Assert.Equal({"Bruno " & S, "0"}, {d.Value("txtNome").Text, d.Value("txtNIF").Text})
+        d.SetValue("txtNIF", n)
 
         ' Another student with the same NIF and the same document: refused, naming that student.
         d.Sql(I, "INSERT INTO I_IdentAluno (Nome, NumeroProcesso, Fk_Escola, NFiscal, Id_TipoDocIdent, OutroDocIdent) VALUES (@p0, @p1, 1, @p2, 5, @p3)", "Outro " & S, P, n, cc)

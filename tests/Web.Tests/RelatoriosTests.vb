@@ -174,8 +174,9 @@ Public Class RelatoriosTests
         SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(1)))
         SemErros(d.SetValue("cmbModulo", d.Value("cmbModulo").Items(0)))
         SemErros(d.SetValue("cmbData", d.Value("cmbData").Items(0)))
+        Dim legenda = Faltou(t, 1)
         SemErros(d.Click("BtImprimir"))
-        Ficheiro("ListagemAlunosPorRegime.pdf", "Bruno Dias " & t.S, t.Disciplinas(1))
+        Ficheiro("ListagemAlunosPorRegime.pdf", "Nome: Ana Costa " & t.S & " | Classificacao: 12 |", "Nome: Bruno Dias " & t.S & " | Classificacao: F |", legenda, t.Disciplinas(1))
     End Sub
 
     <Fact>
@@ -235,6 +236,7 @@ Public Class RelatoriosTests
                 Next
             Next
         Next
+        Dim legenda = Faltou(t, 1)
         Turmas(t)
         Assert.Equal("JConfiguraImpR17", Imprime("R17").Dialog)
         Avisa(d.Click("BtImprimir"), "Tem que selecionar uma disciplina.")
@@ -242,8 +244,8 @@ Public Class RelatoriosTests
         SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(1)))
         SemErros(d.SetValue("cmbPeriodo", "1º Período"))
         SemErros(d.Click("BtImprimir"))
-        Ficheiro("PautaDeAvaliacao.pdf", "Periodo: 1º Período", "Disciplina: " & t.Disciplinas(1), "Numero: 1 | Nome: Ana Costa " & t.S & " | Classificacao: 12,00 | Faltas: 1 | Modulo: 1",
-                 "Numero: 2 | Nome: Bruno Dias " & t.S & " | Classificacao: 8,00 | Faltas: 1 | Modulo: 1")
+        Ficheiro("PautaDeAvaliacao.pdf", "Periodo: 1º Período", "Disciplina: " & t.Disciplinas(1), "Numero: 1 | Nome: Ana Costa " & t.S & " | Classificacao: 12 | Faltas: 1 | Modulo: 1",
+                 "Numero: 2 | Nome: Bruno Dias " & t.S & " | Classificacao: F | Faltas: 1 | Modulo: 1", legenda)
     End Sub
 
     <Fact>
@@ -472,6 +474,16 @@ Public Class RelatoriosTests
         SemErros(d.SetValue("DTPDataInicio", inicio))
         If fim IsNot Nothing Then SemErros(d.SetValue("DTPDataFim", fim))
         Return d.Click("BtImprimir")
+    End Function
+
+    ''' <summary>Student a's Mathematics module 1 without a grade and with a code F of this test (made as Cursos › Alíneas
+    ''' saves it: sigla and description); gives the code's legend text.</summary>
+    Private Function Faltou(t As TurmaComDados, a As Integer) As String
+        Dim f = d.Sql(Dados.REC, "INSERT INTO Alineas (Sigla, Descricao) VALUES ('F', @p0)", "Faltou à avaliação " & t.S)
+        d.Sql(Dados.REC, "UPDATE HabilitacoesRecorrenteDisciplinasModulo m JOIN HabilitacoesRecorrenteDisciplina hd ON hd.Pk_HabilitacoesRecorrenteDisciplinas = m.Fk_HabilitacoesRecorrenteDisciplinas " &
+              "JOIN HabilitacoesRecorrente h ON h.Pk_HabilitacoesRecorrente = hd.Fk_HabilitacoesRecorrente SET m.Nota = 0, m.Fk_Alinea = @p0 WHERE h.Fk_Aluno = @p1 AND hd.Fk_Disciplina = @p2 AND m.Fk_Modulo = 1",
+              f, t.IdAluno(a), t.IdDisciplina(1))
+        Return "F - Faltou à avaliação " & t.S & "; "
     End Function
 
     ''' <summary>The step showed the message texto; answered OK.</summary>
