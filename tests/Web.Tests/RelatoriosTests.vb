@@ -276,7 +276,7 @@ Public Class RelatoriosTests
                     Ficheiro("R20.pdf", "NomeAluno: Ana Costa " & t.S, "NomeEE: EE Bruno Dias " & t.S, "NumProcesso: " & t.Processo(2))
                 Case "R21"
                     Dim f = Ficheiro("FichaInformacao.pdf", "Nome: Bruno Dias " & t.S & " | NumProcesso: " & t.Processo(1) & " | Disciplina: " & t.Disciplinas(0) & " | Campo1: Mod. 1",
-                                     "Campo23: 11,00", "Disciplina: " & t.Disciplinas(1), "Campo23: 8,00", "FaltasInjustificadas: 1 | FaltasJustificadas: 0", "DirectoraTurma: Prof " & t.S)
+                                     "Campo23: 11 |", "Disciplina: " & t.Disciplinas(1), "Campo23: 8 |", "FaltasInjustificadas: 1 | FaltasJustificadas: 0", "DirectoraTurma: Prof " & t.S)
                     Assert.DoesNotContain("Ana Costa", f)
                 Case "R41"
                     Ficheiro("DeclMatricula.pdf", "NomeAluno: Bruno Dias " & t.S, "Curso: Curso " & t.S)
@@ -448,7 +448,7 @@ Public Class RelatoriosTests
         Opcoes("R38", "JEscolhe_PDFouDOCComObsSoR38")
         ' Bruno: Portuguese module 1 with 11 (approved, A), Mathematics module 1 with 8 (not approved, NA: its grade left out by default).
         Ficheiro("R38.pdf", "NomeAluno: Bruno Dias " & t.S, "NumProcesso: " & t.Processo(1), "Disciplina1: " & t.Disciplinas(0) & " | NumModulos1: 1",
-                 "Modulo1: 1 | Regime1: P | Classificacao1: 11,00 | Data1: 11/26 | Faltas1: 1 | Averbamento1: A", "Disciplina2: " & t.Disciplinas(1), "Classificacao2:  | Data2:  | Faltas2: 1 | Averbamento2: NA")
+                 "Modulo1: 1 | Regime1: P | Classificacao1: 11 | Data1: 11/26 | Faltas1: 1 | Averbamento1: A", "Disciplina2: " & t.Disciplinas(1), "Classificacao2:  | Data2:  | Faltas2: 1 | Averbamento2: NA")
     End Sub
 
     ''' <summary>Clicks a report button of the print bar (the button inside the report's control).</summary>
