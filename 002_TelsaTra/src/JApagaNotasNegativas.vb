@@ -1,8 +1,8 @@
 Imports TelsaTraDAL.DAL
 
 ''' <summary>
-''' Deletes from the students' qualifications every module grade below 10 (equivalences and
-''' non-numeric grades are kept), each through HabilitacoesServiceNew.ApagaModulo, which logs it.
+''' Deletes from the students' qualifications every module grade below 10 (a module with no grade, NULL or 0, and
+''' equivalences and non-numeric grades are kept), each through HabilitacoesServiceNew.ApagaModulo, which logs it.
 ''' </summary>
 Public Class JApagaNotasNegativas
 
@@ -12,7 +12,7 @@ Public Class JApagaNotasNegativas
         ModulosNegativos.Clear()
         For Each m As HabilitacoesRecorrenteDisciplinasModulo In DB.Select().From(HabilitacoesRecorrenteDisciplinasModulo.Schema).ExecuteAsCollection(Of HabilitacoesRecorrenteDisciplinasModuloCollection)().GetList()
             ' A negative discipline key marks a module already deleted.
-            If m.Fk_HabilitacoesRecorrenteDisciplinas > 0 AndAlso IsNumeric(m.Nota) AndAlso CDbl(m.Nota) < 10 Then
+            If m.Fk_HabilitacoesRecorrenteDisciplinas > 0 AndAlso IsNumeric(m.Nota) AndAlso CDbl(m.Nota) > 0 AndAlso CDbl(m.Nota) < 10 Then
                 ModulosNegativos.Add(m.Pk_HabilitacoesRecorrenteDisciplinasModulos)
             End If
         Next

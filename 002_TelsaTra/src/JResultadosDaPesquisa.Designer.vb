@@ -17,6 +17,8 @@ Partial Class JResultadosDaPesquisa
         Me.DGResultados = New Gizmox.WebGUI.Forms.DataGridView()
         Me.dgtProcesso = New Gizmox.WebGUI.Forms.DataGridViewTextBoxColumn()
         Me.dgtNome = New Gizmox.WebGUI.Forms.DataGridViewTextBoxColumn()
+        Me.dgtAno = New Gizmox.WebGUI.Forms.DataGridViewTextBoxColumn()
+        Me.dgtTurma = New Gizmox.WebGUI.Forms.DataGridViewTextBoxColumn()
         Me.SuspendLayout()
         '
         'DGResultados
@@ -27,10 +29,18 @@ Partial Class JResultadosDaPesquisa
         Me.dgtNome.HeaderText = "Nome"
         Me.dgtNome.Name = "dgtNome"
         Me.dgtNome.ReadOnly = True
+        Me.dgtNome.DefaultCellStyle.WrapMode = Gizmox.WebGUI.Forms.DataGridViewTriState.[True]
+        Me.dgtAno.HeaderText = "Ano"
+        Me.dgtAno.Name = "dgtAno"
+        Me.dgtAno.ReadOnly = True
+        Me.dgtTurma.HeaderText = "Turma"
+        Me.dgtTurma.Name = "dgtTurma"
+        Me.dgtTurma.ReadOnly = True
         Me.DGResultados.AllowUserToAddRows = False
         Me.DGResultados.AllowUserToDeleteRows = False
         Me.DGResultados.RowHeadersVisible = False
-        Me.DGResultados.Columns.AddRange(New Gizmox.WebGUI.Forms.DataGridViewColumn() {Me.dgtProcesso, Me.dgtNome})
+        Me.DGResultados.Columns.AddRange(New Gizmox.WebGUI.Forms.DataGridViewColumn() {Me.dgtProcesso, Me.dgtNome, Me.dgtAno, Me.dgtTurma})
+        Me.DGResultados.AutoSizeRowsMode = Gizmox.WebGUI.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.DGResultados.Dock = Gizmox.WebGUI.Forms.DockStyle.Fill
         Me.DGResultados.Name = "DGResultados"
         '
@@ -46,4 +56,6 @@ Partial Class JResultadosDaPesquisa
     Friend WithEvents DGResultados As Gizmox.WebGUI.Forms.DataGridView
     Friend WithEvents dgtProcesso As Gizmox.WebGUI.Forms.DataGridViewTextBoxColumn
     Friend WithEvents dgtNome As Gizmox.WebGUI.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgtAno As Gizmox.WebGUI.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgtTurma As Gizmox.WebGUI.Forms.DataGridViewTextBoxColumn
 End Class

@@ -1,5 +1,6 @@
 ''' <summary>
-''' Lists the students a search found (set ListaResultados, then PopulateForm); double-clicking one
+''' Lists the students a search found (set ListaResultados, then PopulateForm): process, the display name (with the
+''' lines that tell why the row matched), year and class; double-clicking one
 ''' hands it back through AlunoClicado (student, name, class) and AlunoClicadoParaMatricula (the
 ''' whole search row).
 ''' </summary>
@@ -14,7 +15,7 @@ Public Class JResultadosDaPesquisa
         If ListaResultados Is Nothing Then Exit Sub
         Me.Text = "Resultados da Pesquisa (" & ListaResultados.Count & ")"
         For Each a As RecorrenteService.DALDTOs.DTOProcuraAlunos In ListaResultados
-            Dim i As Integer = DGResultados.Rows.Add(a.Processo, a.NomeAluno)
+            Dim i As Integer = DGResultados.Rows.Add(a.Processo, a.Nome, a.Ano, a.Turma)
             DGResultados.Rows(i).Tag = a
         Next
     End Sub

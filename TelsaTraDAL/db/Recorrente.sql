@@ -474,12 +474,13 @@ CREATE TABLE IF NOT EXISTS [M_LinhaMatricula] (
 
 CREATE TABLE IF NOT EXISTS [M_LinhaMatriculaModulo] (
   [Pk_LinhaMatriculaModulo] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  [Data] DATETIME NULL,
+  [Data] DATETIME NULL DEFAULT '1900-01-01',
   [Fk_LinhaMatricula] INT NULL,
   [Fk_Modulo] INT NULL,
   [Nota] INT NULL
 );
 ALTER TABLE [M_LinhaMatriculaModulo] MODIFY [Nota] INT NULL;
+ALTER TABLE [M_LinhaMatriculaModulo] MODIFY [Data] DATETIME NULL DEFAULT '1900-01-01';
 
 CREATE TABLE IF NOT EXISTS [M_Matricula] (
   [Pk_Matricula] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,

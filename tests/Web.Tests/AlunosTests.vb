@@ -97,18 +97,22 @@ Public Class AlunosTests
 
     <Fact>
     Public Sub ProcuraPorNumeroPorNomeESemResultado()
-        Aluno(d, "Ana " & S & " Silva", P)
+        Dim ana = Aluno(d, "Ana " & S & " Silva", P)
         Aluno(d, "Ana " & S & " Sousa", P + 1)
+        Aluno(d, "Marta " & S & " Reis", P + 2)
+        d.Sql(I, "UPDATE I_IdentAluno SET Pai = @p0 WHERE Pk_IdentAluno = @p1", "Pai de Marta " & S, ana)
         Dim e = Alunos(d)
         Assert.Empty(e.Errors)
 
         Procura(CStr(P + 1))
         Assert.Equal("Ana " & S & " Sousa", d.Value("txtNome").Text)
 
-        e = Procura("Ana " & S)
+        ' Marta by her name, Ana by her father's: each row's name tells why it matched.
+        e = Procura("Marta " & S)
         Assert.Equal("JResultadosDaPesquisa", e.Dialog)
         Dim g = d.Grid("DGResultados")
-        Assert.Equal({CStr(P), CStr(P + 1)}, g.Rows.Select(Function(x) x(0)).OrderBy(Function(x) x))
+        Assert.Equal({CStr(P), CStr(P + 2)}, g.Rows.Select(Function(x) x(0)).OrderBy(Function(x) x))
+        Assert.Equal("Ana " & S & " Silva" & vbCrLf & "     Pai: Pai de Marta " & S, g.Rows.Single(Function(x) x(0) = CStr(P))(1))
         d.ClickCell("DGResultados", g.Rows.FindIndex(Function(x) x(0) = CStr(P)), 0, twice:=True)
         Assert.Equal("Ana " & S & " Silva", d.Value("txtNome").Text)
         Assert.Equal(CStr(P), d.Value("txtProcesso").Text)
@@ -154,14 +158,15 @@ Public Class AlunosTests
         Assert.Equal("Vila " & S, d.Value("RegistoDadosAluno1.txtLocalidade").Text)
         Dim n = Nif()
         d.SetValue("txtNIF", n)
+        d.SetValue("txtNIFPai", n)
         e = d.Click("btGravar")
         Assert.Contains("Dados gravados com sucesso.", e.Messages)
         d.Answer("OK")
-        Dim row = Linha(I, "SELECT NumeroProcesso, NFiscal, Pai, Sexo, Nascimento, Id_TipoDocIdent, OutroDocIdent, Id_Codigo_Postal FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)
+        Dim row = Linha(I, "SELECT NumeroProcesso, NFiscal, NFiscalPAI, Pai, Sexo, Nascimento, Id_TipoDocIdent, OutroDocIdent, Id_Codigo_Postal FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)
         Assert.Equal(5, row("Id_TipoDocIdent"))
         Assert.Equal(cc, row("OutroDocIdent"))
         Assert.Equal(cp, row("Id_Codigo_Postal"))
-        Assert.Equal(CInt(n), row("NFiscal"))
+        Assert.Equal({CInt(n), CInt(n)}, {row("NFiscal"), row("NFiscalPAI")})
         Assert.Equal("Carlos " & S, row("Pai"))
         Assert.Equal("M", row("Sexo"))
         Assert.Equal(New Date(2002, 6, 5), row("Nascimento"))
@@ -180,13 +185,24 @@ Public Class AlunosTests
         Assert.Equal({"Daniel " & S, CStr(cp2)}, Linha(I, "SELECT Pai, Id_Codigo_Postal FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S).ItemArray.Select(Function(x) CStr(x)))
         d.Answer("OK")
 
-        ' The NIF cleared and saved: stored as 0 ("no NIF"), and the student is found by name and opens again.
+        ' The student's and the father's NIF cleared and saved: stored as NULL (no NIF, as one never typed); the student is
+        ' found by name and opens again with the boxes empty, and his export to SIGE3 sends no taxpayer number.
         d.SetValue("txtNIF", "")
+        d.SetValue("txtNIFPai", "")
         Assert.Contains("Dados gravados com sucesso.", d.Click("btGravar").Messages)
         d.Answer("OK")
-        Assert.Equal(0, Linha(I, "SELECT NFiscal FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)(0))
+        Dim bruno = Linha(I, "SELECT NFiscal, NFiscalPAI, Pk_IdentAluno FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)
+        Assert.Equal({DBNull.Value, DBNull.Value}, {bruno(0), bruno(1)})
         Assert.Empty(Procura("Bruno " & S).Errors)
-        Assert.Equal({"Bruno " & S, "0"}, {d.Value("txtNome").Text, d.Value("txtNIF").Text})
+        Assert.Equal({"Bruno " & S, "", ""}, {d.Value("txtNome").Text, d.Value("txtNIF").Text, d.Value("txtNIFPai").Text})
+        Matricula(d, S, CInt(bruno(2)))
+        d.Click("MenuIdentificacao1.btSige")
+        d.Answer("Sim")
+        Assert.Contains("Aluno Exportado com sucesso!", d.Answer("Não").Messages)
+        d.Answer("OK")
+        Dim NS As Xml.Linq.XNamespace = "http://tempuri.org/"
+        Dim u = Xml.Linq.XElement.Load(IO.Path.Combine(_sige3.Pasta, "sige3.xml")).Element("Utilizador").Elements.Single(Function(x) CStr(x.Element(NS + "ExternalID")) = CStr(bruno(2)))
+        Assert.Null(u.Element(NS + "NContribuinte"))
         d.SetValue("txtNIF", n)
 
         ' Another student with the same NIF and the same document: refused, naming that student.
@@ -291,6 +307,7 @@ Public Class AlunosTests
         Dim g = d.Grid("DGResultados")
         Dim k = g.Rows.FindIndex(Function(x) x(0) = CStr(P + 6))
         Assert.True(k >= 0)
+        Assert.Equal({"Ines " & S & " Matos", "10(1)", "T" & S}, g.Rows(k).Skip(1))
         d.ClickCell("DGResultados", k, 0, twice:=True)
         Assert.Equal("Ines " & S & " Matos", d.Value("txtNome").Text)
         Dim tabs = d.Value("TabAlunos").Items

@@ -96,6 +96,12 @@ Public Class AvaliacoesTests
         Dim notas = d.Grid("DGNotasPorModulo")
         Assert.Equal({"Aluno0 " & t.S, "Aluno1 " & t.S}, notas.Rows.Select(Function(r) r(notas.Columns.IndexOf("dgtNome"))))
 
+        ' A student with no grade yet has no date: his calendar opens empty, and a date picked there is shown.
+        Assert.Equal("JData", d.ClickCell("DGNotasPorModulo", 1, "dgtData", twice:=True).Dialog)
+        Assert.Equal("", d.Value("txtData").Text.Replace("-", "").Trim())
+        d.SetValue("txtData", "02-10-2026")
+        d.Click("cmdOK")
+        Assert.Equal("02-10-2026", d.Grid("DGNotasPorModulo").Cell(1, "dgtData"))
         Avisa(d.SetCell("DGNotasPorModulo", 0, "dgtNotaMatricula", "25"), "A avaliação da disciplina tem que ser um valor entre 0 e 20.")
         d.SetCell("DGNotasPorModulo", 0, "dgtNotaMatricula", "15")
         Assert.Equal("JData", d.ClickCell("DGNotasPorModulo", 0, "dgtData", twice:=True).Dialog)

@@ -441,13 +441,16 @@ Public Class DiversosTests
     Public Sub ApagaNotasNegativasDasHabilitacoes()
         Dim disc = d.Sql(REC, "INSERT INTO HabilitacoesRecorrenteDisciplina (Fk_HabilitacoesRecorrente, NomeDisciplina) VALUES (0, @p0)", u)
         Dim negativa = Dados.ModuloHab(d, disc, 1, 7), positiva = Dados.ModuloHab(d, disc, 2, 14)
+        ' Modules with no grade yet (0, as the grading screen saves it, or NULL) are not negative grades.
+        Dim semNota = {Dados.ModuloHab(d, disc, 3, 0), Dados.ModuloHab(d, disc, 4, 0)}
+        d.Sql(REC, "UPDATE HabilitacoesRecorrenteDisciplinasModulo SET Nota = NULL WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0", semNota(1))
         Abre("lblDiversos", "tabAuxilios")
         d.Click("btApagarNotasNegativasHab")
         Assert.Contains("módulo(s) com classificação negativa", d.Value("lblInfo").Text)
         Confirma("btApagar")
         Const FK As String = "SELECT Fk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0"
         Assert.Equal(-disc, CInt(Um(REC, FK, negativa)))
-        Assert.Equal(disc, CInt(Um(REC, FK, positiva)))
+        Assert.Equal({disc, disc, disc}, {positiva, semNota(0), semNota(1)}.Select(Function(m) CInt(Um(REC, FK, m))))
     End Sub
 
     <Fact>

@@ -391,6 +391,14 @@ Namespace GalmelioDal.DALIDENT
         Public Sub New(columnName As String, columnValue As Object)
             MyBase.New(columnName, columnValue)
         End Sub
+
+        ''' <summary>A NIF box left empty (the student's, father's or mother's) is no NIF: stored as NULL, like a NIF never typed.</summary>
+        Public Overrides Sub Save(Optional userName As String = Nothing)
+            If Trim(NFiscal) = "" Then NFiscal = Nothing
+            If Trim(NFiscalPAI) = "" Then NFiscalPAI = Nothing
+            If Trim(NFiscalMAE) = "" Then NFiscalMAE = Nothing
+            MyBase.Save(userName)
+        End Sub
     End Class
 
     Public Class IdentAlunoCollection
