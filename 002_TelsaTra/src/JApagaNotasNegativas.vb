@@ -11,8 +11,8 @@ Public Class JApagaNotasNegativas
     Private Sub JApagaNotasNegativas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ModulosNegativos.Clear()
         For Each m As HabilitacoesRecorrenteDisciplinasModulo In DB.Select().From(HabilitacoesRecorrenteDisciplinasModulo.Schema).ExecuteAsCollection(Of HabilitacoesRecorrenteDisciplinasModuloCollection)().GetList()
-            ' A negative discipline key marks a module already deleted.
-            If m.Fk_HabilitacoesRecorrenteDisciplinas > 0 AndAlso IsNumeric(m.Nota) AndAlso CDbl(m.Nota) > 0 AndAlso CDbl(m.Nota) < 10 Then
+            ' A negative discipline key marks a module already deleted; an equivalence grade is kept.
+            If m.Fk_HabilitacoesRecorrenteDisciplinas > 0 AndAlso Not CBool(m.NotaEquivalencia) AndAlso IsNumeric(m.Nota) AndAlso CDbl(m.Nota) > 0 AndAlso CDbl(m.Nota) < 10 Then
                 ModulosNegativos.Add(m.Pk_HabilitacoesRecorrenteDisciplinasModulos)
             End If
         Next

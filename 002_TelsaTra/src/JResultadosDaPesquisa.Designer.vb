@@ -30,6 +30,7 @@ Partial Class JResultadosDaPesquisa
         Me.dgtNome.Name = "dgtNome"
         Me.dgtNome.ReadOnly = True
         Me.dgtNome.DefaultCellStyle.WrapMode = Gizmox.WebGUI.Forms.DataGridViewTriState.[True]
+        Me.dgtNome.AutoSizeMode = Gizmox.WebGUI.Forms.DataGridViewAutoSizeColumnMode.AllCells
         Me.dgtAno.HeaderText = "Ano"
         Me.dgtAno.Name = "dgtAno"
         Me.dgtAno.ReadOnly = True

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Lists the students a search found (set ListaResultados, then PopulateForm): process, the display name (with the
-''' lines that tell why the row matched), year and class; double-clicking one
+''' lines that tell why the row matched, each row as tall as its lines), year and class; double-clicking one
 ''' hands it back through AlunoClicado (student, name, class) and AlunoClicadoParaMatricula (the
 ''' whole search row).
 ''' </summary>
@@ -18,6 +18,7 @@ Public Class JResultadosDaPesquisa
             Dim i As Integer = DGResultados.Rows.Add(a.Processo, a.Nome, a.Ano, a.Turma)
             DGResultados.Rows(i).Tag = a
         Next
+        DGResultados.AutoResizeRows()
     End Sub
 
     Private Sub DGResultados_CellDoubleClick(sender As Object, e As Gizmox.WebGUI.Forms.DataGridViewCellEventArgs) Handles DGResultados.CellDoubleClick

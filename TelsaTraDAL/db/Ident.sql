@@ -91,7 +91,7 @@ CREATE TABLE IF NOT EXISTS [I_IdentAluno] (
   [NFiscalMAE] INT NULL,
   [NFiscalPAI] INT NULL,
   [N_Benef] VARCHAR(255) NULL,
-  [Nascimento] DATETIME NULL,
+  [Nascimento] DATETIME NULL DEFAULT '1900-01-01',
   [Nib] VARCHAR(255) NULL,
   [Nome] VARCHAR(255) NULL,
   [NumSigo] INT NULL,
@@ -112,10 +112,12 @@ CREATE TABLE IF NOT EXISTS [I_IdentAluno] (
   [Telemovel] VARCHAR(255) NULL,
   [Telemovel_Mae] VARCHAR(255) NULL,
   [Telemovel_Pai] VARCHAR(255) NULL,
-  [Tempo_Percurso] TINYINT(1) NULL,
+  [Tempo_Percurso] INT NULL,
   [ValidadeDocIdent] DATETIME NULL
 );
 ALTER TABLE [I_IdentAluno] MODIFY [NFiscal] INT NULL;
+ALTER TABLE [I_IdentAluno] MODIFY [Tempo_Percurso] INT NULL;
+ALTER TABLE [I_IdentAluno] MODIFY [Nascimento] DATETIME NULL DEFAULT '1900-01-01';
 
 CREATE TABLE IF NOT EXISTS [Sala] (
   [Pk_Sala] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,

@@ -113,6 +113,7 @@ Public Class AlunosTests
         Dim g = d.Grid("DGResultados")
         Assert.Equal({CStr(P), CStr(P + 2)}, g.Rows.Select(Function(x) x(0)).OrderBy(Function(x) x))
         Assert.Equal("Ana " & S & " Silva" & vbCrLf & "     Pai: Pai de Marta " & S, g.Rows.Single(Function(x) x(0) = CStr(P))(1))
+        Assert.Empty(g.Cut)
         d.ClickCell("DGResultados", g.Rows.FindIndex(Function(x) x(0) = CStr(P)), 0, twice:=True)
         Assert.Equal("Ana " & S & " Silva", d.Value("txtNome").Text)
         Assert.Equal(CStr(P), d.Value("txtProcesso").Text)
@@ -127,6 +128,11 @@ Public Class AlunosTests
         Alunos(d)
         d.Click("ProcurarIdentificacao2.btNovo")
         d.SetValue("txtNome", "Bruno " & S)
+        ' A new student's birth date and travel time start empty: with only a name he is not saved.
+        Assert.Equal({"", ""}, {d.Value("msktxtDataNascimento").Text.Trim("_"c, "-"c, "/"c, " "c), d.Value("txtPercursoEmMinutos").Text})
+        Assert.Contains("Não indicou a Data de Nascimento.", String.Join(vbLf, d.Click("btGravar").Messages))
+        d.Answer("OK")
+        Assert.Equal(0, CInt(d.Query(I, "SELECT COUNT(*) FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S).Rows(0)(0)))
         d.Click("msktxtDataNascimento")
         d.SetValue("txtData", "05-06-2002")
         d.Click("cmdOK")
@@ -159,10 +165,11 @@ Public Class AlunosTests
         Dim n = Nif()
         d.SetValue("txtNIF", n)
         d.SetValue("txtNIFPai", n)
+        d.SetValue("txtPercursoEmMinutos", "25")
         e = d.Click("btGravar")
         Assert.Contains("Dados gravados com sucesso.", e.Messages)
         d.Answer("OK")
-        Dim row = Linha(I, "SELECT NumeroProcesso, NFiscal, NFiscalPAI, Pai, Sexo, Nascimento, Id_TipoDocIdent, OutroDocIdent, Id_Codigo_Postal FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)
+        Dim row = Linha(I, "SELECT NumeroProcesso, NFiscal, NFiscalPAI, Pai, Sexo, Nascimento, Tempo_Percurso, Id_TipoDocIdent, OutroDocIdent, Id_Codigo_Postal FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)
         Assert.Equal(5, row("Id_TipoDocIdent"))
         Assert.Equal(cc, row("OutroDocIdent"))
         Assert.Equal(cp, row("Id_Codigo_Postal"))
@@ -170,6 +177,7 @@ Public Class AlunosTests
         Assert.Equal("Carlos " & S, row("Pai"))
         Assert.Equal("M", row("Sexo"))
         Assert.Equal(New Date(2002, 6, 5), row("Nascimento"))
+        Assert.Equal(25, row("Tempo_Percurso"))
 
         ' Edited and saved again, with a postcode typed by hand (Enter looks its locality up): the change is stored. (Postcode
         ' 9898 is this test's own: an earlier run's row with the same part 3 could be the one Enter finds.)
@@ -186,7 +194,7 @@ Public Class AlunosTests
         d.Answer("OK")
 
         ' The student's and the father's NIF cleared and saved: stored as NULL (no NIF, as one never typed); the student is
-        ' found by name and opens again with the boxes empty, and his export to SIGE3 sends no taxpayer number.
+        ' found by name and opens again with the boxes empty (his travel time kept), and his export to SIGE3 sends no taxpayer number.
         d.SetValue("txtNIF", "")
         d.SetValue("txtNIFPai", "")
         Assert.Contains("Dados gravados com sucesso.", d.Click("btGravar").Messages)
@@ -194,7 +202,7 @@ Public Class AlunosTests
         Dim bruno = Linha(I, "SELECT NFiscal, NFiscalPAI, Pk_IdentAluno FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)
         Assert.Equal({DBNull.Value, DBNull.Value}, {bruno(0), bruno(1)})
         Assert.Empty(Procura("Bruno " & S).Errors)
-        Assert.Equal({"Bruno " & S, "", ""}, {d.Value("txtNome").Text, d.Value("txtNIF").Text, d.Value("txtNIFPai").Text})
+        Assert.Equal({"Bruno " & S, "", "", "25"}, {d.Value("txtNome").Text, d.Value("txtNIF").Text, d.Value("txtNIFPai").Text, d.Value("txtPercursoEmMinutos").Text})
         Matricula(d, S, CInt(bruno(2)))
         d.Click("MenuIdentificacao1.btSige")
         d.Answer("Sim")

@@ -444,13 +444,16 @@ Public Class DiversosTests
         ' Modules with no grade yet (0, as the grading screen saves it, or NULL) are not negative grades.
         Dim semNota = {Dados.ModuloHab(d, disc, 3, 0), Dados.ModuloHab(d, disc, 4, 0)}
         d.Sql(REC, "UPDATE HabilitacoesRecorrenteDisciplinasModulo SET Nota = NULL WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0", semNota(1))
+        ' A grade below 10 given by equivalence is kept, as the dialog's summary says.
+        Dim equivalencia = Dados.ModuloHab(d, disc, 5, 8)
+        d.Sql(REC, "UPDATE HabilitacoesRecorrenteDisciplinasModulo SET NotaEquivalencia = 1 WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0", equivalencia)
         Abre("lblDiversos", "tabAuxilios")
         d.Click("btApagarNotasNegativasHab")
         Assert.Contains("módulo(s) com classificação negativa", d.Value("lblInfo").Text)
         Confirma("btApagar")
         Const FK As String = "SELECT Fk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0"
         Assert.Equal(-disc, CInt(Um(REC, FK, negativa)))
-        Assert.Equal({disc, disc, disc}, {positiva, semNota(0), semNota(1)}.Select(Function(m) CInt(Um(REC, FK, m))))
+        Assert.Equal({disc, disc, disc, disc}, {positiva, semNota(0), semNota(1), equivalencia}.Select(Function(m) CInt(Um(REC, FK, m))))
     End Sub
 
     <Fact>

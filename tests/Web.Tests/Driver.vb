@@ -30,6 +30,9 @@ Public Class Grelha
     Public Rows As New List(Of String())
     ''' <summary>Each row's fore colour (its DefaultCellStyle's, e.g. "Orange"), "0" when the row sets none.</summary>
     Public RowColors As New List(Of String)
+    ''' <summary>The text cells that cut their text as the grid draws it, one line per line of text, on none wider than its
+    ''' column nor more than the row's height less the cell's border and text margins (4 pixels) hold: "row,column".</summary>
+    Public Cut As New List(Of String)
     Public Function Cell(row As Integer, column As String) As String
         Return Rows(row)(Columns.IndexOf(column))
     End Function
@@ -484,6 +487,10 @@ Public Class Driver
                             If row.IsNewRow Then Continue For
                             r.Rows.Add(row.Cells.Cast(Of WF.DataGridViewCell).Select(Function(c) CellText(c)).ToArray())
                             r.RowColors.Add(row.DefaultCellStyle.ForeColor.Name)
+                            For Each c In row.Cells.OfType(Of WF.DataGridViewTextBoxCell).Where(Function(x) x.Visible)
+                                Dim size = WF.TextRenderer.MeasureText(CellText(c), c.InheritedStyle.Font)
+                                If size.Width > c.OwningColumn.Width OrElse size.Height + 4 > row.Height Then r.Cut.Add(row.Index & "," & c.OwningColumn.Name)
+                            Next
                         Next
                         Return r
                     End Function)

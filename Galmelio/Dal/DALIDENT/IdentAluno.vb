@@ -156,7 +156,7 @@ Namespace GalmelioDal.DALIDENT
         Public Property Telemovel As String
         Public Property Telemovel_Mae As String
         Public Property Telemovel_Pai As String
-        Public Property Tempo_Percurso As Boolean
+        Public Property Tempo_Percurso As String
         Public Property ValidadeDocIdent As Date
 
         Public Property BoletimVacinasActualizadoHasValue As Boolean
@@ -392,11 +392,13 @@ Namespace GalmelioDal.DALIDENT
             MyBase.New(columnName, columnValue)
         End Sub
 
-        ''' <summary>A NIF box left empty (the student's, father's or mother's) is no NIF: stored as NULL, like a NIF never typed.</summary>
+        ''' <summary>A NIF box left empty (the student's, father's or mother's) is no NIF, and an empty travel time no time: stored
+        ''' as NULL, like one never typed.</summary>
         Public Overrides Sub Save(Optional userName As String = Nothing)
             If Trim(NFiscal) = "" Then NFiscal = Nothing
             If Trim(NFiscalPAI) = "" Then NFiscalPAI = Nothing
             If Trim(NFiscalMAE) = "" Then NFiscalMAE = Nothing
+            If Trim(Tempo_Percurso) = "" Then Tempo_Percurso = Nothing
             MyBase.Save(userName)
         End Sub
     End Class
