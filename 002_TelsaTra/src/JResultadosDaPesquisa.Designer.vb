@@ -41,7 +41,6 @@ Partial Class JResultadosDaPesquisa
         Me.DGResultados.AllowUserToDeleteRows = False
         Me.DGResultados.RowHeadersVisible = False
         Me.DGResultados.Columns.AddRange(New Gizmox.WebGUI.Forms.DataGridViewColumn() {Me.dgtProcesso, Me.dgtNome, Me.dgtAno, Me.dgtTurma})
-        Me.DGResultados.AutoSizeRowsMode = Gizmox.WebGUI.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.DGResultados.Dock = Gizmox.WebGUI.Forms.DockStyle.Fill
         Me.DGResultados.Name = "DGResultados"
         '

@@ -131,8 +131,8 @@ Namespace Gizmox.WebGUI.Forms
         ''' <summary>A cell's height as Mono draws its text: its lines and the text's margins in the cell (4 pixels), where Mono
         ''' gave the lines' height alone, so a row sized to its cells (AutoResizeRows) cut the last line of a cell of several.</summary>
         Protected Overrides Function GetPreferredSize(graphics As System.Drawing.Graphics, cellStyle As WF.DataGridViewCellStyle, rowIndex As Integer, constraintSize As System.Drawing.Size) As System.Drawing.Size
-            Dim s = MyBase.GetPreferredSize(graphics, cellStyle, rowIndex, constraintSize)
-            If FormattedValue IsNot Nothing Then s.Height = Math.Max(s.Height, WF.TextRenderer.MeasureText(FormattedValue.ToString(), cellStyle.Font).Height + 4)
+            Dim s = MyBase.GetPreferredSize(graphics, cellStyle, rowIndex, constraintSize), text = FormattedValue
+            If text IsNot Nothing Then s.Height = Math.Max(s.Height, WF.TextRenderer.MeasureText(text.ToString(), cellStyle.Font).Height + 4)
             Return s
         End Function
     End Class

@@ -153,9 +153,6 @@ Namespace Gizmox.WebGUI.Forms
         [WindowsDefaultBounds] = 3
         [CenterParent] = 4
     End Enum
-    Public Enum DataGridViewAutoSizeRowsMode
-        [AllCells] = 7
-    End Enum
     Public Enum DataGridViewAutoSizeColumnsMode
         [None] = 1
         [ColumnHeader] = 2

@@ -132,7 +132,7 @@ Public Class AlunosTests
         Assert.Equal({"", ""}, {d.Value("msktxtDataNascimento").Text.Trim("_"c, "-"c, "/"c, " "c), d.Value("txtPercursoEmMinutos").Text})
         Assert.Contains("Não indicou a Data de Nascimento.", String.Join(vbLf, d.Click("btGravar").Messages))
         d.Answer("OK")
-        Assert.Equal(0, CInt(d.Query(I, "SELECT COUNT(*) FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S).Rows(0)(0)))
+        Assert.Equal(0, CInt(Linha(I, "SELECT COUNT(*) FROM I_IdentAluno WHERE Nome = @p0", "Bruno " & S)(0)))
         d.Click("msktxtDataNascimento")
         d.SetValue("txtData", "05-06-2002")
         d.Click("cmdOK")
