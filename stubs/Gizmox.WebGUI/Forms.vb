@@ -273,6 +273,16 @@ Namespace Gizmox.WebGUI.Forms
             End Set
         End Property
 
+        ''' <summary>VWG's Size is the form's content area, whatever its border: the window adds its caption and borders.</summary>
+        Public Shadows Property Size As Size
+            Get
+                Return ClientSize
+            End Get
+            Set(value As Size)
+                ClientSize = value
+            End Set
+        End Property
+
         Public ReadOnly Property Context As IContext Implements Control.Context
             Get
                 Return VWGContext.Current

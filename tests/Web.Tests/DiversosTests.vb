@@ -450,6 +450,9 @@ Public Class DiversosTests
         Abre("lblDiversos", "tabAuxilios")
         d.Click("btApagarNotasNegativasHab")
         Assert.Contains("módulo(s) com classificação negativa", d.Value("lblInfo").Text)
+        ' The bordered pop-up shows its whole designed area: the button is not cut by the window's caption and borders.
+        Dim botao = d.Value("btApagar")
+        Assert.Equal(botao.Bounds, botao.VisibleBounds)
         Confirma("btApagar")
         Const FK As String = "SELECT Fk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0"
         Assert.Equal(-disc, CInt(Um(REC, FK, negativa)))
