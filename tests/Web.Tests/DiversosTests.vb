@@ -453,6 +453,8 @@ Public Class DiversosTests
         ' The bordered pop-up shows its whole designed area: the button is not cut by the window's caption and borders.
         Dim botao = d.Value("btApagar")
         Assert.Equal(botao.Bounds, botao.VisibleBounds)
+        ' Its text is drawn, though the button is only 21 px tall.
+        Assert.True(botao.ForePixels > 0)
         Confirma("btApagar")
         Const FK As String = "SELECT Fk_HabilitacoesRecorrenteDisciplinas FROM HabilitacoesRecorrenteDisciplinasModulo WHERE Pk_HabilitacoesRecorrenteDisciplinasModulos = @p0"
         Assert.Equal(-disc, CInt(Um(REC, FK, negativa)))

@@ -49,6 +49,8 @@ Public Class Controlo
     Public Bounds, VisibleBounds As Drawing.Rectangle
     ''' <summary>The size of the image it shows (a picture box's Image, else its BackgroundImage), Size.Empty when none.</summary>
     Public ImageSize As Drawing.Size
+    ''' <summary>A button's pixels in its ForeColor (each channel within 64) as it draws itself, inside its 3 px border.</summary>
+    Public ForePixels As Integer
     Public Items As New List(Of String)
 End Class
 
@@ -464,6 +466,17 @@ Public Class Driver
                         End While
                         Dim image = If(TryCast(c, WF.PictureBox)?.Image, c.BackgroundImage)
                         If image IsNot Nothing Then r.ImageSize = image.Size
+                        If TypeOf c Is WF.ButtonBase AndAlso c.Width > 6 AndAlso c.Height > 6 Then
+                            Using b As New Drawing.Bitmap(c.Width, c.Height)
+                                c.DrawToBitmap(b, New Drawing.Rectangle(0, 0, c.Width, c.Height))
+                                For x = 3 To c.Width - 4
+                                    For y = 3 To c.Height - 4
+                                        Dim px = b.GetPixel(x, y)
+                                        If Math.Abs(CInt(px.R) - c.ForeColor.R) <= 64 AndAlso Math.Abs(CInt(px.G) - c.ForeColor.G) <= 64 AndAlso Math.Abs(CInt(px.B) - c.ForeColor.B) <= 64 Then r.ForePixels += 1
+                                    Next
+                                Next
+                            End Using
+                        End If
                         If TypeOf c Is WF.CheckBox Then r.Text = CType(c, WF.CheckBox).Checked.ToString()
                         If TypeOf c Is WF.RadioButton Then r.Text = CType(c, WF.RadioButton).Checked.ToString()
                         If TypeOf c Is WF.DateTimePicker Then r.Text = CType(c, WF.DateTimePicker).Value.ToString("dd-MM-yyyy")
