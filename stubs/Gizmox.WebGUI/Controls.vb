@@ -28,12 +28,13 @@ Namespace Gizmox.WebGUI.Forms
     Partial Public Class Button
         Inherits System.Windows.Forms.Button
         Implements Control
-        ''' <summary>VWG draws a button's text at any height. Mono draws it (default Overlay layout) in a box 4 px in from
-        ''' each side, and not at all where a whole line doesn't fit that box: on 21 px or less. Giving the box back 2 px
-        ''' above and below lets it fit; vertically centred text is drawn where it was. A designer's Padding still wins.</summary>
+        ''' <summary>VWG draws a button's text at any size. Mono draws it (default Overlay layout) in a box 4 px in from each
+        ''' side, and leaves out what doesn't fit that box whole: all of it on buttons 21 px tall or less, the "k" of JData's
+        ''' 23 px wide bold "Ok". The box gets back 2 px on each side; centred text is drawn where it was. A designer's Padding
+        ''' still wins.</summary>
         Protected Overrides ReadOnly Property DefaultPadding As System.Windows.Forms.Padding
             Get
-                Return New System.Windows.Forms.Padding(0, -2, 0, -2)
+                Return New System.Windows.Forms.Padding(-2)
             End Get
         End Property
         Public Property BorderStyle As BorderStyle
