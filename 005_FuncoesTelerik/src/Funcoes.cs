@@ -89,7 +89,7 @@ namespace FuncoesTelerik {
             // box.
             caixa.Height = Telerik.Reporting.Drawing.Unit.Mm(((double)(DadosCaixaTexto.Altura)));
             caixa.Width = Telerik.Reporting.Drawing.Unit.Mm(((double)(DadosCaixaTexto.Largura)));
-            if ((Microsoft.VisualBasic.Information.IsNothing(DadosCaixaTexto.Tamanho) == false)) {
+            if ((DadosCaixaTexto.Tamanho > 0)) {
                 caixa.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(((double)(DadosCaixaTexto.Tamanho)));
             }
             if (Microsoft.VisualBasic.Information.IsNothing(DadosCaixaTexto.CoordenadaX)) {

@@ -14,4 +14,14 @@ Public Class OutrosTests
         Dim bytes = New FuncoesTelerik.Funcoes().ToByteArray(New R97.Relatorio("Observacao 005"))
         Contem(Texto(bytes), "Observacao 005")
     End Sub
+
+    <Fact>
+    Public Sub FuncoesTelerik005CelulasNovasSemTamanhoGuardamALetra()
+        Dim tabela As New Telerik.Reporting.Table
+        tabela.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(2)))
+        Dim layout As New FuncoesTelerik.Funcoes.DesignCaixaTexto With {.Altura = 5, .Largura = 20}
+        Call New FuncoesTelerik.Funcoes().AdicionaLinhasColunasTabela(0, 1, layout, tabela)
+        Dim celula = DirectCast(tabela.Items(0), Telerik.Reporting.TextBox)
+        Assert.Equal(10.0, celula.Style.Font.Size.Value)
+    End Sub
 End Class
