@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>Área Administrativa › Alunos, the Habilitações and Documentos tabs (issue 16), on students made here.</summary>
+''' <summary>Área Administrativa › Alunos, the Habilitações and Documentos tabs, on students made here.</summary>
 <Collection("Programa")>
 Public Class AlunosHabilitacoesTests
     Private Const R As String = "RecorrenteCnnStr"

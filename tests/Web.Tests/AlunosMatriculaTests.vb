@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>Área Administrativa › Alunos › Matrícula (issue 16): the enrolment's situation dialogs, on students made here.</summary>
+''' <summary>Área Administrativa › Alunos › Matrícula: the enrolment's situation dialogs, on students made here.</summary>
 <Collection("Programa")>
 Public Class AlunosMatriculaTests
     Private Const R As String = "RecorrenteCnnStr"

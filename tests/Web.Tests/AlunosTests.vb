@@ -15,7 +15,7 @@ Public Class Sige3StandIn
     End Sub
 End Class
 
-''' <summary>Área Administrativa › Alunos (issue 16): each job as the administrator does it, on students made here.</summary>
+''' <summary>Área Administrativa › Alunos: each job as the administrator does it, on students made here.</summary>
 <Collection("Programa")>
 Public Class AlunosTests
     Implements IClassFixture(Of Sige3StandIn)

@@ -31,7 +31,7 @@ Public Class TurmaDT
     End Sub
 End Class
 
-''' <summary>Área Docente part 2 (issue 15): Avaliações, Actas, Estatuto Aluno and Emails, as the DT of a class.</summary>
+''' <summary>Área Docente: Avaliações, Actas, Estatuto Aluno and Emails, as the DT of a class.</summary>
 <Collection("Programa")>
 Public Class AvaliacoesTests
     Private ReadOnly d As Driver

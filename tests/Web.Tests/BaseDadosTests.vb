@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>The database of a fresh install (issue 13): a course, a class and an enrolment made from the screens, as the
+''' <summary>The database of a fresh install: a course, a class and an enrolment made from the screens, as the
 ''' administrator does, on names of this run.</summary>
 <Collection("Programa")>
 Public Class BaseDadosTests

@@ -36,7 +36,7 @@ Public Class TurmaDeTeste
     End Function
 End Class
 
-''' <summary>Área Docente part 1 (issue 14): the session, Inicial, Eventos and Sumários, as a teacher who is DT of a class.</summary>
+''' <summary>Área Docente: the session, Inicial, Eventos and Sumários, as a teacher who is DT of a class.</summary>
 <Collection("Programa")>
 Public Class DocenteTests
     Private ReadOnly d As Driver

@@ -74,7 +74,7 @@ Public Class TurmaComDados
     End Sub
 End Class
 
-''' <summary>The report buttons (issue 19): from the screen's print bar through its options dialog to the downloaded file,
+''' <summary>The report buttons: from the screen's print bar through its options dialog to the downloaded file,
 ''' whose text holds rows of the test's own data.</summary>
 <Collection("Programa")>
 Public Class RelatoriosTests

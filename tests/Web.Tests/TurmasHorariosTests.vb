@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>Área Administrativa › Turmas (issue 17): the teachers of a class's disciplines and its timetable, driven as the
+''' <summary>Área Administrativa › Turmas: the teachers of a class's disciplines and its timetable, driven as the
 ''' administrator does, on a course, class and teacher each test makes with its own names.</summary>
 <Collection("Programa")>
 Public Class TurmasHorariosTests

@@ -83,7 +83,7 @@ Public MustInherit Class TurmasDados
     End Function
 End Class
 
-''' <summary>Área Administrativa › Cursos and Turmas (issue 17), driven as the administrator does, on courses, disciplines
+''' <summary>Área Administrativa › Cursos and Turmas, driven as the administrator does, on courses, disciplines
 ''' and classes each test makes with its own names.</summary>
 <Collection("Programa")>
 Public Class TurmasTests
