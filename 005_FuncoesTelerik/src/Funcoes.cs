@@ -87,10 +87,10 @@ namespace FuncoesTelerik {
             Telerik.Reporting.TextBox caixa = DadosCaixaTexto.Componente;
             // Height and width are always overwritten. A zero Altura or Largura gives a zero-sized
             // box.
-            caixa.Height = Telerik.Reporting.Drawing.Unit.Mm(((double)(DadosCaixaTexto.Altura)));
-            caixa.Width = Telerik.Reporting.Drawing.Unit.Mm(((double)(DadosCaixaTexto.Largura)));
+            caixa.Height = Telerik.Reporting.Drawing.Unit.Mm(DadosCaixaTexto.Altura);
+            caixa.Width = Telerik.Reporting.Drawing.Unit.Mm(DadosCaixaTexto.Largura);
             if ((DadosCaixaTexto.Tamanho > 0)) {
-                caixa.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(((double)(DadosCaixaTexto.Tamanho)));
+                caixa.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(DadosCaixaTexto.Tamanho);
             }
             if (Microsoft.VisualBasic.Information.IsNothing(DadosCaixaTexto.CoordenadaX)) {
                 DadosCaixaTexto.CoordenadaX = 0;
@@ -98,7 +98,7 @@ namespace FuncoesTelerik {
             if (Microsoft.VisualBasic.Information.IsNothing(DadosCaixaTexto.CoordenadaY)) {
                 DadosCaixaTexto.CoordenadaY = 0;
             }
-            caixa.Location = new Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(((double)(DadosCaixaTexto.CoordenadaX))), Telerik.Reporting.Drawing.Unit.Mm(((double)(DadosCaixaTexto.CoordenadaY))));
+            caixa.Location = new Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(DadosCaixaTexto.CoordenadaX), Telerik.Reporting.Drawing.Unit.Mm(DadosCaixaTexto.CoordenadaY));
             if ((Microsoft.VisualBasic.Information.IsNothing(DadosCaixaTexto.AlinhamentoV) == false)) {
                 caixa.Style.VerticalAlign = DadosCaixaTexto.AlinhamentoV;
             }
@@ -137,7 +137,6 @@ namespace FuncoesTelerik {
             // Growing and shrinking are turned off so the box keeps exactly the size set above.
             caixa.CanGrow = false;
             caixa.CanShrink = false;
-            caixa = null;
         }
         
         public Telerik.Reporting.Table AdicionaLinhasColunasTabela(int colunas, int linhas, DesignCaixaTexto LayoutCampoTexto, Telerik.Reporting.Table tabela) {
