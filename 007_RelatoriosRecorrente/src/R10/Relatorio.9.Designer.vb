@@ -1,5 +1,0 @@
-Namespace R10
-Partial Class Relatorio
-    Inherits Telerik.Reporting.Report
-End Class
-End Namespace
