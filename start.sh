@@ -14,4 +14,4 @@ trap '[ ${#pids[@]} -eq 0 ] || kill "${pids[@]}" 2>/dev/null' EXIT
 listening() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
 listening 8036 || { mono stubs/sige3/bin/Debug/Sige3StandIn.exe 8036 /tmp/TelsaTra/sige3 & pids+=($!); }
 listening 2525 || { mono stubs/smtp/bin/Debug/SmtpStandIn.exe 2525 /tmp/TelsaTra/smtp & pids+=($!); }
-mono 002_TelsaTra/src/bin/DesktopHost.exe
+mono TelsaTra/src/bin/DesktopHost.exe

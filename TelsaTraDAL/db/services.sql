@@ -1,4 +1,4 @@
--- Tables, columns and rows used by the service layer's own new code (004_RecorrenteService: FaltasService,
+-- Tables, columns and rows used by the service layer's own new code (RecorrenteService: FaltasService,
 -- UtilService, Sige3/SMTP settings). Loaded by setup.sh after the schema and the seed.
 USE Recorrente;
 -- FaltasService.GravaRegistoApagouFaltaAluno: a copy of each period's absence before it is deleted

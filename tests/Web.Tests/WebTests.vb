@@ -13,7 +13,7 @@ Public Class ProgramaFixture
     Public Sub New()
         Dim bin = AppDomain.CurrentDomain.BaseDirectory
         Dim site = Path.GetFullPath(Path.Combine(bin, ".."))
-        Dim src = Path.GetFullPath(Path.Combine(bin, "../../../../../002_TelsaTra/src"))
+        Dim src = Path.GetFullPath(Path.Combine(bin, "../../../../../TelsaTra/src"))
         For Each f In {"Web.config", "Global.asax"}
             File.Copy(Path.Combine(src, f), Path.Combine(site, f), True)
         Next
