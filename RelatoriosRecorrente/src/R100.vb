@@ -2,7 +2,7 @@ Imports Telerik.Reporting
 
 ''' <summary>
 ''' Assessment sheet (pauta) of one subject: the exam or module header, one row per student with the
-''' marks of up to two tests, the final grade in figures and words and the result. Filled by 002's
+''' marks of up to two tests, the final grade in figures and words and the result. Filled by TelsaTra's
 ''' R39 (make-up exams) and R40 (module assessment) through SetToReport.
 ''' </summary>
 Partial Public Class R100

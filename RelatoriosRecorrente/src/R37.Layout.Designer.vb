@@ -1,7 +1,7 @@
 Imports Telerik.Reporting
 Imports Telerik.Reporting.Drawing
 
-' R37's layout (InitializeComponent): the renewal-of-enrolment bulletin in the shape of 006's RelatorioBRMRecorrente,
+' R37's layout (InitializeComponent): the renewal-of-enrolment bulletin in the shape of RelatorioBRMRecorrente,
 ' whose tables of subjects, of the guardian and of courses are panels here; R37's own sections, school header/footer
 ' and the tables of the student's (tbAluno) and the guardian's (tbEE) data are laid out in InitializeComponentPart6.
 Partial Public Class R37
@@ -1501,7 +1501,7 @@ Partial Public Class R37
         Me.txtEmailEscola.Value = "= Fields.EmailEscola"
         Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Shape6, Me.txtMoradaEscola, Me.txtTelfEscola, Me.txtFaxEscola, Me.txtEmailEscola})
         '
-        'txtRubricaProfessor (Panel12, in place of 006's TextBox212); SetFormula writes the teacher's signature text
+        'txtRubricaProfessor (Panel12, in place of RelatorioBRMRecorrente's TextBox212); SetFormula writes the teacher's signature text
         '
         Me.txtRubricaProfessor.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.8888R), Telerik.Reporting.Drawing.Unit.Cm(0.1254R))
         Me.txtRubricaProfessor.Name = "txtRubricaProfessor"

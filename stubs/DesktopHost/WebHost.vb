@@ -1,4 +1,4 @@
-' Stands in for the Visual WebGui web host: the ASP.NET application domain over the 002 program's folder (its
+' Stands in for the Visual WebGui web host: the ASP.NET application domain over the TelsaTra program's folder (its
 ' Web.config, bin/, Cache, Membership), one request and session for the desktop user, Global.asax's Application_Start,
 ' then the logon form until the session is logged on, then the main form (both named in Web.config's WebGUI section).
 Imports System.IO

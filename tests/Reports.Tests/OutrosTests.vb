@@ -1,8 +1,8 @@
-''' <summary>006's enrolment-renewal bulletin and 005's render-to-bytes call.</summary>
+''' <summary>RelatorioBRMRecorrente's enrolment-renewal bulletin and FuncoesTelerik's calls.</summary>
 Public Class OutrosTests
 
     <Fact>
-    Public Sub BoletimRenovacaoMatricula006MostraOsDadosDoObjetoRM()
+    Public Sub BoletimRenovacaoMatriculaMostraOsDadosDoObjetoRM()
         Dim dados = New Global.RelatorioBRMRecorrente.ImplementaRelatorioExemploBoletimRenovacaoMatriculaRecorrente().Implementa()
         dados.NomeAluno = "Vera Antunes"
         Dim r As New Global.RelatorioBRMRecorrente.RelatorioBRMRecorrente With {.DataSource = dados}
@@ -10,13 +10,13 @@ Public Class OutrosTests
     End Sub
 
     <Fact>
-    Public Sub FuncoesTelerik005GetReportDaOsBytesDoPdf()
+    Public Sub FuncoesTelerikGetReportDaOsBytesDoPdf()
         Dim bytes = New FuncoesTelerik.Funcoes().ToByteArray(New R97.Relatorio("Observacao 005"))
         Contem(Texto(bytes), "Observacao 005")
     End Sub
 
     <Fact>
-    Public Sub FuncoesTelerik005CelulasNovasSemTamanhoGuardamALetra()
+    Public Sub FuncoesTelerikCelulasNovasSemTamanhoGuardamALetra()
         Dim tabela As New Telerik.Reporting.Table
         tabela.Body.Columns.Add(New Telerik.Reporting.TableBodyColumn(Telerik.Reporting.Drawing.Unit.Cm(2)))
         Dim layout As New FuncoesTelerik.Funcoes.DesignCaixaTexto With {.Altura = 5, .Largura = 20}

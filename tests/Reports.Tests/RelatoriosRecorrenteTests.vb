@@ -1,10 +1,10 @@
 Imports GalmelioMais.Reporting
 
 ''' <summary>
-''' Each report of 007 built the way its callers build it (Construtor, then AddSource / SetToReport / SetFormula),
+''' Each report of RelatoriosRecorrente built the way its callers build it (Construtor, then AddSource / SetToReport / SetFormula),
 ''' rendered, and read back: the output holds the values of the rows it was given.
 ''' </summary>
-Public Class Relatorios007Tests
+Public Class RelatoriosRecorrenteTests
 
     Public Sub New()
         DadosComuns.Escola = New MyCache.Escola With {.Nome = "Escola Secundaria Teste", .EscolaLicenciada = "Licenciada a ES Teste"}
@@ -117,7 +117,7 @@ Public Class Relatorios007Tests
 
     <Fact>
     Public Sub R37_BoletimDeRenovacaoEmPdfTemOsDadosDoAlunoEDoEncarregado()
-        ' As 002's R37.vb: New, SetFormula, ToPDF.
+        ' As TelsaTra's R37.vb: New, SetFormula, ToPDF.
         Dim relatorio As New R37
         Dim formula As New R37.Formula With {.NomeAluno = "Quiteria Melo", .NumeroProcesso = "3131", .AnoLetivo = "2024/2025", .CURSO = "Ciencias e Tecnologias",
             .NomeAgrupamento = "Agrupamento Teste", .Disciplina1 = "Matematica A", .AlunoCom9ano_seSimInserirApenasX = "X"c,
@@ -136,7 +136,7 @@ Public Class Relatorios007Tests
 
     <Fact>
     Public Sub R100_PautaDeExameListaAsNotasDosAlunos()
-        ' As 002's R39.vb / R40.vb: New R100, a Formula with TabelaNotas, SetToReport, ToPDF / ToWord2007.
+        ' As TelsaTra's R39.vb / R40.vb: New R100, a Formula with TabelaNotas, SetToReport, ToPDF / ToWord2007.
         Dim report As New R100
         Dim formula As New R100.Formula With {.Disciplina = "Historia A", .Modulos = "1,2", .TipoProva1 = "escrita", .DataProva1 = "15-07-2024", .NomeEscola = "Escola R100"}
         formula.TabelaNotas.Add(New R100.Formula.DadosPauta With {.Nr = 12, .Nome = "Sara Lobo", .CFNota = "14", .CFDescricao = "catorze", .SituacaoFinal = "Aprovado"})
