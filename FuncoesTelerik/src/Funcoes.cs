@@ -68,10 +68,8 @@ namespace FuncoesTelerik {
             // the serializer.
             settings.IgnoreWhitespace = true;
             using (System.Xml.XmlReader xmlReader = System.Xml.XmlReader.Create(caminho, settings)) {
-                Telerik.Reporting.Report rpt;
                 ReportXmlSerializer xmlSerializer = new Telerik.Reporting.XmlSerialization.ReportXmlSerializer();
-                rpt = ((Telerik.Reporting.Report)(xmlSerializer.Deserialize(xmlReader)));
-                return rpt;
+                return (Telerik.Reporting.Report)xmlSerializer.Deserialize(xmlReader);
             }
         }
         
