@@ -7,13 +7,22 @@ Module VersionHelper
         Dim versionNode = allmembers.FirstOrDefault(Function(x) x.@key = "AfterUpdateVersion")
 
         If versionNode Is Nothing Then
-            ' Last throws when appSettings has no child elements.
-            Dim lastNode = allmembers.Last
+            ' LastOrDefault returns Nothing when appSettings has no child elements or is missing.
+            Dim lastNode = allmembers.LastOrDefault
             Dim newNode = New XElement(defaultNameSpace + "add")
             newNode.Add(New XAttribute(defaultNameSpace + "key", "AfterUpdateVersion"))
             newNode.Add(New XAttribute(defaultNameSpace + "value", "0"))
 
-            lastNode.AddAfterSelf(newNode)
+            If lastNode IsNot Nothing Then
+                lastNode.AddAfterSelf(newNode)
+            Else
+                Dim appSettingsNode = xDoc.Descendants(defaultNameSpace + "appSettings").FirstOrDefault
+                If appSettingsNode Is Nothing Then
+                    appSettingsNode = New XElement(defaultNameSpace + "appSettings")
+                    xDoc.Root.Add(appSettingsNode)
+                End If
+                appSettingsNode.Add(newNode)
+            End If
             ' allmembers is a deferred query, so running it again after AddAfterSelf finds the
             ' newly added node.
             versionNode = allmembers.FirstOrDefault(Function(x) x.@key = "AfterUpdateVersion")

@@ -62,9 +62,10 @@ Public Class UpdaterTests
         Assert.Equal("AfterUpdateVersion", ultima.@key)
         Assert.Equal("14", ultima.@value)
 
-        ' With no appSettings entry to append after, the first save throws and nothing is recorded.
+        ' With no appSettings entry to append after, the key goes into the empty appSettings.
         Dim vazio = CopiaConfig("<configuration><appSettings /><WebGUI><PrivateVersion Value=""1"" /></WebGUI></configuration>")
-        Assert.Throws(Of InvalidOperationException)(Sub() Call New v16_AlteraPrivateVersion().Run(vazio))
+        Call New v16_AlteraPrivateVersion().Run(vazio)
+        Assert.Equal("16", Versao(XDocument.Load(vazio)))
     End Sub
 
     <Fact>
