@@ -57,6 +57,7 @@ Public Class v09_versaoNewtonJSON
             </assemblyBinding>
 
                 runtime.Add(toAdd)
+                RestauraNamespace(xml)
                 xml.Save(path)
 
             Else
@@ -78,12 +79,22 @@ Public Class v09_versaoNewtonJSON
                 End If
 
                 ' The save covers both the update and the insert branch.
+                RestauraNamespace(xml)
                 xml.Save(path)
 
             End If
 
         End If
 
+    End Sub
+
+    ' Puts assemblyBinding elements and their children back in the asm.v1 namespace.
+    Private Sub RestauraNamespace(xml As XDocument)
+        For Each binding As XElement In xml.Descendants(XName.Get("assemblyBinding", "")).ToList()
+            For Each el As XElement In binding.DescendantsAndSelf().Where(Function(e) e.Name.Namespace = XNamespace.None).ToList()
+                el.Name = XName.Get(el.Name.LocalName, "urn:schemas-microsoft-com:asm.v1")
+            Next
+        Next
     End Sub
 
     Public Function Version() As Integer Implements IUpdate.Version

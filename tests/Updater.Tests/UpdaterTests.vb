@@ -69,6 +69,16 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
+    Public Sub PassosNumWebConfigSemOQueProcuramCorremERegistamAVersao()
+        ' v09 on a config whose redirects are already in the asm.v1 namespace: they stay in it.
+        Dim comRuntime = CopiaConfig("<configuration><appSettings /><runtime><assemblyBinding xmlns=""urn:schemas-microsoft-com:asm.v1""><dependentAssembly>" &
+            "<assemblyIdentity name=""Newtonsoft.Json"" /><bindingRedirect oldVersion=""0.0.0.0-6.0.0.0"" newVersion=""6.0.0.0"" /></dependentAssembly></assemblyBinding></runtime></configuration>")
+        Call New v09_versaoNewtonJSON().Run(comRuntime)
+        Dim asm As XNamespace = "urn:schemas-microsoft-com:asm.v1"
+        Assert.Equal("7.0.0.0", XDocument.Load(comRuntime).Descendants(asm + "bindingRedirect").Single().@newVersion)
+    End Sub
+
+    <Fact>
     Public Sub CorrigeCnnsRefazSoAsLigacoesComPasswordRepetida()
         Dim caminho = CopiaConfig()
         Call New CorrigeCnns().Run(caminho)
