@@ -13,7 +13,9 @@ Public Class v10_IncriseMaxNameTableCharCount
             Dim basicBinding = bindings.Elements(XName.Get("basicHttpBinding", "")).Descendants()
 
             Dim afterUpdateConct = basicBinding.FirstOrDefault(Function(x) x.@name = "SIGE3WebServiceSoap")
-            afterUpdateConct.Elements(XName.Get("readerQuotas", "")).@maxNameTableCharCount = "999999999"
+            If afterUpdateConct IsNot Nothing Then
+                afterUpdateConct.Elements(XName.Get("readerQuotas", "")).@maxNameTableCharCount = "999999999"
+            End If
             d.Save(path)
 
             ' Recorded only after the document is saved, so an earlier failure leaves this step to

@@ -70,6 +70,11 @@ Public Class UpdaterTests
 
     <Fact>
     Public Sub PassosNumWebConfigSemOQueProcuramCorremERegistamAVersao()
+        ' v10 on a config without the SIGE3 binding: nothing to raise, the step is still recorded.
+        Dim semBinding = CopiaConfig()
+        Call New v10_IncriseMaxNameTableCharCount().Run(semBinding)
+        Assert.Equal("10", Versao(XDocument.Load(semBinding)))
+
         ' v09 on a config whose redirects are already in the asm.v1 namespace: they stay in it.
         Dim comRuntime = CopiaConfig("<configuration><appSettings /><runtime><assemblyBinding xmlns=""urn:schemas-microsoft-com:asm.v1""><dependentAssembly>" &
             "<assemblyIdentity name=""Newtonsoft.Json"" /><bindingRedirect oldVersion=""0.0.0.0-6.0.0.0"" newVersion=""6.0.0.0"" /></dependentAssembly></assemblyBinding></runtime></configuration>")
