@@ -169,6 +169,9 @@ Public Class ClassificacaoPorModuloNew
         ' An empty grade is accepted and the cell is reset to 0.
         If String.IsNullOrWhiteSpace(txt) Then
             cell.Value = 0
+            dto.Nota = 0
+            dto.DataNota = New Date(1900, 1, 1)
+            cellData.Value = ""
             Return True
         End If
 

@@ -121,6 +121,14 @@ Public Class AlunosHabilitacoesTests
         Assert.Equal(New Date(2026, 7, 15), linhas(1)(1))
         Assert.Equal(12D, CDec(linhas(0)(0)))
 
+        ' The first module's grade cleared: saved as no grade (0, no date), not the old 12.
+        d.SetCell("DGNotaPorModulo", 0, "dgtNotaModulo", "")
+        e = d.Click("ClassificacaoPorModuloNew1.btGravar")
+        Ok(e)
+        linhas = d.Query(R, sql, hd).Rows
+        Assert.Equal(0D, CDec(linhas(0)(0)))
+        Assert.Equal(New Date(1900, 1, 1), linhas(0)(1))
+
         ' The third module deleted (administrator).
         d.ClickCell("DGNotaPorModulo", 2, "dgtModulo")
         Assert.Contains("Deseja apagar o modulo selecionado?", d.Click("btApagaModulo").Messages)
