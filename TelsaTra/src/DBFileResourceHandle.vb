@@ -43,7 +43,7 @@ Public Class DBFileResourceHandle
     ''' </summary>
     Protected Overrides ReadOnly Property UseAuthentication() As Boolean
         Get
-            Return False
+            Return True
         End Get
     End Property
 
