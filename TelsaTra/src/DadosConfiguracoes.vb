@@ -37,7 +37,9 @@ Public Class DadosConfiguracoes
             rbtNumeroPauta_NumeroNaTurma.Checked = dc.OrdemTurmaPeloNumeroMatricula
             ckbOrdenarPautasAlfabeticamente.Checked = dc.OrdemPautasAlfabetica
             rbtProfessorApagaFaltas_Sim.Checked = dc.ProfessorPodeApagarFaltas
+            rbtProfessorApagaFaltas_Nao.Checked = Not dc.ProfessorPodeApagarFaltas
             rbtSumarioObrigatorio_Sim.Checked = dc.SumariosObrigatoriosFaltas
+            rbtSumarioObrigatorio_Nao.Checked = Not dc.SumariosObrigatoriosFaltas
             txtDiasSumarioMaximo.Text = dc.NumeroMaximoDiasParaFazerSumario
             rbtProfessorApagaSumarios_Sim.Checked = dc.ProfessorPodeApagarSumario
             rbtIPSumarioSim.Checked = dc.UsarGamaIPs

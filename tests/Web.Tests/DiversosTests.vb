@@ -402,6 +402,19 @@ Public Class DiversosTests
             d.Click("DadosConfiguracoes8.btGravar")
         End Try
         Assert.Equal(dias, CStr(Um(REC, "SELECT NumeroMaximoDiasParaFazerSumario FROM Configuracao WHERE Fk_Escola = 1")))
+
+        ' Teachers may not delete absences and summaries are not mandatory: "Não" is shown checked, and the save is not refused.
+        Dim flags = d.Query(REC, "SELECT ProfessorPodeApagarFaltas, SumariosObrigatoriosFaltas FROM Configuracao WHERE Fk_Escola = 1").Rows(0)
+        d.Sql(REC, "UPDATE Configuracao SET ProfessorPodeApagarFaltas = 0, SumariosObrigatoriosFaltas = 0 WHERE Fk_Escola = 1")
+        Try
+            Abre("lblDiversos", "TabConfiguracoes")
+            Assert.Equal({"True", "True"}, {d.Value("rbtProfessorApagaFaltas_Nao").Text, d.Value("rbtSumarioObrigatorio_Nao").Text})
+            Dim e = Ok(d.Click("DadosConfiguracoes8.btGravar"))
+            Assert.True(e.Dialog Is Nothing, String.Join(" | ", e.Messages))
+            Assert.False(CBool(Um(REC, "SELECT ProfessorPodeApagarFaltas FROM Configuracao WHERE Fk_Escola = 1")))
+        Finally
+            d.Sql(REC, "UPDATE Configuracao SET ProfessorPodeApagarFaltas = @p0, SumariosObrigatoriosFaltas = @p1 WHERE Fk_Escola = 1", flags(0), flags(1))
+        End Try
     End Sub
     <Fact>
     Public Sub FiltrosParaExcel()
