@@ -139,27 +139,27 @@ Public Class ReportingHelperGerarMapas
         Using RPTNC As New Reports.R02_ComunicacaoEncarregadosEducacao
             ' Values are wrapped in single quotes so Crystal reads each formula as a string
             ' literal.
-            RPTNC.Subreports(1).DataDefinition.FormulaFields("NomeEscola").Text = "'" & UserHelper.EscolaNomeEscolaImpressao & "'"
+            RPTNC.Subreports(1).DataDefinition.FormulaFields("NomeEscola").Text = "'" & Utils.FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"
 
             ' Subreport 0 holds the absence rows, and subreports 1 and 2 hold the logos. These
             ' indexes follow the order of the subreports in the report.
             RPTNC.Subreports(0).Database.Tables(0).SetDataSource(ds)
             RPTNC.Subreports(1).Database.Tables(0).SetDataSource(UserHelper.LogotiposRelatoriosDataTable)
             RPTNC.Subreports(2).Database.Tables(0).SetDataSource(UserHelper.LogotiposRelatoriosDataTable)
-            RPTNC.DataDefinition.FormulaFields("NomeCurso").Text = "'" & sCursoNew.DaCursoDaTurma(IDTurma).Nome & "'"
+            RPTNC.DataDefinition.FormulaFields("NomeCurso").Text = "'" & Utils.FazTexto(sCursoNew.DaCursoDaTurma(IDTurma).Nome) & "'"
             RPTNC.DataDefinition.FormulaFields("ContactosEscola").Text = "'" & Utils.FazTexto(ContactosEscola) & "'"
             RPTNC.DataDefinition.FormulaFields("Concelho").Text = "'" & UserHelper.EscolaConcelhoFreguesiaImprimir & "'"
             RPTNC.DataDefinition.FormulaFields("EncEducacao").Text = "'" & Utils.FazTexto(EncEducacao) & "'"
             RPTNC.DataDefinition.FormulaFields("Morada").Text = "'" & Utils.FazTexto(Morada) & "'"
-            RPTNC.DataDefinition.FormulaFields("Localidade").Text = "'" & Localidade & "'"
+            RPTNC.DataDefinition.FormulaFields("Localidade").Text = "'" & Utils.FazTexto(Localidade) & "'"
             RPTNC.DataDefinition.FormulaFields("CódigoPostal").Text = "'" & _CodPostal & "'"
-            RPTNC.DataDefinition.FormulaFields("Turma").Text = "'" & NomeTurma & "'"
+            RPTNC.DataDefinition.FormulaFields("Turma").Text = "'" & Utils.FazTexto(NomeTurma) & "'"
             RPTNC.DataDefinition.FormulaFields("NomeAluno").Text = "'" & Utils.FazTexto(Aluno.Nome) & "'"
             RPTNC.DataDefinition.FormulaFields("DataDeXaY").Text = "'" & "de " & DataDe.ToShortDateString & " até " & DataAte.ToShortDateString & "'"
             ' The letter is dated today, not at the end of the range.
             RPTNC.DataDefinition.FormulaFields("DataDirectorTurma").Text = "'" & Utils.ConstroiDataExtenso(Date.Now.Date, True) & "'"
-            RPTNC.DataDefinition.FormulaFields("Director de Turma").Text = "'" & NomeDirectorTurma & "'"
-            RPTNC.DataDefinition.FormulaFields("NumProcesso").Text = "'" & Aluno.Processo & "'"
+            RPTNC.DataDefinition.FormulaFields("Director de Turma").Text = "'" & Utils.FazTexto(NomeDirectorTurma) & "'"
+            RPTNC.DataDefinition.FormulaFields("NumProcesso").Text = "'" & Utils.FazTexto(CStr(Aluno.Processo)) & "'"
             RPTNC.DataDefinition.FormulaFields("DiaSemana").Text = "'" & DiaSemanaAt & "'"
             RPTNC.DataDefinition.FormulaFields("HoraAtendimento").Text = "'" & HoraAt & "'"
 

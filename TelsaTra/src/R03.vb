@@ -48,7 +48,7 @@ Partial Public Class R03
             rpt.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" & Utils.FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"
             rpt.Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" & Curso & "'"
             rpt.DataDefinition.FormulaFields("AnoLectivo").Text = "'" & UserHelper.AnoLectivoTexto & "'"
-            rpt.DataDefinition.FormulaFields("NomeTurma").Text = "'" & NomeTurma & "'"
+            rpt.DataDefinition.FormulaFields("NomeTurma").Text = "'" & Utils.FazTexto(NomeTurma) & "'"
             rpt.Subreports(1).DataDefinition.FormulaFields("NomeMod").Text = "'Mod. " & btRpt.Text & "'"
             rpt.Subreports(1).DataDefinition.FormulaFields("EscolaLicenciada").Text = "'" & UserHelper.LicenciadoNosRelatorios & "'"
             rpt.Subreports(1).DataDefinition.FormulaFields("Empresa").Text = "'" & UserHelper.NomeEmpresaNosRelatorios & "'"

@@ -70,7 +70,7 @@ Public Class R04
             rpt.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" & FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"
             rpt.Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" & curso & "'"
             rpt.DataDefinition.FormulaFields("AnoLectivo").Text = "'" & UserHelper.AnoLectivoTexto & "'"
-            rpt.DataDefinition.FormulaFields("NomeTurma").Text = "'" & nomeTurma & "'"
+            rpt.DataDefinition.FormulaFields("NomeTurma").Text = "'" & FazTexto(nomeTurma) & "'"
             ' The footer shows the button caption, e.g. 'Mod. R04'.
             rpt.Subreports(1).DataDefinition.FormulaFields("NomeMod").Text = "'Mod. " & Me.btRpt.Text & "'"
             rpt.Subreports(1).DataDefinition.FormulaFields("EscolaLicenciada").Text = "'" & UserHelper.LicenciadoNosRelatorios & "'"

@@ -44,7 +44,7 @@ Public Class R08
             relacaoTurmaRPT.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" & UserHelper.EscolaNomeEscolaImpressao & "'"
             relacaoTurmaRPT.Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" & Serializer.DaCursoDaTurma(IdTurma).Nome & "'"
             relacaoTurmaRPT.DataDefinition.FormulaFields("AnoLectivo").Text = "'" & UserHelper.AnoLectivoTexto & "'"
-            relacaoTurmaRPT.DataDefinition.FormulaFields("Turma").Text = "'" & nometurma & "'"
+            relacaoTurmaRPT.DataDefinition.FormulaFields("Turma").Text = "'" & Utils.FazTexto(nometurma) & "'"
             ' An empty Crystal string literal makes the Ano field print nothing.
             relacaoTurmaRPT.DataDefinition.FormulaFields("Ano").Text = "''"
             relacaoTurmaRPT.Subreports(1).DataDefinition.FormulaFields("NomeMod").Text = "'Mod. " & Me.btRpt.Text & "'"
