@@ -83,7 +83,7 @@ Partial Class ElementosPrincipaisActa
         Me.DTPData.BorderColor = CType(System.Drawing.Color.White, Gizmox.WebGUI.Forms.BorderColor)
         Me.DTPData.BorderStyle = Gizmox.WebGUI.Forms.BorderStyle.FixedSingle
         Me.DTPData.CalendarFirstDayOfWeek = Gizmox.WebGUI.Forms.Day.Default
-        Me.DTPData.CustomFormat = "DD-MM-YYYY"
+        Me.DTPData.CustomFormat = "dd-MM-yyyy"
         Me.DTPData.ForeColor = System.Drawing.Color.Gray
         Me.DTPData.Format = Gizmox.WebGUI.Forms.DateTimePickerFormat.Custom
         Me.DTPData.Location = New System.Drawing.Point(78, 3)
