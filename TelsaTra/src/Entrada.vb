@@ -28,9 +28,7 @@ Public Class Entrada
         Session.IsLoggedOn = False
         System.Web.Security.FormsAuthentication.SignOut()
         HttpContext.Current.Session.Contents.RemoveAll()
-        HttpContext.Current.Session.Contents.Abandon()
         HttpContext.Current.Session.Clear()
-        HttpContext.Current.Session.Abandon()
         ' Set after the clears so they do not erase the flag.
         HttpContext.Current.Session("MyUserLoggedOff") = True
         Context.Arguments.Clear()
