@@ -28,8 +28,8 @@ Public Class EscolhaAlunosTurnoNew
         LblDisciplina.Text = _disciplina.NomeDisciplina
         FillDGSeleccaoAlunoTurnos()
 
-        ' Must run after the fill, which always makes the button visible.
-        Me.BtGravar.Visible = Not UserHelper.TipoUtilizadorProgramaContabilidade
+        ' Must run after the fill, which resets the button's visibility.
+        If UserHelper.TipoUtilizadorProgramaContabilidade Then Me.BtGravar.Visible = False
         dirtyWarning.SetWarningsToEnableTo(True)
 
     End Sub
