@@ -13,12 +13,12 @@ Public Class EscolherAluno_Todos_Seleccionado_ComObs
 
 
     Private Sub BtGravar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtImprimir.Click
-        Me.Dispose()
-        Me.Close()
-
         ' False also when neither option is checked, so the caller treats that as the selected
         ' student.
         RaiseEvent PodeImprimir(Me.CkbTodosAlunos.Checked, Me.cmbObs.SelectedValue)
+
+        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub EscolherAluno_Todos_Seleccionado_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -32,12 +32,14 @@ Public Class EscolherMes
             Exit Sub
         End If
 
+        Dim mes = cmbNomeMes.SelectedValue
+        Dim nomeMes = cmbNomeMes.GetItemText(cmbNomeMes.SelectedItem)
         Dispose()
         Close()
 
         'informamos o form pai que pode fazer a impressão
 
-        RaiseEvent PodeImprimir(cmbNomeMes.SelectedValue, cmbNomeMes.GetItemText(cmbNomeMes.SelectedItem))
+        RaiseEvent PodeImprimir(mes, nomeMes)
 
     End Sub
 End Class

@@ -56,12 +56,16 @@ Public Class EscolherProfessor
             Exit Sub
         End If
 
+        ' The chosen professor is read before the popup and its combo are disposed.
+        Dim idProfessor = cmbProfessor.SelectedValue
+        Dim nomeProfessor = cmbProfessor.GetItemText(cmbProfessor.SelectedItem)
+
         'Solta os recursos
         MyBase.Dispose()
         Me.Close()
 
         ' This is raised after Close, so handlers run once the popup has been closed.
-        RaiseEvent PodeImprimir(cmbProfessor.SelectedValue, cmbProfessor.GetItemText(cmbProfessor.SelectedItem), DTPDataInicio.Value, DTPDataFim.Value)
+        RaiseEvent PodeImprimir(idProfessor, nomeProfessor, DTPDataInicio.Value, DTPDataFim.Value)
 
     End Sub
 
