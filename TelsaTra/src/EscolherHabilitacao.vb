@@ -13,7 +13,9 @@ Public Class EscolherHabilitacao
         Dim habilitacao As List(Of HabilitacoesRecorrente)
         habilitacao = New HabilitacoesRecorrenteCollection().Where(HabilitacoesRecorrente.Columns.Fk_Aluno, idAluno).Load.GetList()
 
-        ' With no enrolments both fields keep their earlier values, 0 and False on a first call.
+        ' With no enrolments both fields are 0 and False.
+        _idPrimeiraHabilitacao = 0
+        _multiplasHabilitacaoes = False
         If habilitacao IsNot Nothing AndAlso habilitacao.Any Then
             _idPrimeiraHabilitacao = habilitacao.First.Pk_HabilitacoesRecorrente
             _multiplasHabilitacaoes = habilitacao.Count > 1
