@@ -29,8 +29,8 @@ Public Class EscolherIntervaloDatas
         ' Today replaces the starting values only when strictly between the bounds; on a bound or
         ' outside, the pickers keep the minimum and maximum.
         If Date.Now > _Data_Minima And Date.Now < _Data_Maxima Then
-            DTPDataInicio.Value = Date.Now
-            DTPDataFim.Value = Date.Now
+            DTPDataInicio.Value = Date.Today
+            DTPDataFim.Value = Date.Today
         End If
 
         CkWord.Visible = _MostraOpcaoWord

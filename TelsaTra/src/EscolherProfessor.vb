@@ -138,8 +138,8 @@ Public Class EscolherProfessor
         Me.Cursor = Cursors.WaitCursor
         'Preencher DataPickers
         If Now > _Data_Minima And Now < _Data_Maxima Then
-            Me.DTPDataInicio.Value = Now
-            Me.DTPDataFim.Value = Now
+            Me.DTPDataInicio.Value = Today
+            Me.DTPDataFim.Value = Today
         Else
             Me.DTPDataInicio.Value = _Data_Minima
             Me.DTPDataFim.Value = _Data_Minima
