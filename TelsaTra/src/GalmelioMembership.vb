@@ -107,7 +107,7 @@ Public Class GalmelioMembership
                 End If
 
 
-                dtos.Add(New DTOUtilizadores(IDUtilizador, 0, strNome, utilizador.UserName, utilizador.Email, strRoles))
+                dtos.Add(New DTOUtilizadores(CInt(utilizador.ProviderUserKey), 0, strNome, utilizador.UserName, utilizador.Email, strRoles))
             Next
         Else
             Dim utlizador = GetUser(IDUtilizador)
