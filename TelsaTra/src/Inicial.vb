@@ -293,9 +293,9 @@ Public Class Inicial
                     allControls.Add(item, control)
                     'add to main panel
                     Me.pnlContent.Controls.Add(control)
+                    AddHandler control.AlunoSelecionadoChanged, AddressOf HandleAlunoSelecionadoChanged
                     control.SeleccaoAluno1.ColocaSeleccaoNoPrimeiroRegisto()
                     Me.Entrada1.AlunoSeleccionado5.Visible = True
-                    AddHandler control.AlunoSelecionadoChanged, AddressOf HandleAlunoSelecionadoChanged
                     Return control
 
                 Case MenuProfessor.MenuItem.Email
