@@ -55,7 +55,9 @@ Public Class InscricaoEpocaRecuperacaoVM
     Public Function VerificaSeProcessoValido(ByVal txtProcesso As String) As Boolean
         ' Text that is not numeric is rejected before CInt, which would throw on it.
         If Not IsNumeric(txtProcesso) Then Return False
-        Return sInscricaoService.VerificaSeProcessoValido(CInt(txtProcesso))
+        Dim valor As Double = Math.Round(CDbl(txtProcesso))
+        If valor > Integer.MaxValue OrElse valor < Integer.MinValue Then Return False
+        Return sInscricaoService.VerificaSeProcessoValido(CInt(valor))
     End Function
 
     Public Function VerificaSeTemExames(ByVal processo As Integer) As Boolean
