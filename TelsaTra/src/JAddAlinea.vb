@@ -37,10 +37,10 @@ Public Class JAddAlinea
 
   
     Private Sub btGuardar_Click(sender As System.Object, e As System.EventArgs) Handles btGuardar.Click
-        If Trim(txtSigla.Text) = "" Then
+        If Trim(txtSigla.Text) = "" OrElse txtSigla.Text = "Não introduziu uma sigla." OrElse txtSigla.Text = "Já existe uma alínea com esta sigla." Then
             txtSigla.Text = "Não introduziu uma sigla."
             lblSigla.ForeColor = Color.Red
-        ElseIf Trim(txtDescricao.Text) = "" Then
+        ElseIf Trim(txtDescricao.Text) = "" OrElse txtDescricao.Text = "Não introduziu uma descrição." Then
             txtDescricao.Text = "Não introduziu uma descrição."
             lblDescricao.ForeColor = Color.Red
         Else
