@@ -14,10 +14,10 @@ Public Class JAddSala
 
     Private Sub BtGravar_Click(sender As Object, e As EventArgs) Handles BtGravar.Click
         ' An empty name aborts silently, with no message.
-        If Me.txtDesignacao.Text = "" Then Exit Sub
+        If Trim(Me.txtDesignacao.Text) = "" Then Exit Sub
         ' An empty capacity skips the numeric check.
         If Not Me.txtLutacao.Text = "" Then
-            If Not IsNumeric(Me.txtLutacao.Text) Then
+            If Not IsNumeric(Me.txtLutacao.Text) OrElse Math.Abs(Math.Round(New UtilService().CDouble(Me.txtLutacao.Text))) > Integer.MaxValue Then
                 MyMsg.W("A lotação tem que ser um valor inteiro.")
                 Exit Sub
             End If

@@ -92,7 +92,7 @@ Public Class JConfigSalasPorExame
                 End If
             End If
 
-        ElseIf Not IsNumeric(salaSelecionada) Then
+        ElseIf Not IsNumeric(salaSelecionada) OrElse Math.Abs(CDbl(salaSelecionada)) > Integer.MaxValue Then
             MyMsg.W("O valor introduzido tem que ser numérico.")
             ' A non-numeric entry restores both Lotação and Ordem from the Tag, whichever column
             ' was edited.
