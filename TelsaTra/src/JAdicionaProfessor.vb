@@ -43,6 +43,7 @@ Public Class JAdicionaProfessor
         dirtyWarning.SetWarningsToEnableTo(True)
     End Sub
     Private Sub Enabeling(status As Boolean)
+        If status Then Me.PAAdd.Enabled = True
         Me.cmbDocente.Enabled = status
         Me.cmbTurno.Enabled = status
         Me.dtpFim.Enabled = status
@@ -128,6 +129,7 @@ Public Class JAdicionaProfessor
             'Existiu um select e para foi o select o feito 
             ' mudar dados no grid
             Me.DGProfessores.CurrentRow.Tag = newProfTurma
+            Me.DGProfessores.CurrentRow.Cells(Me.dgtNome.Name).Value = newProfTurma.NomeProfessor
 
             Me.DGProfessores.CurrentRow.Cells(Me.dgtTurno.Name).Value = newProfTurma.Turno
             Me.DGProfessores.CurrentRow.Cells(Me.dgtInicio.Name).Value = newProfTurma.DataInicio.ToShortDateString
@@ -199,8 +201,8 @@ Public Class JAdicionaProfessor
     End Sub
 
     Private Sub btApagar_Click(sender As System.Object, e As System.EventArgs) Handles btApaga.Click
-        ' The panel is disabled before the checks, so it stays disabled even when removal stops
-        ' early.
+        ' The panel is disabled before the checks, even when removal stops early, until a row or
+        ' the add button enables it again.
         Me.PAAdd.Enabled = False
 
         If Me.DGProfessores.CurrentRow Is Nothing Then
