@@ -137,6 +137,7 @@ Partial Public Class JAdicionarFicheiros
         Dim p As OpenFileDialog = CType(sender, OpenFileDialog)
         If p.DialogResult <> Gizmox.WebGUI.Forms.DialogResult.OK Then
             txtFicheiro.Text = ""
+            CaminhoFicheiro = ""
             Exit Sub
         End If
         Dim file As HttpPostedFileHandle = CType(p.File, HttpPostedFileHandle)
