@@ -38,7 +38,7 @@ Public Class JAnoLectivo
         DS.Tables(0).Rows.Add(0, 0, 6, "12:35", "13:20")
         DS.Tables(0).Rows.Add(0, 0, 7, "13:25", "14:10")
         DS.Tables(0).Rows.Add(0, 0, 8, "14:10", "14:55")
-        DS.Tables(0).Rows.Add(0, 0, 9, "15:05", "15:55")
+        DS.Tables(0).Rows.Add(0, 0, 9, "15:05", "15:50")
         DS.Tables(0).Rows.Add(0, 0, 10, "15:50", "16:35")
         DS.Tables(0).Rows.Add(0, 0, 11, "16:50", "17:35")
         DS.Tables(0).Rows.Add(0, 0, 12, "17:35", "18:20")
