@@ -99,8 +99,8 @@ Public Class JAulasConjuntas
 
         btGravar.Enabled = False
 
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
 
     End Sub
 
@@ -110,6 +110,7 @@ Public Class JAulasConjuntas
         Dim errorMessage As String = ""
         Dim controlainhoDisciplinas As New Dictionary(Of Integer, Boolean)
         Dim controlainhoEscolaTurma As New Dictionary(Of Integer, String)
+        Dim controlainhoTurmas As New HashSet(Of String)
         Dim controlainhoAnos As New Dictionary(Of Integer, List(Of Integer))
 
         Dim GrupoTemDisciplinasDiferentes As Boolean = False
@@ -145,16 +146,17 @@ Public Class JAulasConjuntas
                 controlainhoDisciplinas.Add(currentRowData.Grupo, False)
             End If
 
+            ' Each row's class is checked against every earlier row of the same group.
+            If Not controlainhoTurmas.Add(currentRowData.Grupo & "#" & currentRowData.Designacao) Then
+                GrupoTemTurmasIguais = True
+            End If
+
             ' The first row of each group is stored as "Designacao#NomeExtenso#0", and each later
-            ' row is compared with that first row only.
+            ' row's subject is compared with that first row.
             If controlainhoEscolaTurma.ContainsKey(currentRowData.Grupo) Then
                 Dim auxList As String() = controlainhoEscolaTurma.Item(currentRowData.Grupo).Split("#"c)
                 If Not auxList(1) = currentRowData.NomeExtenso Then
                     GrupoTemDisciplinasDiferentes = True
-                End If
-
-                If auxList(0) = currentRowData.Designacao Then
-                    GrupoTemTurmasIguais = True
                 End If
             Else
                 controlainhoEscolaTurma.Add(currentRowData.Grupo, currentRowData.Designacao & "#" & currentRowData.NomeExtenso & "#0")
