@@ -52,12 +52,16 @@ Public Class JConfigR23
         If rbtDT.Checked Then assinante = "Diretor de turma"
 
 
+        Dim obsSelecionada = cmbObs.SelectedValue
+        Dim modulosEquiv As Boolean = ckbModulosEquiv.Checked
+        Dim todaTurma As Boolean = ckbTurma.Checked
+
         Me.Close()
         Me.Dispose()
 
         ' The caller receives the selected observation key, an empty string, or whatever the empty
         ' list yields for directors.
-        RaiseEvent SelecionouOpcoes(myTipo, myExtensao, cmbObs.SelectedValue, assinante, ckbModulosEquiv.Checked, ckbTurma.Checked)
+        RaiseEvent SelecionouOpcoes(myTipo, myExtensao, obsSelecionada, assinante, modulosEquiv, todaTurma)
         ' Drops every subscriber so no caller stays attached to this closed form.
         DisposeHandlers()
     End Sub

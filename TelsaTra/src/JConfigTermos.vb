@@ -41,13 +41,14 @@ Public Class JConfigTermos
 
         ' Taken before the form is closed and disposed.
         Dim idHabilitacaoSelecionada = ctrHabil.GetIdHabilitacaoSelecionada()
+        Dim obsSelecionada = cmbObs.SelectedValue
 
         ' Values passed in the event are read after Close and Dispose, so keep this order in mind
         ' when editing.
         Me.Close()
         Me.Dispose()
 
-        RaiseEvent OpcoesEscolhidas(DTPDataInicio.Value, DTPDataFim.Value, CkWord.Checked, Me.rbtEntreDatas.Checked, TxtAssinante, cmbObs.SelectedValue, ckbModulosEquiv.Checked, idHabilitacaoSelecionada)
+        RaiseEvent OpcoesEscolhidas(DTPDataInicio.Value, DTPDataFim.Value, CkWord.Checked, Me.rbtEntreDatas.Checked, TxtAssinante, obsSelecionada, ckbModulosEquiv.Checked, idHabilitacaoSelecionada)
 
     End Sub
 

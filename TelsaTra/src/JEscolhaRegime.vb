@@ -55,9 +55,10 @@ Public Class JEscolhaRegime
                 extensao = ".doc"
         End Select
 
+        Dim obsSelecionada = cmbObs.SelectedValue
         Me.Close()
         Me.Dispose()
-        RaiseEvent RegimeEscolhido(regime, tipo, extensao, CStr(cmbObs.SelectedValue))
+        RaiseEvent RegimeEscolhido(regime, tipo, extensao, CStr(obsSelecionada))
     End Sub
 
 #End Region

@@ -46,10 +46,11 @@ Partial Public Class JEscolhaRegimeEAverbamentoEDataImpressao
                 extensao = ".doc"
         End Select
 
+        Dim obsSelecionada = cmbObs.SelectedValue
         Me.Close()
         Me.Dispose()
 
-        RaiseEvent RegimeEscolhido(regime, tipo, extensao, Me.cmbObs.SelectedValue, Me.rbtFaltou.Checked, Me.dtp.Value)
+        RaiseEvent RegimeEscolhido(regime, tipo, extensao, obsSelecionada, Me.rbtFaltou.Checked, Me.dtp.Value)
 
     End Sub
 

@@ -10,11 +10,12 @@ Public Class JEscolheObs
 
     Private Sub BtGravar_Click(sender As System.Object, e As System.EventArgs) Handles BtImprimir.Click
 
+        Dim obsSelecionada = cmbObs.SelectedValue
         Me.Close()
 
         Me.Dispose()
         ' Raised after closing. Unlike the format dialog, this one never removes its subscribers.
-        RaiseEvent OpcoesEscolhidas(cmbObs.SelectedValue)
+        RaiseEvent OpcoesEscolhidas(obsSelecionada)
     End Sub
 
     Private Sub PreencheComboObs()

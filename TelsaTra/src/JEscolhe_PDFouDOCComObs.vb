@@ -58,10 +58,11 @@ Public Class JEscolhe_PDFouDOCComObs
         If Me.rbtOrgao.Checked Then strAssinante = UserHelper.EscolaNomeCargoOrgaoGestao
         If Me.rbtDT.Checked Then strAssinante = "Diretor de turma"
 
+        Dim obsSelecionada = cmbObs.SelectedValue
         Me.Close()
 
         Me.Dispose()
-        RaiseEvent SelecionouOpcoes(tipo, extensao, Me.cmbObs.SelectedValue, strAssinante)
+        RaiseEvent SelecionouOpcoes(tipo, extensao, obsSelecionada, strAssinante)
         ' Removes every subscriber so the closed dialog holds no references to the caller.
         DisposeHandlers()
 

@@ -71,10 +71,11 @@ Public Class JEscolhe_PDFouDOCComObsEMediaEmPontos
         ' Read the qualification before Close and Dispose tear down the form's controls.
         Dim idHabil = ctrHabil.GetIdHabilitacaoSelecionada()
 
+        Dim obsSelecionada = cmbObs.SelectedValue
         Me.Close()
         Me.Dispose()
 
-        RaiseEvent SelecionouOpcoes(sTipo, sExt, cmbObs.SelectedValue, ckbComPontos.Checked, idHabil)
+        RaiseEvent SelecionouOpcoes(sTipo, sExt, obsSelecionada, ckbComPontos.Checked, idHabil)
         ' Runs after raising, so each subscriber is called once and the form then drops its
         ' references to them.
         DisposeHandlers()

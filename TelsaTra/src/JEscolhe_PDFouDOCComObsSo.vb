@@ -47,10 +47,11 @@ Public Class JEscolhe_PDFouDOCComObsSo
                 extensao = ".doc"
         End Select
 
+        Dim obsSelecionada = cmbObs.SelectedValue
         Me.Close()
         Me.Dispose()
 
-        RaiseEvent SelecionouOpcoes(exportFormat, extensao, CStr(cmbObs.SelectedValue))
+        RaiseEvent SelecionouOpcoes(exportFormat, extensao, CStr(obsSelecionada))
         DisposeHandlers()
     End Sub
 

@@ -47,9 +47,10 @@ Public Class JEscolhe_PDFouDOCComObsSoR38
 
         End Select
 
+        Dim obsSelecionada = cmbObs.SelectedValue
         Me.Close()
         Me.Dispose()
-        RaiseEvent SelecionouOpcoes(tipo, extensao, CStr(cmbObs.SelectedValue), ckbNegativas.Checked)
+        RaiseEvent SelecionouOpcoes(tipo, extensao, CStr(obsSelecionada), ckbNegativas.Checked)
         ' Runs after the event so every subscriber is called once, then unhooked so the form holds
         ' no reference to the calling screen.
         DisposeHandlers()

@@ -69,11 +69,12 @@ Public Class JEscolhe_PDFouDOCeFaltasAcumuladas
             periodo = 3
         End If
 
+        Dim obsSelecionada = cmbObs.SelectedValue
         Me.Close()
         Me.Dispose()
         ' Raised after Close and Dispose but before DisposeHandlers, so the subscribers are still
         ' attached and receive the choices.
-        RaiseEvent SelecionouOpcoes(tipo, extensao, rbtAcumulado.Checked, periodo, ckbPresenciais.Checked, ckbNImpEquivalencias.Checked, CStr(cmbObs.SelectedValue), ckbComFaltas.Checked)
+        RaiseEvent SelecionouOpcoes(tipo, extensao, rbtAcumulado.Checked, periodo, ckbPresenciais.Checked, ckbNImpEquivalencias.Checked, CStr(obsSelecionada), ckbComFaltas.Checked)
         DisposeHandlers()
     End Sub
 
