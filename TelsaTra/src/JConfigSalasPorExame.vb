@@ -104,9 +104,14 @@ Public Class JConfigSalasPorExame
                 salaSalvaEm.Lutacao = CInt(salaSelecionada)
             ElseIf nome_Coluna = dgtOrdem.Name Then
 
-                ' Checked only against _exame.ListaSalas, skipping the row's own room by
-                ' Designacao. Rows added with + are not in that list.
-                Dim sln = _exame.ListaSalas.Find(Function(x) x.Ordem = CInt(salaSelecionada) And x.Designacao <> salaSalvaEm.Designacao)
+                ' Checked against every row in the grid, skipping the row's own room.
+                Dim sln As DTOSala = Nothing
+                For Each outraRow As DataGridViewRow In DGSalas.Rows
+                    Dim outraSala As DTOSala = outraRow.Tag
+                    If outraSala IsNot Nothing AndAlso outraSala IsNot salaSalvaEm AndAlso outraSala.Ordem = CInt(salaSelecionada) Then
+                        sln = outraSala
+                    End If
+                Next
 
                 If sln IsNot Nothing Then
                     MyMsg.W("Já existe uma outra sala com esta ordem.")
@@ -121,8 +126,13 @@ Public Class JConfigSalasPorExame
     Private Sub btAddSala_Click(sender As Object, e As EventArgs) Handles btAddSala.Click
         Dim nextIndex = 1
         If DGSalas.Rows.Count > 0 Then
-            ' With 3 rows, the new room gets order 4.
-            nextIndex = DGSalas.Rows.Count + 1
+            ' The new room gets the order after the highest one in use.
+            For Each outraRow As DataGridViewRow In DGSalas.Rows
+                Dim outraSala As DTOSala = outraRow.Tag
+                If outraSala IsNot Nothing AndAlso outraSala.Ordem >= nextIndex Then
+                    nextIndex = outraSala.Ordem + 1
+                End If
+            Next
         End If
 
         Dim lSala As New DTOSala("", 0, nextIndex)
@@ -139,8 +149,13 @@ Public Class JConfigSalasPorExame
 
         For Each salaRow As DataGridViewRow In DGSalas.Rows
             Dim sala As DTOSala = salaRow.Tag
-            ' Unpicked rows all hold "0", so two of them also count as the same room below.
+            ' Unpicked rows hold "0" and are rejected before the duplicate check.
             Dim sala_selected As String = salaRow.Cells(dgtSala.Name).Value
+
+            If sala_selected = "0" Then
+                MyMsg.W("Tem que escolher uma sala em todas as linhas.")
+                Exit Sub
+            End If
 
             'verifica se existe mais que uma vez a mesma sala
             If listaSalaSelecionada.Contains(sala_selected) Then
