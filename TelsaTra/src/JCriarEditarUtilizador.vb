@@ -116,6 +116,9 @@ Public Class JCriarEditarUtilizador
                 Return
             End If
 
+            ' The signed-in account is known, and cached, by its login before any rename.
+            Dim loginAnterior As String = If(cUser Is Nothing, "", cUser.UserName)
+
             ' With the LDAP provider the account and password live outside Membership. Only the
             ' role assignments below are saved.
             If CanEditCredentials() Then
@@ -139,6 +142,7 @@ Public Class JCriarEditarUtilizador
 
                     If cUser.UserName <> txtLogin.Text.Trim Then
                         usersessao.ChangeLogin(cUser.UserName, txtLogin.Text.Trim)
+                        cUser = Membership.GetUser(txtLogin.Text.Trim)
                     End If
 
                     utilizadorServiceUi.SetNameUser(cUser.ProviderUserKey, txtNomeUtilizador.Text.Trim, UserHelper.NomeTipoUtilizadorPrograma, "")
@@ -150,8 +154,8 @@ Public Class JCriarEditarUtilizador
                 End If
             End If
 
-            ' Runs after a new account is created, so cUser is never Nothing here.
-            RefreshRoles()
+            ' With the LDAP provider no account is created here, so cUser may still be Nothing.
+            If cUser IsNot Nothing Then RefreshRoles()
 
             RaiseEvent GravouDados()
 
@@ -160,10 +164,10 @@ Public Class JCriarEditarUtilizador
 
             ' The edited account is the one signed in, so its cache entries and session are
             ' cleared and the user has to log in again.
-            If (UserHelper.NomeTipoUtilizadorPrograma = cUser.UserName) Then
+            If cUser IsNot Nothing AndAlso (UserHelper.NomeTipoUtilizadorPrograma = loginAnterior) Then
                 'Necessário matar a sessao quando o user está a editar o seu próprio cadastro.
 
-                System.Web.HttpContext.Current.Cache.Remove(cUser.UserName)
+                System.Web.HttpContext.Current.Cache.Remove(loginAnterior)
                 System.Web.HttpContext.Current.Cache.Remove(Me.Session.SessionID)
 
                 Me.Session.IsLoggedOn = False
