@@ -32,10 +32,10 @@ Public Class JData
     Private Sub cmdOK_Click(sender As Object, e As EventArgs) Handles cmdOK.Click
         ' A required date left empty shows the warning and keeps the popup open, with no event
         ' raised.
-        If _CampoObrigatorio = True AndAlso (txtData.Text = "__-__-___" Or Trim(Replace(txtData.Text, "-", "")) = "" Or Trim(Replace(txtData.Text, "_", "")) = "") Then
+        If _CampoObrigatorio = True AndAlso (txtData.Text = "__-__-____" Or Trim(Replace(txtData.Text, "-", "")) = "" Or Trim(Replace(txtData.Text, "_", "")) = "") Then
             MyMsg.W("A data inserida para '" & _NomeLabel & "' é inválida !" & vbNewLine & "Formato da data : dd-mm-aaaa .")
         Else
-            If txtData.Text = "__-__-___" Or Trim(Replace(txtData.Text, "-", "")) = "" Or Trim(Replace(txtData.Text, "_", "")) = "" And _CampoObrigatorio = False Then
+            If txtData.Text = "__-__-____" Or Trim(Replace(txtData.Text, "-", "")) = "" Or Trim(Replace(txtData.Text, "_", "")) = "" And _CampoObrigatorio = False Then
                 ' An empty optional date is returned as the full blank mask, so callers test for
                 ' that text rather than an empty string.
                 _ValorData = "__-__-____"
