@@ -107,13 +107,14 @@ Public Class JDocente
         End If
         Dim oDocenteService = New GalmelioServices.EnsinoBasico.DocenteService()
         ' An empty or non-numeric NIF fails here, so the NIF is required.
-        If IsNumeric(txtNIF.Text) Then
-            If Not ValidaNIF(CInt(txtNIF.Text)) Then
+        Dim nif As Integer
+        If Integer.TryParse(txtNIF.Text, nif) Then
+            If Not ValidaNIF(nif) Then
                 erros.Add("NIF inválido")
             End If
             ' The current PK_Professor is passed so the record being edited is not reported as its
             ' own duplicate.
-            Dim nomesVerificaMesmoNumContrib As List(Of String) = oDocenteService.VerificaQuemTemMesmoNumeroContribuinteDocenteIgnorandoNIFDaEscola(CInt(txtNIF.Text), myDocente.PK_Professor)
+            Dim nomesVerificaMesmoNumContrib As List(Of String) = oDocenteService.VerificaQuemTemMesmoNumeroContribuinteDocenteIgnorandoNIFDaEscola(nif, myDocente.PK_Professor)
             If nomesVerificaMesmoNumContrib.Count > 0 Then
                 erros.Add("Existe(m) outro(s) docente(s) com o mesmo número de contribuinte:" + ControlChars.NewLine + String.Join(ControlChars.NewLine, nomesVerificaMesmoNumContrib))
             End If

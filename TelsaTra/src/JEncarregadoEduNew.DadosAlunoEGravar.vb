@@ -369,9 +369,9 @@ Partial Public Class JEncarregadoEduNew
         CodProfissaoSelecionada = CInt(CmbProfissao.SelectedValue)
         CodSituacaoProfSelecionada = CInt(CmbSituacaoEmprego.SelectedValue)
 
-        ' A blank or non-numeric NIF is saved as 0.
+        ' A blank, non-numeric or oversized NIF is saved as 0.
         Dim NIFEncEdu As Integer = 0
-        If IsNumeric(TxtNIF.Text) Then
+        If IsNumeric(TxtNIF.Text) AndAlso Math.Abs(CDbl(TxtNIF.Text)) <= Integer.MaxValue Then
             NIFEncEdu = CInt(TxtNIF.Text)
         End If
 
