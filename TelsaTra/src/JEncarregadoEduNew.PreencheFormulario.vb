@@ -179,11 +179,11 @@ Partial Public Class JEncarregadoEduNew
             TxtSegundaParteCodigoPostal.Text = result(2)
             TxtLocalidade.Text = result(3)
 
-            Me.Cursor = Gizmox.WebGUI.Forms.Cursors.Default
-
         Else
             ' nada a fazer
         End If
+
+        Me.Cursor = Gizmox.WebGUI.Forms.Cursors.Default
     End Sub
 
     Private Sub PreencheDadosCP3()
@@ -197,9 +197,9 @@ Partial Public Class JEncarregadoEduNew
             txtIDCodigoPostal.Text = result(0)
 
             TxtLocalidade.Text = result(3)
-
-            Me.Cursor = Gizmox.WebGUI.Forms.Cursors.Default
         End If
+
+        Me.Cursor = Gizmox.WebGUI.Forms.Cursors.Default
     End Sub
 
     Private Sub PreencheComboConcelho(cmb As Gizmox.WebGUI.Forms.ComboBox, IDDistrito As Long)
