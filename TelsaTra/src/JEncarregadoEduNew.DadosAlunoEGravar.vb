@@ -382,7 +382,7 @@ Partial Public Class JEncarregadoEduNew
         ' No identification type selected sends 0.
         Dim CodTipoIdent As Integer = If(cmbTipoIdent.SelectedValue Is Nothing, 0, CInt(cmbTipoIdent.SelectedValue))
         ServicoMatricula.GravaDadosMatriculaEncEdu(PK_Matricula,
-                                                   CInt(CmbParentescoEncarregadoEducacao.SelectedValue), TxtNomeEncarregadoEducacao.Text, TxtResidencia.Text, CInt(txtIDCodigoPostal.Text), TxtTelefone.Text, TxtTelemovel.Text, "", TxtEmail.Text,
+                                                   CInt(CmbParentescoEncarregadoEducacao.SelectedValue), TxtNomeEncarregadoEducacao.Text, TxtResidencia.Text, If(Trim(txtIDCodigoPostal.Text) = "", 0, CInt(txtIDCodigoPostal.Text)), TxtTelefone.Text, TxtTelemovel.Text, "", TxtEmail.Text,
                                                    If(Trim(TxtNIF.Text) = "", 0, NIFEncEdu), CInt(cmbNacionalidade.SelectedValue), CInt(cmbNaturalidade.SelectedValue), CInt(CmbDistrito.SelectedValue), CInt(CmbConcelho.SelectedValue), CInt(CmbFreguesia.SelectedValue),
                                                    CodFormacaoAcademicaSelecionada, CodProfissaoSelecionada, CodSituacaoProfSelecionada, Sexo,
                                                    Utils.CDateMinha(msktxtNasc.Text), CodTipoIdent, txtDocIdent.Text, TxtEmailInstitucional.Text)
@@ -464,7 +464,7 @@ Partial Public Class JEncarregadoEduNew
 
         EscolaEnsRegular = txtEscolaEnsRegular.Text
 
-        If Trim(txtGrau.Text) <> "" Then
+        If Trim(txtGrau.Text) <> "" AndAlso IsNumeric(txtGrau.Text) Then
             Grau = txtGrau.Text
         End If
 
