@@ -42,6 +42,9 @@ Partial Public Class JEncarregadoEduNew
         TxtLocalidade.Text = ""
         TxtTelefone.Text = ""
         TxtTelemovel.Text = ""
+        TxtEmail.Text = ""
+        TxtEmailInstitucional.Text = ""
+        txtIDCodigoPostal.Text = ""
         msktxtNasc.Text = ""
         cmbTipoIdent.SelectedIndex = -1
         txtDocIdent.Text = ""
