@@ -41,10 +41,10 @@ Public Class JEscolheDiscParaMedia
             End If
         Next
 
-        ' Only an empty selection is refused; one or more ticked rows pass, and the annual grid is
+        ' Fewer than two ticked rows are refused; two or more pass, and the annual grid is
         ' not read until this check succeeds.
-        If lIdsDiscBienais.Count = 0 Then
-            MyMsg.W("Tem que selecionar uma disciplina bienal.")
+        If lIdsDiscBienais.Count < 2 Then
+            MyMsg.W("Tem que selecionar duas disciplinas bienais.")
             Exit Sub
         End If
 
