@@ -5,6 +5,8 @@ Public Class JEscolhe_PDFouDOCComHabilitacao
 
     Public Event SelecionouOpcoes(ByVal tipo As GalmelioMais.Core.Shared.DownloadContentType, ByVal extensao As String, ByVal idHablitacao As Integer)
 
+    Private _habilOculto As Boolean = False
+
     ''' <summary>
     ''' Resets the format to PDF on each call. With a single enrolment the chooser is hidden and the
     ''' form shrinks by its height, e.g. 140 - 50 = 90.
@@ -12,9 +14,15 @@ Public Class JEscolhe_PDFouDOCComHabilitacao
     Public Sub PopulateForm(ByVal idAluno As Integer, ByVal idHabilitacao As Integer)
         rbtPDF.Checked = True
         Me.ctrHabil.PopulateForm(idAluno, idHabilitacao)
+        If _habilOculto Then
+            pnlHabil.Visible = True
+            Me.Height = Me.Height + pnlHabil.Height
+            _habilOculto = False
+        End If
         If ctrHabil.TemMultiplasHabilitacoes = False Then
             pnlHabil.Visible = False
             Me.Height = Me.Height - pnlHabil.Height
+            _habilOculto = True
         End If
     End Sub
 
