@@ -147,9 +147,7 @@ Public Class JGamaIPs
 
         Dim aux_1 As Integer
 
-        aux_1 = CInt(Trim(Me.msktxtAte.Text))
-
-        If ip_inicio_final > aux_1 Then
+        If Not Integer.TryParse(Trim(Me.msktxtAte.Text), aux_1) OrElse ip_inicio_final > aux_1 OrElse aux_1 > 255 Then
             MyMsg.W("O intervalo de IP não é válido.")
             Me.msktxtAte.Focus()
             Exit Sub
