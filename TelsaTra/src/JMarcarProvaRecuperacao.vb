@@ -119,6 +119,8 @@ Public Class JMarcarProvaRecuperacao
         If exame.ListaProfessores.Count > 0 Then
             'Enquanto o exame só possuir um docente
             exame.Professor = exame.ListaProfessores(0).Nome
+        Else
+            exame.Professor = ""
         End If
         Me.Close()
         Me.Dispose()
