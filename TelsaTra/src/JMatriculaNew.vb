@@ -90,7 +90,7 @@ Public Class JMatriculaNew
                     End Select
                 End If
 
-                DGDisciplinas.Rows.Add(_dm.NomeDisciplina & _txt, _sit, If(d.ClassificacaoFinal = 0, "", CStr(_dm.ClassificacaoFinal)))
+                DGDisciplinas.Rows.Add(_dm.NomeDisciplina & _txt, _sit, If(_dm.ClassificacaoFinal = 0, "", CStr(_dm.ClassificacaoFinal)))
 
                 DGDisciplinas.LastRow.Cells(dgtSituacao.Name).ReadOnly = _dm.ClassificacaoFinal > 0
                 DGDisciplinas.LastRow.Cells(dgtClassifFinal.Name).ReadOnly = _dm.ClassificacaoFinal > 0
@@ -286,6 +286,7 @@ Public Class JMatriculaNew
         If _ident Is Nothing OrElse _ident.Pk_IdentAluno = Nothing Then
             txtProcesso.Text = ""
             txtNomeAluno.Text = ""
+            _pkAluno = Nothing
 
             MyMsg.W("Processo errado!")
             Exit Sub

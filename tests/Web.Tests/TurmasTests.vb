@@ -380,6 +380,13 @@ Public Class TurmasTests
         ' By process number, then by name (the search finds the one student).
         Assert.Equal("JMatriculaNew", d.Click("btMatricular").Dialog)
         Diz(d.Click("BtGravar"), "Não introduziu um processo!")
+        ' A student loaded, then a process number that doesn't exist: the first one is no longer the one saved.
+        d.SetValue("txtProcesso", CStr(ze.Processo))
+        d.PressEnter("txtProcesso")
+        d.SetValue("txtProcesso", "99999999")
+        Diz(d.PressEnter("txtProcesso"), "Processo errado!")
+        Diz(d.Click("BtGravar"), "Não introduziu um processo!")
+        Assert.Equal(0, d.Query(R, "SELECT 1 FROM M_Matricula WHERE Fk_Aluno = @p0", ze.Id).Rows.Count)
         d.SetValue("txtProcesso", CStr(ze.Processo))
         Assert.Empty(d.PressEnter("txtProcesso").Errors)
         d.SetCell("DGDisciplinas", 0, "dgtSituacao", "P")
