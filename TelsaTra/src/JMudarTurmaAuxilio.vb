@@ -88,6 +88,11 @@ Public Class JMudarTurmaAuxilio
             End If
         Next
 
+        If cmbTurmaDestino.SelectedValue Is Nothing Then
+            MyMsg.W("Selecione a turma de destino!")
+            Exit Sub
+        End If
+
         sAux.FazMudanca(idsAlunos, cmbTurma.SelectedValue, cmbTurmaDestino.SelectedValue, disImpSum, UserHelper.NomeTipoUtilizadorPrograma)
 
         MyMsg.W("Transferencia concluida com sucesso!")

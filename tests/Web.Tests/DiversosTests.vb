@@ -499,6 +499,10 @@ Public Class DiversosTests
         d.Click("btMudancaTurma")
         d.SetValue("cmbTurma", u & "A")
         Assert.Equal("Luis " & u, d.Grid("DGAlunos").Cell(0, "dgtAluno"))
+        ' No destination class chosen: the user is told so, and the student stays in his class.
+        d.Click("btMudar")
+        Avisa(d.Answer("Sim"), "Selecione a turma de destino!")
+        Assert.Equal(turnos(0), CInt(Um(REC, "SELECT Fk_OfertaTurno FROM M_LinhaMatricula WHERE Pk_LinhaMatricula = @p0", linha)))
         d.SetValue("cmbTurmaDestino", u & "B")
         Confirma("btMudar")
         Assert.Equal(turnos(1), CInt(Um(REC, "SELECT Fk_OfertaTurno FROM M_LinhaMatricula WHERE Pk_LinhaMatricula = @p0", linha)))
