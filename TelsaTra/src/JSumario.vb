@@ -29,6 +29,7 @@ Public Class JSumario
     Dim id_SumarioInicial As Integer = 0
     Dim id_TempoLectivo As Integer = 0
     Dim ListaModulos As New DataTable
+    Dim AbrirAnexosAposGravar As Boolean = False
 
     Dim dirtyWarning As New WarningOnDirty
 
@@ -192,6 +193,7 @@ Public Class JSumario
         ' This is set True first, so any early Exit Sub leaves it True. btAnexos_Click reads it to
         ' stop when the save did not happen.
         ErroAoGravar = True
+        AbrirAnexosAposGravar = False
 
         ' Kept because GravaSumario overwrites _idSumario. It decides whether GravouDados or
         ' ActualizouDados is raised.
@@ -303,7 +305,7 @@ Public Class JSumario
         If DTPData.Value < DataMinima Then
             MyMsg.W("A data do sumário tem que estar compreendido entre '" & DataMinima & "' e '" & DataMaxima & "'.")
             Exit Sub
-        ElseIf DTPData.Value > DataMaxima Then
+        ElseIf DTPData.Value.Date > DataMaxima Then
             MyMsg.W("A data do sumário tem que estar compreendido entre '" & DataMinima & "' e '" & DataMaxima & "'.")
             Exit Sub
         End If
@@ -317,6 +319,7 @@ Public Class JSumario
             If JaTemSumarioNestasCondicoes <> "" Then
                 ' GravaSumario is passed as the confirmation callback, so in this branch saving
                 ' goes only through the user's answer.
+                AbrirAnexosAposGravar = Not FecharJanela
                 MyMsg.YN("Atenção!" & vbNewLine & "Já existe um sumário a '" & JaTemSumarioNestasCondicoes & "' neste dia para esta Turma neste Tempo Lectivo." & vbNewLine & vbNewLine & " - Pretende continuar?", AddressOf GravaSumario)
             Else
                 GravaSumario()
@@ -345,9 +348,9 @@ Public Class JSumario
         'Coloca variável que para fechar a janela a False
         ErroAoGravar = False
 
-        ' FecharJanela is False when the save comes from btAnexos, so the form stays open for the
-        ' attachment dialog.
-        If FecharJanela Then
+        ' FecharJanela is False, or AbrirAnexosAposGravar True after the duplicate prompt, when the
+        ' save comes from btAnexos, so the form stays open for the attachment dialog.
+        If FecharJanela And Not AbrirAnexosAposGravar Then
             Dispose()
             Close()
         End If
@@ -356,6 +359,13 @@ Public Class JSumario
             RaiseEvent GravouDados(_idSumario)
         Else
             RaiseEvent ActualizouDados(TxtSumario.Text)
+        End If
+
+        If AbrirAnexosAposGravar Then
+            AbrirAnexosAposGravar = False
+            Dim janAnexo As New JAnexoSumario() With {.IdSumario = _idSumario}
+            janAnexo.PopulateForm()
+            janAnexo.ShowDialog()
         End If
     End Sub
 
@@ -371,6 +381,7 @@ Public Class JSumario
             ' closing the form.
             FecharJanela = False
             BtGravar.PerformClick()
+            FecharJanela = True
             If ErroAoGravar Then Exit Sub
         End If
 
