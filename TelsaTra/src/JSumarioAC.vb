@@ -24,6 +24,7 @@ Public Class JSumarioAC
     'variaveis globais
     Private ErroAoGravar As Boolean
     Private FecharJanela As Boolean = True
+    Private AbrirAnexosAposGravar As Boolean = False
     Private Inicio As Boolean = True
     Private idComponenteFormacao As Integer
     Private id_SumarioInicial As Integer = 0
@@ -256,6 +257,7 @@ Public Class JSumarioAC
         ' Set to True before any check and cleared only at the end of GravaSumario, so
         ' btAnexos_Click can tell after PerformClick whether the save completed.
         ErroAoGravar = True
+        AbrirAnexosAposGravar = False
         ' Captured before GravaSumario replaces idSumario, so the save can still tell a new
         ' summary from an edit.
         id_SumarioInicial = idSumario
@@ -378,7 +380,7 @@ Public Class JSumarioAC
                     MyMsg.W("A data do sumário tem que estar compreendido entre '" & DataMinima & "' e '" & DataMaxima & "'.")
                     Exit Sub
                 Else
-                    If DTPData.Value > DataMaxima Then
+                    If DTPData.Value.Date > DataMaxima Then
                         MyMsg.W("A data do sumário tem que estar compreendido entre '" & DataMinima & "' e '" & DataMaxima & "'.")
                         Exit Sub
                     End If
@@ -395,6 +397,7 @@ Public Class JSumarioAC
             If JaExisteSumario_Disc_Dia_Tempo <> "" Then
                 ' GravaSumario is handed to the prompt, and Exit Sub skips the direct call below,
                 ' so this path never saves twice.
+                AbrirAnexosAposGravar = Not FecharJanela
                 MyMsg.YN("Atenção!" & Chr(13) & Chr(10) &
                              "Já existe um sumário a '" & JaExisteSumario_Disc_Dia_Tempo & "' neste dia para esta Turma neste Tempo Lectivo." & Chr(13) & Chr(10) &
                                  Chr(13) & Chr(10) & " - Pretende continuar?", AddressOf GravaSumario)
@@ -423,9 +426,9 @@ Public Class JSumarioAC
         Me.Cursor = Cursors.Default
         ErroAoGravar = False
 
-        ' FecharJanela is False only when the save was started by the attachments button, so the
-        ' form stays open to show them.
-        If FecharJanela Then
+        ' FecharJanela is False, or AbrirAnexosAposGravar is True, only when the save was started
+        ' by the attachments button, so the form stays open to show them.
+        If FecharJanela And Not AbrirAnexosAposGravar Then
             Me.Dispose()
             Me.Close()
         End If
@@ -441,6 +444,14 @@ Public Class JSumarioAC
         ' Handlers are removed only after the events are raised, so each subscriber is notified
         ' once before the references are dropped.
         DisposeHandlers()
+
+        If AbrirAnexosAposGravar Then
+            AbrirAnexosAposGravar = False
+            Dim nvJanela As JAnexoSumarioAC = New JAnexoSumarioAC
+            nvJanela.IdSumario = idSumario
+            nvJanela.PopulateForm()
+            nvJanela.ShowDialog()
+        End If
     End Sub
 
     Private Sub BtFechar_Click(sender As Object, e As EventArgs)
@@ -477,6 +488,7 @@ Public Class JSumarioAC
             FecharJanela = False
             Me.BtGravar.PerformClick()
             If ErroAoGravar Then
+                FecharJanela = True
                 Exit Sub
             End If
         End If
