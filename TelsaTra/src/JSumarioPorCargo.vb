@@ -201,7 +201,7 @@ Public Class JSumarioPorCargo
                 Exit Sub
 
                 'Verifica se a Data inserida pelo utilizador é maior do que a Date Final do Ano Lectivo
-            ElseIf Me.DTPData.Value > DataMaxima Then
+            ElseIf Me.DTPData.Value.Date > DataMaxima Then
                 MyMsg.W("A data do sumário tem que estar compreendido entre '" & DataMinima & "' e '" & DataMaxima & "'.")
                 Exit Sub
             End If
