@@ -46,15 +46,15 @@ Public Class JTransferenciaMatriculaNew
     Private Sub btGravar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btGravar.Click
 
 
-        For Each dm As DTODisciplinasMatriculaNew In _matricula.ListaDisciplinasMatricula
-            dm.FK_Situacao = 3
-            dm.DataSituacao = dtpDataTransferencia.Value
-        Next
-
         If txtNomeEscola.Text = "" Then
             MyMsg.W("Tem que preencher os dados da escola para onde o aluno vai ser tranferido.")
             Return
         End If
+
+        For Each dm As DTODisciplinasMatriculaNew In _matricula.ListaDisciplinasMatricula
+            dm.FK_Situacao = 3
+            dm.DataSituacao = dtpDataTransferencia.Value
+        Next
 
         ' An empty or non-numeric code is saved as 0.
         Dim codigoEscola As Integer = 0
