@@ -117,6 +117,7 @@ Public Class Logotipos
     ''' </summary>
     Private Sub AlteraConfiguracaoLogotipoEscola()
         Dim ConfigLogotipo As New GalmelioDal.DALIMAGENS.LogotiposRelatoriosRecorrente(GalmelioDal.DALIMAGENS.LogotiposRelatoriosRecorrente.Columns.Fk_Escola, UserHelper.IDDaEscola)
+        ConfigLogotipo.Fk_Escola = UserHelper.IDDaEscola
         ConfigLogotipo.LogotipoEscolaDireita = Me.chkDireita.Checked
         ConfigLogotipo.Save()
         Vars.Variaveis.CarregaLogotiposRelatorios(UserHelper.IDDaEscola)
