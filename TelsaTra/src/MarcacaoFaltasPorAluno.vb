@@ -221,6 +221,31 @@ Public Class MarcacaoFaltasPorAluno
             ' the whole save.
             For Each R As DataGridViewRow In DGMarcacaoFaltasPorAluno.Rows
                 Dim Total As Integer = 0
+
+                If CBool(R.Cells(2).Value) Then
+                    Total += 1
+                End If
+
+                If CBool(R.Cells(4).Value) Then
+                    Total += 1
+                End If
+
+                If CBool(R.Cells(3).Value) Then
+                    Total += 1
+                End If
+
+                ' Example: FI and FD both checked give Total 2, so the save is rejected.
+                If Total > 1 Then
+                    Me.Cursor = Cursors.Default
+                    MyMsg.W("Não pode assinalar mais do que um tipo de Falta.")
+                    Exit Sub
+                End If
+            Next
+
+
+            Dim ListaFAParaSumario As New List(Of DTOFaltasAlunoParaSumario)
+
+            For Each R As DataGridViewRow In DGMarcacaoFaltasPorAluno.Rows
                 Dim FA As FaltaPorAluno = R.Tag
 
                 If CBool(R.Cells(2).Value) Then
@@ -240,33 +265,7 @@ Public Class MarcacaoFaltasPorAluno
                 Else
                     FA.FaltaDisciplinar = 0
                 End If
-
-                If FA.FaltaInjustificada = 1 Then
-                    Total += 1
-                End If
-
-                If FA.FaltaDisciplinar = 1 Then
-                    Total += 1
-                End If
-
-                If FA.FaltamMaterial = 1 Then
-                    Total += 1
-                End If
-
-                ' Example: FI and FD both checked give Total 2, so the save is rejected.
-                If Total > 1 Then
-                    Me.Cursor = Cursors.Default
-                    MyMsg.W("Não pode assinalar mais do que um tipo de Falta.")
-                    Exit Sub
-                End If
                 R.Tag = FA
-            Next
-
-
-            Dim ListaFAParaSumario As New List(Of DTOFaltasAlunoParaSumario)
-
-            For Each R As DataGridViewRow In DGMarcacaoFaltasPorAluno.Rows
-                Dim FA As FaltaPorAluno = R.Tag
 
                 ' FaltaJustificada is passed as loaded, because column 5 is never read back.
                 ListaFAParaSumario.Add(New DTOFaltasAlunoParaSumario(FA.PK_LinhaMatriculaFalta, FA.FK_LinhaMatricula, 0, "", 0, 0, FA.FaltaInjustificada, FA.FaltaJustificada, FA.FaltamMaterial, FA.FaltaDisciplinar))
@@ -275,7 +274,7 @@ Public Class MarcacaoFaltasPorAluno
             ServicoProfessorWeb.GravaMarcacaoFaltasAlunos(ListaFAParaSumario, _idSumario, UserHelper.NomeTipoUtilizadorPrograma, "WEB")
 
             ' Reloading picks up the stored keys and reapplies the locks for saved absences.
-            FillDGMarcacaoFaltasPorAluno()
+            PopulateForm(_idSumario)
 
             Me.Cursor = Cursors.Default
         End If
