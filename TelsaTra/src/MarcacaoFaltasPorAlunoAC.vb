@@ -279,7 +279,7 @@ Public Class MarcacaoFaltasPorAlunoAC
         ServicoProfessorWeb.GravaMarcacaoFaltasAlunos(ListaFaltasAlunos, idSumario, UserHelper.NomeTipoUtilizadorPrograma, "WEB")
 
         ' Reloading shows the stored state and re-applies the permission locks.
-        FillDGMarcacaoFaltasPorAluno()
+        PopulateForm()
 
         Me.Cursor = Cursors.Default
     End Sub
