@@ -250,7 +250,7 @@ Public Class MarcacaoFaltasporDisciplina
     Private Sub DGFaltasPorDisciplina_CellClick(sender As Object, e As Gizmox.WebGUI.Forms.DataGridViewCellEventArgs) Handles DGFaltasPorDisciplina.CellClick
         ' Header clicks (RowIndex -1) and the read-only Data, Disciplina and Tempos columns are
         ' ignored.
-        If e.RowIndex < 0 OrElse Me.DGFaltasPorDisciplina.Rows(e.RowIndex).Cells(e.ColumnIndex).ReadOnly = True Then Exit Sub
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Me.DGFaltasPorDisciplina.Rows(e.RowIndex).Cells(e.ColumnIndex).ReadOnly = True Then Exit Sub
         ' An empty check box cell is set to 0 so it holds a number like the other cells.
         If Me.DGFaltasPorDisciplina.CurrentRow.Cells(e.ColumnIndex).Value Is DBNull.Value Then Me.DGFaltasPorDisciplina.CurrentRow.Cells(e.ColumnIndex).Value = 0
         Dim falta As MarcacaoFaltasDisciplinas = Me.DGFaltasPorDisciplina.Rows(e.RowIndex).Tag
