@@ -103,7 +103,7 @@ Public Class MenuAgenda
 
     Public Sub SetBtnVisibility(value As Boolean)
         sh.SetBtnVisibility(value)
-        MyMsg(Of Date).YN("", AddressOf UpdateTempos, Now)
+        UpdateTempos(Now)
     End Sub
 
 
