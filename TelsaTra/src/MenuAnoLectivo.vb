@@ -224,9 +224,8 @@ Public Class MenuAnoLectivo
         Next
 
         If Not ExisteNaoGravado Then
-            ' This looks the year up by its Ano column alone, while PreencheDados resolves the key
-            ' through the school id.
-            Dim A As New AnoLectivo(AnoLectivo.Columns.Ano, cmbAnoLectivo.SelectedValue)
+            ' This resolves the year's key through the school id, as PreencheDados does.
+            Dim A As New TelsaTraDAL.DAL.AnoLectivo(ServicoAnoLectivo.DaPKAnoLectivoAno(UserHelper.IDDaEscola, CInt(cmbAnoLectivo.SelectedValue)))
             ServicoAnoLectivo.GravaTemposLectivos(A.Pk_AnoLectivo, TemposLectivos)
         End If
 
@@ -256,7 +255,7 @@ Public Class MenuAnoLectivo
         ' 1999 gives "1999/00".
         UserHelper.AnoLectivoTexto = CStr(cmbAnoLectivo.SelectedValue) & "/" & Mid(CStr(CInt(cmbAnoLectivo.SelectedValue) + 1), 3, 2)
 
-        Dim Ano As New AnoLectivo(AnoLectivo.Columns.Ano, UserHelper.AnoLectivoInteiro)
+        Dim Ano As New TelsaTraDAL.DAL.AnoLectivo(ServicoAnoLectivo.DaPKAnoLectivoAno(UserHelper.IDDaEscola, UserHelper.AnoLectivoInteiro))
 
         ' When no record exists, the session dates stay as they were, and each date is replaced
         ' only when the record holds a value, so dates from the previously active year can remain.
