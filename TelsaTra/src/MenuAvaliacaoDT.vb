@@ -74,7 +74,7 @@ Public Class MenuAvaliacaoDT
 
     Private Sub DG_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellClick
 
-        PreencheAvaliacoes()
+        If DG.CurrentRow IsNot Nothing Then PreencheAvaliacoes()
 
     End Sub
 End Class
