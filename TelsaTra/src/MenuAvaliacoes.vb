@@ -23,8 +23,8 @@ Public Class MenuAvaliacoes
     Dim ServicoTurma As New RecorrenteService.Services.TurmaService
 
     ''' <summary>
-    ''' Stores the ids for the other tabs, which load when opened, and loads only the grades tab
-    ''' now.
+    ''' Stores the ids for the other tabs, which load when opened, and loads the grades tab and the
+    ''' selected tab now.
     ''' </summary>
     Public Sub PopulateForm(ByVal idTurma As Integer, ByVal idOfertaTurno As Integer, ByVal idProfessor As Integer, ByVal idDisciplina As Integer)
 
@@ -43,6 +43,10 @@ Public Class MenuAvaliacoes
             TabClassificacoesDT.Show()
         Else
             TabClassificacoesDT.Hide()
+        End If
+
+        If TabAvaliacoes.SelectedItem IsNot Nothing AndAlso TabAvaliacoes.SelectedItem.Name <> TabClassificacoes.Name Then
+            TabAvaliacoes_SelectedIndexChanged(TabAvaliacoes, EventArgs.Empty)
         End If
     End Sub
 
