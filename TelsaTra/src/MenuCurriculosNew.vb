@@ -213,6 +213,7 @@ Public Class MenuCurriculosNew
     End Sub
 
     Private Sub DGSeleccaoDisciplinaAdicionarProfessor_CellDoubleClick(ByVal sender As Object, ByVal e As Gizmox.WebGUI.Forms.DataGridViewCellEventArgs) Handles DGSeleccaoDisciplinaAdicionarProfessor.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         If DGSeleccaoDisciplinaAdicionarProfessor.Columns(e.ColumnIndex).Name = Me.dgtProfessor.Name Then
             ' These roles differ from the ones that can see BtGravar.
             If UserHelper.TipoUtilizadorProgramaAdministrador Or UserHelper.TipoUtilizadorProgramaServicos Or UserHelper.TipoUtilizadorProgramaDirectorCurso Then
