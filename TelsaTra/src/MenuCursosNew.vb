@@ -152,9 +152,9 @@ Public Class MenuCursosNew
         Dim d As GestorDeDisciplinasCurso.DisciplinaCurso = DGSeleccaoDisciplinaAdicionarModulo.CurrentRow.Tag
 
         Dim i As Integer
-        ' Text that is not a number puts back the hours last kept in the row's Tag. For example,
-        ' typing "abc" under 11º restores d.carga11.
-        If Not IsNumeric(val) Then
+        ' Text that is not a whole number within Integer range puts back the hours last kept in
+        ' the row's Tag. For example, typing "abc" under 11º restores d.carga11.
+        If Not IsNumeric(val) OrElse Not Integer.TryParse(val.ToString(), i) Then
             Select Case DGSeleccaoDisciplinaAdicionarModulo.Columns(e.ColumnIndex).Name
                 Case dgt10.Name
                     DGSeleccaoDisciplinaAdicionarModulo.CurrentRow.Cells(e.ColumnIndex).Value = d.carga10
@@ -165,9 +165,8 @@ Public Class MenuCursosNew
             End Select
         Else
 
-            ' A value that IsNumeric accepts but is not whole is rounded into the Integer. For
-            ' example, "4.5" is stored as 4 and "5.5" as 6, while the cell still shows what was
-            ' typed.
+            ' Only whole values within Integer range reach this branch, so the stored hours match
+            ' what the cell shows.
             i = DGSeleccaoDisciplinaAdicionarModulo.CurrentRow.Cells(e.ColumnIndex).Value
             Select Case DGSeleccaoDisciplinaAdicionarModulo.Columns(e.ColumnIndex).Name
                 Case dgt10.Name
