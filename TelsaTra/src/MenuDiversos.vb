@@ -131,6 +131,10 @@ Public Class MenuDiversos
                     Dim anoletivo = (New RecorrenteService.Services.AnoLectivoService()).AnoLetivoInteiro(1)
                     _MenuDestaques.PopulateForm(anoletivo, "TelsaTra", Drawing.Color.FromArgb(4, 119, 146), Drawing.Color.FromArgb(2, 86, 106), styler, GalmelioMais.Core.SQL.GetConnectionString(GalmelioMais.Core.[Shared].BdItem.RecorrenteServices), GalmelioMais.Core.SQL.GetConnectionString(GalmelioMais.Core.[Shared].BdItem.InovarMain), UserHelper.NomeTipoUtilizadorPrograma, AddressOf DoNothing)
 
+                    For Each antigo In TabDestaques.Controls.OfType(Of GalmelioDestaques.MenuDestaques)().ToList()
+                        TabDestaques.Controls.Remove(antigo)
+                        antigo.Dispose()
+                    Next
                     TabDestaques.Controls.Add(_MenuDestaques)
 
                     Exit Sub
@@ -138,6 +142,10 @@ Public Class MenuDiversos
                     Dim _ObsMenu = New MenuObservacoes()
                     _ObsMenu.Dock = Gizmox.WebGUI.Forms.DockStyle.Top
                     _ObsMenu.PopulateForm()
+                    For Each antigo In TabObs.Controls.OfType(Of MenuObservacoes)().ToList()
+                        TabObs.Controls.Remove(antigo)
+                        antigo.Dispose()
+                    Next
                     TabObs.Controls.Add(_ObsMenu)
             End Select
         End If
