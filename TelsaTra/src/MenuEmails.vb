@@ -203,6 +203,8 @@ Public Class MenuEmails
         Me.Cursor = Cursors.WaitCursor
         Dim ListaDest() As String = Split(txtEmailNormalDest.Text, ";")
         For n As Integer = 0 To ListaDest.Count - 1
+            ListaDest(n) = Trim(ListaDest(n))
+            If ListaDest(n) = "" Then Continue For
             Dim NomeDest As String = ""
             If DEmailsNomes_EmailNormal.ContainsKey(ListaDest(n)) Then
                 NomeDest = DEmailsNomes_EmailNormal(ListaDest(n))
@@ -416,8 +418,10 @@ Public Class MenuEmails
             MyMsg.W("Erro ao guardar Ficheiro.")
             Return Nothing
         Finally
+            If fs IsNot Nothing Then fs.Close()
             fs = Nothing
             fileInfo = Nothing
+            Me.Cursor = Cursors.Default
         End Try
     End Function
 
