@@ -18,6 +18,11 @@ Public Class MenuEpocaRecuperacao
         PreencheEpoca()
 
         If Epoca Is Nothing Then
+            If UserHelper.TipoUtilizadorProgramaProfessor Then
+                btSalas.Visible = False
+                btConfigEpoca.Visible = False
+                tabCalendario.Hide()
+            End If
             MyMsg.W("Não criou uma época para este ano.")
             Exit Sub
         End If
@@ -86,7 +91,7 @@ Public Class MenuEpocaRecuperacao
             If Epoca IsNot Nothing Then
                 cmbEpoca.SelectedValue = Epoca.NomeEpoca
             Else
-                cmbEpoca.SelectedItem = epocasVM.DaListaEpocas().First.NomeEpoca
+                cmbEpoca.SelectedValue = epocasVM.DaListaEpocas().First.NomeEpoca
             End If
 
             AddHandler cmbEpoca.SelectedValueChanged, AddressOf cmbEpoca_SelectedValueChanged
