@@ -117,7 +117,7 @@ Public Class MenuEpocaRecuperacaoAvaliacao
     ''' The prompt appears only when the clicked cell holds "@".
     ''' </summary>
     Private Sub DGClassificacaoProvaRecuperacao_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGClassificacaoProvaRecuperacao.CellClick
-        If dgtEmail.Index = e.ColumnIndex Then
+        If dgtEmail.Index = e.ColumnIndex AndAlso e.RowIndex >= 0 Then
             If CStr(DGClassificacaoProvaRecuperacao.Rows(e.RowIndex).Cells(e.ColumnIndex).Value) = "@" Then
                 MyMsg.YN("Deseja enviar a convocatória da prova oral para o aluno selecionado?", AddressOf EnviarEmail)
             End If
@@ -135,7 +135,7 @@ Public Class MenuEpocaRecuperacaoAvaliacao
     End Sub
 
     Private Sub DGClassificacaoProvaRecuperacao_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGClassificacaoProvaRecuperacao.CellDoubleClick
-        If DGExames.SkipCellClick(e) Then
+        If DGExames.SkipCellClick(e) OrElse DGClassificacaoProvaRecuperacao.ReadOnly Then
             Exit Sub
         End If
         Dim nomeExame As String = DGExames.CurrentRow.Cells(dgtDisciplina.Name).Value
@@ -232,6 +232,9 @@ Public Class MenuEpocaRecuperacaoAvaliacao
     End Sub
 
     Private Sub DGExames_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DGExames.CellClick
+        If DGExames.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         PreencheAlunosInscritos()
     End Sub
 
@@ -249,7 +252,9 @@ Public Class MenuEpocaRecuperacaoAvaliacao
             MyMsg.W("Data inválida.")
             msktxtData.Text = ""
         Else
-
+            If DGExames.CurrentRow Is Nothing Then
+                Exit Sub
+            End If
             Dim disciplina As String = DGExames.CurrentRow.Cells(dgtDisciplina.Name).Value
             Dim exame As DTOExamesRecuperacaoDisciplina = DGExames.CurrentRow.Tag
             ' The date is saved separately for every student in the grid, one save each.
