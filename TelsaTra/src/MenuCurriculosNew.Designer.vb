@@ -187,7 +187,7 @@ Partial Class MenuCurriculosNew
         Me.Panel1.Controls.Add(Me.GroupBox1)
         Me.Panel1.Controls.Add(Me.CmbDirectorTurma)
         Me.Panel1.Controls.Add(Label3)
-        Me.Panel1.Dock = Gizmox.WebGUI.Forms.DockStyle.Bottom
+        Me.Panel1.Dock = Gizmox.WebGUI.Forms.DockStyle.Top
         Me.Panel1.Location = New System.Drawing.Point(0, 0)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(874, 62)

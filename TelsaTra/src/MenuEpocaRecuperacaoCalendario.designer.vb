@@ -81,7 +81,7 @@ Partial Class MenuEpocaRecuperacaoCalendario
         Me.DGListagemDisciplinas.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
         Me.DGListagemDisciplinas.ColumnHeadersHeight = 26
         Me.DGListagemDisciplinas.Columns.AddRange(New Gizmox.WebGUI.Forms.DataGridViewColumn() {Me.dgtNomeDisciplina})
-        Me.DGListagemDisciplinas.Dock = Gizmox.WebGUI.Forms.DockStyle.Fill
+        Me.DGListagemDisciplinas.Dock = Gizmox.WebGUI.Forms.DockStyle.Left
         Me.DGListagemDisciplinas.Location = New System.Drawing.Point(0, 0)
         Me.DGListagemDisciplinas.Name = "DGListagemDisciplinas"
         Me.DGListagemDisciplinas.ReadOnly = True
@@ -273,7 +273,7 @@ Partial Class MenuEpocaRecuperacaoCalendario
         '
         Me.Panel1.Controls.Add(Me.lblOral)
         Me.Panel1.Controls.Add(Me.lblEscrita)
-        Me.Panel1.Dock = Gizmox.WebGUI.Forms.DockStyle.Bottom
+        Me.Panel1.Dock = Gizmox.WebGUI.Forms.DockStyle.Top
         Me.Panel1.Location = New System.Drawing.Point(294, 0)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(692, 24)
@@ -307,7 +307,7 @@ Partial Class MenuEpocaRecuperacaoCalendario
         '
         Me.BarraImpressoes1.AutoValidate = Gizmox.WebGUI.Forms.AutoValidate.EnablePreventFocusChange
         Me.BarraImpressoes1.CustomTemplate = "BarraImpressao"
-        Me.BarraImpressoes1.Dock = Gizmox.WebGUI.Forms.DockStyle.Right
+        Me.BarraImpressoes1.Dock = Gizmox.WebGUI.Forms.DockStyle.Bottom
         Me.BarraImpressoes1.Location = New System.Drawing.Point(3, 305)
         Me.BarraImpressoes1.Name = "BarraImpressoes1"
         Me.BarraImpressoes1.Size = New System.Drawing.Size(986, 25)
