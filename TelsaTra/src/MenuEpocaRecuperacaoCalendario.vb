@@ -35,10 +35,14 @@ Public Class MenuEpocaRecuperacaoCalendario
         Next
 
         ' Selecting the first row gives PreencheExamesDaDisciplina a current row. With no
-        ' subjects, the exam grid is not refreshed.
+        ' subjects, the exam grid and the report selection are cleared.
         If DGListagemDisciplinas.Rows.Count > 0 Then
             DGListagemDisciplinas.CurrentCell = DGListagemDisciplinas.Rows(0).Cells(0)
             PreencheExamesDaDisciplina()
+        Else
+            DGMarcacaoProvasRecuperacao.Clear()
+            ReportingHelper.Reporting_ExameRecuperacaoParaImpressao = Nothing
+            ReportingHelper.Reporting_NomeDisciplinaExame = Nothing
         End If
     End Sub
 
@@ -94,6 +98,7 @@ Public Class MenuEpocaRecuperacaoCalendario
     End Sub
 
     Private Sub DGMarcacaoProvasRecuperacao_CellClick(sender As Object, e As Gizmox.WebGUI.Forms.DataGridViewCellEventArgs) Handles DGMarcacaoProvasRecuperacao.CellClick
+        If DGMarcacaoProvasRecuperacao.CurrentRow Is Nothing Then Exit Sub
         ReportingHelper.Reporting_ExameRecuperacaoParaImpressao = DGMarcacaoProvasRecuperacao.CurrentRow.Tag
         ReportingHelper.Reporting_NomeDisciplinaExame = CType(DGListagemDisciplinas.CurrentRow.Tag, DTODisciplinaSujeitaExame).NomeDisciplina
     End Sub
@@ -101,6 +106,7 @@ Public Class MenuEpocaRecuperacaoCalendario
     Private Sub DGMarcacaoProvasRecuperacao_CellDoubleClick(sender As Object, e As Gizmox.WebGUI.Forms.DataGridViewCellEventArgs) Handles DGMarcacaoProvasRecuperacao.CellDoubleClick
         ' When the term is locked, double-clicking opens neither dialog.
         If _epoca.EpocaBloqueada = True Then Exit Sub
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse DGMarcacaoProvasRecuperacao.CurrentRow Is Nothing Then Exit Sub
 
         Dim dtoExameRecuperacao As DTOExamesRecuperacaoDisciplina = DGMarcacaoProvasRecuperacao.CurrentRow.Tag
         Dim oDisciplina As DTODisciplinaSujeitaExame = DGListagemDisciplinas.CurrentRow.Tag
