@@ -66,6 +66,8 @@ Public Class MenuEventos
         If Me.idTurmaSelec = 0 Then
             CleanMe(True)
         Else
+            RemoveHandler Me.dtpInicio.ValueChanged, AddressOf DateWasChanged
+            RemoveHandler Me.dtpTermo.ValueChanged, AddressOf DateWasChanged
             ' The default window is the 30 days up to today, with the time of day dropped.
             Me.dtpInicio.Value = DateAndTime.Now.Date.Subtract(New TimeSpan(30, 0, 0, 0))
             Me.dtpTermo.Value = DateAndTime.Now.Date
@@ -90,8 +92,8 @@ Public Class MenuEventos
         Me.Cursor = Cursors.Default
     End Sub
     Private Sub CleanMe(ByVal cleanAll As Boolean)
-        Me.flowEventos.Controls.Clear()
         Me.flowEventos.DisposeChildren
+        Me.flowEventos.Controls.Clear()
         If cleanAll Then
             Me.cmbAluno.DataSource = Nothing
             Me.cmbDisciplina.DataSource = Nothing
