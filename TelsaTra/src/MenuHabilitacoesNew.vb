@@ -20,6 +20,7 @@ Public Class MenuHabilitacoesNew
         ' Set before the combo is filled so the report buttons already know the student when a
         ' qualification is chosen.
         ReportingHelper.Reporting_FK_Aluno = _idAluno
+        ReportingHelper.Reporting_PK_Habilitacao = Nothing
 
         PreencheComboDeHabilitacoes()
 
@@ -77,11 +78,12 @@ Public Class MenuHabilitacoesNew
     End Sub
 
     Private Sub btAdicionar_Click(sender As Object, e As EventArgs) Handles btAdicionar.Click
-        Dim f As New JCurriculos
-        f.PopulateForm(_idAluno)
-        ' After a save, the whole screen reloads from the service.
-        AddHandler f.CurriculoGuardado, AddressOf RefreshHabs
-        f.ShowDialog()
+        Using f As New JCurriculos
+            f.PopulateForm(_idAluno)
+            ' After a save, the whole screen reloads from the service.
+            AddHandler f.CurriculoGuardado, AddressOf RefreshHabs
+            f.ShowDialog()
+        End Using
     End Sub
 
     Private Sub RefreshHabs()
