@@ -106,20 +106,12 @@ Public Class MenuHorariosNew
         ' Needs at least one period row, or Item(0) throws. Locked days are taken from the first
         ' period row only.
         horario = HorarioSemanal.Item(0)
-        Select Case True
-            Case horario.Segunda.naoHaAulas
-                colunasBloqueadas.Add(dgtDisciplina_2F.Index)
-            Case horario.Terca.naoHaAulas
-                colunasBloqueadas.Add(dgtDisciplina_3F.Index)
-            Case horario.Quarta.naoHaAulas
-                colunasBloqueadas.Add(dgtDisciplina_4F.Index)
-            Case horario.Quinta.naoHaAulas
-                colunasBloqueadas.Add(dgtDisciplina_5F.Index)
-            Case horario.Sexta.naoHaAulas
-                colunasBloqueadas.Add(dgtDisciplina_6F.Index)
-            Case horario.Sabado.naoHaAulas
-                colunasBloqueadas.Add(dgtDisciplina_Sab.Index)
-        End Select
+        If horario.Segunda.naoHaAulas Then colunasBloqueadas.Add(dgtDisciplina_2F.Index)
+        If horario.Terca.naoHaAulas Then colunasBloqueadas.Add(dgtDisciplina_3F.Index)
+        If horario.Quarta.naoHaAulas Then colunasBloqueadas.Add(dgtDisciplina_4F.Index)
+        If horario.Quinta.naoHaAulas Then colunasBloqueadas.Add(dgtDisciplina_5F.Index)
+        If horario.Sexta.naoHaAulas Then colunasBloqueadas.Add(dgtDisciplina_6F.Index)
+        If horario.Sabado.naoHaAulas Then colunasBloqueadas.Add(dgtDisciplina_Sab.Index)
         For Each horarioSemanalDetalhes As RecorrenteService.DALDTOs.DTOHorarioSemanal In HorarioSemanal
 
             DGHorarioPorTurma.Rows.Add(horarioSemanalDetalhes.Tempo,
@@ -209,7 +201,7 @@ Public Class MenuHorariosNew
 
         ' The periods column never opens the editor, and neither does any cell while the user is
         ' locked out.
-        If DGHorarioPorTurma.Columns(e.ColumnIndex).Name = dgtTempos.Name Or Bloqueia Then
+        If e.ColumnIndex < 0 OrElse e.RowIndex < 0 OrElse (DGHorarioPorTurma.Columns(e.ColumnIndex).Name = dgtTempos.Name Or Bloqueia) Then
             Exit Sub
         Else
             ' Administrators may still edit holidays and out-of-year days. Other editors are
