@@ -399,18 +399,17 @@ Partial Public Class MenuIdentificacao
         Dim serv As New GalmelioServices.EnsinoBasico.AlunoService
 
         'Dados do Aluno
-        If Trim(RegistoDadosAluno1.txtProcesso.Text) = "" Then Errors += "Processo inválido." & vbCrLf
+        If Not IsNumeric(Trim(RegistoDadosAluno1.txtProcesso.Text)) Then Errors += "Processo inválido." & vbCrLf
         If Trim(RegistoDadosAluno1.txtNome.Text) = "" Then Errors += "Nome inválido." & vbCrLf
         If Not IsDate(RegistoDadosAluno1.msktxtDataNascimento.Text) Then Errors += "Não indicou a Data de Nascimento." & vbCrLf
         If RegistoDadosAluno1.rbtSexoFeminino.Checked = False And RegistoDadosAluno1.rbtSexoMasculino.Checked = False Then Errors += "Não indicou o sexo do(a) aluno(a)." & vbCrLf
-        If Not IsDate(RegistoDadosAluno1.msktxtDataNascimento.Text) Then Errors += "Não indicou a Data de Nascimento." & vbCrLf
 
         ' A NIF that is blank or "0" counts as not given and is not checked. The duplicate search
         ' only runs once the NIF itself is valid.
         If Trim(RegistoDadosAluno1.txtNIF.Text) <> "" And RegistoDadosAluno1.txtNIF.Text <> "0" Then
             If Not ValidaNIF(RegistoDadosAluno1.txtNIF.Text) Then
                 Errors += "NIF do Aluno inválido." & vbCrLf
-            ElseIf serv.VerificaSeNIFJaExiste(CInt(RegistoDadosAluno1.txtProcesso.Text), CInt(RegistoDadosAluno1.txtNIF.Text)) Then
+            ElseIf IsNumeric(RegistoDadosAluno1.txtProcesso.Text) AndAlso serv.VerificaSeNIFJaExiste(CInt(RegistoDadosAluno1.txtProcesso.Text), CInt(RegistoDadosAluno1.txtNIF.Text)) Then
                 Errors += "O número de identificação fiscal já existe no(a) aluno(a) " & serv.DaNomeSeNIFAlunoJaExiste(CInt(RegistoDadosAluno1.txtProcesso.Text), CInt(RegistoDadosAluno1.txtNIF.Text)) & "." & vbCrLf
             End If
         End If
@@ -426,7 +425,7 @@ Partial Public Class MenuIdentificacao
         ' The duplicate document search only runs when the number passes the check for its type.
         If Not ValidaNIdent() Then
             Errors += "Número de identificação inválido." & vbCrLf
-        ElseIf serv.VerificaSeDocIdentAlunoJaExiste(CInt(RegistoDadosAluno1.txtProcesso.Text), CInt(RegistoDadosAluno1.cmbTipoIdentificacao.SelectedValue), RegistoDadosAluno1.txtIdentificacao.Text) Then
+        ElseIf IsNumeric(RegistoDadosAluno1.txtProcesso.Text) AndAlso serv.VerificaSeDocIdentAlunoJaExiste(CInt(RegistoDadosAluno1.txtProcesso.Text), CInt(RegistoDadosAluno1.cmbTipoIdentificacao.SelectedValue), RegistoDadosAluno1.txtIdentificacao.Text) Then
             Errors += "O número de identificação já existe no(a) aluno(a) " & serv.DaNomeSeDocIdentAlunoJaExiste(CInt(RegistoDadosAluno1.txtProcesso.Text), CInt(RegistoDadosAluno1.cmbTipoIdentificacao.SelectedValue), RegistoDadosAluno1.txtIdentificacao.Text) & "." & vbCrLf
         End If
 
@@ -493,7 +492,7 @@ Partial Public Class MenuIdentificacao
         If IsDate(RegistoDadosAluno1.msktxtValidadeBI.Text) Then
             AlunoIdent.ValidadeDocIdent = CDateMinha(RegistoDadosAluno1.msktxtValidadeBI.Text)
         Else
-            AlunoIdent.DataProximaVacinaHasValue = False
+            AlunoIdent.ValidadeDocIdentHasValue = False
         End If
         ' Dashes are stripped from the bound value, so "1234-5678" is stored as "12345678".
         AlunoIdent.Nib = Replace(AlunoIdent.Nib, "-", "")
@@ -657,8 +656,8 @@ Partial Public Class MenuIdentificacao
                     End If
                 End If
                 sigeService.CreateUser(UserHelper.Sige3EnderecoWebService, turmaAluno.Pk_Turma, AlunoIdent.Pk_IdentAluno, 1, UserHelper.AnoLectivoInteiro, equiv, UserHelper.NomeTipoUtilizadorPrograma, "", foto)
+                W("Aluno Exportado com sucesso!")
             End If
-            W("Aluno Exportado com sucesso!")
         End If
 
     End Sub
