@@ -16,7 +16,7 @@ Public Class MenuMatriculaNew
     Private Sub LocalizaLabel()
         ' Each year label spans its three module columns, for example 60 + 60 + 60 = 180 wide.
         lbl10Ano.Width = dgtM110.Width + dgtM210.Width + dgtM310.Width
-        lbl11Ano.Width = dgtM111.Width + dgtM211.Width + dgtM312.Width
+        lbl11Ano.Width = dgtM111.Width + dgtM211.Width + dgtM311.Width
         lbl12Ano.Width = dgtM112.Width + dgtM212.Width + dgtM312.Width
 
 
@@ -210,6 +210,8 @@ Public Class MenuMatriculaNew
                                 j.PopulateForm(mod1, 15, _fkAnoMatricula)
                             Case dgtM112.Name, dgtM212.Name, dgtM312.Name
                                 j.PopulateForm(mod1, 16, _fkAnoMatricula)
+                            Case Else
+                                Exit Sub
                         End Select
                         ' The dialog calls back on save so the change is stored and the grid
                         ' reloaded.
