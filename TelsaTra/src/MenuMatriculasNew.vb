@@ -71,6 +71,7 @@ Public Class MenuMatriculasNew
     Private Sub DGSeleccaoAlunoMatriculas_CellClick(sender As Object, e As Gizmox.WebGUI.Forms.DataGridViewCellEventArgs) Handles DG.CellClick
 
         ' The report context follows whichever row was clicked, on any column.
+        If DG.CurrentRow Is Nothing Then Exit Sub
         Dim Matric = DirectCast(DG.CurrentRow.Tag, RecorrenteService.DALDTOs.DTOMatriculaNew)
         ReportingHelper.Reporting_FK_Aluno = Matric.FK_Aluno
         ReportingHelper.Reporting_FK_Matricula = Matric.PK_Matricula
@@ -91,6 +92,7 @@ Public Class MenuMatriculasNew
     End Sub
 
     Private Sub DGSeleccaoAlunoMatriculas_CellDoubleClick(sender As Object, e As Gizmox.WebGUI.Forms.DataGridViewCellEventArgs) Handles DG.CellDoubleClick
+        If DG.CurrentRow Is Nothing Then Exit Sub
         If DG.Columns.Item(e.ColumnIndex).Name = dgtEncEdu.Name Then
             Dim Matric = DirectCast(DG.CurrentRow.Tag, RecorrenteService.DALDTOs.DTOMatriculaNew)
             Dim jencEdu = New JEncarregadoEduNew() With {.PK_Aluno = Matric.FK_Aluno, .PK_Matricula = Matric.PK_Matricula}
