@@ -41,6 +41,7 @@ Public Class MenuObservacoes
     Private Sub Apaga()
         ' Runs only after the user confirms, and relies on the current row still being the clicked
         ' one. The note leaves lObs, so it is dropped at the next save.
+        If DG.CurrentRow Is Nothing Then Return
         Dim obs As RecorrenteService.GestorDeObservacoes.Observacoes = DG.CurrentRow.Tag
         lObs.Remove(obs)
         DG.Rows.Remove(DG.CurrentRow)
