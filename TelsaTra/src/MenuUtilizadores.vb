@@ -193,8 +193,14 @@ Public Class MenuUtilizadores
         Me.Cursor = Cursors.WaitCursor
         ' ProviderUserKey must convert to Integer for the shared DeleteUser.
         DeleteUser(CInt(cUtilizador.ProviderUserKey))
-        ' This removes CurrentRow, which is the row whose Tag was taken in CellClick.
-        DGUtilizadores.Rows.Remove(DGUtilizadores.CurrentRow)
+        lUsers.Remove(cUtilizador.UserName)
+        lUsersFiltrada.Remove(cUtilizador.UserName)
+        ' This removes the row whose Tag holds the same user as the one taken in CellClick.
+        Dim apagada As DataGridViewRow = Nothing
+        For Each row As DataGridViewRow In DGUtilizadores.Rows
+            If row.Tag IsNot Nothing AndAlso CType(row.Tag, MembershipUser).ProviderUserKey.Equals(cUtilizador.ProviderUserKey) Then apagada = row
+        Next
+        If apagada IsNot Nothing Then DGUtilizadores.Rows.Remove(apagada)
         DGUtilizadores.Update()
         btnRemover.Enabled = False
         Me.Cursor = Cursors.Default
