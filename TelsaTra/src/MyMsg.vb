@@ -151,8 +151,9 @@ Class MyMsg(Of T)
     End Sub
 
     ''' <summary>
-    ''' These shared fields exist once per closed type MyMsg(Of T). The invoke methods read them
-    ''' when an option is clicked, so they see the values stored by the latest Op call for that T.
+    ''' These shared fields exist once per closed type MyMsg(Of T). The dialog handlers capture each
+    ''' call's own actions and parameters; the invoke methods read these fields, so they see the
+    ''' values stored by the latest Op call for that T.
     ''' </summary>
     Private Shared _opOne As Action(Of T)
     Private Shared _opTwo As Action(Of T)
@@ -168,10 +169,10 @@ Class MyMsg(Of T)
         Dim mdialog = New JEscolheUmaDeDuasOpcoes()
 
         If one IsNot Nothing Then
-            AddHandler mdialog.OpcaoUm, New JEscolheUmaDeDuasOpcoes.OpcaoUmEventHandler(AddressOf InvokeOpOneMethod)
+            AddHandler mdialog.OpcaoUm, New JEscolheUmaDeDuasOpcoes.OpcaoUmEventHandler(Sub() one.Invoke(one_param))
         End If
         If two IsNot Nothing Then
-            AddHandler mdialog.OpcaoDois, New JEscolheUmaDeDuasOpcoes.OpcaoDoisEventHandler(AddressOf InvokeOpTwoMethod)
+            AddHandler mdialog.OpcaoDois, New JEscolheUmaDeDuasOpcoes.OpcaoDoisEventHandler(Sub() two.Invoke(two_param))
         End If
 
         mdialog.PopulateForm(subject, body, opOne, opTwo)
@@ -181,14 +182,14 @@ Class MyMsg(Of T)
     End Sub
 
     ''' <summary>
-    ''' Runs only as the OpcaoUm handler, which Op adds only when one is not Nothing.
+    ''' Runs the one action stored by the latest Op call. The OpcaoUm handler calls its own captured action.
     ''' </summary>
     Private Shared Sub InvokeOpOneMethod()
         _opOne.Invoke(_opOne_param)
     End Sub
 
     ''' <summary>
-    ''' Runs only as the OpcaoDois handler, which Op adds only when two is not Nothing.
+    ''' Runs the two action stored by the latest Op call. The OpcaoDois handler calls its own captured action.
     ''' </summary>
     Private Shared Sub InvokeOpTwoMethod()
         _opTwo.Invoke(_opTwo_param)
@@ -206,7 +207,7 @@ Class MyMsg(Of T)
         YN(body, subject, showCloseButton, yes, Nothing, W_WIDTH, W_HEIGHT)
     End Sub
     Friend Shared Sub YN(ByVal body As String, ByVal showCloseButton As Boolean, ByVal yes As System.Action)
-        YN(body, "AVISO", False, yes, Nothing, W_WIDTH, W_HEIGHT)
+        YN(body, "AVISO", showCloseButton, yes, Nothing, W_WIDTH, W_HEIGHT)
     End Sub
     Friend Shared Sub YN(ByVal body As String, subject As String, ByVal yes As System.Action)
         YN(body, subject, False, yes, Nothing, W_WIDTH, W_HEIGHT)
@@ -262,7 +263,7 @@ Class MyMsg(Of T)
         YN(body, subject, showCloseButton, yes, yes_param, Nothing, Nothing, W_WIDTH, W_HEIGHT)
     End Sub
     Friend Shared Sub YN(ByVal body As String, ByVal showCloseButton As Boolean, ByVal yes As System.Action(Of T), yes_param As T)
-        YN(body, "AVISO", False, yes, yes_param, Nothing, Nothing, W_WIDTH, W_HEIGHT)
+        YN(body, "AVISO", showCloseButton, yes, yes_param, Nothing, Nothing, W_WIDTH, W_HEIGHT)
     End Sub
     Friend Shared Sub YN(ByVal body As String, subject As String, ByVal yes As System.Action(Of T), yes_param As T)
         YN(body, subject, False, yes, yes_param, Nothing, Nothing, W_WIDTH, W_HEIGHT)
@@ -305,10 +306,10 @@ Class MyMsg(Of T)
         mdialog.Height = height
 
         If yes IsNot Nothing Then
-            AddHandler mdialog.BotaoSimClicked, New MyYesOrNoMessageBox.BotaoSimClickedEventHandler(AddressOf InvokeYesMethod)
+            AddHandler mdialog.BotaoSimClicked, New MyYesOrNoMessageBox.BotaoSimClickedEventHandler(Sub() yes.Invoke(yes_param))
         End If
         If no IsNot Nothing Then
-            AddHandler mdialog.BotaoNaoClicked, New MyYesOrNoMessageBox.BotaoNaoClickedEventHandler(AddressOf InvokeNoMethod)
+            AddHandler mdialog.BotaoNaoClicked, New MyYesOrNoMessageBox.BotaoNaoClickedEventHandler(Sub() no.Invoke(no_param))
         End If
 
         mdialog.ShowDialog()
@@ -317,13 +318,13 @@ Class MyMsg(Of T)
 
 
     ''' <summary>
-    ''' Runs only as the BotaoSimClicked handler, which is added only when yes is not Nothing.
+    ''' Runs the yes action stored by the latest YN call. The BotaoSimClicked handler calls its own captured action.
     ''' </summary>
     Private Shared Sub InvokeYesMethod()
         _yes.Invoke(_yes_param)
     End Sub
     ''' <summary>
-    ''' Runs only as the BotaoNaoClicked handler, which is added only when no is not Nothing.
+    ''' Runs the no action stored by the latest YN call. The BotaoNaoClicked handler calls its own captured action.
     ''' </summary>
     Private Shared Sub InvokeNoMethod()
         _no.Invoke(_no_param)
