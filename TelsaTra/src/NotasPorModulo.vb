@@ -154,6 +154,7 @@ Public Class NotasPorModulo
             ' date.
             avaliacao.DataNota = New Date(1900, 1, 1)
             avaliacao.Nota = 0
+            DGNotasPorModulo.CurrentRow.Cells(dgtNotaMatricula.Name).Value = ""
             DGNotasPorModulo.CurrentRow.Cells(dgtData.Name).Value = ""
         End If
     End Sub
