@@ -81,13 +81,13 @@ Partial Public Class R01
             rpt.Subreports(0).Database.Tables(0).SetDataSource(UserHelper.LogotiposRelatoriosDataTable)
             rpt.Subreports(1).Database.Tables(0).SetDataSource(UserHelper.LogotiposRelatoriosDataTable)
             rpt.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" & FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"
-            rpt.Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" & Curso & "'"
-            rpt.DataDefinition.FormulaFields("NomeTurma").Text = "'" & NomeTurma & "'"
+            rpt.Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" & FazTexto(Curso) & "'"
+            rpt.DataDefinition.FormulaFields("NomeTurma").Text = "'" & FazTexto(NomeTurma) & "'"
             rpt.DataDefinition.FormulaFields("AnoLectivo").Text = "'" & UserHelper.AnoLectivoTexto & "'"
 
             For i = 1 To 14
                 If i <= ListaDisciplinas.Count Then
-                    rpt.DataDefinition.FormulaFields("Disc" & i).Text = "'" & ListaDisciplinas(i - 1).NomeDisciplina & "'"
+                    rpt.DataDefinition.FormulaFields("Disc" & i).Text = "'" & FazTexto(ListaDisciplinas(i - 1).NomeDisciplina) & "'"
                 Else
                     rpt.DataDefinition.FormulaFields("Disc" & i).Text = "''"
                 End If

@@ -61,7 +61,7 @@ Public Class R13
                 ' fields keep whatever the report defines.
                 For i As Integer = 1 To item.ListaDisciplinas.Count
                     If i <= item.ListaDisciplinas.Count Then
-                        R.DataDefinition.FormulaFields("Disc" & i).Text = "'" & item.ListaDisciplinas(i - 1) & "'"
+                        R.DataDefinition.FormulaFields("Disc" & i).Text = "'" & Utils.FazTexto(item.ListaDisciplinas(i - 1)) & "'"
                     End If
                 Next
 
