@@ -45,8 +45,8 @@ Public Class R05
             ' Formula text is a Crystal formula, so string values are wrapped in single quotes to
             ' make a literal.
             rpt.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" + FazTexto(UserHelper.EscolaNomeEscolaImpressao) + "'"
-            rpt.Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" + NomeCurso + "'"
-            rpt.DataDefinition.FormulaFields("NomeTurma").Text = "'" + TurmaNome + "'"
+            rpt.Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" + FazTexto(NomeCurso) + "'"
+            rpt.DataDefinition.FormulaFields("NomeTurma").Text = "'" + FazTexto(TurmaNome) + "'"
             rpt.DataDefinition.FormulaFields("AnoLectivo").Text = "'" + UserHelper.AnoLectivoTexto + "'"
             ' The model label comes from the button text, e.g. "Mod. R05".
             rpt.Subreports(1).DataDefinition.FormulaFields("NomeMod").Text = "'Mod. " & btRpt.Text & "'"
