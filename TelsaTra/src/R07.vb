@@ -53,21 +53,22 @@ Public Class R07
             rpt.Subreports(0).Database.Tables(0).SetDataSource(UserHelper.LogotiposRelatoriosDataTable)
             rpt.Subreports(1).Database.Tables(0).SetDataSource(UserHelper.LogotiposRelatoriosDataTable)
             rpt.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" + FazTexto(UserHelper.EscolaNomeEscolaImpressao) + "'"
-            rpt.Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" + NomeCurso + "'"
-            rpt.DataDefinition.FormulaFields("NomeTurma").Text = "'" + TurmaNome + "'"
+            rpt.Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" + FazTexto(NomeCurso) + "'"
+            rpt.DataDefinition.FormulaFields("NomeTurma").Text = "'" + FazTexto(TurmaNome) + "'"
             rpt.DataDefinition.FormulaFields("AnoLectivo").Text = "'" + UserHelper.AnoLectivoTexto + "'"
             ' Only the first 15 entries fill Disc1 to Disc15; placeholders split to an empty name,
             ' leaving those headers blank.
             For index = 0 To 14
                 Dim lll = Split(DisciplinasNaTurma(index), "#")
-                rpt.DataDefinition.FormulaFields("Disc" & index + 1).Text = "'" & lll(1) & "'"
+                rpt.DataDefinition.FormulaFields("Disc" & index + 1).Text = "'" & FazTexto(lll(1)) & "'"
             Next
             rpt.Subreports(1).DataDefinition.FormulaFields("NomeMod").Text = "'Mod. " & btRpt.Text & "'"
             rpt.Subreports(1).DataDefinition.FormulaFields("EscolaLicenciada").Text = "'" & UserHelper.LicenciadoNosRelatorios & "'"
             rpt.Subreports(1).DataDefinition.FormulaFields("Empresa").Text = "'" & UserHelper.NomeEmpresaNosRelatorios & "'"
             rpt.Subreports(1).DataDefinition.FormulaFields("MostraLicenciamento").Text = "" & UserHelper.MostraLicencaNosRelatorios & ""
 
-            SendFile(rpt.ExportToStream(ExportFormatType.PortableDocFormat), "Mapa_Faltas_Anual.pdf", DownloadContentType.Pdf)
+            _pdf = rpt.ExportToStream(ExportFormatType.PortableDocFormat).AsByteArray
+            SendFile(_pdf, "Mapa_Faltas_Anual.pdf", DownloadContentType.Pdf)
         End Using
         '
         Me.Cursor = Cursors.Default
