@@ -76,9 +76,9 @@ Public Class R09
 
                 'passar os parametros nas formulas
                 .Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" & Utils.FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"   'nome da escola
-                .Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" & NomeCurso & "'" 'nome do curso que está no subreport
+                .Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" & Utils.FazTexto(NomeCurso) & "'" 'nome do curso que está no subreport
                 .DataDefinition.FormulaFields("AnoLectivo").Text = "'" & UserHelper.AnoLectivoTexto & "'" 'ano lectivo
-                .DataDefinition.FormulaFields("NomeTurma").Text = "'" & NomeTurma & "'" 'nome da turma
+                .DataDefinition.FormulaFields("NomeTurma").Text = "'" & Utils.FazTexto(NomeTurma) & "'" 'nome da turma
                 .DataDefinition.FormulaFields("Mes").Text = "'" & NomeMes & "'" 'nome do Mês
                 'preencher as colunas dos dias
                 Dim C As Integer
@@ -99,7 +99,8 @@ Public Class R09
                 .Subreports(1).DataDefinition.FormulaFields("MostraLicenciamento").Text = UserHelper.MostraLicencaNosRelatorios & ""
 
 
-                MyBase.SendFile(.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.PortableDocFormat),
+                _pdf = .ExportToStream(CrystalDecisions.[Shared].ExportFormatType.PortableDocFormat).AsByteArray
+                MyBase.SendFile(_pdf,
                               "Relacao_Faltas_Injustificadas.pdf", GalmelioMais.Core.Shared.DownloadContentType.PDF)
             End With
         End Using
