@@ -72,12 +72,9 @@ Public Class R10
 
             Dim dt = ServicoImpressoes.ImprimirMapa071(UserHelper.IDDaEscola, ListaTemp, IDTurma, DataDe.ToShortDateString, DataAte.ToShortDateString)
 
-            ' A single page with no rows ends the whole print, and pages already exported are not
-            ' sent.
+            ' A page with no rows is skipped, and the other pages are still exported and sent.
             If dt.Rows.Count = 0 Then
-                Me.Cursor = Cursors.Default
-                MyMsg.W("Não existem faltas para Imprimir.")
-                Exit Sub
+                Continue For
             End If
 
             Dim NomeCurso As String = ServicoCurso.DaCursoDaTurma(IDTurma).Nome
@@ -98,8 +95,8 @@ Public Class R10
 
                     'passar os parametros nas formulas
                     .Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" & Utils.FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"   'nome da escola
-                    .Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" & NomeCurso & "'" 'nome do curso que está no subreport
-                    .DataDefinition.FormulaFields("NomeTurma").Text = "'" & NomeTurma & "'" 'nome da turma
+                    .Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" & Utils.FazTexto(NomeCurso) & "'" 'nome do curso que está no subreport
+                    .DataDefinition.FormulaFields("NomeTurma").Text = "'" & Utils.FazTexto(NomeTurma) & "'" 'nome da turma
 
                     .DataDefinition.FormulaFields("AnoLectivo").Text = "'" & UserHelper.AnoLectivoTexto & "'" 'ano lectivo
                     .DataDefinition.FormulaFields("DataDeXaY").Text = "'" & "de " & DataDe.ToShortDateString & " até " & DataAte.ToShortDateString & "'" 'intervalo de dataas
@@ -107,7 +104,7 @@ Public Class R10
 
                     For T As Integer = 0 To 14
                         Dim Campos() = Split(ListaTemp.Item(T), "#")
-                        .DataDefinition.FormulaFields("Disc" & (T + 1) & "").Text = "'" & Campos(1) & "'"
+                        .DataDefinition.FormulaFields("Disc" & (T + 1) & "").Text = "'" & Utils.FazTexto(Campos(1)) & "'"
 
                         Dim TT As Double = ServicoCurso.DaTotalTemposDisciplinaTurma(IDTurma, Campos(0), UserHelper.ValorFormulaParaMinutosTempoLectivo,
                                                                                      UserHelper.ConfigTotalFaltasPorAnoLectivo, UserHelper.IDDaEscola)
@@ -119,10 +116,10 @@ Public Class R10
 
                         ' The thresholds round up. With TT = 45, 10% is 4.5 → 5 and 7% is 3.15 →
                         ' 4.
-                        Dim D10 As Integer = CInt(Math.Ceiling(TT * 0.1))
+                        Dim D10 As Integer = CInt(Math.Ceiling(CDec(TT) * 0.1D))
                         .DataDefinition.FormulaFields("10PorcentoFJFI_" & (T + 1) & "").Text = "'" & D10 & "'" '10% total
 
-                        Dim D7 As Integer = CInt(Math.Ceiling(TT * 0.07))
+                        Dim D7 As Integer = CInt(Math.Ceiling(CDec(TT) * 0.07D))
                         .DataDefinition.FormulaFields("7PorcentoFI_" & (T + 1) & "").Text = "'" & D7 & "'" '7% total
                     Next
 
@@ -138,6 +135,12 @@ Public Class R10
                 End With
             End Using
         Next
+
+        If ListaPDFs.Count = 0 Then
+            Me.Cursor = Cursors.Default
+            MyMsg.W("Não existem faltas para Imprimir.")
+            Exit Sub
+        End If
 
         SendFile(Utils.JuntarVariosPDFsNumSo(Me, ListaPDFs), "Mapa_Faltas_Medidas_Correctivas.pdf", GalmelioMais.Core.Shared.DownloadContentType.PDF)
         Me.Cursor = Cursors.Default
