@@ -41,7 +41,7 @@ Public Class R08
             relacaoTurmaRPT.Database.Tables(0).SetDataSource(dt)
             relacaoTurmaRPT.Subreports(0).Database.Tables(0).SetDataSource(UserHelper.LogotiposRelatoriosDataTable)
             relacaoTurmaRPT.Subreports(1).Database.Tables(0).SetDataSource(UserHelper.LogotiposRelatoriosDataTable)
-            relacaoTurmaRPT.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" & UserHelper.EscolaNomeEscolaImpressao & "'"
+            relacaoTurmaRPT.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" & Utils.FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"
             relacaoTurmaRPT.Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" & Serializer.DaCursoDaTurma(IdTurma).Nome & "'"
             relacaoTurmaRPT.DataDefinition.FormulaFields("AnoLectivo").Text = "'" & UserHelper.AnoLectivoTexto & "'"
             relacaoTurmaRPT.DataDefinition.FormulaFields("Turma").Text = "'" & Utils.FazTexto(nometurma) & "'"

@@ -83,14 +83,14 @@ Public Class R11
                 ' quotes.
                 R.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" & Utils.FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"
                 R.Database.Tables(0).SetDataSource(DT)
-                R.DataDefinition.FormulaFields("Escola").Text = "'" & UserHelper.EscolaNomeEscolaImpressao & "'"
-                R.DataDefinition.FormulaFields("Turma").Text = "'" & Turm.Designacao & "'"
+                R.DataDefinition.FormulaFields("Escola").Text = "'" & Utils.FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"
+                R.DataDefinition.FormulaFields("Turma").Text = "'" & Utils.FazTexto(Turm.Designacao) & "'"
                 R.DataDefinition.FormulaFields("Ano").Text = "'" & nomeano & "'"
                 R.DataDefinition.FormulaFields("DataInicio").Text = "'" & DataDe.ToShortDateString & "'"
                 R.DataDefinition.FormulaFields("DataTermo").Text = "'" & DataAte.ToShortDateString & "'"
                 R.DataDefinition.FormulaFields("OrgaoGestao").Text = "'" & UserHelper.EscolaNomeCargoOrgaoGestao & ":'"
                 For i3 As Integer = 1 To SeisDisciplinas.Count
-                    R.DataDefinition.FormulaFields("Disc" & i3).Text = "'" & SeisDisciplinas(i3 - 1).NomeDisciplina & "'"
+                    R.DataDefinition.FormulaFields("Disc" & i3).Text = "'" & Utils.FazTexto(SeisDisciplinas(i3 - 1).NomeDisciplina) & "'"
                 Next
                 R.DataDefinition.FormulaFields("LocalidadeEscola").Text = "'" & Utils.FazTexto(UserHelper.EscolaConcelhoFreguesiaImprimir) & "'"
 

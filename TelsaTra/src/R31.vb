@@ -119,7 +119,7 @@ Public Class R31
                 ' Subreport indices follow the report layout. NomeEscola is quoted because the
                 ' formula expects a string literal.
                 rpt.Subreports(0).Database.Tables(0).SetDataSource(UserHelper.LogotiposRelatoriosDataTable)
-                rpt.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" & UserHelper.EscolaNomeEscolaImpressao & "'"
+                rpt.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" & Utils.FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"
                 rpt.Database.Tables(0).SetDataSource(dt)
                 rpt.SetFormula("CargoDireccao", assinante)
                 rpt.SetFormula("CargoDireccaoFinal", UserHelper.EscolaNomeCargoOrgaoGestao)

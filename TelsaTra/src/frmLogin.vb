@@ -165,7 +165,7 @@ Public Class frmLogin
             FichaAluno.Database.Tables(0).SetDataSource(TabelaReport)
 
             ' Formula text is wrapped in single quotes so the report reads it as a string literal.
-            FichaAluno.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" & UserHelper.EscolaNomeEscolaImpressao & "'"
+            FichaAluno.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" & Utils.FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"
 
             FichaAluno.Subreports(1).DataDefinition.FormulaFields("NomeMod").Text = "'" & "Mod. P064" & "'"
             FichaAluno.Subreports(1).DataDefinition.FormulaFields("EscolaLicenciada").Text = "'" & UserHelper.LicenciadoNosRelatorios & "'"
