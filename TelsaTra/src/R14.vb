@@ -54,7 +54,7 @@ Public Class R14
         ' The legend comes from the first row only and applies to the whole sheet.
         Dim PLegenda As String = DT.Rows(0)("Legenda")
 
-        Dim report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Dim report As CrystalDecisions.CrystalReports.Engine.ReportDocument
         ' Either layout can be chosen, so both must expose the same formula fields and subreports
         ' set below.
         If comFaltas Then
