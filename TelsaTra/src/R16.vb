@@ -118,12 +118,12 @@ Public Class R16
             rep.Subreports(0).Database.Tables(0).SetDataSource(dtSub)
             ' Formula text must be a Crystal string literal, so each value is wrapped in single
             ' quotes, e.g. class 10A becomes '10A'.
-            rep.Subreports(1).DataDefinition.FormulaFields("NomeEscola").Text = "'" & UserHelper.EscolaNomeEscolaImpressao & "'"
-            rep.Subreports(1).DataDefinition.FormulaFields("NomeCurso").Text = "'" & _c.Nome & "'"
-            rep.DataDefinition.FormulaFields("NomeTurma").Text = "'" & _t.Designacao & "'"
+            rep.Subreports(1).DataDefinition.FormulaFields("NomeEscola").Text = "'" & Utils.FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"
+            rep.Subreports(1).DataDefinition.FormulaFields("NomeCurso").Text = "'" & Utils.FazTexto(_c.Nome) & "'"
+            rep.DataDefinition.FormulaFields("NomeTurma").Text = "'" & Utils.FazTexto(_t.Designacao) & "'"
             rep.DataDefinition.FormulaFields("AnoLectivo").Text = "'" & UserHelper.AnoLectivoTexto & "'"
-            rep.Subreports(0).DataDefinition.FormulaFields("DirectorCurso").Text = "'" & sDC & "'"
-            rep.Subreports(0).DataDefinition.FormulaFields("DirectorTurma").Text = "'" & sDT & "'"
+            rep.Subreports(0).DataDefinition.FormulaFields("DirectorCurso").Text = "'" & Utils.FazTexto(sDC) & "'"
+            rep.Subreports(0).DataDefinition.FormulaFields("DirectorTurma").Text = "'" & Utils.FazTexto(sDT) & "'"
             rep.Subreports(2).DataDefinition.FormulaFields("NomeMod").Text = "'Mod. " & btRpt.Text & "'"
             rep.Subreports(2).DataDefinition.FormulaFields("EscolaLicenciada").Text = "'" & UserHelper.LicenciadoNosRelatorios & "'"
             rep.Subreports(2).DataDefinition.FormulaFields("Empresa").Text = "'" & UserHelper.NomeEmpresaNosRelatorios & "'"
