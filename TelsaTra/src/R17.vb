@@ -99,7 +99,7 @@ Public Class R17
         '------------------------------------------------------------------------------------
         '------------------------------------------------------------------------------------
 
-        Dim rpt As New ReportDocument
+        Dim rpt As ReportDocument
 
         ' Both layouts must have every formula field and subreport that is set below, because the
         ' same code fills either one.
@@ -123,8 +123,8 @@ Public Class R17
             rpt.DataDefinition.FormulaFields("AnoLectivo").Text = "'" & UserHelper.AnoLectivoTexto & "'"
             ' For example, idPeriodo 2 gives '2º Período'.
             rpt.DataDefinition.FormulaFields("Periodo").Text = "'" & idPeriodo & "º Período'"
-            rpt.DataDefinition.FormulaFields("Curso").Text = "'" & NomeCurso & "'"
-            rpt.DataDefinition.FormulaFields("Disciplina").Text = "'" & disciplina.Nome & "'"
+            rpt.DataDefinition.FormulaFields("Curso").Text = "'" & FazTexto(NomeCurso) & "'"
+            rpt.DataDefinition.FormulaFields("Disciplina").Text = "'" & FazTexto(disciplina.Nome) & "'"
 
             rpt.DataDefinition.FormulaFields("OrgaoGestao").Text = "'" & UserHelper.EscolaNomeCargoOrgaoGestao & "'"
 
