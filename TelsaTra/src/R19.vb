@@ -249,7 +249,7 @@ Public Class R19
             ' Crystal formula text is an expression, so each school value is wrapped in single
             ' quotes to print as a string literal.
             report.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text =
-            "'" & UserHelper.EscolaNomeEscolaImpressao & "'"
+            "'" & utilService.FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"
             report.SetFormula(Of String)("Escola", UserHelper.EscolaNomeEscolaImpressao)
             report.SetFormula(Of String)("Numero", CStr(a.NumeroProcesso))
             report.SetFormula(Of String)("NomeAluno", a.Nome)
@@ -304,11 +304,11 @@ Public Class R19
             report.Subreports(1).DataDefinition.FormulaFields(
             "MoradaEscola").Text = "'" & utilService.FazTexto(UserHelper.EscolaMoradaEscola) & "'"
             report.Subreports(1).DataDefinition.FormulaFields(
-            "TelEscola").Text = "'" & UserHelper.EscolaTelefoneEscola & "'"
+            "TelEscola").Text = "'" & utilService.FazTexto(UserHelper.EscolaTelefoneEscola) & "'"
             report.Subreports(1).DataDefinition.FormulaFields(
-            "FaxEscola").Text = "'" & UserHelper.EscolaFaxEscola & "'"
+            "FaxEscola").Text = "'" & utilService.FazTexto(UserHelper.EscolaFaxEscola) & "'"
             report.Subreports(1).DataDefinition.FormulaFields(
-            "EmailEscola").Text = "'" & UserHelper.EscolaEmailEscola & "'"
+            "EmailEscola").Text = "'" & utilService.FazTexto(UserHelper.EscolaEmailEscola) & "'"
 
             ' Assigning to the function name sets the value returned to the caller.
             GenerateReport = report.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.PortableDocFormat)
