@@ -180,7 +180,7 @@ Public Class R20
                 Validade_BI = aluno.ValidadeDocIdent.ToShortDateString
             End If
 
-            If aluno.Id_NaturalidadeHasValue Then
+            If aluno.Id_NaturalidadePaisHasValue Then
                 Naturalidade = (New Nacionalidade_Misi(aluno.Id_NaturalidadePais)).Nacionalidade
             End If
 
