@@ -123,6 +123,7 @@ Public Class R21
     Dim stream As System.IO.Stream = Nothing
 
     Me.Cursor = Cursors.WaitCursor
+    Try
 
     ' obter os dados 
     Dim impService As New ImpressoesServicesNew
@@ -179,10 +180,16 @@ Public Class R21
     End Using
 
     ListaPDF.Add(stream)
-    Me.Cursor = Cursors.Default
+    Finally
+      Me.Cursor = Cursors.Default
+    End Try
   End Sub
 
   Private Sub DownloadFile()
+    If Trim(_ErroBarraProgresso) <> "" Then
+      MyMsg.ProgressErrors(_ErroBarraProgresso)
+      Exit Sub
+    End If
     ' An empty class leaves the list empty and gives a warning instead of a download.
     If (ListaPDF.Count = 0) Then
       MyMsg.W("Não existem dados para imprimir.")
