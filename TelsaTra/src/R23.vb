@@ -180,9 +180,9 @@ Public Class R23
             f.SetFormula("CargoDireccao", _assinatura)
             f.SetFormula("CargoDireccaoFinal", _EscolaNomeCargoOrgaoGestao)
 
-            ' CInt rounds half to even before the value is checked, so 14.5 becomes 14 and 15.5
-            ' becomes 16.
-            f.SetFormula("ClassificacaoFinalCurso", service.IfZeroReturnVal(CInt(Habil.MediaCurso), "--"))
+            ' The average is rounded half away from zero before the value is checked, so 14.5
+            ' becomes 15 and 15.5 becomes 16.
+            f.SetFormula("ClassificacaoFinalCurso", service.IfZeroReturnVal(CInt(Math.Round(Habil.MediaCurso, MidpointRounding.AwayFromZero)), "--"))
             f.SetFormula("Concelho", freguesia.Concelho)
             f.SetFormula("DataNascimento", dbAl.Nascimento.ToShortDateString())
             f.SetFormula("Freguesia", fregs.Freguesia)

@@ -601,9 +601,9 @@ Public Class R38
 
                     rpt.Database.Tables(0).SetDataSource(dados)
                     rpt.SetFormula("CargoENomeChefeServicos", (UserHelper.EscolaNomeCargoChefeServicos & " " & UserHelper.EscolaNomeChefeServicos).ScopeToCrystal)
-                    ' CInt rounds half to even, so a mean of 14.5 is written out in words as
-                    ' fourteen while the figure shows 14.5.
-                    rpt.SetFormula("ClassificacaoFinalCurso", habRec.MediaCurso & " (" & New RecorrenteService.Services.UtilService().PorExtenso2(CInt(habRec.MediaCurso)) & ") valores".ScopeToCrystal)
+                    ' The mean is written out in words rounded half up, so 14.5 gives fifteen
+                    ' while the figure shows 14.5.
+                    rpt.SetFormula("ClassificacaoFinalCurso", habRec.MediaCurso & " (" & New RecorrenteService.Services.UtilService().PorExtenso2(CInt(Math.Round(habRec.MediaCurso, MidpointRounding.AwayFromZero))) & ") valores".ScopeToCrystal)
                     rpt.SetFormula("curso", Replace(habRec.NomeCurso, "Curso", "").ScopeToCrystal)
                     rpt.SetFormula("DataConclusao", If(habRec.DataHasValue, habRec.Data.To_ddmmyyyy_ZeroPadded, "__/__/____"))
                     ' Any year up to 1900 counts as no diploma date and prints the blank
