@@ -24,6 +24,7 @@ Public Class R29
 
         dt.Columns.Add("Processo", GetType(String))
         dt.Columns.Add("Nome", GetType(String))
+        dt.Columns.Add("ProcessoOrdem", GetType(Integer), "Convert(Processo, 'System.Int32')")
 
         dt.AcceptChanges()
 
@@ -35,9 +36,9 @@ Public Class R29
             End If
         Next
 
-        ' Processo is the sort column when UserHelper.NumPautaTurmaProcesso is set, and Nome
+        ' Processo, as a number, is the sort column when UserHelper.NumPautaTurmaProcesso is set, and Nome
         ' otherwise.
-        Dim order = If(UserHelper.NumPautaTurmaProcesso, "Processo", "Nome")
+        Dim order = If(UserHelper.NumPautaTurmaProcesso, "ProcessoOrdem", "Nome")
 
         Dim dv = dt.AsDataView
         dv.Sort = order
@@ -50,9 +51,9 @@ Public Class R29
         Using report = New Reports.R29_Relatorio_Filtros()
             report.Subreports(0).Database.Tables(0).SetDataSource(UserHelper.LogotiposRelatoriosDataTable)
             ' The text is wrapped in single quotes so Crystal reads it as a string literal.
-            report.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" + UserHelper.EscolaNomeEscolaImpressao + "'"
+            report.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" + Utils.FazTexto(UserHelper.EscolaNomeEscolaImpressao) + "'"
             report.Database.Tables(0).SetDataSource(dt)
-            report.DataDefinition.FormulaFields("Titulo").Text = "'" + titulo + "'"
+            report.DataDefinition.FormulaFields("Titulo").Text = "'" + Utils.FazTexto(titulo) + "'"
             report.DataDefinition.FormulaFields("AnoLectivo").Text = "'" + UserHelper.AnoLectivoTexto + "'"
             report.Subreports(1).SetFormula("NomeMod", btPrint.Text)
             report.Subreports(1).SetFormula("MoradaEscola", Utils.FazTexto(UserHelper.EscolaMoradaEscola) + " - " + Utils.FazTexto(UserHelper.EscolaCodigoPostalEscola))
