@@ -40,11 +40,17 @@ Public Class R32
 
         ' If the student has no qualifications, or none matches the chosen id, nothing is printed
         ' and no message is shown.
-        If lh.Count = 0 Then Exit Sub
+        If lh.Count = 0 Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
 
         Dim habilitacaoObtida As RecorrenteService.DALDTOs.DTOHabilitacaoDoAluno = lh.Find(Function(x) x.PK_HabilitacoesRecorrente = idHabilitacao)
 
-        If habilitacaoObtida Is Nothing Then Exit Sub
+        If habilitacaoObtida Is Nothing Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
 
         Dim l As List(Of RecorrenteService.DALDTOs.DTOHabilitacaoDisciplina) = habilitacaoObtida.ListaDisciplinasHabilitacao
         Dim ld As List(Of RecorrenteService.DALDTOs.DTOHabilitacaoDisciplina) = (From x In l Order By x.Ordem).ToList
@@ -115,6 +121,7 @@ Public Class R32
         ' The message appears only when neither component produced a row.
         If dt.Rows.Count = 0 Then
             MyMsg.W("Não existem dados para serem impressos.")
+            Me.Cursor = Cursors.Default
             Exit Sub
         End If
 
