@@ -110,7 +110,7 @@ Public Class R33
                 ' A final grade of zero means no grade yet, so the number is printed as "--".
                 ClassificacaoFinal = "--"
                 If d.ClassificacaoFinal <> 0 Then
-                    ClassificacaoFinal = d.ClassificacaoFinal
+                    ClassificacaoFinal = d.ClassificacaoFinal & " (" & utilServ.PorExtenso2(d.ClassificacaoFinal) & ")"
                 End If
 
                 ' Every column is String, so the counts are stored as text. A grade of 14
@@ -119,7 +119,7 @@ Public Class R33
                                         d.NomeDisciplina,
                                         ModulosConcluidos,
                                     nn,
-                                ClassificacaoFinal & " (" & utilServ.PorExtenso2(d.ClassificacaoFinal) & ")")
+                                ClassificacaoFinal)
 
             Next
             ListaDisciplinas.AcceptChanges()
