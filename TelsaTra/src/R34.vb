@@ -48,6 +48,7 @@ Public Class R34
     Private Sub btPrint_Click(sender As Object, e As EventArgs) Handles btPrint.Click
         ' Yes goes through PrintExcel, which sets the Excel flag before the observation dialog; No
         ' goes straight to the observation dialog.
+        _isExcel = False
         MyMsg.YN("Deseja imprimir o documento em formato Excel?", AddressOf PrintExcel, AddressOf EscolaObs)
 
     End Sub
