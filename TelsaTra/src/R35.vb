@@ -112,14 +112,14 @@ Public Class R35
 
             If dtHab IsNot Nothing Then
                 ' A zero average blocks printing. Otherwise the classification is the number
-                ' followed by PorExtenso2 of its CInt value in brackets. If the average has
-                ' decimals, CInt rounds the bracketed part (14.6 gives 15) while the number keeps
+                ' followed by PorExtenso2 of its value rounded half up in brackets. If the average
+                ' has decimals, the bracketed part is rounded (14.5 gives 15) while the number keeps
                 ' its decimals.
                 If dtHab.MediaCurso <> 0 Then
                     If dtHab.MediaCurso = 0 Then
                         podeSeguir = False
                     End If
-                    classificcao = dtHab.MediaCurso & " (" & (New UtilService).PorExtenso2(CInt(dtHab.MediaCurso)) & ")"
+                    classificcao = dtHab.MediaCurso & " (" & (New UtilService).PorExtenso2(CInt(Math.Round(dtHab.MediaCurso, MidpointRounding.AwayFromZero))) & ")"
 
                 Else
                     podeSeguir = False
@@ -169,14 +169,14 @@ Public Class R35
                 ' Formula text is Crystal formula syntax, so each value is wrapped in single
                 ' quotes to form a string literal.
                 Diploma.DataDefinition.FormulaFields("Escola").Text = "'" & Utils.FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"
-                Diploma.DataDefinition.FormulaFields("Titular_Orgao_Admn").Text = "'" & UserHelper.EscolaNomePresidente & "'"
+                Diploma.DataDefinition.FormulaFields("Titular_Orgao_Admn").Text = UserHelper.EscolaNomePresidente.ToCrystal
                 Diploma.DataDefinition.FormulaFields("Cargo_Titular_Orgao_Admn").Text = "'" & UserHelper.EscolaNomeCargoOrgaoGestao & "'"
                 Diploma.DataDefinition.FormulaFields("Aluno").Text = aluno.ToCrystal
                 Diploma.DataDefinition.FormulaFields("Doc_Aluno").Text = "'" & IDTipoBi & "'"
-                Diploma.DataDefinition.FormulaFields("Num_Doc_Aluno").Text = "'" & bi & "'"
+                Diploma.DataDefinition.FormulaFields("Num_Doc_Aluno").Text = bi.ToCrystal
                 Diploma.DataDefinition.FormulaFields("ValidadeBI").Text = "'" & validadeBi & "'"
                 Diploma.DataDefinition.FormulaFields("Ano_Conclusao").Text = "'" & anoConclusao & "'"
-                Diploma.DataDefinition.FormulaFields("Curso").Text = "'" & curso & " - Recorrente'"
+                Diploma.DataDefinition.FormulaFields("Curso").Text = (curso & " - Recorrente").ToCrystal
                 Diploma.DataDefinition.FormulaFields("PortariaCurso").Text = "'" & portariaCurso & "'"
                 Diploma.DataDefinition.FormulaFields("Classif_Final").Text = "'" & classificcao & "'"
                 Diploma.DataDefinition.FormulaFields("Localidade").Text = "'" & UserHelper.EscolaConcelhoFreguesiaImprimir & "'"
