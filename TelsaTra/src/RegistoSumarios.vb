@@ -319,6 +319,9 @@ Public Class RegistoSumarios
             Dim s1 As Sumario = DGRegistoSumarios.Rows(0).Tag
             RaiseEvent SumarioSeleccionadoChanged(s1.idSumario)
 
+        Else
+
+            RaiseEvent SumarioSeleccionadoChanged(0)
         End If
         Me.Cursor = Cursors.Default
     End Sub
