@@ -188,7 +188,7 @@ Partial Class RegistoSumariosAC
         'LblDisciplina
         '
         Me.LblDisciplina.BackColor = System.Drawing.Color.FromArgb(CType(CType(4, Byte), Integer), CType(CType(119, Byte), Integer), CType(CType(146, Byte), Integer))
-        Me.LblDisciplina.Dock = Gizmox.WebGUI.Forms.DockStyle.Bottom
+        Me.LblDisciplina.Dock = Gizmox.WebGUI.Forms.DockStyle.Top
         Me.LblDisciplina.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LblDisciplina.ForeColor = System.Drawing.Color.White
         Me.LblDisciplina.Location = New System.Drawing.Point(0, 0)
