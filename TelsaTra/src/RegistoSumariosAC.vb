@@ -312,7 +312,7 @@ Public Class RegistoSumariosAC
         sAulasConj.ApagaSumarioAulasConjuntasWeb(sumar.idSumario, DataInicioSumarios, DataFimSumarios, UserHelper.IDUtilizadorPrograma, UserHelper.NomeTipoUtilizadorPrograma & " (" & UserHelper.TipoTipoUtilizadorPrograma & ")", GalmelioMais.Core.Web.Extensions.UI.General.GetCallerIP(Me))
         FillDGRegistoSumarios()
 
-        ' After a delete that empties the list, no selection event is raised.
+        ' After a delete that empties the list, the selection event is raised with 0.
         If DGRegistoSumarios.Rows.Count <> 0 Then
 
             DGRegistoSumarios.CurrentCell = DGRegistoSumarios.Rows(0).Cells(1)
@@ -321,6 +321,8 @@ Public Class RegistoSumariosAC
             sumar1 = DGRegistoSumarios.Rows(0).Tag
 
             RaiseEvent SumarioSeleccionadoChanged(sumar1.idSumario)
+        Else
+            RaiseEvent SumarioSeleccionadoChanged(0)
         End If
 
 
