@@ -132,6 +132,10 @@ Public Class SeleccaoProcessoDisciplinar
     Private Sub ApagaRegistoDisciplinar()
         Cursor = Cursors.WaitCursor
         Dim registo As ProcessoDisciplinar = DirectCast(DGSeleccaoprocessoDisciplinar.CurrentRow.Tag, ProcessoDisciplinar)
+        If registo Is Nothing Then
+            Cursor = Cursors.Default
+            Exit Sub
+        End If
 
         ServicoRegistoDisciplinar.ApagaRegistoDisciplinar(registo.PK_RegistoDisciplinar)
         FillDGSeleccaoProcessoDisciplinar()
@@ -149,6 +153,9 @@ Public Class SeleccaoProcessoDisciplinar
         End If
 
         Dim registo As ProcessoDisciplinar = DirectCast(DGSeleccaoprocessoDisciplinar.CurrentRow.Tag, ProcessoDisciplinar)
+        If registo Is Nothing Then
+            Exit Sub
+        End If
 
         Dim cProcessoDisciplinar As New RegistoProcessoDisciplinar
 
