@@ -83,7 +83,7 @@ Partial Class SeleccionarAlunoSintesesSecundario
         DataGridViewCellStyle1.SelectionForeColor = System.Drawing.Color.DimGray
         Me.DGSeleccionarAlunoSinteses.RowsDefaultCellStyle = DataGridViewCellStyle1
         Me.DGSeleccionarAlunoSinteses.ScrollBars = Gizmox.WebGUI.Forms.ScrollBars.Vertical
-        Me.DGSeleccionarAlunoSinteses.SelectionMode = Gizmox.WebGUI.Forms.DataGridViewSelectionMode.FullColumnSelect
+        Me.DGSeleccionarAlunoSinteses.SelectionMode = Gizmox.WebGUI.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DGSeleccionarAlunoSinteses.Size = New System.Drawing.Size(325, 390)
         Me.DGSeleccionarAlunoSinteses.TabIndex = 0
         Me.DGSeleccionarAlunoSinteses.UseInternalPaging = False
