@@ -79,6 +79,7 @@ Public Class SeleccionarAlunoSintesesSecundario
 
     Private Sub DGSeleccionarAlunoSinteses_CellClick(sender As Object, e As Gizmox.WebGUI.Forms.DataGridViewCellEventArgs) Handles DGSeleccionarAlunoSinteses.CellClick
 
+        If e.RowIndex < 0 Then Return
         Dim row As DataGridViewRow = DGSeleccionarAlunoSinteses.Rows(e.RowIndex)
 
         DGSeleccionarAlunoSintesesCellClick(row)
