@@ -70,7 +70,7 @@ Public Class TabSintesesDisciplinasPorPeriodoSecundario
         Dim _totalFaltas As Integer = 0
         ' Only "I" and "J" are counted. If a type is repeated, its box shows the last value but
         ' the total adds both. For example, I=3 and J=2 give a total of 5.
-        For Each f As RecorrenteService.DALDTOs.DTOFaltasAlunoDisciplinaTotal In New RecorrenteService.Services.FaltasService().PreencheTotalFaltas(UserHelper.AnoLectivoFim1Periodo, {_pkLinhaMatricula}.ToList, _pkLinhaMatricula)
+        For Each f As RecorrenteService.DALDTOs.DTOFaltasAlunoDisciplinaTotal In New RecorrenteService.Services.FaltasService().PreencheTotalFaltas(_ano, {_pkLinhaMatricula}.ToList, _pkLinhaMatricula)
             Select Case f.TipoFalta
                 Case "I"
                     txtFaltasInjustificadas.Text = f.TotalFaltas
