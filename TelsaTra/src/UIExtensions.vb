@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.Runtime.CompilerServices
 Imports Gizmox.WebGUI.Common.Resources
 Imports Gizmox.WebGUI.Forms
@@ -84,7 +85,7 @@ Public Module UiExtensions
     Public Sub DisposeChildren(control As Control)
 
         ' Depth first, so a control's children are disposed before the control itself.
-        For Each c As Control In control.Controls
+        For Each c As Control In control.Controls.Cast(Of Control)().ToList()
             If c.HasChildren Then
                 DisposeChildren(c)
             End If
