@@ -19,16 +19,17 @@ Public Class UserNameCache
     Shared hash As Dictionary(Of Object, String)
 
     Private Shared Sub FillHash()
-        hash = New Dictionary(Of Object, String)
+        Dim novo As New Dictionary(Of Object, String)
         Using nomes = DB.Select(LigacaoUtilizadorProfessor.Columns.Fk_Utilizador + " Fk_Utilizador", Professor.Columns.Nome + " Nome").From(LigacaoUtilizadorProfessor.Schema).InnerJoin(Professor.Pk_ProfessorColumn, LigacaoUtilizadorProfessor.Fk_ProfessorColumn).ExecuteDataSet.Tables(0)
             'Tambem para alunos
             Using outrosNomes = SQL.Q(ConfigurationManager.AppSettings("ConexaoUtilizadores"), "SELECT Fk_Utilizador, Nome FROM NomesUtilizadores WHERE FK_Utilizador NOT IN {0}".FormatWith(UtilService.BuildIN(nomes.Distinct("Fk_Utilizador"), "")), SQL.EmptyParam)
                 nomes.Merge(outrosNomes)
             End Using
             For Each tb As DataRow In nomes.Rows
-                hash(tb.Try("Fk_Utilizador", 0)) = tb.Try("Nome", "")
+                novo(tb.Try("Fk_Utilizador", 0)) = tb.Try("Nome", "")
             Next
         End Using
+        hash = novo
     End Sub
 
     Public Shared Sub AddItem(pkUtilizador As Object, Nome As String)
