@@ -176,12 +176,12 @@ Public Class RegistoProcessoDisciplinar
         If Trim(txtDataMedida.Text) = "" Or txtDataMedida.Text = "  -  -" Or Trim(Replace(txtDataMedida.Text, "-", "")) = "" Then
             VDataMedidaBaseDados = ""
         Else
-            If Not IsDate(Utils.CDateMinha(txtDataMedida.Text)) Then
+            If Not Utils.DataConvertivel(txtDataMedida.Text) Then
                 MyMsg.W("Data da Medida Disciplinar inválida.")
                 txtDataMedida.Focus()
                 Exit Sub
             Else
-                ' A date can pass IsDate and still be refused by this second check. Both failures
+                ' A date can convert and still be refused by this second check. Both failures
                 ' show the same message.
                 If Not Utils.ValidaDatasCaixas("Data da Medida Disciplinar", txtDataMedida, False) Then
                     MyMsg.W("Data da Medida Disciplinar inválida.")

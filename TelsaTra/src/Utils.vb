@@ -90,7 +90,7 @@ Public Class Utils
                 End If
                 Return False
             End If
-            If Not IsDate(CDateMinha(Dia & "-" & Mes & "-" & Ano)) Then
+            If Not DataConvertivel(Dia & "-" & Mes & "-" & Ano) Then
                 If MostraMensagem Then
                     MyMsg.W("A data inserida para '" & NomeData & "' é inválida !" & vbNewLine & _
                                     "Formato da data : dd-mm-aaaa .")
@@ -100,6 +100,15 @@ Public Class Utils
             End If
         End If
         Return True
+    End Function
+
+    Friend Shared Function DataConvertivel(Texto As String) As Boolean
+        Try
+            CDateMinha(Texto)
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
     End Function
 
     Friend Shared Function ValidaHorasCaixas(ByVal NomeHora As String, ByVal Caixa As MaskedTextBox, ByVal MostraMensagem As Boolean) As Boolean
@@ -369,10 +378,10 @@ Public Class Utils
 
 #Region "Configuration App.Config"
     Public Shared Sub UpdateConfig(ByVal strKey As String, ByVal strValue As String)
-        ' Opens the running executable's config file. Save with Modified writes only the changed
+        ' Opens the web application's config file. Save with Modified writes only the changed
         ' settings. RefreshSection makes the next AppSettings read see the new value rather than
         ' the cached one.
-        Dim config As Configuration = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None)
+        Dim config As Configuration = System.Web.Configuration.WebConfigurationManager.OpenWebConfiguration("~")
         If config.AppSettings.Settings(strKey) Is Nothing Then
             config.AppSettings.Settings.Add(strKey, strValue)
         Else
@@ -539,7 +548,7 @@ Public Class Utils
     'WebGUI VERSION
     Public Shared Function GetVWGBaseURL(ByRef myForm As Gizmox.WebGUI.Forms.Control) As String
         Dim uri As New Uri(myForm.Context.HttpContext.Request.Url.ToString())
-        Return Replace((uri.Scheme & "://" & uri.Host & ":" & uri.Port & IO.Path.GetDirectoryName(uri.AbsolutePath) + "/") & "/", "//", "/")
+        Return uri.Scheme & "://" & uri.Host & ":" & uri.Port & Replace((IO.Path.GetDirectoryName(uri.AbsolutePath) + "/") & "/", "//", "/")
     End Function
 
     Public Shared Function GetPhysicalWebPath_SemControloGizmox() As String
