@@ -299,7 +299,7 @@ Namespace Vars
                 ' The SoMinisterio columns receive a logo only when the two ministry logos are not
                 ' both present, so a report can show either the pair or the single one.
                 .Rows.Add(UserHelper.LogotiposRelatoriosProfissional.Logotipo_ME, UserHelper.LogotiposRelatoriosProfissional.Logotipo_MT, ImagemEscolaDireita, ImagemEscolaEsquerda, UserHelper.LogotiposRelatoriosProfissional.Logotipo_FSE,
-                          IIf(TemMeMt, Nothing, UserHelper.LogotiposRelatoriosProfissional.Logotipo_ME), IIf(TemMeMt, Nothing, UserHelper.LogotiposRelatoriosProfissional.Logotipo_MT), UserHelper.LogotiposRelatoriosProfissional.Logotipo_ME, UserHelper.LogotiposRelatoriosProfissional.Logotipo_ME,
+                          IIf(TemMeMt, Nothing, UserHelper.LogotiposRelatoriosProfissional.Logotipo_ME), IIf(TemMeMt, Nothing, UserHelper.LogotiposRelatoriosProfissional.Logotipo_MT), UserHelper.LogotiposRelatoriosProfissional.Logotipo_ME, UserHelper.LogotiposRelatoriosProfissional.Logotipo_Escola,
                           ImagemEscolaDireita, ImagemEscolaEsquerda)
                 ' Marks the added row as unchanged, so the table does not report a pending insert.
                 .AcceptChanges()
@@ -315,8 +315,9 @@ Namespace Vars
         ''' <remarks></remarks>
         Private Shared Sub PreencheDadosUtilizador(ListaTipoUtilizador() As String, userName As String, PKUtilizador As Integer)
             ' The flags are cleared first so that only roles from the current list stay True.
-            ' TipoTipoUtilizadorPrograma is not cleared, so each matching role is appended to the
-            ' text it already holds.
+            ' TipoTipoUtilizadorPrograma is also cleared, so it lists only the roles from the
+            ' current list.
+            UserHelper.TipoTipoUtilizadorPrograma = ""
             UserHelper.TipoUtilizadorProgramaAdministrador = False
             UserHelper.TipoUtilizadorProgramaProfessor = False
             UserHelper.TipoUtilizadorProgramaServicos = False
