@@ -79,7 +79,7 @@ Public Class WarningOnDirty
     Private Sub PaintWarningControl(sender As Object, e As EventArgs)
         _IsInEditMode = True
         If gCtrl IsNot Nothing AndAlso gEnabled Then
-            gCtrl.CustomTemplate = String.Join(" ", gCtrl.CustomTemplate, gWStyle)
+            gCtrl.CustomTemplate = String.Join(" ", gWOriginalStyle, gWStyle)
             Style.Styler.ForceApply(gCtrl)
             If _dirtyChangedExternalAction IsNot Nothing Then
                 _dirtyChangedExternalAction.Invoke()
