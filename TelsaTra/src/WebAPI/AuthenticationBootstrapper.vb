@@ -45,6 +45,8 @@ Public Class AuthenticationBootstrapper
         ' rejected for size.
         JsonSettings.MaxJsonLength = Integer.MaxValue
 
+        pipelines.AfterRequest += New System.Action(Of NancyContext)(AddressOf CheckForCompression)
+
     End Sub
 
     ''' <summary>
@@ -79,6 +81,7 @@ Public Class AuthenticationBootstrapper
         ' The header is set at once, but the body is compressed only when Nancy invokes the new
         ' Contents delegate.
         response.Headers("Content-Encoding") = "gzip"
+        response.Headers.Remove("Content-Length")
 
         ' The current delegate is kept before replacing it, so the new one wraps the original
         ' instead of calling itself.
