@@ -155,10 +155,12 @@ Public Class ComparadorDTODisciplinasTurmaMenuSumario
     ''' </summary>
     Public Function Compare(x As DTODisciplinasProfessorMenuSumariosWeb, y As DTODisciplinasProfessorMenuSumariosWeb) As Integer Implements IComparer(Of DTODisciplinasProfessorMenuSumariosWeb).Compare
         If x.Ordem_Disciplina = y.Ordem_Disciplina Then
-            If x.FK_OfertaTurno = 0 Then
+            If x.FK_OfertaTurno = 0 AndAlso y.FK_OfertaTurno <> 0 Then
                 Return 1
-            ElseIf y.FK_OfertaTurno = 0 Then
+            ElseIf y.FK_OfertaTurno = 0 AndAlso x.FK_OfertaTurno <> 0 Then
                 Return -1
+            Else
+                Return 0
             End If
         End If
         ' Otherwise Ordem_Disciplina is ascending with 0 first.
