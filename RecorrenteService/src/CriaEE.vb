@@ -139,9 +139,7 @@ Public Class CriaEE
         Query = Query & "VALUES (" & Tipo & ", '" & Replace(Nome, "'", " ") & "', '" & Residencia & "', " & FK_CodigoPostal & ", '" & Telefone & "', '" & Replace(Telemovel, "'", " ") & "', '" & Fax & "', '" & Replace(Email, "'", " ") & "', " & NIF & ", " & FK_Nacionalidade & ", " & FK_Naturalidade & ", " & FK_Distrito & " "
         Query = Query & ", " & FK_Concelho & ", " & FKFreguesia & ", " & FK_FormacaoProfissional & ", " & FK_Profissao & ", " & FK_SituacaoEmprego & ")"
 
-        DataLayer.SQL.X(Base.Inovar, Query, DataLayer.SQL.EmptyParam)
-
-        Query = "SELECT MAX(PK_EncarregadoEducacao) AS Ultimo FROM D_EncarregadoEducacao"
+        Query = Query & "; SELECT SCOPE_IDENTITY() AS Ultimo"
 
         Dim UltEE As DataTable = DataLayer.SQL.Q(Base.Inovar, Query, DataLayer.SQL.EmptyParam)
 

@@ -32,7 +32,7 @@ Namespace SubSonic
 
         ''' <summary>
         ''' The statement in MariaDB's dialect: CONVERT(DATETIME, 'dd-MM-yyyy' or 'dd/MM/yyyy' [time], 105) → a
-        ''' DATETIME; ISNULL(a, b) → IFNULL(a, b); GETDATE() → NOW(); CAST(x AS VARCHAR) → CAST(x AS CHAR);
+        ''' DATETIME; ISNULL(a, b) → IFNULL(a, b); GETDATE() → NOW(); SCOPE_IDENTITY() → LAST_INSERT_ID(); CAST(x AS VARCHAR) → CAST(x AS CHAR);
         ''' '+' next to a text value → '||' (concatenation in sql_mode MSSQL); DELETE Table WHERE … → DELETE FROM
         ''' Table WHERE …; the default schema of three- and four-part names (Db.dbo.X, [Db].[dbo].X) dropped.
         ''' </summary>
@@ -102,7 +102,7 @@ Namespace SubSonic
             Return -1
         End Function
 
-        Private ReadOnly Functions As New HashSet(Of String)({"CONVERT", "ISNULL", "GETDATE", "CAST"}, StringComparer.OrdinalIgnoreCase)
+        Private ReadOnly Functions As New HashSet(Of String)({"CONVERT", "ISNULL", "GETDATE", "SCOPE_IDENTITY", "CAST"}, StringComparer.OrdinalIgnoreCase)
 
         ''' <summary>The tokens rewritten; each parenthesised part becomes one Group token.</summary>
         Private Function Rewrite(toks As List(Of Tok)) As List(Of Tok)
@@ -173,6 +173,8 @@ Namespace SubSonic
             Select Case name
                 Case "GETDATE"
                     If a.Count = 1 AndAlso a(0) = "" Then Return New Tok(TokKind.Group, "NOW()")
+                Case "SCOPE_IDENTITY"
+                    If a.Count = 1 AndAlso a(0) = "" Then Return New Tok(TokKind.Group, "LAST_INSERT_ID()")
                 Case "ISNULL"
                     If a.Count = 2 Then Return New Tok(TokKind.Group, "IFNULL(" & a(0) & ", " & a(1) & ")", IsOneText(args(0)) OrElse IsOneText(args(1)))
                 Case "CONVERT"
