@@ -31,7 +31,9 @@ Namespace EMAIL
 
 
             smtp.DeliveryMethod = SmtpDeliveryMethod.Network
-            smtp.Credentials = New System.Net.NetworkCredential(LoginSMTP, PasswSMTP)
+            If Not DefaultCredencials Then
+                smtp.Credentials = New System.Net.NetworkCredential(LoginSMTP, PasswSMTP)
+            End If
 
             Dim message As New Net.Mail.MailMessage(LoginSMTP, EmailPara, Assunto, Mensagem)
             message.ReplyToList.Add(New Net.Mail.MailAddress(EmailDe, NomeEscola))
@@ -43,13 +45,17 @@ Namespace EMAIL
                 Return ""
             Catch ex As Exception
                 Return ex.Message
+            Finally
+                message.Dispose()
+                smtp.Dispose()
             End Try
         End Function
 
         Public Function SendEmailComAnexos(ByVal NomeEscola As String, ByVal ServidorSMTP As String, ByVal LoginSMTP As String, ByVal PasswSMTP As String,
                                          ByVal PortaSMTP As String, ByVal UsaSSL As Boolean, ByVal DefaultCredencials As Boolean, ByVal Assunto As String,
                                          ByVal EmailDe As String,
-                                           ByVal EmailPara As String, ByVal Mensagem As String, ByVal LAnexos As List(Of DTOAnexoEmail)) As String
+                                           ByVal EmailPara As String, ByVal Mensagem As String, ByVal LAnexos As List(Of DTOAnexoEmail),
+                                           Optional bcc As IEnumerable(Of String) = Nothing) As String
 
             Dim _UtilService As New RecorrenteService.Services.UtilService()
 
@@ -59,6 +65,11 @@ Namespace EMAIL
                 Using message As New Net.Mail.MailMessage(LoginSMTP, EmailPara, Assunto, Mensagem)
 
                     message.ReplyToList.Add(New Net.Mail.MailAddress(EmailDe, NomeEscola))
+                    If bcc IsNot Nothing Then
+                        For Each endereco In bcc
+                            message.Bcc.Add(endereco)
+                        Next
+                    End If
 
                     'anexos
                     For Each anexo In LAnexos
@@ -85,7 +96,9 @@ Namespace EMAIL
                         smtp.UseDefaultCredentials = DefaultCredencials
 
                         smtp.DeliveryMethod = SmtpDeliveryMethod.Network
-                        smtp.Credentials = New System.Net.NetworkCredential(LoginSMTP, PasswSMTP)
+                        If Not DefaultCredencials Then
+                            smtp.Credentials = New System.Net.NetworkCredential(LoginSMTP, PasswSMTP)
+                        End If
 
                         smtp.Send(message)
 
@@ -133,7 +146,9 @@ Namespace EMAIL
             smtp.EnableSsl = UsaSSL
             smtp.UseDefaultCredentials = DefaultCredencials
             smtp.DeliveryMethod = SmtpDeliveryMethod.Network
-            smtp.Credentials = New System.Net.NetworkCredential(LoginSMTP, PasswSMTP)
+            If Not DefaultCredencials Then
+                smtp.Credentials = New System.Net.NetworkCredential(LoginSMTP, PasswSMTP)
+            End If
 
 
             Dim message As New Net.Mail.MailMessage(LoginSMTP, EmailPara, Assunto, Mensagem)
@@ -150,6 +165,9 @@ Namespace EMAIL
                 Return ""
             Catch ex As Exception
                 Return ex.Message
+            Finally
+                message.Dispose()
+                smtp.Dispose()
             End Try
         End Function
 
@@ -175,14 +193,14 @@ Namespace EMAIL
             'encontrar os IDs de professores que são membros desta turma, sem repetições (podem existir registos duplicados, diferentes entidades, mas com o mesmo professor)
             Dim idProfs = New RecorrenteService.Services.ProfessorService().DaListaProfessoresTurma(ata.Fk_Turma).Distinct("IDProfessor")
             Dim profs = New ProfessorCollection().Where(Professor.Columns.Pk_Professor, SubSonic.Comparison.In, idProfs).Load()
-            Dim profsEmailsList = profs.Select(Function(x) x.Email.Trim).Distinct().ToList()
+            Dim profsEmailsList = profs.Select(Function(x) Trim(x.Email)).Distinct().ToList()
             Dim prof1 As New Professor(ata.Fk_Secretario)
             Dim prof2 As New Professor(ata.Fk_Presidente)
             ' The secretary and the president are invited even if they are not in the class list.
-            ' Their addresses are not trimmed and may repeat ones already present, hence the
+            ' Their addresses are trimmed like the others and may repeat ones already present, hence the
             ' second Distinct below.
-            profsEmailsList.Add(prof1.Email)
-            profsEmailsList.Add(prof2.Email)
+            profsEmailsList.Add(Trim(prof1.Email))
+            profsEmailsList.Add(Trim(prof2.Email))
 
             ' Blank and malformed addresses are dropped before de-duplicating, so an empty list
             ' means nobody can be reached.
@@ -235,7 +253,7 @@ Namespace EMAIL
             'converter para os emails com anexos, para simplificar o código nas chamadas
             Return SendEmailComAnexos(
                 "", servidorSMTP, loginSMTP, passwSMTP, portaSMTP, usaSSL, False, assunto, emailDe, emailPara, mensagem,
-                New List(Of DTOAnexoEmail))
+                New List(Of DTOAnexoEmail), bcc)
         End Function
 
         Public Function EmailValido(ByVal email As String) As Boolean
