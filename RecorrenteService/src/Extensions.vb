@@ -35,7 +35,7 @@ Public Module Extensions
         If GalmelioMais.Core.Extensions.Images.GetImageFormat(image) = GalmelioMais.Core.Extensions.Images.MyImageFormat.NotValid Then Return False
         Try
             Using ms As New MemoryStream(image)
-                Drawing.Image.FromStream(ms)
+                Drawing.Image.FromStream(ms).Dispose()
             End Using
         Catch ex As Exception
             Return False
