@@ -21,7 +21,7 @@ Public Class GestorAvaliacoes
     lMatriculasRE = lMatriculas.FindAll(Function(x) {6, 7}.Contains(x.Fk_SituacaoMatricula))
     ' The left outer join keeps enrolment lines with no module record, whose module key then reads
     ' as 0.
-    Dim dt As DataTable = TelsaTraDAL.DAL.DB.Select(Matricula.Columns.Fk_Aluno, LinhaMatricula.Columns.Pk_LinhaMatricula, LinhaMatriculaModulo.Columns.Pk_LinhaMatriculaModulo).
+    Dim dt As DataTable = TelsaTraDAL.DAL.DB.Select(Matricula.Columns.Fk_Aluno, LinhaMatricula.Columns.Pk_LinhaMatricula, LinhaMatriculaModulo.Columns.Pk_LinhaMatriculaModulo, LinhaMatriculaModulo.Columns.Fk_Modulo, LinhaMatriculaModulo.Columns.Nota, LinhaMatriculaModulo.Columns.Data).
         From(Matricula.Schema).
         InnerJoin(LinhaMatricula.Fk_MatriculaColumn, Matricula.Pk_MatriculaColumn).
         LeftOuterJoin(LinhaMatriculaModulo.Fk_LinhaMatriculaColumn, LinhaMatricula.Pk_LinhaMatriculaColumn).
@@ -30,6 +30,12 @@ Public Class GestorAvaliacoes
     Dim lAlunos As List(Of Integer) = Data.DataTables.Distinct(dt, Matricula.Columns.Fk_Aluno)
     Dim lID As List(Of IdentAluno) = GalmelioDal.DALIDENT.DB.Select().From(IdentAluno.Schema).
                                       Where(IdentAluno.Columns.Pk_IdentAluno).In(lAlunos).ExecuteAsCollection(Of IdentAlunoCollection)().GetList
+
+    Dim lComModulo As New HashSet(Of Integer)
+    For Each r As DataRow In dt.Rows
+      If Data.DataRows.Try(r, LinhaMatriculaModulo.Columns.Fk_Modulo, 0) = nModulo Then lComModulo.Add(Data.DataRows.Try(r, LinhaMatricula.Columns.Pk_LinhaMatricula, 0))
+    Next
+    Dim lVistas As New HashSet(Of Integer)
 
     For Each dr As DataRow In dt.Rows
       Dim IDAluno As Integer = Data.DataRows.Try(dr, Matricula.Columns.Fk_Aluno, 0)
@@ -41,6 +47,14 @@ Public Class GestorAvaliacoes
       Dim Data_ As Date = Data.DataRows.Try(dr, LinhaMatriculaModulo.Columns.Data, New Date(1900, 1, 1))
       ' Rows without an enrolment line key are skipped.
       If IdLinhaMatricula <> 0 Then
+        If IDModulo <> nModulo Then
+          If lComModulo.Contains(IdLinhaMatricula) Then Continue For
+          IDModuloLinhaMatricula = 0
+          IDModulo = nModulo
+          Nota = ""
+          Data_ = New Date(1900, 1, 1)
+        End If
+        If Not lVistas.Add(IdLinhaMatricula) Then Continue For
         ' Saving first gives the new record a key, so the returned record points at a stored row.
         If IDModuloLinhaMatricula = 0 Then
           Dim modLine As New LinhaMatriculaModulo With {.Fk_Modulo = nModulo, .Fk_LinhaMatricula = IdLinhaMatricula}
