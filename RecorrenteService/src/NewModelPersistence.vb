@@ -110,7 +110,7 @@ Public Class NewModelPersistence
   End Function
 
   Private Shared Function IsFresherThan(ByVal key As String, ByVal validity As Date) As Boolean
-    Return SQL.Q(BdItem.Recorrente, tooOldQuery.FormatWith(DataStoreName, PkField, key.EscapeToSql(), validity.To_yyyymmdd_ZeroPadded())).FirstCell(Of Integer) > 0
+    Return SQL.Q(BdItem.Recorrente, tooOldQuery.FormatWith(DataStoreName, PkField, key.EscapeToSql(), validity.ToString("yyyy-MM-dd'T'HH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture))).FirstCell(Of Integer) > 0
   End Function
 
   Private Shared Function Load(ByVal key As String) As String
