@@ -46,9 +46,11 @@ Public Class Sige3Connection
       hr.Headers("token") = SigeAutentication.GenerateToken(user, pass)
       System.ServiceModel.OperationContext.Current.OutgoingMessageProperties.Add(System.ServiceModel.Channels.HttpRequestMessageProperty.Name, hr)
     Catch ex As Exception
-      ' On any failure a fresh client for URL is returned, without the token header.
+      ' On any failure a fresh client for URL is kept for the next call and the error is passed on.
+      If wsS3 IsNot Nothing Then wsS3.Abort()
       wsS3 = New SIGE3WebServiceSoapClient
       wsS3.Endpoint.Address = New System.ServiceModel.EndpointAddress(URL)
+      Throw
     End Try
 
     Return wsS3
