@@ -623,7 +623,7 @@ Public Class AlunoService
 
                 If dictRecorrente.ContainsKey(anoEscola) Then desigAnoEscola = dictRecorrente(anoEscola)(1)
                 If dictEscola.ContainsKey(fkEscola) Then desigEscola = dictEscola(fkEscola)
-                If dictRecorrente.ContainsKey(Fk_NivelEscolar) Then If dictMisi.ContainsKey(dictRecorrente(Fk_NivelEscolar)(0)) Then desigNivel = dictMisi(dictRecorrente(Fk_NivelEscolar)(0))
+                If dictRecorrente.ContainsKey(anoEscola) Then If dictMisi.ContainsKey(dictRecorrente(anoEscola)(0)) Then desigNivel = dictMisi(dictRecorrente(anoEscola)(0))
                 lPercurso.Add(New DTOPercursoEscolarAluno(0, pkAluno, Fk_NivelEscolar, desigNivel, anoEscola, desigAnoEscola, anoLectivo, anoLectivoText,
                                               desigEscola, False, pkTurma, pkmatricula, ServicoUtil.TryGetValue(Of Boolean)(row("TransitaAno"), False)))
             End If
