@@ -165,7 +165,8 @@ Namespace Services
         ''' Activaranoletivo
         ''' </summary>
         Public Sub ActivarAnoLectivo(IDEscola As Integer, Ano As Integer)
-            Dim pkAnoLectivo As Integer = 0
+            Dim pkAnoLectivo As Integer = DaPKAnoLectivoAno(IDEscola, Ano)
+            If pkAnoLectivo = 0 Then Exit Sub
             Dim dt As DataTable = DB.Select() _
                           .From(AnoLectivo.Schema) _
                           .Where(AnoLectivo.Columns.Fk_Escola).IsEqualTo(IDEscola) _
@@ -236,7 +237,7 @@ Namespace Services
                 ds.Rows.Add(0, IDAnoLectivo, 7, "13:25", "14:10")
                 ds.Rows.Add(0, IDAnoLectivo, 8, "14:10", "14:55")
 
-                ds.Rows.Add(0, IDAnoLectivo, 9, "15:05", "15:55")
+                ds.Rows.Add(0, IDAnoLectivo, 9, "15:05", "15:50")
                 ds.Rows.Add(0, IDAnoLectivo, 10, "15:50", "16:35")
 
                 ds.Rows.Add(0, IDAnoLectivo, 11, "16:50", "17:35")
