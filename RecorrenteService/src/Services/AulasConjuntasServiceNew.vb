@@ -370,13 +370,16 @@ Public Class AulasConjuntasServiceNew
         Dim MyGrupoAC As New GrupoAulasConjunta(IDGrupoAulasConjuntas)
 
 
-        ' Offerings of the group taught by this teacher. The filter uses the group number, not
-        ' just the single row IDGrupoAulasConjuntas.
-        Dim MyProfessorturnoDT As DataTable = DB.Select(ProfessorTurno.Columns.Fk_OfertaTurno) _
+        ' Offerings of the group taught by this teacher, or by any teacher when IDProfessor is 0.
+        ' The filter uses the group number, not just the single row IDGrupoAulasConjuntas.
+        Dim MyProfessorturnoQuery As SqlQuery = DB.Select(ProfessorTurno.Columns.Fk_OfertaTurno) _
                 .From(GrupoAulasConjunta.Schema) _
                  .InnerJoin(ProfessorTurno.Pk_ProfessorTurnoColumn, GrupoAulasConjunta.Fk_OfertaTurnoProfessorColumn) _
-                 .Where(GrupoAulasConjunta.Columns.Grupo).IsEqualTo(MyGrupoAC.Grupo).And(ProfessorTurno.Columns.Fk_Professor).IsEqualTo(IDProfessor) _
-                 .ExecuteDataSet.Tables(0)
+                 .Where(GrupoAulasConjunta.Columns.Grupo).IsEqualTo(MyGrupoAC.Grupo)
+        If IDProfessor <> 0 Then
+            MyProfessorturnoQuery = MyProfessorturnoQuery.And(ProfessorTurno.Columns.Fk_Professor).IsEqualTo(IDProfessor)
+        End If
+        Dim MyProfessorturnoDT As DataTable = MyProfessorturnoQuery.ExecuteDataSet.Tables(0)
         Dim ListaTurmasGrupo As String = UtilService.BuildIN(DataTables.Distinct(MyProfessorturnoDT, ProfessorTurno.Columns.Fk_OfertaTurno), "")
 
 
@@ -390,8 +393,8 @@ Public Class AulasConjuntasServiceNew
         ' layout. BETWEEN includes both ends. The "<> ''" test drops summaries with an empty or
         ' NULL GUID.
         StrSql = StrSql & "WHERE (" & ProfessorSumario.Columns.Fk_Disciplina & " = " & IDDisciplina & ") AND (" & ProfessorSumario.Columns.DataSumario & " BETWEEN CONVERT(DATETIME,'" & DataInicio.ToString("dd-MM-yyyy") & "',105) AND CONVERT(DATETIME,'" & DataFim.ToString("dd-MM-yyyy") & "',105)) AND (" & ProfessorSumario.Columns.Fk_OfertaTurno & " IN " & ListaTurmasGrupo & ") AND (" & ProfessorSumario.Columns.SumarioAulasConjuntas & " <> '') "
-        ' IDProfessor 0 drops the teacher filter on summaries. The offering list above was still
-        ' built with Fk_Professor = 0.
+        ' IDProfessor 0 drops the teacher filter on summaries, as it does for the offering list
+        ' above.
         If IDProfessor <> 0 Then
             StrSql = StrSql & "AND (" & ProfessorSumario.Columns.Fk_Professor & " = " & IDProfessor & ") "
         End If
