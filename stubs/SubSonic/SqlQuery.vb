@@ -66,6 +66,7 @@ Namespace SubSonic
         Friend ReadOnly Column As Object
         Friend Comparison As Comparison
         Friend Values As New List(Of Object)
+        Friend Closing As String = ""
 
         Friend Sub New(query As SqlQuery, conjunction As String, column As Object)
             Me.Query = query : Me.Conjunction = conjunction : Me.Column = column
@@ -164,6 +165,20 @@ Namespace SubSonic
 
         Public Function [And](column As Object) As Constraint
             Return New Constraint(Me, "AND", column)
+        End Function
+
+        Public Function [Or](column As Object) As Constraint
+            Return New Constraint(Me, "OR", column)
+        End Function
+
+        ''' <summary>AND ( … : the conditions up to CloseExpression are one group.</summary>
+        Public Function AndExpression(column As Object) As Constraint
+            Return New Constraint(Me, "AND (", column)
+        End Function
+
+        Public Function CloseExpression() As SqlQuery
+            Constraints.Last().Closing &= ")"
+            Return Me
         End Function
 
         Public Function OrderAsc(ParamArray columns As Object()) As SqlQuery
@@ -275,7 +290,7 @@ Namespace SubSonic
                     sb.Append("SELECT " & SelectList() & fromPart)
             End Select
             For Each c In Constraints
-                sb.Append(" " & c.Conjunction & " " & c.ToSql(params))
+                sb.Append(" " & c.Conjunction & " " & c.ToSql(params) & c.Closing)
             Next
             Dim groups = SelectColumns.OfType(Of Aggregate)().Where(Function(a) a.AggregateType = AggregateFunction.GroupBy).ToList()
             If groups.Count > 0 Then sb.Append(" GROUP BY " & String.Join(", ", groups.Select(Function(a) a.Expression(Me))))

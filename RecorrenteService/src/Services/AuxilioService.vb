@@ -164,6 +164,7 @@ Public Class AuxilioService
 
                             'depois apaga-se o original deste
                             ProfessorSumario.Delete(sum.Pk_ProfessorSumario)
+                            lSumarios.Remove(sum)
                         Next
                     End If
                 End If
@@ -204,7 +205,7 @@ Public Class AuxilioService
     Private Function DaDTDisciplinas(idTurma As Integer) As DataTable
         ' DISTINCT covers the teacher column too, so one discipline and group can give several
         ' rows, one per active teacher of the offering.
-        Dim dt As DataTable = DB.Select("DISTINCT " & MatrizCurricular.Columns.Fk_Disciplina, MatrizCurricular.Columns.Fk_GrupoOpcaoDisciplinar, OfertaTurno.Columns.Pk_OfertaTurno, ProfessorTurno.Columns.Fk_Professor, MatrizCurricular.Columns.Pk_MatrizCurricular).From(MatrizCurricular.Schema).InnerJoin(OfertaCurricular.Fk_MatrizCurricularColumn, MatrizCurricular.Pk_MatrizCurricularColumn).InnerJoin(OfertaTurno.Fk_OfertaCurricularColumn, OfertaCurricular.Pk_OfertaCurricularColumn).LeftOuterJoin(ProfessorTurno.Fk_OfertaTurnoColumn, OfertaTurno.Pk_OfertaTurnoColumn).Where(OfertaCurricular.Columns.Fk_Turma).IsEqualTo(idTurma).And(ProfessorTurno.Columns.Activo).IsNotEqualTo(0).ExecuteDataSet().Tables(0)
+        Dim dt As DataTable = DB.Select("DISTINCT " & MatrizCurricular.Columns.Fk_Disciplina, MatrizCurricular.Columns.Fk_GrupoOpcaoDisciplinar, OfertaTurno.Columns.Pk_OfertaTurno, ProfessorTurno.Columns.Fk_Professor, MatrizCurricular.Columns.Pk_MatrizCurricular).From(MatrizCurricular.Schema).InnerJoin(OfertaCurricular.Fk_MatrizCurricularColumn, MatrizCurricular.Pk_MatrizCurricularColumn).InnerJoin(OfertaTurno.Fk_OfertaCurricularColumn, OfertaCurricular.Pk_OfertaCurricularColumn).LeftOuterJoin(ProfessorTurno.Fk_OfertaTurnoColumn, OfertaTurno.Pk_OfertaTurnoColumn).Where(OfertaCurricular.Columns.Fk_Turma).IsEqualTo(idTurma).AndExpression(ProfessorTurno.Columns.Activo).IsNotEqualTo(0).Or(ProfessorTurno.Columns.Activo).IsNull().CloseExpression().ExecuteDataSet().Tables(0)
         dt.UnNullify()
         Return dt
     End Function
@@ -320,6 +321,7 @@ Public Class AuxilioService
             ' or0 is the first record with course 20 for this student. Every other record of the
             ' student with course 3 is merged into it and then deleted.
             Dim or0 As HabilitacoesRecorrente = lHabils.FindAll(Function(x) x.Fk_Aluno = iden).FirstOrDefault
+            If or0 Is Nothing Then Continue For
             Dim lMat As List(Of HabilitacoesRecorrenteDisciplina) = lMats.FindAll(Function(x) x.Fk_HabilitacoesRecorrente = or0.Pk_HabilitacoesRecorrente)
             ' These are the discipline ids of or0, used to pick its modules out of the list loaded
             ' before the loop.
@@ -344,7 +346,7 @@ Public Class AuxilioService
                     listaNotas.Remove(0)
                     If mt0 Is Nothing Then
                         ' A discipline with no counterpart in or0 is cloned only if it carries
-                        ' some non-zero grade. Otherwise only the discipline row is deleted below.
+                        ' some non-zero grade. Otherwise its modules and the discipline row are deleted.
                         If mt.ClassificacaoFinal <> 0 Or listaNotas.Count > 0 Then
                             'Faz-se o clone(mas só a classificação)
                             Dim clone As New HabilitacoesRecorrenteDisciplina
@@ -369,6 +371,10 @@ Public Class AuxilioService
                                 'Depois de fazer os clones, as originais já se podem apagar
                                 HabilitacoesRecorrenteDisciplinasModulo.Delete(mdd.Pk_HabilitacoesRecorrenteDisciplinasModulos)
                             Next
+                        Else
+                            For Each mdd As HabilitacoesRecorrenteDisciplinasModulo In lModsLocal
+                                HabilitacoesRecorrenteDisciplinasModulo.Delete(mdd.Pk_HabilitacoesRecorrenteDisciplinasModulos)
+                            Next
                         End If
                     Else
                         'aqui há duas opções, ou tem já este módulo, ou não o tem
@@ -387,10 +393,20 @@ Public Class AuxilioService
                                     mdd.Fk_Situacao = md.Fk_Situacao
                                     mdd.Save()
                                 End If
+                            Else
+                                Dim clone2 As New HabilitacoesRecorrenteDisciplinasModulo
+                                clone2.DataNota = md.DataNota
+                                clone2.Fk_HabilitacoesRecorrenteDisciplinas = mt0.Pk_HabilitacoesRecorrenteDisciplinas
+                                clone2.Fk_Modulo = md.Fk_Modulo
+                                clone2.Fk_Situacao = md.Fk_Situacao
+                                clone2.Nota = md.Nota
+                                clone2.NotaEquivalencia = md.NotaEquivalencia
+                                clone2.ProvaRecuperacao = md.ProvaRecuperacao
+                                clone2.Save()
                             End If
                             ' The source module is deleted whether or not it improved a grade or
-                            ' had a counterpart. A module missing from or0's discipline is not
-                            ' carried over.
+                            ' had a counterpart. A module missing from or0's discipline is first
+                            ' copied to it.
                             HabilitacoesRecorrenteDisciplinasModulo.Delete(md.Pk_HabilitacoesRecorrenteDisciplinasModulos)
                         Next
                         'Vamos agora à classificação. Ou altero, ou apago o aluno debb
