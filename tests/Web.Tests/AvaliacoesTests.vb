@@ -127,6 +127,12 @@ Public Class AvaliacoesTests
         Dim globais = d.Grid("DGDisc")
         Assert.Equal("Português " & t.S, globais.Cell(0, "dgtDisciplina"))
         Assert.Equal("15", globais.Cell(0, "dgt12M1"))
+        ' A student of the class with no qualification record yet is listed too.
+        Dados.Matricula(d, Dados.Aluno(d, "Aluno2 " & t.S).Id, 3, Nothing, {t.IdTurno}, 6)
+        d.SelectTab("TabPercurso")
+        Dim e = d.SelectTab("TabClassificacoesDT")
+        Assert.True(e.Errors.Count = 0, String.Join(vbLf, e.Errors))
+        Assert.Equal({"Aluno0 " & t.S, "Aluno1 " & t.S, "Aluno2 " & t.S}, d.Grid("DG").Rows.Select(Function(r) r(2)))
 
         ' The class's other teacher, not its DT, has no Classificações Globais tab.
         Dados.Utilizador(d, "co" & t.S, t.Senha, "Colega " & t.S, t.IdColega)

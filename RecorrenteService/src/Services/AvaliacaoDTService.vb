@@ -84,7 +84,7 @@ Public Class AvaliacaoDTService
 
         ' Matrices for every course involved are loaded once and then searched in memory for each
         ' subject.
-        Dim matrizesCurriculares = New MatrizCurricularCollection().Where(MatrizCurricular.Columns.Fk_Curso, SubSonic.Comparison.In, cursos).Load.GetList
+        Dim matrizesCurriculares = If(cursos.Count > 0, New MatrizCurricularCollection().Where(MatrizCurricular.Columns.Fk_Curso, SubSonic.Comparison.In, cursos).Load.GetList, New List(Of MatrizCurricular))
         Dim alunos2 = New GalmelioDal.DALIDENT.IdentAlunoCollection().Where(GalmelioDal.DALIDENT.IdentAluno.Columns.Pk_IdentAluno, SubSonic.Comparison.In, alunos).Load
 
         For Each alunoIdent In alunos2
@@ -112,7 +112,7 @@ Public Class AvaliacaoDTService
             Dim disciplinasAluno = (From x In aluno_ha Select String.Concat(CStr(x.Try(HabilitacoesRecorrenteDisciplina.Columns.Fk_Disciplina, 0)), "##", CStr(x.Try(HabilitacoesRecorrenteDisciplina.Columns.Fk_GrupoOpcaoDisciplina, 0)))).Distinct
 
             ' The course is the same on every remaining row, so the first one is enough.
-            Dim idCurso = aluno_ha.First.Try(HabilitacoesRecorrente.Columns.Fk_Curso, 0)
+            Dim idCurso = If(aluno_ha.Length > 0, aluno_ha.First.Try(HabilitacoesRecorrente.Columns.Fk_Curso, 0), 0)
 
             For Each strPar In disciplinasAluno
                 '                StrPar = id_Disciplina##id_GrupoOpcaoDisciplinar
@@ -145,9 +145,9 @@ Public Class AvaliacaoDTService
                     novaAvaliacao.Situacao = New SituacaoMatricula(aluno_disciplina_lm.First.Try(LinhaMatricula.Columns.Fk_SituacaoMatricula, 0)).Abreviatura
                 End If
 
-                ' The upper bound is the number of module rows for this subject, and i is matched
-                ' against Fk_Modulo. For example, 6 rows give module numbers 1 to 6.
-                For i As Integer = 1 To aluno_disciplina_ha.Count
+                ' The upper bound is the highest module column on the sheet, and i is matched
+                ' against Fk_Modulo. For example, module numbers 1 to 9 are each looked up.
+                For i As Integer = 1 To 9
                     ' The lambda below captures this local copy rather than the loop variable.
                     Dim i2 = i
 
