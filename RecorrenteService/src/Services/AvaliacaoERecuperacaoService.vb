@@ -46,7 +46,7 @@ Namespace Services
 
             Dim DisciplinaDAL As New TelsaTraDAL.DAL.Disciplina(TelsaTraDAL.DAL.Disciplina.Columns.NomeExtenso, nomeCorrigidoDisciplina)
 
-            If DisciplinaDAL.Pk_Disciplina = 0 Then
+            If DisciplinaDAL.Pk_Disciplina = 0 OrElse EpocaRecup Is Nothing Then
                 Return lDtoAvaliacaoERecup
             End If
 
@@ -56,6 +56,9 @@ Namespace Services
                                                      .And(ExameRecuperacao.Columns.Fk_EpocaRecuperacao).IsEqualTo(EpocaRecup.Pk_EpocaRecuperacao) _
                                                      .And(ExameRecuperacao.Columns.Fk_GrupoOpcaoDisciplinar).IsEqualTo(grupoDisciplinar) _
                                                      .ExecuteAsCollection(Of ExameRecuperacaoCollection)().FirstOrDefault()
+            If ExameRecup Is Nothing Then
+                Return lDtoAvaliacaoERecup
+            End If
             Dim dtInscricoes As DataTable = TelsaTraDAL.DAL.DB.Select().From(InscricaoExame.Schema) _
                 .Where(InscricaoExame.Columns.Fk_ExameRecuperacao).IsEqualTo(ExameRecup.Pk_ExameRecuperacao).ExecuteDataSet().Tables(0)
 
@@ -85,6 +88,10 @@ Namespace Services
                                                      .And(EpocaRecuperacao.Columns.NomeEpoca).IsEqualTo(nomeEpoca) _
                                                      .ExecuteAsCollection(Of EpocaRecuperacaoCollection)().FirstOrDefault()
 
+            If EpocaRecup Is Nothing Then
+                Return
+            End If
+
             Dim nomeCorrigidoDisciplina As String = disciplina
             Dim grupoDisciplinar As Integer = 0
 
@@ -116,6 +123,10 @@ Namespace Services
                                                      .And(ExameRecuperacao.Columns.Fk_GrupoOpcaoDisciplinar).IsEqualTo(grupoDisciplinar) _
                                                      .ExecuteAsCollection(Of ExameRecuperacaoCollection)().FirstOrDefault()
 
+            If ExameRecup Is Nothing Then
+                Return
+            End If
+
             Dim AlunoDAL As New IdentAluno(IdentAluno.Columns.NumeroProcesso, inscricao.Processo)
 
             Dim InscricaoDAL As InscricaoExame = TelsaTraDAL.DAL.DB.Select().From(InscricaoExame.Schema) _
@@ -123,8 +134,16 @@ Namespace Services
                                                      .And(InscricaoExame.Columns.Fk_ExameRecuperacao).IsEqualTo(ExameRecup.Pk_ExameRecuperacao) _
                                                      .ExecuteAsCollection(Of InscricaoExameCollection)().FirstOrDefault()
 
+            If InscricaoDAL Is Nothing Then
+                Return
+            End If
+
             InscricaoDAL.DataAvaliacao = inscricao.DataAvaliacao
-            InscricaoDAL.Nota = inscricao.Nota
+            If IsNumeric(inscricao.Nota) Then
+                InscricaoDAL.Nota = inscricao.Nota
+            Else
+                InscricaoDAL.NotaHasValue = False
+            End If
             InscricaoDAL.Save
 
         End Sub
@@ -135,6 +154,10 @@ Namespace Services
                                                      .And(EpocaRecuperacao.Columns.NomeEpoca).IsEqualTo(nomeEpoca) _
                                                      .ExecuteAsCollection(Of EpocaRecuperacaoCollection)().FirstOrDefault()
 
+            If EpocaRecup Is Nothing Then
+                Return
+            End If
+
             Dim nomeCorrigidoDisciplina As String = disciplina
             Dim grupoDisciplinar As Integer = 0
 
@@ -166,12 +189,20 @@ Namespace Services
                                                      .And(ExameRecuperacao.Columns.Fk_GrupoOpcaoDisciplinar).IsEqualTo(grupoDisciplinar) _
                                                      .ExecuteAsCollection(Of ExameRecuperacaoCollection)().FirstOrDefault()
 
+            If ExameRecup Is Nothing Then
+                Return
+            End If
+
             Dim AlunoDAL As New IdentAluno(IdentAluno.Columns.NumeroProcesso, inscricao.Processo)
 
             Dim InscricaoDAL As InscricaoExame = TelsaTraDAL.DAL.DB.Select().From(InscricaoExame.Schema) _
                                                      .Where(InscricaoExame.Columns.Fk_Aluno).IsEqualTo(AlunoDAL.Pk_IdentAluno) _
                                                      .And(InscricaoExame.Columns.Fk_ExameRecuperacao).IsEqualTo(ExameRecup.Pk_ExameRecuperacao) _
                                                      .ExecuteAsCollection(Of InscricaoExameCollection)().FirstOrDefault()
+
+            If InscricaoDAL Is Nothing Then
+                Return
+            End If
 
             InscricaoDAL.DataAvaliacao = inscricao.DataAvaliacao
 
@@ -285,6 +316,9 @@ Namespace Services
                         HabModulo = lModulos.Find(Function(x) x.Fk_HabilitacoesRecorrenteDisciplinas = disc.Pk_HabilitacoesRecorrenteDisciplinas And x.Fk_Modulo = 1)
                         Dim HabModulo2 As HabilitacoesRecorrenteDisciplinasModulo = lModulos.Find(Function(x) x.Fk_HabilitacoesRecorrenteDisciplinas = disc.Pk_HabilitacoesRecorrenteDisciplinas And x.Fk_Modulo = 2)
                         Dim HabModulo3 As HabilitacoesRecorrenteDisciplinasModulo = lModulos.Find(Function(x) x.Fk_HabilitacoesRecorrenteDisciplinas = disc.Pk_HabilitacoesRecorrenteDisciplinas And x.Fk_Modulo = 3)
+                        If HabModulo Is Nothing OrElse HabModulo2 Is Nothing OrElse HabModulo3 Is Nothing Then
+                            Continue For
+                        End If
                         HabModulo.Nota = nota
                         HabModulo.DataNota = dataAvaliacao
                         HabModulo.Save()
@@ -300,6 +334,9 @@ Namespace Services
                         HabModulo = lModulos.Find(Function(x) x.Fk_HabilitacoesRecorrenteDisciplinas = disc.Pk_HabilitacoesRecorrenteDisciplinas And x.Fk_Modulo = 4)
                         Dim HabModulo2 As HabilitacoesRecorrenteDisciplinasModulo = lModulos.Find(Function(x) x.Fk_HabilitacoesRecorrenteDisciplinas = disc.Pk_HabilitacoesRecorrenteDisciplinas And x.Fk_Modulo = 5)
                         Dim HabModulo3 As HabilitacoesRecorrenteDisciplinasModulo = lModulos.Find(Function(x) x.Fk_HabilitacoesRecorrenteDisciplinas = disc.Pk_HabilitacoesRecorrenteDisciplinas And x.Fk_Modulo = 6)
+                        If HabModulo Is Nothing OrElse HabModulo2 Is Nothing OrElse HabModulo3 Is Nothing Then
+                            Continue For
+                        End If
                         HabModulo.Nota = nota
                         HabModulo.DataNota = dataAvaliacao
                         HabModulo.Save()
@@ -315,6 +352,9 @@ Namespace Services
                         HabModulo = lModulos.Find(Function(x) x.Fk_HabilitacoesRecorrenteDisciplinas = disc.Pk_HabilitacoesRecorrenteDisciplinas And x.Fk_Modulo = 7)
                         Dim HabModulo2 As HabilitacoesRecorrenteDisciplinasModulo = lModulos.Find(Function(x) x.Fk_HabilitacoesRecorrenteDisciplinas = disc.Pk_HabilitacoesRecorrenteDisciplinas And x.Fk_Modulo = 8)
                         Dim HabModulo3 As HabilitacoesRecorrenteDisciplinasModulo = lModulos.Find(Function(x) x.Fk_HabilitacoesRecorrenteDisciplinas = disc.Pk_HabilitacoesRecorrenteDisciplinas And x.Fk_Modulo = 9)
+                        If HabModulo Is Nothing OrElse HabModulo2 Is Nothing OrElse HabModulo3 Is Nothing Then
+                            Continue For
+                        End If
                         HabModulo.Nota = nota
                         HabModulo.DataNota = dataAvaliacao
                         HabModulo.Save()
@@ -328,6 +368,9 @@ Namespace Services
                         HabModulo3.Save()
                     Case Else
                         HabModulo = lModulos.Find(Function(x) x.Fk_HabilitacoesRecorrenteDisciplinas = disc.Pk_HabilitacoesRecorrenteDisciplinas And x.Fk_Modulo = fkModulo)
+                        If HabModulo Is Nothing Then
+                            Continue For
+                        End If
                         HabModulo.Nota = nota
                         HabModulo.DataNota = dataAvaliacao
                         HabModulo.Save()
@@ -379,6 +422,10 @@ Namespace Services
                                                      .And(EpocaRecuperacao.Columns.NomeEpoca).IsEqualTo(nomeEpoca) _
                                                      .ExecuteAsCollection(Of EpocaRecuperacaoCollection)().FirstOrDefault()
 
+            If EpocaRecup Is Nothing Then
+                Return
+            End If
+
             Dim nomeCorrigidoDisciplina As String = disciplina
             Dim grupoDisciplinar As Integer = 0
 
@@ -417,6 +464,10 @@ Namespace Services
                                                         .And(ExameRecuperacao.Columns.Fk_GrupoOpcaoDisciplinar).IsEqualTo(idGrupo) _
                                                         .ExecuteAsCollection(Of ExameRecuperacaoCollection)().FirstOrDefault()
 
+            If ExameRecup Is Nothing Then
+                Return
+            End If
+
             If NewExameRecup Is Nothing OrElse NewExameRecup.Pk_ExameRecuperacao = 0 Then
                 NewExameRecup = New ExameRecuperacao()
 
@@ -440,6 +491,10 @@ Namespace Services
                                                      .Where(InscricaoExame.Columns.Fk_Aluno).IsEqualTo(AlunoDAL.Pk_IdentAluno) _
                                                      .And(InscricaoExame.Columns.Fk_ExameRecuperacao).IsEqualTo(ExameRecup.Pk_ExameRecuperacao) _
                                                      .ExecuteAsCollection(Of InscricaoExameCollection)().FirstOrDefault()
+
+            If InscricaoDAL Is Nothing Then
+                Return
+            End If
 
             InscricaoDAL.Fk_ExameRecuperacao = NewExameRecup.Pk_ExameRecuperacao
 
