@@ -31,6 +31,7 @@ Namespace Services
 
             Dim exames As ExameRecuperacaoCollection
             exames = New ExameRecuperacaoCollection().Where(ExameRecuperacao.Columns.Fk_EpocaRecuperacao, epoca.Pk_EpocaRecuperacao).Load
+            If exames.Count = 0 Then Return lista
 
             ' Distinct keys let subjects, teachers and rooms be loaded in one IN query each
             ' instead of one query per exam.
@@ -43,11 +44,11 @@ Namespace Services
             identprofessores = New ProfessorExameRecuperacaoCollection().Where(ProfessorExameRecuperacao.Columns.Fk_ExameRecuperacao, SubSonic.Comparison.In, ids).Load.GetList
             Dim incluidos = identprofessores.Distinct(ProfessorExameRecuperacao.Columns.Fk_Professor)
             Dim professores As List(Of DALIDENT.Professor)
-            professores = New DALIDENT.ProfessorCollection().Where(DALIDENT.Professor.Columns.Pk_Professor, SubSonic.Comparison.In, incluidos).Load.GetList
+            professores = If(incluidos.Count = 0, New List(Of DALIDENT.Professor), New DALIDENT.ProfessorCollection().Where(DALIDENT.Professor.Columns.Pk_Professor, SubSonic.Comparison.In, incluidos).Load.GetList)
 
             Dim identsalas = New SalaNoExameCollection().Where(SalaNoExame.Columns.Fk_ExameRecuperacao, SubSonic.Comparison.In, ids).Load.GetList
             Dim incluidosSN = identsalas.Distinct(SalaNoExame.Columns.Fk_SalaParaExame)
-            Dim salas = New SalaParaExameCollection().Where(SalaParaExame.Columns.Pk_SalaParaExame, SubSonic.Comparison.In, incluidosSN).Load.GetList
+            Dim salas = If(incluidosSN.Count = 0, New List(Of SalaParaExame), New SalaParaExameCollection().Where(SalaParaExame.Columns.Pk_SalaParaExame, SubSonic.Comparison.In, incluidosSN).Load.GetList)
 
             For Each ex As ExameRecuperacao In exames
                 Dim idDisciplina = ex.Fk_Disciplina
@@ -131,6 +132,7 @@ Namespace Services
             Dim Disc As New Disciplina(Disciplina.Columns.NomeExtenso, nomeDisc)
             ' The subject is looked up by its full name; an unknown name saves nothing.
             If Disc.Pk_Disciplina = 0 Then Exit Sub
+            If epoca Is Nothing Then Exit Sub
 
             Dim ex As ExameRecuperacao
             ' An exam is identified by module codes, subject, season and option group together; if
@@ -224,6 +226,7 @@ Namespace Services
             End If
             Dim Disc As New Disciplina(Disciplina.Columns.NomeExtenso, nomeDisc)
             If Disc.Pk_Disciplina = 0 Then Return New List(Of DALIDENT.IdentAluno)
+            If epoca Is Nothing Then Return New List(Of DALIDENT.IdentAluno)
 
             Dim ex As ExameRecuperacao
             ex = DB.Select().From(ExameRecuperacao.Schema).Where(ExameRecuperacao.Columns.IDsModulos).IsEqualTo(exame.Modulo) _
@@ -305,6 +308,7 @@ Namespace Services
 
             Dim disc As New Disciplina(Disciplina.Columns.NomeExtenso, nomeDisc)
             If disc.Pk_Disciplina = 0 Then Return ""
+            If epoca Is Nothing Then Return ""
 
             Dim ex As ExameRecuperacao
             ex = DB.Select().From(ExameRecuperacao.Schema).Where(ExameRecuperacao.Columns.IDsModulos).IsEqualTo(exame.Modulo) _
