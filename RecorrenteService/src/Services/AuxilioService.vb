@@ -236,6 +236,7 @@ Public Class AuxilioService
             Dim codigoInterno As Integer = dr(Curso.Columns.CodigoInterno)
             'ver se já existe o aluno
             Dim cursoOficial As Curso = DB.Select.From(Curso.Schema).Where(Curso.Columns.CodigoInterno).IsEqualTo(codigoInterno).And(Curso.Columns.CursoOficial).IsNotEqualTo(0).ExecuteSingle(Of Curso)()
+            If cursoOficial Is Nothing Then Continue For
 
             Dim idCurso As Integer = cursoOficial.Pk_Curso
             Dim habilAluno As HabilitacoesRecorrente = listaHabilAlunos.Find(Function(x) x.Fk_Aluno = idAlunoAtual And x.Fk_Curso = idCurso)

@@ -57,6 +57,7 @@ Namespace Services
             Dim idMCIST As Integer = CInt(dados.Rows(0)(0))
             ' Only a course marked official (CursoOficial <> 0) with that internal code is taken.
             Dim cursoOf As Curso = DB.Select().From(Curso.Schema).Where(Curso.Columns.CodigoInterno).IsEqualTo(idMCIST).And(Curso.Columns.CursoOficial).IsNotEqualTo(0).ExecuteSingle(Of Curso)
+            If cursoOf Is Nothing Then Return menu
             Dim montarHab As HabilitacoesRecorrente = DB.Select().From(HabilitacoesRecorrente.Schema).Where(HabilitacoesRecorrente.Columns.Fk_Aluno).IsEqualTo(matricula.FK_Aluno).And(HabilitacoesRecorrente.Columns.Fk_Curso).IsEqualTo(cursoOf.Pk_Curso).ExecuteSingle(Of HabilitacoesRecorrente)
             If montarHab Is Nothing Then Return menu
 
