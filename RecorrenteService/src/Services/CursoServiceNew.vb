@@ -236,7 +236,7 @@ Public Class CursoServiceNew
                 .Fk_Disciplina = disc.FK_Disciplina,
                 .Fk_GrupoOpcaoDisciplinar = disc.FK_GrupoOpcaoDisciplinar,
                 .Fk_TipoAvaliacao = disc.FK_TipoAvaliacao,
-                .Ordem = DaUltimaOrdenacaoDisciplinaCurso(disc.FK_Curso),
+                .Ordem = DaUltimaOrdenacaoDisciplinaCurso(disc.FK_Curso) + 1,
                 .TemAvaliacaoExterna = False,
                 .MatrizOficial = False
             }
@@ -253,7 +253,8 @@ Public Class CursoServiceNew
                     .Ordem = dist.Ordem
                 }
                 novaDist.Save()
-                dist.FK_MatrizCurricular = novaDist.Pk_DistribuicaoCurricular
+                dist.PK_DistribuicaoCurricular = novaDist.Pk_DistribuicaoCurricular
+                dist.FK_MatrizCurricular = matriz.Pk_MatrizCurricular
             Next
             ' Modules are saved row by row here, unlike the batch saves in CriaCurso and
             ' CriaCursoNP.
