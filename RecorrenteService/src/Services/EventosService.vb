@@ -210,7 +210,7 @@ Namespace Services
                             " INNER JOIN " & Tables.Disciplina &
                             " ON " & MatriculaComportamentoAluno.Columns.Fk_Disciplina & " = " & Disciplina.Columns.Pk_Disciplina &
                             " WHERE " & MatriculaComportamentoAluno.Columns.Data &
-                            " BETWEEN CONVERT(DATETIME, '" & dataInicio & "', 105) AND CONVERT(DATETIME, '" & dataTermo & "', 105)" &
+                            " BETWEEN CONVERT(DATETIME, '" & dataInicio.ToString("dd-MM-yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', 105) AND CONVERT(DATETIME, '" & dataTermo.ToString("dd-MM-yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', 105)" &
                             " AND " & MatriculaComportamentoAluno.Columns.Fk_Turma & " = " & pkTurma
 
     If pkAluno > 0 Then
@@ -270,7 +270,7 @@ Namespace Services
                             " INNER JOIN " & TelsaTraDAL.DAL.Tables.Disciplina &
                             " ON " & ProfessorAgenda.Columns.Fk_Disciplina & " = " & Disciplina.Columns.Pk_Disciplina &
                             " WHERE " & ProfessorAgenda.Columns.Data &
-                            " BETWEEN CONVERT(DATETIME, '" & dataInicio & "', 105) AND CONVERT(DATETIME, '" & dataTermo & "', 105)" &
+                            " BETWEEN CONVERT(DATETIME, '" & dataInicio.ToString("dd-MM-yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', 105) AND CONVERT(DATETIME, '" & dataTermo.ToString("dd-MM-yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', 105)" &
                             " AND " & ProfessorAgenda.Columns.Fk_Turma & " = " & pkTurma
 
     If PkOfertaCurricular > 0 Then
@@ -304,8 +304,8 @@ Namespace Services
 
     sql &= " WHERE " & NotificacaoProfessor.Columns.Fk_ProfessorDestinatarioProfissional & " = " & idProfessor
     ' Date drops the time, so both ends of the range are midnights.
-    sql &= " AND " & NotificacaoProfessor.Columns.Data & " BETWEEN CONVERT(DATETIME, '" & dataInicio.Date & "', 105)"
-    sql &= " AND CONVERT(DATETIME, '" & dataTermo.Date & "', 105) "
+    sql &= " AND " & NotificacaoProfessor.Columns.Data & " BETWEEN CONVERT(DATETIME, '" & dataInicio.Date.ToString("dd-MM-yyyy", Globalization.CultureInfo.InvariantCulture) & "', 105)"
+    sql &= " AND CONVERT(DATETIME, '" & dataTermo.Date.ToString("dd-MM-yyyy", Globalization.CultureInfo.InvariantCulture) & "', 105) "
     sql &= " AND " & NotificacaoProfessor.Columns.Apagado & " = 0 "
     sql &= " AND " & NotificacaoProfessor.Columns.ApagadoDestinatario & " = 0 "
 

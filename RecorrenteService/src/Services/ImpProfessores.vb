@@ -73,7 +73,7 @@ Public Class ImpProfessores
 
     Private Sub InsereProfessor(connectionStringFinal As String, connectionStringUtilFinal As String, connectionStringIdentFinal As String, IDProfIdent As Integer, Nome As String, NomeR As String, NIF As String, Email As String, Telefone As String, BI As String, FKUtilizadorAlunos As Integer)
         Dim SQL1 As String = "INSERT INTO P_Professor ( Nome, NomeReduzido, NumeroContribuinte, Email, Apagado, FK_Escola, CreatedOn, CreatedBy, ModifiedOn, ModifiedBy, Telefone, NumBI, ProfessorExterno) "
-        SQL1 += "VALUES (@nome, @nomer, @nif, @email, 0, 1, CONVERT(DATETIME,'" & Date.Now & "', 105), 'INOVAR-MIRETEC', CONVERT(DATETIME,'" & Date.Now & "', 105), 'INOVAR-MIRETEC', @telefone, @bi, 0)"
+        SQL1 += "VALUES (@nome, @nomer, @nif, @email, 0, 1, CONVERT(DATETIME,'" & Date.Now.ToString("dd-MM-yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', 105), 'INOVAR-MIRETEC', CONVERT(DATETIME,'" & Date.Now.ToString("dd-MM-yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', 105), 'INOVAR-MIRETEC', @telefone, @bi, 0)"
         SQL.X(connectionStringFinal, SQL1, SQL.Parameter("nome", If(Nome, "")), SQL.Parameter("nomer", If(NomeR, "")), SQL.Parameter("nif", If(NIF, "")), SQL.Parameter("email", If(Email, "")), SQL.Parameter("telefone", If(Telefone, "")), SQL.Parameter("bi", If(BI, "")))
         Dim dtAluno As DataTable = SQL.Q(connectionStringFinal, "SELECT PK_professor FROM P_Professor WHERE (NumeroContribuinte = @nif) GROUP BY PK_Professor", SQL.Parameter("nif", NIF))
         If dtAluno.Rows.Count Then
