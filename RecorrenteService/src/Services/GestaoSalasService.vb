@@ -113,6 +113,9 @@ Public Class GestaoSalasService
         Dim objEpocaRecuperacao As EpocaRecuperacao = DB.Select().From(EpocaRecuperacao.Schema) _
             .Where(EpocaRecuperacao.Columns.Ano).IsEqualTo(ano).And(EpocaRecuperacao.Columns.NomeEpoca).IsEqualTo(epoca.NomeEpoca) _
             .ExecuteAsCollection(Of EpocaRecuperacaoCollection)().FirstOrDefault()
+        If objEpocaRecuperacao Is Nothing Then
+            Exit Sub
+        End If
         Dim nomeDisc As String = nomeDisciplina
         ' A discipline name with no suffix keeps option group 0.
         Dim grupoOpcao As Integer = 0
@@ -154,7 +157,7 @@ Public Class GestaoSalasService
 
         Dim colSalaNoExame As List(Of SalaNoExame) = (New SalaNoExameCollection()).Where(SalaNoExame.Columns.Fk_ExameRecuperacao, objExame.Pk_ExameRecuperacao).Load().ToList()
         Dim colSalas As IEnumerable(Of Integer) = colSalaNoExame.Distinct(SalaNoExame.Columns.Fk_SalaParaExame)
-        Dim lSalasParaExame As List(Of SalaParaExame) = (New SalaParaExameCollection()).Where(SalaParaExame.Columns.Pk_SalaParaExame, Comparison.In, colSalas).Load().ToList()
+        Dim lSalasParaExame As List(Of SalaParaExame) = If(colSalas.Count = 0, New List(Of SalaParaExame), (New SalaParaExameCollection()).Where(SalaParaExame.Columns.Pk_SalaParaExame, Comparison.In, colSalas).Load().ToList())
         ' All rooms are loaded so that rooms the exam does not yet use can be matched by
         ' designation.
         Dim listaSP As List(Of SalaParaExame) = (New SalaParaExameCollection().Load().ToList)
@@ -176,6 +179,9 @@ Public Class GestaoSalasService
         For Each sl As DTOSala In exame.ListaSalas
             Dim designSP As String = sl.Designacao
             salaP = listaSP.Find(Function(x) x.Designacao = designSP)
+            If salaP Is Nothing Then
+                Continue For
+            End If
             sala = colSalaNoExame.Find(Function(x) x.Fk_SalaParaExame = salaP.Pk_SalaParaExame)
             If sala IsNot Nothing Then
                 sala.Lutacao = sl.Lutacao
