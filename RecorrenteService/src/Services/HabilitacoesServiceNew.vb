@@ -346,9 +346,9 @@ Public Class HabilitacoesServiceNew
 
                         Next
                     Case 3
-                        ' With three distribution rows every curricular module is offered, not
-                        ' only numbers 1 to 9 as in the methods that create records.
-                        For Each m As ModuloCurricular In lModulos
+                        ' With three distribution rows modules 1 to 9 are offered, as in the
+                        ' methods that create records.
+                        For Each m As ModuloCurricular In lModulos.FindAll(Function(x) GalmelioMais.Core.Extensions.Collections.Lists.IsIn(Of Integer)(x.Numero, New Integer() {1, 2, 3, 4, 5, 6, 7, 8, 9}))
                             lhm.Add(New DTOHabilitacaoDisciplinaModulo(0, 0, m.Pk_ModuloCurricular, 0, #1/1/1900#, False, False, m.Designacao, m.Codigo, 0, False))
 
                         Next
@@ -481,6 +481,7 @@ Public Class HabilitacoesServiceNew
     Function AdicionaDisciplinasDeOutroCurso(idHabilitacao As Integer, idCurso As Integer, lDisciplinas As List(Of DTODisciplinasMatriculaNew)) As List(Of DTOHabilitacaoDisciplina)
         Dim dlD As New List(Of DTOHabilitacaoDisciplina)
         Dim lMatriz As List(Of MatrizCurricular) = New MatrizCurricularCollection().Where(MatrizCurricular.Columns.Fk_Curso, idCurso).Load.GetList
+        Dim lModulos As List(Of ModuloCurricular) = New ModuloCurricularCollection().Load().GetList
         Dim h As New Habilitacao(idHabilitacao)
         For Each modulo As DTODisciplinasMatriculaNew In lDisciplinas
             Dim m1 As DTODisciplinasMatriculaNew = modulo
@@ -506,15 +507,14 @@ Public Class HabilitacoesServiceNew
                     ' Three modules per distribution row: 2 rows give tot = 6, modules 1 to 6.
                     Dim tot As Integer = lDistribuicao.Count * 3
                     Dim lm As List(Of DTOHabilitacaoDisciplinaModulo) = New List(Of DTOHabilitacaoDisciplinaModulo)
-                    For i As Integer = 1 To tot
+                    For Each mc As ModuloCurricular In lModulos.FindAll(Function(x) x.Numero >= 1 And x.Numero <= tot)
                         Dim hm As New HabilitacoesRecorrenteDisciplinasModulo
                         hm.Fk_HabilitacoesRecorrenteDisciplinas = habD.Pk_HabilitacoesRecorrenteDisciplinas
-                        ' The loop counter is stored directly as Fk_Modulo, and the DTO gets the
-                        ' name "Módulo " plus the counter and the counter as code, e.g. "Módulo 4"
-                        ' with code "4".
-                        hm.Fk_Modulo = i
+                        ' The curricular module key is stored as Fk_Modulo, and the DTO gets the
+                        ' module's name and code.
+                        hm.Fk_Modulo = mc.Pk_ModuloCurricular
                         hm.Save()
-                        lm.Add(New DTOHabilitacaoDisciplinaModulo(hm.Pk_HabilitacoesRecorrenteDisciplinasModulos, habD.Pk_HabilitacoesRecorrenteDisciplinas, i, 0, #1/1/1900#, False, False, "Módulo " & i, i.ToString, 0, False))
+                        lm.Add(New DTOHabilitacaoDisciplinaModulo(hm.Pk_HabilitacoesRecorrenteDisciplinasModulos, habD.Pk_HabilitacoesRecorrenteDisciplinas, mc.Pk_ModuloCurricular, 0, #1/1/1900#, False, False, mc.Designacao, mc.Codigo, 0, False))
                     Next
                     dlD.Add(New DTOHabilitacaoDisciplina(habD.Pk_HabilitacoesRecorrenteDisciplinas, idHabilitacao, m1.PK_Disciplina, m1.FK_GrupoOpcaoDisciplinar, habD.NomeDisciplina, 0, lm, mode.Fk_ComponenteFormacao, mode.Ordem))
                 End If
