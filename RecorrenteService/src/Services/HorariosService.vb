@@ -141,9 +141,9 @@ Public Class HorariosService
 
             Dim Turno = ""
             Dim TurmaFilha = ""
-            Dim CntrId = CStr(Rec("IDDisciplina")) & IDComponenteFormacao
+            Dim CntrId = CStr(Rec("IDDisciplina")) & "|" & IDComponenteFormacao
             Dim TmpTurmasFilhas = RawDs.Tables(0).Select(
-                "IDDisciplina = " & CInt(Rec("IDDisciplina")) & " AND IDComponenteFormacao = " & IDComponenteFormacao & " AND IDGrupoOpcaoDisciplinar = " & DataRows.Try(Rec, "IDGrupoOpcaoDisciplinar", 0))
+                "IDDisciplina = " & CInt(Rec("IDDisciplina")) & " AND ISNULL(IDComponenteFormacao, 0) = " & IDComponenteFormacao & " AND ISNULL(IDGrupoOpcaoDisciplinar, 0) = " & DataRows.Try(Rec, "IDGrupoOpcaoDisciplinar", 0))
             If TmpTurmasFilhas.Length > 1 Then
                 If Not LReg.Contains(CntrId) Then
                     LReg.Add(CntrId)
