@@ -119,16 +119,16 @@ Public Class ImagensService
         Dim _DTO As New DTOLogotiposRelatorios(Nothing, Nothing, Nothing, Nothing, True)
         Dim oLogo As New LogotiposRelatoriosRecorrente(LogotiposRelatoriosRecorrente.Columns.Fk_Escola, IDEscola)
         With oLogo
-            If Not .LogotipoEscola Is DBNull.Value Then
+            If Not .LogotipoEscola Is Nothing Then
                 _DTO.Logotipo_Escola = ServicoUtil.ConvertByteArrayToImage(.LogotipoEscola)
             End If
-            If Not .LogotipoMinisterio Is DBNull.Value Then
+            If Not .LogotipoMinisterio Is Nothing Then
                 _DTO.Logotipo_ME = ServicoUtil.ConvertByteArrayToImage(.LogotipoMinisterio)
             End If
-            If Not .LogotipoMinisterioTrabalho Is DBNull.Value Then
+            If Not .LogotipoMinisterioTrabalho Is Nothing Then
                 _DTO.Logotipo_MT = ServicoUtil.ConvertByteArrayToImage(.LogotipoMinisterioTrabalho)
             End If
-            If Not .LogotipoFundoSocialEuropeu Is DBNull.Value Then
+            If Not .LogotipoFundoSocialEuropeu Is Nothing Then
                 _DTO.Logotipo_FSE = ServicoUtil.ConvertByteArrayToImage(.LogotipoFundoSocialEuropeu)
             End If
             If .LogotipoEscolaDireitaHasValue Then
@@ -173,7 +173,7 @@ Public Class ImagensService
     ''' </summary>
     Private Function ResizeImage(imgToResize As Byte()) As Byte()
         Using ms As New MemoryStream(imgToResize)
-            Dim oImage = Image.FromStream(ms)
+            Using oImage = Image.FromStream(ms)
             Dim maxLarguraTamanho = 200
             If oImage.Width < maxLarguraTamanho Then
                 Return imgToResize
@@ -182,6 +182,7 @@ Public Class ImagensService
                 Return resizedBytes
 
             End If
+            End Using
         End Using
     End Function
     ''' <summary>
