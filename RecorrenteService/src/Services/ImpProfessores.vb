@@ -75,7 +75,7 @@ Public Class ImpProfessores
         Dim SQL1 As String = "INSERT INTO P_Professor ( Nome, NomeReduzido, NumeroContribuinte, Email, Apagado, FK_Escola, CreatedOn, CreatedBy, ModifiedOn, ModifiedBy, Telefone, NumBI, ProfessorExterno) "
         SQL1 += "VALUES (@nome, @nomer, @nif, @email, 0, 1, CONVERT(DATETIME,'" & Date.Now.ToString("dd-MM-yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', 105), 'INOVAR-MIRETEC', CONVERT(DATETIME,'" & Date.Now.ToString("dd-MM-yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', 105), 'INOVAR-MIRETEC', @telefone, @bi, 0)"
         SQL.X(connectionStringFinal, SQL1, SQL.Parameter("nome", If(Nome, "")), SQL.Parameter("nomer", If(NomeR, "")), SQL.Parameter("nif", If(NIF, "")), SQL.Parameter("email", If(Email, "")), SQL.Parameter("telefone", If(Telefone, "")), SQL.Parameter("bi", If(BI, "")))
-        Dim dtAluno As DataTable = SQL.Q(connectionStringFinal, "SELECT PK_professor FROM P_Professor WHERE (NumeroContribuinte = @nif) GROUP BY PK_Professor", SQL.Parameter("nif", NIF))
+        Dim dtAluno As DataTable = SQL.Q(connectionStringFinal, "SELECT PK_professor FROM P_Professor WHERE (NumeroContribuinte = @nif) GROUP BY PK_Professor ORDER BY PK_Professor DESC", SQL.Parameter("nif", NIF))
         If dtAluno.Rows.Count Then
             If Not dtAluno.Rows(0)(0) Is DBNull.Value Then
                 InsereProfessorUtilizador(connectionStringFinal, connectionStringUtilFinal, connectionStringIdentFinal, CInt(dtAluno.Rows(0)(0)), IDProfIdent, Nome, BI, NIF, Email, FKUtilizadorAlunos)
