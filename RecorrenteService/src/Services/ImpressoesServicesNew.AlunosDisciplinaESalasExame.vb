@@ -168,6 +168,7 @@ Namespace Services
             '1.1. Salas para Examese seus parametrops
             Dim esqala As List(Of SalaNoExame) = (From se As SalaNoExame In New SalaNoExameCollection().Where(SalaNoExame.Columns.Fk_ExameRecuperacao,
                     exames.Pk_ExameRecuperacao).Load() Select se).ToList()
+            If esqala.Count = 0 Then Return lista
 
             Dim salas = (From s As SalaParaExame In New SalaParaExameCollection().Where(SalaParaExame.Columns.Pk_SalaParaExame,
                                                                                     Comparison.In, esqala.Distinct(SalaNoExame.Columns.Fk_SalaParaExame)).Load()
@@ -205,6 +206,8 @@ Namespace Services
 
                 Next
 
+
+                If ListParAlunos.Count = 0 Then Continue For
 
                 '2. Turmas dos Alunos a Examinar
                 Dim turmasDtb As DataTable = TelsaTraDAL.DAL.DB.Select(
