@@ -99,6 +99,9 @@ Partial Public Class ImpressoesServicesNew
         ' Each student id appears once here, but the loop below walks every registration, so a
         ' student registered twice prints twice.
         Dim inscritosList = GalmelioMais.Core.Extensions.Collections.Lists.Distinct(inscritosExame, InscricaoExame.Columns.Fk_Aluno)
+        If inscritosList.Count = 0 Then
+            Return tbMapa26
+        End If
         Dim dicAlunos As Dictionary(Of Integer, IdentAluno) = DaIdentAlunos(inscritosList.ToList())
 
         'obtem AS SITUACOES
@@ -279,6 +282,9 @@ Partial Public Class ImpressoesServicesNew
 
         ' One id per student, but the loop walks every registration row.
         Dim inscritosList As List(Of Integer) = GalmelioMais.Core.Extensions.Data.DataTables.Distinct(inscritosExame, InscricaoExame.Columns.Fk_Aluno)
+        If inscritosList.Count = 0 Then
+            Return tbMapa28
+        End If
         Dim dicAlunos As Dictionary(Of Integer, IdentAluno) = DaIdentAlunos(inscritosList.ToList())
 
         'obtem AS SITUACOES
