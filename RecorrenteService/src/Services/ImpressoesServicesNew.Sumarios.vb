@@ -134,7 +134,7 @@ Partial Public Class ImpressoesServicesNew
                 End If
             End If
 
-            IDTempo = dicTempos(drw("Pk_AnoLectivoTempoLectivo"))
+            Dim temTempo As Boolean = dicTempos.TryGetValue(IDTempoAux, IDTempo)
 
 
             'Alunos
@@ -142,7 +142,7 @@ Partial Public Class ImpressoesServicesNew
             Dim DataFalta As Date
             ' Absences are matched on the lesson's offer and on the slot number, not the slot id.
             ' The date is checked inside the loop.
-            Dim ListaFaltas As DataRow() = dsFaltas.Tables(0).Select("FK_OfertaTurno = " & CInt(drw("FK_OfertaTurno")) & " AND Tempo = " & IDTempo & "")
+            Dim ListaFaltas As DataRow() = If(temTempo, dsFaltas.Tables(0).Select("FK_OfertaTurno = " & CInt(drw("FK_OfertaTurno")) & " AND Tempo = " & IDTempo & ""), New DataRow() {})
 
             For Each drw2 As DataRow In ListaFaltas
                 DataFalta = UtilService.CDateMinha(CStr(drw2("DataFalta")))
