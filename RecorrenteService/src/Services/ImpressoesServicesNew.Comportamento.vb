@@ -99,7 +99,7 @@ Namespace Services
             ' The Cases are tested in order and only the first match runs, so the professor filter
             ' wins over the enrolment filter, which in turn wins over the class filter.
             Select Case True
-                Case IDProfessor
+                Case IDProfessor <> 0
 
                     ' Grouping on every selected column acts as DISTINCT. Joining through
                     ' LinhaMatricula and ProfessorTurno repeats each note once per enrolment line
@@ -109,7 +109,7 @@ Namespace Services
                                            New Aggregate(MatriculaComportamentoAluno.ComportamentoColumn, "Comportamento", AggregateFunction.GroupBy),
                                            New Aggregate(Turma.Fk_AnoColumn, "FK_Ano", AggregateFunction.GroupBy),
                                            New Aggregate(Turma.DesignacaoColumn, "NomeTurma", AggregateFunction.GroupBy),
-                                           New Aggregate(ProfessorTurno.Fk_ProfessorColumn, "FK_Professor", AggregateFunction.GroupBy),
+                                           New Aggregate(MatriculaComportamentoAluno.Fk_ProfessorColumn, "FK_Professor", AggregateFunction.GroupBy),
                                            New Aggregate(Turma.AnoLectivoColumn, AggregateFunction.GroupBy)) _
                       .From(Matricula.Schema) _
                       .InnerJoin(MatriculaComportamentoAluno.Fk_MatriculaColumn, Matricula.Pk_MatriculaColumn) _
@@ -121,14 +121,14 @@ Namespace Services
                       .Where(ProfessorTurno.Columns.Fk_Professor).IsEqualTo(IDProfessor).And(Turma.Columns.AnoLectivo).IsEqualTo(AnoLectivo) _
                       .ExecuteDataSet
 
-                Case IDMatricula
+                Case IDMatricula <> 0
                     ds = DB.Select(New Aggregate(Matricula.Fk_AlunoColumn, "FK_Aluno", AggregateFunction.GroupBy),
                                            New Aggregate(MatriculaComportamentoAluno.DataColumn, "Data", AggregateFunction.GroupBy),
                                            New Aggregate(MatriculaComportamentoAluno.ComportamentoColumn, "Comportamento", AggregateFunction.GroupBy),
                                            New Aggregate(Turma.Fk_AnoColumn, "FK_Ano", AggregateFunction.GroupBy),
                                            New Aggregate(Turma.DesignacaoColumn, "NomeTurma", AggregateFunction.GroupBy),
                                            New Aggregate(Matricula.Pk_MatriculaColumn, AggregateFunction.GroupBy),
-                                           New Aggregate(ProfessorTurno.Fk_ProfessorColumn, "FK_Professor", AggregateFunction.GroupBy),
+                                           New Aggregate(MatriculaComportamentoAluno.Fk_ProfessorColumn, "FK_Professor", AggregateFunction.GroupBy),
                                            New Aggregate(MatriculaComportamentoAluno.Fk_ProfessorColumn, AggregateFunction.GroupBy)) _
                       .From(Matricula.Schema) _
                       .InnerJoin(MatriculaComportamentoAluno.Fk_MatriculaColumn, Matricula.Pk_MatriculaColumn) _
@@ -140,14 +140,14 @@ Namespace Services
                       .Where(Matricula.Columns.Pk_Matricula).IsEqualTo(IDMatricula) _
                       .ExecuteDataSet
 
-                Case IDTurma
+                Case IDTurma <> 0
                     ds = DB.Select(New Aggregate(Matricula.Fk_AlunoColumn, "FK_Aluno", AggregateFunction.GroupBy),
                                            New Aggregate(MatriculaComportamentoAluno.DataColumn, "Data", AggregateFunction.GroupBy),
                                            New Aggregate(MatriculaComportamentoAluno.ComportamentoColumn, "Comportamento", AggregateFunction.GroupBy),
                                            New Aggregate(Turma.Fk_AnoColumn, "FK_Ano", AggregateFunction.GroupBy),
                                            New Aggregate(Turma.DesignacaoColumn, "NomeTurma", AggregateFunction.GroupBy),
                                            New Aggregate(Turma.Pk_TurmaColumn, AggregateFunction.GroupBy),
-                                           New Aggregate(ProfessorTurno.Fk_ProfessorColumn, "FK_Professor", AggregateFunction.GroupBy),
+                                           New Aggregate(MatriculaComportamentoAluno.Fk_ProfessorColumn, "FK_Professor", AggregateFunction.GroupBy),
                                            New Aggregate(MatriculaComportamentoAluno.Fk_ProfessorColumn, AggregateFunction.GroupBy)) _
                       .From(Matricula.Schema) _
                       .InnerJoin(MatriculaComportamentoAluno.Fk_MatriculaColumn, Matricula.Pk_MatriculaColumn) _
@@ -178,9 +178,8 @@ Namespace Services
                     Case 16
                         turma = "3(12) " & CType(row.Item("NomeTurma"), String)
                 End Select
-                ' FK_Professor is the alias of ProfessorTurno.Fk_Professor, so the name shown is
-                ' the teacher assigned to the turn, which is not necessarily the teacher who
-                ' recorded the note.
+                ' FK_Professor is the alias of MatriculaComportamentoAluno.Fk_Professor, so the
+                ' name shown is the teacher who recorded the note.
                 Dim idProfessorLinha As Integer = row.Try("Fk_Professor", 0)
                 Dim professor As Professor = lProfes.Find(Function(f) CBool(f.Pk_Professor = idProfessorLinha))
                 ' The teacher's full Nome is used here, while the per-student report uses
