@@ -144,9 +144,14 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub R11_MapaDeFaltasDoIntervalo()
-        Dim t = Inicial()
+        Dim t As New TurmaComDados(d)
+        ' Carla's absences all fall after the interval: she is listed all the same, with none counted.
+        Dados.Falta(d, t.IdLinha(4), "2026-12-14", 1, 1)
+        Dados.Falta(d, t.IdLinha(5), "2026-12-14", 2, 1)
+        Inicial(t:=t)
         SemErros(Intervalo("R11", "01-10-2026", "30-11-2026"))
         Ficheiro("Mapa_Faltas_Medidas_Correctivas.pdf", "Nome: Ana Costa " & t.S & " | FI1: 2 | FJ1: 1 | FM1: - | FD1: - | FI2: - | FJ2: - | FM2: 1 | FD2: -", t.Disciplinas(0))
+        Ficheiro("Mapa_Faltas_Medidas_Correctivas.pdf", "Nome: Carla Eanes " & t.S & " | FI1: - | FJ1: - | FM1: - | FD1: - | FI2: - | FJ2: - | FM2: - | FD2: -")
     End Sub
 
     <Fact>

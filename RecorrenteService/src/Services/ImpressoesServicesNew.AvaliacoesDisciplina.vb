@@ -60,9 +60,8 @@ Partial Public Class ImpressoesServicesNew
         Dim falta_qry As String = ""
         ' Counts TempoTipoFalta rows, not LinhaMatriculaFaltum rows, per enrolment, over every
         ' enrolment line of this matrix. All enrolment ids go into one IN list, unlike the batched
-        ' lookups below. The bounds pass through ToShortDateString into CONVERT style 105, which
-        ' reads day-month-year. The current culture must therefore give day-first short dates.
-        ' Both bounds are at midnight.
+        ' lookups below. The bounds are written dd-MM-yyyy for CONVERT style 105, both at
+        ' midnight.
         falta_qry = DAL.DB.Select(DAL.LinhaMatricula.Columns.Fk_Matricula,
                                                         "COUNT(" & DAL.TempoTipoFaltum.Columns.Pk_TempoTipoFalta & ")").From(DAL.LinhaMatricula.Schema).
                        InnerJoin(DAL.LinhaMatriculaFaltum.Fk_LinhaMatriculaColumn, DAL.LinhaMatricula.Pk_LinhaMatriculaColumn).
@@ -70,7 +69,7 @@ Partial Public Class ImpressoesServicesNew
                        InnerJoin(DAL.OfertaTurno.Pk_OfertaTurnoColumn, DAL.LinhaMatricula.Fk_OfertaTurnoColumn).
                        InnerJoin(DAL.OfertaCurricular.Pk_OfertaCurricularColumn, DAL.OfertaTurno.Fk_OfertaCurricularColumn).BuildSqlStatement() _
                        & " Where " & DAL.LinhaMatricula.Columns.Fk_Matricula & " IN " & _
-                      UtilService.BuildIN(idsMatriculas, "") & " AND " & DAL.LinhaMatriculaFaltum.Columns.DataFalta & " >= CONVERT(DATETIME, '" & inicio.ToShortDateString & "', 105) AND " & DAL.LinhaMatriculaFaltum.Columns.DataFalta & " <= CONVERT(DATETIME, '" & fim.ToShortDateString & "', 105) AND " & DAL.OfertaCurricular.Columns.Fk_MatrizCurricular & " = " & disc.IDMatriz &
+                      UtilService.BuildIN(idsMatriculas, "") & " AND " & DAL.LinhaMatriculaFaltum.Columns.DataFalta & " >= CONVERT(DATETIME, '" & inicio.ToString("dd-MM-yyyy") & "', 105) AND " & DAL.LinhaMatriculaFaltum.Columns.DataFalta & " <= CONVERT(DATETIME, '" & fim.ToString("dd-MM-yyyy") & "', 105) AND " & DAL.OfertaCurricular.Columns.Fk_MatrizCurricular & " = " & disc.IDMatriz &
                       " GROUP BY " & DAL.LinhaMatricula.Columns.Fk_Matricula
         ' Columns are Fk_Matricula and the unnamed count.
         Dim dtFalta As DataTable = ajm.GetDataSet(ConnString.SubsonicProviderHelpers.Recorrente, falta_qry).Tables(0)

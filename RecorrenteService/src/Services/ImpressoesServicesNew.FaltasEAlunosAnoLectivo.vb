@@ -2,6 +2,7 @@ Imports System.ServiceModel
 
 Imports System.Data
 Imports System.Data.SqlClient
+Imports System.Globalization
 
 Imports GalmelioDal.DALIDENT
 Imports TelsaTraDAL
@@ -41,10 +42,9 @@ Namespace Services
                 ).LeftOuterJoin(TempoTipoFaltum.Fk_LinhaMatriculaFaltaColumn, LinhaMatriculaFaltum.Pk_LinhaMatriculaFaltaColumn _
                 ).BuildSqlStatement
 
-            ' The OR with IS NULL keeps enrolment lines that have no absence, so students with no
-            ' absences in the period still appear. The parentheses keep the class filter on both
-            ' branches. Style 105 reads the date text as dd-mm-yyyy.
-            query += " WHERE " + Turma.Columns.Pk_Turma + " = " & idTurma & " AND " & "(" & LinhaMatriculaFaltum.Columns.DataFalta & " >= CONVERT(DATETIME, '" & inicio.ToShortDateString & "', 105) AND " & LinhaMatriculaFaltum.Columns.DataFalta & " <= CONVERT(DATETIME, '" & fim.ToShortDateString & "', 105) " & " OR " & LinhaMatriculaFaltum.Columns.DataFalta & " IS NULL" & ")"
+            ' Only the class is filtered here. The period is applied per discipline below, so
+            ' students with no absences in the period still appear.
+            query += " WHERE " + Turma.Columns.Pk_Turma + " = " & idTurma
 
             Dim dt As DataTable = New UtilService().GetDataSet(SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, query).Tables(0)
 
@@ -81,9 +81,10 @@ Namespace Services
 
                 For Each dtoDisp As DTODisciplinasDaTurma In lDisciplinas
 
-                    ' A row matches one discipline and option group for this enrolment. If nothing
-                    ' matches, no entry is added, and the output shows dashes for that discipline.
-                    Dim rows As DataRow() = dt.Select(MatrizCurricular.Columns.Fk_Disciplina & " = " & dtoDisp.FK_Disciplina & " AND " & MatrizCurricular.Columns.Fk_GrupoOpcaoDisciplinar & " = " & dtoDisp.FK_GrupoOpcaoDisciplinar & " AND " & LinhaMatricula.Columns.Fk_Matricula & " = " & tMatr)
+                    ' A row matches one discipline and option group for this enrolment, with an
+                    ' absence date in the period. If nothing matches, no entry is added, and the
+                    ' output shows dashes for that discipline.
+                    Dim rows As DataRow() = dt.Select(MatrizCurricular.Columns.Fk_Disciplina & " = " & dtoDisp.FK_Disciplina & " AND " & MatrizCurricular.Columns.Fk_GrupoOpcaoDisciplinar & " = " & dtoDisp.FK_GrupoOpcaoDisciplinar & " AND " & LinhaMatricula.Columns.Fk_Matricula & " = " & tMatr & " AND " & LinhaMatriculaFaltum.Columns.DataFalta & " >= #" & inicio.Date.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "# AND " & LinhaMatriculaFaltum.Columns.DataFalta & " <= #" & fim.Date.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#")
 
                     If rows.Length <> 0 Then
 

@@ -129,14 +129,14 @@ Partial Public Class ImpressoesServicesNew
 
         ' Counts absences per enrolment line and type for the enrolments found above. Both ends of
         ' the date range are inclusive and only types 1 and 4 are counted. CONVERT style 105 reads
-        ' dd-mm-yyyy, so the current culture's short date has to come out in that layout.
+        ' the dd-MM-yyyy text.
         Dim sqlFaltas As String = DB.Select(LinhaMatricula.Columns.Pk_LinhaMatricula,
                                             TempoTipoFaltum.Columns.Fk_TipoFalta,
                                             "COUNT(" & LinhaMatriculaFaltum.Columns.Pk_LinhaMatriculaFalta & ")") _
             .From(LinhaMatricula.Schema) _
             .InnerJoin(LinhaMatriculaFaltum.Fk_LinhaMatriculaColumn, LinhaMatricula.Pk_LinhaMatriculaColumn) _
             .InnerJoin(TempoTipoFaltum.Fk_LinhaMatriculaFaltaColumn, LinhaMatriculaFaltum.Pk_LinhaMatriculaFaltaColumn) _
-            .BuildSqlStatement() & " Where " & LinhaMatricula.Columns.Fk_Matricula & " IN " & UtilService.BuildIN(listIdsMatricula, "") & " AND " & LinhaMatriculaFaltum.Columns.DataFalta & " >= CONVERT(DATETIME, '" & inicio.ToShortDateString() & "', 105) AND " & LinhaMatriculaFaltum.Columns.DataFalta & " <= CONVERT(DATETIME, '" & fim.ToShortDateString() & "', 105) AND " & TempoTipoFaltum.Columns.Fk_TipoFalta & " IN (1, 4) " &
+            .BuildSqlStatement() & " Where " & LinhaMatricula.Columns.Fk_Matricula & " IN " & UtilService.BuildIN(listIdsMatricula, "") & " AND " & LinhaMatriculaFaltum.Columns.DataFalta & " >= CONVERT(DATETIME, '" & inicio.ToString("dd-MM-yyyy") & "', 105) AND " & LinhaMatriculaFaltum.Columns.DataFalta & " <= CONVERT(DATETIME, '" & fim.ToString("dd-MM-yyyy") & "', 105) AND " & TempoTipoFaltum.Columns.Fk_TipoFalta & " IN (1, 4) " &
             "GROUP BY " & LinhaMatricula.Columns.Pk_LinhaMatricula & ", " & TempoTipoFaltum.Columns.Fk_TipoFalta
 
         Dim dtFaltas As DataTable
