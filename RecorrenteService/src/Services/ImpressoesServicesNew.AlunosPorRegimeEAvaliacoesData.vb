@@ -92,10 +92,10 @@ Namespace Services
                 .OrderAsc(DALIDENT.IdentAluno.Columns.Nome) _
                 .ExecuteAsCollection(Of DALIDENT.IdentAlunoCollection)().ToList
 
-            ' Real division so a partial block still counts, and the For loop runs while c <=
-            ' totalRegimes. With 30 subjects this gives 1.30, so c takes 0 and 1 and the result
+            ' Real division rounded up so a partial block still counts, and the For loop runs while c <=
+            ' totalRegimes. With 30 subjects this gives 1, so c takes 0 and 1 and the result
             ' has blocks of 23 and 7 subjects.
-            Dim totalRegimes As Double = discList.Count / 23
+            Dim totalRegimes As Double = Math.Ceiling(discList.Count / 23) - 1
             For c = 0 To totalRegimes '(regime atual)
                 Dim dtSend As DataTable
                 Dim disciplinas23 As New List(Of MatrizCurricular)
@@ -251,7 +251,7 @@ Namespace Services
                 .BuildSqlStatement
             SQL &= " WHERE " & HabilitacoesRecorrenteDisciplina.Columns.Fk_Disciplina & " = " & idDisciplina _
                    & " AND " & HabilitacoesRecorrenteDisciplinasModulo.Columns.Fk_Modulo & " = " & idMod _
-                   & " AND " & HabilitacoesRecorrenteDisciplinasModulo.Columns.DataNota & " = CONVERT(DATETIME, '" & [data].ToShortDateString & "', 105)"
+                   & " AND " & HabilitacoesRecorrenteDisciplinasModulo.Columns.DataNota & " = CONVERT(DATETIME, '" & [data].ToString("dd-MM-yyyy") & "', 105)"
             Dim dtDisciplinasComAvaliacoes As DataTable = (New UtilService).GetDataSet(SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, SQL).Tables(0)
             ' Only students graded on this date appear on the sheet.
             Dim alunos As List(Of Integer) = DataTables.Distinct(dtDisciplinasComAvaliacoes, HabilitacoesRecorrente.Columns.Fk_Aluno)
@@ -270,7 +270,7 @@ Namespace Services
             SQL &= " WHERE " & MatrizCurricular.Columns.Fk_Disciplina & " = " & idDisciplina _
                 & " AND " & TempoTipoFaltum.Columns.Fk_TipoFalta & " IN (1, 4)" _
                 & " AND " & Matricula.Columns.Fk_Aluno & " IN " & UtilService.BuildIN(alunos, "") _
-                & " AND (" & LinhaMatriculaFaltum.Columns.DataFalta & " >= CONVERT(DATETIME, '" & dataInicioPeriodo.ToShortDateString & "', 105) AND " & LinhaMatriculaFaltum.Columns.DataFalta & " <= CONVERT(DATETIME, '" & [data].ToShortDateString & "', 105) " _
+                & " AND (" & LinhaMatriculaFaltum.Columns.DataFalta & " >= CONVERT(DATETIME, '" & dataInicioPeriodo.ToString("dd-MM-yyyy") & "', 105) AND " & LinhaMatriculaFaltum.Columns.DataFalta & " <= CONVERT(DATETIME, '" & [data].ToString("dd-MM-yyyy") & "', 105) " _
                 & " OR " & LinhaMatriculaFaltum.Columns.DataFalta & " IS NULL)"
             ' An idTurma of 0 means no filter by class.
             If idTurma <> Nothing Then
