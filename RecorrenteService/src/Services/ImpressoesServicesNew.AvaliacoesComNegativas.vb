@@ -71,8 +71,7 @@ Partial Public Class ImpressoesServicesNew
 
         ' Counts absence time records per enrolment (Fk_Matricula), not per line, for this
         ' subject's matrix only, with DataFalta from inicio to fim inclusive. CONVERT style 105
-        ' reads dd-mm-yyyy. The date strings must therefore come from a culture whose short date
-        ' puts the day first.
+        ' reads the dd-MM-yyyy text.
         Dim sqlFaltas As String = DB.Select(LinhaMatricula.Columns.Fk_Matricula, "COUNT(" + TempoTipoFaltum.Columns.Pk_TempoTipoFalta + ")").
             From(LinhaMatricula.Schema).
             InnerJoin(LinhaMatriculaFaltum.Fk_LinhaMatriculaColumn, LinhaMatricula.Pk_LinhaMatriculaColumn).
@@ -80,7 +79,7 @@ Partial Public Class ImpressoesServicesNew
             InnerJoin(OfertaTurno.Pk_OfertaTurnoColumn, LinhaMatricula.Fk_OfertaTurnoColumn).
             InnerJoin(OfertaCurricular.Pk_OfertaCurricularColumn, OfertaTurno.Fk_OfertaCurricularColumn).
             BuildSqlStatement() +
-            " Where " + LinhaMatricula.Columns.Fk_Matricula + " IN " + UtilService.BuildIN(lMatriculas, "") + " AND " + LinhaMatriculaFaltum.Columns.DataFalta + " >= CONVERT(DATETIME, '" + inicio.ToShortDateString + "', 105) AND " + LinhaMatriculaFaltum.Columns.DataFalta + " <= CONVERT(DATETIME, '" + fim.ToShortDateString + "', 105) AND " + OfertaCurricular.Columns.Fk_MatrizCurricular + " = " & disc.IDMatriz & " GROUP BY " & LinhaMatricula.Columns.Fk_Matricula
+            " Where " + LinhaMatricula.Columns.Fk_Matricula + " IN " + UtilService.BuildIN(lMatriculas, "") + " AND " + LinhaMatriculaFaltum.Columns.DataFalta + " >= CONVERT(DATETIME, '" + inicio.ToString("dd-MM-yyyy") + "', 105) AND " + LinhaMatriculaFaltum.Columns.DataFalta + " <= CONVERT(DATETIME, '" + fim.ToString("dd-MM-yyyy") + "', 105) AND " + OfertaCurricular.Columns.Fk_MatrizCurricular + " = " & disc.IDMatriz & " GROUP BY " & LinhaMatricula.Columns.Fk_Matricula
         dtContFaltas = uServ.GetDataSet(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, sqlFaltas).Tables(0)
 
 
@@ -190,22 +189,23 @@ Partial Public Class ImpressoesServicesNew
 
                             ' Every branch below tests expect3 = (condition), which is just the
                             ' condition, so the first branch whose module count, class year and
-                            ' periodo all match is the one that runs. Three module rows always
-                            ' read module 1. Six rows read modules 1–3 for Fk_Ano 14, and 4–6 for
+                            ' periodo all match is the one that runs. Three module rows read the
+                            ' module at position periodo. Six rows read modules 1–3 for Fk_Ano 14, and 4–6 for
                             ' both Fk_Ano 15 and 16. Nine rows read 1–3, 4–6 and 7–9 for Fk_Ano
                             ' 14, 15 and 16. Example: nine rows, Fk_Ano 16 and periodo 2 read
                             ' Modulo8Disc and report module 8.
                             Dim expect3 = True
 
 
-                            ' With three module rows only Modulo1Disc is read, yet the Modulo
-                            ' column shows periodo. Here module rows are matched on
-                            ' disc.Modulo1Disc.IDModulo. The branches below match Fk_Modulo
-                            ' against the position 1–9.
+                            ' With three module rows the module at position periodo is read
+                            ' (Modulo1Disc for any other periodo), and the Modulo column shows
+                            ' periodo. Here module rows are matched on that module's IDModulo.
+                            ' The branches below match Fk_Modulo against the position 1–9.
                             If expect3 = (lhrdiscMods.Count = 3) Then
 
+                                Dim modDisc = If(periodo = 2, disc.Modulo2Disc, If(periodo = 3, disc.Modulo3Disc, disc.Modulo1Disc))
 
-                                Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo1Disc.IDModulo)
+                                Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = modDisc.IDModulo)
 
                                 ' A missing grade record and a stored grade of "0" are treated
                                 ' alike. Both fall back to the module row's alínea sigla when it
@@ -217,7 +217,7 @@ Partial Public Class ImpressoesServicesNew
                                     ' the module being read. Find returns Nothing otherwise, and
                                     ' reading Fk_Alinea, DataNota or Fk_Situacao then throws. The
                                     ' same holds for alD when idAlinea is not in the Alinea table.
-                                    Dim idAlinea As Integer = lhrdiscMods.Find(Function(y) y.Fk_Modulo = disc.Modulo1Disc.IDModulo).Fk_Alinea
+                                    Dim idAlinea As Integer = lhrdiscMods.Find(Function(y) y.Fk_Modulo = modDisc.IDModulo).Fk_Alinea
                                     If idAlinea <> 0 Then
                                         Dim alD = lAlineas.Find(Function(y) y.Pk_Alinea = idAlinea)
                                         lAlineasInUse.Add(alD)
@@ -225,8 +225,8 @@ Partial Public Class ImpressoesServicesNew
                                     End If
                                 End If
 
-                                dataAval = lhrdiscMods.Find(Function(f) f.Fk_Modulo = disc.Modulo1Disc.IDModulo).DataNota
-                                Dim idSit As Integer = lhrdiscMods.Find(Function(f) f.Fk_Modulo = disc.Modulo1Disc.IDModulo).Fk_Situacao
+                                dataAval = lhrdiscMods.Find(Function(f) f.Fk_Modulo = modDisc.IDModulo).DataNota
+                                Dim idSit As Integer = lhrdiscMods.Find(Function(f) f.Fk_Modulo = modDisc.IDModulo).Fk_Situacao
                                 ' A line in situation 8 or 9 takes the situation stored on the
                                 ' module row instead. The lSit filter and the status codes below
                                 ' then use the module's situation.
