@@ -48,10 +48,9 @@ Partial Public Class ImpressoesServicesNew
             .InnerJoin(LinhaMatriculaFaltum.Fk_LinhaMatriculaColumn, LinhaMatricula.Pk_LinhaMatriculaColumn) _
             .InnerJoin(TempoTipoFaltum.Fk_LinhaMatriculaFaltaColumn, LinhaMatriculaFaltum.Pk_LinhaMatriculaFaltaColumn).BuildSqlStatement() & " Where " & LinhaMatricula.Columns.Fk_Matricula & " IN " & UtilService.BuildIN(matriculas, "")
         If Not faltasacumuladas Then
-            ' Style 105 parses dd-mm-yyyy, so the current culture's short date must produce that
-            ' layout. Both bounds are inclusive. With faltasacumuladas, every absence counts
-            ' regardless of date.
-            Sqlfaltas &= " AND " & LinhaMatriculaFaltum.Columns.DataFalta & " >= CONVERT(DATETIME, '" & inicio.ToShortDateString() & "', 105) AND " & LinhaMatriculaFaltum.Columns.DataFalta & " <= CONVERT(DATETIME, '" & fim.ToShortDateString() & "', 105)"
+            ' Style 105 parses the dd-MM-yyyy text. Both bounds are inclusive. With
+            ' faltasacumuladas, every absence counts regardless of date.
+            Sqlfaltas &= " AND " & LinhaMatriculaFaltum.Columns.DataFalta & " >= CONVERT(DATETIME, '" & inicio.ToString("dd-MM-yyyy") & "', 105) AND " & LinhaMatriculaFaltum.Columns.DataFalta & " <= CONVERT(DATETIME, '" & fim.ToString("dd-MM-yyyy") & "', 105)"
         End If
         ' Only absence types 1 (counted as FI) and 4 (counted as FJ) are kept. Grouping by line
         ' and type gives at most one row per pair, with the count in column 2.
@@ -143,7 +142,7 @@ Partial Public Class ImpressoesServicesNew
                 ' The row count for this enrolment, subject and option group is what picks the
                 ' module offset below.
                 Dim notas = lNotasLinhasM.Select(LinhaMatricula.Columns.Fk_Matricula & " = " & FKMatricula & " AND " & MatrizCurricular.Columns.Fk_Disciplina & " = " & fkDisciplina & " AND " & MatrizCurricular.Columns.Fk_GrupoOpcaoDisciplinar & " = " & fkgrupo)
-                Dim recRecorrente As HabilitacoesRecorrenteDisciplina = recorrentesD.Find(Function(x) x.Fk_HabilitacoesRecorrente = recorrente.Pk_HabilitacoesRecorrente And x.Fk_Disciplina = fkDisciplina And x.Fk_GrupoOpcaoDisciplinar = fkgrupo)
+                Dim recRecorrente As HabilitacoesRecorrenteDisciplina = If(recorrente Is Nothing, Nothing, recorrentesD.Find(Function(x) x.Fk_HabilitacoesRecorrente = recorrente.Pk_HabilitacoesRecorrente And x.Fk_Disciplina = fkDisciplina And x.Fk_GrupoOpcaoDisciplinar = fkgrupo))
                 If recRecorrente Is Nothing Then
                     linha.AddRange({"--", "--", "--"})
                 Else
