@@ -145,14 +145,14 @@ Partial Public Class ImpressoesServicesNew
         Next
 
         For i As Integer = 0 To lista.Count - 1
-            Dim totalFaltas As Integer = ds.Tables(0).Select("Disciplina = '" & lista(i) & "'").Length
+            Dim totalFaltas As Integer = ds.Tables(0).Select("Disciplina = '" & lista(i).Replace("'", "''") & "'").Length
             ' An absence counts as unexcused only when its type letter is exactly "I".
-            Dim totalFaltasInj As Integer = ds.Tables(0).Select("Disciplina = '" & lista(i) & "' AND Falta = 'I'").Length
+            Dim totalFaltasInj As Integer = ds.Tables(0).Select("Disciplina = '" & lista(i).Replace("'", "''") & "' AND Falta = 'I'").Length
 
             Dim diasFaltas As String = ""
             ' These rows keep the query's ORDER BY, so the days are listed by date, for example
             ' "d1[I] ; d2[J]".
-            For Each dr As DataRow In ds.Tables(0).Select("Disciplina = '" & lista(i) & "'")
+            For Each dr As DataRow In ds.Tables(0).Select("Disciplina = '" & lista(i).Replace("'", "''") & "'")
                 If Trim(diasFaltas) = "" Then
                     diasFaltas = dr("Data") & "[" & dr("Falta") & "]"
                 Else
