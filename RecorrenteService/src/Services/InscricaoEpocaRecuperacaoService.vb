@@ -25,9 +25,11 @@ Public Class InscricaoEpocaRecuperacaoService
         ' When no epoch matches, the id stays 0 and the exams are filtered by epoch 0.
         If epoca IsNot Nothing Then id = epoca.Pk_EpocaRecuperacao
         Dim lExames = (New ExameRecuperacaoCollection).Where(ExameRecuperacao.Columns.Fk_EpocaRecuperacao, id).Load.GetList
-        Dim lIdsExames = lExames.Distinct(ExameRecuperacao.Columns.Pk_ExameRecuperacao)
+        Dim lIdsExames As New List(Of Integer) From {-99}
+        lIdsExames.AddRange(lExames.Distinct(Of Integer)(ExameRecuperacao.Columns.Pk_ExameRecuperacao))
         Dim lInscricoesExames = TelsaTraDAL.DAL.DB.Select.From(InscricaoExame.Schema).Where(InscricaoExame.Columns.Fk_ExameRecuperacao).In(lIdsExames).ExecuteAsCollection(Of InscricaoExameCollection).GetList
-        Dim lIdsAlunos = lInscricoesExames.Distinct(InscricaoExame.Columns.Fk_Aluno)
+        Dim lIdsAlunos As New List(Of Integer) From {-99}
+        lIdsAlunos.AddRange(lInscricoesExames.Distinct(Of Integer)(InscricaoExame.Columns.Fk_Aluno))
         Dim lAluno = GalmelioDal.DALIDENT.DB.Select.From(IdentAluno.Schema).Where(IdentAluno.Columns.Pk_IdentAluno).In(lIdsAlunos).ExecuteAsCollection(Of IdentAlunoCollection).GetList
 
         'Nota: enquanto não há um Exame marcado para os alunos do 10, ano 11 ou 12, nunca traz habilitações, logo não aparecem no DataGrid != Escolher Inscição -> Depois de fixado o exame aparece.
@@ -45,7 +47,8 @@ Public Class InscricaoEpocaRecuperacaoService
             Dim lInscricoesExamesAluno = lInscricoesExames.FindAll(Function(x) x.Fk_Aluno = aluno.Pk_IdentAluno)
             Dim habilitacao = New HabilitacoesRecorrente(HabilitacoesRecorrente.Columns.Fk_Aluno, aluno.Pk_IdentAluno)
             Dim lHabilitacoesRecDisciplina = (New HabilitacoesRecorrenteDisciplinaCollection).Where(HabilitacoesRecorrenteDisciplina.Columns.Fk_HabilitacoesRecorrente, habilitacao.Pk_HabilitacoesRecorrente).Load.GetList
-            Dim lIdsHabRecDisciplinas = lHabilitacoesRecDisciplina.Distinct(HabilitacoesRecorrenteDisciplina.Columns.Pk_HabilitacoesRecorrenteDisciplinas)
+            Dim lIdsHabRecDisciplinas As New List(Of Integer) From {-99}
+            lIdsHabRecDisciplinas.AddRange(lHabilitacoesRecDisciplina.Distinct(Of Integer)(HabilitacoesRecorrenteDisciplina.Columns.Pk_HabilitacoesRecorrenteDisciplinas))
             Dim lMods = TelsaTraDAL.DAL.DB.Select.From(HabilitacoesRecorrenteDisciplinasModulo.Schema).Where(HabilitacoesRecorrenteDisciplinasModulo.Columns.Fk_HabilitacoesRecorrenteDisciplinas).In(lIdsHabRecDisciplinas).ExecuteAsCollection(Of HabilitacoesRecorrenteDisciplinasModuloCollection).GetList
             Dim lExamesAluno As New List(Of DTOExamesDoAluno)
             ' The column is given here as the literal name instead of the column constant.
@@ -279,7 +282,8 @@ Public Class InscricaoEpocaRecuperacaoService
         Dim aluno = New IdentAluno(IdentAluno.Columns.NumeroProcesso, proc)
         Dim habilitacao = New HabilitacoesRecorrente(HabilitacoesRecorrente.Columns.Fk_Aluno, aluno.Pk_IdentAluno)
         Dim lHabilitacoesRecDisciplina = (New HabilitacoesRecorrenteDisciplinaCollection).Where(HabilitacoesRecorrenteDisciplina.Columns.Fk_HabilitacoesRecorrente, habilitacao.Pk_HabilitacoesRecorrente).Load.GetList
-        Dim lIdsHabRecDisciplinas = lHabilitacoesRecDisciplina.Distinct(HabilitacoesRecorrenteDisciplina.Columns.Pk_HabilitacoesRecorrenteDisciplinas)
+        Dim lIdsHabRecDisciplinas As New List(Of Integer) From {-99}
+        lIdsHabRecDisciplinas.AddRange(lHabilitacoesRecDisciplina.Distinct(Of Integer)(HabilitacoesRecorrenteDisciplina.Columns.Pk_HabilitacoesRecorrenteDisciplinas))
         Dim lMods = TelsaTraDAL.DAL.DB.Select.From(HabilitacoesRecorrenteDisciplinasModulo.Schema).Where(HabilitacoesRecorrenteDisciplinasModulo.Columns.Fk_HabilitacoesRecorrenteDisciplinas).In(lIdsHabRecDisciplinas).ExecuteAsCollection(Of HabilitacoesRecorrenteDisciplinasModuloCollection).GetList
         ' Unlike DaIncricoesExames, this query has no Fk_Ano column and no class-director filter,
         ' and it covers only this student.
