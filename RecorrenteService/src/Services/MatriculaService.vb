@@ -413,13 +413,15 @@ Public Class MatriculaService
                                                 .And(Curso.Columns.CursoOficial).IsNotEqualTo(0) _
                                                 .ExecuteAsCollection(Of CursoCollection)).FirstOrDefault()
 
-            cursoHab = mmOperCurso.Pk_Curso
+            If mmOperCurso IsNot Nothing Then
+                cursoHab = mmOperCurso.Pk_Curso
 
-            Dim HServ As New HabilitacoesServiceNew
+                Dim HServ As New HabilitacoesServiceNew
 
-            ' reconstituir disciplinas concluidas 
-            idHab = HServ.CriaCurriculoNasHabilitacoesComListaDisciplinas(mmOperCurso.Pk_Curso, pkAluno,
-                                                                          disciplinas.FindAll(Function(x) IsIn(x.FK_Situacao, 6, 7)))
+                ' reconstituir disciplinas concluidas 
+                idHab = HServ.CriaCurriculoNasHabilitacoesComListaDisciplinas(mmOperCurso.Pk_Curso, pkAluno,
+                                                                              disciplinas.FindAll(Function(x) IsIn(x.FK_Situacao, 6, 7)))
+            End If
 
         Else
             ' When any habilitation exists, the first one loaded is used, and cursoHab is the
@@ -512,9 +514,11 @@ Public Class MatriculaService
                     ' yet. Otherwise the parent of the first loaded subject is used.
                     idHab = If(colDiscsHabs.Count > 0, colDiscsHabs(0).Fk_HabilitacoesRecorrente, idHab)
 
-                    ActualizaOuCriaDisciplinaHabilitacoes(hDisc, idHab, idDisciplina, idGrupo, linha.FK_Componente,
-                                                          CInt(linha.ClassificacaoFinal), linha.NomeDisciplina,
-                                                          linha.FK_Situacao, turma.FK_Ano, cursoHab)
+                    If idHab <> 0 Then
+                        ActualizaOuCriaDisciplinaHabilitacoes(hDisc, idHab, idDisciplina, idGrupo, linha.FK_Componente,
+                                                              CInt(linha.ClassificacaoFinal), linha.NomeDisciplina,
+                                                              linha.FK_Situacao, turma.FK_Ano, cursoHab)
+                    End If
 
                 End If ' fim do contrariar ausencia
 
@@ -705,7 +709,7 @@ Public Class MatriculaService
 
                 ' obter ID do curso
                 Dim idRecCurso = If(colDiscsHabs.Count > 0, colDiscsHabs.First.Fk_HabilitacoesRecorrente, 0)
-                If idRecCurso = 0 AndAlso colHabs.First IsNot Nothing Then
+                If idRecCurso = 0 AndAlso colHabs.FirstOrDefault IsNot Nothing Then
                     idRecCurso = colHabs.First.Pk_HabilitacoesRecorrente
                 End If
 
@@ -738,7 +742,7 @@ Public Class MatriculaService
 
                 ' obter ID do curso
                 Dim idRecCurso = If(colDiscsHabs.Count > 0, colDiscsHabs.First.Fk_HabilitacoesRecorrente, 0)
-                If idRecCurso = 0 AndAlso colHabs.First IsNot Nothing Then
+                If idRecCurso = 0 AndAlso colHabs.FirstOrDefault IsNot Nothing Then
                    idRecCurso = colHabs.First.Pk_HabilitacoesRecorrente
                 End If
 
@@ -1162,6 +1166,9 @@ Public Class MatriculaService
 
             ' vamos resgatar o objecto do aluno
             Dim mmAluno As IdentAluno = RAlunos.Find(Function(x) x.Pk_IdentAluno = idAlunoM)
+            If mmAluno Is Nothing Then
+                Continue For
+            End If
 
             Dim nomeAluno As String = mmAluno.Nome
             Dim numProcesso As Integer = mmAluno.NumeroProcesso
@@ -1328,6 +1335,10 @@ Public Class MatriculaService
               .Where(Curso.Columns.CodigoInterno).IsEqualTo(idCodCursoAtual) _
               .And(Curso.Columns.CursoOficial).IsNotEqualTo(0) _
               .ExecuteAsCollection(Of CursoCollection)).FirstOrDefault()
+
+        If cursoM Is Nothing Then
+            Return menus
+        End If
 
         Dim habili = (From row In DB.Select().From(HabilitacoesRecorrente.Schema) _
                                .Where(HabilitacoesRecorrente.Columns.Fk_Aluno).IsEqualTo(matricula.FK_Aluno) _
