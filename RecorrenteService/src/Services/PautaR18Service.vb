@@ -339,9 +339,9 @@ Public Class PautaR18Service
     Private Function Faltas(faltasAcumuladas As Boolean, lIdMatricula As List(Of Integer), inicio As Date, termo As Date) As DataTable
         Dim sql = DB.Select(LinhaMatricula.Columns.Pk_LinhaMatricula, TempoTipoFaltum.Columns.Fk_TipoFalta, "COUNT(" & LinhaMatriculaFaltum.Columns.Pk_LinhaMatriculaFalta & ")").From(LinhaMatricula.Schema).InnerJoin(LinhaMatriculaFaltum.Fk_LinhaMatriculaColumn, LinhaMatricula.Pk_LinhaMatriculaColumn).InnerJoin(TempoTipoFaltum.Fk_LinhaMatriculaFaltaColumn, LinhaMatriculaFaltum.Pk_LinhaMatriculaFaltaColumn).BuildSqlStatement & " Where " & LinhaMatricula.Columns.Fk_Matricula & " IN " & UtilService.BuildIN(lIdMatricula, "")
         If Not faltasAcumuladas Then
-            ' Style 105 reads dd-mm-yyyy, so ToShortDateString must give day-first dates. With
-            ' faltasAcumuladas, absences are counted with no date limit.
-            sql += " AND " & LinhaMatriculaFaltum.Columns.DataFalta & " >= CONVERT(DATETIME, '" & inicio.ToShortDateString() & "', 105) AND " & LinhaMatriculaFaltum.Columns.DataFalta & " <= CONVERT(DATETIME, '" & termo.ToShortDateString() & "', 105)"
+            ' Style 105 reads the dd-MM-yyyy text. With faltasAcumuladas, absences are counted
+            ' with no date limit.
+            sql += " AND " & LinhaMatriculaFaltum.Columns.DataFalta & " >= CONVERT(DATETIME, '" & inicio.ToString("dd-MM-yyyy") & "', 105) AND " & LinhaMatriculaFaltum.Columns.DataFalta & " <= CONVERT(DATETIME, '" & termo.ToString("dd-MM-yyyy") & "', 105)"
         End If
         sql += " AND " & TempoTipoFaltum.Columns.Fk_TipoFalta & " IN (1, 4) GROUP BY " & LinhaMatricula.Columns.Pk_LinhaMatricula & ", " & TempoTipoFaltum.Columns.Fk_TipoFalta
 
@@ -363,13 +363,13 @@ Public Class PautaR18Service
         sql_Hab = sql_Hab.InnerJoin(HabilitacoesRecorrenteDisciplinasModulo.Fk_HabilitacoesRecorrenteDisciplinasColumn, HabilitacoesRecorrenteDisciplina.Pk_HabilitacoesRecorrenteDisciplinasColumn)
         Dim Select_Sql_Hab = sql_Hab.BuildSqlStatement
         ' The -1 keeps the IN list valid when lIdAlunos is empty.
-        Select_Sql_Hab += " Where Fk_Aluno In (-1," & lIdAlunos.ToCsv & ") "
+        Select_Sql_Hab += " Where Fk_Aluno In (-1" & If(lIdAlunos.Count > 0, "," & lIdAlunos.ToCsv, "") & ") "
         habilitacoesDT = GalmelioMais.Core.SQL.Q(SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, Select_Sql_Hab, GalmelioMais.Core.SQL.EmptyParam)
         Return habilitacoesDT
     End Function
 
     Private Function Identificacao(lIdAlunos As List(Of Integer)) As List(Of DALIDENT.IdentAluno)
-        Return (New DALIDENT.IdentAlunoCollection).Where(DALIDENT.IdentAluno.Columns.Pk_IdentAluno, SubSonic.Comparison.In, lIdAlunos).Load().ToList
+        Return (New DALIDENT.IdentAlunoCollection).Where(DALIDENT.IdentAluno.Columns.Pk_IdentAluno, SubSonic.Comparison.In, If(lIdAlunos.Count > 0, lIdAlunos, New List(Of Integer) From {-1})).Load().ToList
     End Function
 
     ''' <summary>
