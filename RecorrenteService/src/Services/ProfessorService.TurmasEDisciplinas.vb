@@ -42,6 +42,7 @@ Partial Public Class ProfessorService
 
         Dim sTituloPre As String = ""
         For Each row As DataRow In ds.Tables(0).Rows
+            sTituloPre = ""
             ' CInt throws if the year designation is null or not numeric, so every joined
             ' NomeAnoEscolar row must hold a number.
             Select Case CInt(row.Item("Ano"))
@@ -77,6 +78,7 @@ Partial Public Class ProfessorService
 
         Dim sTituloPre As String = ""
         For Each row As DataRow In ds.Tables(0).Rows
+            sTituloPre = ""
             Select Case CInt(row.Item("Ano"))
                 Case 10
                     sTituloPre = "1(10) "
@@ -111,6 +113,7 @@ Partial Public Class ProfessorService
 
         Dim sTituloPre As String = ""
         For Each row As DataRow In ds.Tables(0).Rows
+            sTituloPre = ""
             Select Case CInt(row.Item("Ano"))
                 Case 10
                     sTituloPre = "1(10) "
@@ -143,6 +146,7 @@ Partial Public Class ProfessorService
 
         Dim sTituloPre As String = ""
         For Each row As DataRow In ds.Tables(0).Rows
+            sTituloPre = ""
             Select Case CInt(row.Item("Ano"))
                 Case 10
                     sTituloPre = "1(10) "
@@ -174,6 +178,7 @@ Partial Public Class ProfessorService
 
         Dim sTituloPre As String = ""
         For Each row As DataRow In ds.Tables(0).Rows
+            sTituloPre = ""
             Select Case CInt(row.Item("Ano"))
                 Case 10
                     sTituloPre = "1(10) "
