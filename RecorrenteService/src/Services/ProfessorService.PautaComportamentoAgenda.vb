@@ -158,7 +158,7 @@ Namespace Services
 
 
         ListaPerfis.Add(New DTOComportamentoAlunoMatricula(CInt(row("Pk_MatriculaComportamentoAluno")), CInt(row("Fk_Matricula")), CStr(row("Comportamento")), CInt(row("Grau")),
-                                                           UtilService.CDateMinha(CStr(row("Data")), True), hora, CInt(row("Fk_Professor")), P.NomeReduzido, CInt(row("FK_Disciplina")), mte.NomeExtenso))
+                                                           UtilService.CDateMinha(CStr(row("Data")), True), hora, IDProfessor, If(P Is Nothing, "", P.NomeReduzido), CInt(row("FK_Disciplina")), mte.NomeExtenso))
       Next
 
 
