@@ -249,11 +249,15 @@ Namespace Services
             Sql &= TelsaTraDAL.DAL.ProfessorSumario.Columns.Fk_Disciplina & " = " & IDDisciplina & ") AND ("
             Sql &= TelsaTraDAL.DAL.ProfessorSumario.Columns.Fk_Turma & " = " & IDTurma & ") AND ("
             Sql &= TelsaTraDAL.DAL.ProfessorSumario.Columns.Fk_Professor & " = " & IDProfessor & ") "
+            If IDDistribuicaoModulo <> 0 Then
+                Sql &= "AND (" & TelsaTraDAL.DAL.ProfessorSumario.Columns.Fk_DistribuicaoModulo & " = @distribuicaomodulo) "
+            End If
             ' The highest NumeroSumario counts as the last summary, whatever its date. Returns ""
             ' when there are no rows or the text is null.
             Sql &= "ORDER BY " & TelsaTraDAL.DAL.ProfessorSumario.Columns.NumeroSumario & " DESC "
 
-            Dim ds As DataSet = (New UtilService).GetDataSet(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, Sql)
+            Dim ds As New DataSet
+            ds.Tables.Add(GalmelioMais.Core.SQL.Q(TelsaTraDAL.SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, Sql, GalmelioMais.Core.SQL.Parameter(Of Integer)("distribuicaomodulo", IDDistribuicaoModulo)))
 
             If ds.Tables(0).Rows.Count > 0 Then
                 If Not ds.Tables(0).Rows(0)(0) Is DBNull.Value Then
