@@ -27,9 +27,8 @@ Namespace Services
                 lLog.Data = Date.Now
                 lLog.Assuntos = "Importação Hab. e Cursos"
                 lLog.ProgressKey = "0984d6fe-0490-42cb-9cff-69a92e03cc21"
-                ' The marker is saved before any work starts. If a later step throws, the row
-                ' still exists and every later call returns at the check above.
-                lLog.Save()
+                ' The marker is saved only after every step has completed. If a step throws,
+                ' no row is written and a later call runs the import again.
                 Dim lTransfServ2 As New TransferenciaDeCursosServiceNew
 
                 ' Recupera only builds records for students who have none yet. Recupera2 then
@@ -39,6 +38,7 @@ Namespace Services
                 Recupera2(user)
 
                 lTransfServ2.TransitaCursos()
+                lLog.Save()
             End SyncLock
         End Sub
 
@@ -63,9 +63,9 @@ Namespace Services
                 ' here, even if this enrolment is for another course.
                 Dim lHab = lHabilitacoes.Find(Function(x) x.Fk_Aluno = iMat.Fk_Aluno)
 
-                If lHab Is Nothing Then
-                    ' The indexer throws KeyNotFoundException when the joins in DaCursoDaMatricula
-                    ' found no course for this enrolment.
+                If lHab Is Nothing AndAlso lCursoIDPorMatriculaID.ContainsKey(iMat.Pk_Matricula) Then
+                    ' Enrolments for which the joins in DaCursoDaMatricula found no course are
+                    ' skipped.
                     lHabServ2.CriaCurriculoNasHabilitacoes(lCursoIDPorMatriculaID(iMat.Pk_Matricula), iMat.Fk_Aluno)
                     Dim lHabAluno As DTOHabilitacaoDoAluno = lHabServ2.DaListaHabilitacoesDoAluno(iMat.Fk_Aluno).Find(Function(x) x.FK_Curso = lCursoIDPorMatriculaID(iMat.Pk_Matricula))
                     Dim lDisciplinas = lDisciplinasDaMatricula(iMat.Pk_Matricula)
