@@ -134,7 +134,7 @@ Public Class Sige3Service_36
         Select Case UCase(Trim(Escalao))
             Case "A", "B", "C", "POPHA", "POPHB", "POPH A", "POPH B"
                 For Each E As WSEscalao In EscaloesSige
-                    If UCase(Trim(Replace(Replace(E.Nome, "Escalão", ""), "Escalao", ""))) = Trim(Escalao) Then
+                    If UCase(Trim(Replace(Replace(E.Nome, "Escalão", ""), "Escalao", ""))) = UCase(Trim(Escalao)) Then
                         Return E
                     End If
                 Next
