@@ -83,6 +83,7 @@ Public Class SintesesServiceNew
               .Where(HabilitacoesRecorrente.Columns.Fk_Aluno).IsEqualTo(idAluno) _
               .And(HabilitacoesRecorrenteDisciplina.Columns.Fk_Disciplina).IsEqualTo(fkDisciplina) _
              .And(HabilitacoesRecorrenteDisciplina.Columns.Fk_GrupoOpcaoDisciplina).IsEqualTo(fkGrupo) _
+             .And(HabilitacoesRecorrenteDisciplinasModulo.Columns.Fk_Modulo).IsEqualTo(pkModulo) _
              .ExecuteDataSet.Tables(0)
 
         If dtNota.Rows.Count = 0 Then
