@@ -157,6 +157,7 @@ Namespace Services
             Dim valorFormulaTempoLectivo As Double
             valorFormulaTempoLectivo = u.DaValorFormulaParaMinutosTempoLectivo(1)
 
+            DataTables.UnNullify(dsDisciplinas)
             Dim listaCurricular As List(Of ModuloCurricular) = New ModuloCurricularCollection().Load().GetList
             Dim Lista As New List(Of DTODisciplinasDaTurma)
             For Each linha As DataRow In dsDisciplinas.Rows
