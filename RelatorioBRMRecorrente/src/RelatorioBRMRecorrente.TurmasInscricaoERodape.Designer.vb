@@ -155,7 +155,7 @@ Partial Class RelatorioBRMRecorrente
         Me.TextBox16.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dotted
         Me.TextBox16.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox16.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox16.Value = "Aluno com equivalências" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.TextBox16.Value = "Aluno já em módulos" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
         '
         'TextBox17
         '
