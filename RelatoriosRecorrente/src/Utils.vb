@@ -28,8 +28,8 @@ Friend Class Utils
         Dim propsCampanha = para.First.GetType.GetProperties.Select(Function(x) x.Name)
         For Each itm In para
             For Each propEscola In propsEscola.Where(Function(x) propsCampanha.Contains(x.Key))
-                ' The checks and SetValue use de's PropertyInfo. Each item must be of de's
-                ' type or derive from it, or SetValue throws.
+                ' The checks use de's PropertyInfo. SetValue uses the item's own property
+                ' of the same name.
                 If Not propEscola.Value.CanRead Then Continue For
                 If Not propEscola.Value.CanWrite Then Continue For
                 Dim valor = propEscola.Value.GetValue(de, Nothing)
@@ -44,7 +44,9 @@ Friend Class Utils
                     Dim a = dataToSkip.FirstOrDefault(Function(x) x.Item1 Is estipo)
                     If a IsNot Nothing AndAlso Object.Equals(valor, a.Item2) Then Continue For
                 End If
-                propEscola.Value.SetValue(itm, valor, Nothing)
+                Dim propPara = itm.GetType.GetProperty(propEscola.Key)
+                If propPara Is Nothing OrElse Not propPara.CanWrite Then Continue For
+                propPara.SetValue(itm, valor, Nothing)
 
             Next
         Next
