@@ -61,22 +61,8 @@ Namespace GalmelioMais.Core
         ''' 4 is PDF (R23, R33), 2 is Word (R28).</summary>
         Public Enum DownloadContentType
             Pdf = 4
-            ApplicationPdf = Pdf
-            PDF_Document = Pdf
-            PortableDocumentFormat = Pdf
             Word = 2
-            Doc = Word
-            DocX = Word
-            MSWord = Word
-            APPLICATION_MSWORD = Word
-            ApplicationMsWord = Word
-            WordDocument = Word
-            WordForWindows = Word
-            WordXML = Word
-            Office_Document = Word
             Excel = 1
-            EXCEL_Document = Excel
-            ExcelWorkbook = Excel
             Zip = 3
             Text = 5
             Attachment = 6

@@ -40,7 +40,7 @@ Public Class JConfigR23
                 myTipo = DownloadContentType.PDF
                 myExtensao = ".pdf"
             Case rbtDoc.Checked
-                myTipo = DownloadContentType.WordXML
+                myTipo = DownloadContentType.Word
                 myExtensao = ".doc"
         End Select
 

@@ -51,7 +51,7 @@ Public Class JEscolhaRegime
                 tipo = DownloadContentType.Pdf
                 extensao = ".pdf"
             Case rbtDoc.Checked
-                tipo = DownloadContentType.MSWord
+                tipo = DownloadContentType.Word
                 extensao = ".doc"
         End Select
 

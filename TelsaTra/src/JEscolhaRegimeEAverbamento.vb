@@ -49,7 +49,7 @@ Public Class JEscolhaRegimeEAverbamento
                 tipo = DownloadContentType.Pdf
                 extensao = ".pdf"
             Case False
-                tipo = DownloadContentType.DocX
+                tipo = DownloadContentType.Word
                 extensao = ".doc"
         End Select
         Me.Close ()

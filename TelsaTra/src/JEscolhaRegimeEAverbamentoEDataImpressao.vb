@@ -39,10 +39,10 @@ Partial Public Class JEscolhaRegimeEAverbamentoEDataImpressao
         ' tipo stays Nothing and extensao stays empty.
         Select Case select_pdf
             Case Me.rbtPDF.Checked
-                tipo = DownloadContentType.ApplicationPdf
+                tipo = DownloadContentType.Pdf
                 extensao = ".pdf"
             Case Me.rbtDoc.Checked
-                tipo = DownloadContentType.ApplicationMsWord
+                tipo = DownloadContentType.Word
                 extensao = ".doc"
         End Select
 

@@ -85,13 +85,13 @@ Public Class JEscolhe_Disciplina_DataHoraSala_PDFouDOC
         ' The first checked option wins. rbtPDF is checked on load, so one format is always set.
         Select Case True
             Case Me.rbtPDF.Checked
-                tipo = GalmelioMais.Core.Shared.DownloadContentType.PDF_Document
+                tipo = GalmelioMais.Core.Shared.DownloadContentType.Pdf
                 extensao = ".pdf"
             Case Me.rbtDoc.Checked
-                tipo = GalmelioMais.Core.Shared.DownloadContentType.Office_Document
+                tipo = GalmelioMais.Core.Shared.DownloadContentType.Word
                 extensao = ".doc"
             Case Me.rbtExcel.Checked
-                tipo = GalmelioMais.Core.Shared.DownloadContentType.EXCEL_Document
+                tipo = GalmelioMais.Core.Shared.DownloadContentType.Excel
                 extensao = ".xls"
         End Select
 

@@ -27,7 +27,7 @@ Public Class JEscolhe_PDFouDOC
                 _tipo = DownloadContentType.Pdf
                 _Ext = ".pdf"
             Case rbtDoc.Checked
-                _tipo = DownloadContentType.Doc
+                _tipo = DownloadContentType.Word
                 _Ext = ".doc"
         End Select
         MyBase.Close()

@@ -50,7 +50,7 @@ Public Class JEscolhe_PDFouDOCComObs
                 tipo = DownloadContentType.PDF
                 extensao = ".pdf"
             Case rbtDoc.Checked
-                tipo = DownloadContentType.WordDocument
+                tipo = DownloadContentType.Word
                 extensao = ".doc"
         End Select
 

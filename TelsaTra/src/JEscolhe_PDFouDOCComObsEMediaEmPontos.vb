@@ -63,7 +63,7 @@ Public Class JEscolhe_PDFouDOCComObsEMediaEmPontos
                 sExt = ".pdf"
 
             Case rbtDoc.Checked
-                sTipo = GalmelioMais.Core.Shared.DownloadContentType.DOC
+                sTipo = GalmelioMais.Core.Shared.DownloadContentType.Word
                 sExt = ".doc"
 
         End Select

@@ -43,7 +43,7 @@ Public Class JEscolhe_PDFouDOCComObsSo
                 exportFormat = DownloadContentType.Pdf
                 extensao = ".pdf"
             Case rbtDoc.Checked
-                exportFormat = DownloadContentType.Doc
+                exportFormat = DownloadContentType.Word
                 extensao = ".doc"
         End Select
 

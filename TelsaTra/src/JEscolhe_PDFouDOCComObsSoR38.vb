@@ -42,7 +42,7 @@ Public Class JEscolhe_PDFouDOCComObsSoR38
                 extensao = ".pdf"
 
             Case rbtDoc.Checked
-                tipo = DownloadContentType.Doc
+                tipo = DownloadContentType.Word
                 extensao = ".doc"
 
         End Select

@@ -79,7 +79,7 @@ Public Class R04
             ' into a string.
             rpt.Subreports(1).DataDefinition.FormulaFields("MostraLicenciamento").Text = UserHelper.MostraLicencaNosRelatorios & ""
 
-            SendFile(rpt.ExportToStream(ExportFormatType.PortableDocFormat), "Sumarios_Por_Disciplina.pdf", GalmelioMais.Core.[Shared].DownloadContentType.ApplicationPdf)
+            SendFile(rpt.ExportToStream(ExportFormatType.PortableDocFormat), "Sumarios_Por_Disciplina.pdf", GalmelioMais.Core.[Shared].DownloadContentType.Pdf)
 
         End Using
 

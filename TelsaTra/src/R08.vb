@@ -58,7 +58,7 @@ Public Class R08
         End Using
 
         ' This runs after the Using block because _pdf no longer depends on the report.
-        SendFile(_pdf, "Relacao_Turma.pdf", GalmelioMais.Core.[Shared].DownloadContentType.ApplicationPdf)
+        SendFile(_pdf, "Relacao_Turma.pdf", GalmelioMais.Core.[Shared].DownloadContentType.Pdf)
 
         Cursor = Cursors.Default
 

@@ -90,7 +90,7 @@ Public Class R15
             If tipo = DownloadContentType.PDF Then
                 SendFile(report.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.PortableDocFormat), "Certidao" & extensao, DownloadContentType.PDF)
             Else
-                SendFile(report.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.WordForWindows), "Certidao" & extensao, DownloadContentType.DOC)
+                SendFile(report.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.WordForWindows), "Certidao" & extensao, DownloadContentType.Word)
             End If
         End Using
 

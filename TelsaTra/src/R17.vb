@@ -147,7 +147,7 @@ Public Class R17
         End Using
 
         ' The streams are merged into one PDF, so the download is always a single file.
-        SendFile(JuntarVariosPDFsNumSo(Me, streamList), "PautaDeAvaliacao.pdf", GalmelioMais.Core.[Shared].DownloadContentType.ApplicationPdf)
+        SendFile(JuntarVariosPDFsNumSo(Me, streamList), "PautaDeAvaliacao.pdf", GalmelioMais.Core.[Shared].DownloadContentType.Pdf)
 
         Cursor = Cursors.Default
 

@@ -109,9 +109,9 @@ Public Class R27
 
             ' Any format other than Word or Excel is exported as PDF, whatever extension was
             ' passed.
-            If tipo = GalmelioMais.Core.Shared.DownloadContentType.WordForWindows Then
+            If tipo = GalmelioMais.Core.Shared.DownloadContentType.Word Then
                 _pdf = report.ExportToStream(CrystalDecisions.Shared.ExportFormatType.WordForWindows).AsByteArray()
-            ElseIf tipo = GalmelioMais.Core.Shared.DownloadContentType.ExcelWorkbook Then
+            ElseIf tipo = GalmelioMais.Core.Shared.DownloadContentType.Excel Then
                 _pdf = report.ExportToStream(CrystalDecisions.Shared.ExportFormatType.Excel).AsByteArray()
             Else
                 _pdf = report.ExportToStream(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat).AsByteArray()

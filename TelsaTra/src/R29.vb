@@ -61,7 +61,7 @@ Public Class R29
             report.Subreports(1).SetFormula("FaxEscola", UserHelper.EscolaFaxEscola)
             report.Subreports(1).SetFormula("EmailEscola", UserHelper.EscolaEmailEscola)
 
-            SendFile(report.ExportToStream(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat), "RelatorioFiltros.pdf", GalmelioMais.Core.Shared.DownloadContentType.PortableDocumentFormat)
+            SendFile(report.ExportToStream(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat), "RelatorioFiltros.pdf", GalmelioMais.Core.Shared.DownloadContentType.Pdf)
         End Using
 
 

@@ -137,7 +137,7 @@ Public Class R31
                 rpt.Subreports(1).Database.Tables(0).SetDataSource(UserHelper.LogotiposRelatoriosDataTable)
                 rpt.Subreports(1).SetFormula("NomeMod", btPrint.Text)
                 If word Then
-                    SendFile(rpt.ExportToStream(CrystalDecisions.Shared.ExportFormatType.WordForWindows), "RegistoIndividualDoAluno.doc", GalmelioMais.Core.Shared.DownloadContentType.APPLICATION_MSWORD)
+                    SendFile(rpt.ExportToStream(CrystalDecisions.Shared.ExportFormatType.WordForWindows), "RegistoIndividualDoAluno.doc", GalmelioMais.Core.Shared.DownloadContentType.Word)
                 Else
                     SendFile(rpt.ExportToStream(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat), "RegistoIndividualDoAluno.pdf", GalmelioMais.Core.Shared.DownloadContentType.PDF)
                 End If
