@@ -57,8 +57,7 @@ Namespace GalmelioMais.Core
             TelsaTra = Recorrente
         End Enum
 
-        ''' <summary>What a download is; the names used for one kind are the same value. Callers compare the numbers:
-        ''' 4 is PDF (R23, R33), 2 is Word (R28).</summary>
+        ''' <summary>What a download is.</summary>
         Public Enum DownloadContentType
             Pdf = 4
             Word = 2

@@ -196,10 +196,10 @@ Public Class R23
             f.Subreports(1).SetFormula("NomeMod", "Mod. " & btRpt.Text)
 
             '--Exportar
-            If _tipo = 4 Then
+            If _tipo = GalmelioMais.Core.[Shared].DownloadContentType.Pdf Then
                 _Result.Add(f.ExportToStream(ExportFormatType.PortableDocFormat))
             Else
-                ' Any type other than 4 exports as Word.
+                ' Any type other than Pdf exports as Word.
                 _Result.Add(f.ExportToStream(ExportFormatType.WordForWindows))
             End If
 
@@ -226,7 +226,7 @@ Public Class R23
         ' sent as it is, with the chosen extension.
         If _Result.Count > 1 Then
 
-            If _tipo = 4 Then
+            If _tipo = GalmelioMais.Core.[Shared].DownloadContentType.Pdf Then
 
                 SendFile(Utils.JuntarVariosPDFsNumSo(Me, _Result), "Termos.pdf", GalmelioMais.Core.[Shared].DownloadContentType.PDF)
 

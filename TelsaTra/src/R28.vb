@@ -106,7 +106,7 @@ Public Class R28
 
             If tipo = GalmelioMais.Core.Shared.DownloadContentType.Pdf Then
                 _pdf = rpt.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.PortableDocFormat).AsByteArray
-            ElseIf tipo = 2 Then
+            ElseIf tipo = GalmelioMais.Core.Shared.DownloadContentType.Word Then
                 _pdf = rpt.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.WordForWindows).AsByteArray
             End If
         End Using

@@ -197,9 +197,9 @@ Public Class R33
                 reportR33.Subreports(1).SetFormula("TelEscola", UserHelper.EscolaTelefoneEscola)
                 reportR33.Subreports(1).SetFormula("NomeMod", "R33")
 
-                ' Type 4 exports PDF and any other type exports Word. The file extension comes
+                ' Pdf exports PDF and any other type exports Word. The file extension comes
                 ' from the choice made in the dialog.
-                If tipo = 4 Then
+                If tipo = DownloadContentType.Pdf Then
                     SendFile(reportR33.ExportToStream(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat), "CertificadoDeHabilitacoes" & extensao, tipo)
                 Else
                     SendFile(reportR33.ExportToStream(CrystalDecisions.Shared.ExportFormatType.WordForWindows), "CertificadoDeHabilitacoes" & extensao, tipo)
