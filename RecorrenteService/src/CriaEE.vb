@@ -37,8 +37,8 @@ Public Class CriaEE
 
             Contador = Contador + 1
 
-            If tipo = TipoEE.Mãe Then hi(IDMatricula, IDAluno, True)
-            If tipo = TipoEE.pai Then hi(IDMatricula, IDAluno, False)
+            If tipo = TipoEE.Mãe Then CriaEEPaiOuMae(IDMatricula, IDAluno, True)
+            If tipo = TipoEE.pai Then CriaEEPaiOuMae(IDMatricula, IDAluno, False)
             If tipo = TipoEE.proprio Then CriaEEProprio(IDMatricula, IDAluno)
 
 
@@ -73,7 +73,7 @@ Public Class CriaEE
 
         Mat.Save()
     End Sub
-    Private Sub hi(IDMatricula As Integer, IDAluno As Integer, EEMae As Boolean)
+    Private Sub CriaEEPaiOuMae(IDMatricula As Integer, IDAluno As Integer, EEMae As Boolean)
 
 
         Dim Query As String = ""

@@ -182,14 +182,14 @@ Public Class HorariosService
             End If
         End If
 
-        Dim wq = DAL.DB.Select(DAL.HorarioData.Columns.Pk_HorarioDatas, DAL.HorarioData.Columns.Data, DAL.HorarioData.Columns.TempoLectivo, DAL.HorarioData.Columns.Fk_OfertaTurno, DAL.HorarioData.Columns.Fk_Sala, DAL.HorarioData.Columns.Fk_OfertaCurricular) _
+        Dim query = DAL.DB.Select(DAL.HorarioData.Columns.Pk_HorarioDatas, DAL.HorarioData.Columns.Data, DAL.HorarioData.Columns.TempoLectivo, DAL.HorarioData.Columns.Fk_OfertaTurno, DAL.HorarioData.Columns.Fk_Sala, DAL.HorarioData.Columns.Fk_OfertaCurricular) _
                                 .From(DAL.HorarioData.Schema) _
                                 .Where(DAL.HorarioData.Columns.Fk_Turma).IsEqualTo(idTurma) _
                                 .And(DAL.HorarioData.Columns.Data).In(datas)
         If dataFiltro.HasValue Then
-            wq.And(DAL.HorarioData.ModifiedOnColumn.QualifiedName).IsGreaterThanOrEqualTo(dataFiltro.Value)
+            query.And(DAL.HorarioData.ModifiedOnColumn.QualifiedName).IsGreaterThanOrEqualTo(dataFiltro.Value)
         End If
-        Dim ds = wq.OrderAsc(DAL.HorarioData.Columns.Data) _
+        Dim ds = query.OrderAsc(DAL.HorarioData.Columns.Data) _
                                 .ExecuteDataSet
 
 

@@ -166,16 +166,16 @@ Namespace Services
 
 
             '1.1. Salas para Examese seus parametrops
-            Dim esqala As List(Of SalaNoExame) = (From se As SalaNoExame In New SalaNoExameCollection().Where(SalaNoExame.Columns.Fk_ExameRecuperacao,
+            Dim salasNoExame As List(Of SalaNoExame) = (From se As SalaNoExame In New SalaNoExameCollection().Where(SalaNoExame.Columns.Fk_ExameRecuperacao,
                     exames.Pk_ExameRecuperacao).Load() Select se).ToList()
-            If esqala.Count = 0 Then Return lista
+            If salasNoExame.Count = 0 Then Return lista
 
             Dim salas = (From s As SalaParaExame In New SalaParaExameCollection().Where(SalaParaExame.Columns.Pk_SalaParaExame,
-                                                                                    Comparison.In, esqala.Distinct(SalaNoExame.Columns.Fk_SalaParaExame)).Load()
+                                                                                    Comparison.In, salasNoExame.Distinct(SalaNoExame.Columns.Fk_SalaParaExame)).Load()
                          Select s).ToList()
 
 
-            For Each salaEx As SalaNoExame In esqala
+            For Each salaEx As SalaNoExame In salasNoExame
                 Dim dt As New DataTable
                 dt.Columns.Add("Numero", GetType(Integer))
                 dt.Columns.Add("Nome", GetType(String))

@@ -19,7 +19,7 @@ Partial Public Class ImpressoesServicesNew
     ''' and lSit lists the situations to keep.
     ''' </summary>
     Public Function DaListaAvaliacoesAlunos(disc As DALDTOs.DTODisciplinaParaImpressao, idTurma As Integer, porTurma As Boolean, periodo As Integer, anoLectivo As Integer, inicio As Date, fim As Date, nOrdem As Boolean, lSit As List(Of Integer)) As DataTable
-        Dim ajm As New UtilService
+        Dim util As New UtilService
         ' This changes the caller's list, so situation 4 always passes the filter below. Each call
         ' with the same list adds another 4, which Contains does not notice.
         lSit.Add(4) 'Anulada
@@ -53,7 +53,7 @@ Partial Public Class ImpressoesServicesNew
 
         ' Each element is one batch of student ids, used as one IN list per query in the loops
         ' below.
-        Dim idsAlunosAll = ajm.GetSplitList(Of Integer)(dtTurma.Distinct(DAL.Matricula.Columns.Fk_Aluno).ToList)
+        Dim idsAlunosAll = util.GetSplitList(Of Integer)(dtTurma.Distinct(DAL.Matricula.Columns.Fk_Aluno).ToList)
         Dim idsMatriculas As List(Of Integer) = dtTurma.Distinct(DAL.Matricula.Columns.Pk_Matricula)
 
         'Faltas
@@ -72,7 +72,7 @@ Partial Public Class ImpressoesServicesNew
                       UtilService.BuildIN(idsMatriculas, "") & " AND " & DAL.LinhaMatriculaFaltum.Columns.DataFalta & " >= CONVERT(DATETIME, '" & inicio.ToString("dd-MM-yyyy") & "', 105) AND " & DAL.LinhaMatriculaFaltum.Columns.DataFalta & " <= CONVERT(DATETIME, '" & fim.ToString("dd-MM-yyyy") & "', 105) AND " & DAL.OfertaCurricular.Columns.Fk_MatrizCurricular & " = " & disc.IDMatriz &
                       " GROUP BY " & DAL.LinhaMatricula.Columns.Fk_Matricula
         ' Columns are Fk_Matricula and the unnamed count.
-        Dim dtFalta As DataTable = ajm.GetDataSet(ConnString.SubsonicProviderHelpers.Recorrente, falta_qry).Tables(0)
+        Dim dtFalta As DataTable = util.GetDataSet(ConnString.SubsonicProviderHelpers.Recorrente, falta_qry).Tables(0)
 
         Dim lHabilitacoes As New List(Of DAL.HabilitacoesRecorrente)
         For Each splitListAlunos In idsAlunosAll
@@ -82,7 +82,7 @@ Partial Public Class ImpressoesServicesNew
             .ExecuteAsCollection(Of DAL.HabilitacoesRecorrenteCollection).GetList())
 
         Next
-        Dim idsHabRecorrente = ajm.GetSplitList(Of Integer)(lHabilitacoes.Distinct(DAL.HabilitacoesRecorrente.Columns.Pk_HabilitacoesRecorrente).ToList)
+        Dim idsHabRecorrente = util.GetSplitList(Of Integer)(lHabilitacoes.Distinct(DAL.HabilitacoesRecorrente.Columns.Pk_HabilitacoesRecorrente).ToList)
 
         Dim lHabDisciplinas As New List(Of DAL.HabilitacoesRecorrenteDisciplina)
         For Each splitListHab In idsHabRecorrente
@@ -90,7 +90,7 @@ Partial Public Class ImpressoesServicesNew
                                   .Where(DAL.HabilitacoesRecorrenteDisciplina.Columns.Fk_HabilitacoesRecorrente).In(splitListHab) _
                                   .ExecuteAsCollection(Of DAL.HabilitacoesRecorrenteDisciplinaCollection).GetList())
         Next
-        Dim idsHabRecorrenteDisciplinas = ajm.GetSplitList(Of Integer)(lHabDisciplinas.Distinct(DAL.HabilitacoesRecorrenteDisciplina.Columns.Pk_HabilitacoesRecorrenteDisciplinas).ToList)
+        Dim idsHabRecorrenteDisciplinas = util.GetSplitList(Of Integer)(lHabDisciplinas.Distinct(DAL.HabilitacoesRecorrenteDisciplina.Columns.Pk_HabilitacoesRecorrenteDisciplinas).ToList)
 
         Dim lHabModulos As New List(Of DAL.HabilitacoesRecorrenteDisciplinasModulo)
         For Each splitListHabDesc In idsHabRecorrenteDisciplinas

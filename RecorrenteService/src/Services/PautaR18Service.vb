@@ -302,19 +302,19 @@ Public Class PautaR18Service
             ' This is the DataSituacao of the first row for this enrolment, not of the line that
             ' set the status. The CDate calls below read this day-first text using the current
             ' culture.
-            Dim strDatazz = mtrc.First.Try(LinhaMatricula.Columns.DataSituacao, New Date(1900, 1, 1)).To_ddmmyyyy_ZeroPadded()
+            Dim strDataSituacao = mtrc.First.Try(LinhaMatricula.Columns.DataSituacao, New Date(1900, 1, 1)).To_ddmmyyyy_ZeroPadded()
             ' Only one note is written, in this priority: TR, AM, EF, MT.
-            If averbou AndAlso CDate(strDatazz) <= fimDoPeriodo Then
-                If DescData = "" Then DescData = " - " & strDatazz
+            If averbou AndAlso CDate(strDataSituacao) <= fimDoPeriodo Then
+                If DescData = "" Then DescData = " - " & strDataSituacao
                 l.Add("TR " & DescData)
-            ElseIf (ehAnulacao AndAlso CDate(strDatazz) <= fimDoPeriodo) Then
-                If DescData = "" Then DescData = " - " & strDatazz
+            ElseIf (ehAnulacao AndAlso CDate(strDataSituacao) <= fimDoPeriodo) Then
+                If DescData = "" Then DescData = " - " & strDataSituacao
                 l.Add("AM " & DescData)
-            ElseIf (ehExcluidoPorFaltas AndAlso CDate(strDatazz) <= fimDoPeriodo) Then
-                If DescData = "" Then DescData = " - " & strDatazz
+            ElseIf (ehExcluidoPorFaltas AndAlso CDate(strDataSituacao) <= fimDoPeriodo) Then
+                If DescData = "" Then DescData = " - " & strDataSituacao
                 l.Add("EF " & DescData)
-            ElseIf (ehMT AndAlso CDate(strDatazz) <= fimDoPeriodo) Then
-                If DescData = "" Then DescData = " - " & strDatazz
+            ElseIf (ehMT AndAlso CDate(strDataSituacao) <= fimDoPeriodo) Then
+                If DescData = "" Then DescData = " - " & strDataSituacao
                 l.Add("MT " & DescData)
             Else
                 l.Add("")

@@ -76,8 +76,8 @@ Namespace Services
         Dim e As New Entidade
         e.LoadAluno(CInt(row("IDAluno")))
         ' A row with no option group gives 0, which is passed on to the situation lookup as is.
-        Dim mso As Integer = row.Try(MatrizCurricular.Columns.Fk_GrupoOpcaoDisciplinar, 0)
-        Dim sit As Integer = SituacaoModuloService.GetSitacao(CInt(row("IDAluno")), IDDisciplina, mso, t.Fk_Ano, periodo)
+        Dim idGrupoOpcao As Integer = row.Try(MatrizCurricular.Columns.Fk_GrupoOpcaoDisciplinar, 0)
+        Dim sit As Integer = SituacaoModuloService.GetSitacao(CInt(row("IDAluno")), IDDisciplina, idGrupoOpcao, t.Fk_Ano, periodo)
         Dim strSit As String = CStr(row("Situacao"))
         ' The Integer is tested as a Boolean, so any non-zero situation from the module service
         ' replaces the enrolment abbreviation. Zero keeps the abbreviation from the query.
@@ -143,7 +143,7 @@ Namespace Services
 
       For Each row As DataRow In ds.Tables(0).Rows
 
-        Dim mte As New Disciplina(CInt(row("FK_Disciplina")))
+        Dim objDisciplina As New Disciplina(CInt(row("FK_Disciplina")))
         Dim hora As String = ""
         ' The time is taken from the text form of Data, after the first space. For example, a
         ' value whose text is a date followed by 10:30:00 gives hora "10:30:00". With no space,
@@ -158,7 +158,7 @@ Namespace Services
 
 
         ListaPerfis.Add(New DTOComportamentoAlunoMatricula(CInt(row("Pk_MatriculaComportamentoAluno")), CInt(row("Fk_Matricula")), CStr(row("Comportamento")), CInt(row("Grau")),
-                                                           UtilService.CDateMinha(CStr(row("Data")), True), hora, IDProfessor, If(P Is Nothing, "", P.NomeReduzido), CInt(row("FK_Disciplina")), mte.NomeExtenso))
+                                                           UtilService.CDateMinha(CStr(row("Data")), True), hora, IDProfessor, If(P Is Nothing, "", P.NomeReduzido), CInt(row("FK_Disciplina")), objDisciplina.NomeExtenso))
       Next
 
 
