@@ -286,7 +286,7 @@ Namespace Services
 
             For Each row As DataRow In dt.Rows
                 Dim fkDisciplina = CType(row(ExameRecuperacao.Columns.Fk_Disciplina), Integer)
-                Dim fkGrupoOpcaoDisciplinar = CType(row.Try(ExameRecuperacao.Columns.Fk_GrupoOpcaoDisciplinar, 0), Integer)
+                Dim fkGrupoOpcaoDisciplinar = row.Try(ExameRecuperacao.Columns.Fk_GrupoOpcaoDisciplinar, 0)
                 Dim fkModulo = CType(row(ExameRecuperacao.Columns.IDsModulos), Integer)
 
                 Dim fkAluno = CType(row(InscricaoExame.Columns.Fk_Aluno), Integer)

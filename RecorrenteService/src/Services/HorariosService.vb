@@ -241,7 +241,7 @@ Public Class HorariosService
                 Dim rows As DataRow() = ds.Tables(0).Select(DAL.HorarioData.Columns.TempoLectivo & " = " & i & " AND " & DAL.HorarioData.Columns.Data & " = #" & datas(index).Month & "/" & datas(index).Day & "/" & datas(index).Year & "#")
                 If rows.Count = 0 Then
                     Dim horarioSemanal As New DALDTOs.DTOHorarioSemanal
-                    Dim tempo = CInt(i)
+                    Dim tempo = i
 
                     If Not dic.ContainsKey(tempo) Then
                         dic(tempo) = New DALDTOs.DTOHorarioSemanal

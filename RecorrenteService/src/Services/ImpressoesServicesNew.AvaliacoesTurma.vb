@@ -327,7 +327,7 @@ Partial Public Class ImpressoesServicesNew
     ''' match. An enrolment with no lines also returns True (0 = 0).
     ''' </summary>
     Private Function EExcluidoPorFaltasAverbamento(ByVal idMatricula As Integer, ByVal DataReferencia As Date) As Boolean
-        Dim lm As List(Of LinhaMatricula) = (DirectCast(New LinhaMatriculaCollection().Where(LinhaMatricula.Columns.Fk_Matricula, idMatricula).Load, LinhaMatriculaCollection)).GetList
+        Dim lm As List(Of LinhaMatricula) = New LinhaMatriculaCollection().Where(LinhaMatricula.Columns.Fk_Matricula, idMatricula).Load.GetList
         Dim rlm As List(Of LinhaMatricula) = lm.FindAll(Function(x) x.DataSituacao = DataReferencia)
         Return lm.Count = rlm.Count
     End Function
@@ -337,7 +337,7 @@ Partial Public Class ImpressoesServicesNew
     ''' AM. Zero lines also returns True.
     ''' </summary>
     Private Function EAnulacaoAverbamento(ByVal idMatricula As Integer, ByVal DataReferencia As Date) As Boolean
-        Dim lm As List(Of LinhaMatricula) = (DirectCast(New LinhaMatriculaCollection().Where(LinhaMatricula.Columns.Fk_Matricula, idMatricula).Load, LinhaMatriculaCollection)).GetList
+        Dim lm As List(Of LinhaMatricula) = New LinhaMatriculaCollection().Where(LinhaMatricula.Columns.Fk_Matricula, idMatricula).Load.GetList
         Dim rlm As List(Of LinhaMatricula) = lm.FindAll(Function(x) x.DataSituacao = DataReferencia And (x.Fk_SituacaoMatricula = 2))
         Return lm.Count = rlm.Count
     End Function

@@ -149,7 +149,7 @@ Public Class MISIService
 
                     Dim Escola = New TipologiaEscolaMISI(TransfDef.Fk_TipologiaEscolaMISI)
 
-                    ImpSituacao = CodSituac & "#" & DataSituac & "#" & TransfDef.NomeEscola & "#" & CStr(Escola.CodigoMISI)
+                    ImpSituacao = CodSituac & "#" & DataSituac & "#" & TransfDef.NomeEscola & "#" & Escola.CodigoMISI
                     Exit For
 
                 Case 1

@@ -481,7 +481,7 @@ Namespace Services
             Return New OfertaTurnoCollection().Where(OfertaTurno.Columns.Fk_OfertaCurricular, idOferta).Load.Count
         End Function
         Public Function DaFKAnoDaTurma(idTurma As Integer) As Integer
-            Return DirectCast(New Turma(idTurma), Turma).Fk_Ano
+            Return New Turma(idTurma).Fk_Ano
         End Function
 
         Public Sub AlteraCargaHoraria(idOfertaCurricular As Integer, tempos As Integer)
