@@ -38,7 +38,6 @@ Public Class GestorAvaliacoes
     Dim lVistas As New HashSet(Of Integer)
 
     For Each dr As DataRow In dt.Rows
-      Dim IDAluno As Integer = Data.DataRows.Try(dr, Matricula.Columns.Fk_Aluno, 0)
       Dim IdLinhaMatricula As Integer = Data.DataRows.Try(dr, LinhaMatricula.Columns.Pk_LinhaMatricula, 0)
       Dim IDModuloLinhaMatricula As Integer = Data.DataRows.Try(dr, LinhaMatriculaModulo.Columns.Pk_LinhaMatriculaModulo, 0)
       Dim IDModulo As Integer = Data.DataRows.Try(dr, LinhaMatriculaModulo.Columns.Fk_Modulo, nModulo)

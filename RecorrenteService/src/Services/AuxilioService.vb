@@ -15,8 +15,7 @@ Public Class AuxilioService
 
     Public Function DaListaDisciplinasDaTurma(idTurma As Integer) As DataTable
         ' DISTINCT lists a curriculum entry once even when the class offers it several times.
-        Dim dt As DataTable = DB.Select("DISTINCT " & MatrizCurricular.Columns.Pk_MatrizCurricular & " AS ID", Disciplina.Columns.NomeExtenso & " AS Disciplina").From(MatrizCurricular.Schema).InnerJoin(OfertaCurricular.Fk_MatrizCurricularColumn, MatrizCurricular.Pk_MatrizCurricularColumn).InnerJoin(Disciplina.Pk_DisciplinaColumn, MatrizCurricular.Fk_DisciplinaColumn).Where(OfertaCurricular.Columns.Fk_Turma).IsEqualTo(idTurma).ExecuteDataSet().Tables(0)
-        Return dt
+        Return DB.Select("DISTINCT " & MatrizCurricular.Columns.Pk_MatrizCurricular & " AS ID", Disciplina.Columns.NomeExtenso & " AS Disciplina").From(MatrizCurricular.Schema).InnerJoin(OfertaCurricular.Fk_MatrizCurricularColumn, MatrizCurricular.Pk_MatrizCurricularColumn).InnerJoin(Disciplina.Pk_DisciplinaColumn, MatrizCurricular.Fk_DisciplinaColumn).Where(OfertaCurricular.Columns.Fk_Turma).IsEqualTo(idTurma).ExecuteDataSet().Tables(0)
     End Function
 
     Public Function DaTurmaParaAuxilioMT(anoLectivo As Integer) As DataTable

@@ -17,7 +17,6 @@ Namespace Services
         Implements IAvaliacaoERecup
 
         Public Function CarregaAlunosMatriculadosExame(ByVal disciplina As String, ByVal modulo As String, ByVal nomeEpoca As String, ByVal ano As Integer) As List(Of DTOAvaliacaoInscricoesERecuperacao) Implements IAvaliacaoERecup.CarregaAlunosMatriculadosExame
-            Dim util As New UtilService
 
             Dim lDtoAvaliacaoERecup As New List(Of DTOAvaliacaoInscricoesERecuperacao)
 

@@ -241,8 +241,7 @@ Namespace Services
             ' Returns early so the student query never runs with an empty key list.
             If alunosIds.Count = 0 Then Return New List(Of DALIDENT.IdentAluno)
 
-            Dim alunos = New DALIDENT.IdentAlunoCollection().Where(DALIDENT.IdentAluno.Columns.Pk_IdentAluno, SubSonic.Comparison.In, alunosIds).Load.GetList
-            Return alunos
+            Return New DALIDENT.IdentAlunoCollection().Where(DALIDENT.IdentAluno.Columns.Pk_IdentAluno, SubSonic.Comparison.In, alunosIds).Load.GetList
         End Function
 
         ''' <summary>

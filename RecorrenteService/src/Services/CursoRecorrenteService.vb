@@ -77,7 +77,6 @@ Namespace Services
                 Dim idA = d.Fk_Disciplina
                 Dim idG = d.Fk_GrupoOpcaoDisciplina
                 Dim pkHabDisc = d.Pk_HabilitacoesRecorrenteDisciplinas
-                Dim idComponente = d.Fk_Componente
 
                 ' A discipline counts as enrolled only when discipline and option group both match
                 ' a line of this enrolment. Otherwise the line key and shift number stay 0.
@@ -289,7 +288,6 @@ Namespace Services
             For Each dto In lDTOM
                 Dim idd = dto.FK_Disciplina
                 Dim idg = dto.FK_GrupoOpcaoDisciplinar
-                Dim idcpp = dto.FK_Componente
 
                 'nao adiciona porque ja foi adicionada
 

@@ -296,7 +296,6 @@ Public Class CursoServiceNew
     Public Function DaTotalTemposDisciplinaTurma(IDTurma As Integer, IDDisciplina As Integer, ValorFormulaParaMinutosTempoLectivo As Double, TotalFaltasPorAnoLectivo As Boolean, IDEscola As Integer) As Double
 
         Dim TempoMat As Double = 0
-        Dim servicoTurma As New TurmaService
         Dim dsMatrizCurricular As DataSet
 
         ' The sum covers every offer of the class whose matrix has this subject, so a subject in

@@ -69,7 +69,6 @@ Public Class ENESService
         Dim Uts As New UtilService
         Dim Exportar As String = ""
         Dim Lst As New List(Of String)
-        Dim ListaComExportar As New List(Of String)
 
         For Each ROWAluno As DTOProcuraAlunos In lista
 

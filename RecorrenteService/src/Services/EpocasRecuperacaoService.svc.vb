@@ -79,8 +79,7 @@ Public Class EpocasRecuperacaoService
     ''' activating.
     ''' </summary>
     Public Function CarregaEpocaActiva() As EpocaRecuperacao Implements IEpocasDeRecuperacao.CarregaEpocaActiva
-        Dim epoca As EpocaRecuperacao = New EpocaRecuperacao(EpocaRecuperacao.Columns.Activo, True)
-        Return epoca
+        Return New EpocaRecuperacao(EpocaRecuperacao.Columns.Activo, True)
     End Function
 
     ''' <summary>

@@ -76,8 +76,7 @@ Public Class HabilitacoesServiceNew
     ''' Only courses with CursoOficial = 1 are offered.
     ''' </summary>
     Function DaCurriculosParaHabilitacoes() As CursoCollection
-        Dim lCursos = New CursoCollection().Where(Curso.Columns.CursoOficial, 1).Load()
-        Return lCursos
+        Return New CursoCollection().Where(Curso.Columns.CursoOficial, 1).Load()
     End Function
 
     ''' <summary>

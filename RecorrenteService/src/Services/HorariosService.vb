@@ -100,8 +100,6 @@ Public Class HorariosService
 
     Public Function DaListaDisciplinasPorTurmaParaHorario(IDTurma As Integer) As List(Of DALDTOs.DTOHorarioDisciplina)
 
-        Dim turmasSrv As New TurmaService
-        Dim cursosSrv As New CursoService
         Dim Lista As New List(Of DALDTOs.DTOHorarioDisciplina)
 
         Dim LReg As New List(Of String)

@@ -178,8 +178,7 @@ Public Class ImagensService
             If oImage.Width < maxLarguraTamanho Then
                 Return imgToResize
             Else
-                Dim resizedBytes = ms.ResizeAs(oImage.RawFormat, maxLarguraTamanho, 0)
-                Return resizedBytes
+                Return ms.ResizeAs(oImage.RawFormat, maxLarguraTamanho, 0)
 
             End If
             End Using

@@ -97,7 +97,6 @@ Partial Public Class ImpressoesServicesNew
               .InnerJoin(OfertaCurricular.Pk_OfertaCurricularColumn, OfertaTurno.Fk_OfertaCurricularColumn).BuildSqlStatement
         situacoes &= " Where (" & LinhaMatricula.Columns.Fk_Matricula & " IN " & UtilService.BuildIN(matriculas, "") & ") "
         Dim tsituacao As DataTable = _UtilService.GetDataSet(SubSonicHelper.ConnString.SubsonicProviderHelpers.Recorrente, situacoes).Tables(0)
-        Dim tsituacaoL As List(Of Integer) = tsituacao.Distinct(LinhaMatricula.Columns.Pk_LinhaMatricula)
 
         '----------------------------------
         Dim lNotasLinhasM As DataTable = DB.Select(LinhaMatricula.Columns.Fk_Matricula, _

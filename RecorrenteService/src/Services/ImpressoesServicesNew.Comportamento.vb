@@ -59,7 +59,6 @@ Namespace Services
             ' are matched in memory instead of by one lookup per row.
             Dim lProfes As List(Of Professor) = New ProfessorCollection().Where(Professor.Columns.Pk_Professor, Comparison.In, lID).Load().GetList()
 
-            Dim uServ As New UtilService
 
             For Each row As DataRow In ds.Tables(0).Rows
                 Dim al As IdentAluno = New IdentAluno(CType(row("FK_Aluno"), Integer))

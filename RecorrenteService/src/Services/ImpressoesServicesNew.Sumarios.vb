@@ -118,7 +118,6 @@ Partial Public Class ImpressoesServicesNew
         Dim DicAlunos As New Dictionary(Of Integer, Integer)
         Dim DicTemTurnos As New Dictionary(Of Integer, Boolean)
         Dim DicOfertasTurno As New Dictionary(Of Integer, Integer)
-        Dim DicProfessoresSumarios As New Dictionary(Of Integer, Integer)
 
         For Each drw As DataRow In ds.Tables(0).Rows
 

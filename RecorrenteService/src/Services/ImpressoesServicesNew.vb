@@ -216,7 +216,6 @@ Partial Public Class ImpressoesServicesNew
             Dim listaNumPauta As New List(Of Integer)
             Dim listaFotos As New List(Of Byte())
             Dim listaNomes As New List(Of String)
-            Dim listaCaraterEstudo As New List(Of String)
 
             For j As Integer = i To i + 5
                 If j <= lista.Count - 1 Then

@@ -79,7 +79,6 @@ Public Class MatriculaService
         Dim lista = DataTables.Distinct(ds, Matricula.Columns.Pk_Matricula)
 
         ' numeros de lms
-        Dim lLinhas = DataTables.Distinct(ds, LinhaMatricula.Columns.Pk_LinhaMatricula)
 
         ' obter numeros de alunos
         Dim lAlunos = DataTables.Distinct(ds, Matricula.Columns.Fk_Aluno)
@@ -1542,7 +1541,6 @@ Public Class MatriculaService
 
 
         ' numeros de linha
-        Dim lLinhas = DataTables.Distinct(ds, LinhaMatricula.Columns.Pk_LinhaMatricula)
 
         ' informes do aluno
         Dim dadosAluno As New IdentAluno(linhaMat.Fk_Aluno)

@@ -170,7 +170,6 @@ Namespace Services
     Public Function DaDadosAgendaProfessorDia(Dia As Date, IDTurma As Integer, IDEscola As Integer, AnoLectivo As Integer) As List(Of DTOAgendaProfessor)
 
 
-      Dim asd As New AnoLectivoService
 
       Dim ListaAgenda As New List(Of DTOAgendaProfessor)
       Dim strSql As String = DB.Select(ProfessorAgenda.Columns.Descricao,
@@ -277,7 +276,6 @@ Namespace Services
     ''' </summary>
     Public Sub GravaNumeracaoSumarios(DataInicio As DateTime, DataFim As DateTime, IDProfessor As Integer, ListaIDOfertaTurno As List(Of Integer), IDDisciplina As Integer, IDTurma As Integer)
 
-      Dim psa As New List(Of DTOsumariosAnteriores)
       Dim strIN As String = UtilService.BuildIN(ListaIDOfertaTurno, "")
       Dim strSql As String = DB.Select(ProfessorSumario.Columns.Pk_ProfessorSumario,
                    ProfessorSumario.Columns.DataSumario,

@@ -170,7 +170,6 @@ Partial Public Class ProfessorService
     Public Function DaListaProfessores(ByVal IDEscola As Integer) As List(Of RecorrenteService.DALDTOs.DTOProfessores)
         Dim rt As New List(Of RecorrenteService.DALDTOs.DTOProfessores)
 
-        Dim util As UtilService = New UtilService
         Dim l As List(Of GalmelioDal.DALIDENT.Professor) = _
             New ProfessorCollection() _
                 .Where(Professor.Columns.Apagado, False) _

@@ -34,7 +34,6 @@ Public Class Sige3Service_36
     ''' Returns the first group of the student type, or 0 if there is none.
     ''' </summary>
     Private Function DaIDGrupoAlunosSige(ws As SIGE3WebServiceSoap) As Integer
-        Dim grList As New List(Of WSUtilizadorGrupo)
         For Each o In ws.GetAllGrupo
             If o.Tipo = UtilizadorGrupoTipos.aluno Then
                 Return o.ID

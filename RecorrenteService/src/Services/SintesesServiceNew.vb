@@ -90,8 +90,7 @@ Public Class SintesesServiceNew
             Return 0
         End If
         ' Only the first matching grade row is read, and a null Nota becomes 0.
-        Dim nota As Integer = dtNota.Rows(0).Try(HabilitacoesRecorrenteDisciplinasModulo.Columns.Nota, 0)
-        Return nota
+        Return dtNota.Rows(0).Try(HabilitacoesRecorrenteDisciplinasModulo.Columns.Nota, 0)
     End Function
 
 
