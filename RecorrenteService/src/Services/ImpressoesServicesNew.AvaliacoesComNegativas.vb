@@ -156,7 +156,7 @@ Partial Public Class ImpressoesServicesNew
             ' A line in situation 10 is dropped only when its situation date is on or before fim;
             ' one dated after fim stays in the report. Lines in any other situation always
             ' continue.
-            If pSit <> 10 OrElse dtSit.Date > fim.Date Then
+            If pSit <> Enumerados.SituacaoLinhaMatricula.MT OrElse dtSit.Date > fim.Date Then
 
 
                 Dim dAl As GalmelioDal.DALIDENT.IdentAluno = lA.Find(Function(dl As DALIDENT.IdentAluno) dl.Pk_IdentAluno = pIdAluno)
@@ -634,22 +634,22 @@ Partial Public Class ImpressoesServicesNew
                                 ' A status code replaces the grade only when the situation date is
                                 ' on or before fim; a later status date leaves the grade in place.
                                 ' pSit holds a single value, so at most one of these four applies.
-                                If pSit = 2 AndAlso dtSit.Date <= fim.Date Then
+                                If pSit = Enumerados.SituacaoLinhaMatricula.Anulada AndAlso dtSit.Date <= fim.Date Then
                                     classificacao = "AM"
                                 End If
 
-                                If pSit = 3 AndAlso dtSit.Date <= fim.Date Then
+                                If pSit = Enumerados.SituacaoLinhaMatricula.Transferida AndAlso dtSit.Date <= fim.Date Then
                                     classificacao = "TR"
                                 End If
 
-                                If pSit = 4 AndAlso dtSit.Date <= fim.Date Then
+                                If pSit = Enumerados.SituacaoLinhaMatricula.ExcluidoFaltas AndAlso dtSit.Date <= fim.Date Then
                                     classificacao = "EF"
                                 End If
 
                                 ' Lines that started in situation 10 with dtSit <= fim were
                                 ' dropped at the top. So this code only appears for a line in
                                 ' situation 8 or 9 that took situation 10 from its module row.
-                                If pSit = 10 AndAlso dtSit.Date <= fim.Date Then
+                                If pSit = Enumerados.SituacaoLinhaMatricula.MT AndAlso dtSit.Date <= fim.Date Then
                                     classificacao = "MT"
                                 End If
 

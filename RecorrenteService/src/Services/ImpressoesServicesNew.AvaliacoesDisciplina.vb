@@ -124,7 +124,7 @@ Partial Public Class ImpressoesServicesNew
             Dim fk_aluno = a_au.Fk_Aluno
             ' This is checked against the enrolment's own situation before any module data is
             ' read. A module situation therefore cannot keep these rows.
-            If a_au.situacao = 10 AndAlso a_au.dataSituacao.Date <= fim.Date Then Continue For
+            If a_au.situacao = Enumerados.SituacaoLinhaMatricula.MT AndAlso a_au.dataSituacao.Date <= fim.Date Then Continue For
             ' Every student in dtTurma is expected to have an IdentAluno row. aluno is read for
             ' its name without a Nothing check.
             Dim aluno As GalmelioDal.DALIDENT.IdentAluno = lAlunos.Find(Function(x) x.PkIdentAluno = fk_aluno)
@@ -589,9 +589,9 @@ Partial Public Class ImpressoesServicesNew
 
             ' These labels replace the grade, including any code, when the situation date is on or
             ' before fim. The three situations differ, so at most one label applies.
-            If a_au.situacao = 2 AndAlso a_au.dataSituacao.Date <= fim.Date Then Nt = "AM"
-            If a_au.situacao = 3 AndAlso a_au.dataSituacao.Date <= fim.Date Then Nt = "TR"
-            If a_au.situacao = 4 AndAlso a_au.dataSituacao.Date <= fim.Date Then Nt = "EF"
+            If a_au.situacao = Enumerados.SituacaoLinhaMatricula.Anulada AndAlso a_au.dataSituacao.Date <= fim.Date Then Nt = "AM"
+            If a_au.situacao = Enumerados.SituacaoLinhaMatricula.Transferida AndAlso a_au.dataSituacao.Date <= fim.Date Then Nt = "TR"
+            If a_au.situacao = Enumerados.SituacaoLinhaMatricula.ExcluidoFaltas AndAlso a_au.dataSituacao.Date <= fim.Date Then Nt = "EF"
 
 
             ' Values go in the column order declared at the top.

@@ -337,7 +337,7 @@ Partial Public Class ImpressoesServicesNew
     ''' </summary>
     Private Function EAnulacaoAverbamento(ByVal idMatricula As Integer, ByVal DataReferencia As Date) As Boolean
         Dim lm As List(Of LinhaMatricula) = New LinhaMatriculaCollection().Where(LinhaMatricula.Columns.Fk_Matricula, idMatricula).Load.GetList
-        Dim rlm As List(Of LinhaMatricula) = lm.FindAll(Function(x) x.DataSituacao = DataReferencia And (x.Fk_SituacaoMatricula = 2))
+        Dim rlm As List(Of LinhaMatricula) = lm.FindAll(Function(x) x.DataSituacao = DataReferencia And (x.Fk_SituacaoMatricula = Enumerados.SituacaoLinhaMatricula.Anulada))
         Return lm.Count = rlm.Count
     End Function
 

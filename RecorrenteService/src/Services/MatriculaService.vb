@@ -1638,7 +1638,7 @@ Public Class MatriculaService
                       ).Load)
 
         For Each linha In linhas
-            linha.Fk_SituacaoMatricula = 10
+            linha.Fk_SituacaoMatricula = Enumerados.SituacaoLinhaMatricula.MT
             linha.DataSituacao = data
         Next
         linhas.BatchSave()
@@ -1718,7 +1718,7 @@ Public Class MatriculaService
         ' actualizar situacao
         Dim linhas = New LinhaMatriculaCollection().Where(LinhaMatricula.Columns.Fk_Matricula, pkMatricula).Load
         For Each linha In linhas
-            linha.Fk_SituacaoMatricula = 3
+            linha.Fk_SituacaoMatricula = Enumerados.SituacaoLinhaMatricula.Transferida
         Next
 
         linhas.BatchSave()

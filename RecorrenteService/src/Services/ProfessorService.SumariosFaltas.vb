@@ -74,7 +74,7 @@ Partial Public Class ProfessorService
                        InnerJoin(OfertaTurno.Pk_OfertaTurnoColumn, ProfessorTurno.Fk_OfertaTurnoColumn).
                        InnerJoin(OfertaCurricular.Pk_OfertaCurricularColumn, OfertaTurno.Fk_OfertaCurricularColumn).
                        InnerJoin(MatrizCurricular.Pk_MatrizCurricularColumn, OfertaCurricular.Fk_MatrizCurricularColumn).
-                       Where(ProfessorTurno.Columns.Fk_Professor).IsEqualTo(IDProfessor).And(ProfessorTurno.Columns.Activo).IsEqualTo(1).
+                       Where(ProfessorTurno.Columns.Fk_Professor).IsEqualTo(IDProfessor).And(ProfessorTurno.Columns.Activo).IsEqualTo(Activo.Sim).
                        And(OfertaCurricular.Columns.Fk_Turma).IsEqualTo(IDTurma).
                        And(MatrizCurricular.Columns.Fk_Disciplina).IsEqualTo(IDDisciplina).
                        ExecuteDataSet()
@@ -90,7 +90,7 @@ Partial Public Class ProfessorService
                        InnerJoin(OfertaTurno.Pk_OfertaTurnoColumn, ProfessorTurno.Fk_OfertaTurnoColumn).
                        InnerJoin(OfertaCurricular.Pk_OfertaCurricularColumn, OfertaTurno.Fk_OfertaCurricularColumn).
                        InnerJoin(MatrizCurricular.Pk_MatrizCurricularColumn, OfertaCurricular.Fk_MatrizCurricularColumn).
-                       Where(ProfessorTurno.Columns.Fk_Professor).IsEqualTo(IDProfessor).And(ProfessorTurno.Columns.Activo).IsEqualTo(1).
+                       Where(ProfessorTurno.Columns.Fk_Professor).IsEqualTo(IDProfessor).And(ProfessorTurno.Columns.Activo).IsEqualTo(Activo.Sim).
                        And(OfertaCurricular.Columns.Fk_Turma).IsEqualTo(IDTurma).
                        And(MatrizCurricular.Columns.Fk_Disciplina).IsEqualTo(IDDisciplina).And(OfertaTurno.Columns.Pk_OfertaTurno).IsEqualTo(IDOfertaTurno).
                        ExecuteDataSet()

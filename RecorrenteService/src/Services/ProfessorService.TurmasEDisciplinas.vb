@@ -99,7 +99,7 @@ Partial Public Class ProfessorService
     Public Function DaListaTurmasProfessorActivo(IDProfessor As Integer, AnoLectivo As Integer) As DataSet Implements IProfessorService.DaListaTurmasProfessorActivo
         Dim ds As New DataSet
 
-        ' Activo is grouped as well, and the Where below keeps only value 1, so each class appears
+        ' Activo is grouped as well, and the Where below keeps only Activo.Sim, so each class appears
         ' once.
         ds = DB.Select(New Aggregate(Turma.Pk_TurmaColumn, "IDTurma", AggregateFunction.GroupBy), New Aggregate(Turma.DesignacaoColumn, "Turma", AggregateFunction.GroupBy), New Aggregate(NomeAnoEscolar.DesignacaoColumn, "Ano", AggregateFunction.GroupBy), New Aggregate(ProfessorTurno.Fk_ProfessorColumn, AggregateFunction.GroupBy), New Aggregate(Turma.AnoLectivoColumn, AggregateFunction.GroupBy), New Aggregate(ProfessorTurno.ActivoColumn, AggregateFunction.GroupBy)).From(ProfessorTurno.Schema) _
             .InnerJoin(OfertaTurno.Pk_OfertaTurnoColumn, ProfessorTurno.Fk_OfertaTurnoColumn) _
@@ -107,7 +107,7 @@ Partial Public Class ProfessorService
             .InnerJoin(Turma.Pk_TurmaColumn, OfertaCurricular.Fk_TurmaColumn) _
             .InnerJoin(NomeAnoEscolar.Pk_NomeAnoEscolarColumn, Turma.Fk_AnoColumn) _
             .Where(ProfessorTurno.Columns.Fk_Professor).IsEqualTo(IDProfessor) _
-            .And(ProfessorTurno.Columns.Activo).IsEqualTo(1) _
+            .And(ProfessorTurno.Columns.Activo).IsEqualTo(Activo.Sim) _
             .And(Turma.Columns.AnoLectivo).IsEqualTo(AnoLectivo) _
             .ExecuteDataSet()
 
@@ -253,7 +253,7 @@ Partial Public Class ProfessorService
             .InnerJoin(MatrizCurricular.Pk_MatrizCurricularColumn, OfertaCurricular.Fk_MatrizCurricularColumn) _
             .InnerJoin(Disciplina.Pk_DisciplinaColumn, MatrizCurricular.Fk_DisciplinaColumn) _
             .Where(ProfessorTurno.Columns.Fk_Professor).IsEqualTo(IDProfessor) _
-            .And(ProfessorTurno.Columns.Activo).IsEqualTo(1) _
+            .And(ProfessorTurno.Columns.Activo).IsEqualTo(Activo.Sim) _
             .And(OfertaCurricular.Columns.Fk_Turma).IsEqualTo(IDTurma) _
             .ExecuteDataSet()
 
