@@ -50,18 +50,18 @@ Public Class PrintHelper
             ' including subclasses.
             If GetType(IAmReportButton).IsAssignableFrom((CONTROLO.GetType)) Then
                 Dim vb = CONTROLO
-                Dim Label = CType(CONTROLO, IAmReportButton)
+                Dim botaoRelatorio = CType(CONTROLO, IAmReportButton)
                 ' This removes the short name, in parentheses, from the long name. For example,
                 ' short "R02" and long "Faltas (R02)" give "Faltas ". Only the parenthesised form
                 ' is removed, and the space before it stays.
-                Dim Reduzido = Trim("(" + Label.NomeReduzidoRelatorio + ")")
+                Dim Reduzido = Trim("(" + botaoRelatorio.NomeReduzidoRelatorio + ")")
                 Dim Extenso As String
-                If Label.NomeExtensoRelatorio.Contains(Reduzido) Then
-                    Extenso = Replace(Label.NomeExtensoRelatorio, Reduzido, "")
+                If botaoRelatorio.NomeExtensoRelatorio.Contains(Reduzido) Then
+                    Extenso = Replace(botaoRelatorio.NomeExtensoRelatorio, Reduzido, "")
                 Else
-                    Extenso = Label.NomeExtensoRelatorio
+                    Extenso = botaoRelatorio.NomeExtensoRelatorio
                 End If
-                Relats.Add(New Relatorio(Label.NomeReduzidoRelatorio, Extenso, Label, vb.ToString))
+                Relats.Add(New Relatorio(botaoRelatorio.NomeReduzidoRelatorio, Extenso, botaoRelatorio, vb.ToString))
 
             End If
         Next

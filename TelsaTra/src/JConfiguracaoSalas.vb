@@ -63,9 +63,9 @@ Public Class JConfiguracaoSalas
                 ' The answer arrives in a callback: yes saves the typed name, no restores the
                 ' stored one, and both act on the row current at that moment.
                 MyMsg.YN("Esta sala já está a ser utilizada em alguns exames, pretende mesmo alterar o nome?",
-                         AddressOf AlteraNomeDisciplina, AddressOf ResetNome)
+                         AddressOf AlteraNomeSala, AddressOf ResetNome)
             Else
-                AlteraNomeDisciplina()
+                AlteraNomeSala()
             End If
         ElseIf e.ColumnIndex = dgtCkbDisponivel.Index Then
             sala.Disponivel = CBool(DGSalas.CurrentRow.Cells(dgtCkbDisponivel.Name).Value)
@@ -78,7 +78,7 @@ Public Class JConfiguracaoSalas
         DGSalas.CurrentRow.Cells(dgtNomeSala.Name).Value = sala.Designacao
     End Sub
 
-    Private Sub AlteraNomeDisciplina()
+    Private Sub AlteraNomeSala()
         Dim sala As SalaParaExame = DGSalas.CurrentRow.Tag
         Dim novoN As String = DGSalas.CurrentRow.Cells(dgtNomeSala.Name).Value
         sala.Designacao = novoN

@@ -151,16 +151,16 @@ Partial Public Class JEncarregadoEduNew
 
         oEncEducadorDTO.PK_EncarregadoEducacao = pkEncEdu
 
-        Dim do_Namespace_Local As New GalmelioDal.DALMISI.T_Codigos_Postai(oEncEducadorDTO.Fk_CodigoPostal)
+        Dim codigoPostal As New GalmelioDal.DALMISI.T_Codigos_Postai(oEncEducadorDTO.Fk_CodigoPostal)
         Dim _serviçoUtil As New GalmelioServices.GLOBAL_.UtilService
         Dim Parentesco As New GalmelioDal.DALMISI.Parentesco_Misi(oEncEducadorDTO.Tipo)
 
         ' CP4, CP3 and Localidade fall back to "" through TryGetValue. Parentesco is copied as
         ' loaded, with no fallback.
-        oEncEducadorDTO.CP4 = _serviçoUtil.TryGetValue(Of String)(do_Namespace_Local.Codigo, "")
-        oEncEducadorDTO.CP3 = _serviçoUtil.TryGetValue(Of String)(do_Namespace_Local.CP3, "")
+        oEncEducadorDTO.CP4 = _serviçoUtil.TryGetValue(Of String)(codigoPostal.Codigo, "")
+        oEncEducadorDTO.CP3 = _serviçoUtil.TryGetValue(Of String)(codigoPostal.CP3, "")
 
-        oEncEducadorDTO.Localidade = _serviçoUtil.TryGetValue(Of String)(do_Namespace_Local.Localidade, "")
+        oEncEducadorDTO.Localidade = _serviçoUtil.TryGetValue(Of String)(codigoPostal.Localidade, "")
         oEncEducadorDTO.Parentesco = Parentesco.Parentesco
         Return oEncEducadorDTO
     End Function

@@ -145,9 +145,9 @@ Public Class JGamaIPs
             Exit Sub
         End If
 
-        Dim aux_1 As Integer
+        Dim ip_fim As Integer
 
-        If Not Integer.TryParse(Trim(Me.msktxtAte.Text), aux_1) OrElse ip_inicio_final > aux_1 OrElse aux_1 > 255 Then
+        If Not Integer.TryParse(Trim(Me.msktxtAte.Text), ip_fim) OrElse ip_inicio_final > ip_fim OrElse ip_fim > 255 Then
             MyMsg.W("O intervalo de IP não é válido.")
             Me.msktxtAte.Focus()
             Exit Sub
@@ -155,7 +155,7 @@ Public Class JGamaIPs
 
         Me.Cursor = Cursors.WaitCursor
 
-        ServicoGamaIP.GravaEnderecoIP(PK_IP, UserHelper.IDDaEscola, ip_inicio_3 & "." & ip_inicio_2 & "." & ip_inicio_1, ip_inicio_final, aux_1)
+        ServicoGamaIP.GravaEnderecoIP(PK_IP, UserHelper.IDDaEscola, ip_inicio_3 & "." & ip_inicio_2 & "." & ip_inicio_1, ip_inicio_final, ip_fim)
 
         Me.Cursor = Cursors.Default
 
@@ -186,9 +186,9 @@ Public Class JGamaIPs
 
         ' CurrentRow is read after the confirmation, so the row deleted is the one selected when
         ' the user answers.
-        Dim ba As DALDTOs.DTOGamaIP = Me.DGGamaIP.CurrentRow.Tag
+        Dim gamaIP As DALDTOs.DTOGamaIP = Me.DGGamaIP.CurrentRow.Tag
 
-        ServicoGamaIP.ApagaEnderecoIP(ba.PK_GamaIP)
+        ServicoGamaIP.ApagaEnderecoIP(gamaIP.PK_GamaIP)
 
         PreencheTabela()
 
@@ -216,14 +216,14 @@ Public Class JGamaIPs
                 Exit Sub
             End If
 
-            Dim e_p_i_1 As DALDTOs.DTOGamaIP = Me.DGGamaIP.Rows(e.RowIndex).Tag
+            Dim gamaIP As DALDTOs.DTOGamaIP = Me.DGGamaIP.Rows(e.RowIndex).Tag
 
             ' Remembered so the next save updates this range instead of inserting a new one.
-            Me.PK_IP = e_p_i_1.PK_GamaIP
+            Me.PK_IP = gamaIP.PK_GamaIP
 
-            Me.msktxtEndereco.Text = e_p_i_1.Endereco_ParteI_II_III & "." & e_p_i_1.Endereco_De
+            Me.msktxtEndereco.Text = gamaIP.Endereco_ParteI_II_III & "." & gamaIP.Endereco_De
             Me.msktxtEndereco.Focus()
-            Me.msktxtAte.Text = e_p_i_1.Endereco_Ate
+            Me.msktxtAte.Text = gamaIP.Endereco_Ate
             Me.PADados.Visible = True
         End If
 

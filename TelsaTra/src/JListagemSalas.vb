@@ -50,14 +50,14 @@ Public Class JListagemSalas
 
     Private Sub btNovaSala_Click(sender As Object, e As EventArgs) Handles btNovaSala.Click
 
-        Dim CelaResposta As Boolean
+        Dim SalaSemNome As Boolean
 
         'Coluna 0 - Abreviatura da sala
         For Each Linha As DataGridViewRow In Me.DGSalas.Rows
             ' This checks the Tag, which CellValidating keeps in step with edits, so only one
             ' blank new row can exist at a time.
-            CelaResposta = Trim(CType(Linha.Tag, DTOHorarioSala).Abreviatura) = ""
-            If CelaResposta Then
+            SalaSemNome = Trim(CType(Linha.Tag, DTOHorarioSala).Abreviatura) = ""
+            If SalaSemNome Then
                 MyMsg.W("Existem salas sem nome")
                 Exit Sub
             End If
@@ -129,7 +129,7 @@ Public Class JListagemSalas
         Next
 
         'Verifica se existem salas com o mesmo código
-        Dim CelaResposta As Boolean
+        Dim MesmaAbreviatura As Boolean
         Dim Resposta As Boolean
 
         For Each LinhaOri As DataGridViewRow In Me.DGSalas.Rows
@@ -140,8 +140,8 @@ Public Class JListagemSalas
                 Dim QDest As DTOHorarioSala = CType(LinhaDest.Tag, DTOHorarioSala)
 
                 ' Equality here is exact and case-sensitive, and each pair is visited twice.
-                CelaResposta = QDest.Abreviatura = QOri.Abreviatura
-                Resposta = Resposta Or (CelaResposta And LinhaDest IsNot LinhaOri)
+                MesmaAbreviatura = QDest.Abreviatura = QOri.Abreviatura
+                Resposta = Resposta Or (MesmaAbreviatura And LinhaDest IsNot LinhaOri)
 
             Next
 

@@ -70,21 +70,21 @@ Public Class JMarcarProvaRecuperacao
         Dim profDA As New ProfessorService
         listaProfs = profDA.DaListaProfessores
 
-        Dim tbImoveis As New DataTable
+        Dim tbProfessores As New DataTable
 
-        tbImoveis.Columns.Add("ID", GetType(Integer))
-        tbImoveis.Columns.Add("Nome", GetType(String))
+        tbProfessores.Columns.Add("ID", GetType(Integer))
+        tbProfessores.Columns.Add("Nome", GetType(String))
 
-        tbImoveis.AcceptChanges()
+        tbProfessores.AcceptChanges()
 
         For Each prof In listaProfs
-            tbImoveis.Rows.Add(prof.Pk_Professor, prof.Nome)
+            tbProfessores.Rows.Add(prof.Pk_Professor, prof.Nome)
         Next
-        tbImoveis.AcceptChanges()
+        tbProfessores.AcceptChanges()
 
         cmbProfessor.DisplayMember = "Nome"
         cmbProfessor.ValueMember = "ID"
-        cmbProfessor.DataSource = tbImoveis.DefaultView
+        cmbProfessor.DataSource = tbProfessores.DefaultView
     End Sub
 
     Private Sub BtGravar_Click(sender As Object, e As EventArgs) Handles BtGravar.Click

@@ -200,9 +200,9 @@ Public Class JMatriculaNew
 
         If String.IsNullOrEmpty(tur) Then
 
-            Dim wper As Boolean = hs.DaListaHabilitacoesDoAluno(_pkAluno).Any()
+            Dim temHabilitacoes As Boolean = hs.DaListaHabilitacoesDoAluno(_pkAluno).Any()
 
-            If Not wper Then
+            If Not temHabilitacoes Then
                 MyMsg.W("A turma é de um currículo 'NP'. Para poder matricular tem que criar a habilitação do aluno previamente.")
                 Exit Sub
             End If

@@ -99,7 +99,7 @@ Public Class JVacinasForm
     End Sub
 
     Private Sub btGravar_Click(sender As Object, e As EventArgs) Handles btGravar.Click
-        Dim Velho As Boolean = True
+        Dim Nova As Boolean = True
         Dim PK As Integer = 0
         Dim Obrigatoria As Boolean = False
         Dim ProximaDoce As String
@@ -119,11 +119,11 @@ Public Class JVacinasForm
             Obrigatoria = True
         End If
 
-        ' Velho stays True only when no Vacina was set, and it is passed as the event's Nova
+        ' Nova stays True only when no Vacina was set, and it is passed as the event's Nova
         ' argument.
         If Not Vacina Is Nothing Then
             PK = Vacina.PK_BoletimVacinas
-            Velho = False
+            Nova = False
         End If
 
         Dim DTO As New DTOAlunoVacinas(PK, CInt(cmbNomeVacina.SelectedValue), cmbNomeVacina.GetItemText( _
@@ -131,7 +131,7 @@ Public Class JVacinasForm
 
         ' The event is raised before Close and Dispose, so handlers run while the form is still
         ' alive.
-        RaiseEvent GravouVacinas(DTO, Velho)
+        RaiseEvent GravouVacinas(DTO, Nova)
 
         Me.Close()
         Me.Dispose()

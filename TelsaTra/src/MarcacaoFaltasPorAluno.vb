@@ -97,8 +97,8 @@ Public Class MarcacaoFaltasPorAluno
 
         ' The permission, IP-range and day-limit locks apply only to professor users.
         If UserHelper.TipoUtilizadorProgramaProfessor Then
-            Dim oSumalo As New ProfessorSumario(_idSumario)
-            If Not ServicoProfessorWeb.VerificaProfessorPodeFazerSumarioDisciplina(UserHelper.UtilizadorProgramaPKProfessor, oSumalo.Fk_Turma, oSumalo.Fk_Disciplina, oSumalo.Fk_OfertaTurno, _idSumario) Then
+            Dim pSumario As New ProfessorSumario(_idSumario)
+            If Not ServicoProfessorWeb.VerificaProfessorPodeFazerSumarioDisciplina(UserHelper.UtilizadorProgramaPKProfessor, pSumario.Fk_Turma, pSumario.Fk_Disciplina, pSumario.Fk_OfertaTurno, _idSumario) Then
                 btGravarFaltas.Visible = False
                 DGMarcacaoFaltasPorAluno.ReadOnly = True
             Else
@@ -110,10 +110,10 @@ Public Class MarcacaoFaltasPorAluno
                     End If
                 Else
                     If UserHelper.ConfigLimiteMaximoDiasSumarios > 0 Then
-                        Dim oSumalo2 As New ProfessorSumario(_idSumario)
+                        Dim pSumarioDoProfessor As New ProfessorSumario(_idSumario)
                         ' Example: limit 3 and summary on day 10 give day 13 as the last editable
                         ' day. On day 14 the grid locks.
-                        Dim DataMaximaPossivelDeAlteracao As Date = DateAdd(DateInterval.Day, UserHelper.ConfigLimiteMaximoDiasSumarios, oSumalo2.DataSumario).Date
+                        Dim DataMaximaPossivelDeAlteracao As Date = DateAdd(DateInterval.Day, UserHelper.ConfigLimiteMaximoDiasSumarios, pSumarioDoProfessor.DataSumario).Date
                         If DataMaximaPossivelDeAlteracao < Date.Now.Date Then
                             btGravarFaltas.Visible = False
                             DGMarcacaoFaltasPorAluno.ReadOnly = True
@@ -134,10 +134,10 @@ Public Class MarcacaoFaltasPorAluno
             Dim L As New LinhaMatricula(fa.FK_LinhaMatricula)
             Dim M As New Matricula(L.Fk_Matricula)
 
-            Dim EssenE As New RecorrenteService.Entidade
-            EssenE.LoadAluno(M.Fk_Aluno)
+            Dim oAlunoSelec As New RecorrenteService.Entidade
+            oAlunoSelec.LoadAluno(M.Fk_Aluno)
 
-            RaiseEvent AlunoSeleccionadoChanged(EssenE)
+            RaiseEvent AlunoSeleccionadoChanged(oAlunoSelec)
 
             ' Clicking columns 0 or 1 only selects the student.
             If e.ColumnIndex > 1 Then

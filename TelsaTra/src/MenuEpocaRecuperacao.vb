@@ -28,7 +28,7 @@ Public Class MenuEpocaRecuperacao
         End If
 
         If UserHelper.TipoUtilizadorProgramaProfessor Then
-            Dim proviesse = New EpocasRecuperacaoService().VerificaSeEDocenteDeExames(UserHelper.UtilizadorProgramaPKProfessor)
+            Dim eDocenteDeExames = New EpocasRecuperacaoService().VerificaSeEDocenteDeExames(UserHelper.UtilizadorProgramaPKProfessor)
 
             btSalas.Visible = False
             btConfigEpoca.Visible = False
@@ -43,7 +43,7 @@ Public Class MenuEpocaRecuperacao
                 MenuEpocaRecuperacaoAvaliacao1.PopulateForm(Epoca)
             End If
 
-            If Not proviesse Then
+            If Not eDocenteDeExames Then
                 tabAvaliacao.Hide()
             End If
 

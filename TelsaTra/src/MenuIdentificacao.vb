@@ -640,7 +640,7 @@ Partial Public Class MenuIdentificacao
                 Dim s3s As New RecorrenteService.Services.Sige3Service_36
                 Dim equiv As RecorrenteService.DALDTOs.DTOConfigEscalaoSIGE3 = s3s.DaEquivalenciaEscaloesSIGE3(1, UserHelper.AnoLectivoInteiro)
                 Dim sigeConn As New RecorrenteService.SIGE3WebServiceConn.Sige3Connection
-                Dim euConn As RecorrenteService.Sige3ws36.SIGE3WebServiceSoapClient = sigeConn.OpenConnection(UserHelper.Sige3EnderecoWebService)
+                Dim clienteSige As RecorrenteService.Sige3ws36.SIGE3WebServiceSoapClient = sigeConn.OpenConnection(UserHelper.Sige3EnderecoWebService)
                 ' An empty web service address or a failed connection test stops the export. The
                 ' cursor is reset before each early return.
                 If Trim(UserHelper.Sige3EnderecoWebService) = "" Then
@@ -648,7 +648,7 @@ Partial Public Class MenuIdentificacao
                     MyMsg.W("Não existe URL do WebService do SIGE 3.0", "Validação de Dados")
                     Return
                 Else
-                    If Not sigeService.VerificaLigacaoWebServiceSigeOK(euConn) Then
+                    If Not sigeService.VerificaLigacaoWebServiceSigeOK(clienteSige) Then
                         Me.Cursor = Cursors.Default
                         MyMsg.W("Não foi possivel ligar ao WebService do SIGE 3.0", "Validação de Dados")
                         Return
