@@ -34,7 +34,7 @@ Public Class JAnularMatricula
         DGMatriculas.Clear()
 
         For Each m In matricula.ListaDisciplinasMatricula
-            Dim dat = CType(sUtil.IfDefaultDataReturnVal(m.DataSituacao, ""), String)
+            Dim dat = sUtil.IfDefaultDataReturnVal(m.DataSituacao, "")
             ' The values follow the column order Disciplina, AM, EF, Data. Status 2 ticks AM and
             ' status 4 ticks EF.
             DGMatriculas.Rows.Add(m.NomeDisciplina, m.FK_Situacao = 2, m.FK_Situacao = 4, dat)

@@ -111,10 +111,10 @@ Public Class MarcacaoFaltasporDisciplina
                 DisciplinasTable.Rows.Add(falta.FK_Disciplina, falta.Disciplina)
             End If
             DisciplinasLista.Add(falta.FK_Disciplina)
-            If Not TemposLista.Contains(CInt(falta.Tempo)) Then
+            If Not TemposLista.Contains(falta.Tempo) Then
                 TemposTable.Rows.Add(falta.Tempo, falta.Tempo)
             End If
-            TemposLista.Add(CInt(falta.Tempo))
+            TemposLista.Add(falta.Tempo)
             If Not FaltasLista.Contains(falta.FK_TipoFalta) Then
                 FaltasTable.Rows.Add(falta.FK_TipoFalta, falta.Abreviatura_Falta)
             End If

@@ -313,7 +313,7 @@ Public Class MenuEmails
         Dim filename_local As String = meuOpenFileDialog.FileName()
         Dim filename_nome As String = ""
         ' Only the first posted file is used. GetFileName drops any client directory part.
-        filename_nome &= Path.GetFileName(CType(CType(meuOpenFileDialog.Files(0), Gizmox.WebGUI.Common.Resources.HttpPostedFileHandle), Gizmox.WebGUI.Common.Resources.HttpPostedFileHandle).PostedFileName)
+        filename_nome &= Path.GetFileName(CType(meuOpenFileDialog.Files(0), Gizmox.WebGUI.Common.Resources.HttpPostedFileHandle).PostedFileName)
 
         Dim f_Byte As Byte() = Nothing
         ' Both names must be present before the file is read. An unreadable file gives Nothing,
@@ -508,7 +508,7 @@ Public Class MenuEmails
 
         Dim filename_local As String = meuOpenFileDialog.FileName()
         Dim filename_nome As String = ""
-        filename_nome &= Path.GetFileName(CType(CType(meuOpenFileDialog.Files(0), Gizmox.WebGUI.Common.Resources.HttpPostedFileHandle), Gizmox.WebGUI.Common.Resources.HttpPostedFileHandle).PostedFileName)
+        filename_nome &= Path.GetFileName(CType(meuOpenFileDialog.Files(0), Gizmox.WebGUI.Common.Resources.HttpPostedFileHandle).PostedFileName)
 
         Dim f_Byte As Byte() = Nothing
         If filename_local <> "" And filename_nome <> "" Then
