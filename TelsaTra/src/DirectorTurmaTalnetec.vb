@@ -49,7 +49,6 @@ Public Class PrintHelper
             ' IsAssignableFrom matches any control whose type implements IAmReportButton,
             ' including subclasses.
             If GetType(IAmReportButton).IsAssignableFrom((CONTROLO.GetType)) Then
-                Dim vb = CONTROLO
                 Dim botaoRelatorio = CType(CONTROLO, IAmReportButton)
                 ' This removes the short name, in parentheses, from the long name. For example,
                 ' short "R02" and long "Faltas (R02)" give "Faltas ". Only the parenthesised form
@@ -61,7 +60,7 @@ Public Class PrintHelper
                 Else
                     Extenso = botaoRelatorio.NomeExtensoRelatorio
                 End If
-                Relats.Add(New Relatorio(botaoRelatorio.NomeReduzidoRelatorio, Extenso, botaoRelatorio, vb.ToString))
+                Relats.Add(New Relatorio(botaoRelatorio.NomeReduzidoRelatorio, Extenso, botaoRelatorio, CONTROLO.ToString))
 
             End If
         Next

@@ -61,17 +61,13 @@ Public Class GalmelioMembership
     Public Function GetUserName(idUser As Integer) As String
 
         Dim usr = New UtilizadorService()
-        Dim nome = usr.GetNomeUtilizador(idUser)
-
-        Return nome
+        Return usr.GetNomeUtilizador(idUser)
 
     End Function
 
     Public Function GetUserNameForN(lIDsUser As List(Of Integer)) As Dictionary(Of Integer, String)
         Dim usr = New UtilizadorService()
-        Dim lDic = usr.GetListNomeUtilizador(lIDsUser)
-
-        Return lDic
+        Return usr.GetListNomeUtilizador(lIDsUser)
     End Function
 
 

@@ -53,7 +53,6 @@ Public Class MarcacaoFaltas
 
         ' Cleared first because this also runs on JustificouFaltas; otherwise rows would repeat.
         DGMarcacaoFaltas.Clear()
-        Dim loader As New FaltasLoader
         For Each f In (New FaltasLoader).LoadFrom(IdDisciplina, ID_Matricula, Data_Inicio, Data_Fim)
 
             ' Values follow the column order Data, Falta, Tempo.

@@ -105,8 +105,6 @@ Public Class MenuAlunos
         End If
 
         'Dados Aluno
-        Dim Matriculasservices As New GalmelioServices.EnsinoBasico.MatriculaService()
-        Dim Alunoservices As New GalmelioServices.GLOBAL_.AlunoService()
         Dim o As New GalmelioDal.DALIDENT.IdentAluno(FKAluno)
         ' This overwrites the NomeAluno field with the name from the database record.
         NomeAluno = o.Nome

@@ -409,7 +409,6 @@ Public Class MenuEmails
             fs = New FileStream(strFilePath, FileMode.Open, FileAccess.Read)
             fileInfo = New FileInfo(strFilePath)
             Dim b_NumBytes As Integer = fileInfo.Length
-            Dim b_Array(b_NumBytes) As Byte
             Dim BR As New BinaryReader(fs)
             Dim TempByte() As Byte = BR.ReadBytes(b_NumBytes)
             fs.Close()
