@@ -126,14 +126,14 @@ Public Class JSumarioPorCargo
         ' form dirty.
         dirtyWarning.SetOriginalWarningControlTemplate()
 
-        ' Only 1 and 2 are mapped; any other idCargo leaves TipoSumario as "" and it is saved that
+        ' Only these two are mapped; any other idCargo leaves TipoSumario as "" and it is saved that
         ' way.
         Select Case Me.idCargo
-            Case 1 '/////// DIRECTOR DE TURMA
+            Case TipoDirecao.DirectorTurma '/////// DIRECTOR DE TURMA
 
                 TipoSumario = "DT"
 
-            Case 2 '/////// DELEGADO DE CURSO
+            Case TipoDirecao.DirectorCurso '/////// DELEGADO DE CURSO
 
                 TipoSumario = "DC"
 

@@ -14,16 +14,16 @@ Public Class MarcacaoFaltasDisciplinasLoader
             Dim Disciplinar As Boolean = False
             Dim Material As Boolean = False
             Dim Injustificada As Boolean = False
-            ' Types 1 to 4 each set exactly one flag. Any other value leaves all four False, yet
+            ' These four types each set exactly one flag. Any other value leaves all four False, yet
             ' the row is still added with its FK_TipoFalta and abbreviation.
             Select Case item.FK_TipoFalta
-                Case 1
+                Case TipoFalta.I
                     Injustificada = True
-                Case 2
+                Case TipoFalta.M
                     Material = True
-                Case 3
+                Case TipoFalta.D
                     Disciplinar = True
-                Case 4
+                Case TipoFalta.J
                     Justificada = True
             End Select
             lista.Add(New MarcacaoFaltasDisciplinas With {
