@@ -97,7 +97,7 @@ Namespace Itens
     ''' <summary>A disciplinary record of a student (ProcessosDisciplinaresLoader).</summary>
     Public Class ProcessoDisciplinar
         Public Property PK_RegistoDisciplinar As Integer
-        Public Property tc As String
+        Public Property NumProcessoDisciplinar As String
         Public Property DataOcorrencia As Date
         Public Property Motivo As String
         Public Property Medida As String

@@ -13,7 +13,7 @@ Public Class ProcessosDisciplinaresLoader
   ''' </summary>
   Public Function CreateProcessoDisciplinar(ProcessoDisciplinar As Integer) As ProcessoDisciplinar
     Dim NovoProcessoDisciplinar As New ProcessoDisciplinar()
-    NovoProcessoDisciplinar.tc = CStr(ProcessoDisciplinar)
+    NovoProcessoDisciplinar.NumProcessoDisciplinar = CStr(ProcessoDisciplinar)
     Return NovoProcessoDisciplinar
   End Function
 
@@ -28,7 +28,7 @@ Public Class ProcessosDisciplinaresLoader
       result.Add(New ProcessoDisciplinar() With {.PK_RegistoDisciplinar = proc.PK_RegistoDisciplinar,
                                                  .DataOcorrencia = proc.DataOcorrencia,
                                                  .Motivo = proc.DescricaoMotivo,
-                                                 .tc = proc.NumProcessoDisciplinar,
+                                                 .NumProcessoDisciplinar = proc.NumProcessoDisciplinar,
                                                  .Medida = proc.DescricaoPena,
                                                  .DataMedida = proc.DataPena})
     Next
@@ -45,7 +45,7 @@ Public Class ProcessosDisciplinaresLoader
 
     ' The key comes from the argument, not from the returned record.
     NovoProcessoDisciplinar.PK_RegistoDisciplinar = PK_RegistoDisciplinar
-    NovoProcessoDisciplinar.tc = ProcessoDisciplinar.NumProcessoDisciplinar
+    NovoProcessoDisciplinar.NumProcessoDisciplinar = ProcessoDisciplinar.NumProcessoDisciplinar
     NovoProcessoDisciplinar.DataOcorrencia = ProcessoDisciplinar.DataOcorrencia
     NovoProcessoDisciplinar.DataMedida = ProcessoDisciplinar.DataPena
     NovoProcessoDisciplinar.TextoObservacoes = ProcessoDisciplinar.Observacoes

@@ -135,7 +135,7 @@ Public Class RegistoProcessoDisciplinar
 
         _NovoProcessoDisciplinar = New ProcessosDisciplinaresLoader().Preenche(Me.PK_RegistoDisciplinar, Me.IDAluno, Me.IDTurma, Me.IDMatricula)
 
-        TxtNumeroProcessoDisciplinar.Text = _NovoProcessoDisciplinar.tc
+        TxtNumeroProcessoDisciplinar.Text = _NovoProcessoDisciplinar.NumProcessoDisciplinar
         DTPDataOcorrencia.Value = _NovoProcessoDisciplinar.DataOcorrencia
         txtDataMedida.Text = _NovoProcessoDisciplinar.DataMedida
         Me.CmbMotivo.SelectedValue = _NovoProcessoDisciplinar.NovoMotivo.CodigoMotivo

@@ -65,7 +65,7 @@ Public Class SeleccaoProcessoDisciplinar
         Dim ld As New ProcessosDisciplinaresLoader
 
         For Each pd As ProcessoDisciplinar In (New ProcessosDisciplinaresLoader()).LoadFrom(FK_Aluno)
-            DGSeleccaoprocessoDisciplinar.Rows.Add(pd.DataOcorrencia.ToShortDateString(), pd.Motivo, pd.tc, pd.Medida, pd.DataMedida)
+            DGSeleccaoprocessoDisciplinar.Rows.Add(pd.DataOcorrencia.ToShortDateString(), pd.Motivo, pd.NumProcessoDisciplinar, pd.Medida, pd.DataMedida)
             DGSeleccaoprocessoDisciplinar.LastRow.Tag = pd
         Next
 
@@ -74,7 +74,7 @@ Public Class SeleccaoProcessoDisciplinar
     Public Sub EncontrarProcessoDisciplinar(ByVal processo As Integer)
         For Each row As DataGridViewRow In DGSeleccaoprocessoDisciplinar.Rows
             Dim P_Disciplinar As ProcessoDisciplinar = DirectCast(row.Tag, ProcessoDisciplinar)
-            If P_Disciplinar IsNot Nothing AndAlso P_Disciplinar.tc = CStr(processo) Then
+            If P_Disciplinar IsNot Nothing AndAlso P_Disciplinar.NumProcessoDisciplinar = CStr(processo) Then
                 DGSeleccaoprocessoDisciplinar.CurrentCell = DGSeleccaoprocessoDisciplinar.Rows(row.Index).Cells(0)
                 DGSeleccaoprocessoDisciplinar.CurrentRow.Selected = True
                 Exit Sub
@@ -83,7 +83,7 @@ Public Class SeleccaoProcessoDisciplinar
         'Se não encontrou o processo, adicionar à "mão"
         Dim lp As New ProcessosDisciplinaresLoader
         Dim pdx As ProcessoDisciplinar = lp.CreateProcessoDisciplinar(processo)
-        DGSeleccaoprocessoDisciplinar.Rows.Add("", "", pdx.tc, "", "")
+        DGSeleccaoprocessoDisciplinar.Rows.Add("", "", pdx.NumProcessoDisciplinar, "", "")
 
     End Sub
 
