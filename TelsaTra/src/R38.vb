@@ -688,10 +688,10 @@ Public Class R38
             If situ = 7 Then
                 Regime = "NP"
             End If
-            If situ = 2 Then
+            If situ = RecorrenteService.Enumerados.SituacaoLinhaMatricula.Anulada Then
                 Regime = "AM"
             End If
-            If situ = 4 Then
+            If situ = RecorrenteService.Enumerados.SituacaoLinhaMatricula.ExcluidoFaltas Then
                 Regime = "EF"
             End If
 
