@@ -180,7 +180,7 @@ Public Class R18
                 report.SetFormula("Periodo", nomePeriodo)
                 report.SetFormula("NomeCurso", nomeCurso)
                 report.SetFormula("Ano", CStr(turma.Fk_Ano - 4) & "º")
-                report.SetFormula("Turma", CStr(turma.Designacao))
+                report.SetFormula("Turma", turma.Designacao)
                 report.SetFormula("Escola", nomeEscola)
                 report.SetFormula("OrgaoGestao", EscolaNomeCargoOrgaoGestao)
 

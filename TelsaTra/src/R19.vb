@@ -230,7 +230,7 @@ Public Class R19
                 grparenteco = New DALMISI.Parentesco_Misi(ree.Tipo).Parentesco
                 nomeee = ree.Nome
                 telee = ree.Telemovel
-                niree = CStr(ree.Nif)
+                niree = ree.Nif
 
                 emaile = ree.Email
 
@@ -255,7 +255,7 @@ Public Class R19
             report.SetFormula(Of String)("NomeAluno", a.Nome)
             report.SetFormula(Of String)("Sexo", sexo)
             report.SetFormula(Of String)("DataNascimento", CStr(a.Nascimento))
-            report.SetFormula(Of String)("NIF_Aluno", CStr(a.NFiscal))
+            report.SetFormula(Of String)("NIF_Aluno", a.NFiscal)
             report.SetFormula(Of String)("NumBI", ate)
             report.SetFormula(Of String)("TipoDocumentoIdent", tid)
             report.SetFormula(Of String)("BIArquivoIdentificacao", rg)
@@ -274,13 +274,13 @@ Public Class R19
             report.SetFormula(Of String)("TemNet", distnet)
             report.SetFormula(Of String)("NomePai", a.Pai)
             report.SetFormula(Of String)("TelefonePai", a.Telemovel_Pai)
-            report.SetFormula(Of String)("Nif_Pai", CStr(a.NFiscalPAI))
+            report.SetFormula(Of String)("Nif_Pai", a.NFiscalPAI)
             report.SetFormula(Of String)("NacionalidadePai", nac2p)
             report.SetFormula(Of String)("NaturalidadePai", nacp)
             report.SetFormula(Of String)("ProfPai", profp)
             report.SetFormula(Of String)("NomeMae", a.Mae)
             report.SetFormula(Of String)("TelefoneMae", a.Telemovel_Mae)
-            report.SetFormula(Of String)("Nif_Mae", CStr(a.NFiscalMAE))
+            report.SetFormula(Of String)("Nif_Mae", a.NFiscalMAE)
             report.SetFormula(Of String)("NacionalidadeMae", nac2m)
             report.SetFormula(Of String)("Naturalidade", nacm)
             report.SetFormula(Of String)("ProfMae", profm)

@@ -160,7 +160,7 @@ Public Class R21
 
       ' Subreports are addressed by index, so the order of subreports in the report file must stay
       ' as it is.
-      CType(relatorio.Subreports(0), ReportDocument).SetFormula("NomeEscola", Me._EscolaNomeEscolaImpressao)
+      relatorio.Subreports(0).SetFormula("NomeEscola", Me._EscolaNomeEscolaImpressao)
 
 
       relatorio.Database.Tables(0).SetDataSource(dataTable)
@@ -174,7 +174,7 @@ Public Class R21
       relatorio.SetFormula("Periodo", Me._AnoLectivoPeriodoActivo)
       relatorio.SetFormula("Turma", designacaoT)
 
-      CType(relatorio.Subreports(1), ReportDocument).SetFormula("NomeMod", btRpt.Text)
+      relatorio.Subreports(1).SetFormula("NomeMod", btRpt.Text)
       ' Export happens inside the Using, because the report is disposed at End Using.
       stream = relatorio.ExportToStream(ExportFormatType.PortableDocFormat)
     End Using

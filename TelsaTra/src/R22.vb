@@ -162,7 +162,7 @@ Public Class R22
       rel.SetFormula("Ano", LCase(Ano))
       rel.SetFormula("HoraActa", LCase(Hora))
       rel.SetFormula("CargoDireccao", UserHelper.EscolaNomeCargoOrgaoGestao)
-      DirectCast(rel.Subreports(3), ReportDocument).SetFormula("NomeMod", btRpt.Text)
+      rel.Subreports(3).SetFormula("NomeMod", btRpt.Text)
       ' Export happens inside the Using, because rel is disposed at End Using.
       If ImprimirEmWord Then
         Me.SendFile(rel.ExportToStream(ExportFormatType.WordForWindows), "Acta.doc", GalmelioMais.Core.Shared.DownloadContentType.Word)

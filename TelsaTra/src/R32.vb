@@ -129,7 +129,7 @@ Public Class R32
         ' A numeric start year becomes a school-year range, e.g. "2019" gives "2019/2020". If it
         ' is Nothing or not numeric, the field stays empty.
         If Not habilitacaoObtida.AnoLectivoConclusao Is Nothing AndAlso IsNumeric(habilitacaoObtida.AnoLectivoConclusao) Then
-            nAnoConclusao = CType(habilitacaoObtida.AnoLectivoConclusao, String) & "/" & CType(CInt(habilitacaoObtida.AnoLectivoConclusao) + 1, String)
+            nAnoConclusao = habilitacaoObtida.AnoLectivoConclusao & "/" & CType(CInt(habilitacaoObtida.AnoLectivoConclusao) + 1, String)
         End If
 
         Using rpt As New Reports.R32_Certificado
@@ -171,7 +171,7 @@ Public Class R32
                 .SetFormula("Classif_Final", CType(habilitacaoObtida.MediaCurso, String) & " (" & u.PorExtenso2(habilitacaoObtida.MediaCurso) & ")")
 
 
-                .SetFormula("Curso", CType(habilitacaoObtida.NomeCurso, String) & " - " & "Recorrente")
+                .SetFormula("Curso", habilitacaoObtida.NomeCurso & " - " & "Recorrente")
                 .SetFormula("Dia", Now.Day.ToString())
                 .SetFormula("Doc_Aluno", tipoDoc)
                 .SetFormula("Escola", UserHelper.EscolaNomeEscolaImpressao)

@@ -35,7 +35,7 @@ Public Class SeleccaoDisciplina
         Dim listaDisciplinasLimiteFaltas As New List(Of Integer)
         If IsUtilizadorDirectorDeTurma And ListaAlunos_LimiteFaltas.Count <> 0 Then
             For i As Integer = 0 To ListaAlunos_LimiteFaltas.Count - 1
-                If CBool(ListaAlunos_LimiteFaltas(i).FK_Aluno = ID_Aluno) Then
+                If ListaAlunos_LimiteFaltas(i).FK_Aluno = ID_Aluno Then
                     ' Only the first entry for this student is used; later duplicates are ignored.
                     listaDisciplinasLimiteFaltas = ListaAlunos_LimiteFaltas(i).Lista_Disciplinas
 
