@@ -136,7 +136,6 @@ Public Class R23
         Dim oDoc As String
         Dim IDFreguesiaDescCodigo As String
         Dim Dip1 As String
-        Dim Dip2 As String
         Dim freguesia As GalmelioDal.DALMISI.Concelhos_Misi
         Dim fregs As GalmelioDal.DALMISI.Freguesias_Misi
 
@@ -163,7 +162,6 @@ Public Class R23
         ' The municipality is found from the first four characters of the parish code, so "123456"
         ' gives "1234".
         Dip1 = Mid(IDFreguesiaDescCodigo, 1, 4)
-        Dip2 = Mid(IDFreguesiaDescCodigo, 1, 2)
 
         freguesia = New GalmelioDal.DALMISI.Concelhos_Misi(service.DaIDConcelho(Dip1))
         fregs = New GalmelioDal.DALMISI.Freguesias_Misi(service.DaIDFreguesia(IDFreguesiaDescCodigo))

@@ -103,9 +103,6 @@ Public Class R35
             End If
             Dim podeSeguir As Boolean = True
 
-            Dim dia As Integer = DateTime.Now.Day
-            Dim mes As Integer = DateTime.Now.Month
-            Dim ano As Integer = DateTime.Now.Year
 
             Dim termo As String = "Consta dos respetivos termos"
 

@@ -721,10 +721,9 @@ Public Class R38
             Dim dataAva As Date = dr.Try(LinhaMatriculaModulo.Columns.Data, New Date(1900, 1, 1))
             If ava > 9 Or ava = 0 Then Continue For
 
-            Dim listRT As List(Of reportAvaliacao) = listR
             Dim r As New reportAvaliacao With {.idDisciplina = dr.Try(MatrizCurricular.Columns.Fk_Disciplina, 0), .idGrupo = dr.Try(MatrizCurricular.Columns.Fk_GrupoOpcaoDisciplinar, 0), .idModulo = dr.Try(LinhaMatriculaModulo.Columns.Fk_Modulo, 0), .aval = ava}
             r.data = dataAva.Month.ToString.PadLeft(2, "0"c) & "/" & dataAva.Year.ToString.Substring(2, 2)
-            listRT.Add(r)
+            listR.Add(r)
         Next
 
         Return listR

@@ -196,8 +196,7 @@ Public Class RGPD_Helper
 
         ' The arguments are positional and several are strings, so swapping NumContrib and NumId
         ' would still compile.
-        Dim entP As New RGPD_LOG_Entidade(userName, NumContrib, NumId, "", "", "", idUser, login, NomeP, RGPD_TipoEntidade.Utilizador)
-        Return entP
+        Return New RGPD_LOG_Entidade(userName, NumContrib, NumId, "", "", "", idUser, login, NomeP, RGPD_TipoEntidade.Utilizador)
 
     End Function
 End Class

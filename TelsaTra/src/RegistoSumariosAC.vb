@@ -55,7 +55,6 @@ Public Class RegistoSumariosAC
         BtNovo.Visible = True
         btApagar.Visible = True
 
-        Dim sTurma As New TurmaService
 
         IDPrimeiraTurma = sAulasConj.DaIDPrimeiraTurmaAulasConjuntas(FK_GrupoAulasConjuntas)
 
@@ -101,7 +100,6 @@ Public Class RegistoSumariosAC
 
         Me.Cursor = Cursors.WaitCursor
         DGRegistoSumarios.Clear()
-        Dim loader As New SumariosLoader
 
         For Each sumar As Sumario In New SumariosLoader().LoadFromAulasConjuntas(DataInicioSumarios, DataFimSumarios, idDisciplina, FK_GrupoAulasConjuntas, FK_Professor)
             ' Values follow the column order: hidden id, date, attachments flag, text.

@@ -45,7 +45,6 @@ Public Class SeleccaoDisciplina
         End If
 
 
-        Dim Loader As New FaltasPorDisciplinaLoader
         ' AnoLectivo must hold an integer string, or CInt throws before any row is added.
         For Each Disciplina As FaltasPorDisciplina In New FaltasPorDisciplinaLoader().LoadFrom(Dia_Limite, Me.ID_Aluno, ID_Matricula, ID_Turma, CInt(AnoLectivo))
             DGSeleccaoDisciplina.Rows.Add(Disciplina.IdDisciplina, Disciplina.Disciplina, Disciplina.FaltasInjustificadas, _

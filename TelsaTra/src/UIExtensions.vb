@@ -91,7 +91,6 @@ Public Module UiExtensions
             End If
 
             c.Dispose()
-            c = Nothing
         Next
     End Sub
 #End Region

@@ -56,7 +56,6 @@ Public Class UserNameCache
     End Sub
 
     Public Shared Sub AlteraTipoUtilizadorPrograma(nomeactual As String, novonome As String)
-        Dim uti As New UtilService
         Dim sqlText As String = ""
         Dim conexao As String = ConfigurationManager.AppSettings("ConexaoUtilizadores")
 
@@ -74,7 +73,6 @@ Public Class UserNameCache
     End Sub
 
     Public Shared Sub CriaNovoTipoUtilizadorPrograma(Nome As String)
-        Dim uti As New UtilService
         Dim sqlText As String = ""
         Dim conexao As String = ConfigurationManager.AppSettings("ConexaoUtilizadores")
 
@@ -128,7 +126,6 @@ Public Class UserNameCache
     End Function
 
     Public Shared Sub ApagaTipoUtilizadorPrograma(nomeperfil As String)
-        Dim uti As New UtilService
         Dim sqlText As String = ""
         Dim conexao As String = ConfigurationManager.AppSettings("ConexaoUtilizadores")
 

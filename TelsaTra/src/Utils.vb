@@ -259,7 +259,6 @@ Public Class Utils
         Catch ex As Exception
             Dim SDatas() As String = Nothing
             Dim Ano, Mes, Dia As Integer
-            Dim VData As Date
             Dim Escolher As Boolean = True
             '--- se a data ja contiver -
             If Escolher = CBool(InStr(Data, "-", CompareMethod.Text)) Then
@@ -281,8 +280,7 @@ Public Class Utils
                         Ano = CInt(SDatas(2))
                     End If
                 End If
-                VData = New Date(Ano, Mes, Dia)
-                Return VData
+                Return New Date(Ano, Mes, Dia)
             End If
             '--- se a data ja contiver /
             If Escolher = CBool(InStr(Data, "/", CompareMethod.Text)) Then
