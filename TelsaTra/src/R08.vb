@@ -15,7 +15,7 @@ Public Class R08
     ''' </summary>
     Private Sub btP039_Click(sender As Object, e As EventArgs) Handles btRpt.Click
 
-        Dim Serializer As New CursoServiceNew
+        Dim ServicoCurso As New CursoServiceNew
         Dim TurmaSvc As New TurmaService
         Dim ImprRelacaoTurma As New ImpressoesServicesNew
 
@@ -42,7 +42,7 @@ Public Class R08
             relacaoTurmaRPT.Subreports(0).Database.Tables(0).SetDataSource(UserHelper.LogotiposRelatoriosDataTable)
             relacaoTurmaRPT.Subreports(1).Database.Tables(0).SetDataSource(UserHelper.LogotiposRelatoriosDataTable)
             relacaoTurmaRPT.Subreports(0).DataDefinition.FormulaFields("NomeEscola").Text = "'" & Utils.FazTexto(UserHelper.EscolaNomeEscolaImpressao) & "'"
-            relacaoTurmaRPT.Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" & Serializer.DaCursoDaTurma(IdTurma).Nome & "'"
+            relacaoTurmaRPT.Subreports(0).DataDefinition.FormulaFields("NomeCurso").Text = "'" & ServicoCurso.DaCursoDaTurma(IdTurma).Nome & "'"
             relacaoTurmaRPT.DataDefinition.FormulaFields("AnoLectivo").Text = "'" & UserHelper.AnoLectivoTexto & "'"
             relacaoTurmaRPT.DataDefinition.FormulaFields("Turma").Text = "'" & Utils.FazTexto(nometurma) & "'"
             ' An empty Crystal string literal makes the Ano field print nothing.

@@ -52,20 +52,20 @@ Public Class R11
         ' one page per block of 12. For example, 30 disciplines give pages of 12, 12 and 6, and
         ' the 6 is padded. An empty list runs no pages.
         For i As Integer = 0 To ListaDisciplinas.Count - 1 Step 12
-            Dim SeisDisciplinas As List(Of DTODisciplinasDaTurma) = ListaDisciplinas.GetRange(0, {12, ListaDisciplinas.Count}.Min())
-            If SeisDisciplinas.Count = 0 Then Exit For
+            Dim DozeDisciplinas As List(Of DTODisciplinasDaTurma) = ListaDisciplinas.GetRange(0, {12, ListaDisciplinas.Count}.Min())
+            If DozeDisciplinas.Count = 0 Then Exit For
             ListaDisciplinas.RemoveRange(0, {12, ListaDisciplinas.Count}.Min())
 
             ''
             '' Se tivermos menos de 12 disciplinas para imprimir, então preenchemos com 12
             ''
-            If SeisDisciplinas.Count <> 12 Then
-                For i2 As Integer = SeisDisciplinas.Count To 11
-                    SeisDisciplinas.Add(New DTODisciplinasDaTurma(0, 0, 0, "", 0, 0, 0, 0, 0, "", 0))
+            If DozeDisciplinas.Count <> 12 Then
+                For i2 As Integer = DozeDisciplinas.Count To 11
+                    DozeDisciplinas.Add(New DTODisciplinasDaTurma(0, 0, 0, "", 0, 0, 0, 0, 0, "", 0))
                 Next
             End If
 
-            Dim DT As DataTable = ServicoImpressoes.DaListaFaltasAlunoTurma(SeisDisciplinas, Fk_Turma, DataDe, DataAte)
+            Dim DT As DataTable = ServicoImpressoes.DaListaFaltasAlunoTurma(DozeDisciplinas, Fk_Turma, DataDe, DataAte)
             Dim NomeCurso As String = ServicoCurso.DaCursoDaTurma(Fk_Turma).Nome
             Dim Turm As New TelsaTraDAL.DAL.Turma(Fk_Turma)
             Dim nomeano As String = "10º"
@@ -89,8 +89,8 @@ Public Class R11
                 R.DataDefinition.FormulaFields("DataInicio").Text = "'" & DataDe.ToShortDateString & "'"
                 R.DataDefinition.FormulaFields("DataTermo").Text = "'" & DataAte.ToShortDateString & "'"
                 R.DataDefinition.FormulaFields("OrgaoGestao").Text = "'" & UserHelper.EscolaNomeCargoOrgaoGestao & ":'"
-                For i3 As Integer = 1 To SeisDisciplinas.Count
-                    R.DataDefinition.FormulaFields("Disc" & i3).Text = "'" & Utils.FazTexto(SeisDisciplinas(i3 - 1).NomeDisciplina) & "'"
+                For i3 As Integer = 1 To DozeDisciplinas.Count
+                    R.DataDefinition.FormulaFields("Disc" & i3).Text = "'" & Utils.FazTexto(DozeDisciplinas(i3 - 1).NomeDisciplina) & "'"
                 Next
                 R.DataDefinition.FormulaFields("LocalidadeEscola").Text = "'" & Utils.FazTexto(UserHelper.EscolaConcelhoFreguesiaImprimir) & "'"
 

@@ -36,7 +36,7 @@ Public Class R18
     Private EscolaNomeCargoOrgaoGestao As String
     Private _erro As String
 
-    Private _typing As DownloadContentType
+    Private _tipo As DownloadContentType
     Private _extension As String
     Private _imprimePs As Boolean
     Private _presenciais As Boolean
@@ -53,7 +53,7 @@ Public Class R18
     End Sub
 
     Private Sub GeraRelatorio(tipo As DownloadContentType, extensao As String, acumuladas As Boolean, periodo As Integer, presenciais As Boolean, nImprimirEquivalencias As Boolean, idObs As String, comFaltas As Boolean)
-        _typing = tipo
+        _tipo = tipo
         _extension = extensao
         _acumulado = acumuladas
         _presenciais = presenciais
@@ -197,9 +197,9 @@ Public Class R18
                 Next
                 report.SetFormula("NomeMod", "Mod. " & btRpt.Text)
 
-                ' The export format must match _typing, because AbreDoc picks PDF merge or zip
+                ' The export format must match _tipo, because AbreDoc picks PDF merge or zip
                 ' from the same field.
-                If _typing = DownloadContentType.PDF Then
+                If _tipo = DownloadContentType.PDF Then
                     lReports.Add(report.ExportToStream(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat))
                 Else
                     lReports.Add(report.ExportToStream(CrystalDecisions.Shared.ExportFormatType.WordForWindows))
@@ -224,7 +224,7 @@ Public Class R18
             Exit Sub
         End If
 
-        If _typing = DownloadContentType.PDF Then
+        If _tipo = DownloadContentType.PDF Then
             SendFile(Utils.JuntarVariosPDFsNumSo(Me, lReports), "PautaDeAvaliacao.pdf", DownloadContentType.PDF)
             Exit Sub
         End If

@@ -174,11 +174,11 @@ Public Class R19
             If a.Sexo = "F" Then sexo = "Feminino"
             Dim rg As String = ""
             Dim dte As String = ""
-            Dim ate As String = utilService.TryGetValue(Of String)(a.OutroDocIdent, "")
+            Dim numDocIdent As String = utilService.TryGetValue(Of String)(a.OutroDocIdent, "")
 
             ' The issuing registry is read only when a stored registry id exists and the document
             ' number is non-empty. Otherwise it prints blank.
-            If a.Id_ArquivoHasValue AndAlso ate <> "" Then
+            If a.Id_ArquivoHasValue AndAlso numDocIdent <> "" Then
                 Dim ridarq As New ArquivoIdentificacao(a.Id_Arquivo)
                 rg = ridarq.Descr
             End If
@@ -256,7 +256,7 @@ Public Class R19
             report.SetFormula(Of String)("Sexo", sexo)
             report.SetFormula(Of String)("DataNascimento", CStr(a.Nascimento))
             report.SetFormula(Of String)("NIF_Aluno", a.NFiscal)
-            report.SetFormula(Of String)("NumBI", ate)
+            report.SetFormula(Of String)("NumBI", numDocIdent)
             report.SetFormula(Of String)("TipoDocumentoIdent", tid)
             report.SetFormula(Of String)("BIArquivoIdentificacao", rg)
             report.SetFormula(Of String)("BIEmissao", dte)

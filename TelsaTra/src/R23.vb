@@ -135,9 +135,9 @@ Public Class R23
 
         Dim oDoc As String
         Dim IDFreguesiaDescCodigo As String
-        Dim Dip1 As String
-        Dim freguesia As GalmelioDal.DALMISI.Concelhos_Misi
-        Dim fregs As GalmelioDal.DALMISI.Freguesias_Misi
+        Dim codConcelho As String
+        Dim concelho As GalmelioDal.DALMISI.Concelhos_Misi
+        Dim freguesia As GalmelioDal.DALMISI.Freguesias_Misi
 
         ' Any other code leaves the document type empty on the report.
         Select Case dbAl.Id_TipoDocIdent
@@ -161,10 +161,10 @@ Public Class R23
 
         ' The municipality is found from the first four characters of the parish code, so "123456"
         ' gives "1234".
-        Dip1 = Mid(IDFreguesiaDescCodigo, 1, 4)
+        codConcelho = Mid(IDFreguesiaDescCodigo, 1, 4)
 
-        freguesia = New GalmelioDal.DALMISI.Concelhos_Misi(service.DaIDConcelho(Dip1))
-        fregs = New GalmelioDal.DALMISI.Freguesias_Misi(service.DaIDFreguesia(IDFreguesiaDescCodigo))
+        concelho = New GalmelioDal.DALMISI.Concelhos_Misi(service.DaIDConcelho(codConcelho))
+        freguesia = New GalmelioDal.DALMISI.Freguesias_Misi(service.DaIDFreguesia(IDFreguesiaDescCodigo))
 
 #End Region
 
@@ -181,9 +181,9 @@ Public Class R23
             ' The average is rounded half away from zero before the value is checked, so 14.5
             ' becomes 15 and 15.5 becomes 16.
             f.SetFormula("ClassificacaoFinalCurso", service.IfZeroReturnVal(CInt(Math.Round(Habil.MediaCurso, MidpointRounding.AwayFromZero)), "--"))
-            f.SetFormula("Concelho", freguesia.Concelho)
+            f.SetFormula("Concelho", concelho.Concelho)
             f.SetFormula("DataNascimento", dbAl.Nascimento.ToShortDateString())
-            f.SetFormula("Freguesia", fregs.Freguesia)
+            f.SetFormula("Freguesia", freguesia.Freguesia)
             f.SetFormula("Nome", dbAl.Nome)
             f.SetFormula("NomeCurso", Habil.NomeCurso)
             f.SetFormula("NomeMae", dbAl.Mae)

@@ -96,7 +96,7 @@ Partial Public Class R25
 
         If idObs = "" Then idObs = Nothing
 
-        Dim opada = ReportingHelper.Reporting_ExameRecuperacaoParaImpressao
+        Dim exame = ReportingHelper.Reporting_ExameRecuperacaoParaImpressao
         ' Only the first active recovery season of the current school year is used. If none is
         ' found, or its key is zero, the print stops.
         Dim ep = DB.Select() _
@@ -112,18 +112,18 @@ Partial Public Class R25
             MyMsg.W("Não selecionou uma disciplina!")
             Exit Sub
         End If
-        If opada Is Nothing Then
+        If exame Is Nothing Then
             MyMsg.W("Não selecionou um exame!")
             Exit Sub
         End If
 
         ' Each table that is not null becomes its own exported document, and any export that
         ' returns Nothing is left out.
-        Dim dtList = (New RecorrenteService.Services.ImpressoesServicesNew()).ImprimirMapa25(ep.Pk_EpocaRecuperacao, ReportingHelper.Reporting_NomeDisciplinaExame, opada.Modulos, opada.SalaExEscrito, ep.Ano, UserHelper.AnoLectivoPeriodoActivo)
+        Dim dtList = (New RecorrenteService.Services.ImpressoesServicesNew()).ImprimirMapa25(ep.Pk_EpocaRecuperacao, ReportingHelper.Reporting_NomeDisciplinaExame, exame.Modulos, exame.SalaExEscrito, ep.Ano, UserHelper.AnoLectivoPeriodoActivo)
         Dim lista As New List(Of System.IO.Stream)
         For Each dt In dtList
             If dt IsNot Nothing Then
-                Dim pr = Print(opada.DataExEscrito, opada.HoraExEscrito, dt, ReportingHelper.Reporting_NomeDisciplinaExame, ep.Ano, opada.Modulos, obs)
+                Dim pr = Print(exame.DataExEscrito, exame.HoraExEscrito, dt, ReportingHelper.Reporting_NomeDisciplinaExame, ep.Ano, exame.Modulos, obs)
                 If pr IsNot Nothing Then lista.Add(pr)
             End If
         Next

@@ -72,7 +72,7 @@ Partial Public Class R26
 
     Private Sub Print(regime As String, tipo As DownloadContentType, extensao As String, idObservacoes As String)
 
-        Dim opada = ReportingHelper.Reporting_ExameRecuperacaoParaImpressao
+        Dim exame = ReportingHelper.Reporting_ExameRecuperacaoParaImpressao
         Dim obs As String = ""
         If idObservacoes <> "" Then
             obs = (New RecorrenteService.GestorDeObservacoes).GetDescricaoObservacao(idObservacoes)
@@ -93,15 +93,15 @@ Partial Public Class R26
             MyMsg.W("Não selecionou uma disciplina!")
             Exit Sub
         End If
-        If opada Is Nothing Then
+        If exame Is Nothing Then
             MyMsg.W("Não selecionou um exame!")
             Exit Sub
         End If
 
         ' The checks above must run first, because this call uses the season key, the discipline
         ' name and the selected exam.
-        Dim dt = (New RecorrenteService.Services.ImpressoesServicesNew()).ImprimirMapa26(ep.Pk_EpocaRecuperacao, ReportingHelper.Reporting_NomeDisciplinaExame, opada.Modulos, opada.SalaExEscrito, ep.Ano, UserHelper.OrdemPautaAlfabetica, UserHelper.NumPautaTurmaProcesso, regime, UserHelper.AnoLectivoPeriodoActivo)
-        Print(dt, ReportingHelper.Reporting_NomeDisciplinaExame, ep.Ano, opada.Modulos, tipo, extensao, obs)
+        Dim dt = (New RecorrenteService.Services.ImpressoesServicesNew()).ImprimirMapa26(ep.Pk_EpocaRecuperacao, ReportingHelper.Reporting_NomeDisciplinaExame, exame.Modulos, exame.SalaExEscrito, ep.Ano, UserHelper.OrdemPautaAlfabetica, UserHelper.NumPautaTurmaProcesso, regime, UserHelper.AnoLectivoPeriodoActivo)
+        Print(dt, ReportingHelper.Reporting_NomeDisciplinaExame, ep.Ano, exame.Modulos, tipo, extensao, obs)
     End Sub
 
     Private Sub Print(dt As DataTable, disciplina As String, ano As Integer, modulos As String, tipo As DownloadContentType, extensao As String, obs As String)

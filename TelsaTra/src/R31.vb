@@ -35,15 +35,15 @@ Public Class R31
             Dim curso As New TelsaTraDAL.DAL.Curso(hab.Fk_Curso)
             Dim StrFreg As String = ""
             Dim strConcelho As String = ""
-            Dim codFreg3 As String = ""
+            Dim codConcelho As String = ""
             If rec.Id_Naturalidade <> 0 Then
                 Dim f_midn As New GalmelioDal.DALMISI.Freguesias_Misi(rec.Id_Naturalidade)
                 If Not f_midn.IsNew Then
                     StrFreg = f_midn.Freguesia
                     ' The first four characters of the parish code are the municipality code, so
                     ' CodFreg must have at least four characters.
-                    codFreg3 = f_midn.CodFreg.Substring(0, 4)
-                    Dim f_mic As New GalmelioDal.DALMISI.Concelhos_Misi(GalmelioDal.DALMISI.Concelhos_Misi.Columns.CodConc, codFreg3)
+                    codConcelho = f_midn.CodFreg.Substring(0, 4)
+                    Dim f_mic As New GalmelioDal.DALMISI.Concelhos_Misi(GalmelioDal.DALMISI.Concelhos_Misi.Columns.CodConc, codConcelho)
                     strConcelho = f_mic.Concelho
                 End If
             End If

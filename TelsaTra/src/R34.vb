@@ -49,14 +49,14 @@ Public Class R34
         ' Yes goes through PrintExcel, which sets the Excel flag before the observation dialog; No
         ' goes straight to the observation dialog.
         _isExcel = False
-        MyMsg.YN("Deseja imprimir o documento em formato Excel?", AddressOf PrintExcel, AddressOf EscolaObs)
+        MyMsg.YN("Deseja imprimir o documento em formato Excel?", AddressOf PrintExcel, AddressOf EscolheObs)
 
     End Sub
     Private Sub PrintExcel()
         _isExcel = True
-        EscolaObs()
+        EscolheObs()
     End Sub
-    Private Sub EscolaObs()
+    Private Sub EscolheObs()
         Dim f As New JEscolheObs
         AddHandler f.OpcoesEscolhidas, AddressOf OpcoesEscolhidas
         f.ShowDialog()

@@ -79,26 +79,26 @@ Public Class R35
 
             curso = dtHab.NomeCurso
             portariaCurso = "Decreto-Lei nº 139/2012 de 5 de Julho"
-            Dim sua As New IdentAluno(idAluno)
-            aluno = sua.Nome
-            If sua.Id_TipoDocIdentHasValue Then
-                IDTipoBi = UtilService.DaTipoIdentificacao(sua.Id_TipoDocIdent, False)
+            Dim identificacaoAluno As New IdentAluno(idAluno)
+            aluno = identificacaoAluno.Nome
+            If identificacaoAluno.Id_TipoDocIdentHasValue Then
+                IDTipoBi = UtilService.DaTipoIdentificacao(identificacaoAluno.Id_TipoDocIdent, False)
             End If
             ' The document number is copied only when it is not DBNull; otherwise it stays empty.
-            If (sua.OutroDocIdent IsNot DBNull.Value) Then
-                bi = sua.OutroDocIdent
+            If (identificacaoAluno.OutroDocIdent IsNot DBNull.Value) Then
+                bi = identificacaoAluno.OutroDocIdent
             End If
-            If sua.Data_BiHasValue Then
-                Dim dataEtranscript As Date = sua.Data_Bi
-                dataEmissao = dataEtranscript.To_ddmmyyyy_ZeroPadded
+            If identificacaoAluno.Data_BiHasValue Then
+                Dim dataBi As Date = identificacaoAluno.Data_Bi
+                dataEmissao = dataBi.To_ddmmyyyy_ZeroPadded
             End If
-            If sua.ValidadeDocIdentHasValue Then
+            If identificacaoAluno.ValidadeDocIdentHasValue Then
                 ' The trailing comma lets the clause sit inside the diploma sentence. With no
                 ' validity date the field stays empty and the clause drops out.
-                validadeBi = String.Concat("com a data de validade de ", sua.ValidadeDocIdent.ToShortDateString(), ",")
+                validadeBi = String.Concat("com a data de validade de ", identificacaoAluno.ValidadeDocIdent.ToShortDateString(), ",")
             End If
-            If sua.Id_ArquivoHasValue Then
-                Dim arqu As New ArquivoIdentificacao(sua.Id_Arquivo)
+            If identificacaoAluno.Id_ArquivoHasValue Then
+                Dim arqu As New ArquivoIdentificacao(identificacaoAluno.Id_Arquivo)
                 arquivoBI = arqu.Descr
             End If
             Dim podeSeguir As Boolean = True

@@ -83,7 +83,7 @@ Public Class R36
 
             Dim _matricula As New Matricula(ReportingHelper.Reporting_FK_Matricula)
             Dim _aluno As New IdentAluno(ReportingHelper.Reporting_FK_Aluno)
-            Dim ano As New Turma(ReportingHelper.Reporting_FK_Turma)
+            Dim turmaAluno As New Turma(ReportingHelper.Reporting_FK_Turma)
 
             If _matricula.EncarregadoEducacaoHasValue Then
                 Dim dadosEE As List(Of String) = _matriculaService.DaDadosEncarregadoEducacao(_matricula.EncarregadoEducacao)
@@ -95,7 +95,7 @@ Public Class R36
 
             ' Only year ids 14, 15 and 16 map to a school year (14 gives "10º"); any other id
             ' leaves the field blank on the form.
-            Select Case ano.Fk_Ano
+            Select Case turmaAluno.Fk_Ano
                 Case 14
                     AnoEscolarCalExame = "10º"
                 Case 15
@@ -123,7 +123,7 @@ Public Class R36
             rpt.SetFormula(Of String)("Freguesia", _freguesia.Freguesia)
             rpt.SetFormula(Of String)("Concelho", (New Concelhos_Misi(_concelho)).Concelho)
             rpt.SetFormula(Of String)("AnoEscolarActual", AnoEscolarCalExame)
-            rpt.SetFormula(Of String)("Turma", ano.Designacao)
+            rpt.SetFormula(Of String)("Turma", turmaAluno.Designacao)
             rpt.SetFormula(Of String)("NumProcesso", _aluno.NumeroProcesso)
             rpt.SetFormula(Of String)("Local", UserHelper.EscolaConcelhoFreguesiaImprimir)
 

@@ -23,7 +23,7 @@ Public Class R37
     ''' <summary>
     ''' Holds the per-student PDFs of one class run until GeraMapa merges them.
     ''' </summary>
-    Private dicRelatorios As List(Of Stream)
+    Private listaRelatorios As List(Of Stream)
     Private Sub cmdReport_Click(sender As Object, e As EventArgs) Handles cmdReport.Click
         Dim objJanela As New JEscolhe_AnoParaRenovacao
         ' GeraMapa runs only when the dialog raises SelecionouOpcoes, so closing it without
@@ -35,27 +35,27 @@ Public Class R37
     Private Sub GeraMapa(ano As Integer, todaATurma As Boolean, assinatura As String, incluirModulosEmAtraso As Boolean)
         ' Recreated on every run so streams from an earlier class merge never reach this one's
         ' PDF.
-        dicRelatorios = New List(Of Stream)
+        listaRelatorios = New List(Of Stream)
         Dim alunos As List(Of DTOListaAlunosDirectorTurma)
         If todaATurma Then
             alunos = (New TurmaService).DaListaAlunosTurma(ReportingHelper.Reporting_FK_Turma)
             For Each aluno In alunos
-                ' Passing False makes each form go into dicRelatorios instead of being downloaded
+                ' Passing False makes each form go into listaRelatorios instead of being downloaded
                 ' one by one. Pages follow the order returned by DaListaAlunosTurma.
                 GeraFicheiro(aluno.FK_Aluno, ano, False, assinatura, incluirModulosEmAtraso)
             Next
             ' Merged only after the loop, so the whole class arrives as a single download.
-            Dim ficheiro = Utils.JuntarVariosPDFsNumSo(Me, dicRelatorios)
+            Dim ficheiro = Utils.JuntarVariosPDFsNumSo(Me, listaRelatorios)
             Me.SendFile(ficheiro, "renovacao.pdf", DownloadContentType.Pdf)
         Else
-            ' A single student's form is sent directly, and dicRelatorios stays empty.
+            ' A single student's form is sent directly, and listaRelatorios stays empty.
             GeraFicheiro(ReportingHelper.Reporting_FK_Aluno, ano, True, assinatura, incluirModulosEmAtraso)
         End If
     End Sub
 
     ''' <summary>
     ''' Builds one renewal form. When send is True it is downloaded at once; otherwise it is
-    ''' appended to dicRelatorios for merging.
+    ''' appended to listaRelatorios for merging.
     ''' </summary>
     Private Sub GeraFicheiro(idAluno As Integer, ano As Integer, send As Boolean, assinatura As String, incluirModulosEmAtraso As Boolean)
         Dim aluno As New DALIDENT.IdentAluno(idAluno)
@@ -91,11 +91,11 @@ Public Class R37
         Dim listaDisciplinasComAtrasos = listaDisciplinas.FindAll(Function(x) Lists.IsIn(x.Pk_HabilitacoesRecorrenteDisciplinas, (From y In listaModulosEmAtraso Select y.Fk_HabilitacoesRecorrenteDisciplinas).Distinct.ToArray))
 
         Dim listaModulosEmAtrasoDisciplinas As New List(Of Tuple(Of String, String))
-        For Each modulo In listaDisciplinasComAtrasos
-            Dim listaModulosEmAtrasoDestaDisciplina = listaModulosEmAtraso.FindAll(Function(x) x.Fk_HabilitacoesRecorrenteDisciplinas = modulo.Pk_HabilitacoesRecorrenteDisciplinas)
+        For Each disciplinaAtrasada In listaDisciplinasComAtrasos
+            Dim listaModulosEmAtrasoDestaDisciplina = listaModulosEmAtraso.FindAll(Function(x) x.Fk_HabilitacoesRecorrenteDisciplinas = disciplinaAtrasada.Pk_HabilitacoesRecorrenteDisciplinas)
             ' Each entry pairs the subject name with its distinct overdue module ids, sorted and
             ' comma-joined. For example, modules 3, 1 and 3 give "1, 3".
-            listaModulosEmAtrasoDisciplinas.Add(New Tuple(Of String, String)(modulo.NomeDisciplina, String.Join(", ", (From x In listaModulosEmAtrasoDestaDisciplina Select x.Fk_Modulo).Distinct.OrderBy(Function(t) t))))
+            listaModulosEmAtrasoDisciplinas.Add(New Tuple(Of String, String)(disciplinaAtrasada.NomeDisciplina, String.Join(", ", (From x In listaModulosEmAtrasoDestaDisciplina Select x.Fk_Modulo).Distinct.OrderBy(Function(t) t))))
         Next
 
         Dim relatorio As New Relatorios.Recorrente.R37
@@ -204,7 +204,7 @@ Public Class R37
         If send Then
             SendFile(ficheiro, "renovacao.pdf", DownloadContentType.Pdf)
         Else
-            dicRelatorios.Add(New MemoryStream(ficheiro))
+            listaRelatorios.Add(New MemoryStream(ficheiro))
         End If
     End Sub
 

@@ -326,13 +326,13 @@ Public Class R38
                         ' An entry from GetAvaliacaoModulo only holds grades from 1 to 9, so it
                         ' replaces the module grade only when that grade is lower, e.g. Nota 0
                         ' with an evaluation of 7 prints 7 and the evaluation's month.
-                        Dim balor As reportAvaliacao = dadosAV.Find(Function(x) x.idDisciplina = rec.Fk_Disciplina And x.idGrupo = rec.Fk_GrupoOpcaoDisciplina And x.idModulo = m.Fk_Modulo)
+                        Dim avaliacao As reportAvaliacao = dadosAV.Find(Function(x) x.idDisciplina = rec.Fk_Disciplina And x.idGrupo = rec.Fk_GrupoOpcaoDisciplina And x.idModulo = m.Fk_Modulo)
                         Dim nota As String = ""
                         Dim data As String = ""
-                        If balor IsNot Nothing Then
-                            If balor.aval > m.Nota Then
-                                nota = balor.aval.ToString
-                                data = balor.data
+                        If avaliacao IsNot Nothing Then
+                            If avaliacao.aval > m.Nota Then
+                                nota = avaliacao.aval.ToString
+                                data = avaliacao.data
                             Else
                                 nota = m.Nota.ToString
                                 ' MM/yy text, e.g. 15 March 2019 gives "03/19". Substring(2, 2)
@@ -507,13 +507,13 @@ Public Class R38
 
                     Dim faltas As List(Of reportFalta) = dadosF.FindAll(Function(x) x.idDisciplina = rec.Fk_Disciplina And x.idGrupo = rec.Fk_GrupoOpcaoDisciplina)
                     For Each m As DAL.HabilitacoesRecorrenteDisciplinasModulo In ListaTemp
-                        Dim balor As reportAvaliacao = dadosAV.Find(Function(x) x.idDisciplina = rec.Fk_Disciplina And x.idGrupo = rec.Fk_GrupoOpcaoDisciplina And x.idModulo = m.Fk_Modulo)
+                        Dim avaliacao As reportAvaliacao = dadosAV.Find(Function(x) x.idDisciplina = rec.Fk_Disciplina And x.idGrupo = rec.Fk_GrupoOpcaoDisciplina And x.idModulo = m.Fk_Modulo)
                         Dim nota As String = ""
                         Dim data As String = ""
-                        If balor IsNot Nothing Then
-                            If balor.aval > m.Nota Then
-                                nota = balor.aval.ToString
-                                data = balor.data
+                        If avaliacao IsNot Nothing Then
+                            If avaliacao.aval > m.Nota Then
+                                nota = avaliacao.aval.ToString
+                                data = avaliacao.data
                             Else
                                 nota = m.Nota.ToString
                                 data = m.DataNota.Month.ToString.PadLeft(2, "0"c) & "/" & m.DataNota.Year.ToString.Substring(2, 2)

@@ -134,18 +134,18 @@ Partial Public Class R40
             Dim f As String = disciplinaRelatorio.NomeExtenso
             ' Stays 0 when the subject name carries none of the suffixes below; if several match,
             ' the last check wins.
-            Dim fk_avaliacao As Integer = 0
+            Dim idGrupoOpcaoDisciplinar As Integer = 0
             If f.Contains(" (Geral 10/11)") Then
-                fk_avaliacao = 21
+                idGrupoOpcaoDisciplinar = 21
                 f = f.Replace(" (Geral 10/11)", "")
             End If
             If f.Contains(" (Esp. 10/11)") Then
-                fk_avaliacao = 24
+                idGrupoOpcaoDisciplinar = 24
                 f = f.Replace(" (Esp. 10/11)", "")
 
             End If
             If f.Contains(" (Esp. 12)") Then
-                fk_avaliacao = 43
+                idGrupoOpcaoDisciplinar = 43
                 f = f.Replace(" (Esp. 12)", "")
 
             End If
@@ -203,7 +203,7 @@ Partial Public Class R40
                 ' A nonzero module situation takes precedence over the enrolment situation; 0 from
                 ' either source means none, and the abbreviation then stays empty. Any nonzero id
                 ' must exist in lstSituacoes for the lookup to succeed.
-                Dim SM1 As Integer = SituacaoModuloService.GetSitacao(FK_Aluno, disciplinaRelatorio.Pk_Disciplina, fk_avaliacao, ano, UserHelper.AnoLectivoPeriodoActivo)
+                Dim SM1 As Integer = SituacaoModuloService.GetSitacao(FK_Aluno, disciplinaRelatorio.Pk_Disciplina, idGrupoOpcaoDisciplinar, ano, UserHelper.AnoLectivoPeriodoActivo)
                 If SM1 Then
                     situacaoFinalAbreviatura = lstSituacoes.Find(Function(x) x.Pk_SituacaoMatricula = SM1).Abreviatura
                 Else
