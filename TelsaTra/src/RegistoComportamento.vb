@@ -83,7 +83,7 @@ Public Class RegistoComportamento
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles BtNovo.Click
+    Private Sub BtNovo_Click(sender As Object, e As EventArgs) Handles BtNovo.Click
         'abrir form para adicionar
 
         Dim q As New DadosComportamento

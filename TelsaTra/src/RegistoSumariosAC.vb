@@ -279,8 +279,8 @@ Public Class RegistoSumariosAC
         If PKAlunosFaltaram.Count <> 0 Then
             Dim strProcessos As String = ""
 
-            For fname = 0 To PKAlunosFaltaram.Count - 1
-                Dim ia As New GalmelioDal.DALIDENT.IdentAluno(PKAlunosFaltaram(fname))
+            For i = 0 To PKAlunosFaltaram.Count - 1
+                Dim ia As New GalmelioDal.DALIDENT.IdentAluno(PKAlunosFaltaram(i))
                 ' The first process number is written without a separator and the rest are joined
                 ' with ", ".
                 If Trim(strProcessos) = "" Then

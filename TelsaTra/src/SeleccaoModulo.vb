@@ -27,7 +27,7 @@ Public Class SeleccaoModulo
         DGSeleccaoModulo.AutoResizeRows()
     End Sub
 
-    Private Sub RegistoSumarios_Load(sender As System.Object, e As EventArgs) Handles MyBase.Load
+    Private Sub SeleccaoModulo_Load(sender As System.Object, e As EventArgs) Handles MyBase.Load
         DGSeleccaoModulo.RowsDefaultCellStyle.WrapMode = Gizmox.WebGUI.Forms.DataGridViewTriState.True
         DGSeleccaoModulo.AutoResizeRows()
     End Sub

@@ -53,12 +53,12 @@ Public Class TabSintesesDisciplinasPorPeriodoSecundario
     End Sub
 
     Private Sub PreencheAulasEFaltas()
-        Dim _ano As Date = UserHelper.AnoLectivoFim1Periodo
+        Dim dataFimPeriodo As Date = UserHelper.AnoLectivoFim1Periodo
         Select Case UserHelper.AnoLectivoInteiro
             Case RecorrenteService.Enumerados.AnoLectivoInteiro.ExtensivoSegundo
-                _ano = UserHelper.AnoLectivoFim2Periodo
+                dataFimPeriodo = UserHelper.AnoLectivoFim2Periodo
             Case RecorrenteService.Enumerados.AnoLectivoInteiro.ExtensivoTerceiro
-                _ano = UserHelper.AnoLectivoFim3Periodo
+                dataFimPeriodo = UserHelper.AnoLectivoFim3Periodo
         End Select
 
         ' These are reset first so that a type with no row from the service shows 0 instead of an
@@ -70,7 +70,7 @@ Public Class TabSintesesDisciplinasPorPeriodoSecundario
         Dim _totalFaltas As Integer = 0
         ' Only "I" and "J" are counted. If a type is repeated, its box shows the last value but
         ' the total adds both. For example, I=3 and J=2 give a total of 5.
-        For Each f As RecorrenteService.DALDTOs.DTOFaltasAlunoDisciplinaTotal In New RecorrenteService.Services.FaltasService().PreencheTotalFaltas(_ano, {_pkLinhaMatricula}.ToList, _pkLinhaMatricula)
+        For Each f As RecorrenteService.DALDTOs.DTOFaltasAlunoDisciplinaTotal In New RecorrenteService.Services.FaltasService().PreencheTotalFaltas(dataFimPeriodo, {_pkLinhaMatricula}.ToList, _pkLinhaMatricula)
             Select Case f.TipoFalta
                 Case "I"
                     txtFaltasInjustificadas.Text = f.TotalFaltas

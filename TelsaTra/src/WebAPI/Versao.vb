@@ -21,15 +21,15 @@ Public Class Versao
         'Ex: http://127.0.0.1:8000/api/versao
         Dim path = HttpContext.Current.Request.Url.OriginalString.ToLower
 
-        Dim ip = path
+        Dim url = path
         If path.Contains("route") Then
-            ip = Split(path, "route")(0)
+            url = Split(path, "route")(0)
 
         ElseIf path.Contains("inicial.wgx") Then
-            ip = Split(path, "inicial.wgx")(0)
+            url = Split(path, "inicial.wgx")(0)
 
         ElseIf path.Contains("api") Then
-            ip = Split(path, "api")(0)
+            url = Split(path, "api")(0)
 
         End If
 
@@ -46,7 +46,7 @@ Public Class Versao
 
 
         '' Nome da Escola, versao da app, versao da base de dados (web)
-        Dim result As New With {.NIF = e.Nif, .NomeEscola = e.NomeImpressao, .App = AppItem.Recorrente, .Version = strVersao, .DBVersion = strVersaoBaseDad, .URL = ip}
+        Dim result As New With {.NIF = e.Nif, .NomeEscola = e.NomeImpressao, .App = AppItem.Recorrente, .Version = strVersao, .DBVersion = strVersaoBaseDad, .URL = url}
 
         ' The content type is forced to JSON whatever the client's Accept header says.
         Return Negotiate.WithStatusCode(HttpStatusCode.OK).WithContentType("application/json").WithModel(result)
