@@ -9,7 +9,6 @@ Public Class v11_ThemeGizmox
 
             Dim xml As XDocument = XDocument.Load(path)
 
-            'INFO> INI: Chamado 7308
             Dim webGUI = xml.Descendants(XName.Get("WebGUI", ""))
 
             ' Only the first Themes element at any depth under WebGUI is removed. The fresh one
@@ -34,7 +33,6 @@ Public Class v11_ThemeGizmox
 
             ' First throws if WebGUI is missing, before anything is saved.
             xml.Descendants(XName.Get("WebGUI", "")).First.Add(toAdd)
-            'INFO> FIN: Chamado 7308
 
             xml.Save(path)
             VersionHelper.SaveVersion(path, Version())
