@@ -25,7 +25,7 @@ Public Class AddEndPointSige3
             End If
 
             Dim endPointAddItem As XElement = New XElement(XName.Get("endpoint", ""))
-            endPointAddItem.Add(New XAttribute(XName.Get("address", ""), "http://192.168.1.4/sige3webservice36/SIGE3WebService.asmx"))
+            endPointAddItem.Add(New XAttribute(XName.Get("address", ""), SIGE3WEBSERVICE36))
             endPointAddItem.Add(New XAttribute(XName.Get("binding", ""), "basicHttpBinding"))
             endPointAddItem.Add(New XAttribute(XName.Get("bindingConfiguration", ""), "SIGE3WebServiceSoap"))
             endPointAddItem.Add(New XAttribute(XName.Get("contract", ""), "Sige3ws36.SIGE3WebServiceSoap"))

@@ -23,7 +23,7 @@ Public Class AddSige3Soap
 
             Dim sige3soap As XElement = New XElement(XName.Get("binding", ""))
 
-            sige3soap.Add(New XAttribute(XName.Get("name", ""), "SIGE3WebServiceSoap"))
+            sige3soap.Add(New XAttribute(XName.Get("name", ""), SIGE3WEBSERVICESOAP))
             ' Timeouts are hh:mm:ss. Close, open and send get 1 minute each. Receive gets 10
             ' minutes.
             sige3soap.Add(New XAttribute(XName.Get("closeTimeout", ""), "00:01:00"))
