@@ -4,7 +4,7 @@
 Public Class AddHandlerTelerik
     Implements IUpdate
 
-    Private Const telerikFeatures As String = "Telerik.Web.UI.WebResource.axd"
+    Private Const telerikWebResourcePath As String = "Telerik.Web.UI.WebResource.axd"
     Private Const telerikWebResource As String = "Telerik.Web.UI.WebResource"
 
     Public Sub Run(path As String) Implements IUpdate.Run
@@ -19,7 +19,7 @@ Public Class AddHandlerTelerik
 
             Dim sysWebHttpHandlersItem As XElement = New XElement(XName.Get("add", ""))
 
-            sysWebHttpHandlersItem.Add(New XAttribute(XName.Get("path", ""), telerikFeatures))
+            sysWebHttpHandlersItem.Add(New XAttribute(XName.Get("path", ""), telerikWebResourcePath))
             sysWebHttpHandlersItem.Add(New XAttribute(XName.Get("type", ""), telerikWebResource))
             sysWebHttpHandlersItem.Add(New XAttribute(XName.Get("verb", ""), "*"))
             sysWebHttpHandlersItem.Add(New XAttribute(XName.Get("validate", ""), "false"))

@@ -13,9 +13,9 @@ Public Class AddSige3Soap
 
             Dim x As XDocument = XDocument.Load(path)
 
-            Dim client = x.Descendants(XName.Get("system.serviceModel", "")).Elements(XName.Get("bindings", "")).Elements(XName.Get("basicHttpBinding", ""))
+            Dim basicHttpBindings = x.Descendants(XName.Get("system.serviceModel", "")).Elements(XName.Get("bindings", "")).Elements(XName.Get("basicHttpBinding", ""))
 
-            If (client.Descendants().FirstOrDefault(Function(x1) x1.@name = SIGE3WEBSERVICESOAP) IsNot Nothing) Then
+            If (basicHttpBindings.Descendants().FirstOrDefault(Function(x1) x1.@name = SIGE3WEBSERVICESOAP) IsNot Nothing) Then
                 VersionHelper.SaveVersion(path, Version())
 
                 Exit Sub
@@ -78,11 +78,11 @@ Public Class AddSige3Soap
 
             sige3soap.Add(security)
 
-            Dim sige3soaport As XElement = New XElement(sige3soap)
+            Dim sige3soapCopia As XElement = New XElement(sige3soap)
 
             ' First throws if bindings/basicHttpBinding is missing. The file is then not saved and
             ' the version is not recorded.
-            x.Descendants(XName.Get("system.serviceModel", "")).Elements(XName.Get("bindings", "")).Elements(XName.Get("basicHttpBinding", "")).First.Add(sige3soaport)
+            x.Descendants(XName.Get("system.serviceModel", "")).Elements(XName.Get("bindings", "")).Elements(XName.Get("basicHttpBinding", "")).First.Add(sige3soapCopia)
 
             x.Save(path)
 

@@ -12,9 +12,9 @@ Public Class v10_IncriseMaxNameTableCharCount
 
             Dim basicBinding = bindings.Elements(XName.Get("basicHttpBinding", "")).Descendants()
 
-            Dim afterUpdateConct = basicBinding.FirstOrDefault(Function(x) x.@name = "SIGE3WebServiceSoap")
-            If afterUpdateConct IsNot Nothing Then
-                afterUpdateConct.Elements(XName.Get("readerQuotas", "")).@maxNameTableCharCount = "999999999"
+            Dim bindingSige3 = basicBinding.FirstOrDefault(Function(x) x.@name = "SIGE3WebServiceSoap")
+            If bindingSige3 IsNot Nothing Then
+                bindingSige3.Elements(XName.Get("readerQuotas", "")).@maxNameTableCharCount = "999999999"
             End If
             d.Save(path)
 

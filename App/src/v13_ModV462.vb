@@ -14,11 +14,11 @@ Public Class v13_ModV462
     ''' </summary>
     Private Sub AlteraElemento(ByVal webconfig As XDocument, ByVal infotag As IEnumerable(Of XElement), ByVal valorAntigo As String, ByVal valorNovo As String)
         If (Not (infotag Is Nothing)) AndAlso infotag.Any Then
-            Dim novas = infotag.Attributes
-            If (Not (novas Is Nothing)) AndAlso infotag.Attributes.Any Then
-                Dim test = novas.FirstOrDefault(Function(x) x.Value = valorAntigo)
-                If test IsNot Nothing Then
-                    test.Value = valorNovo
+            Dim atributos = infotag.Attributes
+            If (Not (atributos Is Nothing)) AndAlso infotag.Attributes.Any Then
+                Dim atributo = atributos.FirstOrDefault(Function(x) x.Value = valorAntigo)
+                If atributo IsNot Nothing Then
+                    atributo.Value = valorNovo
                 End If
             End If
         End If
@@ -30,16 +30,15 @@ Public Class v13_ModV462
         Dim theme = New XElement("Theme")
         theme.Add(New XAttribute("Name", "Recorrente"))
         theme.Add(New XAttribute("Type", "TelsaTra.Recorrente, TelsaTra"))
-        Dim nodeTheme = theme
         Dim temas = webconfig.Descendants("Themes")
         If temas.Any Then
             temas.Descendants.Remove()
-            temas.First.Add(nodeTheme)
+            temas.First.Add(theme)
             ' Looks only at attributes on the Themes elements themselves, and renames just the
             ' first one whose value is WgxTheme.
-            Dim test = temas.Attributes.FirstOrDefault(Function(x) x.Value = "WgxTheme")
-            If (test IsNot Nothing) Then
-                test.Value = "Recorrente"
+            Dim temaSelecionado = temas.Attributes.FirstOrDefault(Function(x) x.Value = "WgxTheme")
+            If (temaSelecionado IsNot Nothing) Then
+                temaSelecionado.Value = "Recorrente"
             End If
         End If
     End Sub
@@ -54,10 +53,10 @@ Public Class v13_ModV462
             Catch
             End Try
             Dim webconfig = XDocument.Load(path)
-            Dim nodeTeste = webconfig.Descendants("configSections").Descendants
+            Dim configSections = webconfig.Descendants("configSections").Descendants
             ' Skips the whole rewrite when configSections already names 4.6.5701.0. The stored
             ' version is not raised in that case, so this check runs again on every later run.
-            If Not nodeTeste.Any(Function(x) x.ToString.Contains("Version=4.6.5701.0")) Then
+            If Not configSections.Any(Function(x) x.ToString.Contains("Version=4.6.5701.0")) Then
 
                 AlteraElemento(webconfig, webconfig.Descendants("configSections").Descendants, "Gizmox.WebGUI.Common.Configuration.ConfigHandler, Gizmox.WebGUI.Common, Version=4.0.5701.0, Culture=neutral, PublicKeyToken=263fa4ef694acff6", "Gizmox.WebGUI.Common.Configuration.ConfigHandler, Gizmox.WebGUI.Common, Version=4.6.5701.0, Culture=neutral, PublicKeyToken=263fa4ef694acff6")
                 ' This string has no spaces after its commas, unlike the one above, so it only

@@ -24,11 +24,11 @@ Public Class v15_ModV462
                 ' This type string has no spaces after its commas, unlike the configSections one.
                 ' The old value must match it character for character.
                 AlteraElemento(webconfig, webconfig.Descendants(XName.Get("system.web")).Elements(XName.Get("httpHandlers")).Descendants, "Gizmox.WebGUI.Server.Router,Gizmox.WebGUI.Server,Version=4.0.5701.0,Culture=neutral,PublicKeyToken=3de6eb684226c24d", "Gizmox.WebGUI.Server.Router,Gizmox.WebGUI.Server,Version=4.6.5701.0,Culture=neutral,PublicKeyToken=3de6eb684226c24d")
-                Dim system_web As XElement = webconfig.Descendants(XName.Get("system.web")).Descendants.FirstOrDefault(Function(x) x.Name = "compilation")
-                If system_web IsNot Nothing Then
+                Dim compilation As XElement = webconfig.Descendants(XName.Get("system.web")).Descendants.FirstOrDefault(Function(x) x.Name = "compilation")
+                If compilation IsNot Nothing Then
                     ' Only a targetFramework of exactly "4.0" is raised. Any other value is left
                     ' as it is.
-                    Dim attr As XAttribute = system_web.Attributes().FirstOrDefault(Function(x) x.Name = "targetFramework" AndAlso x.Value = "4.0")
+                    Dim attr As XAttribute = compilation.Attributes().FirstOrDefault(Function(x) x.Name = "targetFramework" AndAlso x.Value = "4.0")
                     If attr IsNot Nothing Then
                         attr.Value = "4.6.2"
                     End If
@@ -247,9 +247,9 @@ Public Class v15_ModV462
             themes.First.Add(theme)
             ' Any attribute on a Themes element whose value is "WgxTheme" is pointed at the new
             ' theme, so the selected theme matches the only one left.
-            Dim nuovo_tema = themes.Attributes.FirstOrDefault(Function(x) x.Value = "WgxTheme")
-            If nuovo_tema IsNot Nothing Then
-                nuovo_tema.Value = "Recorrente"
+            Dim temaSelecionado = themes.Attributes.FirstOrDefault(Function(x) x.Value = "WgxTheme")
+            If temaSelecionado IsNot Nothing Then
+                temaSelecionado.Value = "Recorrente"
             End If
         End If
     End Sub

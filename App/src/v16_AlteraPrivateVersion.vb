@@ -11,11 +11,11 @@ Public Class v16_AlteraPrivateVersion
 
     Private Sub PVersion(ByVal configPath As String)
         Dim d As XDocument = XDocument.Load(configPath)
-        Dim de As XElement = d.Descendants(XName.Get("PrivateVersion", "")).FirstOrDefault
-        If de IsNot Nothing Then
+        Dim privateVersion As XElement = d.Descendants(XName.Get("PrivateVersion", "")).FirstOrDefault
+        If privateVersion IsNot Nothing Then
             ' Increments whichever attribute comes first, which must parse as an integer: "7"
             ' becomes "8".
-            de.FirstAttribute.Value = CStr(CInt(de.FirstAttribute.Value) + 1)
+            privateVersion.FirstAttribute.Value = CStr(CInt(privateVersion.FirstAttribute.Value) + 1)
             d.Save(configPath)
         End If
     End Sub
