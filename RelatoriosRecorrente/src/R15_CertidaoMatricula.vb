@@ -17,8 +17,8 @@ Partial Public Class R15_CertidaoMatricula
         txtCertificaQue.Value = "{0}, {1} do(a) {2}, certifica que:".FormatWith(dados.NomeChefeSA, dados.ServicoAdmin, dados.Escola)
         ' When Estrangeiro is False the text names parish and municipality; otherwise it names the
         ' birthplace. Either text fills slot {6} of the student sentence.
-        Dim estrangeiro As String = If(dados.Estrangeiro = False, " na freguesia de {0} , concelho de {1}".FormatWith(dados.Freguesia, dados.Concelho), " natural de {0} ".FormatWith(dados.Naturalidade))
-        txtAlunoNIdentNiss.Value = "O(A) aluno(a) {0} com o nº de identificação civil {1} e NISS {2}, filho(a) de {3} e de {4}, nascido(a) a {5}{6}:".FormatWith(dados.NomeAluno, dados.NumeroIdentificacao, dados.NISS, dados.NomePai, dados.NomeMae, dados.DataNascimento, estrangeiro)
+        Dim textoNaturalidade As String = If(dados.Estrangeiro = False, " na freguesia de {0} , concelho de {1}".FormatWith(dados.Freguesia, dados.Concelho), " natural de {0} ".FormatWith(dados.Naturalidade))
+        txtAlunoNIdentNiss.Value = "O(A) aluno(a) {0} com o nº de identificação civil {1} e NISS {2}, filho(a) de {3} e de {4}, nascido(a) a {5}{6}:".FormatWith(dados.NomeAluno, dados.NumeroIdentificacao, dados.NISS, dados.NomePai, dados.NomeMae, dados.DataNascimento, textoNaturalidade)
         txtMatriculouSe.Value = "- Matriculou-se no ano letivo de {0} neste estabelecimento de ensino no regime do Novo Ensino Secundário Recorrente, {1} turma {2}, com o número {3} {4}.".FormatWith(dados.AnoLetivoCorrente, dados.Ano, dados.Turma, dados.Numero, dados.TextoSituacao)
         txtObs.Value = dados.Obs
         txtConsta.Value = "Consta dos documentos arquivados neste Estabelecimento de Ensino com o processo n.º {0}.".FormatWith(dados.NumProcesso)

@@ -27,7 +27,7 @@ Public Class R22_Acta
     ''' page header repeats them on later pages but has PrintOnFirstPage set to False. Both copies
     ''' must be kept in step.
     ''' </summary>
-    Public Sub New(ByVal dados As Construtor, Optional ByVal R22_Acta_ComAssinaturaProf As Boolean = False)
+    Public Sub New(ByVal dados As Construtor, Optional ByVal comAssinaturaProf As Boolean = False)
 
         InitializeComponent()
         Utils.SetDadosComuns(Me)
@@ -49,7 +49,7 @@ Public Class R22_Acta
 
         ' When set, the items discussed and the signature lines start on a new page instead of
         ' following the subject list.
-        If R22_Acta_ComAssinaturaProf Then
+        If comAssinaturaProf Then
             Me.ReportFooterSection1.PageBreak = PageBreak.Before
         End If
     End Sub

@@ -22,17 +22,17 @@ Friend Class Utils
         ' An empty list must return before First, which would throw on an empty sequence.
         If para.Count = 0 Then Exit Sub
         ' ToDictionary throws ArgumentException if two public properties of de share a name.
-        Dim propsEscola = de.GetType.GetProperties.ToDictionary(Function(k) k.Name, Function(v) v)
+        Dim propsDe = de.GetType.GetProperties.ToDictionary(Function(k) k.Name, Function(v) v)
         ' Names are read from the first item only. Every later item is expected to have the
         ' same properties.
-        Dim propsCampanha = para.First.GetType.GetProperties.Select(Function(x) x.Name)
+        Dim nomesPropsPara = para.First.GetType.GetProperties.Select(Function(x) x.Name)
         For Each itm In para
-            For Each propEscola In propsEscola.Where(Function(x) propsCampanha.Contains(x.Key))
+            For Each propDe In propsDe.Where(Function(x) nomesPropsPara.Contains(x.Key))
                 ' The checks use de's PropertyInfo. SetValue uses the item's own property
                 ' of the same name.
-                If Not propEscola.Value.CanRead Then Continue For
-                If Not propEscola.Value.CanWrite Then Continue For
-                Dim valor = propEscola.Value.GetValue(de, Nothing)
+                If Not propDe.Value.CanRead Then Continue For
+                If Not propDe.Value.CanWrite Then Continue For
+                Dim valor = propDe.Value.GetValue(de, Nothing)
                 ' Nothing is never copied, so the target keeps its own value.
                 If valor Is Nothing Then Continue For
                 ' se estiver em dataToSkip não processar
@@ -40,11 +40,11 @@ Friend Class Utils
                     ' A boxed Nullable carries its underlying type. For example, with
                     ' dataToSkip = {(GetType(Integer), 0)}, an Integer? holding 0 is left
                     ' unset on every item. Only the first tuple for a type is compared.
-                    Dim estipo = valor.GetType
-                    Dim a = dataToSkip.FirstOrDefault(Function(x) x.Item1 Is estipo)
-                    If a IsNot Nothing AndAlso Object.Equals(valor, a.Item2) Then Continue For
+                    Dim tipoValor = valor.GetType
+                    Dim ignorar = dataToSkip.FirstOrDefault(Function(x) x.Item1 Is tipoValor)
+                    If ignorar IsNot Nothing AndAlso Object.Equals(valor, ignorar.Item2) Then Continue For
                 End If
-                Dim propPara = itm.GetType.GetProperty(propEscola.Key)
+                Dim propPara = itm.GetType.GetProperty(propDe.Key)
                 If propPara Is Nothing OrElse Not propPara.CanWrite Then Continue For
                 propPara.SetValue(itm, valor, Nothing)
 
