@@ -1,7 +1,7 @@
 Partial Public Class R101
     Inherits Telerik.Reporting.Report
     Private Sub InitializeComponentPart14()
-        CType(Me.TextBox154, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.0226244926452637R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox154.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.0226244926452637R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox154.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox154.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox154.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.None
@@ -12,7 +12,7 @@ Partial Public Class R101
         Me.TextBox154.StyleName = ""
         Me.TextBox154.Value = "= Fields.Averbamento6"
         Me.TextBox176.Name = "TextBox176"
-        CType(Me.TextBox176, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8140000700950623R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox176.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8140000700950623R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox176.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox176.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox176.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -24,7 +24,7 @@ Partial Public Class R101
         Me.TextBox176.StyleName = ""
         Me.TextBox176.Value = "= Fields.Faltas6"
         Me.TextBox174.Name = "TextBox174"
-        CType(Me.TextBox174, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7000000476837158R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox174.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7000000476837158R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox174.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox174.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox174.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -36,7 +36,7 @@ Partial Public Class R101
         Me.TextBox174.StyleName = ""
         Me.TextBox174.Value = "= Fields.Data6"
         Me.TextBox172.Name = "TextBox172"
-        CType(Me.TextBox172, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.699999988079071R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox172.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.699999988079071R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox172.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox172.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox172.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -47,7 +47,7 @@ Partial Public Class R101
         Me.TextBox172.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox172.Value = "= Fields.Classificacao6"
         Me.TextBox170.Name = "TextBox170"
-        CType(Me.TextBox170, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.699999988079071R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox170.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.699999988079071R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox170.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox170.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox170.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -58,7 +58,7 @@ Partial Public Class R101
         Me.TextBox170.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox170.Value = "= Fields.Modulo6"
         Me.TextBox166.Name = "TextBox166"
-        CType(Me.TextBox166, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.699999988079071R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox166.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.699999988079071R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox166.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox166.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox166.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -68,12 +68,12 @@ Partial Public Class R101
         Me.TextBox166.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox166.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox166.Value = "= Fields.Regime6"
-        CType(Me.ReportHeaderSection1, Telerik.Reporting.ReportHeaderSection).Height = Telerik.Reporting.Drawing.Unit.Cm(7.700000286102295R)
+        Me.ReportHeaderSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(7.700000286102295R)
         Me.ReportHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox1, Me.pbLogoDireita, Me.txtNomeEscola, Me.TextBox109, Me.Panel3, Me.pbLogoEsquerda})
         Me.ReportHeaderSection1.Name = "ReportHeaderSection1"
         Me.TextBox1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.5983798503875732R), Telerik.Reporting.Drawing.Unit.Cm(0.4233333468437195R))
         Me.TextBox1.Name = "TextBox1"
-        CType(Me.TextBox1, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(22.33881378173828R), Telerik.Reporting.Drawing.Unit.Cm(0.6000005006790161R))
+        Me.TextBox1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(22.33881378173828R), Telerik.Reporting.Drawing.Unit.Cm(0.6000005006790161R))
         Me.TextBox1.Style.Color = System.Drawing.Color.Gray
         Me.TextBox1.Style.Font.Bold = True
         Me.TextBox1.Style.Font.Name = "Tahoma"
@@ -82,11 +82,11 @@ Partial Public Class R101
         Me.TextBox1.Value = "ENSINO SECUNDÁRIO NA MODALIDADE DE ENSINO RECORRENTE"
         Me.pbLogoDireita.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(25.585206985473633R), Telerik.Reporting.Drawing.Unit.Cm(0.4233333170413971R))
         Me.pbLogoDireita.Name = "pbLogoDireita"
-        CType(Me.pbLogoDireita, Telerik.Reporting.PictureBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.7300000190734863R), Telerik.Reporting.Drawing.Unit.Cm(1.4500000476837158R))
+        Me.pbLogoDireita.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.7300000190734863R), Telerik.Reporting.Drawing.Unit.Cm(1.4500000476837158R))
         Me.pbLogoDireita.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.Stretch
         Me.txtNomeEscola.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.5983798503875732R), Telerik.Reporting.Drawing.Unit.Cm(1.7847222089767456R))
         Me.txtNomeEscola.Name = "txtNomeEscola"
-        CType(Me.txtNomeEscola, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(22.33881378173828R), Telerik.Reporting.Drawing.Unit.Cm(0.4999997615814209R))
+        Me.txtNomeEscola.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(22.33881378173828R), Telerik.Reporting.Drawing.Unit.Cm(0.4999997615814209R))
         Me.txtNomeEscola.Style.Color = System.Drawing.Color.Black
         Me.txtNomeEscola.Style.Font.Bold = True
         Me.txtNomeEscola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(12.0R)
@@ -95,7 +95,7 @@ Partial Public Class R101
         Me.txtNomeEscola.Value = ""
         Me.TextBox109.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.5983798503875732R), Telerik.Reporting.Drawing.Unit.Cm(1.023533821105957R))
         Me.TextBox109.Name = "TextBox109"
-        CType(Me.TextBox109, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(22.33881378173828R), Telerik.Reporting.Drawing.Unit.Cm(0.6000005006790161R))
+        Me.TextBox109.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(22.33881378173828R), Telerik.Reporting.Drawing.Unit.Cm(0.6000005006790161R))
         Me.TextBox109.Style.Color = System.Drawing.Color.Gray
         Me.TextBox109.Style.Font.Bold = True
         Me.TextBox109.Style.Font.Name = "Tahoma"
@@ -105,17 +105,17 @@ Partial Public Class R101
         Me.Panel3.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.PictureBox7, Me.TextBox85, Me.TextBox86, Me.TextBox87, Me.TextBox88, Me.TextBox89, Me.TextBox90, Me.TextBox91, Me.TextBox92, Me.TextBox93, Me.TextBox94, Me.TextBox95, Me.TextBox96, Me.TextBox97, Me.TextBox98, Me.TextBox99, Me.TextBox100, Me.TextBox101, Me.TextBox102, Me.TextBox103, Me.TextBox104, Me.TextBox105, Me.TextBox106, Me.TextBox108, Me.TextBox110, Me.TextBox111, Me.TextBox112, Me.TextBox113, Me.TextBox114, Me.TextBox115, Me.TextBox116, Me.TextBox117, Me.TextBox118, Me.TextBox119, Me.TextBox3})
         Me.Panel3.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(2.4513890743255615R))
         Me.Panel3.Name = "Panel3"
-        CType(Me.Panel3, Telerik.Reporting.Panel).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(276.60980224609375R), Telerik.Reporting.Drawing.Unit.Cm(5.09999942779541R))
+        Me.Panel3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(276.60980224609375R), Telerik.Reporting.Drawing.Unit.Cm(5.09999942779541R))
         Me.Panel3.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.Panel3.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Solid
         Me.PictureBox7.Bindings.Add(New Telerik.Reporting.Binding("Value", "= Fields.FotoAluno"))
         Me.PictureBox7.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(24.42435646057129R), Telerik.Reporting.Drawing.Unit.Cm(1.9142427444458008R))
         Me.PictureBox7.Name = "PictureBox7"
-        CType(Me.PictureBox7, Telerik.Reporting.PictureBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.8755476474761963R), Telerik.Reporting.Drawing.Unit.Cm(2.8587918281555176R))
+        Me.PictureBox7.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.8755476474761963R), Telerik.Reporting.Drawing.Unit.Cm(2.8587918281555176R))
         Me.PictureBox7.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.Stretch
         Me.TextBox85.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0.39999979734420776R))
         Me.TextBox85.Name = "TextBox85"
-        CType(Me.TextBox85, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.100000262260437R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox85.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.100000262260437R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox85.Style.Color = System.Drawing.Color.Navy
         Me.TextBox85.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox85.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -123,7 +123,7 @@ Partial Public Class R101
         Me.TextBox85.Value = "Nome:"
         Me.TextBox86.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.9176663160324097R))
         Me.TextBox86.Name = "TextBox86"
-        CType(Me.TextBox86, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.9999994039535522R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox86.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.9999994039535522R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox86.Style.Color = System.Drawing.Color.Navy
         Me.TextBox86.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox86.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -131,7 +131,7 @@ Partial Public Class R101
         Me.TextBox86.Value = "Nascido em:"
         Me.TextBox87.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(1.15205979347229R))
         Me.TextBox87.Name = "TextBox87"
-        CType(Me.TextBox87, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.399999737739563R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox87.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.399999737739563R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox87.Style.Color = System.Drawing.Color.Navy
         Me.TextBox87.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox87.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -139,7 +139,7 @@ Partial Public Class R101
         Me.TextBox87.Value = "Filho de:"
         Me.TextBox88.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(3.499999523162842R))
         Me.TextBox88.Name = "TextBox88"
-        CType(Me.TextBox88, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.200000047683716R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox88.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.200000047683716R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox88.Style.Color = System.Drawing.Color.Navy
         Me.TextBox88.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox88.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -147,7 +147,7 @@ Partial Public Class R101
         Me.TextBox88.Value = "Residente em:"
         Me.TextBox89.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(4.276457786560059R))
         Me.TextBox89.Name = "TextBox89"
-        CType(Me.TextBox89, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.7999999523162842R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox89.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.7999999523162842R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox89.Style.Color = System.Drawing.Color.Navy
         Me.TextBox89.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox89.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -155,7 +155,7 @@ Partial Public Class R101
         Me.TextBox89.Value = "Telemóvel:"
         Me.TextBox90.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.100000023841858R), Telerik.Reporting.Drawing.Unit.Cm(0.39999979734420776R))
         Me.TextBox90.Name = "TextBox90"
-        CType(Me.TextBox90, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(22.646678924560547R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox90.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(22.646678924560547R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox90.Style.Color = System.Drawing.Color.Black
         Me.TextBox90.Style.Font.Name = "Arial"
         Me.TextBox90.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -163,7 +163,7 @@ Partial Public Class R101
         Me.TextBox90.Value = "= Fields.NomeAluno"
         Me.TextBox91.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.0000016689300537R), Telerik.Reporting.Drawing.Unit.Cm(1.9176663160324097R))
         Me.TextBox91.Name = "TextBox91"
-        CType(Me.TextBox91, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.2837040424346924R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox91.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.2837040424346924R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox91.Style.Color = System.Drawing.Color.Black
         Me.TextBox91.Style.Font.Name = "Arial"
         Me.TextBox91.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -171,7 +171,7 @@ Partial Public Class R101
         Me.TextBox91.Value = "= Fields.DataNascimento"
         Me.TextBox92.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.3999998569488525R), Telerik.Reporting.Drawing.Unit.Cm(1.15205979347229R))
         Me.TextBox92.Name = "TextBox92"
-        CType(Me.TextBox92, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(11.529999732971191R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox92.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(11.529999732971191R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox92.Style.Color = System.Drawing.Color.Black
         Me.TextBox92.Style.Font.Name = "Arial"
         Me.TextBox92.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -179,7 +179,7 @@ Partial Public Class R101
         Me.TextBox92.Value = "= Fields.NomePai"
         Me.TextBox93.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.200000762939453R), Telerik.Reporting.Drawing.Unit.Cm(3.500645399093628R))
         Me.TextBox93.Name = "TextBox93"
-        CType(Me.TextBox93, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.957291603088379R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox93.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.957291603088379R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox93.Style.Color = System.Drawing.Color.Black
         Me.TextBox93.Style.Font.Name = "Arial"
         Me.TextBox93.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -187,7 +187,7 @@ Partial Public Class R101
         Me.TextBox93.Value = "= Fields.ResidenciaAluno"
         Me.TextBox94.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.7999992370605469R), Telerik.Reporting.Drawing.Unit.Cm(4.276457786560059R))
         Me.TextBox94.Name = "TextBox94"
-        CType(Me.TextBox94, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.0999011993408203R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox94.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.0999011993408203R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox94.Style.Color = System.Drawing.Color.Black
         Me.TextBox94.Style.Font.Name = "Arial"
         Me.TextBox94.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -195,7 +195,7 @@ Partial Public Class R101
         Me.TextBox94.Value = "= Fields.Telemovel"
         Me.TextBox95.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(8.100000381469727R), Telerik.Reporting.Drawing.Unit.Cm(1.9189581871032715R))
         Me.TextBox95.Name = "TextBox95"
-        CType(Me.TextBox95, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.936280727386475R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox95.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.936280727386475R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox95.Style.Color = System.Drawing.Color.Black
         Me.TextBox95.Style.Font.Name = "Arial"
         Me.TextBox95.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -203,7 +203,7 @@ Partial Public Class R101
         Me.TextBox95.Value = "= Fields.FreguesiaNaturalidade"
         Me.TextBox96.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.4998040199279785R), Telerik.Reporting.Drawing.Unit.Cm(1.9183123111724854R))
         Me.TextBox96.Name = "TextBox96"
-        CType(Me.TextBox96, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.5999999046325684R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox96.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.5999999046325684R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox96.Style.Color = System.Drawing.Color.Navy
         Me.TextBox96.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox96.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -211,7 +211,7 @@ Partial Public Class R101
         Me.TextBox96.Value = "na Freguesia de: "
         Me.TextBox97.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.599991798400879R), Telerik.Reporting.Drawing.Unit.Cm(2.6978609561920166R))
         Me.TextBox97.Name = "TextBox97"
-        CType(Me.TextBox97, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.004038333892822R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox97.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.004038333892822R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox97.Style.Color = System.Drawing.Color.Black
         Me.TextBox97.Style.Font.Name = "Arial"
         Me.TextBox97.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -219,7 +219,7 @@ Partial Public Class R101
         Me.TextBox97.Value = "= Fields.TipoIdentificacao"
         Me.TextBox98.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(10.479602813720703R), Telerik.Reporting.Drawing.Unit.Cm(2.6978609561920166R))
         Me.TextBox98.Name = "TextBox98"
-        CType(Me.TextBox98, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.120189905166626R), Telerik.Reporting.Drawing.Unit.Cm(0.5006461143493652R))
+        Me.TextBox98.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.120189905166626R), Telerik.Reporting.Drawing.Unit.Cm(0.5006461143493652R))
         Me.TextBox98.Style.Color = System.Drawing.Color.Navy
         Me.TextBox98.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox98.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -227,7 +227,7 @@ Partial Public Class R101
         Me.TextBox98.Value = "Tipo  Identif.: "
         Me.TextBox99.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(17.286619186401367R), Telerik.Reporting.Drawing.Unit.Cm(2.6985068321228027R))
         Me.TextBox99.Name = "TextBox99"
-        CType(Me.TextBox99, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.631658673286438R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox99.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.631658673286438R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox99.Style.Color = System.Drawing.Color.Navy
         Me.TextBox99.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox99.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -235,7 +235,7 @@ Partial Public Class R101
         Me.TextBox99.Value = "Nº Identif.:  "
         Me.TextBox100.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(18.91847801208496R), Telerik.Reporting.Drawing.Unit.Cm(2.699798822402954R))
         Me.TextBox100.Name = "TextBox100"
-        CType(Me.TextBox100, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.828201770782471R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox100.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.828201770782471R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox100.Style.Color = System.Drawing.Color.Black
         Me.TextBox100.Style.Font.Name = "Arial"
         Me.TextBox100.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -243,7 +243,7 @@ Partial Public Class R101
         Me.TextBox100.Value = "= Fields.NumeroIdentificacao"
         Me.TextBox101.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.316402435302734R), Telerik.Reporting.Drawing.Unit.Cm(1.9142427444458008R))
         Me.TextBox101.Name = "TextBox101"
-        CType(Me.TextBox101, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.501873731613159R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox101.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.501873731613159R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox101.Style.Color = System.Drawing.Color.Navy
         Me.TextBox101.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox101.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -251,7 +251,7 @@ Partial Public Class R101
         Me.TextBox101.Value = "no Concelho de:  "
         Me.TextBox102.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(16.818477630615234R), Telerik.Reporting.Drawing.Unit.Cm(1.9189590215682983R))
         Me.TextBox102.Name = "TextBox102"
-        CType(Me.TextBox102, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.928201675415039R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox102.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.928201675415039R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox102.Style.Color = System.Drawing.Color.Black
         Me.TextBox102.Style.Font.Name = "Arial"
         Me.TextBox102.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -259,7 +259,7 @@ Partial Public Class R101
         Me.TextBox102.Value = "= Fields.ConcelhoNaturalidade"
         Me.TextBox103.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(13.118280410766602R), Telerik.Reporting.Drawing.Unit.Cm(1.15205979347229R))
         Me.TextBox103.Name = "TextBox103"
-        CType(Me.TextBox103, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9180018305778503R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox103.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.9180018305778503R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox103.Style.Color = System.Drawing.Color.Navy
         Me.TextBox103.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox103.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -268,7 +268,7 @@ Partial Public Class R101
         Me.TextBox103.Value = "e de"
         Me.TextBox104.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.036280632019043R), Telerik.Reporting.Drawing.Unit.Cm(1.15205979347229R))
         Me.TextBox104.Name = "TextBox104"
-        CType(Me.TextBox104, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.71039867401123R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox104.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9.71039867401123R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox104.Style.Color = System.Drawing.Color.Black
         Me.TextBox104.Style.Font.Name = "Arial"
         Me.TextBox104.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -276,7 +276,7 @@ Partial Public Class R101
         Me.TextBox104.Value = "= Fields.NomeMae"
         Me.TextBox105.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.358993530273438R), Telerik.Reporting.Drawing.Unit.Cm(3.503422975540161R))
         Me.TextBox105.Name = "TextBox105"
-        CType(Me.TextBox105, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.157618045806885R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox105.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.157618045806885R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox105.Style.Color = System.Drawing.Color.Black
         Me.TextBox105.Style.Font.Name = "Arial"
         Me.TextBox105.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -284,7 +284,7 @@ Partial Public Class R101
         Me.TextBox105.Value = "= Fields.CPeLocalidade"
         Me.TextBox106.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.477212905883789R), Telerik.Reporting.Drawing.Unit.Cm(3.499999523162842R))
         Me.TextBox106.Name = "TextBox106"
-        CType(Me.TextBox106, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.881581425666809R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox106.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.881581425666809R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox106.Style.Color = System.Drawing.Color.Navy
         Me.TextBox106.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox106.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -293,7 +293,7 @@ Partial Public Class R101
         Me.TextBox106.Value = "cód.Postal:"
         Me.TextBox108.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(24.42435646057129R), Telerik.Reporting.Drawing.Unit.Cm(1.0810410976409912R))
         Me.TextBox108.Name = "TextBox108"
-        CType(Me.TextBox108, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.8755462169647217R), Telerik.Reporting.Drawing.Unit.Cm(0.6808412671089172R))
+        Me.TextBox108.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.8755462169647217R), Telerik.Reporting.Drawing.Unit.Cm(0.6808412671089172R))
         Me.TextBox108.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox108.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.None
         Me.TextBox108.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.None
@@ -304,7 +304,7 @@ Partial Public Class R101
         Me.TextBox108.Value = "= Fields.NumProcesso"
         Me.TextBox110.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(2.699798822402954R))
         Me.TextBox110.Name = "TextBox110"
-        CType(Me.TextBox110, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.9999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.5006461143493652R))
+        Me.TextBox110.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.9999985694885254R), Telerik.Reporting.Drawing.Unit.Cm(0.5006461143493652R))
         Me.TextBox110.Style.Color = System.Drawing.Color.Navy
         Me.TextBox110.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox110.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -312,7 +312,7 @@ Partial Public Class R101
         Me.TextBox110.Value = "Distrito de:"
         Me.TextBox111.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2R), Telerik.Reporting.Drawing.Unit.Cm(2.699798822402954R))
         Me.TextBox111.Name = "TextBox111"
-        CType(Me.TextBox111, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(8.300000190734863R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox111.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(8.300000190734863R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox111.Style.Color = System.Drawing.Color.Black
         Me.TextBox111.Style.Font.Name = "Arial"
         Me.TextBox111.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -320,7 +320,7 @@ Partial Public Class R101
         Me.TextBox111.Value = "= Fields.DistritoNaturalidade"
         Me.TextBox112.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(18.77528190612793R), Telerik.Reporting.Drawing.Unit.Cm(3.49379825592041R))
         Me.TextBox112.Name = "TextBox112"
-        CType(Me.TextBox112, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8429933786392212R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox112.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8429933786392212R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox112.Style.Color = System.Drawing.Color.Navy
         Me.TextBox112.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox112.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -329,7 +329,7 @@ Partial Public Class R101
         Me.TextBox112.Value = "Telf."
         Me.TextBox113.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(19.61847496032715R), Telerik.Reporting.Drawing.Unit.Cm(3.4972219467163086R))
         Me.TextBox113.Name = "TextBox113"
-        CType(Me.TextBox113, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.128204345703125R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox113.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.128204345703125R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox113.Style.Color = System.Drawing.Color.Black
         Me.TextBox113.Style.Font.Name = "Arial"
         Me.TextBox113.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -337,7 +337,7 @@ Partial Public Class R101
         Me.TextBox113.Value = "= Fields.TelefoneAluno"
         Me.TextBox114.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.159793853759766R), Telerik.Reporting.Drawing.Unit.Cm(4.276457786560059R))
         Me.TextBox114.Name = "TextBox114"
-        CType(Me.TextBox114, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.5660090446472168R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox114.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.5660090446472168R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox114.Style.Color = System.Drawing.Color.Navy
         Me.TextBox114.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox114.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -345,7 +345,7 @@ Partial Public Class R101
         Me.TextBox114.Value = "Profissão:"
         Me.TextBox115.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.726003170013428R), Telerik.Reporting.Drawing.Unit.Cm(4.276457786560059R))
         Me.TextBox115.Name = "TextBox115"
-        CType(Me.TextBox115, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.633998394012451R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox115.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.633998394012451R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox115.Style.Color = System.Drawing.Color.Black
         Me.TextBox115.Style.Font.Name = "Arial"
         Me.TextBox115.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -353,7 +353,7 @@ Partial Public Class R101
         Me.TextBox115.Value = "= Fields.Profissao"
         Me.TextBox116.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.316402435302734R), Telerik.Reporting.Drawing.Unit.Cm(4.276457786560059R))
         Me.TextBox116.Name = "TextBox116"
-        CType(Me.TextBox116, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.200209617614746R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
+        Me.TextBox116.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(4.200209617614746R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox116.Style.Color = System.Drawing.Color.Black
         Me.TextBox116.Style.Font.Name = "Arial"
         Me.TextBox116.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -361,7 +361,7 @@ Partial Public Class R101
         Me.TextBox116.Value = "= Fields.LocalTrabalho"
         Me.TextBox117.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(11.616202354431152R), Telerik.Reporting.Drawing.Unit.Cm(4.290152072906494R))
         Me.TextBox117.Name = "TextBox117"
-        CType(Me.TextBox117, Telerik.Reporting.TextBox).Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.6999998092651367R), Telerik.Reporting.Drawing.Unit.Cm(0.48288217186927795R))
+        Me.TextBox117.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.6999998092651367R), Telerik.Reporting.Drawing.Unit.Cm(0.48288217186927795R))
         Me.TextBox117.Style.Color = System.Drawing.Color.Navy
         Me.TextBox117.Style.Font.Name = "Microsoft Sans Serif"
         Me.TextBox117.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
