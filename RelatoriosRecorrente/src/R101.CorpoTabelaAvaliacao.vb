@@ -11,7 +11,7 @@ Partial Public Class R101
         'TextBox28
         '
         Me.TextBox28.Name = "TextBox28"
-        Me.TextBox28.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(2.1039998531341553, Double)), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox28.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.1039998531341553), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox28.Style.BorderColor.Left = System.Drawing.Color.Silver
         Me.TextBox28.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox28.Style.Color = System.Drawing.Color.Black
@@ -37,7 +37,7 @@ Partial Public Class R101
         'TextBox32
         '
         Me.TextBox32.Name = "TextBox32"
-        Me.TextBox32.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1019999980926514, Double)), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox32.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1019999980926514), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox32.Style.BorderColor.Left = System.Drawing.Color.Silver
         Me.TextBox32.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox32.Style.BorderWidth.Left = Telerik.Reporting.Drawing.Unit.Point(0.5R)
@@ -49,7 +49,7 @@ Partial Public Class R101
         'TextBox34
         '
         Me.TextBox34.Name = "TextBox34"
-        Me.TextBox34.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(2.109999895095825, Double)), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox34.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.109999895095825), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox34.Style.BorderColor.Left = System.Drawing.Color.Silver
         Me.TextBox34.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox34.Style.Color = System.Drawing.Color.Black
@@ -88,7 +88,7 @@ Partial Public Class R101
         'TextBox45
         '
         Me.TextBox45.Name = "TextBox45"
-        Me.TextBox45.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1019998788833618, Double)), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
+        Me.TextBox45.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1019998788833618), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox45.Style.BorderColor.Left = System.Drawing.Color.Silver
         Me.TextBox45.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox45.Style.BorderWidth.Left = Telerik.Reporting.Drawing.Unit.Point(0.5R)

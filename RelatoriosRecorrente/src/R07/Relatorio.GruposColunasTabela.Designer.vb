@@ -585,13 +585,13 @@ Partial Class Relatorio
         Me.Table1.ColumnGroups.Add(group82)
         Me.Table1.ColumnHeadersPrintOnEveryPage = True
         Me.Table1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox2, Me.TextBox8, Me.TextBox10, Me.TextBox12, Me.TextBox14, Me.TextBox16, Me.TextBox18, Me.TextBox20, Me.TextBox22, Me.TextBox24, Me.TextBox26, Me.TextBox28, Me.TextBox30, Me.TextBox32, Me.TextBox34, Me.TextBox36, Me.TextBox9, Me.TextBox17, Me.TextBox25, Me.TextBox13, Me.TextBox29, Me.TextBox33, Me.TextBox56, Me.TextBox59, Me.TextBox63, Me.TextBox66, Me.TextBox69, Me.TextBox72, Me.TextBox75, Me.TextBox78, Me.TextBox81, Me.TextBox84, Me.TextBox87, Me.TextBox90, Me.TextBox93, Me.TextBox96, Me.TextBox67, Me.TextBox79, Me.TextBox91, Me.TextBox85, Me.TextBox99, Me.TextBox102, Me.TextBox105, Me.TextBox108, Me.TextBox111, Me.TextBox114, Me.TextBox117, Me.TextBox120, Me.TextBox103, Me.TextBox115, Me.TextBox123, Me.TextBox126, Me.TextBox129, Me.TextBox121, Me.TextBox132, Me.TextBox135, Me.TextBox138, Me.TextBox141, Me.TextBox130, Me.TextBox139, Me.TextBox142, Me.TextBox145, Me.TextBox148, Me.TextBox151, Me.TextBox57, Me.TextBox60, Me.TextBox1, Me.txtDisc1, Me.TextBox38, Me.TextBox39, Me.TextBox40, Me.TextBox41, Me.txtDisc2, Me.TextBox37, Me.TextBox134, Me.TextBox137, Me.TextBox140, Me.txtDisc3, Me.TextBox42, Me.TextBox43, Me.TextBox44, Me.TextBox45, Me.txtDisc4, Me.TextBox46, Me.TextBox47, Me.TextBox48, Me.TextBox49, Me.txtDisc5, Me.TextBox50, Me.TextBox51, Me.TextBox52, Me.TextBox53, Me.txtDisc6, Me.TextBox54, Me.TextBox7, Me.TextBox3, Me.TextBox5, Me.txtDisc7, Me.TextBox21, Me.TextBox31, Me.TextBox15, Me.TextBox23, Me.txtDisc8, Me.TextBox58, Me.TextBox62, Me.TextBox65, Me.TextBox68, Me.txtDisc9, Me.TextBox71, Me.TextBox74, Me.TextBox77, Me.TextBox80, Me.txtDisc10, Me.TextBox83, Me.TextBox86, Me.TextBox89, Me.TextBox92, Me.txtDisc11, Me.TextBox95, Me.TextBox64, Me.TextBox76, Me.TextBox88, Me.txtDisc12, Me.TextBox73, Me.TextBox98, Me.TextBox101, Me.TextBox104, Me.txtDisc13, Me.TextBox107, Me.TextBox110, Me.TextBox113, Me.TextBox116, Me.txtDisc14, Me.TextBox119, Me.TextBox100, Me.TextBox112, Me.TextBox122, Me.txtDisc15, Me.TextBox125, Me.TextBox128, Me.TextBox109, Me.TextBox131, Me.TextBox127, Me.TextBox11, Me.TextBox19, Me.TextBox27, Me.TextBox35, Me.TextBox97})
-        pointU3 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.0R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.00010012308484874666R, Double)))
+        pointU3 = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
         Me.Table1.Location = pointU3
         Me.Table1.Name = "Table1"
         group83.Groupings.Add(New Telerik.Reporting.Grouping(Nothing))
         group83.Name = "detailTableGroup"
         Me.Table1.RowGroups.Add(group83)
-        sizeU2 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(39.97239303588867R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(2.3050003051757812R, Double)))
+        sizeU2 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(39.97239303588867R), Telerik.Reporting.Drawing.Unit.Cm(2.3050003051757812R))
         Me.Table1.Size = sizeU2
         Me.Table1.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.Table1.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -601,13 +601,13 @@ Partial Class Relatorio
         formattingRule1.Style.BackgroundColor = System.Drawing.Color.Lavender
         Me.TextBox2.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule1})
         Me.TextBox2.Name = "TextBox2"
-        sizeU2 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(5.472397327423096R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)))
+        sizeU2 = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.472397327423096R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox2.Size = sizeU2
         Me.TextBox2.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox2.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
-        Me.TextBox2.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(CType(8.0R, Double))
-        Me.TextBox2.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(CType(2.0R, Double))
-        Me.TextBox2.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(CType(1.0R, Double))
+        Me.TextBox2.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
+        Me.TextBox2.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(2.0R)
+        Me.TextBox2.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(1.0R)
         Me.TextBox2.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox2.Value = "=Fields.Nome"
     End Sub

@@ -11,7 +11,7 @@ Partial Class Relatorio
         'TextBox60
         '
         Me.TextBox60.Name = "TextBox60"
-        Me.TextBox60.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType((0.4999998211860657R), Double)), Telerik.Reporting.Drawing.Unit.Cm(CType((0.5R), Double)))
+        Me.TextBox60.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.4999998211860657R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox60.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox60.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox60.Style.BorderWidth.Right = Telerik.Reporting.Drawing.Unit.Point(0.5R)

@@ -2,7 +2,7 @@ Namespace R10
 Partial Public Class Relatorio
     Inherits Telerik.Reporting.Report
     Private Sub InitializeComponentPart2()
-        Me.TextBox140.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.419999897480011R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox140.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.419999897480011R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox140.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox140.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox140.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -17,7 +17,7 @@ Partial Public Class Relatorio
         'txtSetePorCentoFI_3
         '
         Me.txtSetePorCentoFI_3.Name = "txtSetePorCentoFI_3"
-        Me.txtSetePorCentoFI_3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.8399998545646667R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.4000000059604645R, Double)))
+        Me.txtSetePorCentoFI_3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8399998545646667R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
         Me.txtSetePorCentoFI_3.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtSetePorCentoFI_3.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtSetePorCentoFI_3.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -31,7 +31,7 @@ Partial Public Class Relatorio
         'txtDezPorCentoFJFI_3
         '
         Me.txtDezPorCentoFJFI_3.Name = "txtDezPorCentoFJFI_3"
-        Me.txtDezPorCentoFJFI_3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.8399999141693115R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.txtDezPorCentoFJFI_3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8399999141693115R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.txtDezPorCentoFJFI_3.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtDezPorCentoFJFI_3.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtDezPorCentoFJFI_3.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -45,7 +45,7 @@ Partial Public Class Relatorio
         'txtTTempos3
         '
         Me.txtTTempos3.Name = "txtTTempos3"
-        Me.txtTTempos3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.8399998545646667R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.txtTTempos3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8399998545646667R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.txtTTempos3.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtTTempos3.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtTTempos3.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -59,7 +59,7 @@ Partial Public Class Relatorio
         'txtDisc3
         '
         Me.txtDisc3.Name = "txtDisc3"
-        Me.txtDisc3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(2.0299997329711914R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)))
+        Me.txtDisc3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0299997329711914R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.txtDisc3.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtDisc3.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtDisc3.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -75,7 +75,7 @@ Partial Public Class Relatorio
         'TextBox37
         '
         Me.TextBox37.Name = "TextBox37"
-        Me.TextBox37.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1899999380111694R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox37.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1899999380111694R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox37.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox37.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox37.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -90,7 +90,7 @@ Partial Public Class Relatorio
         'TextBox157
         '
         Me.TextBox157.Name = "TextBox157"
-        Me.TextBox157.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.190000057220459R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.4000000059604645R, Double)))
+        Me.TextBox157.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.190000057220459R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
         Me.TextBox157.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox157.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox157.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -105,7 +105,7 @@ Partial Public Class Relatorio
         'TextBox44
         '
         Me.TextBox44.Name = "TextBox44"
-        Me.TextBox44.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.190000057220459R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox44.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.190000057220459R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox44.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox44.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
         Me.TextBox44.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -120,7 +120,7 @@ Partial Public Class Relatorio
         'TextBox155
         '
         Me.TextBox155.Name = "TextBox155"
-        Me.TextBox155.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1899999380111694R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox155.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1899999380111694R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox155.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox155.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
         Me.TextBox155.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -135,7 +135,7 @@ Partial Public Class Relatorio
         'TextBox43
         '
         Me.TextBox43.Name = "TextBox43"
-        Me.TextBox43.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.419999897480011R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox43.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.419999897480011R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox43.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox43.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox43.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -152,7 +152,7 @@ Partial Public Class Relatorio
         'TextBox45
         '
         Me.TextBox45.Name = "TextBox45"
-        Me.TextBox45.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox45.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox45.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox45.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox45.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -167,7 +167,7 @@ Partial Public Class Relatorio
         'txtSetePorCentoFI_4
         '
         Me.txtSetePorCentoFI_4.Name = "txtSetePorCentoFI_4"
-        Me.txtSetePorCentoFI_4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.8399999737739563R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.4000000059604645R, Double)))
+        Me.txtSetePorCentoFI_4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8399999737739563R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
         Me.txtSetePorCentoFI_4.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtSetePorCentoFI_4.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtSetePorCentoFI_4.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -181,7 +181,7 @@ Partial Public Class Relatorio
         'txtDezPorCentoFJFI_4
         '
         Me.txtDezPorCentoFJFI_4.Name = "txtDezPorCentoFJFI_4"
-        Me.txtDezPorCentoFJFI_4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.8399999737739563R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.txtDezPorCentoFJFI_4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8399999737739563R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.txtDezPorCentoFJFI_4.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtDezPorCentoFJFI_4.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtDezPorCentoFJFI_4.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -195,7 +195,7 @@ Partial Public Class Relatorio
         'txtTTempos4
         '
         Me.txtTTempos4.Name = "txtTTempos4"
-        Me.txtTTempos4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.8399999737739563R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.txtTTempos4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8399999737739563R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.txtTTempos4.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtTTempos4.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtTTempos4.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -209,7 +209,7 @@ Partial Public Class Relatorio
         'txtDisc4
         '
         Me.txtDisc4.Name = "txtDisc4"
-        Me.txtDisc4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(2.0299999713897705R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.5R, Double)))
+        Me.txtDisc4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0299999713897705R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.txtDisc4.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtDisc4.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtDisc4.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -225,7 +225,7 @@ Partial Public Class Relatorio
         'TextBox8
         '
         Me.TextBox8.Name = "TextBox8"
-        Me.TextBox8.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1899999380111694R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox8.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1899999380111694R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox8.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox8.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox8.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -240,7 +240,7 @@ Partial Public Class Relatorio
         'TextBox61
         '
         Me.TextBox61.Name = "TextBox61"
-        Me.TextBox61.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.190000057220459R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.4000000059604645R, Double)))
+        Me.TextBox61.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.190000057220459R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
         Me.TextBox61.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox61.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox61.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -255,7 +255,7 @@ Partial Public Class Relatorio
         'TextBox55
         '
         Me.TextBox55.Name = "TextBox55"
-        Me.TextBox55.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.190000057220459R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox55.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.190000057220459R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox55.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox55.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
         Me.TextBox55.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -270,7 +270,7 @@ Partial Public Class Relatorio
         'TextBox49
         '
         Me.TextBox49.Name = "TextBox49"
-        Me.TextBox49.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1899999380111694R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox49.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1899999380111694R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox49.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox49.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
         Me.TextBox49.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -285,7 +285,7 @@ Partial Public Class Relatorio
         'TextBox73
         '
         Me.TextBox73.Name = "TextBox73"
-        Me.TextBox73.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.419999897480011R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox73.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.419999897480011R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox73.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox73.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox73.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -302,7 +302,7 @@ Partial Public Class Relatorio
         'TextBox6
         '
         Me.TextBox6.Name = "TextBox6"
-        Me.TextBox6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999995708465576R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999463558197R, Double)))
+        Me.TextBox6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999995708465576R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999463558197R))
         Me.TextBox6.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox6.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox6.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -317,7 +317,7 @@ Partial Public Class Relatorio
         'txtSetePorCentoFI_5
         '
         Me.txtSetePorCentoFI_5.Name = "txtSetePorCentoFI_5"
-        Me.txtSetePorCentoFI_5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.8400000333786011R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.4000000059604645R, Double)))
+        Me.txtSetePorCentoFI_5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8400000333786011R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
         Me.txtSetePorCentoFI_5.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtSetePorCentoFI_5.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtSetePorCentoFI_5.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -331,7 +331,7 @@ Partial Public Class Relatorio
         'txtDezPorCentoFJFI_5
         '
         Me.txtDezPorCentoFJFI_5.Name = "txtDezPorCentoFJFI_5"
-        Me.txtDezPorCentoFJFI_5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.8400000333786011R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.4000000059604645R, Double)))
+        Me.txtDezPorCentoFJFI_5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8400000333786011R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
         Me.txtDezPorCentoFJFI_5.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtDezPorCentoFJFI_5.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtDezPorCentoFJFI_5.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -345,7 +345,7 @@ Partial Public Class Relatorio
         'txtTTempos5
         '
         Me.txtTTempos5.Name = "txtTTempos5"
-        Me.txtTTempos5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.8400000333786011R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999463558197R, Double)))
+        Me.txtTTempos5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8400000333786011R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999463558197R))
         Me.txtTTempos5.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtTTempos5.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtTTempos5.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -359,7 +359,7 @@ Partial Public Class Relatorio
         'txtDisc5
         '
         Me.txtDisc5.Name = "txtDisc5"
-        Me.txtDisc5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(2.0300002098083496R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.4999999701976776R, Double)))
+        Me.txtDisc5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0300002098083496R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
         Me.txtDisc5.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtDisc5.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtDisc5.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -375,7 +375,7 @@ Partial Public Class Relatorio
         'TextBox17
         '
         Me.TextBox17.Name = "TextBox17"
-        Me.TextBox17.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1899999380111694R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox17.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1899999380111694R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox17.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox17.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox17.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -390,7 +390,7 @@ Partial Public Class Relatorio
         'TextBox160
         '
         Me.TextBox160.Name = "TextBox160"
-        Me.TextBox160.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.190000057220459R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.4000000059604645R, Double)))
+        Me.TextBox160.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.190000057220459R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
         Me.TextBox160.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox160.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox160.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -405,7 +405,7 @@ Partial Public Class Relatorio
         'TextBox65
         '
         Me.TextBox65.Name = "TextBox65"
-        Me.TextBox65.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.190000057220459R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox65.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.190000057220459R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox65.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox65.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
         Me.TextBox65.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -420,7 +420,7 @@ Partial Public Class Relatorio
         'TextBox158
         '
         Me.TextBox158.Name = "TextBox158"
-        Me.TextBox158.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1899999380111694R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox158.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1899999380111694R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox158.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox158.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
         Me.TextBox158.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -435,7 +435,7 @@ Partial Public Class Relatorio
         'TextBox51
         '
         Me.TextBox51.Name = "TextBox51"
-        Me.TextBox51.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.419999897480011R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox51.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.419999897480011R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox51.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox51.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox51.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -452,7 +452,7 @@ Partial Public Class Relatorio
         'TextBox94
         '
         Me.TextBox94.Name = "TextBox94"
-        Me.TextBox94.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.41999998688697815R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999463558197R, Double)))
+        Me.TextBox94.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.41999998688697815R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999463558197R))
         Me.TextBox94.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox94.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox94.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -467,7 +467,7 @@ Partial Public Class Relatorio
         'txtSetePorCentoFI_6
         '
         Me.txtSetePorCentoFI_6.Name = "txtSetePorCentoFI_6"
-        Me.txtSetePorCentoFI_6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.8399998545646667R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.4000000059604645R, Double)))
+        Me.txtSetePorCentoFI_6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8399998545646667R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
         Me.txtSetePorCentoFI_6.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtSetePorCentoFI_6.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtSetePorCentoFI_6.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -481,7 +481,7 @@ Partial Public Class Relatorio
         'txtDezPorCentoFJFI_6
         '
         Me.txtDezPorCentoFJFI_6.Name = "txtDezPorCentoFJFI_6"
-        Me.txtDezPorCentoFJFI_6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.8399999141693115R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999463558197R, Double)))
+        Me.txtDezPorCentoFJFI_6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8399999141693115R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999463558197R))
         Me.txtDezPorCentoFJFI_6.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtDezPorCentoFJFI_6.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtDezPorCentoFJFI_6.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -495,7 +495,7 @@ Partial Public Class Relatorio
         'txtTTempos6
         '
         Me.txtTTempos6.Name = "txtTTempos6"
-        Me.txtTTempos6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(0.8399998545646667R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999463558197R, Double)))
+        Me.txtTTempos6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.8399998545646667R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999463558197R))
         Me.txtTTempos6.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtTTempos6.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtTTempos6.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -509,7 +509,7 @@ Partial Public Class Relatorio
         'txtDisc6
         '
         Me.txtDisc6.Name = "txtDisc6"
-        Me.txtDisc6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(2.0299999713897705R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.4999999701976776R, Double)))
+        Me.txtDisc6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.0299999713897705R), Telerik.Reporting.Drawing.Unit.Cm(0.4999999701976776R))
         Me.txtDisc6.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.txtDisc6.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.txtDisc6.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -525,7 +525,7 @@ Partial Public Class Relatorio
         'TextBox32
         '
         Me.TextBox32.Name = "TextBox32"
-        Me.TextBox32.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1899999380111694R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox32.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1899999380111694R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox32.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox32.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox32.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -540,7 +540,7 @@ Partial Public Class Relatorio
         'TextBox78
         '
         Me.TextBox78.Name = "TextBox78"
-        Me.TextBox78.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.190000057220459R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.4000000059604645R, Double)))
+        Me.TextBox78.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.190000057220459R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
         Me.TextBox78.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox78.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
         Me.TextBox78.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -555,7 +555,7 @@ Partial Public Class Relatorio
         'TextBox76
         '
         Me.TextBox76.Name = "TextBox76"
-        Me.TextBox76.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.190000057220459R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox76.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.190000057220459R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox76.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox76.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dotted
         Me.TextBox76.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Solid
@@ -570,7 +570,7 @@ Partial Public Class Relatorio
         'TextBox70
         '
         Me.TextBox70.Name = "TextBox70"
-        Me.TextBox70.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(CType(1.1899999380111694R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0.3999999761581421R, Double)))
+        Me.TextBox70.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1899999380111694R), Telerik.Reporting.Drawing.Unit.Cm(0.3999999761581421R))
         Me.TextBox70.Style.BorderColor.Default = System.Drawing.Color.Silver
 
     End Sub
