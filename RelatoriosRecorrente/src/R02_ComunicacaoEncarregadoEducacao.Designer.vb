@@ -69,7 +69,7 @@ Partial Class R02_ComunicacaoEncarregadoEducacao
         Me.groupFooterSection.Height = Telerik.Reporting.Drawing.Unit.Cm(0.13229165971279144R)
         Me.groupFooterSection.Name = "groupFooterSection"
         Me.groupFooterSection.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.groupFooterSection.Style.BorderStyle.Top = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.groupFooterSection.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Double
         '
         'groupHeaderSection
         '
@@ -85,7 +85,7 @@ Partial Class R02_ComunicacaoEncarregadoEducacao
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.999799728393555R), Telerik.Reporting.Drawing.Unit.Cm(1.0000003576278687R))
         Me.Panel1.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.Panel1.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.Panel1.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         '
         'TextBox2
         '
@@ -146,14 +146,14 @@ Partial Class R02_ComunicacaoEncarregadoEducacao
         Me.pbLogoDireita.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(16.880416870117188R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
         Me.pbLogoDireita.Name = "pbLogoDireita"
         Me.pbLogoDireita.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.7300000190734863R), Telerik.Reporting.Drawing.Unit.Cm(1.4500000476837158R))
-        Me.pbLogoDireita.Sizing = CType(3, Telerik.Reporting.Drawing.ImageSizeMode)
+        Me.pbLogoDireita.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
         '
         'pbLogoEsquerda
         '
         Me.pbLogoEsquerda.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.3968749940395355R), Telerik.Reporting.Drawing.Unit.Cm(0.4000000059604645R))
         Me.pbLogoEsquerda.Name = "pbLogoEsquerda"
         Me.pbLogoEsquerda.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.7300000190734863R), Telerik.Reporting.Drawing.Unit.Cm(1.4500000476837158R))
-        Me.pbLogoEsquerda.Sizing = CType(3, Telerik.Reporting.Drawing.ImageSizeMode)
+        Me.pbLogoEsquerda.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
         '
         'txtNomeEscola
         '
@@ -171,28 +171,28 @@ Partial Class R02_ComunicacaoEncarregadoEducacao
         Me.pbLogoMinEducacao.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(9.604374885559082R), Telerik.Reporting.Drawing.Unit.Cm(0.6910416483879089R))
         Me.pbLogoMinEducacao.Name = "pbLogoMinEducacao"
         Me.pbLogoMinEducacao.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.619999885559082R), Telerik.Reporting.Drawing.Unit.Cm(0.6299999952316284R))
-        Me.pbLogoMinEducacao.Sizing = CType(3, Telerik.Reporting.Drawing.ImageSizeMode)
+        Me.pbLogoMinEducacao.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
         '
         'pbLogoSoMinTrabalho
         '
         Me.pbLogoSoMinTrabalho.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(7.858124732971191R), Telerik.Reporting.Drawing.Unit.Cm(0.6910416483879089R))
         Me.pbLogoSoMinTrabalho.Name = "pbLogoSoMinTrabalho"
         Me.pbLogoSoMinTrabalho.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.619999885559082R), Telerik.Reporting.Drawing.Unit.Cm(0.6299999952316284R))
-        Me.pbLogoSoMinTrabalho.Sizing = CType(3, Telerik.Reporting.Drawing.ImageSizeMode)
+        Me.pbLogoSoMinTrabalho.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
         '
         'pbLogoSoMinEducacao
         '
         Me.pbLogoSoMinEducacao.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(7.858124732971191R), Telerik.Reporting.Drawing.Unit.Cm(0.6910416483879089R))
         Me.pbLogoSoMinEducacao.Name = "pbLogoSoMinEducacao"
         Me.pbLogoSoMinEducacao.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.619999885559082R), Telerik.Reporting.Drawing.Unit.Cm(0.6299999952316284R))
-        Me.pbLogoSoMinEducacao.Sizing = CType(3, Telerik.Reporting.Drawing.ImageSizeMode)
+        Me.pbLogoSoMinEducacao.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
         '
         'pbLogoMinTrabalho
         '
         Me.pbLogoMinTrabalho.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.979583263397217R), Telerik.Reporting.Drawing.Unit.Cm(0.6910416483879089R))
         Me.pbLogoMinTrabalho.Name = "pbLogoMinTrabalho"
         Me.pbLogoMinTrabalho.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.619999885559082R), Telerik.Reporting.Drawing.Unit.Cm(0.6299999952316284R))
-        Me.pbLogoMinTrabalho.Sizing = CType(3, Telerik.Reporting.Drawing.ImageSizeMode)
+        Me.pbLogoMinTrabalho.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
         '
         'Shape1
         '
@@ -222,8 +222,8 @@ Partial Class R02_ComunicacaoEncarregadoEducacao
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox9, Me.TextBox7, Me.TextBox8, Me.TextBox6})
         Me.detail.Name = "detail"
         Me.detail.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.detail.Style.BorderStyle.Left = CType(4, Telerik.Reporting.Drawing.BorderType)
-        Me.detail.Style.BorderStyle.Right = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.detail.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Double
+        Me.detail.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Double
         '
         'TextBox9
         '
@@ -311,7 +311,7 @@ Partial Class R02_ComunicacaoEncarregadoEducacao
         Me.pbLogoRodape.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(7.039167404174805R), Telerik.Reporting.Drawing.Unit.Cm(4.312081813812256R))
         Me.pbLogoRodape.Name = "pbLogoRodape"
         Me.pbLogoRodape.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.300000190734863R), Telerik.Reporting.Drawing.Unit.Cm(0.949999988079071R))
-        Me.pbLogoRodape.Sizing = CType(3, Telerik.Reporting.Drawing.ImageSizeMode)
+        Me.pbLogoRodape.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
         '
         'txtEscolaLicenciada
         '
@@ -344,7 +344,7 @@ Partial Class R02_ComunicacaoEncarregadoEducacao
         Me.TextBox13.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(6.148947715759277R))
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.999797821044922R), Telerik.Reporting.Drawing.Unit.Cm(0.2999994456768036R))
-        Me.TextBox13.Style.BorderStyle.Top = CType(3, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox13.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Dotted
         Me.TextBox13.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox13.Value = " "
         '
@@ -379,7 +379,7 @@ Partial Class R02_ComunicacaoEncarregadoEducacao
         Me.TextBox16.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.163125991821289R), Telerik.Reporting.Drawing.Unit.Cm(8.137274742126465R))
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.600000858306885R), Telerik.Reporting.Drawing.Unit.Cm(0.5000003576278687R))
-        Me.TextBox16.Style.BorderStyle.Bottom = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox16.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox16.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox16.Style.Font.Name = "Tahoma"
         Me.TextBox16.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -399,7 +399,7 @@ Partial Class R02_ComunicacaoEncarregadoEducacao
         Me.TextBox18.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.500200271606445R), Telerik.Reporting.Drawing.Unit.Cm(9.367709159851074R))
         Me.TextBox18.Name = "TextBox18"
         Me.TextBox18.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(14.447086334228516R), Telerik.Reporting.Drawing.Unit.Cm(0.5000003576278687R))
-        Me.TextBox18.Style.BorderStyle.Bottom = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox18.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox18.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox18.Style.Font.Name = "Tahoma"
         Me.TextBox18.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -410,7 +410,7 @@ Partial Class R02_ComunicacaoEncarregadoEducacao
         Me.TextBox19.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.00020024616969749331R), Telerik.Reporting.Drawing.Unit.Cm(9.867908477783203R))
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.947086334228516R), Telerik.Reporting.Drawing.Unit.Cm(0.5000003576278687R))
-        Me.TextBox19.Style.BorderStyle.Bottom = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox19.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox19.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox19.Style.Font.Name = "Tahoma"
         Me.TextBox19.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -569,7 +569,7 @@ Partial Class R02_ComunicacaoEncarregadoEducacao
         Me.PageFooterSection1.Name = "PageFooterSection1"
         Me.PageFooterSection1.PrintOnLastPage = False
         Me.PageFooterSection1.Style.BorderColor.Top = System.Drawing.Color.Silver
-        Me.PageFooterSection1.Style.BorderStyle.Top = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.PageFooterSection1.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Double
         '
         'R02_ComunicacaoEncarregadoEducacao
         '

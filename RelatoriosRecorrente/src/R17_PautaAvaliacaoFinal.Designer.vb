@@ -69,7 +69,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.groupFooterSection.Height = Telerik.Reporting.Drawing.Unit.Cm(0.10000000149011612R)
         Me.groupFooterSection.Name = "groupFooterSection"
         Me.groupFooterSection.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.groupFooterSection.Style.BorderStyle.Top = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.groupFooterSection.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Double
         '
         'groupHeaderSection
         '
@@ -78,7 +78,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.groupHeaderSection.Name = "groupHeaderSection"
         Me.groupHeaderSection.PrintOnEveryPage = True
         Me.groupHeaderSection.Style.BorderColor.Bottom = System.Drawing.Color.Silver
-        Me.groupHeaderSection.Style.BorderStyle.Bottom = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.groupHeaderSection.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Double
         '
         'Panel6
         '
@@ -104,7 +104,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox18.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox18.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox18.Style.BorderColor.Right = System.Drawing.Color.White
-        Me.TextBox18.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox18.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox18.Style.Color = System.Drawing.Color.Navy
         Me.TextBox18.Style.Font.Bold = False
         Me.TextBox18.Style.Font.Name = "Berlin Sans FB"
@@ -132,7 +132,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox19.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox19.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox19.Style.BorderColor.Left = System.Drawing.Color.White
-        Me.TextBox19.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox19.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox19.Style.Color = System.Drawing.Color.Navy
         Me.TextBox19.Style.Font.Bold = False
         Me.TextBox19.Style.Font.Name = "Berlin Sans FB"
@@ -161,7 +161,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox20.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox20.Style.BorderColor.Left = System.Drawing.Color.White
         Me.TextBox20.Style.BorderColor.Right = System.Drawing.Color.White
-        Me.TextBox20.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox20.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox20.Style.Color = System.Drawing.Color.Navy
         Me.TextBox20.Style.Font.Bold = False
         Me.TextBox20.Style.Font.Name = "Berlin Sans FB"
@@ -190,7 +190,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox21.Style.BorderColor.Default = System.Drawing.Color.Silver
         Me.TextBox21.Style.BorderColor.Left = System.Drawing.Color.White
         Me.TextBox21.Style.BorderColor.Right = System.Drawing.Color.White
-        Me.TextBox21.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox21.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox21.Style.Color = System.Drawing.Color.Navy
         Me.TextBox21.Style.Font.Bold = False
         Me.TextBox21.Style.Font.Name = "Berlin Sans FB"
@@ -220,7 +220,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox15.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.1604005098342896R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.TextBox15.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox15.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox15.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox15.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox15.Style.Color = System.Drawing.Color.Navy
         Me.TextBox15.Style.Font.Bold = False
         Me.TextBox15.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -234,7 +234,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.txtData.Name = "txtData"
         Me.txtData.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.7877278327941895R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
         Me.txtData.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.txtData.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.txtData.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         Me.txtData.Style.Color = System.Drawing.Color.Black
         Me.txtData.Style.Font.Bold = False
         Me.txtData.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -311,7 +311,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.txtAnoLetivo.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.txtAnoLetivo.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.txtAnoLetivo.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.txtAnoLetivo.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.txtAnoLetivo.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         Me.txtAnoLetivo.Style.Color = System.Drawing.Color.Navy
         Me.txtAnoLetivo.Style.Font.Bold = False
         Me.txtAnoLetivo.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -328,7 +328,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox11.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.891465663909912R), Telerik.Reporting.Drawing.Unit.Cm(0.44999998807907104R))
         Me.TextBox11.Style.BackgroundColor = System.Drawing.Color.Navy
         Me.TextBox11.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox11.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox11.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox11.Style.Color = System.Drawing.Color.White
         Me.TextBox11.Style.Font.Bold = False
         Me.TextBox11.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -342,7 +342,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.txtCurso.Name = "txtCurso"
         Me.txtCurso.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(12.062925338745117R), Telerik.Reporting.Drawing.Unit.Cm(0.44999998807907104R))
         Me.txtCurso.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.txtCurso.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.txtCurso.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         Me.txtCurso.Style.Color = System.Drawing.Color.Black
         Me.txtCurso.Style.Font.Bold = False
         Me.txtCurso.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -358,7 +358,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.txtPeriodo.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.txtPeriodo.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.txtPeriodo.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.txtPeriodo.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.txtPeriodo.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         Me.txtPeriodo.Style.Color = System.Drawing.Color.Navy
         Me.txtPeriodo.Style.Font.Bold = False
         Me.txtPeriodo.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -374,7 +374,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.txtModulo.Name = "txtModulo"
         Me.txtModulo.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.8541905879974365R), Telerik.Reporting.Drawing.Unit.Cm(0.44999998807907104R))
         Me.txtModulo.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.txtModulo.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.txtModulo.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         Me.txtModulo.Style.Color = System.Drawing.Color.Black
         Me.txtModulo.Style.Font.Bold = False
         Me.txtModulo.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -390,7 +390,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.6999993324279785R), Telerik.Reporting.Drawing.Unit.Cm(0.4504271149635315R))
         Me.TextBox2.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox2.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox2.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox2.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox2.Style.Color = System.Drawing.Color.Navy
         Me.TextBox2.Style.Font.Bold = False
         Me.TextBox2.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -405,7 +405,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.799999952316284R), Telerik.Reporting.Drawing.Unit.Cm(0.4504271149635315R))
         Me.TextBox6.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox6.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox6.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox6.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox6.Style.Color = System.Drawing.Color.Navy
         Me.TextBox6.Style.Font.Bold = False
         Me.TextBox6.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
@@ -419,7 +419,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.txtDisciplina.Name = "txtDisciplina"
         Me.txtDisciplina.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.595418453216553R), Telerik.Reporting.Drawing.Unit.Cm(0.44999998807907104R))
         Me.txtDisciplina.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.txtDisciplina.Style.BorderStyle.Default = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.txtDisciplina.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Double
         Me.txtDisciplina.Style.Color = System.Drawing.Color.Black
         Me.txtDisciplina.Style.Font.Bold = False
         Me.txtDisciplina.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
@@ -434,8 +434,8 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Panel7})
         Me.detail.Name = "detail"
         Me.detail.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.detail.Style.BorderStyle.Left = CType(4, Telerik.Reporting.Drawing.BorderType)
-        Me.detail.Style.BorderStyle.Right = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.detail.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Double
+        Me.detail.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Double
         '
         'Panel7
         '
@@ -463,8 +463,8 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.8393975496292114R), Telerik.Reporting.Drawing.Unit.Cm(0.4998992085456848R))
         Me.TextBox1.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox1.Style.BorderStyle.Left = CType(4, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox1.Style.BorderStyle.Right = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox1.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Double
+        Me.TextBox1.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox1.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox1.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox1.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -486,8 +486,8 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.9983444213867188R), Telerik.Reporting.Drawing.Unit.Cm(0.5000994801521301R))
         Me.TextBox3.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox3.Style.BorderStyle.Left = CType(4, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox3.Style.BorderStyle.Right = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox3.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Double
+        Me.TextBox3.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox3.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox3.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox3.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -509,8 +509,8 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.600000023841858R), Telerik.Reporting.Drawing.Unit.Cm(0.4998992085456848R))
         Me.TextBox4.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox4.Style.BorderStyle.Left = CType(4, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox4.Style.BorderStyle.Right = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox4.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Double
+        Me.TextBox4.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox4.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox4.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox4.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -532,8 +532,8 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(11.562257766723633R), Telerik.Reporting.Drawing.Unit.Cm(0.5000994801521301R))
         Me.TextBox5.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox5.Style.BorderStyle.Left = CType(4, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox5.Style.BorderStyle.Right = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox5.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Double
+        Me.TextBox5.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox5.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox5.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox5.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -545,7 +545,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Panel1, Me.Panel12})
         Me.pageFooterSection1.Name = "pageFooterSection1"
         Me.pageFooterSection1.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.pageFooterSection1.Style.BorderStyle.Top = CType(1, Telerik.Reporting.Drawing.BorderType)
+        Me.pageFooterSection1.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Solid
         Me.pageFooterSection1.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         '
         'ObjectDataSource1
@@ -567,7 +567,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.009578704833984R), Telerik.Reporting.Drawing.Unit.Cm(2.0000007152557373R))
         Me.Panel1.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.Panel1.Style.BorderStyle.Top = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.Panel1.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Double
         Me.Panel1.Style.BorderWidth.Top = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         '
         'Panel12
@@ -596,7 +596,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox16.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.938124656677246R), Telerik.Reporting.Drawing.Unit.Cm(0.6897850632667542R))
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6.0R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox16.Style.BorderStyle.Bottom = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox16.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox16.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox16.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox16.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
@@ -618,7 +618,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox14.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(6.4822916984558105R), Telerik.Reporting.Drawing.Unit.Cm(0.6897850632667542R))
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.999999046325684R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
-        Me.TextBox14.Style.BorderStyle.Bottom = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox14.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox14.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox14.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox14.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
@@ -630,7 +630,7 @@ Partial Class R17_PautaAvaliacaoFinal
         Me.TextBox13.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.0R), Telerik.Reporting.Drawing.Unit.Cm(0.6897850632667542R))
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.999899864196777R), Telerik.Reporting.Drawing.Unit.Cm(0.5000001788139343R))
-        Me.TextBox13.Style.BorderStyle.Bottom = CType(4, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox13.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Double
         Me.TextBox13.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox13.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox13.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
