@@ -1,9 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' The typed Crystal reports that TelsaTra names and whose designer files are missing, in the shape of the others
-' (R32_Certificado.Designer.vb…); their .rpt resource names come from the class name (ReportClass) and the .rpt itself
-' is not needed by the Crystal stand-in.
+' The typed Crystal reports that TelsaTra uses, in the shape of the others
+' (R32_Certificado.Designer.vb…); their .rpt resource names come from the class name (ReportClass).
 ' Their callers only create them, feed them (formula fields, tables, subreports) and export them.
 
 ' Caller: TelsaTra R01.vb
