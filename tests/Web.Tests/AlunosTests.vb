@@ -3,7 +3,7 @@ Imports Xunit
 ''' <summary>The SIGE3 stand-in on its port with a folder of these tests, from the class's first test to its end.</summary>
 Public Class Sige3StandIn
     Implements IDisposable
-    Public ReadOnly Pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "w16-sige3-" & Guid.NewGuid.ToString("N"))
+    Public ReadOnly Pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "telsatra-sige3-" & Guid.NewGuid.ToString("N"))
     Private ReadOnly _s As New Global.Sige3StandIn.Servidor(8036, Pasta)
 
     Public Sub New()

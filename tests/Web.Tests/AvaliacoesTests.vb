@@ -75,7 +75,7 @@ Public Class AvaliacoesTests
 
     ''' <summary>The e-mails the SMTP stand-in received while f ran (its .eml files, headers and decoded body).</summary>
     Private Shared Function Emails(f As Action) As List(Of String)
-        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "w15-smtp-" & Guid.NewGuid().ToString("N"))
+        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "telsatra-smtp-" & Guid.NewGuid().ToString("N"))
         Dim smtp As New SmtpStandIn.Servidor(2525, pasta)
         smtp.Iniciar()
         Try

@@ -672,7 +672,7 @@ Public Class DiversosTests
         Exames("Disc " & u & " - 3")
         Ok(Clica("DGClassificacaoProvaRecuperacao", "dgtNomeAluno", "Bia " & u, "dgtEmail"))
         Avisa(d.Answer("Sim"), "O aluno não tem o email configurado.")
-        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "w18-smtp-" & u)
+        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "telsatra-smtp-" & u)
         Dim smtp As New SmtpStandIn.Servidor(2525, pasta)
         smtp.Iniciar()
         Try
