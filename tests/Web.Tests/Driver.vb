@@ -310,7 +310,7 @@ Public Class Driver
         End If
         Dim s = HttpContext.Current.Session
         For Each k As String In s.Keys
-            e.Session(k) = CStr(If(s(k), "").ToString())
+            e.Session(k) = If(s(k), "").ToString()
         Next
         Return e
     End Function
@@ -612,12 +612,12 @@ Public Class Driver
     ''' <summary>Answers the topmost dialog or message box: clicks its button by text (Sim/Não/OK/Cancelar, also Yes/No) or
     ''' name; its texts go into Messages.</summary>
     Public Function Answer(button As String, Optional e As Ecra = Nothing) As Ecra
-        Dim alias_ = New Dictionary(Of String, String) From {{"sim", "yes"}, {"não", "no"}, {"cancelar", "cancel"}, {"yes", "sim"}, {"no", "não"}, {"cancel", "cancelar"}}
+        Dim aliases = New Dictionary(Of String, String) From {{"sim", "yes"}, {"não", "no"}, {"cancelar", "cancel"}, {"yes", "sim"}, {"no", "não"}, {"cancel", "cancelar"}}
         Return Run(Sub()
                        Dim box = Dialogs().LastOrDefault()
                        If box Is Nothing Then Throw New DriverFault("No dialog to answer with " & button)
                        _step.Messages.AddRange(TextsOf(box).Where(Function(s) Not _step.Messages.Contains(s)))
-                       Dim names = {button.ToLower(), If(alias_.ContainsKey(button.ToLower()), alias_(button.ToLower()), "")}
+                       Dim names = {button.ToLower(), If(aliases.ContainsKey(button.ToLower()), aliases(button.ToLower()), "")}
                        Dim b = All(box).OfType(Of WF.ButtonBase).FirstOrDefault(Function(x) names.Contains(Plain(x.Text).ToLower()) OrElse x.Name = button)
                        If b Is Nothing Then Throw New DriverFault("No button " & button & " in " & box.GetType().Name)
                        If TypeOf b Is WF.Button Then CType(b, WF.Button).PerformClick() Else Raise(b, "OnClick", EventArgs.Empty)
