@@ -19,7 +19,7 @@ Public Class BaseDadosTests
         Return i
     End Function
 
-    Private Function Sem(e As Ecra) As Ecra
+    Private Function SemErros(e As Ecra) As Ecra
         Assert.True(e.Errors.Count = 0, String.Join(" | ", e.Messages.Concat(e.Errors)))
         Return e
     End Function
@@ -38,25 +38,25 @@ Public Class BaseDadosTests
         d.Click("LblAreaAdministrativa")
 
         ' Cursos › "+": the official course.
-        Sem(d.Click("LblCursos"))
+        SemErros(d.Click("LblCursos"))
         Assert.Equal("JCursoNew", d.Click("BtNovo").Dialog)
         d.SetValue("CmbCurso", curso)
-        Sem(d.Click("BtGravar"))
+        SemErros(d.Click("BtGravar"))
         d.ClickCell("DGSeleccaoCurso", Linha("DGSeleccaoCurso", curso), "0")
         Assert.Equal(2, d.Grid("DGSeleccaoDisciplinaAdicionarModulo").Rows.Count)
 
         ' Turmas › "+": an 11th-year class of it (R13 lists the 10th year's, RelatoriosTests' own).
-        Sem(d.Click("LblTurmas"))
+        SemErros(d.Click("LblTurmas"))
         d.SelectTab("tabTempos")
         Assert.Equal("JAddTurma", d.Click("BtNovo").Dialog)
         d.SetValue("cmbCurriculo", curso)
         d.SetValue("cmbAno", "11º Ano")
         d.SetValue("txtTurma", "T" & t)
-        Sem(d.Click("BtGravar"))
+        SemErros(d.Click("BtGravar"))
         Dim turma = CInt(d.Query(R, "SELECT Pk_Turma FROM M_Turma WHERE Designacao = @p0", "T" & t).Rows(0)(0))
 
         ' Alunos › new student, and the qualification of the course (the enrolment asks for one).
-        Sem(d.Click("lblAlunos"))
+        SemErros(d.Click("lblAlunos"))
         d.Click("ProcurarIdentificacao2.btNovo")
         d.SetValue("txtNome", "Aluno " & t)
         d.Click("msktxtDataNascimento")
@@ -68,25 +68,25 @@ Public Class BaseDadosTests
         d.Answer("OK")
         Dim processo = d.Value("txtProcesso").Text
         d.SetValue("txtProcurar", processo)
-        Sem(d.PressEnter("txtProcurar"))
+        SemErros(d.PressEnter("txtProcurar"))
         d.SelectTab("TabHabilitacoes")
         Assert.Equal("JCurriculos", d.Click("MenuHabilitacoes1.btAdicionar").Dialog)
         d.SetValue("cmbCurriculos", curso)
-        Sem(d.Click("JCurriculos.btGravar"))
+        SemErros(d.Click("JCurriculos.btGravar"))
 
         ' Turmas › the class › Matrículas › "+": the student by process number, P in one discipline, NP in the other.
-        Sem(d.Click("LblTurmas"))
+        SemErros(d.Click("LblTurmas"))
         d.SelectTab("tabTempos")
         d.ClickCell("DGSeleccaoTurma", Linha("DGSeleccaoTurma", "T" & t), "0")
         d.SelectTab("tabMatriculas")
         Assert.Equal("JMatriculaNew", d.Click("btMatricular").Dialog)
         d.SetValue("txtProcesso", processo)
-        Sem(d.PressEnter("txtProcesso"))
+        SemErros(d.PressEnter("txtProcesso"))
         Assert.Equal("Aluno " & t, d.Value("txtNomeAluno").Text)
         Assert.Equal({"Disciplina1 " & t, "Disciplina2 " & t}, d.Grid("DGDisciplinas").Rows.Select(Function(r) r(0)))
         d.SetCell("DGDisciplinas", 0, "dgtSituacao", "P")
         d.SetCell("DGDisciplinas", 1, "dgtSituacao", "NP")
-        e = Sem(d.Click("BtGravar"))
+        e = SemErros(d.Click("BtGravar"))
         Assert.Null(e.Dialog)
 
         Dim linhas = d.Query(R, "SELECT x.NomeExtenso, l.Fk_SituacaoMatricula FROM M_Matricula m JOIN M_LinhaMatricula l ON l.Fk_Matricula = m.Pk_Matricula " &
@@ -101,14 +101,14 @@ Public Class BaseDadosTests
         Assert.Equal({"P", "NP"}, d.Grid("DGDisciplinas").Rows.Select(Function(r) r(1)))
         d.CloseForm()
         ' Alunos: the student's Matrícula tab has the enrolment in the class.
-        Sem(d.Click("lblAlunos"))
+        SemErros(d.Click("lblAlunos"))
         d.SetValue("txtProcurar", processo)
-        Sem(d.PressEnter("txtProcurar"))
-        Sem(d.SelectTab("TabMatricula"))
+        SemErros(d.PressEnter("txtProcurar"))
+        SemErros(d.SelectTab("TabMatricula"))
         Assert.Single(d.Value("MenuMatriculaNew1.cmbMatriculas").Items)
         ' Disciplines with no grade yet show once all are asked for.
         Assert.Empty(d.Grid("DGMatricula").Rows)
-        Sem(d.Click("MenuMatriculaNew1.btColapse"))
+        SemErros(d.Click("MenuMatriculaNew1.btColapse"))
         Assert.Equal({"Disciplina1 " & t, "Disciplina2 " & t}, d.Grid("DGMatricula").Rows.Select(Function(r) r(0)))
     End Sub
 End Class
