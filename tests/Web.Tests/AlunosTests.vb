@@ -4,14 +4,14 @@ Imports Xunit
 Public Class Sige3StandIn
     Implements IDisposable
     Public ReadOnly Pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "telsatra-sige3-" & Guid.NewGuid.ToString("N"))
-    Private ReadOnly _s As New Global.Sige3StandIn.Servidor(8036, Pasta)
+    Private ReadOnly _servidor As New Global.Sige3StandIn.Servidor(8036, Pasta)
 
     Public Sub New()
-        _s.Iniciar()
+        _servidor.Iniciar()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        _s.Parar()
+        _servidor.Parar()
     End Sub
 End Class
 
@@ -229,9 +229,9 @@ Public Class AlunosTests
         Dim turma = Matricula(d, S, idAluno)
         Alunos(d)
         Procura(CStr(P + 2))
-        Dim e = d.Click("MenuIdentificacao1.btSige")
+        d.Click("MenuIdentificacao1.btSige")
         d.Answer("Sim")
-        e = d.Answer("Não")
+        Dim e = d.Answer("Não")
         Assert.Contains("Este aluno não se encontra matriculado.", e.Messages)
         d.Answer("OK")
 
