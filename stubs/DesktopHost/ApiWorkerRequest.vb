@@ -1,4 +1,4 @@
-' Stands in for xsp4's request handling (Debian's xsp4 4.2 cannot start under Mono 6.8: mono/mono#18500): one HTTP
+' Stands in for xsp4's request handling (Debian's xsp4 4.2 cannot start under Mono 6.8): one HTTP
 ' request taken by HttpListener and run through the ASP.NET runtime of the web program's application domain.
 Imports System.IO
 Imports System.Net
