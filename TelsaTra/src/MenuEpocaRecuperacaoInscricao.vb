@@ -223,7 +223,6 @@ Public Class MenuEpocaRecuperacaoInscricao
             Exit Sub
         End If
 
-
         Dim AlunoEncrito As DTOAlunoInscrito = DGListaAlunosInscritos.CurrentRow.Tag
         ' Saves the DTO state of every subject row, not the raw cell values. This is why
         ' CellEndEdit must keep the DTOs in step with the cells.

@@ -103,7 +103,6 @@ Public Class R35
             End If
             Dim podeSeguir As Boolean = True
 
-
             Dim termo As String = "Consta dos respetivos termos"
 
 

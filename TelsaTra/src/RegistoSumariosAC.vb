@@ -55,7 +55,6 @@ Public Class RegistoSumariosAC
         BtNovo.Visible = True
         btApagar.Visible = True
 
-
         IDPrimeiraTurma = sAulasConj.DaIDPrimeiraTurmaAulasConjuntas(FK_GrupoAulasConjuntas)
 
         ' Non-administrators lose the delete button here. For professors, the next branch then

@@ -56,7 +56,6 @@ Namespace Services
     Dim listaEventos As New List(Of DTOEvento)
     Dim report As New UtilService
 
-
     Dim dsTemposLectivos As DataSet = DAL.DB.Select(AnoLectivoTempoLectivo.Columns.Pk_AnoLectivoTempoLectivo, AnoLectivoTempoLectivo.Columns.Tempo, AnoLectivoTempoLectivo.Columns.HoraInicio, AnoLectivoTempoLectivo.Columns.HoraTermo) _
                     .From(DAL.AnoLectivo.Schema).InnerJoin(AnoLectivoTempoLectivo.Fk_AnoLectivoColumn, DAL.AnoLectivo.Pk_AnoLectivoColumn) _
                     .Where(DAL.AnoLectivo.Columns.Ano).IsEqualTo(AnoLectivo) _

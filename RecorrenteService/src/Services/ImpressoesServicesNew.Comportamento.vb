@@ -59,7 +59,6 @@ Namespace Services
             ' are matched in memory instead of by one lookup per row.
             Dim lProfes As List(Of Professor) = New ProfessorCollection().Where(Professor.Columns.Pk_Professor, Comparison.In, lID).Load().GetList()
 
-
             For Each row As DataRow In ds.Tables(0).Rows
                 Dim al As IdentAluno = New IdentAluno(CType(row("FK_Aluno"), Integer))
                 Dim idProfessor As Integer = row.Try(MatriculaComportamentoAluno.Columns.Fk_Professor, 0)

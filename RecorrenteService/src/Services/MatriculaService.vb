@@ -78,8 +78,6 @@ Public Class MatriculaService
         ' numeros de mats
         Dim lista = DataTables.Distinct(ds, Matricula.Columns.Pk_Matricula)
 
-        ' numeros de lms
-
         ' obter numeros de alunos
         Dim lAlunos = DataTables.Distinct(ds, Matricula.Columns.Fk_Aluno)
 
@@ -1539,8 +1537,6 @@ Public Class MatriculaService
 
         DataTables.UnNullify(habilis)
 
-
-        ' numeros de linha
 
         ' informes do aluno
         Dim dadosAluno As New IdentAluno(linhaMat.Fk_Aluno)

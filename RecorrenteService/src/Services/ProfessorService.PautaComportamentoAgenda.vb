@@ -170,7 +170,6 @@ Namespace Services
     Public Function DaDadosAgendaProfessorDia(Dia As Date, IDTurma As Integer, IDEscola As Integer, AnoLectivo As Integer) As List(Of DTOAgendaProfessor)
 
 
-
       Dim ListaAgenda As New List(Of DTOAgendaProfessor)
       Dim strSql As String = DB.Select(ProfessorAgenda.Columns.Descricao,
                                     ProfessorAgenda.Columns.Pk_ProfessorAgenda,
