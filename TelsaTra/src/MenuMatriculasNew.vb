@@ -18,6 +18,12 @@ Public Class MenuMatriculasNew
         PreencheMatriculasTurma()
     End Sub
 
+    Public Sub Clear()
+        ' With no class, btMatricular does nothing.
+        _turma = Nothing
+        DG.Clear()
+    End Sub
+
     Private Sub AddReportBt()
 
         BarraImpressoes1.PopulateForm({

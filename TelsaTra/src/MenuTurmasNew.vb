@@ -79,6 +79,17 @@ Public Class MenuTurmasNew
             sTurma.ApagaTurma(Turma.PK_Turma)
             DGSeleccaoTurma.Rows.Remove(DGSeleccaoTurma.CurrentRow)
             MenuCurriculosNew1.Clear
+            ' The label, the tabs and the reporting context follow the row now current; with none
+            ' left they are emptied, so nothing still points to the deleted class.
+            If DGSeleccaoTurma.CurrentRow IsNot Nothing Then
+                DGSelecionada()
+            Else
+                ReportingHelper.Reporting_FK_Turma = 0
+                ReportingHelper.Reporting_FK_Curso = 0
+                lblNomeTurmaCurso.Text = ""
+                MenuMatriculasNew1.Clear
+                MenuTurnosNew1.Clear
+            End If
         End If
     End Sub
 

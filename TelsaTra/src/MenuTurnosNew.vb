@@ -16,6 +16,12 @@ Public Class MenuTurnosNew
         EscolhaAlunosTurnoNew1.Clean()
     End Sub
 
+    Public Sub Clear()
+        _turma = Nothing
+        DGSeleccaoDisciplinaTurnos.Clear()
+        EscolhaAlunosTurnoNew1.Clean()
+    End Sub
+
     Private Sub FillDGSeleccaoDisciplinaTurnos()
 
         DGSeleccaoDisciplinaTurnos.Clear()

@@ -246,6 +246,7 @@ Public Class TurmasTests
         d.SelectTab("tabTempos")
         Diz(d.Click("BtApagar"), "Quer apagar a turma selecionada?", "Sim")
         Assert.Equal(-1, Linha(d.Grid("DGSeleccaoTurma"), "10B" & t))
+        Assert.NotEqual("10B" & t & " - " & curso, d.Value("lblNomeTurmaCurso").Text)
         Assert.Equal(0, d.Query(R, "SELECT 1 FROM Turma WHERE Pk_Turma = @p0", id).Rows.Count)
     End Sub
 
