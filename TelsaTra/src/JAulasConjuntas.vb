@@ -151,15 +151,20 @@ Public Class JAulasConjuntas
                 GrupoTemTurmasIguais = True
             End If
 
-            ' The first row of each group is stored as "Designacao#NomeExtenso#0", and each later
-            ' row's subject is compared with that first row.
+            ' The first row of each group is stored as "Designacao#NomeExtenso#Escola", and each later
+            ' row's subject and school are compared with that first row. The school is the one of the
+            ' class offer the row's shift belongs to.
+            Dim escola As Integer = New TelsaTraDAL.DAL.OfertaCurricular(New TelsaTraDAL.DAL.OfertaTurno(New TelsaTraDAL.DAL.ProfessorTurno(currentRowData.FK_OfertaProfessor).Fk_OfertaTurno).Fk_OfertaCurricular).Fk_Escola
             If controlainhoEscolaTurma.ContainsKey(currentRowData.Grupo) Then
                 Dim auxList As String() = controlainhoEscolaTurma.Item(currentRowData.Grupo).Split("#"c)
                 If Not auxList(1) = currentRowData.NomeExtenso Then
                     GrupoTemDisciplinasDiferentes = True
                 End If
+                If Not auxList(2) = CStr(escola) Then
+                    GrupoTemEscolasDiferentes = True
+                End If
             Else
-                controlainhoEscolaTurma.Add(currentRowData.Grupo, currentRowData.Designacao & "#" & currentRowData.NomeExtenso & "#0")
+                controlainhoEscolaTurma.Add(currentRowData.Grupo, currentRowData.Designacao & "#" & currentRowData.NomeExtenso & "#" & escola)
             End If
 
         Next

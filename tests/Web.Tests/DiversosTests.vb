@@ -357,6 +357,11 @@ Public Class DiversosTests
         d.SetCell("DGVAulasConjuntas", 0, "txtGrupoColumn", "1")
         Avisa(d.Click("JAulasConjuntas.btGravar"), "Tem que ter no mínimo 2 disciplinas por grupo.")
         d.SetCell("DGVAulasConjuntas", 1, "txtGrupoColumn", "1")
+        ' The second class's offer belongs to another school.
+        Const escola = "UPDATE M_OfertaCurricular SET Fk_Escola = @p1 WHERE Pk_OfertaCurricular = (SELECT Fk_OfertaCurricular FROM M_OfertaTurno WHERE Pk_OfertaTurno = (SELECT Fk_OfertaTurno FROM ProfessorTurno WHERE Pk_ProfessorTurno = @p0))"
+        d.Sql(REC, escola, pts(1), 2)
+        Avisa(d.Click("JAulasConjuntas.btGravar"), "Um grupo não pode ter escolas diferentes.")
+        d.Sql(REC, escola, pts(1), 1)
         Ok(d.Click("JAulasConjuntas.btGravar"))
         Dim grupos = d.Query(REC, "SELECT Grupo FROM GrupoAulasConjuntas WHERE Fk_OfertaTurnoProfessor IN (@p0, @p1)", pts(0), pts(1))
         Assert.Equal({1, 1}, grupos.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))))
