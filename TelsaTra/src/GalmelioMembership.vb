@@ -43,6 +43,9 @@ Public Class GalmelioMembership
         Dim utilizador = GetUser(id)
         utilizador.Email = email
         I9Provider.UpdateUser(utilizador)
+        ' As on the user screen, an empty password leaves the stored one unchanged. The provider
+        ' changes it from the stored password, which it allows to be read back.
+        If Not String.IsNullOrEmpty(pw) Then I9Provider.ChangePassword(utilizador.UserName, I9Provider.GetPassword(utilizador.UserName, ""), pw)
 
     End Sub
     Public Function GetAllUsers() As MembershipUserCollection
