@@ -39,10 +39,12 @@ Public Class R02
         If Stream Is Nothing Then
             MyMsg.W("Não existem faltas para Imprimir.")
         Else
+            ' The document is kept in _pdf so the PDF property returns it.
+            _pdf = Stream.AsByteArray
             If Me.GerarDocWord = True Then
-                Me.SendFile(Stream, "Comunicacao_Encarregados_Educacao.doc", GalmelioMais.Core.Shared.DownloadContentType.WORD)
+                Me.SendFile(_pdf, "Comunicacao_Encarregados_Educacao.doc", GalmelioMais.Core.Shared.DownloadContentType.WORD)
             Else
-                Me.SendFile(Stream, "Comunicacao_Encarregados_Educacao.pdf", GalmelioMais.Core.Shared.DownloadContentType.PDF)
+                Me.SendFile(_pdf, "Comunicacao_Encarregados_Educacao.pdf", GalmelioMais.Core.Shared.DownloadContentType.PDF)
             End If
         End If
     End Sub
@@ -66,7 +68,8 @@ Public Class R02
         If ListaPDFs.Count = 0 Then
             MyMsg.W("Não existem faltas para Imprimir.")
         Else
-            Me.SendFile(Utils.JuntarVariosPDFsNumSo(Me, ListaPDFs), "Comunicacao_Encarregados_Educacao.pdf", GalmelioMais.Core.Shared.DownloadContentType.PDF)
+            _pdf = Utils.JuntarVariosPDFsNumSo(Me, ListaPDFs)
+            Me.SendFile(_pdf, "Comunicacao_Encarregados_Educacao.pdf", GalmelioMais.Core.Shared.DownloadContentType.PDF)
         End If
     End Sub
 
