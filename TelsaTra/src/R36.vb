@@ -131,7 +131,7 @@ Public Class R36
             rpt.SetFormula(Of String)("CargoDireccao", UserHelper.EscolaNomeCargoOrgaoGestao)
             ' True for every nationality id other than 620, including 0 when none is set.
             rpt.SetFormula(Of Boolean)("Estrangeiro", (_aluno.Id_Nacionalidade = 620) = False)
-            rpt.SetFormula(Of String)("Naturalidade", (New Nacionalidade_Misi(_aluno.Id_Naturalidade)).Nacionalidade)
+            rpt.SetFormula(Of String)("Naturalidade", (New Nacionalidade_Misi(_aluno.Id_NaturalidadePais)).Nacionalidade)
 
             rpt.Subreports(1).SetFormula(Of String)("EmailEscola", UserHelper.EscolaEmailEscola)
             rpt.Subreports(1).SetFormula(Of String)("FaxEscola", UserHelper.EscolaFaxEscola)
@@ -139,8 +139,10 @@ Public Class R36
             rpt.Subreports(1).SetFormula(Of String)("TelEscola", UserHelper.EscolaTelefoneEscola)
             rpt.Subreports(1).SetFormula(Of String)("NomeMod", btPrint.Text)
 
-            ' The download is named after the button text, for example "R36.pdf".
-            SendFile(rpt.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.PortableDocFormat), NomeReduzidoRelatorio & ".pdf", GalmelioMais.Core.Shared.DownloadContentType.PDF)
+            ' The download is named after the button text, for example "R36.pdf". The document is
+            ' kept in _pdf so the PDF property returns it.
+            _pdf = rpt.ExportToStream(CrystalDecisions.[Shared].ExportFormatType.PortableDocFormat).AsByteArray
+            SendFile(_pdf, NomeReduzidoRelatorio & ".pdf", GalmelioMais.Core.Shared.DownloadContentType.PDF)
         End Using
 
         Me.Cursor = Gizmox.WebGUI.Forms.Cursors.Default

@@ -421,11 +421,13 @@ Public Class RelatoriosTests
     <Fact>
     Public Sub R36_RequerimentoDeAnulacaoDasDisciplinasEscolhidas_SemDisciplinaAvisa()
         Dim t = Aluno(1, "TabMatricula")
+        ' Bruno's parish of birth Arroios (Id_Naturalidade) and Naturalidade Brasileira (Id_NaturalidadePais, the student screen's Naturalidade).
+        d.Sql(Dados.IDENT, "UPDATE I_IdentAluno SET Id_Naturalidade = 110601, Id_NaturalidadePais = 2 WHERE Pk_IdentAluno = @p0", t.IdAluno(1))
         Assert.Equal("JEscolheDisciplinasParaAnulacao", Imprime("R36").Dialog)
         Avisa(d.Click("BtImprimir"), "Não seleccionou nenhuma disciplina.")
         SemErros(d.ClickCell("DGDisciplinas", d.Grid("DGDisciplinas").Rows.FindIndex(Function(r) r.Contains(t.Disciplinas(0))), "Anular"))
         SemErros(d.Click("BtImprimir"))
-        Dim f = Ficheiro("R36.pdf", "NomeEE: EE Bruno Dias " & t.S & "NomeAluno: Bruno Dias " & t.S, "NumProcesso: " & t.Processo(1), "Disciplinas: " & t.Disciplinas(0) & " | Turma: " & t.Turma)
+        Dim f = Ficheiro("R36.pdf", "NomeEE: EE Bruno Dias " & t.S & "NomeAluno: Bruno Dias " & t.S, "NumProcesso: " & t.Processo(1), "Disciplinas: " & t.Disciplinas(0) & " | Turma: " & t.Turma, "Freguesia: Arroios", "Naturalidade: Brasileira")
         Assert.DoesNotContain(t.Disciplinas(1), f)
     End Sub
 
