@@ -339,10 +339,9 @@ Public Class Convocatoria
         Dim _Encerrada As Boolean = ckbEncerrada.Checked
         Dim _Texto As String = TxtTextoActa.Text
 
-        ' For course-management records the course id, looked up from fkTurma, is sent in place of
-        ' the class id.
+        ' Course-management records are saved under the course, looked up from fkTurma.
         If ActaDireccaoCurso Then
-            ServicoProfessor.GravaActaEquipaPegagogica(idActa, ServicoCurso.DaIDCursoPelaTurma(Me.fkTurma), Utils.CDateMinha(txtData.Text), txtHora.Text, CInt(cmbPresidente.SelectedValue), CInt(cmbSecretario.SelectedValue), _Texto, _Encerrada, _OrdemTrabalhos, _Outroselementos)
+            ServicoProfessor.GravaActaDireccaoCurso(idActa, ServicoCurso.DaIDCursoPelaTurma(Me.fkTurma), Utils.CDateMinha(txtData.Text), txtHora.Text, CInt(cmbPresidente.SelectedValue), CInt(cmbSecretario.SelectedValue), _Texto, _Encerrada, _OrdemTrabalhos, _Outroselementos)
         Else
             ServicoProfessor.GravaActaEquipaPegagogica(idActa, Me.fkTurma, Utils.CDateMinha(txtData.Text), txtHora.Text, CInt(cmbPresidente.SelectedValue), CInt(cmbSecretario.SelectedValue), _Texto, _Encerrada, _OrdemTrabalhos, _Outroselementos)
         End If

@@ -13,10 +13,12 @@ Namespace DAL
         Public Class Columns
             Public Const Pk_ActaDireccaoCursoOrdemTrabalhos As String = "Pk_ActaDireccaoCursoOrdemTrabalhos"
             Public Const Fk_ActaDireccaoCurso As String = "Fk_ActaDireccaoCurso"
+            Public Const OrdemTrabalhos As String = "OrdemTrabalhos"
         End Class
 
         Public Property Pk_ActaDireccaoCursoOrdemTrabalhos As Integer
         Public Property Fk_ActaDireccaoCurso As Integer
+        Public Property OrdemTrabalhos As String
 
         Public Sub New()
         End Sub

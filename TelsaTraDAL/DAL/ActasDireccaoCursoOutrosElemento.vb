@@ -7,18 +7,20 @@ Namespace DAL
     Public Class ActasDireccaoCursoOutrosElemento
         Inherits ActiveRecord(Of ActasDireccaoCursoOutrosElemento)
 
-        Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(ActasDireccaoCursoOutrosElemento), "ActasDireccaoCursoOutrosElementos", "SubSonicProviderTelsaTra", "Pk_ActasDireccaoCursoOutrosElementos")
+        Private Shared ReadOnly TableInfo As TableSchema.Table = TableSchema.Table.Of(GetType(ActasDireccaoCursoOutrosElemento), "ActasDireccaoCursoOutrosElementos", "SubSonicProviderTelsaTra", "Pk_ActaDireccaoCursoOutrosElementos")
 
 
         Public Class Columns
-            Public Const Pk_ActasDireccaoCursoOutrosElementos As String = "Pk_ActasDireccaoCursoOutrosElementos"
+            Public Const Pk_ActaDireccaoCursoOutrosElementos As String = "Pk_ActaDireccaoCursoOutrosElementos"
             Public Const Disciplina As String = "Disciplina"
             Public Const Fk_ActaDireccaoCurso As String = "Fk_ActaDireccaoCurso"
+            Public Const Professor As String = "Professor"
         End Class
 
-        Public Property Pk_ActasDireccaoCursoOutrosElementos As Integer
+        Public Property Pk_ActaDireccaoCursoOutrosElementos As Integer
         Public Property Disciplina As String
         Public Property Fk_ActaDireccaoCurso As Integer
+        Public Property Professor As String
 
         Public Sub New()
         End Sub

@@ -17,13 +17,15 @@ CREATE TABLE IF NOT EXISTS [ActasDireccaoCurso] (
 
 CREATE TABLE IF NOT EXISTS [ActasDireccaoCursoOrdemTrabalhos] (
   [Pk_ActaDireccaoCursoOrdemTrabalhos] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  [Fk_ActaDireccaoCurso] INT NULL
+  [Fk_ActaDireccaoCurso] INT NULL,
+  [OrdemTrabalhos] TEXT NULL
 );
 
 CREATE TABLE IF NOT EXISTS [ActasDireccaoCursoOutrosElementos] (
-  [Pk_ActasDireccaoCursoOutrosElementos] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  [Pk_ActaDireccaoCursoOutrosElementos] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   [Disciplina] VARCHAR(255) NULL,
-  [Fk_ActaDireccaoCurso] INT NULL
+  [Fk_ActaDireccaoCurso] INT NULL,
+  [Professor] VARCHAR(255) NULL
 );
 
 CREATE TABLE IF NOT EXISTS [Alineas] (

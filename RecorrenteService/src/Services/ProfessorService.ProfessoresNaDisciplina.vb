@@ -45,6 +45,39 @@ Partial Public Class ProfessorService
         Next
 
     End Sub
+
+    ''' <summary>
+    ''' Same as GravaActaEquipaPegagogica, for an acta of the course management: the acta is kept in
+    ''' ActasDireccaoCurso under its course, with its own agenda and other-element rows.
+    ''' </summary>
+    Public Sub GravaActaDireccaoCurso(ByVal IDActa As Integer, ByVal IDCurso As Integer, ByVal Data As Date, ByVal Hora As String, ByVal IDPresidente As Integer, ByVal IDSecretario As Integer, ByVal TextoActa As String, ByVal Bloqueada As Boolean, ByVal ListaOrdem As List(Of DTOActasOrdemTrabalho), ByVal ListaOutros As List(Of DTOActasOutrosElementos))
+
+        Dim objActa As New ActasDireccaoCurso(IDActa)
+        objActa.Fk_Curso = IDCurso
+        objActa.Data = Data
+        objActa.Hora = Hora
+        objActa.Fk_Presidente = IDPresidente
+        objActa.Fk_Secretario = IDSecretario
+        objActa.Acta = TextoActa
+        objActa.ActaBloqueada = Bloqueada
+        objActa.Save()
+
+        For Each Ordem As DTOActasOrdemTrabalho In ListaOrdem
+            Dim objOrdem As New ActasDireccaoCursoOrdemTrabalho(Ordem.PK_EquipaPedagogicaActasOrdemTrabalhos)
+            objOrdem.Fk_ActaDireccaoCurso = objActa.Pk_ActaDireccaoCurso
+            objOrdem.OrdemTrabalhos = Ordem.Descricao
+            objOrdem.Save()
+        Next
+
+        For Each Outros As DTOActasOutrosElementos In ListaOutros
+            Dim objOutros As New ActasDireccaoCursoOutrosElemento(Outros.PK_EquipaPedagogicaActasOutrosElementos)
+            objOutros.Fk_ActaDireccaoCurso = objActa.Pk_ActaDireccaoCurso
+            objOutros.Disciplina = Outros.Disciplina
+            objOutros.Professor = Outros.Professor
+            objOutros.Save()
+        Next
+
+    End Sub
     
     Public Function DaListaSumariosDTurmaDCurso(ByVal FKProfessor As Integer, ByVal IDTurma As Integer, ByVal TipoSumario As String, ByVal AnoLectivo As Integer) As List(Of DTOsumarioDTurmaDCurso)
 
