@@ -294,6 +294,10 @@ Public Class RelatoriosTests
         Dim t As New TurmaComDados(d)
         d.Sql(Dados.REC, "INSERT INTO EquipaPedagogicaActas (Acta, ActaBloqueada, Data, Fk_Presidente, Fk_Secretario, Fk_Turma, Hora) VALUES (@p0, 0, '2027-01-05', @p1, @p1, @p2, '18:00')",
               "Acta da reunião " & t.S, t.IdProfessor, t.IdTurma)
+        ' Her Portuguese shift is inactive since September and she teaches a second one: she is still listed for it.
+        d.Sql(Dados.REC, "UPDATE ProfessorTurno SET Activo = 0, Fim = '2026-09-30' WHERE Fk_OfertaTurno = @p0", t.IdTurno(0))
+        Dim turno = d.Sql(Dados.REC, "INSERT INTO M_OfertaTurno (Fk_OfertaCurricular, Numero) VALUES (@p0, 1)", t.IdOferta(0))
+        d.Sql(Dados.REC, "INSERT INTO ProfessorTurno (Activo, Fk_OfertaTurno, Fk_Professor, Inicio, Fim) VALUES (1, @p0, @p1, '2026-10-01', '2027-08-31')", turno, t.IdProfessor)
         Inicial("LblActas", t)
         Assert.Contains("Gerar a Acta em Word?", Imprime("R22").Messages)
         d.Answer("Não")

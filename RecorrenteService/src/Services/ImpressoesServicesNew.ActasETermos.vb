@@ -120,9 +120,9 @@ Namespace Services
                             End If
                         End If
 
-                        ' The key is recorded even when the row was skipped as inactive. A later
-                        ' active row with the same key is therefore not listed either.
-                        myDiscList.Add(disciplinaStr)
+                        ' The key is recorded only for a listed (active) row, so a later active
+                        ' row with the key of a skipped inactive one is still listed.
+                        If CBool(dr("ProfessorActivo")) Then myDiscList.Add(disciplinaStr)
                     End If
 
                 Next
