@@ -241,6 +241,11 @@ Public Class RelatoriosTests
                 Next
             Next
         Next
+        ' Ana's record of this course is her second: her first, of an earlier course (1), keeps Portuguese only.
+        Dim hab = d.Query(Dados.REC, "SELECT Pk_HabilitacoesRecorrente FROM HabilitacoesRecorrente WHERE Fk_Aluno = @p0", t.IdAluno(0)).Rows(0)(0)
+        d.Sql(Dados.REC, "UPDATE HabilitacoesRecorrente SET Fk_Curso = 1, NomeCurso = 'Ciências e Tecnologias' WHERE Pk_HabilitacoesRecorrente = @p0", hab)
+        Dim nova = d.Sql(Dados.REC, "INSERT INTO HabilitacoesRecorrente (Fk_Aluno, Fk_Curso, NomeCurso, Data, AnoLectivoConclusao, MediaCurso) VALUES (@p0, @p1, @p2, '2026-12-01', '', 0)", t.IdAluno(0), t.IdCurso, "Curso " & t.S)
+        d.Sql(Dados.REC, "UPDATE HabilitacoesRecorrenteDisciplina SET Fk_HabilitacoesRecorrente = @p0 WHERE Fk_HabilitacoesRecorrente = @p1 AND Fk_Disciplina = @p2", nova, hab, t.IdDisciplina(1))
         Dim legenda = Faltou(t, 1)
         Turmas(t)
         Assert.Equal("JConfiguraImpR17", Imprime("R17").Dialog)

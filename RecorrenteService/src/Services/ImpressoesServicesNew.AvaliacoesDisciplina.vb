@@ -109,6 +109,8 @@ Partial Public Class ImpressoesServicesNew
 
         ' Loaded in full once, so codes are looked up in memory by PkAlinea.
         Dim lAlineasRef As List(Of DAL.Alinea) = New DAL.AlineaCollection().Load().GetList()
+        ' A student has one habilitation per course; the one of the matrix's course is read first.
+        Dim idCursoDisc As Integer = New DAL.MatrizCurricular(disc.IDMatriz).Fk_Curso
         Dim lAlineas As New List(Of DAL.Alinea)
         For Each tbRow As DataRow In dtTurma.Rows
             ' Members without Key in a VB anonymous type are writable, which lets the module
@@ -128,9 +130,9 @@ Partial Public Class ImpressoesServicesNew
             ' Every student in dtTurma is expected to have an IdentAluno row. aluno is read for
             ' its name without a Nothing check.
             Dim aluno As GalmelioDal.DALIDENT.IdentAluno = lAlunos.Find(Function(x) x.PkIdentAluno = fk_aluno)
-            ' Only the first habilitation found for the student is used, and the next lookup
-            ' takes its row of disc's discipline.
-            Dim hAluno As DAL.HabilitacoesRecorrente = lHabilitacoes.Find(Function(x) x.FkAluno = fk_aluno)
+            ' The student's habilitation of the matrix's course is used, else his first one, and
+            ' the next lookup takes its row of disc's discipline.
+            Dim hAluno As DAL.HabilitacoesRecorrente = If(lHabilitacoes.Find(Function(x) x.FkAluno = fk_aluno AndAlso x.Fk_Curso = idCursoDisc), lHabilitacoes.Find(Function(x) x.FkAluno = fk_aluno))
 
             If hAluno Is Nothing Then Continue For
             Dim habDisciplina As DAL.HabilitacoesRecorrenteDisciplina = lHabDisciplinas.Find(Function(x) x.FkHabilitacoesRecorrente = hAluno.PkHabilitacoesRecorrente AndAlso x.Fk_Disciplina = disc.IDDisciplina)
