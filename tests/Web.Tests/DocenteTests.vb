@@ -153,6 +153,10 @@ Public Class DocenteTests
             t.Falta(0, "2026-10-0" & k, 1, 1)
         Next
         t.Falta(0, "2026-10-07", 2, 4)
+        ' A third student attends only another discipline of the class: the DT does not see him in this one.
+        Dim disciplina = d.Sql(REC, "INSERT INTO C_Disciplina (NomeExtenso, Sigla, Cod_Misi) VALUES (@p0, @p1, @p1)", "Física " & t.S, "Fi" & t.S)
+        Dim matriz = d.Sql(REC, "INSERT INTO C_MatrizCurricular (Ativo, CargaHorariaTotal, Fk_ComponenteFormacao, Fk_Curso, Fk_Disciplina, Fk_GrupoOpcaoDisciplinar, MatrizOficial, Ordem) VALUES (1, 100, 1, @p0, @p1, 0, 1, 2)", t.IdCurso, disciplina)
+        Dados.Matricula(d, Dados.Aluno(d, "Aluno2 " & t.S).Id, 3, Nothing, {Dados.Oferta(d, t.IdTurma, matriz, Nothing, 2).Turno}, 1)
         Entra(t)
         Dim alunos = d.Grid("DGAlunos")
         Assert.Equal({"Aluno0 " & t.S, "Aluno1 " & t.S}, alunos.Rows.Select(Function(r) r(1)).ToArray())

@@ -389,10 +389,14 @@ Partial Public Class ProfessorService
                           New Aggregate(DAL.Matricula.Pk_MatriculaColumn, "IDMatricula", AggregateFunction.GroupBy)). _
                From(DAL.OfertaTurno.Schema).InnerJoin(DAL.OfertaCurricular.Pk_OfertaCurricularColumn, DAL.OfertaTurno.Fk_OfertaCurricularColumn). _
                InnerJoin(DAL.LinhaMatricula.Fk_OfertaTurnoColumn, DAL.OfertaTurno.Pk_OfertaTurnoColumn). _
-               InnerJoin(DAL.Matricula.Pk_MatriculaColumn, DAL.LinhaMatricula.Fk_MatriculaColumn)
+               InnerJoin(DAL.Matricula.Pk_MatriculaColumn, DAL.LinhaMatricula.Fk_MatriculaColumn). _
+               InnerJoin(DAL.MatrizCurricular.Pk_MatrizCurricularColumn, DAL.OfertaCurricular.Fk_MatrizCurricularColumn)
 
         'é sempre filtrado por IDTurma
         Query.Where(DAL.OfertaCurricular.Columns.Fk_Turma).IsEqualTo(IDTurma)
+        ' Zero means no filter on the subject or on the training component.
+        If IDDisciplina <> 0 Then Query.And(DAL.MatrizCurricular.Columns.Fk_Disciplina).IsEqualTo(IDDisciplina)
+        If IDComponenteFormacao <> 0 Then Query.And(DAL.MatrizCurricular.Columns.Fk_ComponenteFormacao).IsEqualTo(IDComponenteFormacao)
 
         'tabela temporária
         Tabela = Query.ExecuteDataSet
