@@ -204,7 +204,7 @@ Public Class MenuAgenda
 
         Dim alectivoserv As New AnoLectivoService
 
-        Dim tempos As List(Of DTOTemposLectivos) = alectivoserv.DaListaTemposLectivosByAnoLectivo(UserHelper.AnoLectivoInteiro)
+        Dim tempos As List(Of DTOTemposLectivos) = alectivoserv.DaListaTemposLectivosByAnoLectivo(UserHelper.IDDaEscola, UserHelper.AnoLectivoInteiro)
         ' Periods with a blank start or end are skipped.
         For Each tempo In tempos.Where(Function(x) x.HoraInicio.Trim() <> "" AndAlso x.HoraTermo.Trim() <> "")
             ' The indexer overwrites instead of throwing, so a repeated start time keeps the last

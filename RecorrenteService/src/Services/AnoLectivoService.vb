@@ -20,10 +20,14 @@ Namespace Services
 #Region "Funções Privadas"
 
 
-        Public Function DaListaTemposLectivosByAnoLectivo(AnoLectivo As Integer) As List(Of DTOTemposLectivos)
-            ' The argument is a year number such as 2023. It is resolved to a key by the Ano
-            ' column before the periods are listed.
-            Return DaListaTemposLectivos(New TelsaTraDAL.DAL.AnoLectivo(TelsaTraDAL.DAL.AnoLectivo.Columns.Ano, AnoLectivo).Pk_AnoLectivo)
+        Public Function DaListaTemposLectivosByAnoLectivo(IDEscola As Integer, AnoLectivo As Integer) As List(Of DTOTemposLectivos)
+            ' The argument is a year number such as 2023. It is resolved to the key of the school's
+            ' record by the Fk_Escola and Ano columns before the periods are listed.
+            Return DaListaTemposLectivos(DB.Select(TelsaTraDAL.DAL.AnoLectivo.Columns.Pk_AnoLectivo) _
+                          .From(TelsaTraDAL.DAL.AnoLectivo.Schema) _
+                          .Where(TelsaTraDAL.DAL.AnoLectivo.Columns.Fk_Escola).IsEqualTo(IDEscola) _
+                          .And(TelsaTraDAL.DAL.AnoLectivo.Columns.Ano).IsEqualTo(AnoLectivo) _
+                          .ExecuteScalar(Of Integer))
         End Function
 
 #End Region
