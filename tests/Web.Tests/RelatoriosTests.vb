@@ -256,6 +256,14 @@ Public Class RelatoriosTests
         SemErros(d.Click("BtImprimir"))
         Ficheiro("PautaDeAvaliacao.pdf", "Periodo: 1º Período", "Disciplina: " & t.Disciplinas(1), "Numero: 1 | Nome: Ana Costa " & t.S & " | Classificacao: 12 | Faltas: 1 | Modulo: 1",
                  "Numero: 2 | Nome: Bruno Dias " & t.S & " | Classificacao: F | Faltas: 1 | Modulo: 1", legenda)
+        ' With an 8 in Mathematics, Ana is among the students with negatives.
+        d.Sql(Dados.REC, "UPDATE M_LinhaMatriculaModulo SET Nota = 8 WHERE Fk_LinhaMatricula = @p0", t.IdLinha(1))
+        Imprime("R17")
+        SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(1)))
+        SemErros(d.SetValue("cmbPeriodo", "1º Período"))
+        SemErros(d.SetValue("ckbNegativas", "True"))
+        SemErros(d.Click("BtImprimir"))
+        Ficheiro("PautaDeAvaliacao.pdf", "Nome: Ana Costa " & t.S & " | Classificacao: 8")
     End Sub
 
     <Fact>

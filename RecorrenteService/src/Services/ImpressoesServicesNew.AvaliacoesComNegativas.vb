@@ -137,6 +137,7 @@ Partial Public Class ImpressoesServicesNew
         ' included, for the legend.
         Dim lAlineas = New AlineaCollection().Load.GetList
         Dim lAlineasInUse As New List(Of Alinea)
+        Dim idCursoDisc As Integer = New MatrizCurricular(disc.IDMatriz).Fk_Curso
 
         For Each r As DataRow In dtAllLinhas.Rows
 
@@ -160,9 +161,9 @@ Partial Public Class ImpressoesServicesNew
 
 
                 Dim dAl As GalmelioDal.DALIDENT.IdentAluno = lA.Find(Function(dl As DALIDENT.IdentAluno) dl.Pk_IdentAluno = pIdAluno)
-                ' Only the first HabilitacoesRecorrente found for the student is used. A student
-                ' without one is left out of the report.
-                Dim Hr As HabilitacoesRecorrente = lHrs.Find(Function(f As HabilitacoesRecorrente) f.Fk_Aluno = pIdAluno)
+                ' The student's HabilitacoesRecorrente of the matrix's course is used, else his
+                ' first one. A student without one is left out of the report.
+                Dim Hr As HabilitacoesRecorrente = If(lHrs.Find(Function(f As HabilitacoesRecorrente) f.Fk_Aluno = pIdAluno AndAlso f.Fk_Curso = idCursoDisc), lHrs.Find(Function(f As HabilitacoesRecorrente) f.Fk_Aluno = pIdAluno))
 
                 If Hr IsNot Nothing Then
 
