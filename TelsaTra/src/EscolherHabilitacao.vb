@@ -24,8 +24,9 @@ Public Class EscolherHabilitacao
         Gui.FillCombo(cmbNomeMes, habilitacao, "NomeCurso", "PK_HabilitacoesRecorrente")
         cmbNomeMes.SelectedValue = idHabilSelecionada
 
-        ' An id not in the list leaves no selection, so the first enrolment is picked instead.
-        If cmbNomeMes.SelectedValue Is Nothing Then cmbNomeMes.SelectedIndex = 0
+        ' An id not in the list leaves no selection, so the first enrolment is picked instead;
+        ' with no enrolments the list is empty and nothing is selected.
+        If cmbNomeMes.SelectedValue Is Nothing AndAlso cmbNomeMes.Items.Count > 0 Then cmbNomeMes.SelectedIndex = 0
 
     End Sub
 

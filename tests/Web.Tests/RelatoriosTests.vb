@@ -420,6 +420,11 @@ Public Class RelatoriosTests
                     Ficheiro("Diploma.pdf", "Aluno: Ana Costa " & t.S, "Curso: Curso " & t.S & " - Recorrente", "Classif_Final: 14 (catorze)")
             End Select
         Next
+        ' Carla without any qualification: the dialog still opens, and printing says she has none.
+        d.Sql(Dados.REC, "DELETE FROM HabilitacoesRecorrente WHERE Fk_Aluno = @p0", t.IdAluno(2))
+        Aluno(2, "TabHabilitacoes", t)
+        Assert.Equal("JEscolhe_PDFouDOCComHabilitacao", d.Click("R33.btPrint").Dialog)
+        Avisa(d.Click("btnSave"), "O aluno não tem habilitações.")
     End Sub
 
     <Fact>
