@@ -96,8 +96,9 @@ Public Class JAnularMatricula
                 md.FK_Situacao = situacao
             End If
 
-            ' Statuses 6 and 7 keep no row date, so 1900-01-01 is stored in its place.
-            If md.FK_Situacao.IsIn(6, 7) Then
+            ' Statuses 6 and 7, and a row left without a date, keep no row date, so 1900-01-01 is
+            ' stored in its place.
+            If md.FK_Situacao.IsIn(6, 7) OrElse Not IsDate(drow.Cells(dgtDataSituacao.Name).Value) Then
                 md.DataSituacao = New DateTime(1900, 1, 1)
             Else
                 md.DataSituacao = CDate(drow.Cells(dgtDataSituacao.Name).Value)
@@ -141,6 +142,7 @@ Public Class JAnularMatricula
     End Sub
 
     Private Sub DGMatriculas_CellClick(ByVal sender As Object, ByVal e As Gizmox.WebGUI.Forms.DataGridViewCellEventArgs) Handles DGMatriculas.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         ' AM and EF exclude each other on a row, so ticking one clears the other.
         If DGMatriculas.Columns(e.ColumnIndex).Name = ckbAnulacao.Name Then
             DGMatriculas.Rows(e.RowIndex).Cells(dgtCkbEF.Name).Value = False
@@ -150,6 +152,7 @@ Public Class JAnularMatricula
     End Sub
 
     Private Sub DGMatriculas_CellDoubleClick(ByVal sender As Object, ByVal e As Gizmox.WebGUI.Forms.DataGridViewCellEventArgs) Handles DGMatriculas.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim Form As New JData
         Form.PopulateForm("", DGMatriculas.Rows(e.RowIndex).Cells(Me.dgtDataSituacao.Name).Value, False)
         AddHandler Form.NovaData, AddressOf RecebeData

@@ -56,6 +56,15 @@ Public Class AlunosMatriculaTests
         Assert.Empty(e.Errors)
         l = Linhas(idAluno)
         Assert.Equal({11, New Date(2026, 11, 25), 11, New Date(2026, 11, 25)}, {l(0)(0), l(0)(1), l(1)(0), l(1)(1)})
+
+        ' Back to NP, which clears the dates; AM ticked on a row left without a date is saved with none.
+        Situacao(2)
+        d.SetValue("cmbSituacao", "NP - Não Presencial")
+        d.ClickCell("DGMatriculas", 0, "ckbAnulacao")
+        e = d.Click("JAnularMatricula.btGravar")
+        Assert.Empty(e.Errors)
+        l = Linhas(idAluno)
+        Assert.Equal({2, New Date(1900, 1, 1), 7, New Date(1900, 1, 1)}, {l(0)(0), l(0)(1), l(1)(0), l(1)(1)})
     End Sub
 
     <Fact>
