@@ -9,7 +9,7 @@ Public Class JConfigCursoNP
     Private dirtyWarning As New WarningOnDirty
     ''' <summary>
     ''' Holds only the subjects added in this session; rows loaded by PopulateToEdit are not in it,
-    ''' so the duplicate check and CriaCursoNP see only new additions.
+    ''' so CriaCursoNP sees only new additions. The duplicate check also looks at the loaded rows.
     ''' </summary>
     Private lDisciplinas As New List(Of Disciplina)
     Private myCurso As DTOCursoNew
@@ -80,10 +80,11 @@ Public Class JConfigCursoNP
         Next
     End Sub
     Private Sub DGDisciplinas_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGDisciplinas.CellClick
-        If DGDisciplinas.CurrentRow IsNot Nothing Then
+        If DGDisciplinas.CurrentRow IsNot Nothing AndAlso e.RowIndex >= 0 Then
             If e.ColumnIndex = DGDisciplinas.Columns(dgtBtAdd.Name).Index Then
                 Dim jm As Disciplina = DGDisciplinas.CurrentRow.Tag
-                If lDisciplinas.FindAll(Function(x) x.Pk_Disciplina = jm.Pk_Disciplina).Count > 0 Then
+                If lDisciplinas.FindAll(Function(x) x.Pk_Disciplina = jm.Pk_Disciplina).Count > 0 OrElse
+                    DGDisciplinasUsar.Rows.Cast(Of DataGridViewRow).Any(Function(r) TypeOf r.Tag Is DTOMatrizDoCursoNew AndAlso CType(r.Tag, DTOMatrizDoCursoNew).FK_Disciplina = jm.Pk_Disciplina) Then
                     MyMsg.W("A disciplina já se encontra na lista!")
                     Exit Sub
                 End If
@@ -100,7 +101,7 @@ Public Class JConfigCursoNP
     End Sub
 
     Private Sub DGDisciplinasUsar_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGDisciplinasUsar.CellClick
-        If DGDisciplinasUsar.CurrentRow IsNot Nothing Then
+        If DGDisciplinasUsar.CurrentRow IsNot Nothing AndAlso e.RowIndex >= 0 Then
             If e.ColumnIndex = DGDisciplinasUsar.Columns(dgtRemove.Name).Index Then
                 ' Row Tags differ by origin: rows loaded for editing hold a DTOMatrizDoCursoNew,
                 ' rows added here hold a Disciplina.

@@ -173,6 +173,10 @@ Public Class TurmasTests
         Dim i = Linha(d.Grid("DGSeleccaoCurso"), "Curso Não Presencial")
         Assert.Equal("JConfigCursoNP", d.ClickCell("DGSeleccaoCurso", i, "0", True).Dialog)
         Assert.Equal("Matemática " & t, d.Grid("DGDisciplinasUsar").Rows.Single()(0))
+        ' A discipline the course already has is refused there too.
+        d.SetValue("cmbCurso", "Oficial NP " & t)
+        Diz(d.ClickCell("DGDisciplinas", Linha(d.Grid("DGDisciplinas"), "Matemática " & t), "dgtBtAdd"), "A disciplina já se encontra na lista!")
+        Assert.Equal("Matemática " & t, d.Grid("DGDisciplinasUsar").Rows.Single()(0))
     End Sub
 
     <Fact>
