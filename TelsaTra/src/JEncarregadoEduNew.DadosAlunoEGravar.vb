@@ -485,7 +485,7 @@ Partial Public Class JEncarregadoEduNew
         If IsDate(txtDataValidade.Text) Then ValidadeCooperacao = txtDataValidade.Text
 
         ServicoMatricula.GravaDadosMatriculaSuplementar(PK_Matricula, Saida_Livre, Saida_Almoco, Saida_Ult_Tempo, CBTrabalhadorEstudante.Checked, CBTAlunoNEE.Checked,
-                                                        EscalCamSoc, EscalFruto, Transporte, CInt(TxtZonaTransporteEscolar.Text),
+                                                        EscalCamSoc, EscalFruto, Transporte, If(IsNumeric(TxtZonaTransporteEscolar.Text), CInt(TxtZonaTransporteEscolar.Text), 0),
                                                         CInt(CmbContratoMinisterio.SelectedValue), CodPatrocinio, EscolaEnsRegular, CInt(Grau), CapitacaoDesenvolvimento, EncaminhadoPeloEncEducacao, InicioCooperacao, ValidadeCooperacao, EscalonAboFamilia,
                                                         txtCkbMISI.Checked, CInt(Me.cmbReduzTurma.SelectedValue), AutorizacaoSaidaAcompanhado, AutorizacaoSaidaFuros, AutorizacaoSaidaIntervalos)
 

@@ -464,12 +464,16 @@ Public Class TurmasTests
             d.SetValue(c.Split("|"c)(0), c.Split("|"c)(1))
         Next
         d.SetValue("txtObservacoes", "Obs " & t)
+        ' Text that is no number in the grade and zone fields is saved as 0.
+        d.SetValue("txtGrau", "2º")
+        d.SetValue("TxtZonaTransporteEscolar", "A")
         e = d.Click("BtGravar")
         Assert.Empty(e.Errors)
         Assert.True(e.Dialog Is Nothing, String.Join(" | ", e.Messages))
 
         Dim ee = d.Query(R, "SELECT e.Nome, e.Tipo, e.Fk_Profissao, e.Fk_Freguesia, m.TemComputador, m.Fk_ContratoME, m.Observacoes FROM M_Matricula m JOIN EncarregadoEducacao e ON e.Pk_EncarregadoEducacao = m.EncarregadoEducacao WHERE m.Fk_Aluno = @p0", rui.Id).Rows(0)
         Assert.Equal({"Mãe " & t, "2", "2", "110601", "True", "3", "Obs " & t}, ee.ItemArray.Select(Function(x) CStr(x)))
+        Assert.Equal({"0", "0"}, d.Query(R, "SELECT Grau_Patrocinio, COALESCE(Zona, 0) FROM M_Matricula WHERE Fk_Aluno = @p0", rui.Id).Rows(0).ItemArray.Select(Function(x) CStr(x)))
     End Sub
 
     <Fact>
