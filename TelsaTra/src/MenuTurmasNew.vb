@@ -16,11 +16,18 @@ Public Class MenuTurmasNew
             DGSeleccaoTurma.LastRow.Tag = Turma
         Next
 
-        ' With no classes for the year nothing gets selected, so the tabs and reporting context
-        ' keep their earlier values.
+        ' With no classes for the year the label, the tabs and the reporting context are emptied,
+        ' so nothing still points to a class of another year.
         If DGSeleccaoTurma.Rows.Count > 0 Then
             DGSeleccaoTurma.CurrentCell = DGSeleccaoTurma.Rows(0).Cells(0)
             DGSelecionada()
+        Else
+            ReportingHelper.Reporting_FK_Turma = 0
+            ReportingHelper.Reporting_FK_Curso = 0
+            lblNomeTurmaCurso.Text = ""
+            MenuCurriculosNew1.Clear
+            MenuMatriculasNew1.Clear
+            MenuTurnosNew1.Clear
         End If
     End Sub
 

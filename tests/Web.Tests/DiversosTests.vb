@@ -239,7 +239,11 @@ Public Class DiversosTests
 
     <Fact>
     Public Sub AnoLectivoDatasCriarTemposEAtivarLocalmente()
-        Abre("lblDiversos", "TabAnoLectivo")
+        Dados.NovaTurma(d, "A" & u, 2026, 14)
+        Abre("LblTurmas")
+        Assert.NotEqual("0", d.Screen().Session("current_Session_Reporting_FK_Turma"))
+        Ok(d.Click("lblDiversos"))
+        Ok(d.SelectTab("TabAnoLectivo"))
         d.SetValue("mktxtDataInicioPrimeiroPeriodo", "31-02-2026")
         Avisa(d.Click("MenuAnoLectivo1.btGravar"), "Data de Inicio do 1º Periodo inválida.")
         d.SetValue("mktxtDataInicioPrimeiroPeriodo", "14-09-2026")
@@ -264,6 +268,9 @@ Public Class DiversosTests
         Dim a = Ok(d.Answer("Sim"))
         Assert.Equal(CStr(novo), a.Session("current_Session_AnoLectivoInteiro"))
         Assert.Equal(0, CInt(Um(REC, "SELECT Activo FROM AnoLectivo WHERE Pk_AnoLectivo = @p0", pk)))
+        ' The new year has no classes: Turmas leaves none of the year before to the reports.
+        d.Click("LblAreaAdministrativa")
+        Assert.Equal("0", Ok(d.Click("LblTurmas")).Session("current_Session_Reporting_FK_Turma"))
     End Sub
 
     <Fact>
