@@ -205,6 +205,11 @@ Public Class UtilizadorService
                     dic(idUtilizador) = prof.Nome
                 End If
             Next
+            ' Users without a teacher's name take the one in the names table, when they have one.
+            For Each idSemNome As Integer In lIDUtilizador.FindAll(Function(x) Not dic.ContainsKey(x))
+                Dim nome As String = InovarMembership.GetUserName(idSemNome)
+                If nome <> "" Then dic(idSemNome) = nome
+            Next
             Return dic
 
         End If

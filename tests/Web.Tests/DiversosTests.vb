@@ -229,12 +229,17 @@ Public Class DiversosTests
     <Fact>
     Public Sub AcessosListaEntradasSemSaida()
         d.Sql(REC, "INSERT INTO ControloAcesso (DataEntrada, EnderecoIP, Fk_Utilizador, TipoUtilizador) VALUES (NOW(), @p0, 1, 'Supervisor')", u)
+        ' With a teacher's entry listed too, the administrator, who is no teacher, keeps the name of the names table.
+        Dim prof = Dados.Utilizador(d, "prof" & u, "x", "Prof " & u, Dados.Professor(d, "Prof " & u))
+        d.Sql(REC, "INSERT INTO ControloAcesso (DataEntrada, EnderecoIP, Fk_Utilizador, TipoUtilizador) VALUES (NOW(), @p0, @p1, 'Docente')", "p" & u, prof)
         Abre("lblDiversos", "TabControloAcessos")
         Dim g = d.Grid("DGAcessos")
         Dim i = Linha(g, "dgtIP", u)
         Assert.True(i >= 0)
         Assert.Equal("--", g.Cell(i, "dgtSaida"))
         Assert.Equal("Supervisor", g.Cell(i, "dgtTipo"))
+        Assert.Equal("Administrador", g.Cell(i, "dgtUtilizador"))
+        Assert.Equal("Prof " & u, g.Cell(Linha(g, "dgtIP", "p" & u), "dgtUtilizador"))
     End Sub
 
     <Fact>
