@@ -264,6 +264,20 @@ Public Class RelatoriosTests
         SemErros(d.SetValue("ckbNegativas", "True"))
         SemErros(d.Click("BtImprimir"))
         Ficheiro("PautaDeAvaliacao.pdf", "Nome: Ana Costa " & t.S & " | Classificacao: 8")
+        ' Of all the year's classes: Ana's Mathematics line is in an 11th-year class, which reads module 4 in the 1st period;
+        ' Bruno, also in a shift of that class, is listed once.
+        Dim u = Dados.Oferta(d, Dados.NovaTurma(d, "U" & t.S, 2026, 15), t.IdMatriz(1))
+        d.Sql(Dados.REC, "UPDATE M_LinhaMatricula SET Fk_OfertaTurno = @p0 WHERE Pk_LinhaMatricula = @p1", u.Turno, t.IdLinha(1))
+        d.Sql(Dados.REC, "INSERT INTO M_LinhaMatricula (Fk_Matricula, Fk_OfertaTurno, Fk_SituacaoMatricula, DataSituacao) VALUES (@p0, @p1, 6, '2026-09-14')", t.IdMatricula(1), u.Turno)
+        d.Sql(Dados.REC, "UPDATE HabilitacoesRecorrenteDisciplinasModulo m JOIN HabilitacoesRecorrenteDisciplina hd ON hd.Pk_HabilitacoesRecorrenteDisciplinas = m.Fk_HabilitacoesRecorrenteDisciplinas " &
+              "SET m.Nota = 17, m.DataNota = '2026-11-20' WHERE hd.Fk_HabilitacoesRecorrente = @p0 AND hd.Fk_Disciplina = @p1 AND m.Fk_Modulo = 4", nova, t.IdDisciplina(1))
+        Imprime("R17")
+        SemErros(d.SetValue("cmbDisciplina", t.Disciplinas(1)))
+        SemErros(d.SetValue("cmbPeriodo", "1º Período"))
+        SemErros(d.SetValue("ckbTurma", "False"))
+        SemErros(d.Click("BtImprimir"))
+        Dim f = Ficheiro("PautaDeAvaliacao.pdf", "Nome: Ana Costa " & t.S & " | Classificacao: 17 | Faltas: 1 | Modulo: 4")
+        Assert.Single(Text.RegularExpressions.Regex.Matches(f, "Nome: Bruno Dias " & t.S))
     End Sub
 
     <Fact>

@@ -38,14 +38,10 @@ Partial Public Class ImpressoesServicesNew
         dtFinal.Columns.Add("Modulo", GetType(Integer))
         dtFinal.AcceptChanges()
 
-        ' turmaSel is loaded from idTurma even when porTurma is False. Its Fk_Ano then decides
-        ' which module is read for every student of the year, whatever their own class.
-        Dim turmaSel As New Turma(idTurma)
-
         ' One row per enrolment line in the chosen subject's curricular matrix for the school
-        ' year. A student with several lines in that matrix gets several rows here, and so several
-        ' rows in the report.
-        Dim sqlAllLinhas = DB.Select(Matricula.Columns.Pk_Matricula, Matricula.Columns.Fk_Aluno, Matricula.Columns.NumeroOrdemTurma, LinhaMatricula.Columns.Fk_SituacaoMatricula, LinhaMatricula.DataSituacaoColumn.QualifiedName, LinhaMatricula.Columns.Pk_LinhaMatricula).
+        ' year, with the year of the line's class. A student with several lines in that matrix gets
+        ' several rows here, and so several rows in the report.
+        Dim sqlAllLinhas = DB.Select(Matricula.Columns.Pk_Matricula, Matricula.Columns.Fk_Aluno, Matricula.Columns.NumeroOrdemTurma, LinhaMatricula.Columns.Fk_SituacaoMatricula, LinhaMatricula.DataSituacaoColumn.QualifiedName, LinhaMatricula.Columns.Pk_LinhaMatricula, Turma.Columns.Fk_Ano).
             From(Matricula.Schema).
             InnerJoin(LinhaMatricula.Fk_MatriculaColumn, Matricula.Pk_MatriculaColumn).
             InnerJoin(OfertaTurno.Pk_OfertaTurnoColumn, LinhaMatricula.Fk_OfertaTurnoColumn).
@@ -153,6 +149,8 @@ Partial Public Class ImpressoesServicesNew
             Dim dtSit As Date = pDTSit.Date
 
             Dim pIdLinha As Integer = r(LinhaMatricula.Columns.Pk_LinhaMatricula)
+            ' The year of the line's own class decides which module is read.
+            Dim pAnoTurma As Integer = r(Turma.Columns.Fk_Ano)
 
             ' A line in situation 10 is dropped only when its situation date is on or before fim;
             ' one dated after fim stays in the report. Lines in any other situation always
@@ -234,7 +232,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = periodo
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 6 And turmaSel.Fk_Ano = 14 And periodo = 1) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 6 And pAnoTurma = 14 And periodo = 1) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo1Disc.IDModulo)
@@ -256,7 +254,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 1
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 6 And turmaSel.Fk_Ano = 14 And periodo = 2) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 6 And pAnoTurma = 14 And periodo = 2) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo2Disc.IDModulo)
@@ -277,7 +275,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 2
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 6 And turmaSel.Fk_Ano = 14 And periodo = 3) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 6 And pAnoTurma = 14 And periodo = 3) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo3Disc.IDModulo)
@@ -298,7 +296,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 3
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 6 And turmaSel.Fk_Ano = 15 And periodo = 1) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 6 And pAnoTurma = 15 And periodo = 1) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo4Disc.IDModulo)
@@ -319,7 +317,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 4
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 6 And turmaSel.Fk_Ano = 15 And periodo = 2) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 6 And pAnoTurma = 15 And periodo = 2) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo5Disc.IDModulo)
@@ -340,7 +338,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 5
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 6 And turmaSel.Fk_Ano = 15 And periodo = 3) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 6 And pAnoTurma = 15 And periodo = 3) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo6Disc.IDModulo)
@@ -361,7 +359,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 6
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 6 And turmaSel.Fk_Ano = 16 And periodo = 1) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 6 And pAnoTurma = 16 And periodo = 1) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo4Disc.IDModulo)
@@ -382,7 +380,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 4
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 6 And turmaSel.Fk_Ano = 16 And periodo = 2) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 6 And pAnoTurma = 16 And periodo = 2) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo5Disc.IDModulo)
@@ -403,7 +401,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 5
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 6 And turmaSel.Fk_Ano = 16 And periodo = 3) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 6 And pAnoTurma = 16 And periodo = 3) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo6Disc.IDModulo)
@@ -425,7 +423,7 @@ Partial Public Class ImpressoesServicesNew
                                 targetModulo = 6
 
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 9 And turmaSel.Fk_Ano = 14 And periodo = 1) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 9 And pAnoTurma = 14 And periodo = 1) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo1Disc.IDModulo)
@@ -446,7 +444,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 1
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 9 And turmaSel.Fk_Ano = 14 And periodo = 2) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 9 And pAnoTurma = 14 And periodo = 2) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo2Disc.IDModulo)
@@ -467,7 +465,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 2
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 9 And turmaSel.Fk_Ano = 14 And periodo = 3) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 9 And pAnoTurma = 14 And periodo = 3) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo3Disc.IDModulo)
@@ -488,7 +486,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 3
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 9 And turmaSel.Fk_Ano = 15 And periodo = 1) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 9 And pAnoTurma = 15 And periodo = 1) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo4Disc.IDModulo)
@@ -509,7 +507,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 4
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 9 And turmaSel.Fk_Ano = 15 And periodo = 2) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 9 And pAnoTurma = 15 And periodo = 2) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo5Disc.IDModulo)
@@ -530,7 +528,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 5
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 9 And turmaSel.Fk_Ano = 15 And periodo = 3) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 9 And pAnoTurma = 15 And periodo = 3) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo6Disc.IDModulo)
@@ -551,7 +549,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 6
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 9 And turmaSel.Fk_Ano = 16 And periodo = 1) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 9 And pAnoTurma = 16 And periodo = 1) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo7Disc.IDModulo)
@@ -572,7 +570,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 7
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 9 And turmaSel.Fk_Ano = 16 And periodo = 2) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 9 And pAnoTurma = 16 And periodo = 2) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo8Disc.IDModulo)
@@ -593,7 +591,7 @@ Partial Public Class ImpressoesServicesNew
                                 If Lists.IsIn(pSit, 8, 9) Then pSit = idSit
                                 targetModulo = 8
 
-                            ElseIf expect3 = (lhrdiscMods.Count = 9 And turmaSel.Fk_Ano = 16 And periodo = 3) Then
+                            ElseIf expect3 = (lhrdiscMods.Count = 9 And pAnoTurma = 16 And periodo = 3) Then
 
 
                                 Dim lMod = lAllModulos.Find(Function(f As LinhaMatriculaModulo) f.Fk_LinhaMatricula = pIdLinha AndAlso f.Fk_Modulo = disc.Modulo9Disc.IDModulo)

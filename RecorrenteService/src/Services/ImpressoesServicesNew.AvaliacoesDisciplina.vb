@@ -31,13 +31,9 @@ Partial Public Class ImpressoesServicesNew
         retTable.Columns.Add("Modulo", GetType(Integer))
         retTable.AcceptChanges()
 
-        ' Its Fk_Ano decides which module is read for every student. This includes students from
-        ' other classes when porTurma is False.
-        Dim turmaQQ As New DAL.Turma(idTurma)
-
-        ' One row per enrolment line in an offer of this curricular matrix and school year. The
-        ' loop below treats each row on its own.
-        Dim qry = DAL.DB.Select(DAL.Matricula.Columns.Pk_Matricula, DAL.Matricula.Columns.Fk_Aluno, DAL.Matricula.Columns.NumeroOrdemTurma, DAL.LinhaMatricula.Columns.Fk_SituacaoMatricula, DAL.LinhaMatricula.DataSituacaoColumn.QualifiedName) _
+        ' One row per enrolment line in an offer of this curricular matrix and school year, with
+        ' the year of the line's class. The loop below lists each student once.
+        Dim qry = DAL.DB.Select(DAL.Matricula.Columns.Pk_Matricula, DAL.Matricula.Columns.Fk_Aluno, DAL.Matricula.Columns.NumeroOrdemTurma, DAL.LinhaMatricula.Columns.Fk_SituacaoMatricula, DAL.LinhaMatricula.DataSituacaoColumn.QualifiedName, DAL.Turma.Columns.Fk_Ano) _
         .From(DAL.Matricula.Schema) _
         .InnerJoin(DAL.LinhaMatricula.Fk_MatriculaColumn, DAL.Matricula.Pk_MatriculaColumn) _
         .InnerJoin(DAL.OfertaTurno.Pk_OfertaTurnoColumn, DAL.LinhaMatricula.Fk_OfertaTurnoColumn) _
@@ -112,6 +108,7 @@ Partial Public Class ImpressoesServicesNew
         ' A student has one habilitation per course; the one of the matrix's course is read first.
         Dim idCursoDisc As Integer = New DAL.MatrizCurricular(disc.IDMatriz).Fk_Curso
         Dim lAlineas As New List(Of DAL.Alinea)
+        Dim alunosListados As New HashSet(Of Integer)
         For Each tbRow As DataRow In dtTurma.Rows
             ' Members without Key in a VB anonymous type are writable, which lets the module
             ' situation overwrite situacao below. A missing DataSituacao falls back to New
@@ -124,6 +121,8 @@ Partial Public Class ImpressoesServicesNew
                                  }
 
             Dim fk_aluno = a_au.Fk_Aluno
+            ' The year of the student's own class decides which module is read.
+            Dim anoTurma As Integer = CInt(tbRow(DAL.Turma.Columns.Fk_Ano))
             ' This is checked against the enrolment's own situation before any module data is
             ' read. A module situation therefore cannot keep these rows.
             If a_au.situacao = Enumerados.SituacaoLinhaMatricula.MT AndAlso a_au.dataSituacao.Date <= fim.Date Then Continue For
@@ -189,7 +188,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = periodo
 
-                Case habDisciplinasModulos.Count = 6 And turmaQQ.Fk_Ano = 14 And periodo = 1
+                Case habDisciplinasModulos.Count = 6 And anoTurma = 14 And periodo = 1
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 1).Nota
                     'Classificacao
@@ -210,7 +209,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 1
 
-                Case habDisciplinasModulos.Count = 6 And turmaQQ.Fk_Ano = 14 And periodo = 2
+                Case habDisciplinasModulos.Count = 6 And anoTurma = 14 And periodo = 2
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 2).Nota
                     'Classificacao
@@ -232,7 +231,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 2
 
-                Case habDisciplinasModulos.Count = 6 And turmaQQ.Fk_Ano = 14 And periodo = 3
+                Case habDisciplinasModulos.Count = 6 And anoTurma = 14 And periodo = 3
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 3).Nota
                     'Classificacao
@@ -254,7 +253,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 3
 
-                Case habDisciplinasModulos.Count = 6 And turmaQQ.Fk_Ano = 15 And periodo = 1
+                Case habDisciplinasModulos.Count = 6 And anoTurma = 15 And periodo = 1
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 4).Nota
                     'Classificacao
@@ -275,7 +274,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 4
 
-                Case habDisciplinasModulos.Count = 6 And turmaQQ.Fk_Ano = 15 And periodo = 2
+                Case habDisciplinasModulos.Count = 6 And anoTurma = 15 And periodo = 2
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 5).Nota
                     'Classificacao
@@ -296,7 +295,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 5
 
-                Case habDisciplinasModulos.Count = 6 And turmaQQ.Fk_Ano = 15 And periodo = 3
+                Case habDisciplinasModulos.Count = 6 And anoTurma = 15 And periodo = 3
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 6).Nota
                     'Classificacao
@@ -317,7 +316,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 6
 
-                Case habDisciplinasModulos.Count = 6 And turmaQQ.Fk_Ano = 16 And periodo = 1
+                Case habDisciplinasModulos.Count = 6 And anoTurma = 16 And periodo = 1
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 4).Nota
                     'Classificacao
@@ -338,7 +337,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 4
 
-                Case habDisciplinasModulos.Count = 6 And turmaQQ.Fk_Ano = 16 And periodo = 2
+                Case habDisciplinasModulos.Count = 6 And anoTurma = 16 And periodo = 2
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 5).Nota
                     'Classificacao
@@ -359,7 +358,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 5
 
-                Case habDisciplinasModulos.Count = 6 And turmaQQ.Fk_Ano = 16 And periodo = 3
+                Case habDisciplinasModulos.Count = 6 And anoTurma = 16 And periodo = 3
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 6).Nota
                     'Classificacao
@@ -380,7 +379,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 6
 
-                Case habDisciplinasModulos.Count = 9 And turmaQQ.Fk_Ano = 14 And periodo = 1
+                Case habDisciplinasModulos.Count = 9 And anoTurma = 14 And periodo = 1
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 1).Nota
                     'Classificacao
@@ -401,7 +400,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 1
 
-                Case habDisciplinasModulos.Count = 9 And turmaQQ.Fk_Ano = 14 And periodo = 2
+                Case habDisciplinasModulos.Count = 9 And anoTurma = 14 And periodo = 2
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 2).Nota
                     'Classificacao
@@ -422,7 +421,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 2
 
-                Case habDisciplinasModulos.Count = 9 And turmaQQ.Fk_Ano = 14 And periodo = 3
+                Case habDisciplinasModulos.Count = 9 And anoTurma = 14 And periodo = 3
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 3).Nota
                     'Classificacao
@@ -443,7 +442,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 3
 
-                Case habDisciplinasModulos.Count = 9 And turmaQQ.Fk_Ano = 15 And periodo = 1
+                Case habDisciplinasModulos.Count = 9 And anoTurma = 15 And periodo = 1
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 4).Nota
                     'Classificacao
@@ -464,7 +463,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 4
 
-                Case habDisciplinasModulos.Count = 9 And turmaQQ.Fk_Ano = 15 And periodo = 2
+                Case habDisciplinasModulos.Count = 9 And anoTurma = 15 And periodo = 2
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 5).Nota
                     'Classificacao
@@ -485,7 +484,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 5
 
-                Case habDisciplinasModulos.Count = 9 And turmaQQ.Fk_Ano = 15 And periodo = 3
+                Case habDisciplinasModulos.Count = 9 And anoTurma = 15 And periodo = 3
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 6).Nota
                     'Classificacao
@@ -506,7 +505,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 6
 
-                Case habDisciplinasModulos.Count = 9 And turmaQQ.Fk_Ano = 16 And periodo = 1
+                Case habDisciplinasModulos.Count = 9 And anoTurma = 16 And periodo = 1
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 7).Nota
                     'Classificacao
@@ -527,7 +526,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 7
 
-                Case habDisciplinasModulos.Count = 9 And turmaQQ.Fk_Ano = 16 And periodo = 2
+                Case habDisciplinasModulos.Count = 9 And anoTurma = 16 And periodo = 2
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 8).Nota
                     'Classificacao
@@ -548,7 +547,7 @@ Partial Public Class ImpressoesServicesNew
                     'Modulo
                     mod_ = 8
 
-                Case habDisciplinasModulos.Count = 9 And turmaQQ.Fk_Ano = 16 And periodo = 3
+                Case habDisciplinasModulos.Count = 9 And anoTurma = 16 And periodo = 3
 
                     Nt = habDisciplinasModulos.Find(Function(x) x.Fk_Modulo = 9).Nota
                     'Classificacao
@@ -596,8 +595,9 @@ Partial Public Class ImpressoesServicesNew
             If a_au.situacao = Enumerados.SituacaoLinhaMatricula.ExcluidoFaltas AndAlso a_au.dataSituacao.Date <= fim.Date Then Nt = "EF"
 
 
-            ' Values go in the column order declared at the top.
-            retTable.Rows.Add(a_au.ni, aluno.Nome, Nt, qttFaltas, mod_)
+            ' Values go in the column order declared at the top. A student with several lines is
+            ' listed once, from the first line kept.
+            If alunosListados.Add(fk_aluno) Then retTable.Rows.Add(a_au.ni, aluno.Nome, Nt, qttFaltas, mod_)
         Next
         retTable.AcceptChanges()
 
