@@ -7,6 +7,11 @@ Public Class Sige3Connection
   ''' </summary>
   Private Shared wsS3 As SIGE3WebServiceSoapClient = Nothing
   Private Shared wsS3OpenConnectionTime As Date = Nothing
+  ''' <summary>
+  ''' The scope that carries the token header on this thread, closed when the next connection is
+  ''' opened here so scopes do not pile up.
+  ''' </summary>
+  <ThreadStatic> Private Shared scope As System.ServiceModel.OperationContextScope
 
   Public Function OpenConnection(ByVal URL As String) As SIGE3WebServiceSoapClient
     If Trim(URL) = "" Then Return Nothing
@@ -39,8 +44,9 @@ Public Class Sige3Connection
       End If
 
       ' The token header is attached to the current OperationContext, so it applies only to calls
-      ' made inside this scope.
-      Dim scope = New System.ServiceModel.OperationContextScope(wsS3.InnerChannel)
+      ' made inside this scope, which stays open until the next connection on this thread.
+      If scope IsNot Nothing Then scope.Dispose()
+      scope = New System.ServiceModel.OperationContextScope(wsS3.InnerChannel)
 
       Dim hr As New System.ServiceModel.Channels.HttpRequestMessageProperty()
       hr.Headers("token") = SigeAutentication.GenerateToken(user, pass)
