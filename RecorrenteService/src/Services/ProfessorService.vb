@@ -206,9 +206,11 @@ Partial Public Class ProfessorService
 
     ''' <summary>
     ''' Creates or updates each teacher. A PK_Professor of 0 means a new record, and only new
-    ''' records get a login, a role and a user link.
+    ''' records get a login, a role and a user link. Returns False when a new teacher's login is
+    ''' already taken; that teacher is saved without a user.
     ''' </summary>
     Public Function GravaProfessor(ByVal Lista As List(Of RecorrenteService.DALDTOs.DTOProfessores)) As Boolean
+        Dim todosComUtilizador As Boolean = True
         For Each f As RecorrenteService.DALDTOs.DTOProfessores In Lista
             Dim novoProf As Boolean = False
             If f.PK_Professor = 0 Then
@@ -244,8 +246,12 @@ Partial Public Class ProfessorService
                 End If
 
                 ' The user must exist before it can be put in the role. GetUser is then called to
-                ' obtain its ProviderUserKey, which is cast to Integer for the link row.
-                InovarMembership.CreateUser(lgn, pwd, f.Email)
+                ' obtain its ProviderUserKey, which is cast to Integer for the link row. A login
+                ' that already belongs to a user creates none, and that user is left as it is.
+                If InovarMembership.CreateUser(lgn, pwd, f.Email) Is Nothing Then
+                    todosComUtilizador = False
+                    Continue For
+                End If
                 Roles.AddUserToRole(lgn, "Pessoal Docente")
 
                 Dim c As New LigacaoUtilizadorProfessor
@@ -255,7 +261,7 @@ Partial Public Class ProfessorService
             End If
         Next
 
-        Return True
+        Return todosComUtilizador
     End Function
     ''' <summary>
     ''' Returns "" on success, or a message when the chosen login is already taken. The teacher
